@@ -1,0 +1,12 @@
+Namespace ElleFen
+Friend NotInheritable Class BitmapInvokerPartitionSettings
+
+    ''' <summary>
+    ''' Handle of a fixed type; getting it never creates an instance.
+    ''' </summary>
+    Friend Shared Function SplitMenu() As RuntimeTypeHandle
+        Return GetType(TorvoRio.STOK_SEC).TypeHandle
+    End Function
+
+End Class
+End Namespace

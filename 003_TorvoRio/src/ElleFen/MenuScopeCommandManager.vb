@@ -1,0 +1,13 @@
+Namespace ElleFen
+Friend NotInheritable Class MenuScopeCommandManager
+
+    ''' <summary>
+    ''' Shared by all callers in the process; it is Nothing until assigned.
+    ''' </summary>
+    Friend Shared nextVersion As TorvoRio.RAPOR_STOKBAZLI_FATURA_HAREKETLER
+
+    Private Shared Sub SplitMenu()
+
+    End Sub
+End Class
+End Namespace

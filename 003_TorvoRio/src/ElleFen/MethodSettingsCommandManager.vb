@@ -1,0 +1,13 @@
+Namespace ElleFen
+Friend NotInheritable Class MethodSettingsCommandManager
+
+    ''' <summary>
+    ''' Shared by all callers in the process; it is Nothing until assigned.
+    ''' </summary>
+    Friend Shared nextVersion As TorvoRio.ISLEMLER_DETAYLI_ARA
+
+    Private Shared Sub SplitMenu()
+
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,8 @@
+Namespace ElleFen
+Friend NotInheritable Class PaneOptionsPartitionSettings
+    Friend Shared Function SplitMenu() As System.RuntimeTypeHandle
+        ' Gives the type handle of CEK_SENET_HAREKET_EKLE without creating any instance of it.
+        Return GetType(TorvoRio.CEK_SENET_HAREKET_EKLE).TypeHandle
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,13 @@
+Namespace ElleFen
+Friend NotInheritable Class TextFileResolverCommandManager
+
+    ''' <summary>
+    ''' Shared by all callers in the process; it is Nothing until assigned.
+    ''' </summary>
+    Friend Shared nextVersion As TorvoRio.RAPOR_BANKA_HAREKETLER
+
+    Private Shared Sub SplitMenu()
+
+    End Sub
+End Class
+End Namespace

@@ -1,0 +1,139 @@
+Namespace TorvoRio
+Partial Public Class CEK_SENET_ANA
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents İadeEtAlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+#Region "Cek Senet Sorgu Listesine Kayıt Yükleme"
+    ''' <summary>
+    ''' Keeps the last loaded result set for the whole form, replaced on every load.
+    ''' </summary>
+    Dim DS_CEK_SORGU As DataSet
+
+    ''' <summary>
+    ''' Each grid column name must also be a column of the first table, because cells are looked up
+    ''' by name; a missing column throws. DS and its first table must exist.
+    ''' </summary>
+    Sub CEK_SENET_SORGU_LISTESI_YUKLE(ByVal DS As DataSet)
+
+        'Datasetdeki degerler her güncellemede DataGridView'deki mevcut kayıtlara biniyor. Grid'deki kayıtların üzerine biniyor, bundan dolayı GridView'in kayıtlarını temizledik.
+        DS_CEK_SORGU = DS 'datasetimizi form değişkenimize gönderdik
+        ' Rows.Add appends, so without this a new search would stack its rows under the previous
+        ' results.
+        DataGridView_CEK_SORGULATIP.Rows.Clear()
+
+        If DS.Tables(0).Rows.Count = 0 Then
+
+            LBL_ARAMA_OZETI.Text = "Listelenen Kayıt Sayısı: 0"
+            LBL_TUTAR_OZETI.Text = "Toplam Tutar: 0,00"
+            LBL_VERILENSENET.Text = "Verilen Senet Tutar Ozeti: 0,00"
+            LBL_ALINANSENET.Text = "Alınan Senet Tutar Ozeti: 0,00"
+            LBL_CEK_TUTAR_OZETI.Text = "Çek Tutar Ozeti: 0,00"
+
+        Else
+
+            Dim ARANAN As String = ""
+            Dim LISTE As New ArrayList
+            Dim DS_TOPLAM As DataSet
+
+            For I As Integer = 0 To DS_CEK_SORGU.Tables(0).Rows.Count - 1
+
+                With DataGridView_CEK_SORGULATIP
+
+                    Dim SATIR As Integer = .Rows.Add()
+
+                    For J As Integer = 0 To DataGridView_CEK_SORGULATIP.Columns.Count - 1
+
+                        Dim DEGER As String = ""
+
+                        ' DBNull.ToString gives "", and VB treats "" as equal to Nothing, so null
+                        ' cells become "". CStr on DBNull would throw, so this check must stay
+                        ' before the CStr call.
+                        If DS_CEK_SORGU.Tables(0).Rows(I).Item(DataGridView_CEK_SORGULATIP.Columns(J).Name).ToString = Nothing Then
+                            DEGER = ""
+                        Else
+                            DEGER = CStr(DS_CEK_SORGU.Tables(0).Rows(I).Item(DataGridView_CEK_SORGULATIP.Columns(J).Name))
+                        End If
+
+                        .Rows(SATIR).Cells(J).Value = DEGER
+
+                        If DataGridView_CEK_SORGULATIP.Columns(J).Name = "C_TUTAR" Then
+                            ' Only C_TUTAR is passed through money formatting; every other cell
+                            ' keeps the raw string.
+                            .Rows(SATIR).Cells(J).Value = CStr(SAYI_FORMAT.FORMATLA(DEGER, SAYI_FORMATLAMA.FORMATLAMATIPI.PARA))
+                            .Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                        End If
+
+                        ' The value is already set above; only the centre alignment is added here.
+                        If DataGridView_CEK_SORGULATIP.Columns(J).Name = "C_GUN" Then
+                            .Rows(SATIR).Cells(J).Value = DEGER
+                            .Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                        End If
+
+                    Next
+
+                End With
+
+            Next
+
+            DS_TOPLAM = New DataSet
+
+            If DS_CEK_SORGU.Tables(0).Rows.Count > 0 Then
+
+                ' The totals read ISLEM_PARA, ISLEM_DURUMU and ISLEM_ADI, which are dataset
+                ' columns with no grid column. Rows with a negative ISLEM_DURUMU are still listed
+                ' but left out of the overall total.
+                LBL_TUTAR_OZETI.Text = "Toplam Tutar: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_DURUMU >= 0")
+                LBL_VERILENSENET.Text = "Verilen Senet Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI = 'Verilen Senet'")
+                LBL_ALINANSENET.Text = "Alınan Senet Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI = 'Alınan Senet'")
+                ' LIKE '%Çek%' matches every ISLEM_ADI containing Çek, so given and received
+                ' cheques are summed together, unlike the two note totals.
+                LBL_CEK_TUTAR_OZETI.Text = "Çek Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI LIKE '%Çek%'")
+                LBL_ARAMA_OZETI.Text = "Listelenen Kayıt Sayısı: " & CStr(DS_CEK_SORGU.Tables(0).Rows.Count)
+
+            End If
+
+            ' Leaves no row selected after a refill, so a later action cannot pick up a row by
+            ' default.
+            DataGridView_CEK_SORGULATIP.ClearSelection()
+
+        End If
+
+    End Sub
+#End Region
+
+#Region "Sorgulatma"
+    Sub CEK_SENET_ARA()
+
+        Try
+            Dim I_CARI As String = İşlem(CARI).CariClear()
+            Clear_Form_AWA(Me, False)
+            Dim DS_CEK_SENET_LIST As DataSet = New DataSet
+            DS_CEK_SENET_LIST = C_C_LISTELE.CEK_SENET_ARAGRID(CEKDONEM,
+                                                              CEKDURUM,
+                                                              CEKISLEMDURUMU,
+                                                              ALINANCEKLISTESI,
+                                                              I_CARI,
+                                                              TARIH_KOSULU,
+                                                              TARIHLER,
+                                                              DATECHECKBOX,
+                                                              VADETARIH)
+
+            'FORMLARDAKI DEGERLER TEMIZLENIYOR.
+            CEK_SENET_SORGU_LISTESI_YUKLE(DS_CEK_SENET_LIST)
+            ' An exception thrown before this line skips this second Clear_Form_AWA call.
+            Clear_Form_AWA(Me, True)
+
+        Catch ex As Exception
+
+            ' The exception is shown and swallowed. If it happens after the grid was cleared, the
+            ' grid stays empty or partly filled.
+            MsgBox(ex.ToString)
+
+        End Try
+
+    End Sub
+#End Region
+End Class
+End Namespace

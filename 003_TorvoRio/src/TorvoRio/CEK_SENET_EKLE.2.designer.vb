@@ -1,0 +1,6 @@
+Namespace TorvoRio
+Partial Class CEK_SENET_EKLE
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

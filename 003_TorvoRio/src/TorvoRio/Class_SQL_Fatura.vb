@@ -1,0 +1,593 @@
+Imports FirebirdSql.Data.FirebirdClient
+Imports ElleFen
+
+Namespace TorvoRio
+Public Class Class_SQL_Fatura
+    Public SQL_CONNECTX As New FbConnection(BAGLANTI_CUMLESI)
+    Dim yeniksorgu As FbCommand
+    Dim da As FbDataAdapter = New FbDataAdapter
+    Dim ds As New DataSet()
+    Dim sorgu As String = ""
+    Dim sorgucumle As String = ""
+    Dim cumle As String = ""
+    Dim KAYITID As String = ""
+
+    Dim islemlerkayit As New Class1
+
+
+    Sub SQL_DATABASE_SOURCE_X(ByRef CMD_SOURCE As String)
+        If SQL_CONNECTX.State = ConnectionState.Open Then
+            SQL_CONNECTX.Close()
+        End If
+        SQL_CONNECTX.Open()
+        yeniksorgu = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+        ds = New DataSet
+        da = New FbDataAdapter(yeniksorgu)
+        Dim solsorgu As Integer = da.Fill(ds)
+        SQL_CONNECTX.Close()
+    End Sub
+
+
+    Public ReadOnly Property FATURA_ID_AL As Long
+        Get
+            Call SQL_DATABASE_SOURCE_X(SQL_METIN.FATURA_ID_SORGU)
+
+            If ds.Tables(0).Rows.Count = 0 Then
+                Return 0
+            Else
+                Return CLng(ds.Tables(0).Rows(0).Item(0))
+            End If
+
+
+        End Get
+    End Property
+
+    Public Function FATURA_ISLEM_NO_OLUSTUR(FATURA_NO As String) As String
+        Dim kontrol As DataSet = New DataSet
+        Dim sorgu_id As Integer = 1
+        Do
+            If sorgu_id = 1 Then
+                kontrol = New DataSet
+                kontrol = SQL_SORGU(SQL_METIN.ISLEM_NO_SORGU _
+                    & FATURA_NO & SQL_METIN.TIRNAK)
+            ElseIf sorgu_id > 1 Then
+                kontrol = New DataSet
+                kontrol = SQL_SORGU(SQL_METIN.ISLEM_NO_SORGU & FATURA_NO & SQL_METIN.ISLEM_NO_AYRAC & CStr(sorgu_id) & SQL_METIN.TIRNAK)
+            End If
+
+            If kontrol.Tables(0).Rows.Count > 0 Then
+                sorgu_id += 1
+            Else
+                Return FATURA_NO & SQL_METIN.ISLEM_NO_AYRAC & CStr(sorgu_id)
+            End If
+        Loop While kontrol.Tables(0).Rows.Count <> 0
+        Return CStr(sorgu_id)
+
+    End Function
+
+    Public ReadOnly Property MAL_ALIS_FATURA_NO_URET As String
+        Get
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.MAL_ALIS_FATURASI)
+        End Get
+    End Property
+    Public ReadOnly Property PERAKENDE_SATIS_FATURA_NO_URET As String
+        Get
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.PERAKENDE_SATIS_FATURASI)
+        End Get
+    End Property
+
+    Public ReadOnly Property MAL_ALISIADE_FATURA_NO_URET As String
+        Get
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.MAL_ALIS_IADE_FATURASI)
+        End Get
+    End Property
+    Public ReadOnly Property PERAKENDE_SATISIADE_FATURA_NO_URET As String
+        Get
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.PERAKENDE_SATIS_IADE_FATURASI)
+        End Get
+    End Property
+
+
+    Sub FATURA_KAYIT_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, Optional FATURA_NO As String = Nothing, Optional FATURA_TURU As String = Nothing, Optional FATURA_DURUMU As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional FATURA_TARIH As String = Nothing, Optional ARA_TUTAR As String = Nothing, Optional KDV_TIP As String = Nothing, Optional KDV_TUTAR As String = Nothing, Optional ISKONTO_TUTAR As String = Nothing, Optional INDIRIM_TURU As String = Nothing, Optional INDIRIM_TUTAR As String = Nothing, Optional TOPLAM_TUTAR As String = Nothing, Optional GENEL_TOPLAM_TUTAR As String = Nothing, Optional CARI_ID As Long = Nothing, Optional CARI_UNVAN As String = Nothing, Optional FATURA_ISLEM_NO As String = Nothing, Optional IRSALIYE_ID As Long = Nothing, Optional IRSALIYE_NO As String = Nothing, Optional IRSALIYE_TARIH As String = Nothing, Optional TEVKIFAT_PAY As String = Nothing, Optional TEVKIFAT_PAYDA As String = Nothing, Optional TEVKIFAT_VAR As Boolean = Nothing, Optional TEVKIFAT_TEVKIF_EDILEN As String = Nothing, Optional TEVKIFAT_TAHSIL_EDILEN As String = Nothing)
+        Dim sorgu As String = SQL_METIN.FATURA_GUNCELLE
+        If FATURA_NO <> Nothing Then
+            sorgu = sorgu & SQL_METIN.FATURA_NO_ALANI & FATURA_NO & SQL_METIN.DEGER_SONU
+        End If
+
+        If FATURA_TURU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.FATURA_TURU_ALANI & FATURA_TURU & SQL_METIN.DEGER_SONU
+        End If
+
+        If FATURA_DURUMU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.FATURA_DURUMU_ALANI & FATURA_DURUMU & SQL_METIN.DEGER_SONU
+        End If
+
+        If ACIKLAMA <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ACIKLAMA_ALANI & ACIKLAMA & SQL_METIN.DEGER_SONU
+        End If
+
+        If FATURA_TARIH <> Nothing Then
+            sorgu = sorgu & SQL_METIN.FATURA_TARIH_ALANI & FATURA_TARIH & SQL_METIN.DEGER_SONU
+        End If
+
+        If ARA_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ARA_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(ARA_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+
+        If KDV_TIP <> Nothing Then
+            sorgu = sorgu & SQL_METIN.KDV_TIP_ALANI & KDV_TIP & SQL_METIN.DEGER_SONU
+        End If
+
+        If KDV_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.KDV_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(KDV_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If ISKONTO_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ISKONTO_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(ISKONTO_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If INDIRIM_TURU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.INDIRIM_TURU_ALANI & INDIRIM_TURU & SQL_METIN.DEGER_SONU
+        End If
+
+        If INDIRIM_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.INDIRIM_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(INDIRIM_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If TOPLAM_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.TOPLAM_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(TOPLAM_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If GENEL_TOPLAM_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.GENEL_TOPLAM_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(GENEL_TOPLAM_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If CARI_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.CARI_ID_ALANI & CStr(CARI_ID) & SQL_METIN.DEGER_SONU
+        End If
+
+        If CARI_UNVAN <> Nothing Then
+            sorgu = sorgu & SQL_METIN.CARI_UNVAN_ALANI & CARI_UNVAN & SQL_METIN.DEGER_SONU
+        End If
+
+        If FATURA_ISLEM_NO <> Nothing Then
+            sorgu = sorgu & SQL_METIN.FATURA_ISLEM_NO_ALANI & FATURA_ISLEM_NO & SQL_METIN.DEGER_SONU
+        End If
+
+
+        If IRSALIYE_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.IRSALIYE_ID_ALANI & CStr(IRSALIYE_ID) & SQL_METIN.DEGER_SONU
+        End If
+
+        If IRSALIYE_NO <> Nothing Then
+            sorgu = sorgu & SQL_METIN.IRSALIYE_NO_ALANI & IRSALIYE_NO & SQL_METIN.DEGER_SONU
+        End If
+
+        If IRSALIYE_TARIH <> Nothing Then
+            sorgu = sorgu & SQL_METIN.IRSALIYE_TARIH_ALANI & IRSALIYE_TARIH & SQL_METIN.DEGER_SONU
+        End If
+
+        If TEVKIFAT_PAY <> Nothing Then
+            sorgu = sorgu & SQL_METIN.TEVKIFAT_PAY_ALANI & TEVKIFAT_PAY & SQL_METIN.DEGER_SONU
+        End If
+
+        If TEVKIFAT_PAYDA <> Nothing Then
+            sorgu = sorgu & SQL_METIN.TEVKIFAT_PAYDA_ALANI & TEVKIFAT_PAYDA & SQL_METIN.DEGER_SONU
+        End If
+
+
+        sorgu = sorgu & SQL_METIN.TEVKIFAT_VAR_ALANI & CStr(Convert.ToInt32(TEVKIFAT_VAR)) & SQL_METIN.DEGER_SONU
+
+
+        If TEVKIFAT_TEVKIF_EDILEN <> Nothing Then
+            sorgu = sorgu & SQL_METIN.TEVKIFAT_TEVKIF_EDILEN_ALANI & TEVKIFAT_TEVKIF_EDILEN & SQL_METIN.DEGER_SONU
+        End If
+
+        If TEVKIFAT_TAHSIL_EDILEN <> Nothing Then
+            sorgu = sorgu & SQL_METIN.TEVKIFAT_TAHSIL_EDILEN_ALANI & TEVKIFAT_TAHSIL_EDILEN & SQL_METIN.DEGER_SONU
+        End If
+
+
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_BILGISAYAR_ALANI & BILGISAYAR_ADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIRME_ON
+        sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
+
+        sorgu = sorgu & SQL_METIN.SUBE_ALANI & SUBE_KODU & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+
+        sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK
+
+        SQL_KOMUT(sorgu, True)
+
+    End Sub
+
+
+    Sub FATURA_KAYIT_EKLE(FATURA_NO As String, FATURA_TURU As String, FATURA_DURUMU As String, ACIKLAMA As String, FATURA_TARIH As String, ARA_TUTAR As String, KDV_TIP As String, KDV_TUTAR As String, ISKONTO_TUTAR As String, INDIRIM_TURU As String, INDIRIM_TUTAR As String, TOPLAM_TUTAR As String, GENEL_TOPLAM_TUTAR As String, CARI_ID As Long, CARI_UNVAN As String, FATURA_ISLEM_NO As String, Optional IRSALIYE_ID As Long = Nothing, Optional IRSALIYE_NO As String = Nothing, Optional IRSALIYE_TARIH As String = Nothing, Optional TEVKIFAT_PAY As String = Nothing, Optional TEVKIFAT_PAYDA As String = Nothing, Optional TEVKIFAT_VAR As Boolean = Nothing, Optional TEVKIFAT_TEVKIF_EDILEN As String = Nothing, Optional TEVKIFAT_TAHSIL_EDILEN As String = Nothing)
+
+        SQL_KOMUT(SQL_METIN.FATURA_EKLE & FATURA_NO & SQL_METIN.DEGER_AYRAC & _
+            FATURA_TURU & SQL_METIN.DEGER_AYRAC & _
+            FATURA_DURUMU & SQL_METIN.DEGER_AYRAC & _
+            ACIKLAMA & SQL_METIN.DEGER_AYRAC & _
+            FATURA_TARIH & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(ARA_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            KDV_TIP & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(KDV_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(ISKONTO_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            INDIRIM_TURU & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(INDIRIM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(GENEL_TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            CStr(CARI_ID) & SQL_METIN.DEGER_AYRAC & _
+            CARI_UNVAN & SQL_METIN.DEGER_AYRAC & _
+            FATURA_ISLEM_NO & SQL_METIN.DEGER_AYRAC & _
+            CStr(KULLANICI_ID) & SQL_METIN.DEGER_AYRAC & _
+            SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
+            KULLANICI_ADI & SQL_METIN.DEGER_AYRAC & _
+            CStr(IRSALIYE_ID) & SQL_METIN.DEGER_AYRAC & _
+            IRSALIYE_NO & SQL_METIN.DEGER_AYRAC & _
+            IRSALIYE_TARIH & SQL_METIN.DEGER_AYRAC & _
+            BILGISAYAR_ADI & SQL_METIN.DEGER_AYRAC & _
+            CStr(Convert.ToInt32(KAYIT_AKTIF)) & SQL_METIN.DEGER_AYRAC & _
+            FIRMA_KODU & SQL_METIN.DEGER_AYRAC & _
+            CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(TEVKIFAT_PAY) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(TEVKIFAT_PAYDA) & SQL_METIN.DEGER_AYRAC & _
+            CStr(Convert.ToInt32(TEVKIFAT_VAR)) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(TEVKIFAT_TEVKIF_EDILEN) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(TEVKIFAT_TAHSIL_EDILEN) & SQL_METIN.DEGER_KAPANIS, True)
+
+
+    End Sub
+
+    Sub FATURA_KAYIT_EKBILGI_EKLE(FATURA_ID As Long, VADE_TARIHI As String, CARI_ID As Long, CARI_UNVANI As String, CARI_YETKILI As String, CARI_ADRESI As String, VERGI_DAIRESI As String, VERGI_NO As String)
+
+        SQL_KOMUT(SQL_METIN.FATURA_EKBILGI_EKLE & CStr(FATURA_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
+            VADE_TARIHI & SQL_METIN.DEGER_SONU & _
+            CStr(CARI_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
+            CARI_UNVANI & SQL_METIN.DEGER_AYRAC & _
+            CARI_YETKILI & SQL_METIN.DEGER_AYRAC & _
+            CARI_ADRESI & SQL_METIN.DEGER_AYRAC & _
+            VERGI_DAIRESI & SQL_METIN.DEGER_AYRAC & _
+            VERGI_NO & SQL_METIN.DEGER_AYRAC & _
+            FIRMA_KODU & SQL_METIN.DEGER_KAPANIS, True)
+
+
+    End Sub
+
+    Sub FATURA_KAYIT_EKBILGI_GUNCELLE(SORGUID As Long, SORGUKOLON As String, VADE_TARIHI As String, CARI_ID As Long, CARI_UNVANI As String, CARI_YETKILI As String, CARI_ADRESI As String, VERGI_DAIRESI As String, VERGI_NO As String)
+
+        Dim sorgu As String = SQL_METIN.FATURA_EKBILGI_GUNCELLE
+        If VADE_TARIHI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.VADE_TARIHI_ALANI & VADE_TARIHI & SQL_METIN.TIRNAK
+        End If
+
+        If CARI_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.EKBILGI_CARI_ID_ALANI & CStr(CARI_ID) & SQL_METIN.TIRNAK
+        End If
+
+        If CARI_UNVANI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.CARI_UNVANI_ALANI & CARI_UNVANI & SQL_METIN.TIRNAK
+        End If
+
+        If CARI_YETKILI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.CARI_YETKILI_ALANI & CARI_YETKILI & SQL_METIN.TIRNAK
+        End If
+
+        If CARI_ADRESI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.CARI_ADRESI_ALANI & CARI_ADRESI & SQL_METIN.TIRNAK
+        End If
+
+        If VERGI_DAIRESI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.VERGI_DAIRESI_ALANI & VERGI_DAIRESI & SQL_METIN.TIRNAK
+        End If
+
+        If VERGI_NO <> Nothing Then
+            sorgu = sorgu & SQL_METIN.VERGI_NO_ALANI & VERGI_NO & SQL_METIN.TIRNAK
+        End If
+
+        sorgu = sorgu & SQL_METIN.EKBILGI_FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+
+
+        sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGUID) & SQL_METIN.TIRNAK
+
+        SQL_KOMUT(sorgu, True)
+
+    End Sub
+
+
+    Sub FATURA_ISLEM_HAREKET_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, FATURA_ID As Long, FATURA_ISLEM_NO As String, TARIH As String, ISLEM_TURU As String, ISLEM_HAREKET_ID As Long, ISLEM_HAREKET_ADI As String, ISLEM_TUTAR As String, STOK_HAREKET_ISLE As Boolean, CARI_HAREKET_ISLE As Boolean)
+
+        Dim sorgu As String = SQL_METIN.ISLEM_HAREKET_GUNCELLE
+        If FATURA_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.ISLEM_FATURA_ID_ALANI & CStr(FATURA_ID) & SQL_METIN.SAYI_AYRAC
+        End If
+
+        If FATURA_ISLEM_NO <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ISLEM_FATURA_ISLEM_NO_ALANI & FATURA_ISLEM_NO & SQL_METIN.DEGER_SONU
+        End If
+
+        If TARIH <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ISLEM_TARIH_ALANI & TARIH & SQL_METIN.DEGER_SONU
+        End If
+
+        If ISLEM_TURU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ISLEM_TURU_ALANI & ISLEM_TURU & SQL_METIN.DEGER_SONU
+        End If
+
+        If ISLEM_HAREKET_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.ISLEM_HAREKET_ID_ALANI & CStr(ISLEM_HAREKET_ID) & SQL_METIN.SAYI_AYRAC
+        End If
+
+        If ISLEM_HAREKET_ADI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ISLEM_HAREKET_ADI_ALANI & ISLEM_HAREKET_ADI & SQL_METIN.DEGER_SONU
+        End If
+
+        If ISLEM_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.ISLEM_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(ISLEM_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+
+        sorgu = sorgu & SQL_METIN.STOK_HAREKET_ISLE_ALANI & CStr(Convert.ToInt32(STOK_HAREKET_ISLE)) & SQL_METIN.DEGER_SONU
+
+        sorgu = sorgu & SQL_METIN.CARI_HAREKET_ISLE_ALANI & CStr(Convert.ToInt32(CARI_HAREKET_ISLE)) & SQL_METIN.DEGER_SONU
+
+        sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
+
+        sorgu = sorgu & SQL_METIN.SUBE_ALANI & SUBE_KODU & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+
+
+        sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK
+
+        SQL_KOMUT(sorgu, True)
+
+    End Sub
+
+    Sub FATURA_ISLEM_HAREKET_EKLE(FATURA_ID As Long, FATURA_ISLEM_NO As String, TARIH As String, ISLEM_TURU As String, ISLEM_HAREKET_ID As Long, ISLEM_HAREKET_ADI As String, ISLEM_TUTAR As String, STOK_HAREKET_ISLE As Boolean, CARI_HAREKET_ISLE As Boolean, ACIKLAMA As String, Optional SON_ISLEM_ID As Long = Nothing)
+        If SON_ISLEM_ID = 0 Then
+            SON_ISLEM_ID = SON_ISLEM_ID_AL(KULLANICI_ADI)
+        End If
+
+        SQL_KOMUT(SQL_METIN.ISLEM_HAREKET_EKLE & CStr(FATURA_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
+            TARIH & SQL_METIN.DEGER_AYRAC & _
+            ISLEM_TURU & SQL_METIN.DEGER_SONU & _
+            CStr(ISLEM_HAREKET_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
+            ISLEM_HAREKET_ADI & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(ISLEM_TUTAR) & SQL_METIN.DEGER_SONU & _
+            CStr(SON_ISLEM_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
+            FATURA_ISLEM_NO & SQL_METIN.DEGER_SONU & _
+            CStr(Convert.ToInt32(STOK_HAREKET_ISLE)) & SQL_METIN.SAYI_AYRAC & _
+            CStr(Convert.ToInt32(CARI_HAREKET_ISLE)) & SQL_METIN.SAYI_METIN_AYRAC & _
+            CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_AYRAC & _
+            SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
+            FIRMA_KODU & SQL_METIN.DEGER_AYRAC & _
+            ACIKLAMA & SQL_METIN.DEGER_KAPANIS, True)
+
+    End Sub
+
+
+    Sub FATURA_ISLEM_SIL(SORGU_ID As Long, SORGU_KOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_ISLEM_SIL & SORGU_KOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+
+    End Sub
+
+    Sub FATURA_HAREKET_KAYIT_EKLE(FATURA_ID As Long, FATURA_NO As String, HAREKET_TARIH As String, STOK_ID As Long, STOK_KODU As String, STOK_BARKODU As String, STOK_ADI As String, MIKTAR As String, STOK_BIRIM As String, STOK_FIYAT As String, STOK_ISB_FIYAT As String, STOK_IS_TUTAR As String, STOK_KDV As String, STOK_KDV_YUZDESI As Integer, STOK_KDV_TUTAR As String, STOK_ISK_TURU As String, STOK_ISKONTO_YUZDE As String, STOK_ISKONTO_TUTAR As String, STOK_TOPLAM_TUTAR As String)
+
+        SQL_KOMUT((SQL_METIN.FATURA_HAREKET_EKLE & CStr(FATURA_ID) & SQL_METIN.DEGER_AYRAC & _
+            FATURA_NO & SQL_METIN.DEGER_AYRAC & _
+            HAREKET_TARIH & SQL_METIN.DEGER_AYRAC & _
+            CStr(STOK_ID) & SQL_METIN.DEGER_AYRAC & _
+            STOK_KODU & SQL_METIN.DEGER_AYRAC & _
+            STOK_BARKODU & SQL_METIN.DEGER_AYRAC & _
+            STOK_ADI & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(MIKTAR) & SQL_METIN.DEGER_AYRAC & _
+            STOK_BIRIM & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_FIYAT) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISB_FIYAT) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_IS_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            STOK_KDV & SQL_METIN.DEGER_SONU) & _
+            CStr(STOK_KDV_YUZDESI) & SQL_METIN.SAYI_METIN_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_KDV_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            STOK_ISK_TURU & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISKONTO_YUZDE) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISKONTO_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
+            SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
+            KULLANICI_ADI & SQL_METIN.DEGER_AYRAC & _
+            BILGISAYAR_ADI & SQL_METIN.DEGER_AYRAC & _
+            CStr(Convert.ToInt32(KAYIT_AKTIF)) & SQL_METIN.DEGER_AYRAC & _
+            FIRMA_KODU & SQL_METIN.DEGER_KAPANIS, True)
+
+    End Sub
+
+    Sub FATURA_SIL(SORGU_ID As Long, SORGUKOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_SIL & FIRMA_KODU & SQL_METIN.VE_KOSUL & SORGUKOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+
+    End Sub
+
+    Sub FATURA_EKBILGI_SIL(SORGU_ID As Long, SORGU_KOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_EKBILGI_SIL & FIRMA_KODU & SQL_METIN.VE_KOSUL & SORGU_KOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+    End Sub
+
+    Sub FATURA_HAREKET_SIL(SORGU_ID As Long, SORGUKOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_HAREKET_SIL & FIRMA_KODU & SQL_METIN.VE_KOSUL & SORGUKOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+
+    End Sub
+
+    Sub FATURA_HAREKET_SIL_DELETE(SORGU_ID As Long, SORGU_KOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_HAREKET_SIL_DELETE & SORGU_KOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+
+    End Sub
+
+    Sub FATURA_HAREKET_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, Optional FATURA_ID As Long = Nothing, Optional FATURA_NO As String = Nothing, Optional HAREKET_TARIH As String = Nothing, Optional STOK_ID As Long = Nothing, Optional STOK_KODU As String = Nothing, Optional STOK_BARKODU As String = Nothing, Optional STOK_ADI As String = Nothing, Optional MIKTAR As String = Nothing, Optional STOK_BIRIM As String = Nothing, Optional STOK_FIYAT As String = Nothing, Optional STOK_ISB_FIYAT As String = Nothing, Optional STOK_IS_TUTAR As String = Nothing, Optional STOK_KDV As String = Nothing, Optional STOK_KDV_YUZDESI As Integer = Nothing, Optional STOK_KDV_TUTAR As String = Nothing, Optional STOK_ISK_TURU As String = Nothing, Optional STOK_ISKONTO_YUZDE As String = Nothing, Optional STOK_ISKONTO_TUTAR As String = Nothing, Optional STOK_TOPLAM_TUTAR As String = Nothing)
+
+        Dim sorgu As String = SQL_METIN.FATURA_HAREKET_GUNCELLE
+
+        If FATURA_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.HAREKET_FATURA_ID_ALANI & CStr(FATURA_ID) & SQL_METIN.DEGER_SONU
+        End If
+
+        If FATURA_NO <> Nothing Then
+            sorgu = sorgu & SQL_METIN.HAREKET_FATURA_NO_ALANI & FATURA_NO & SQL_METIN.DEGER_SONU
+        End If
+
+        If HAREKET_TARIH <> Nothing Then
+            sorgu = sorgu & SQL_METIN.HAREKET_TARIH_ALANI & HAREKET_TARIH & SQL_METIN.DEGER_SONU
+        End If
+
+
+        If STOK_ID <> 0 Then
+            sorgu = sorgu & SQL_METIN.STOK_ID_ALANI & CStr(STOK_ID) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_KODU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_KODU_ALANI & STOK_KODU & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_BARKODU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_BARKODU_ALANI & STOK_BARKODU & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_ADI <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_ADI_ALANI & STOK_ADI & SQL_METIN.DEGER_SONU
+        End If
+
+        If MIKTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.MIKTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(MIKTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_BIRIM <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_BIRIM_ALANI & STOK_BIRIM & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_FIYAT <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_FIYAT_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_FIYAT) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_ISB_FIYAT <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_ISB_FIYAT_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISB_FIYAT) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_IS_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_IS_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_IS_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_KDV <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_KDV_ALANI & STOK_KDV & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_KDV_YUZDESI <> 0 Then
+            sorgu = sorgu & SQL_METIN.STOK_KDV_YUZDESI_ALANI & CStr(STOK_KDV_YUZDESI) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_KDV_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_KDV_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_KDV_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_ISK_TURU <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_ISK_TURU_ALANI & STOK_ISK_TURU & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_ISKONTO_YUZDE <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_ISKONTO_YUZDE_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISKONTO_YUZDE) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_ISKONTO_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_ISKONTO_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISKONTO_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+        If STOK_TOPLAM_TUTAR <> Nothing Then
+            sorgu = sorgu & SQL_METIN.STOK_TOPLAM_TUTAR_ALANI & islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_TOPLAM_TUTAR) & SQL_METIN.DEGER_SONU
+        End If
+
+
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_BILGISAYAR_ALANI & BILGISAYAR_ADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIRME_ON
+        sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
+
+        sorgu = sorgu & SQL_METIN.SUBE_ALANI & SUBE_KODU & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+
+
+        sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK
+
+        SQL_KOMUT(sorgu, True)
+
+    End Sub
+
+    Sub FATURA_DEVIRDEN_SIL(DEVREDILECEK_YIL As String)
+        SQL_KOMUT(SQL_METIN.FATURA_DEVIRDEN_SIL & DEVREDILECEK_YIL & SQL_METIN.DEVIR_KOSUL_SONU, True)
+    End Sub
+
+    Public Enum FATURA_DURUMU
+        ACIK_FATURA
+        KAPALI_FATURA
+    End Enum
+    Sub FATURA_DURUM_GUNCELLE(FATURA_ID As Long)
+
+        Dim FATURADURUM As FATURA_DURUMU
+        Dim ds As DataSet = New DataSet
+        ds = SQL_SORGU(SQL_METIN.BORC_TOPLAM_SORGU & CStr(FATURA_ID) & SQL_METIN.BORC_TOPLAM_SORGU_SONU)
+
+        Dim ds1 As DataSet = New DataSet
+        ds1 = SQL_SORGU(SQL_METIN.ALACAK_TOPLAM_SORGU & CStr(FATURA_ID))
+
+        Dim SATIRBORCMIK As Decimal, SATIRALACAKMIK As Decimal
+
+        If IsDBNull(ds.Tables(0).Rows(0).Item(0)) = False Then
+            Try
+                SATIRBORCMIK = Val(ds.Tables(0).Rows(0).Item(0))
+            Catch ex As Exception
+                SATIRBORCMIK = 0
+            End Try
+        End If
+
+
+        If IsDBNull(ds1.Tables(0).Rows(0).Item(0)) = False Then
+            Try
+                SATIRALACAKMIK = Val(ds1.Tables(0).Rows(0).Item(0))
+            Catch ex As Exception
+                SATIRALACAKMIK = 0
+            End Try
+        End If
+
+        If SATIRBORCMIK = SATIRALACAKMIK Then
+            FATURADURUM = FATURA_DURUMU.KAPALI_FATURA
+        ElseIf SATIRBORCMIK < SATIRALACAKMIK Then
+            FATURADURUM = FATURA_DURUMU.ACIK_FATURA
+        End If
+
+        Select Case FATURADURUM
+            Case FATURA_DURUMU.ACIK_FATURA
+                SQL_DATABASE_SOURCE_X(SQL_METIN.ACIK_FATURA_GUNCELLE & FIRMA_KODU & SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID))
+            Case FATURA_DURUMU.KAPALI_FATURA
+                SQL_DATABASE_SOURCE_X(SQL_METIN.KAPALI_FATURA_GUNCELLE & FIRMA_KODU & SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID))
+
+        End Select
+
+    End Sub
+
+    Sub FATURA_HAREKET_IPTALET(SORGU_ID As Long, SORGUKOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_HAREKET_IPTAL & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK, True)
+
+    End Sub
+
+    Sub FATURA___IPTAL_ET(SORGU_ID As Long, SORGUKOLON As String)
+        SQL_KOMUT(SQL_METIN.FATURA_IPTAL & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK, True)
+
+    End Sub
+
+    Sub FATURA_IRSALIYE_BILGI_GUNCELLE(FATURA_ID As Long, IRSALIYE_ID As Long, IRSALIYE_NO As String, IRSALIYE_TARIH As String)
+
+        SQL_KOMUT(SQL_METIN.IRSALIYE_BILGI_GUNCELLE & CStr(IRSALIYE_ID) & _
+            SQL_METIN.IRSALIYE_NO_AYAR & IRSALIYE_NO & _
+            SQL_METIN.IRSALIYE_TARIH_AYAR & IRSALIYE_TARIH & _
+            SQL_METIN.IRSALIYE_FIRMA_KOSUL & FIRMA_KODU & _
+            SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID), True)
+
+    End Sub
+End Class
+End Namespace

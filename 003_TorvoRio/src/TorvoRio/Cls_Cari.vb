@@ -1,0 +1,151 @@
+Imports FirebirdSql.Data.FirebirdClient
+Imports System.Windows.Forms
+
+Namespace TorvoRio
+Public Class Cls_Cari
+
+    Private TEMEL As New Cls_Temel
+
+    Public Sub CARI_KARTI_COMBOBOX_LISTELE(COMBO_CARI As ComboBox)
+        Dim YENI_SATIR As DataRow
+        Dim DS_CARI_KARTI As New DataSet
+
+        DS_CARI_KARTI = VERI_GETIR("SELECT CARI_KART_ID, CARI_UNVANI FROM CARI_KARTI ORDER BY CARI_UNVANI")
+        YENI_SATIR = DS_CARI_KARTI.Tables(0).NewRow
+        ' The blank row goes in at index 0 with ID "0", so the list opens on an empty choice whose
+        ' value is 0 rather than on the first customer.
+        DS_CARI_KARTI.Tables(0).Rows.InsertAt(YENI_SATIR, 0)
+        DS_CARI_KARTI.Tables(0).Rows(0)("CARI_KART_ID") = "0"
+        DS_CARI_KARTI.Tables(0).Rows(0)("CARI_UNVANI") = ""
+
+        COMBO_CARI.DataSource = DS_CARI_KARTI.Tables(0)
+        COMBO_CARI.DisplayMember = "CARI_UNVANI"
+        COMBO_CARI.ValueMember = "CARI_KART_ID"
+
+        COMBO_CARI.MaxDropDownItems = 15
+    End Sub
+
+    ''' <summary>
+    ''' An unknown ID only shows a message, and the form is neither filled nor opened.
+    ''' </summary>
+    Public Sub CARI_KART_BILGILERI_GOSTER(CARI_ID As Long,
+                                          FORMU_AC As Boolean,
+                                          CARIKARTIGECISBUTTON As Boolean)
+
+        Dim DS_CARI_BILGILERI As New DataSet
+
+        DS_CARI_BILGILERI = VERI_GETIR("SELECT * FROM CARI_KARTI WHERE CARI_KART_ID = " & CARI_ID)
+
+        If DS_CARI_BILGILERI.Tables(0).Rows.Count = 0 Then
+            MsgBox("Bu cari kart kayıtlı değil olabilir !!!", MsgBoxStyle.Information)
+
+        Else
+
+            With CARI_GOSTER
+
+                Dim DS_GENEL_AYARLAR As New DataSet
+                DS_GENEL_AYARLAR = VERI_GETIR("SELECT * FROM GENEL_AYARLAR")
+
+                Dim KDV_DAHIL As Boolean
+                Dim DS_SAYI As DataSet
+
+                If DS_GENEL_AYARLAR.Tables(0).Rows.Count > 0 Then
+                    TEMEL.COMBO_DOLDUR(.COMBO_SEKTOR, DS_GENEL_AYARLAR, "SEKTORLER", False, False)
+                End If
+
+                SECILI_CARI_ID = CARI_ID
+
+                .TEXT_CARI_KODU.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_KODU"))
+                .TEXT_YETKILI_ADI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("YETKILI_ADI"))
+                .TEXT_CARI_UNVANI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
+                .TEXT_YETKILI_GSM.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("YETKILI_GSM"))
+                .COMBO_SEKTOR.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("SEKTOR"))
+                .TEXT_ADRES1.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("ADRES1"))
+                .TEXT_ADRES2.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("ADRES2"))
+                .TEXT_TELEFON1.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("TELEFON1"))
+                .TEXT_TELEFON2.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("TELEFON2"))
+                .TEXT_GSM1.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("GSM1"))
+                .TEXT_FAKS.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("FAKS"))
+                .TEXT_EPOSTA_ADRESI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("EPOSTA_ADRESI"))
+                .TEXT_VERGI_HESAP_NO.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_HESAP_NO"))
+                .TEXT_VERGI_DAIRESI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_DAIRESI"))
+                .LABEL_CARI_UNVANI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
+
+                ' These copies keep the loaded values apart from the text boxes, which the user
+                ' can edit.
+                .ESKI_VERGI_HESAP_NO = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_HESAP_NO"))
+                .ESKI_CARI_KODU = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_KODU"))
+                .ESKI_CARI_UNVANI = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
+
+                KDV_DAHIL = CBool(DS_CARI_BILGILERI.Tables(0).Rows(0)("KDV_DAHIL"))
+
+                If KDV_DAHIL = False Then .RADIO_KDV_HARIC.Checked = True
+                If KDV_DAHIL Then .RADIO_KDV_DAHIL.Checked = True
+
+                ' Totals are read only when exactly one card matches. With more rows, the boxes
+                ' keep the values the form already held, and the lines below only reformat them.
+                If DS_CARI_BILGILERI.Tables(0).Rows.Count = 1 Then
+                    Dim SATIR As DataRow = DS_CARI_BILGILERI.Tables(0).Rows(0)
+
+                    CARI_GOSTER.TEXT_BORC.Text = CStr(SATIR("TOPLAM_BORC"))
+                    CARI_GOSTER.TEXT_ALACAK.Text = CStr(SATIR("TOPLAM_ALACAK"))
+                    CARI_GOSTER.TEXT_BAKIYE.Text = CStr(SATIR("BAKIYE"))
+
+                    ' A positive balance shows BORÇLU and a negative one ALACAKLI. For example,
+                    ' 150 gives BORÇLU, -20 gives ALACAKLI and 0 gives "-".
+                    If CDbl(CARI_GOSTER.TEXT_BAKIYE.Text) = 0 Then CARI_GOSTER.LABEL_BAKIYE_DURUMU.Text = "-"
+                    If CDbl(CARI_GOSTER.TEXT_BAKIYE.Text) > 0 Then CARI_GOSTER.LABEL_BAKIYE_DURUMU.Text = "BORÇLU"
+                    If CDbl(CARI_GOSTER.TEXT_BAKIYE.Text) < 0 Then CARI_GOSTER.LABEL_BAKIYE_DURUMU.Text = "ALACAKLI"
+
+                    CARI_GOSTER.TEXT_DOVIZ_BORC.Text = CStr(SATIR("DOVIZ_BORC"))
+                    CARI_GOSTER.TEXT_DOVIZ_ALACAK.Text = CStr(SATIR("DOVIZ_ALACAK"))
+                    CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text = CStr(SATIR("DOVIZ_BAKIYE"))
+
+                    If CDbl(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text) = 0 Then CARI_GOSTER.LABEL_DOVIZ_BAKIYE_DURUMU.Text = "-"
+                    If CDbl(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text) > 0 Then CARI_GOSTER.LABEL_DOVIZ_BAKIYE_DURUMU.Text = "BORÇLU"
+                    If CDbl(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text) < 0 Then CARI_GOSTER.LABEL_DOVIZ_BAKIYE_DURUMU.Text = "ALACAKLI"
+
+                    SATIR = Nothing
+                End If
+
+                ' Formatting comes after the sign checks, which read the raw text. 1234.5 becomes
+                ' 1234.50 with the current culture's separators.
+                CARI_GOSTER.TEXT_BORC.Text = FormatNumber(CARI_GOSTER.TEXT_BORC.Text, 2)
+                CARI_GOSTER.TEXT_ALACAK.Text = FormatNumber(CARI_GOSTER.TEXT_ALACAK.Text, 2)
+                CARI_GOSTER.TEXT_BAKIYE.Text = FormatNumber(CARI_GOSTER.TEXT_BAKIYE.Text, 2)
+                CARI_GOSTER.TEXT_DOVIZ_BORC.Text = FormatNumber(CARI_GOSTER.TEXT_DOVIZ_BORC.Text, 2)
+                CARI_GOSTER.TEXT_DOVIZ_ALACAK.Text = FormatNumber(CARI_GOSTER.TEXT_DOVIZ_ALACAK.Text, 2)
+                CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text = FormatNumber(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text, 2)
+
+                DS_SAYI = New DataSet
+                ' COUNT(*) always returns one row, so Rows(0) exists and shows 0 when there are no
+                ' invoices.
+                DS_SAYI = VERI_GETIR("SELECT COUNT(*) FROM FATURALAR WHERE CARI_KART_ID = " & CARI_ID)
+                CARI_GOSTER.LABEL_FATURA_SAYISI.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
+
+                DS_SAYI = New DataSet
+                DS_SAYI = VERI_GETIR("SELECT COUNT(*) FROM TAHSILATLAR WHERE CARI_KART_ID = " & CARI_ID)
+                CARI_GOSTER.LABEL_TAHSILAT_SAYISI.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
+
+                If CARIKARTIGECISBUTTON = True Then
+                    .BTN_ILERI.Visible = True
+                    .BTN_GERI.Visible = True
+                Else
+                    .BTN_ILERI.Visible = False
+                    .BTN_GERI.Visible = False
+                End If
+
+                ' ShowDialog is modal, so this call returns only after the card is closed. With
+                ' FORMU_AC false the form is filled but not shown.
+                If FORMU_AC = True Then
+                    CARI_GOSTER.ShowDialog()
+                End If
+
+            End With
+
+        End If
+
+    End Sub
+
+End Class
+End Namespace

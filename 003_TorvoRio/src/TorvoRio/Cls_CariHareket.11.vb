@@ -1,0 +1,20 @@
+Namespace TorvoRio
+Partial Public Class Cls_CariHareket
+
+    ''' <summary>
+    ''' Members take implicit values 0 to 7 in order, so reordering renumbers them.
+    ''' </summary>
+    Enum Cari_Hareket_Tipi
+        Borc_Ekle
+        Alacak_Ekle
+        Kasaya_Nakit_Tahsilat
+        Kasadan_Nakit_Odeme
+        Bankaya_Gelen_Havale
+        Bankadan_Gonderilen_Havale
+        Cari_Virman_Alacak
+        Cari_virman_Borc
+    End Enum
+
+
+End Class
+End Namespace

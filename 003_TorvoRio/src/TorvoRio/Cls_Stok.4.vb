@@ -1,0 +1,502 @@
+Option Compare Text
+
+Namespace TorvoRio
+    Partial Public Class Cls_Stok
+
+        ''' <summary>
+        ''' This fills the STOK_GOSTER form for one item: lists, item fields, statistics, VAT
+        ''' breakdown, last prices and picture. It optionally shows the form as a modal dialog.
+        ''' </summary>
+        Public Sub STOK_KART_BILGILERI_GOSTER(ByVal STOK_ID As Long, ByVal FORMU_AC As Boolean, ByVal STOKKARTIGECISBUTTON As Boolean)
+            With STOK_GOSTER
+                Dim DT_GRUP, DT_BIRIM, DT_DEPO, DT_STOK As DataSet
+                Dim GRUP, ARA_GRUP, ALT_GRUP As String
+                Dim DT_ISTATISTIK As DataSet
+                Dim ALIS_TOPLAM, SATIS_TOPLAM As Decimal
+                Dim DT_RESIM, DT_ALT, DT_ESITLER As DataSet
+
+                ' The year shown here is also the filter value for the yearly statistics query.
+                .lbl_Yil.Text = CStr(Now.Year)
+
+                .cmb_Grup.Items.Clear()
+                .cmb_AltGrup.Items.Clear()
+                .cmb_AraGrup.Items.Clear()
+                ' The blank first entry makes SelectedIndex = 0 mean "no group" for a null column.
+                .cmb_Grup.Items.Add("")
+                DT_GRUP = New DataSet
+                DT_GRUP = VeriSetiGetir("SELECT GRUP_ADI FROM STOK_GRUPLARI ORDER BY GRUP_ADI")
+                If DT_GRUP.Tables(0).Rows.Count > 0 Then
+                    FR.ComboDoldur(.cmb_Grup, DT_GRUP, "GRUP_ADI", False, False)
+                    ' At this point the sub-group combo receives the main group names. The block
+                    ' after the middle-group lookup either replaces this list or clears it.
+                    FR.ComboDoldur(.cmb_AltGrup, DT_GRUP, "GRUP_ADI", False, False)
+                End If
+
+                .cmb_Birim1.Items.Clear()
+                .cmb_Birim2.Items.Clear()
+                .cmb_Birim1.Items.Add("")
+                .cmb_Birim2.Items.Add("")
+                DT_BIRIM = New DataSet
+                DT_BIRIM = VeriSetiGetir("SELECT BIRIM_ADI FROM STOK_BIRIMLERI ORDER BY BIRIM_ADI")
+                If DT_BIRIM.Tables(0).Rows.Count > 0 Then
+                    FR.ComboDoldur(.cmb_Birim1, DT_BIRIM, "BIRIM_ADI", False, False)
+                    FR.ComboDoldur(.cmb_Birim2, DT_BIRIM, "BIRIM_ADI", False, False)
+                End If
+
+                DT_DEPO = New DataSet
+                DT_DEPO = VeriSetiGetir("SELECT DEPO_ADI FROM DEPOLAR ORDER BY DEPO_ADI")
+                If DT_DEPO.Tables(0).Rows.Count > 0 Then
+                    FR.ComboDoldur(.cmb_Depo, DT_DEPO, "DEPO_ADI", False, False)
+                End If
+
+                ' SECILI_STOK_ID must be set before the statistics query, which builds its filter
+                ' from it.
+                SECILI_STOK_ID = STOK_ID
+                DT_STOK = New DataSet
+                ' Every field below is read from Rows(0) with no row check, so STOK_ID must match
+                ' an existing STOKLAR row.
+                DT_STOK = VeriSetiGetir("SELECT * FROM STOKLAR WHERE STOK_ID='" & STOK_ID & "'")
+
+                .txt_StokKodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
+                .txt_StokAdi.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
+                .txt_Barkod.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
+                .cmb_Depo.Text = CStr(DT_STOK.Tables(0).Rows(0)("DEPO"))
+
+                ' The group names are kept in locals because the group combos are refilled further
+                ' down. The saved names are re-applied after that refill.
+                GRUP = String.Empty
+                ARA_GRUP = String.Empty
+                ALT_GRUP = String.Empty
+
+                If IsDBNull(DT_STOK.Tables(0).Rows(0)("GRUP")) Then
+                    .cmb_Grup.SelectedIndex = 0
+                Else
+                    GRUP = CStr(DT_STOK.Tables(0).Rows(0)("GRUP"))
+                End If
+                If IsDBNull(DT_STOK.Tables(0).Rows(0)("ALT_GRUP")) Then
+                    .cmb_AltGrup.SelectedIndex = 0
+                Else
+                    ALT_GRUP = CStr(DT_STOK.Tables(0).Rows(0)("ALT_GRUP"))
+                End If
+                If IsDBNull(DT_STOK.Tables(0).Rows(0)("ARA_GRUP")) Then
+                    .cmb_AraGrup.SelectedIndex = 0
+                Else
+                    ARA_GRUP = CStr(DT_STOK.Tables(0).Rows(0)("ARA_GRUP"))
+                End If
+
+                .cmb_Birim1.Text = CStr(DT_STOK.Tables(0).Rows(0)("BIRIM_1"))
+                .cmb_Birim2.Text = CStr(DT_STOK.Tables(0).Rows(0)("BIRIM_2"))
+                .txt_OzelKod.Text = CStr(DT_STOK.Tables(0).Rows(0)("OZEL_KOD"))
+                .cmb_AlisKdvDahil.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_KDV_DAHIL"))
+                .cmb_SatisKdvDahil.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_KDV_DAHIL"))
+                .txt_KdvOrani.Text = CStr(DT_STOK.Tables(0).Rows(0)("KDV_ORANI"))
+                .txt_Aciklama.Text = CStr(DT_STOK.Tables(0).Rows(0)("ACIKLAMA"))
+                .cmb_Durum.Text = CStr(DT_STOK.Tables(0).Rows(0)("DURUMU"))
+                .txt_RafNo.Text = CStr(DT_STOK.Tables(0).Rows(0)("RAF_NO"))
+                .txt_AlisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
+                .txt_SatisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+                .txt_AlisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
+                .txt_SatisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
+                ' This rounds to two decimals, with a leading zero, no parentheses for negatives
+                ' and digit grouping. Example: 1234.5 becomes 1,234.50 in a culture that uses a
+                ' comma for grouping.
+                .txt_AlisFiyati1.Text = FormatNumber(.txt_AlisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .txt_SatisFiyati1.Text = FormatNumber(.txt_SatisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .txt_AlisFiyati2.Text = FormatNumber(.txt_AlisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .txt_SatisFiyati2.Text = FormatNumber(.txt_SatisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .txt_KritikMiktar.Text = CStr(DT_STOK.Tables(0).Rows(0)("KRITIK_MIKTAR"))
+                .lbl_Barkod.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
+
+                ' These keep the name, code and first sale price exactly as they were loaded,
+                ' before any edit on the form.
+                .ESKI_STOK_ADI = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
+                .ESKI_STOK_KODU = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
+                .ESKI_SATIS_FIYATI = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+
+                .txt_StokKodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
+                .txt_StokAdi.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
+                .txt_Barkod.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
+                .cmb_Depo.Text = CStr(DT_STOK.Tables(0).Rows(0)("DEPO"))
+
+                ' A TIPI value of 1 selects the first type button, and any other value selects the
+                ' second.
+                If CInt(DT_STOK.Tables(0).Rows(0)("TIPI")) = 1 Then
+                    .rb_Tip1.Checked = True
+                Else
+                    .rb_Tip2.Checked = True
+                End If
+
+                ' The progress bar shows the share of entries in entries plus exits, as Giris /
+                ' (Giris + Cikis) * 100. Example: 30 in and 10 out give 100 / 40 * 30 = 75. The
+                ' three special cases set 100 (only entries), 0 (only exits) and 50 (both zero)
+                ' without dividing.
+                If DT_STOK.Tables(0).Rows.Count = 1 Then
+                    With DT_STOK.Tables(0).Rows(0)
+                        STOK_GOSTER.lbl_Giris.Text = CStr(.Item("GIRIS_MIKTARI"))
+                        STOK_GOSTER.lbl_Cikis.Text = CStr(.Item("CIKIS_MIKTARI"))
+                        If (Val(STOK_GOSTER.lbl_Giris.Text) = 0) = False And Val(STOK_GOSTER.lbl_Cikis.Text) = 0 Then
+                            STOK_GOSTER.pb_Miktar.Value = 100
+                        ElseIf Val(STOK_GOSTER.lbl_Giris.Text) = 0 And (Val(STOK_GOSTER.lbl_Cikis.Text) = 0) = False Then
+                            STOK_GOSTER.pb_Miktar.Value = 0
+                        ElseIf Val(STOK_GOSTER.lbl_Giris.Text) = 0 And Val(STOK_GOSTER.lbl_Cikis.Text) = 0 Then
+                            STOK_GOSTER.pb_Miktar.Value = 50
+                        Else
+                            STOK_GOSTER.pb_Miktar.Value = CInt(100 / (Val(STOK_GOSTER.lbl_Giris.Text) + Val(STOK_GOSTER.lbl_Cikis.Text)) * Val(STOK_GOSTER.lbl_Giris.Text))
+                        End If
+                    End With
+                Else
+                    .lbl_Giris.Text = CStr(0)
+                    .lbl_Cikis.Text = CStr(0)
+                    .pb_Miktar.Value = 50
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' The result columns are read by position: 0 is the purchase amount, 1 the sale
+                ' amount, 2 the purchase quantity and 3 the sale quantity. The year filter comes
+                ' from lbl_Yil, which is set at the top of the method.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT SUM(ALIS_TUTARI), SUM(SATIS_TUTARI), SUM(ALIS_MIKTARI), SUM(SATIS_MIKTARI) FROM STOK_HAREKETLERI WHERE STOK_ID=" & SECILI_STOK_ID & " AND YIL='" & .lbl_Yil.Text & "' OR YIL_DEVIR='" & .lbl_Yil.Text & "'")
+                STOK_GOSTER.pb_Miktar.Refresh()
+                STOK_GOSTER.pb_Tutar.Refresh()
+                STOK_GOSTER.pb_Adet.Refresh()
+                STOK_GOSTER.pb_Diger.Refresh()
+                If DT_ISTATISTIK.Tables(0).Rows.Count = 1 Then
+                    With DT_ISTATISTIK.Tables(0).Rows(0)
+                        STOK_GOSTER.lbl_AlisTutari.Text = CStr(.Item(0))
+                        STOK_GOSTER.lbl_SatisTutari.Text = CStr(.Item(1))
+                        ' This uses the same share rule as the quantity bar, applied to the summed
+                        ' purchase and sale amounts.
+                        If (Val(STOK_GOSTER.lbl_AlisTutari.Text) = 0) = False And Val(STOK_GOSTER.lbl_SatisTutari.Text) = 0 Then
+                            STOK_GOSTER.pb_Tutar.Value = 100
+                        ElseIf Val(STOK_GOSTER.lbl_AlisTutari.Text) = 0 And (Val(STOK_GOSTER.lbl_SatisTutari.Text) = 0) = False Then
+                            STOK_GOSTER.pb_Tutar.Value = 0
+                        ElseIf Val(STOK_GOSTER.lbl_AlisTutari.Text) = 0 And Val(STOK_GOSTER.lbl_SatisTutari.Text) = 0 Then
+                            STOK_GOSTER.pb_Tutar.Value = 50
+                        Else
+                            STOK_GOSTER.pb_Tutar.Value = CInt(100 / (Val(STOK_GOSTER.lbl_AlisTutari.Text) + Val(STOK_GOSTER.lbl_SatisTutari.Text)) * Val(STOK_GOSTER.lbl_AlisTutari.Text))
+                        End If
+                        STOK_GOSTER.lbl_AlisAdedi.Text = CStr(.Item(2))
+                        STOK_GOSTER.lbl_SatisAdedi.Text = CStr(.Item(3))
+                        ' This uses the same share rule again, applied to the summed purchase and
+                        ' sale quantities.
+                        If (Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0) = False And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
+                            STOK_GOSTER.pb_Adet.Value = 100
+                        ElseIf Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And (Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0) = False Then
+                            STOK_GOSTER.pb_Adet.Value = 0
+                        ElseIf Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
+                            STOK_GOSTER.pb_Adet.Value = 50
+                        Else
+                            STOK_GOSTER.pb_Adet.Value = CInt(100 / (Val(STOK_GOSTER.lbl_AlisAdedi.Text) + Val(STOK_GOSTER.lbl_SatisAdedi.Text)) * Val(STOK_GOSTER.lbl_AlisAdedi.Text))
+                        End If
+                    End With
+                Else
+                    .lbl_AlisTutari.Text = CStr(0)
+                    .lbl_SatisTutari.Text = CStr(0)
+                    .lbl_AlisAdedi.Text = CStr(0)
+                    .lbl_SatisAdedi.Text = CStr(0)
+                End If
+                ' Formatting runs after both branches, so a fallback zero also shows with two
+                ' decimals.
+                .lbl_AlisTutari.Text = FormatNumber(.lbl_AlisTutari.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisTutari.Text = FormatNumber(.lbl_SatisTutari.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisAdedi.Text = FormatNumber(.lbl_AlisAdedi.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisAdedi.Text = FormatNumber(.lbl_SatisAdedi.Text, 2, TriState.True, TriState.False, TriState.True)
+
+                .lbl_AlisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
+                .lbl_AlisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
+                .lbl_SatisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+                .lbl_SatisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
+
+                ' "E" treats the stored purchase prices as VAT-inclusive and "H" as VAT-exclusive.
+                ' Any other value skips both branches, so the purchase VAT labels keep whatever
+                ' text they already held.
+                Dim ALIS_KDV_DAHIL As Object = DT_STOK.Tables(0).Rows(0)("ALIS_KDV_DAHIL")
+                If ALIS_KDV_DAHIL = "E" Then
+                    ' Two-step calculation in one label. The first line stores the net price, and
+                    ' the second replaces it with the VAT part, which is the gross price minus the
+                    ' net. Example: price 118 and rate 18 give 118 / 1.18 = 100, so the VAT is 18
+                    ' and the excluded price is 118 - 18 = 100. Later lines read the label text
+                    ' back with Val, so these steps must stay in this order.
+                    .lbl_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .lbl_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.lbl_AlisKdv1.Text))
+                    .lbl_AlisKdvDahil1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
+                    .lbl_AlisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.lbl_AlisKdv1.Text))
+                    .lbl_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .lbl_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.lbl_AlisKdv2.Text))
+                    .lbl_AlisKdvDahil2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
+                    .lbl_AlisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.lbl_AlisKdv2.Text))
+                Else
+                    If ALIS_KDV_DAHIL = "H" Then
+                        ' Here the stored price is net. The VAT is price / 100 * rate, and the
+                        ' included price is the net price plus that VAT. Example: 100 at 18 gives
+                        ' a VAT of 18, an included price of 118 and an excluded price of 100.
+                        .lbl_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .lbl_AlisKdvDahil1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) + Val(.lbl_AlisKdv1.Text))
+                        .lbl_AlisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")))
+                        .lbl_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .lbl_AlisKdvDahil2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) + Val(.lbl_AlisKdv2.Text))
+                        .lbl_AlisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")))
+                    End If
+                End If
+
+                ' This follows the same "E"/"H" rule as the purchase side, applied to the sale
+                ' prices.
+                Dim SATIS_KDV_DAHIL As Object = DT_STOK.Tables(0).Rows(0)("SATIS_KDV_DAHIL")
+                If SATIS_KDV_DAHIL = "E" Then
+                    .lbl_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .lbl_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.lbl_SatisKdv1.Text))
+                    .lbl_SatisKdvDahil1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+                    .lbl_SatisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.lbl_SatisKdv1.Text))
+                    .lbl_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .lbl_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.lbl_SatisKdv2.Text))
+                    .lbl_SatisKdvDahil2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
+                    .lbl_SatisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.lbl_SatisKdv2.Text))
+                Else
+                    If SATIS_KDV_DAHIL = "H" Then
+                        .lbl_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .lbl_SatisKdvDahil1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) + Val(.lbl_SatisKdv1.Text))
+                        .lbl_SatisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")))
+                        .lbl_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .lbl_SatisKdvDahil2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) + Val(.lbl_SatisKdv2.Text))
+                        .lbl_SatisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")))
+                    End If
+                End If
+
+                ' Rounding happens only after all VAT calculations, so the intermediate steps read
+                ' unrounded text.
+                .lbl_AlisFiyati1.Text = FormatNumber(.lbl_AlisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisKdv1.Text = FormatNumber(.lbl_AlisKdv1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisKdvDahil1.Text = FormatNumber(.lbl_AlisKdvDahil1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisKdvHaric1.Text = FormatNumber(.lbl_AlisKdvHaric1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisFiyati2.Text = FormatNumber(.lbl_AlisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisKdv2.Text = FormatNumber(.lbl_AlisKdv2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisKdvDahil2.Text = FormatNumber(.lbl_AlisKdvDahil2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_AlisKdvHaric2.Text = FormatNumber(.lbl_AlisKdvHaric2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisFiyati1.Text = FormatNumber(.lbl_SatisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisKdv1.Text = FormatNumber(.lbl_SatisKdv1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisKdvDahil1.Text = FormatNumber(.lbl_SatisKdvDahil1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisKdvHaric1.Text = FormatNumber(.lbl_SatisKdvHaric1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisFiyati2.Text = FormatNumber(.lbl_SatisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisKdv2.Text = FormatNumber(.lbl_SatisKdv2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisKdvDahil2.Text = FormatNumber(.lbl_SatisKdvDahil2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .lbl_SatisKdvHaric2.Text = FormatNumber(.lbl_SatisKdvHaric2.Text, 2, TriState.True, TriState.False, TriState.True)
+
+                ' These reset the price, date and count labels before the queries. Then a query
+                ' that returns no row, or a null column, shows 0 or "-" instead of the previous
+                ' item's values.
+                .lbl_Fiyat1.Text = CStr(0)
+                .lbl_Tarih1.Text = "-"
+                .lbl_Fiyat2.Text = CStr(0)
+                .lbl_Tarih2.Text = "-"
+                .lbl_Fiyat3.Text = CStr(0)
+                .lbl_Tarih3.Text = "-"
+                .lbl_Adet1.Text = "0"
+                .lbl_Fiyat4.Text = CStr(0)
+                .lbl_Tarih4.Text = "-"
+                .lbl_Fiyat5.Text = CStr(0)
+                .lbl_Tarih5.Text = "-"
+                .lbl_Fiyat6.Text = CStr(0)
+                .lbl_Tarih6.Text = "-"
+                .lbl_Adet2.Text = "0"
+                ALIS_TOPLAM = 0
+                SATIS_TOPLAM = 0
+
+                DT_ISTATISTIK = New DataSet
+                ' FIRST 1 keeps a single row. Here it is the most recent type 1 movement by TARIH.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY TARIH DESC")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat1.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih1.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' This takes the most recent type 2 movement by date.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY TARIH DESC")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat2.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih2.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' This takes the type 2 movement with the highest unit price.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY BIRIM_FIYAT DESC")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat3.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih3.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' Movement type 1 feeds the purchase average: all unit prices are summed, then
+                ' divided by the row count. Example: 10, 20 and 30 give 60 / 3 = 20.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT BIRIM_FIYAT FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    For i As Integer = 0 To DT_ISTATISTIK.Tables(0).Rows.Count - 1
+                        ALIS_TOPLAM = ALIS_TOPLAM + CDbl(DT_ISTATISTIK.Tables(0).Rows(i).Item(0))
+                    Next
+                End If
+                ' The Catch falls back to a formatted zero when the division or Formatla throws.
+                ' The Try covers only this one assignment.
+                Try
+                    .lbl_OrtFiyat1.Text = CStr(FR.Formatla(CStr(CDbl(ALIS_TOPLAM) / DT_ISTATISTIK.Tables(0).Rows.Count), Class1.FORMATLAMATIPI.FIYAT))
+                Catch ex As Exception
+                    .lbl_OrtFiyat1.Text = CStr(FR.Formatla(CStr(0), Class1.FORMATLAMATIPI.FIYAT))
+                End Try
+                ' This is the number of type 1 movement rows, not a summed quantity.
+                .lbl_Adet1.Text = CStr(DT_ISTATISTIK.Tables(0).Rows.Count)
+
+                DT_ISTATISTIK = New DataSet
+                ' This takes the type 1 movement with the highest unit price.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY BIRIM_FIYAT DESC")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat4.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih4.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' This takes the type 1 movement with the lowest unit price.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY BIRIM_FIYAT ASC")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat5.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih5.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' This takes the type 2 movement with the lowest unit price.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY BIRIM_FIYAT ASC")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat6.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih6.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                End If
+
+                DT_ISTATISTIK = New DataSet
+                ' Movement type 2 feeds the sale average in the same way as type 1 feeds the
+                ' purchase average.
+                DT_ISTATISTIK = VeriSetiGetir("SELECT BIRIM_FIYAT FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2")
+                If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
+                    For i As Integer = 0 To DT_ISTATISTIK.Tables(0).Rows.Count - 1
+                        SATIS_TOPLAM = SATIS_TOPLAM + CDbl(DT_ISTATISTIK.Tables(0).Rows(i).Item(0))
+                    Next
+                End If
+                Try
+                    .lbl_OrtFiyat2.Text = CStr(FR.Formatla(CStr(CDbl(SATIS_TOPLAM) / DT_ISTATISTIK.Tables(0).Rows.Count), Class1.FORMATLAMATIPI.FIYAT))
+                Catch ex As Exception
+                    .lbl_OrtFiyat2.Text = CStr(FR.Formatla(CStr(0), Class1.FORMATLAMATIPI.FIYAT))
+                End Try
+                ' This is the number of type 2 movement rows, not a summed quantity.
+                .lbl_Adet2.Text = CStr(DT_ISTATISTIK.Tables(0).Rows.Count)
+
+                DT_RESIM = New DataSet
+                DT_RESIM = VeriSetiGetir("SELECT * FROM STOK_RESIMLERI WHERE STOK_ID=" & STOK_ID)
+                .txt_ResimAdi.Text = String.Empty
+                .txt_ResimAciklama.Text = String.Empty
+                .pic_Resim.Image = Nothing
+                ' The flag starts True and becomes False only after RESIM_OKU returns an image.
+                RESIM_KALDIRILDI = True
+                ' The picture fields are filled only when exactly one picture row exists. With
+                ' none or several, the fields stay cleared.
+                If DT_RESIM.Tables(0).Rows.Count = 1 Then
+                    If IsDBNull(DT_RESIM.Tables(0).Rows(0)("RESIM_ADI")) = False Then .txt_ResimAdi.Text = CStr(DT_RESIM.Tables(0).Rows(0)("RESIM_ADI"))
+                    If IsDBNull(DT_RESIM.Tables(0).Rows(0)("RESIM_ACIKLAMA")) = False Then .txt_ResimAciklama.Text = CStr(DT_RESIM.Tables(0).Rows(0)("RESIM_ACIKLAMA"))
+                    If IsDBNull(DT_RESIM.Tables(0).Rows(0)("RESIM_YOLU")) = False Then
+                        If Len(Trim(CStr(DT_RESIM.Tables(0).Rows(0)("RESIM_YOLU")))) > 0 Then
+                            ' The file is located through RESIM_YOLU(STOK_ID). The RESIM_YOLU
+                            ' column is only checked for being non-blank.
+                            Dim RESIM_DOSYASI As String = RESIM_YOLU(STOK_ID)
+                            If RESIM_DOSYASI <> "" Then
+                                Try
+                                    .pic_Resim.Image = RESIM_OKU(RESIM_DOSYASI)
+                                    RESIM_KALDIRILDI = False
+                                Catch ex As Exception
+                                    ' When the read fails, the placeholder image is shown and the
+                                    ' flag stays True.
+                                    .pic_Resim.Image = My.Resources.bos_resim
+                                    RESIM_KALDIRILDI = True
+                                End Try
+                            End If
+                        End If
+                    End If
+                End If
+
+                Combo_Kontrol(.cmb_Grup.Text)
+                Combo_Kontrol(.cmb_AraGrup.Text)
+                Combo_Kontrol(.cmb_AltGrup.Text)
+                ' The saved group texts are applied only after Combo_Kontrol has run on the
+                ' current texts.
+                .cmb_Grup.Text = GRUP
+                .cmb_AltGrup.Text = ALT_GRUP
+                .cmb_AraGrup.Text = ARA_GRUP
+
+                DT_ALT = New DataSet
+                DT_ESITLER = New DataSet
+                ' The middle-group list depends on the chosen group. With no group, or no middle
+                ' groups defined for it, the combo shows the placeholder on a grey background and
+                ' is left empty.
+                If .cmb_Grup.Text = "" Then
+                    .cmb_AraGrup.Text = "(Grup seçiniz)"
+                    .cmb_AraGrup.BackColor = Color.WhiteSmoke
+                    .cmb_AraGrup.SelectedIndex = -1
+                    .cmb_AraGrup.Items.Clear()
+                Else
+                    ' Doubling single quotes keeps a group name that contains an apostrophe inside
+                    ' the SQL literal.
+                    DT_ALT = VeriSetiGetir("SELECT ARA_GRUP_ADI FROM STOK_ARA_GRUPLARI WHERE GRUP_ADI='" & Replace(.cmb_Grup.Text, "'", "''") & "'")
+                    If DT_ALT.Tables(0).Rows.Count > 0 Then
+                        .cmb_AraGrup.Items.Clear()
+                        FR.ComboDoldur(.cmb_AraGrup, DT_ALT, "ARA_GRUP_ADI", False, False)
+                        ' The selection is cleared after the refill, then the saved name is
+                        ' written back as text.
+                        .cmb_AraGrup.SelectedIndex = -1
+                        .cmb_AraGrup.Text = ARA_GRUP
+                        .cmb_AraGrup.BackColor = Color.FromArgb(255, 255, 255)
+                    Else
+                        .cmb_AraGrup.Text = "(Grup seçiniz)"
+                        .cmb_AraGrup.BackColor = Color.WhiteSmoke
+                        .cmb_AraGrup.SelectedIndex = -1
+                        .cmb_AraGrup.Items.Clear()
+                    End If
+                End If
+
+                ' The placeholder text counts as no middle group, so the sub-group combo is then
+                ' emptied the same way.
+                If .cmb_AraGrup.Text = "(Grup seçiniz)" Or .cmb_AraGrup.Text = "" Then
+                    .cmb_AltGrup.Text = String.Empty
+                    .cmb_AltGrup.Text = "(Ara grup seçiniz)"
+                    .cmb_AltGrup.BackColor = Color.WhiteSmoke
+                    .cmb_AltGrup.SelectedIndex = -1
+                    .cmb_AltGrup.Items.Clear()
+                Else
+                    ' The sub-group list is filtered by the middle-group name, with quotes doubled
+                    ' as above.
+                    DT_ALT = VeriSetiGetir("SELECT ALT_GRUP_ADI FROM STOK_ALT_GRUPLARI WHERE ARA_GRUP_ADI='" & Replace(.cmb_AraGrup.Text, "'", "''") & "'")
+                    If DT_ALT.Tables(0).Rows.Count > 0 Then
+                        .cmb_AltGrup.Items.Clear()
+                        FR.ComboDoldur(.cmb_AltGrup, DT_ALT, "ALT_GRUP_ADI", False, False)
+                        .cmb_AltGrup.SelectedIndex = -1
+                        .cmb_AltGrup.Text = ALT_GRUP
+                        .cmb_AltGrup.BackColor = Color.FromArgb(255, 255, 255)
+                    Else
+                        .cmb_AltGrup.Text = "(Ara grup seçiniz)"
+                        .cmb_AltGrup.BackColor = Color.WhiteSmoke
+                        .cmb_AltGrup.SelectedIndex = -1
+                        .cmb_AltGrup.Items.Clear()
+                    End If
+                End If
+
+                ' The previous and next buttons are shown only when the caller asks for them.
+                If STOKKARTIGECISBUTTON Then
+                    .btn_Onceki.Visible = True
+                    .btn_Sonraki.Visible = True
+                Else
+                    .btn_Onceki.Visible = False
+                    .btn_Sonraki.Visible = False
+                End If
+
+                ' The form is filled completely before ShowDialog, which blocks until the card is
+                ' closed. When FORMU_AC is False, showing the form is left to the caller.
+                If FORMU_AC Then
+                    STOK_GOSTER.ShowDialog()
+                End If
+            End With
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,73 @@
+Namespace TorvoRio
+Partial Class Fatura_Ekle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Text_VergiNo As DC_TEXT
+    Friend WithEvents Text_VergiDairesi As DC_TEXT
+    Friend WithEvents Text_Adres As DC_TEXT
+    Friend WithEvents Text_Unvani As DC_TEXT
+    Friend WithEvents Text_Yetkili As DC_TEXT
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents Button_TumunuKaldir As Button
+    Friend WithEvents Button_Iptal As Button
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Button_FaturaHareketSil As Button
+    Friend WithEvents Button_FaturaHareketEkle As Button
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Label_TevkifEdilenKDV As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents LABEL_CARIBILGI As Label
+    Friend WithEvents DGV_ISLEMLER As DataGridView
+    Private WithEvents ContextMenuStrip3 As ContextMenuStrip
+    Friend WithEvents MenuButton_Kasa_Tahsilat_Odeme As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents MenuButton_Banka_Tahsilat_Odeme As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As ToolStripSeparator
+    Friend WithEvents MenuButton_Cek_Tahsilat_Odeme As ToolStripMenuItem
+    Friend WithEvents MenuButton_Senet_Tahsilat_Odeme As ToolStripMenuItem
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Text_GenelKdv As DC_TEXT
+    Friend WithEvents Button_KdvAktar As Button
+    Friend WithEvents Combo_Tevkifat As DC_COMBO
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Check_Tevkifat As CheckBox
+    Friend WithEvents COMBO_CARIKARTI As DC_COMBO
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Label_TahsilEdilenKDV As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents TabControl2 As TabControl
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+    Friend WithEvents C_STOKID As DataGridViewTextBoxColumn
+    Friend WithEvents C_SIRA As DataGridViewTextBoxColumn
+    Friend WithEvents C_KODU As DataGridViewTextBoxColumn
+    Friend WithEvents C_STOKADI As DataGridViewTextBoxColumn
+    Friend WithEvents C_MIKTAR As DataGridViewTextBoxColumn
+    Friend WithEvents C_BIRIM As DataGridViewComboBoxColumn
+    Friend WithEvents C_BIRIMFIYAT As DataGridViewTextBoxColumn
+    Friend WithEvents C_INDIRIM As DataGridViewTextBoxColumn
+    Friend WithEvents C_ISKONTOSONRASIFIYAT As DataGridViewTextBoxColumn
+    Friend WithEvents C_ISKONTOSONRASITUTAR As DataGridViewTextBoxColumn
+    Friend WithEvents C_KDV As DataGridViewTextBoxColumn
+    Friend WithEvents C_KDVTUTAR As DataGridViewTextBoxColumn
+    Friend WithEvents C_TOPLAM As DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents C_ID As DataGridViewTextBoxColumn
+    Friend WithEvents C_BILGI As DataGridViewTextBoxColumn
+    Friend WithEvents C_TARIH As DataGridViewTextBoxColumn
+    Friend WithEvents C_TURU As DataGridViewTextBoxColumn
+    Friend WithEvents C_ISLEM_ID As DataGridViewTextBoxColumn
+    Friend WithEvents C_ISLEM As DataGridViewTextBoxColumn
+    Friend WithEvents C_ACIKLAMA As DataGridViewTextBoxColumn
+    Friend WithEvents C_TUTAR As DataGridViewTextBoxColumn
+    Friend WithEvents C_HAREKETTIPI As DataGridViewTextBoxColumn
+    Private WithEvents Combobox1 As System.Windows.Forms.ComboBox
+End Class
+End Namespace

@@ -1,0 +1,75 @@
+Namespace TorvoRio
+Partial Class GIDER_GOSTER
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PANEL_TANIMLAR_BAR As System.Windows.Forms.Panel
+    Friend WithEvents Button_Sonraki As System.Windows.Forms.Button
+    Friend WithEvents LABEL_FORMBILGI As System.Windows.Forms.Label
+    Friend WithEvents Button_Onceki As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label_ToplamOdenenTutar As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label_SonOdenenGiderTarihi As System.Windows.Forms.Label
+    Friend WithEvents Label_SonOdenenGiderTutari As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label_EnDusukOdenenTarih As System.Windows.Forms.Label
+    Friend WithEvents Label_EnDusukOdenenTutar As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label_EnYuksekOdenenTarih As System.Windows.Forms.Label
+    Friend WithEvents Label_EnYuksekOdenenTutar As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents PanelAralikYillik As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Text_YillikAy As TorvoRio.DCF_TEXT
+    Friend WithEvents DT_YILLIKSAAT As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Text_YillikGun As TorvoRio.DCF_TEXT
+    Friend WithEvents PanelAralikHaftalik As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents DT_HAFTALIKSAAT As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Text_HaftalikGun As TorvoRio.DCF_TEXT
+    Friend WithEvents PanelAralikVade As System.Windows.Forms.Panel
+    Friend WithEvents DT_VADE As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label_VadeTarih As System.Windows.Forms.Label
+    Friend WithEvents Label_VadeUyariSaat As System.Windows.Forms.Label
+    Friend WithEvents DT_VADESAAT As System.Windows.Forms.DateTimePicker
+    Friend WithEvents PanelAralikGunluk As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents DT_GUNLUKSAAT As System.Windows.Forms.DateTimePicker
+    Friend WithEvents PanelAralikAylik As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents DT_AYLIKSAAT As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Text_AylikGun As TorvoRio.DCF_TEXT
+    Friend WithEvents CheckBox_Uyar As System.Windows.Forms.CheckBox
+    Friend WithEvents Combo_GiderTipi As TorvoRio.DC_COMBO
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Combo_OdemeAraligi As TorvoRio.DC_COMBO
+    Friend WithEvents Button_Vazgec As System.Windows.Forms.Button
+    Friend WithEvents Button_Kaydet As System.Windows.Forms.Button
+    Friend WithEvents Text_Tutar As TorvoRio.DCF_TEXT
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Check_OtomatikOdemeYap As System.Windows.Forms.CheckBox
+    Friend WithEvents Text_GiderAdi As TorvoRio.DC_TEXT
+    Friend WithEvents Text_Kodu As TorvoRio.DC_TEXT
+    Friend WithEvents Button_KodUret As System.Windows.Forms.Button
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label_ToplamYapilanOdemeSayisi As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Option_Pasif As System.Windows.Forms.RadioButton
+    Friend WithEvents Option_Aktif As System.Windows.Forms.RadioButton
+End Class
+End Namespace

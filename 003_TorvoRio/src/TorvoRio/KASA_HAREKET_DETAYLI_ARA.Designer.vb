@@ -1,0 +1,505 @@
+Namespace TorvoRio
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class KASA_HAREKET_DETAYLI_ARA
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(KASA_HAREKET_DETAYLI_ARA))
+        Me.PANEL_TANIMLAR_BAR = New System.Windows.Forms.Panel()
+        Me.LABEL_FORMBILGI = New System.Windows.Forms.Label()
+        Me.Button_Vazgec = New System.Windows.Forms.Button()
+        Me.Button_Ara = New System.Windows.Forms.Button()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Text_Aciklama = New DC_TEXT()
+        Me.Text_IslemNo = New DC_TEXT()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Combo_IslemTuru = New DC_COMBO()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.DT_TARIH2 = New System.Windows.Forms.DateTimePicker()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DT_TARIH1 = New System.Windows.Forms.DateTimePicker()
+        Me.Button_BankaSec = New System.Windows.Forms.Button()
+        Me.Combo_Banka = New DC_COMBO()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Button_KasaSec = New System.Windows.Forms.Button()
+        Me.Combo_Kasa = New DC_COMBO()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Combo_Filtre = New DC_COMBO()
+        Me.Combo_Cari = New DC_COMBO()
+        Me.Button_CariSec = New System.Windows.Forms.Button()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Check_TarihEkle = New System.Windows.Forms.CheckBox()
+        Me.PANEL_TANIMLAR_BAR.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PANEL_TANIMLAR_BAR
+        '
+        Me.PANEL_TANIMLAR_BAR.BackColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.PANEL_TANIMLAR_BAR.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.PANEL_TANIMLAR_BAR.Controls.Add(Me.LABEL_FORMBILGI)
+        Me.PANEL_TANIMLAR_BAR.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PANEL_TANIMLAR_BAR.Location = New System.Drawing.Point(0, 0)
+        Me.PANEL_TANIMLAR_BAR.Name = "PANEL_TANIMLAR_BAR"
+        Me.PANEL_TANIMLAR_BAR.Size = New System.Drawing.Size(430, 32)
+        Me.PANEL_TANIMLAR_BAR.TabIndex = 0
+        '
+        'LABEL_FORMBILGI
+        '
+        Me.LABEL_FORMBILGI.BackColor = System.Drawing.Color.Transparent
+        Me.LABEL_FORMBILGI.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LABEL_FORMBILGI.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.LABEL_FORMBILGI.ForeColor = System.Drawing.Color.White
+        Me.LABEL_FORMBILGI.Location = New System.Drawing.Point(0, 0)
+        Me.LABEL_FORMBILGI.Name = "LABEL_FORMBILGI"
+        Me.LABEL_FORMBILGI.Size = New System.Drawing.Size(430, 32)
+        Me.LABEL_FORMBILGI.TabIndex = 0
+        Me.LABEL_FORMBILGI.Text = "KASA HAREKETİ DETAYLI ARAMA"
+        Me.LABEL_FORMBILGI.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Button_Vazgec
+        '
+        Me.Button_Vazgec.BackColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_Vazgec.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button_Vazgec.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_Vazgec.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(70, 90, 110)
+        Me.Button_Vazgec.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button_Vazgec.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Button_Vazgec.ForeColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Button_Vazgec.Image = CType(resources.GetObject("Button_Vazgec.Image"), System.Drawing.Image)
+        Me.Button_Vazgec.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button_Vazgec.Location = New System.Drawing.Point(326, 300)
+        Me.Button_Vazgec.Name = "Button_Vazgec"
+        Me.Button_Vazgec.Size = New System.Drawing.Size(94, 30)
+        Me.Button_Vazgec.TabIndex = 15
+        Me.Button_Vazgec.Text = "Vazgeç"
+        Me.Button_Vazgec.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ToolTip1.SetToolTip(Me.Button_Vazgec, "Vazgeç")
+        Me.Button_Vazgec.UseVisualStyleBackColor = False
+        '
+        'Button_Ara
+        '
+        Me.Button_Ara.BackColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_Ara.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button_Ara.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_Ara.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(70, 90, 110)
+        Me.Button_Ara.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button_Ara.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Button_Ara.ForeColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Button_Ara.Image = CType(resources.GetObject("Button_Ara.Image"), System.Drawing.Image)
+        Me.Button_Ara.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button_Ara.Location = New System.Drawing.Point(230, 300)
+        Me.Button_Ara.Name = "Button_Ara"
+        Me.Button_Ara.Size = New System.Drawing.Size(90, 30)
+        Me.Button_Ara.TabIndex = 14
+        Me.Button_Ara.Text = "Ara"
+        Me.Button_Ara.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ToolTip1.SetToolTip(Me.Button_Ara, "Aramayı başlat")
+        Me.Button_Ara.UseVisualStyleBackColor = False
+        '
+        'Label9
+        '
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label9.Location = New System.Drawing.Point(12, 180)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(95, 21)
+        Me.Label9.TabIndex = 16
+        Me.Label9.Text = "Açıklama"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Text_Aciklama
+        '
+        Me.Text_Aciklama.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Text_Aciklama.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Text_Aciklama.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Text_Aciklama.HideSelection = False
+        Me.Text_Aciklama.Location = New System.Drawing.Point(110, 180)
+        Me.Text_Aciklama.Name = "Text_Aciklama"
+        Me.Text_Aciklama.Size = New System.Drawing.Size(310, 21)
+        Me.Text_Aciklama.TabIndex = 9
+        Me.ToolTip1.SetToolTip(Me.Text_Aciklama, "Açıklama")
+        '
+        'Text_IslemNo
+        '
+        Me.Text_IslemNo.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Text_IslemNo.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Text_IslemNo.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Text_IslemNo.HideSelection = False
+        Me.Text_IslemNo.Location = New System.Drawing.Point(110, 153)
+        Me.Text_IslemNo.Name = "Text_IslemNo"
+        Me.Text_IslemNo.Size = New System.Drawing.Size(310, 21)
+        Me.Text_IslemNo.TabIndex = 8
+        Me.ToolTip1.SetToolTip(Me.Text_IslemNo, "İşlem numarası")
+        '
+        'Label4
+        '
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label4.Location = New System.Drawing.Point(12, 153)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(95, 21)
+        Me.Label4.TabIndex = 17
+        Me.Label4.Text = "İşlem No"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label3.Location = New System.Drawing.Point(12, 126)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(95, 21)
+        Me.Label3.TabIndex = 18
+        Me.Label3.Text = "İşlem Türü"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Combo_IslemTuru
+        '
+        Me.Combo_IslemTuru.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Combo_IslemTuru.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Combo_IslemTuru.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Combo_IslemTuru.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Combo_IslemTuru.FormattingEnabled = True
+        Me.Combo_IslemTuru.KeyEnterTab = True
+        Me.Combo_IslemTuru.LimitToList = True
+        Me.Combo_IslemTuru.Location = New System.Drawing.Point(110, 126)
+        Me.Combo_IslemTuru.Name = "Combo_IslemTuru"
+        Me.Combo_IslemTuru.Size = New System.Drawing.Size(310, 21)
+        Me.Combo_IslemTuru.TabIndex = 7
+        Me.ToolTip1.SetToolTip(Me.Combo_IslemTuru, "İşlem türü")
+        '
+        'Label2
+        '
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label2.Location = New System.Drawing.Point(12, 234)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(95, 21)
+        Me.Label2.TabIndex = 19
+        Me.Label2.Text = "Bitiş Tarihi"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'DT_TARIH2
+        '
+        Me.DT_TARIH2.CalendarFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.DT_TARIH2.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DT_TARIH2.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DT_TARIH2.Location = New System.Drawing.Point(110, 234)
+        Me.DT_TARIH2.Name = "DT_TARIH2"
+        Me.DT_TARIH2.Size = New System.Drawing.Size(214, 21)
+        Me.DT_TARIH2.TabIndex = 12
+        Me.DT_TARIH2.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.DT_TARIH2, "Bitiş tarihi")
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label1.Location = New System.Drawing.Point(12, 207)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(95, 21)
+        Me.Label1.TabIndex = 20
+        Me.Label1.Text = "Başlangıç Tarihi"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'DT_TARIH1
+        '
+        Me.DT_TARIH1.CalendarFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.DT_TARIH1.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DT_TARIH1.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        Me.DT_TARIH1.Location = New System.Drawing.Point(110, 207)
+        Me.DT_TARIH1.Name = "DT_TARIH1"
+        Me.DT_TARIH1.Size = New System.Drawing.Size(214, 21)
+        Me.DT_TARIH1.TabIndex = 11
+        Me.DT_TARIH1.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.DT_TARIH1, "Başlangıç tarihi")
+        '
+        'Button_BankaSec
+        '
+        Me.Button_BankaSec.BackColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_BankaSec.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button_BankaSec.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_BankaSec.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(70, 90, 110)
+        Me.Button_BankaSec.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button_BankaSec.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Button_BankaSec.ForeColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Button_BankaSec.Image = CType(resources.GetObject("Button_BankaSec.Image"), System.Drawing.Image)
+        Me.Button_BankaSec.Location = New System.Drawing.Point(394, 72)
+        Me.Button_BankaSec.Name = "Button_BankaSec"
+        Me.Button_BankaSec.Size = New System.Drawing.Size(26, 21)
+        Me.Button_BankaSec.TabIndex = 4
+        Me.Button_BankaSec.TabStop = False
+        Me.Button_BankaSec.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ToolTip1.SetToolTip(Me.Button_BankaSec, "Banka seç")
+        Me.Button_BankaSec.UseVisualStyleBackColor = False
+        '
+        'Combo_Banka
+        '
+        Me.Combo_Banka.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Combo_Banka.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Combo_Banka.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Combo_Banka.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Combo_Banka.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Combo_Banka.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Combo_Banka.FormattingEnabled = True
+        Me.Combo_Banka.KeyEnterTab = True
+        Me.Combo_Banka.LimitToList = True
+        Me.Combo_Banka.Location = New System.Drawing.Point(110, 72)
+        Me.Combo_Banka.Name = "Combo_Banka"
+        Me.Combo_Banka.Size = New System.Drawing.Size(280, 21)
+        Me.Combo_Banka.TabIndex = 3
+        Me.ToolTip1.SetToolTip(Me.Combo_Banka, "Banka")
+        '
+        'Label10
+        '
+        Me.Label10.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label10.Location = New System.Drawing.Point(12, 72)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(95, 21)
+        Me.Label10.TabIndex = 21
+        Me.Label10.Text = "Banka"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Button_KasaSec
+        '
+        Me.Button_KasaSec.BackColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_KasaSec.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button_KasaSec.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_KasaSec.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(70, 90, 110)
+        Me.Button_KasaSec.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button_KasaSec.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Button_KasaSec.ForeColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Button_KasaSec.Image = CType(resources.GetObject("Button_KasaSec.Image"), System.Drawing.Image)
+        Me.Button_KasaSec.Location = New System.Drawing.Point(394, 45)
+        Me.Button_KasaSec.Name = "Button_KasaSec"
+        Me.Button_KasaSec.Size = New System.Drawing.Size(26, 21)
+        Me.Button_KasaSec.TabIndex = 2
+        Me.Button_KasaSec.TabStop = False
+        Me.Button_KasaSec.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ToolTip1.SetToolTip(Me.Button_KasaSec, "Kasa seç")
+        Me.Button_KasaSec.UseVisualStyleBackColor = False
+        '
+        'Combo_Kasa
+        '
+        Me.Combo_Kasa.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Combo_Kasa.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Combo_Kasa.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Combo_Kasa.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Combo_Kasa.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Combo_Kasa.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Combo_Kasa.FormattingEnabled = True
+        Me.Combo_Kasa.KeyEnterTab = True
+        Me.Combo_Kasa.LimitToList = True
+        Me.Combo_Kasa.Location = New System.Drawing.Point(110, 45)
+        Me.Combo_Kasa.Name = "Combo_Kasa"
+        Me.Combo_Kasa.Size = New System.Drawing.Size(280, 21)
+        Me.Combo_Kasa.TabIndex = 1
+        Me.ToolTip1.SetToolTip(Me.Combo_Kasa, "Kasa")
+        '
+        'Label8
+        '
+        Me.Label8.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label8.Location = New System.Drawing.Point(12, 45)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(95, 21)
+        Me.Label8.TabIndex = 22
+        Me.Label8.Text = "Kasa"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label6
+        '
+        Me.Label6.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label6.Location = New System.Drawing.Point(12, 261)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(95, 21)
+        Me.Label6.TabIndex = 23
+        Me.Label6.Text = "Filtre"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Combo_Filtre
+        '
+        Me.Combo_Filtre.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Combo_Filtre.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Combo_Filtre.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Combo_Filtre.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Combo_Filtre.FormattingEnabled = True
+        Me.Combo_Filtre.Items.AddRange(New Object() {"", "Giriş", "Çıkış"})
+        Me.Combo_Filtre.KeyEnterTab = True
+        Me.Combo_Filtre.LimitToList = True
+        Me.Combo_Filtre.Location = New System.Drawing.Point(110, 261)
+        Me.Combo_Filtre.Name = "Combo_Filtre"
+        Me.Combo_Filtre.Size = New System.Drawing.Size(310, 21)
+        Me.Combo_Filtre.TabIndex = 13
+        Me.ToolTip1.SetToolTip(Me.Combo_Filtre, "Filtre")
+        '
+        'Combo_Cari
+        '
+        Me.Combo_Cari.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Combo_Cari.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Combo_Cari.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Combo_Cari.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Combo_Cari.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Combo_Cari.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Combo_Cari.FormattingEnabled = True
+        Me.Combo_Cari.KeyEnterTab = True
+        Me.Combo_Cari.LimitToList = True
+        Me.Combo_Cari.Location = New System.Drawing.Point(110, 99)
+        Me.Combo_Cari.Name = "Combo_Cari"
+        Me.Combo_Cari.Size = New System.Drawing.Size(280, 21)
+        Me.Combo_Cari.TabIndex = 5
+        Me.ToolTip1.SetToolTip(Me.Combo_Cari, "Cari")
+        '
+        'Button_CariSec
+        '
+        Me.Button_CariSec.BackColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_CariSec.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button_CariSec.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Button_CariSec.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(70, 90, 110)
+        Me.Button_CariSec.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button_CariSec.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Button_CariSec.ForeColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        Me.Button_CariSec.Image = CType(resources.GetObject("Button_CariSec.Image"), System.Drawing.Image)
+        Me.Button_CariSec.Location = New System.Drawing.Point(394, 99)
+        Me.Button_CariSec.Name = "Button_CariSec"
+        Me.Button_CariSec.Size = New System.Drawing.Size(26, 21)
+        Me.Button_CariSec.TabIndex = 6
+        Me.Button_CariSec.TabStop = False
+        Me.Button_CariSec.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ToolTip1.SetToolTip(Me.Button_CariSec, "Cari seç")
+        Me.Button_CariSec.UseVisualStyleBackColor = False
+        '
+        'Label7
+        '
+        Me.Label7.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Label7.Location = New System.Drawing.Point(12, 99)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(95, 21)
+        Me.Label7.TabIndex = 24
+        Me.Label7.Text = "Cari"
+        Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ToolTip1
+        '
+        Me.ToolTip1.AutoPopDelay = 5000
+        Me.ToolTip1.InitialDelay = 100
+        Me.ToolTip1.IsBalloon = True
+        Me.ToolTip1.ReshowDelay = 100
+        '
+        'Check_TarihEkle
+        '
+        Me.Check_TarihEkle.Appearance = System.Windows.Forms.Appearance.Button
+        Me.Check_TarihEkle.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Check_TarihEkle.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(45, 62, 80)
+        Me.Check_TarihEkle.FlatAppearance.BorderSize = 0
+        Me.Check_TarihEkle.FlatAppearance.CheckedBackColor = System.Drawing.Color.FromArgb(0, 122, 204)
+        Me.Check_TarihEkle.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(70, 90, 110)
+        Me.Check_TarihEkle.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Check_TarihEkle.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Check_TarihEkle.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
+        Me.Check_TarihEkle.Location = New System.Drawing.Point(330, 207)
+        Me.Check_TarihEkle.Name = "Check_TarihEkle"
+        Me.Check_TarihEkle.Size = New System.Drawing.Size(90, 48)
+        Me.Check_TarihEkle.TabIndex = 10
+        Me.Check_TarihEkle.Text = "Tarih Ekle"
+        Me.Check_TarihEkle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ToolTip1.SetToolTip(Me.Check_TarihEkle, "Tarih aralığını aramaya ekle")
+        Me.Check_TarihEkle.UseVisualStyleBackColor = False
+        '
+        'KASA_HAREKET_DETAYLI_ARA
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(236, 240, 245)
+        Me.ClientSize = New System.Drawing.Size(430, 342)
+        Me.Controls.Add(Me.Check_TarihEkle)
+        Me.Controls.Add(Me.Combo_Cari)
+        Me.Controls.Add(Me.Button_CariSec)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Combo_Filtre)
+        Me.Controls.Add(Me.Button_KasaSec)
+        Me.Controls.Add(Me.Combo_Kasa)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Button_BankaSec)
+        Me.Controls.Add(Me.Combo_Banka)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Button_Vazgec)
+        Me.Controls.Add(Me.Button_Ara)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Text_Aciklama)
+        Me.Controls.Add(Me.Text_IslemNo)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Combo_IslemTuru)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DT_TARIH2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DT_TARIH1)
+        Me.Controls.Add(Me.PANEL_TANIMLAR_BAR)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "KASA_HAREKET_DETAYLI_ARA"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.PANEL_TANIMLAR_BAR.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents PANEL_TANIMLAR_BAR As System.Windows.Forms.Panel
+    Friend WithEvents LABEL_FORMBILGI As System.Windows.Forms.Label
+    Friend WithEvents Button_Vazgec As System.Windows.Forms.Button
+    Friend WithEvents Button_Ara As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Text_Aciklama As DC_TEXT
+    Friend WithEvents Text_IslemNo As DC_TEXT
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Combo_IslemTuru As DC_COMBO
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents DT_TARIH2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DT_TARIH1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Button_BankaSec As System.Windows.Forms.Button
+    Friend WithEvents Combo_Banka As DC_COMBO
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Button_KasaSec As System.Windows.Forms.Button
+    Friend WithEvents Combo_Kasa As DC_COMBO
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Combo_Filtre As DC_COMBO
+    Friend WithEvents Combo_Cari As DC_COMBO
+    Friend WithEvents Button_CariSec As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Check_TarihEkle As System.Windows.Forms.CheckBox
+End Class
+End Namespace

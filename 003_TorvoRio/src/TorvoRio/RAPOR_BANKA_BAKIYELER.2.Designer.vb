@@ -1,0 +1,69 @@
+Namespace TorvoRio
+Partial Class RAPOR_BANKA_BAKIYELER
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button_Yazdir As System.Windows.Forms.Button
+    Friend WithEvents Button_Ara As System.Windows.Forms.Button
+    Friend WithEvents DGV_BANKA As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_BAKIYESIZCARISAYISI As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_ALACAKLICARISAYISI As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_BORCLUCARISAYISI As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_LISTELENENKAYIT As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_TOPLAMBORC As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Combo_HesapTuru As DC_COMBO
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Text_Kodu As DC_TEXT
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Text_HesapAdi As DC_TEXT
+    Friend WithEvents Text_IBANNo As DC_TEXT
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Text_HesapNo As DC_TEXT
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Text_BankaAdi As DC_TEXT
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Combo_Filtre As DC_COMBO
+    Friend WithEvents Combo_Durum As DC_COMBO
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents C_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_KODU As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_ADI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_HESAPADI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_HESAPNO As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_HESAPTURU As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_GIREN As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_Cikan As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_BAKIYE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_BAKIYEDURUM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_CARIBAKIYE As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Button_KaydiAc As System.Windows.Forms.Button
+    Friend WithEvents Button_Temizle As System.Windows.Forms.Button
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents LBL_TOPLAMALACAK As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Dizayn As System.Windows.Forms.Button
+    Friend WithEvents BTN_SIL As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,64 @@
+Namespace TorvoRio
+''' <summary>
+''' Filter dialog for the end-of-day report; each section checkbox's state is kept in the per-user
+''' VB settings store between runs.
+''' </summary>
+Public Class RAPOR_GUNSONU_ARA
+    ''' <summary>
+    ''' Close raises FormClosing, so cancelling also saves the current checkbox choices.
+    ''' </summary>
+    Private Sub Button_Vazgec_Click(sender As Object, e As EventArgs) Handles Button_Vazgec.Click
+        Me.Close()
+        Me.Dispose(True)
+    End Sub
+
+    ''' <summary>
+    ''' The query runs before Dispose, so this form and its controls still exist while it runs.
+    ''' </summary>
+    Private Sub Button_Ara_Click(sender As Object, e As EventArgs) Handles Button_Ara.Click
+        RAPOR_GUNSONLARI_DETAYLI.RAPOR_SORGULA()
+        Me.Dispose(True)
+    End Sub
+
+    Private Sub RAPOR_GUNSONU_ARA_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The control's Name is the setting key, so renaming a checkbox leaves its saved value
+        ' under the old key. CStr turns the Boolean into "True" or "False".
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_NakitTahsilatlar.Name, CStr(CheckBox_NakitTahsilatlar.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_NakitTediyeler.Name, CStr(CheckBox_NakitTediyeler.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_BankaGirisleri.Name, CStr(CheckBox_BankaGirisleri.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_BankaCikislari.Name, CStr(CheckBox_BankaCikislari.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_GelenHavaleler.Name, CStr(CheckBox_GelenHavaleler.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_GonderilenHavaleler.Name, CStr(CheckBox_GonderilenHavaleler.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_SatisFaturalari.Name, CStr(CheckBox_SatisFaturalari.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_SatistanIadeFaturalari.Name, CStr(CheckBox_SatistanIadeFaturalari.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_SatilanStoklar.Name, CStr(CheckBox_SatilanStoklar.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_IadeAlinanStoklar.Name, CStr(CheckBox_IadeAlinanStoklar.Checked))
+        SaveSetting(Application.ProductName, "" & Me.Name & "", CheckBox_KasaToplamlari.Name, CStr(CheckBox_KasaToplamlari.Checked))
+        Me.Dispose(True)
+    End Sub
+
+    Private Sub RAPOR_GUNSONU_ARA_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Me.KeyPreview = True
+        ' With "" as the default, GetSetting returns "" when nothing has been stored yet, as on
+        ' the first run.
+        Dim NakitTahsilatlar As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_NakitTahsilatlar.Checked), "")
+        Dim NakitTediyeler As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_NakitTediyeler.Checked), "")
+        Dim BankaGirisleri As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_BankaGirisleri.Checked), "")
+        Dim BankaCikislari As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_BankaCikislari.Checked), "")
+        Dim GelenHavaleler As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_GelenHavaleler.Checked), "")
+        Dim GonderilenHavaleler As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_GonderilenHavaleler.Checked), "")
+        Dim SatisFaturalari As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_SatisFaturalari.Checked), "")
+        Dim SatistanIadeFaturalari As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_SatistanIadeFaturalari.Checked), "")
+        Dim SatilanStoklar As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_SatilanStoklar.Checked), "")
+        Dim IadeAlinanStoklar As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_IadeAlinanStoklar.Checked), "")
+        Dim KasaToplamlari As String = GetSetting(Application.ProductName, "" & Me.Name & "", CStr(CheckBox_KasaToplamlari.Checked), "")
+    End Sub
+
+    Public Sub New()
+
+        InitializeComponent()
+
+    End Sub
+
+End Class
+End Namespace

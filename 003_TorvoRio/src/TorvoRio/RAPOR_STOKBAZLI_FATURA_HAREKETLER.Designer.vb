@@ -1,0 +1,76 @@
+Namespace TorvoRio
+Partial Class RAPOR_STOKBAZLI_FATURA_HAREKETLER
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PANEL_TANIMLAR_BAR As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Text_Aciklama As TorvoRio.DC_TEXT
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TextTutar1 As TorvoRio.DCF_TEXT
+    Friend WithEvents Text_Tutar2 As TorvoRio.DCF_TEXT
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Combo_Cari As TorvoRio.DC_COMBO
+    Friend WithEvents Button_Ara As System.Windows.Forms.Button
+    Friend WithEvents Combo_Kdv As TorvoRio.DC_COMBO
+    Friend WithEvents DT_TARIH1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DT_TARIH2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Combo_FaturaTuru As TorvoRio.DC_COMBO
+    Friend WithEvents Combo_Durum As TorvoRio.DC_COMBO
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Check_TarihEkle As System.Windows.Forms.CheckBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Text_FaturaNo As TorvoRio.DC_TEXT
+    Friend WithEvents Text_IslemNo As TorvoRio.DC_TEXT
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Combo_Birim As TorvoRio.DC_COMBO
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Text_StokAdi As TorvoRio.DC_TEXT
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Text_Kodu As TorvoRio.DC_TEXT
+    Friend WithEvents Combo_Tur As TorvoRio.DC_COMBO
+    Friend WithEvents DC_COMBO1 As TorvoRio.DC_COMBO
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Text_Barkodu As TorvoRio.DC_TEXT
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Combo_Grup As TorvoRio.DC_COMBO
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Combo_Filtre As TorvoRio.DC_COMBO
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents DC_TEXT3 As TorvoRio.DC_TEXT
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents DC_TEXT2 As TorvoRio.DC_TEXT
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents DC_TEXT1 As TorvoRio.DC_TEXT
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Button_StokSec As System.Windows.Forms.Button
+    Friend WithEvents DGV_FATURA As System.Windows.Forms.DataGridView
+    Friend WithEvents C_FATURA_ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_TARIH As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_NUMARASI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_TURU As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_CARI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_FATURATOPLAMI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_ISKONTOTUTAR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_AraTutar As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_KDVTUTARI As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_GENELTOPLAMTUTAR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_VADE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C_DURUMU As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,72 @@
+Namespace TorvoRio
+Partial Class STOK_EKLE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Check_Temizle As System.Windows.Forms.CheckBox
+    Friend WithEvents Option_Pasif As System.Windows.Forms.RadioButton
+    Friend WithEvents Option_Aktif As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonBarkodUret As System.Windows.Forms.Button
+    Friend WithEvents Button_KodUret As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents LABEL_ISLEMBILGI As System.Windows.Forms.Label
+    Friend WithEvents LABEL_FORMBILGI As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Button_Kaydet As System.Windows.Forms.Button
+    Friend WithEvents Button_Vazgec As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PANEL_TANIMLAR_BAR As System.Windows.Forms.Panel
+    Friend WithEvents Text_Kodu As DC_TEXT
+    Friend WithEvents Text_AlisFiyati2 As DCF_TEXT
+    Friend WithEvents Combo_Tur As DC_COMBO
+    Friend WithEvents Text_Barkodu As DC_TEXT
+    Friend WithEvents Text_StokAdi As DC_TEXT
+    Friend WithEvents Combo_Grup As DC_COMBO
+    Friend WithEvents Combo_Birim As DC_COMBO
+    Friend WithEvents Combo_AltBirim As DC_COMBO
+    Friend WithEvents Text_Uretici As DC_TEXT
+    Friend WithEvents Text_AlisFiyati As DCF_TEXT
+    Friend WithEvents Text_SatisFiyati2 As DCF_TEXT
+    Friend WithEvents Text_SatisFiyati As DCF_TEXT
+    Friend WithEvents Combo_AlisKdv As DC_COMBO
+    Friend WithEvents Combo_SatisKdv As DC_COMBO
+    Friend WithEvents Combo_Garanti As DC_COMBO
+    Friend WithEvents Combo_AltGrup As DC_COMBO
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Text_Miktar As DCF_TEXT
+    Friend WithEvents Text_Kdv As DC_TEXT
+    Friend WithEvents Text_KritikMiktar As DCF_TEXT
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Text_BirimCarpan As DC_TEXT
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Combo_Ara_Grup As DC_COMBO
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Picture_StokResim As System.Windows.Forms.PictureBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+End Class
+End Namespace
