@@ -27,7 +27,7 @@ Partial Class Form1
         Me.Button_Yukle = New System.Windows.Forms.Button()
         Me.Button_Vazgec = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Separator1 = New GeriYukle.Separator()
+        Me.Separator1 = New GeriYukle.TorvoRio.Separator()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
@@ -276,7 +276,7 @@ Partial Class Form1
     Friend WithEvents Button_Yukle As System.Windows.Forms.Button
     Friend WithEvents Button_Vazgec As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Separator1 As GeriYukle.Separator
+    Friend WithEvents Separator1 As GeriYukle.TorvoRio.Separator
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label

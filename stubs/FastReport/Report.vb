@@ -50,3 +50,51 @@ Namespace FastReport.Data
     End Class
 
 End Namespace
+
+Namespace FastReport
+
+    <Flags>
+    Public Enum PreviewButtons
+        None = 0
+        Print = 1
+        Open = 2
+        Save = 4
+        Email = 8
+        Find = 16
+        Zoom = 32
+        Outline = 64
+        PageSetup = 128
+        Edit = 256
+        Watermark = 512
+        Navigator = 1024
+        Close = 2048
+        All = 4095
+    End Enum
+
+End Namespace
+
+Namespace FastReport.Preview
+
+    ''' <summary>The preview window's control: it shows nothing, as nothing is rendered.</summary>
+    Public Class PreviewControl
+        Inherits System.Windows.Forms.UserControl
+    End Class
+
+End Namespace
+
+Namespace FastReport.Barcode
+
+    Public Class BarcodeObject
+        Inherits FastReport.Base
+    End Class
+
+End Namespace
+
+Namespace FastReport.DevComponents.DotNetBar.Controls
+
+    ''' <summary>The combo box grid column that one designer names: a plain combo box column.</summary>
+    Public Class DataGridViewComboBoxExColumn
+        Inherits System.Windows.Forms.DataGridViewComboBoxColumn
+    End Class
+
+End Namespace

@@ -32,8 +32,8 @@ Partial Public Class ANA
 
     Public Sub New()
         ' Field initializers have already run here, so every registry value above is loaded before
-        ' SplitMenu.
-        SplitMenu()
+        ' InitializeComponent.
+        InitializeComponent()
     End Sub
 
 End Class

@@ -5,7 +5,6 @@ Partial Public Class ANA
     Inherits System.Windows.Forms.Form
 
     Private WithEvents ContextMenuStrip_GiderlerBilgi As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents RAPORDOSYALARINIİNDİRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 #Region "DEĞİŞKEN"
     Private SplitMenuDegeri As Boolean

@@ -10,7 +10,6 @@ Namespace TorvoRio
 Partial Public Class ANA
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents KİLİTLEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Private Sub NavigateConfig(e As Object, m As EventArgs)
         ' Or evaluates both sides before comparing. The method leaves immediately when dmh equals
@@ -341,7 +340,7 @@ Partial Public Class ANA
 
     End Sub
 
-    Private Sub SplitMenu(e As Object, m As System.Windows.Forms.PaintEventArgs)
+    Private Sub ANA_Paint(e As Object, m As System.Windows.Forms.PaintEventArgs)
     End Sub
 
     Private Sub UncheckNode(e As Object, m As EventArgs)

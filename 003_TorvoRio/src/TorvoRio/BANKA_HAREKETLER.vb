@@ -8,7 +8,6 @@ Partial Public Class BANKA_HAREKETLER
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents SonİkiHaftadakiHareketlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
     ''' A class-level Dim is Private in a VB class, so Islem, BankaHareket, Sorgu, Siralama and the

@@ -35,7 +35,7 @@ Partial Class BANKA_SEC
         Me.Button_Vazgec = New System.Windows.Forms.Button()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.BTN_EKLE = New System.Windows.Forms.Button()
-        Me.VSeperator2 = New ElleFen.VSeperator()
+        Me.VSeperator2 = New ElleFen.ContextManager()
         Me.PANEL_TANIMLAR_BAR.SuspendLayout()
         CType(Me.DGV_BANKA, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -332,7 +332,7 @@ Partial Class BANKA_SEC
     End Sub
 
     Friend WithEvents PANEL_TANIMLAR_BAR As Panel
-    Friend WithEvents VSeperator2 As ElleFen.VSeperator
+    Friend WithEvents VSeperator2 As ElleFen.ContextManager
     Friend WithEvents Button_DetayliAra As Button
     Friend WithEvents BTN_SORGULA As Button
     Friend WithEvents LABEL_FORMBILGI As Label

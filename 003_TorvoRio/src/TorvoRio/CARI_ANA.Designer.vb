@@ -6,8 +6,8 @@ Partial Class CARI_ANA
     Friend WithEvents BTN_SORGULA As System.Windows.Forms.Button
     Friend WithEvents LABEL_FORMBILGI As System.Windows.Forms.Label
     Friend WithEvents BTN_YAZDIR As System.Windows.Forms.Button
-    Friend WithEvents VSeperator1 As ElleFen.VSeperator
-    Friend WithEvents VSeperator2 As ElleFen.VSeperator
+    Friend WithEvents VSeperator1 As ElleFen.ContextManager
+    Friend WithEvents VSeperator2 As ElleFen.ContextManager
     Friend WithEvents BTN_MENU As System.Windows.Forms.Button
     Friend WithEvents DGV_CARI As System.Windows.Forms.DataGridView
     Friend WithEvents LBL_TOPLAMALACAKLICARI As System.Windows.Forms.Label
@@ -31,7 +31,7 @@ Partial Class CARI_ANA
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuButton_VirmanGiris As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_VirmanCikis As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VSeperator4 As ElleFen.VSeperator
+    Friend WithEvents VSeperator4 As ElleFen.ContextManager
     Friend WithEvents Button_DetayliAra As System.Windows.Forms.Button
     Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuButton_Yenile As System.Windows.Forms.ToolStripMenuItem

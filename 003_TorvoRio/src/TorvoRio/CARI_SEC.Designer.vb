@@ -22,7 +22,7 @@ Partial Class CARI_SEC
         Me.PANEL_TANIMLAR_BAR = New System.Windows.Forms.Panel()
         Me.LABEL_FORMBILGI = New System.Windows.Forms.Label()
         Me.TEXT1 = New System.Windows.Forms.TextBox()
-        Me.VSeperator2 = New ElleFen.VSeperator()
+        Me.VSeperator2 = New ElleFen.ContextManager()
         Me.Button_DetayliAra = New System.Windows.Forms.Button()
         Me.BTN_SORGULA = New System.Windows.Forms.Button()
         Me.DGV_CARI = New System.Windows.Forms.DataGridView()
@@ -337,7 +337,7 @@ Partial Class CARI_SEC
 
     End Sub
     Friend WithEvents Button_Sec As System.Windows.Forms.Button
-    Friend WithEvents VSeperator2 As ElleFen.VSeperator
+    Friend WithEvents VSeperator2 As ElleFen.ContextManager
     Friend WithEvents Button_DetayliAra As System.Windows.Forms.Button
     Friend WithEvents BTN_SORGULA As System.Windows.Forms.Button
     Friend WithEvents LABEL_FORMBILGI As System.Windows.Forms.Label

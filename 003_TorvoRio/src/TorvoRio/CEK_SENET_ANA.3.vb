@@ -3,7 +3,6 @@ Partial Public Class CEK_SENET_ANA
     Inherits System.Windows.Forms.Form
 
     Private WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents İadeEtAlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Cek Senet Sorgu Listesine Kayıt Yükleme"
     ''' <summary>

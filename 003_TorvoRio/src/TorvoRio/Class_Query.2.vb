@@ -5,18 +5,6 @@ Partial Public Class Class_Query
 
 #Region "STOK HAREKETLERİ RAPORLAR"
 
-    Public Enum STOK_HAREKETLER_SIRALAMA
-        EN_YUKSEK_SATIS
-        EN_DUSUK_SATIS
-        EN_YUKSEK_ALIS
-        EN_DUSUK_ALIS
-        EN_ESKI_KAYDEDILEN
-        EN_YENI_KAYDEDILEN
-        ACIKLAMA_ALFABETIK_A_Z
-        ACIKLAMA_ALFABETIK_Z_A
-        ISLEMTURU_ALFABETIK_A_Z
-        ISLEMTURU_ALFABETIK_Z_A
-    End Enum
 
     'stok hareketleri rapor
 

@@ -569,18 +569,6 @@ Partial Public Class Class_Query
         Return CalismaSeti
     End Function
 
-    Public Enum KASA_HAREKETLER_SIRALAMA
-        ACIKLAMA_ALFABETIK_A_Z
-        ISLEMTURU_ALFABETIK_A_Z
-        EN_YENI_KAYDEDILEN
-        EN_ESKI_KAYDEDILEN
-        ISLEMTURU_ALFABETIK_Z_A
-        ACIKLAMA_ALFABETIK_Z_A
-        EN_DUSUK_GIREN
-        EN_DUSUK_CIKAN
-        EN_YUKSEK_GIREN
-        EN_YUKSEK_CIKAN
-    End Enum
 
 #End Region
 
@@ -631,18 +619,6 @@ Partial Public Class Class_Query
         Return Deger.Replace("'", "''")
     End Function
 
-    Public Enum CARI_KARTI_SIRALAMA
-        ONCE_BORCLU_CARILER = 1
-        ONCE_ALACAKLI_CARILER = 2
-
-        EN_ESKI_KAYDEDILENLER = 3
-        EN_YENI_KAYDEDILENLER = 4
-
-
-        UNVANI_ALFABETIK_A_Z = 5 'Ünvanı
-        UNVANI_ALFABETIK_Z_A = 6 'Ünvanı
-
-    End Enum
 #End Region
 
 End Class

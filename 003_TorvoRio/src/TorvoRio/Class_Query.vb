@@ -7,14 +7,15 @@ Partial Public Class Class_Query
     Dim SINIF_1 As New Class1
 
     Public Enum STOK_KARTI_SIRALAMA
+        EN_COK_SATANLAR
+        EN_AZ_SATANLAR
+        EN_YUKSEK_MIKTAR
+        EN_DUSUK_MIKTAR
+        EN_ESKI_KAYDEDILEN
+        EN_YENI_KAYDEDILEN
         ALFABETIK_A_Z
         ALFABETIK_Z_A
-        EN_AZ_SATANLAR
-        EN_COK_SATANLAR
-        EN_DUSUK_MIKTAR
-        EN_YUKSEK_MIKTAR
-        EN_YENI_KAYDEDILEN
-        EN_ESKI_KAYDEDILEN
+        SIFIRLA
     End Enum
 
     Public Enum STOK_HAREKETLER_SIRALAMA
@@ -28,14 +29,30 @@ Partial Public Class Class_Query
         ACIKLAMA_ALFABETIK_Z_A
         ISLEMTURU_ALFABETIK_A_Z
         ISLEMTURU_ALFABETIK_Z_A
+        SIFIRLA
     End Enum
 
     Public Enum KASA_HAREKETLER_SIRALAMA
-        EN_YENI_KAYDEDILEN
+        EN_YUKSEK_GIREN
+        EN_DUSUK_GIREN
+        EN_YUKSEK_CIKAN
+        EN_DUSUK_CIKAN
         EN_ESKI_KAYDEDILEN
+        EN_YENI_KAYDEDILEN
+        ACIKLAMA_ALFABETIK_A_Z
+        ACIKLAMA_ALFABETIK_Z_A
+        ISLEMTURU_ALFABETIK_A_Z
+        ISLEMTURU_ALFABETIK_Z_A
+        SIFIRLA
     End Enum
 
     Public Enum CARI_KARTI_SIRALAMA
+        ONCE_BORCLU_CARILER = 1
+        ONCE_ALACAKLI_CARILER = 2
+        EN_ESKI_KAYDEDILENLER = 3
+        EN_YENI_KAYDEDILENLER = 4
+        UNVANI_ALFABETIK_A_Z = 5 'Ünvanı
+        UNVANI_ALFABETIK_Z_A = 6 'Ünvanı
         ALFABETIK_A_Z
         ALFABETIK_Z_A
         EN_YUKSEK_BAKIYE
@@ -44,15 +61,25 @@ Partial Public Class Class_Query
         EN_ALACAKLI_CARILER
         EN_YENI_KAYDEDILEN
         EN_ESKI_KAYDEDILEN
+        SIFIRLA
     End Enum
 
     Public Enum CARI_HAREKETLER_SIRALAMA
+        EN_ESKI_KAYDEDILEN
+        EN_YENI_KAYDEDILEN
+        ISLEM_TURU_A_Z
+        ISLEM_TURU_Z_A
+        ACIKLAMA_A_Z
+        ACIKLAMA_Z_A
+        EN_YUKSEK_ALACAK_TUTAR
+        EN_DUSUK_ALACAK_TUTAR
+        EN_YUKSEK_BORC_TUTAR
+        EN_DUSUK_BORC_TUTAR
+        SIFIRLA
         EN_COK_BORC
         EN_COK_ALACAK
         EN_DUSUK_BORC
         EN_DUSUK_ALACAK
-        EN_YENI_KAYDEDILEN
-        EN_ESKI_KAYDEDILEN
         ACIKLAMA_ALFABETIK_A_Z
         ACIKLAMA_ALFABETIK_Z_A
         ISLEM_TURU_ALFABETIK_A_Z
@@ -60,12 +87,21 @@ Partial Public Class Class_Query
     End Enum
 
     Public Enum FATURA_HAREKETLER_SIRALAMA
+        EN_ESKI_KAYDEDILEN
+        EN_YENI_KAYDEDILEN
+        FATURA_TURU_A_Z
+        FATURA_TURU_Z_A
+        CARI_UNVANI_A_Z
+        CARI_UNVANI_Z_A
+        FATURA_DURUMU_A_Z
+        FATURA_DURUMU_Z_A
+        EN_YUKSEK_TUTAR
+        EN_DUSUK_TUTAR
+        SIFIRLA
         EN_COK_ODEME
         EN_AZ_ODEME
         EN_COK_SATIS
         EN_AZ_SATIS
-        EN_YENI_KAYDEDILEN
-        EN_ESKI_KAYDEDILEN
         SERI_NOYA_GORE_A_Z
         SERI_NOYA_GORE_Z_A
     End Enum
@@ -83,6 +119,14 @@ Partial Public Class Class_Query
         TAHSIL_TARIHI_UZAK
         KESIDE_NOYA_GORE_A_Z
         KESIDE_NOYA_GORE_Z_A
+        ONCE_YUKSEK_TUTAR
+        ONCE_DUSUK_TUTAR
+        ONCE_ESKI_KAYDEDILEN
+        ONCE_YENI_KAYDEDILEN
+        ONCE_CEKLER
+        ONCE_SENETLER
+        YAKIN_VADE_TARIHI
+        SIFIRLA
     End Enum
 
     Public Enum ALIS_FATURA_HAREKETLER_SIRALAMA
@@ -101,6 +145,17 @@ Partial Public Class Class_Query
     End Enum
 
     Public Enum BANKA_KARTI_SIRALAMA
+        BANKA_ADI_ALFABETIK_A_Z
+        BANKA_ADI_ALFABETIK_Z_A
+        HESAP_ADI_ALFABETIK_A_Z
+        HESAP_ADI_ALFABETIK_Z_A
+        HESAP_TURU_ALFABETIK_A_Z
+        HESAP_TURU_ALFABETIK_Z_A
+        ONCE_YUKSEK_BAKIYE
+        ONCE_DUSUK_BAKIYE
+        SIFIRLA
+        ONCE_ESKI_KAYDEDILENLER
+        ONCE_YENI_KAYDEDILENLER
         ALFABETIK_A_Z
         ALFABETIK_Z_A
         EN_YUKSEK_BAKIYE
@@ -110,19 +165,33 @@ Partial Public Class Class_Query
     End Enum
 
     Public Enum BANKA_HAREKETLER_SIRALAMA
+        EN_ESKI_KAYDEDILEN
+        EN_YENI_KAYDEDILEN
+        ISLEM_TURU_A_Z
+        ISLEM_TURU_Z_A
+        ACIKLAMA_A_Z
+        ACIKLAMA_Z_A
+        EN_YUKSEK_GIREN_TUTAR
+        EN_DUSUK_GIREN_TUTAR
+        EN_YUKSEK_CIKAN_TUTAR
+        EN_DUSUK_CIKAN_TUTAR
+        SIFIRLA
         EN_COK_YATAN
         EN_COK_CEKILEN
         EN_AZ_YATAN
         EN_AZ_CEKILEN
-        EN_YENI_KAYDEDILEN
-        EN_ESKI_KAYDEDILEN
     End Enum
 
     Public Enum GIDER_HAREKETLER_SIRALAMA
+        EN_YUKSEK_TUTAR
+        EN_DUSUK_TUTAR
+        EN_ESKI_KAYDEDILEN
+        EN_YENI_KAYDEDILEN
+        ALFABETIK_A_Z
+        ALFABETIK_Z_A
+        SIFIRLA
         EN_COK_ODENEN
         EN_AZ_ODENEN
-        EN_YENI_KAYDEDILEN
-        EN_ESKI_KAYDEDILEN
     End Enum
 
     Public STOK___STOK_KARTI_SECILEN_SIRALAMA As STOK_KARTI_SIRALAMA

@@ -7,8 +7,8 @@ Partial Class FATURA_ANA
     Friend WithEvents BTN_SORGULA As System.Windows.Forms.Button
     Friend WithEvents LABEL_FORMBILGI As System.Windows.Forms.Label 
     Friend WithEvents BTN_YAZDIR As System.Windows.Forms.Button
-    Friend WithEvents VSeperator1 As ElleFen.VSeperator
-    Friend WithEvents VSeperator2 As ElleFen.VSeperator
+    Friend WithEvents VSeperator1 As ElleFen.ContextManager
+    Friend WithEvents VSeperator2 As ElleFen.ContextManager
     Friend WithEvents BTN_MENU As System.Windows.Forms.Button
     Friend WithEvents Button_FaturaEkle As System.Windows.Forms.Button
     Friend WithEvents Button_TahsilatOdeme As System.Windows.Forms.Button

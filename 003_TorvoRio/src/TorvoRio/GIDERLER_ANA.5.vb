@@ -111,13 +111,6 @@ Partial Public Class GIDERLER_ANA
         ElleFen.Dialog.SplitMenu(ElleFen.DiskStack.SplitMenu(ElleFen.ImageService.SplitMenu(ElleFen.PackageAttributeConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(133852)), ElleFen.IconSet.SplitMenu(133856) <> 0)
     End Sub
 
-    Private Sub GIDER_EKLE_Click(sender As Object, e As EventArgs)
-        ' This shared value is set before the dialog opens so the dialog can read it. It is not
-        ' reset afterwards, so it stays in effect for later readers.
-        ElleFen.ConditionScope.nextVersion = CType(ElleFen.IconSet.SplitMenu(133860), ElleFen.ConditionScope.DiskTable)
-        Dim SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
-    End Sub
-
     Private Sub DGB_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
         ' Layout changes are saved only while this flag is True. A Boolean field starts as False,
         ' so column resizes made while the form is being built and filled are not saved until

@@ -6,7 +6,6 @@ Partial Public Class GIDERLER_ANA
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents SonİkiHaftakiHareketlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SonUcAykiHareketlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SonAltıAydakiHareketlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator

@@ -30,7 +30,7 @@ Partial Class RAPORLAR_ANA
         Me.PANEL_TANIMLAR_BAR = New System.Windows.Forms.Panel()
         Me.Panel_Menu = New System.Windows.Forms.Panel()
         Me.Button_DetayliAra = New System.Windows.Forms.Button()
-        Me.VSeperator1 = New ElleFen.VSeperator()
+        Me.VSeperator1 = New ElleFen.ContextManager()
         Me.BTN_YAZDIR = New System.Windows.Forms.Button()
         Me.LABEL_FORMBILGI = New System.Windows.Forms.Label()
         Me.BTN_MENU = New System.Windows.Forms.Button()
@@ -558,7 +558,7 @@ Partial Class RAPORLAR_ANA
     Friend WithEvents HızlıRaporToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel_Menu As System.Windows.Forms.Panel
     Friend WithEvents Button_DetayliAra As System.Windows.Forms.Button
-    Friend WithEvents VSeperator1 As ElleFen.VSeperator
+    Friend WithEvents VSeperator1 As ElleFen.ContextManager
     Friend WithEvents BTN_YAZDIR As System.Windows.Forms.Button
     Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents GünSonuRaporuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

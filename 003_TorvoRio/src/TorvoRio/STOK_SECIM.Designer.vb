@@ -30,7 +30,7 @@ Partial Class STOK_SEC
         Me.C_ALISFIYATI = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.C_SATISFIYATI = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.PANEL_TANIMLAR_BAR = New System.Windows.Forms.Panel()
-        Me.VSeperator2 = New ElleFen.VSeperator()
+        Me.VSeperator2 = New ElleFen.ContextManager()
         Me.Button_DetayliAra = New System.Windows.Forms.Button()
         Me.BTN_SORGULA = New System.Windows.Forms.Button()
         Me.LABEL_FORMBILGI = New System.Windows.Forms.Label()
@@ -358,7 +358,7 @@ Partial Class STOK_SEC
     Friend WithEvents Button_Sec As System.Windows.Forms.Button
     Friend WithEvents Button_Vazgec As System.Windows.Forms.Button
     Friend WithEvents Button_DetayliAra As System.Windows.Forms.Button
-    Friend WithEvents VSeperator2 As ElleFen.VSeperator
+    Friend WithEvents VSeperator2 As ElleFen.ContextManager
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents C_ID As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents C_KODU As System.Windows.Forms.DataGridViewTextBoxColumn

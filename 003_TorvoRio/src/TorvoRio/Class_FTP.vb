@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Class_FTP
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Class_Firma
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Class_FormDizayn
+End Class
+End Namespace

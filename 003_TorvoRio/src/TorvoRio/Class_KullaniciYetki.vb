@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Class_KullaniciYetki
+End Class
+End Namespace

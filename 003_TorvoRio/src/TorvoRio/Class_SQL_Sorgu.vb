@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Class_SQL_Sorgu
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Class_SayiCevir
+End Class
+End Namespace

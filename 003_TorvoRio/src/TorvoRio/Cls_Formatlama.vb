@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Cls_Formatlama
+End Class
+End Namespace

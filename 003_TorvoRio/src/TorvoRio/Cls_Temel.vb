@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Cls_Temel
+End Class
+End Namespace

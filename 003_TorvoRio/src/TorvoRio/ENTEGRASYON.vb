@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class ENTEGRASYON
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class Version1
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Namespace TorvoRio
+Public Class ucFaturaBilgi
+End Class
+End Namespace
