@@ -4,7 +4,7 @@ Namespace TorvoRio
 Partial Public Class ANA
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents ContextMenuStrip_GiderlerBilgi As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip_GiderlerBilgi As System.Windows.Forms.ContextMenuStrip
 
 #Region "DEĞİŞKEN"
     Private SplitMenuDegeri As Boolean
@@ -29,11 +29,11 @@ Partial Public Class ANA
     Sub ANA_FORM_LOAD()
         Dim Logo As String = NodeService.SplitMenu(528795)
         BuilderSettings.SplitMenu(Logo)
-        StubTree.SplitMenu(DiskContextPartitionSettings.SplitMenu(Me), Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(BuilderSettings.bzs), IconSet.SplitMenu(354868))), IconSet.SplitMenu(354872)), NodeService.SplitMenu(437928)), NodeService.SplitMenu(528834)), ClientLayout.SplitMenu(BookmarkFactoryToolboxLayout.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)))))
+        StubTree.SplitMenu(DiskContextPartitionSettings.SplitMenu(Me), Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(BuilderSettings.bzs), IconSet.SplitMenu(354868))), IconSet.SplitMenu(354872)), NodeService.SplitMenu(437928)), NodeService.SplitMenu(528834)), ClientLayout.SplitMenu(BookmarkFactoryToolboxLayout.SplitMenu(My.Forms.GIRIS)))))
         ' The dob flag is also tested in AttachSolution, so the state set here and the blink mode
         ' there depend on the same value.
         If If(SelectionLoader.dob, 1, 0) = IconSet.SplitMenu(354876) Then
-            SelectionLoader.SplitMemory()
+            SelectionLoader.uyari_ver()
             DeploymentHelper.SplitMenu(QueueManagerPartitionSettings.SplitMenu(Me), IconSet.SplitMenu(354880))
         Else
             DeploymentHelper.SplitMenu(QueueManagerPartitionSettings.SplitMenu(Me), IconSet.SplitMenu(354884))
@@ -71,18 +71,18 @@ Partial Public Class ANA
 #End Region
 #Region "İŞLEMLER"
     Private Sub BuildActivator(sender As Object, e As EventArgs)
-        Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.LISANSLAMA)
 
 
     End Sub
     Private Sub DisableSolution(sender As Object, e As EventArgs) Handles DGV_GIDERLERBILGI.CellMouseDoubleClick
-        Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.GIDERLER_ANA)
     End Sub
     Private Sub AddPage(sender As Object, e As EventArgs)
         Dim Deger As Integer = ReferenceEditor.SplitMenu(NodeService.SplitMenu(528886), IconSet.SplitMenu(354912), IconSet.SplitMenu(354916), IconSet.SplitMenu(354920))
     End Sub
     Private Sub ResolveMenu(sender As Object, e As EventArgs)
-        ContextInfo.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        ContextInfo.SplitMenu(My.Forms.KILIT_AC)
         FileProviderConditionTable.SplitMenu(Me)
     End Sub
     Private Sub DisposeOptions(sender As Object, e As EventArgs)
@@ -91,11 +91,11 @@ Partial Public Class ANA
         If If(SelectionLoader.dmt, 1, 0) = IconSet.SplitMenu(354956) Then
             Dim Cevap As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(528903), IconSet.SplitMenu(354960), FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+            Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.AYARLAR)
         End If
     End Sub
     Private Sub JoinToolbox(sender As Object, e As EventArgs)
-        Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.HAKKINDA)
     End Sub
     Private Sub CleanClient(sender As Object, e As EventArgs)
         ' The expenses panel is handled first, then one of the two messages is chosen by the dof
@@ -104,19 +104,19 @@ Partial Public Class ANA
         If If(ConfigCollectionPartitionSettings.SplitMenu(SelectionLoader.dof), 1, 0) = IconSet.SplitMenu(354964) Then
             Dim Cevap As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(528984), IconSet.SplitMenu(354968), FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+            Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.GIDERLER_ANA)
         End If
 
     End Sub
     Private Sub ShowDialog(sender As Object, e As EventArgs)
-        Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.YILSONU_DEVIR)
     End Sub
     Private KontrolSayaci As Long
     Private Sub ExtractCommand(sender As Object, e As EventArgs)
         ' Works like the backup counter. SplitMemory runs when the count reaches the threshold,
         ' and the reset value is incremented in this same call.
         If KontrolSayaci = IconSet.SplitMenu(354972) Then
-            SelectionLoader.SplitMemory()
+            SelectionLoader.uyari_ver()
             KontrolSayaci = IconSet.SplitMenu(354976)
         End If
         KontrolSayaci += IconSet.SplitMenu(354980)
@@ -129,7 +129,7 @@ Partial Public Class ANA
         DisposeOptions(NodeInfo.SplitMenu(sender), e)
     End Sub
     Private Sub AddToolbar(sender As Object, e As EventArgs)
-        Dim Cevap As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Cevap As DialogResult = ActivityTable.SplitMenu(My.Forms.DOVIZ_KURLARI)
     End Sub
     Private Sub TestPackage(sender As Object, e As EventArgs)
         Dim FRM_G As Guncelleme = MemoryContextToolboxLayout.SplitMenu()
@@ -147,7 +147,7 @@ Partial Public Class ANA
     Private Sub AttachSolution(sender As Object, e As EventArgs)
         If If(SelectionLoader.doc, 1, 0) = IconSet.SplitMenu(354996) Then
             PartitionScope.SplitMenu(AspectProviderPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(529088))
-            ComponentTreePartitionSettings.SplitMenu(Timer1)
+            ComponentTreePartitionSettings.SplitMenu(TMR_YILSONU)
             ' Both inner branches reset the counter and return, so the increment below is skipped
             ' on the tick that switches the state. When neither branch matches, the counter keeps
             ' growing.

@@ -15,7 +15,7 @@ Partial Public Class ANA
             ElleFen.PackageScope.nextVersion = ElleFen.IconSet.SplitMenu(355080)
             ' companyInfo is read once here, and all nine calls below take their first argument
             ' from it.
-            Dim companyInfo As FIRMA_BILGILERI = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+            Dim companyInfo As FIRMA_BILGILERI = My.Forms.FIRMA_BILGILERI
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.CommandTableToolboxLayout.SplitMenu(companyInfo), ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.BuilderSettings.bzs), ElleFen.IconSet.SplitMenu(355084))), ElleFen.IconSet.SplitMenu(355088)), ElleFen.NodeService.SplitMenu(437928))))
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.WindowLayoutToolboxLayout.SplitMenu(companyInfo), ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.BuilderSettings.bzs), ElleFen.IconSet.SplitMenu(355092))), ElleFen.IconSet.SplitMenu(355096)), ElleFen.NodeService.SplitMenu(529362))))
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.PageScopeToolboxLayout.SplitMenu(companyInfo), ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.BuilderSettings.bzs), ElleFen.IconSet.SplitMenu(355100))), ElleFen.IconSet.SplitMenu(355104)), ElleFen.NodeService.SplitMenu(529381))))
@@ -28,11 +28,11 @@ Partial Public Class ANA
             companyInfo = ElleFen.AddinScopeCommandManager.nextVersion
             ' The dialog opens only after all nine calls above have completed. An exception in any
             ' of them stops the handler before the dialog is shown.
-            Dim formResult As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim formResult As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FIRMA_BILGILERI)
         End If
     End Sub
     Private Sub OpenStream(ByVal e As Object, ByVal m As EventArgs)
-        ElleFen.ContextInfo.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.ContextInfo.SplitMenu(My.Forms.KILIT_AC)
         ElleFen.FileProviderConditionTable.SplitMenu(Me)
     End Sub
     Private Sub DisableCommand(ByVal e As Object, ByVal m As EventArgs)
@@ -61,7 +61,7 @@ Partial Public Class ANA
         ElleFen.AssemblySettings.SplitMenu(ElleFen.AssemblyTablePartitionSettings.SplitMenu(Me))
     End Sub
     Private Sub ListRegistry(ByVal e As Object, ByVal m As EventArgs)
-        Dim formResult As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim formResult As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.KULLANICI_HESAPLARI)
 
     End Sub
     Private Sub BuildWindow(ByVal e As Object, ByVal m As EventArgs)
@@ -103,7 +103,7 @@ Partial Public Class ANA
         If If(ElleFen.SymbolDesignerPartitionSettings.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355208) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529488), ElleFen.IconSet.SplitMenu(355212), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.STOK_ANA)
         End If
     End Sub
     Private Sub EnableToolbar(ByVal e As Object, ByVal m As EventArgs)
@@ -113,7 +113,7 @@ Partial Public Class ANA
         If If(ElleFen.NetworkResolverPartitionSettings.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355216) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529557), ElleFen.IconSet.SplitMenu(355220), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_ANA)
         End If
     End Sub
 
@@ -123,7 +123,7 @@ Partial Public Class ANA
         If If(ElleFen.ServerSerializerPartitionSettings.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355224) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529622), ElleFen.IconSet.SplitMenu(355228), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.KASA_ANA)
         End If
     End Sub
     Private Sub ConnectGroup(ByVal e As Object, ByVal m As EventArgs)
@@ -135,7 +135,7 @@ Partial Public Class ANA
         If If(ElleFen.DomainListPartitionSettings.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355232) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529697), ElleFen.IconSet.SplitMenu(355236), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_ANA)
         End If
     End Sub
 
@@ -146,14 +146,14 @@ Partial Public Class ANA
         If If(ElleFen.EditorDesignerPartitionSettings.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355240) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529557), ElleFen.IconSet.SplitMenu(355244), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_ANA)
         End If
     End Sub
     Private Sub AllocateView(ByVal e As Object, ByVal m As EventArgs)
         ' Unlike the other module handlers, there is no check on dof here, so the dialog always
         ' opens after dlx is handled.
         ElleFen.PaneManagerPartitionSettings.SplitMenu(dlx)
-        Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.ISLEMLER_ANA)
     End Sub
 
     Private Sub IncreaseSelection(ByVal e As Object, ByVal m As EventArgs)
@@ -162,7 +162,7 @@ Partial Public Class ANA
         If If(ElleFen.AssistantHelperToolboxLayout.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355248) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529557), ElleFen.IconSet.SplitMenu(355252), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FATURA_ANA)
         End If
     End Sub
     Private Sub ClearContext()
@@ -310,7 +310,7 @@ Partial Public Class ANA
         If If(ElleFen.ImageManagerPartitionSettings.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(355452) Then
             Dim result As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(529557), ElleFen.IconSet.SplitMenu(355456), ElleFen.FormCollectionPartitionSettings.nextVersion)
         Else
-            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim ev As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_ANA)
         End If
     End Sub
 End Class

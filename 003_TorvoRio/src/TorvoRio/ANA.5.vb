@@ -285,10 +285,10 @@ Partial Public Class ANA
             ' example, 1234.5 becomes "1,234.50" under an en-US culture.
             frm.txtTutar.Text = FormatNumber(CEK_SENET_HAREKET_EKLE.txtTutar.Text, 2, TriState.True, TriState.False, TriState.True)
 
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_CEK Then frm.lblIslemBilgisi.Text = IslemBilgisiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_CEK_DUZENLE)
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_SENET Then frm.lblIslemBilgisi.Text = IslemBilgisiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_SENET_DUZENLE)
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_CEK Then frm.lblIslemBilgisi.Text = IslemBilgisiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_CEK_DUZENLE)
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_SENET Then frm.lblIslemBilgisi.Text = IslemBilgisiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_SENET_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_CEK Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_CEK_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_SENET Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_SENET_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_CEK Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_CEK_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_SENET Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_SENET_DUZENLE)
 
             frm = Nothing
 

@@ -92,10 +92,10 @@ Partial Public Class ANA
             End If
         End If
         Dim FKrd As CEK_SENET_HAREKET_EKLE
-        ' The window is taken from ComponentDictionary.SplitMenu.SplitMenu, and that same
+        ' The window is taken from My.Forms.CEK_SENET_HAREKET_EKLE, and that same
         ' expression is shown at the end. The values set through FKrd reach the dialog only if the
         ' expression yields the same instance each time.
-        FKrd = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        FKrd = My.Forms.CEK_SENET_HAREKET_EKLE
         ElleFen.PartitionScope.SplitMenu(ElleFen.ToolboxType.SplitMenu(FKrd), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(DsGrupData), ElleFen.IconSet.SplitMenu(356148))), ElleFen.IconSet.SplitMenu(356152)), ElleFen.NodeService.SplitMenu(90632))))
         ' The date is converted with an explicit DateFormat instead of being passed through as
         ' stored.
@@ -104,14 +104,14 @@ Partial Public Class ANA
         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(FKrd), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(DsGrupData), ElleFen.IconSet.SplitMenu(356176))), ElleFen.IconSet.SplitMenu(356180)), ElleFen.NodeService.SplitMenu(90877))))
         ' This overwrites the value set on the previous line with a formatted copy of the window's
         ' own field. It must stay after that line, or it would format the old value.
-        ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(FKrd), ElleFen.DiskResolver.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)), ElleFen.IconSet.SplitMenu(356184), CType(ElleFen.IconSet.SplitMenu(356188), TriState), CType(ElleFen.IconSet.SplitMenu(356192), TriState), CType(ElleFen.IconSet.SplitMenu(356196), TriState)))
+        ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(FKrd), ElleFen.DiskResolver.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(My.Forms.CEK_SENET_HAREKET_EKLE)), ElleFen.IconSet.SplitMenu(356184), CType(ElleFen.IconSet.SplitMenu(356188), TriState), CType(ElleFen.IconSet.SplitMenu(356192), TriState), CType(ElleFen.IconSet.SplitMenu(356196), TriState)))
         ' These four checks compare bzb with separate values. Each match passes its own
         ' ISLEM_BILGI_ID to the window.
-        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356200) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(356204), Class_KayitGoster.ISLEM_BILGI_ID)))
-        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356208) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(356212), Class_KayitGoster.ISLEM_BILGI_ID)))
-        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356216) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(356220), Class_KayitGoster.ISLEM_BILGI_ID)))
-        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356224) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(356228), Class_KayitGoster.ISLEM_BILGI_ID)))
-        ' From here on the window is reached only through ComponentDictionary, not through FKrd.
+        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356200) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(356204), Class_KayitGoster.ISLEM_BILGI_ID)))
+        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356208) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(356212), Class_KayitGoster.ISLEM_BILGI_ID)))
+        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356216) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(356220), Class_KayitGoster.ISLEM_BILGI_ID)))
+        If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356224) Then ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(FKrd), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(356228), Class_KayitGoster.ISLEM_BILGI_ID)))
+        ' From here on the window is reached only through My.Forms, not through FKrd.
         FKrd = ElleFen.GroupServicePartitionSettings.nextVersion
         ' bze, bzf and bzd are set after the fields are filled and before the window is shown, so
         ' they hold these values while it is open. bzd is set to dmh again here.
@@ -119,7 +119,7 @@ Partial Public Class ANA
         ElleFen.SymbolService.bzf = CType(ElleFen.IconSet.SplitMenu(356236), ElleFen.SymbolService.ProcessList)
         ElleFen.SymbolService.bzd = dmh
         ' The returned DialogResult is stored but not checked later in this method.
-        Dim Scen601819 As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Scen601819 As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_HAREKET_EKLE)
     End Sub
 End Class
 End Namespace

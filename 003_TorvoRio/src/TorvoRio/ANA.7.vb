@@ -118,22 +118,22 @@ Partial Public Class ANA
             End If
         End If
 
-        Dim Formm As CEK_SENET_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim Formm As CEK_SENET_HAREKET_EKLE = My.Forms.CEK_SENET_HAREKET_EKLE
         ElleFen.PartitionScope.SplitMenu(ElleFen.ToolboxType.SplitMenu(Formm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(td), ElleFen.IconSet.SplitMenu(356412))), ElleFen.IconSet.SplitMenu(356416)), ElleFen.NodeService.SplitMenu(90632))))
         ElleFen.PartitionScope.SplitMenu(ElleFen.StreamManager.SplitMenu(Formm), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(td), ElleFen.IconSet.SplitMenu(356420))), ElleFen.IconSet.SplitMenu(356424)), ElleFen.NodeService.SplitMenu(71659))), ElleFen.IconSet.SplitMenu(356428)))
         ElleFen.PartitionScope.SplitMenu(ElleFen.BuilderQueue.SplitMenu(Formm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(td), ElleFen.IconSet.SplitMenu(356432))), ElleFen.IconSet.SplitMenu(356436)), ElleFen.NodeService.SplitMenu(71700))))
         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(Formm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(td), ElleFen.IconSet.SplitMenu(356440))), ElleFen.IconSet.SplitMenu(356444)), ElleFen.NodeService.SplitMenu(90877))))
 
-        ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(Formm), ElleFen.DiskResolver.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)), ElleFen.IconSet.SplitMenu(356448), ElleFen.IconSet.SplitMenu(356452), ElleFen.IconSet.SplitMenu(356456), ElleFen.IconSet.SplitMenu(356460)))
+        ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(Formm), ElleFen.DiskResolver.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.ActivatorLoader.SplitMenu(My.Forms.CEK_SENET_HAREKET_EKLE)), ElleFen.IconSet.SplitMenu(356448), ElleFen.IconSet.SplitMenu(356452), ElleFen.IconSet.SplitMenu(356456), ElleFen.IconSet.SplitMenu(356460)))
         ' The two bzb values set above each pick a different setting for the form. Any other bzb
         ' value leaves the form at its default.
         If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356464) Then
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(Formm), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(356468)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(Formm), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(356468)))
 
         End If
 
         If ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356472) Then
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(Formm), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(356476)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.SolutionCollection.SplitMenu(Formm), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(356476)))
         End If
         Formm = ElleFen.GroupServicePartitionSettings.nextVersion
         ' bze and bzf are set after the form is prepared and before it is shown.
@@ -147,7 +147,7 @@ Partial Public Class ANA
 
         Dim xgt As DialogResult
 
-        xgt = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        xgt = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_HAREKET_EKLE)
 
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class ANA
 
         Else
             Dim im As DialogResult
-            im = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            im = ElleFen.ActivityTable.SplitMenu(My.Forms.RAPORLAR_ANA)
         End If
     End Sub
     Private Sub ListPage(e As Object, m As EventArgs)
@@ -201,8 +201,8 @@ Partial Public Class ANA
 
         Else
             Dim im As GIDERLER_HAREKET_EKLE
-            im = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.PackageTable.SplitMenu(im), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(356544)))
+            im = My.Forms.GIDERLER_HAREKET_EKLE
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.PackageTable.SplitMenu(im), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(356544)))
             ' The PartitionType fields are written before the window is shown. Any of them not
             ' written here keeps the value from its last assignment, so cal, cap, nextVersion and
             ' cak are all set each time.
@@ -214,7 +214,7 @@ Partial Public Class ANA
             ElleFen.PartitionType.cak = ElleFen.IconSet.SplitMenu(356556)
             im = ElleFen.SolutionTreePartitionSettings.nextVersion
             Dim xgt As DialogResult
-            xgt = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            xgt = ElleFen.ActivityTable.SplitMenu(My.Forms.GIDERLER_HAREKET_EKLE)
         End If
     End Sub
 
@@ -225,8 +225,8 @@ Partial Public Class ANA
 
         Else
             Dim im As GIDERLER_HAREKET_EKLE
-            im = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.PackageTable.SplitMenu(im), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(356568)))
+            im = My.Forms.GIDERLER_HAREKET_EKLE
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.PackageTable.SplitMenu(im), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(356568)))
             ' Same sequence as CloneActivator with different values. dmi again carries the row
             ' chosen in the grid.
             ElleFen.PartitionType.cal = ElleFen.IconSet.SplitMenu(356572)
@@ -235,7 +235,7 @@ Partial Public Class ANA
             ElleFen.PartitionType.cak = ElleFen.IconSet.SplitMenu(356580)
             im = ElleFen.SolutionTreePartitionSettings.nextVersion
             Dim xgt As DialogResult
-            xgt = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            xgt = ElleFen.ActivityTable.SplitMenu(My.Forms.GIDERLER_HAREKET_EKLE)
         End If
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class ANA
 
     Private Sub SelectRegistry(e As Object, m As EventArgs)
         Dim im As DialogResult
-        im = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        im = ElleFen.ActivityTable.SplitMenu(My.Forms.DESTEK_TALEP)
     End Sub
     Private Sub DisableToolbox(e As Object, m As EventArgs)
         ' dmj rises on each call that reaches the increment below. Once it equals this value,
@@ -317,7 +317,7 @@ Partial Public Class ANA
         If ElleFen.BuilderScope.SplitMenu(ElleFen.ToolboxSite.SplitMenu(ElleFen.ComponentDictionary.SplitMenu)) Then
             ' BuildActivator runs only when both this check and the enclosing one pass.
             If If(ElleFen.ResourceEditorPartitionSettings.SplitMenu(dlv, ElleFen.SelectionLoader.uriCollection), 1, 0) = ElleFen.IconSet.SplitMenu(356668) Then
-                BuildActivator()
+                BuildActivator(Me, EventArgs.Empty)
             End If
         End If
 
@@ -366,7 +366,7 @@ Partial Public Class ANA
         End If
         ElleFen.EditorListToolboxLayout.SplitMenu(ElleFen.SelectionLoader.dox)
         Dim im As DialogResult
-        im = ElleFen.StoreEventArgsPartitionSettings.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu, Me)
+        im = ElleFen.StoreEventArgsPartitionSettings.SplitMenu(My.Forms.FORM_DUYURU, Me)
 
     End Sub
 
@@ -378,7 +378,7 @@ Partial Public Class ANA
         End If
         ElleFen.ActionInfoToolboxLayout.SplitMenu(ElleFen.SelectionLoader.doy)
         Dim im As DialogResult
-        im = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        im = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_MESAJ)
 
     End Sub
 

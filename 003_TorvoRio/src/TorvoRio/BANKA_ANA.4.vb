@@ -37,7 +37,7 @@ Partial Public Class BANKA_ANA
                 ' This runs before the dialog on 25 and takes the same
                 ' ComponentDictionary.SplitMenu.SplitMenu object that is then passed to
                 ' ActivityTable.SplitMenu.
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(283532)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283532)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -59,7 +59,7 @@ Partial Public Class BANKA_ANA
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283568))), ElleFen.IconSet.SplitMenu(283572)), ElleFen.NodeService.SplitMenu(4257)))
                 ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283576)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(283580)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283580)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -79,7 +79,7 @@ Partial Public Class BANKA_ANA
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283616))), ElleFen.IconSet.SplitMenu(283620)), ElleFen.NodeService.SplitMenu(4257)))
                 ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283624)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(283628)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283628)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -98,7 +98,7 @@ Partial Public Class BANKA_ANA
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283664))), ElleFen.IconSet.SplitMenu(283668)), ElleFen.NodeService.SplitMenu(4257)))
                 ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283672)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(ElleFen.IconSet.SplitMenu(283676)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283676)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If

@@ -13,7 +13,7 @@ Partial Class BANKA_ANA
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuButton_GenelGiderEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_GenelGelirEkle As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuButton_VirmanGiris As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button_IslemYap As System.Windows.Forms.Button
     Friend WithEvents PANEL_TANIMLAR_BAR As System.Windows.Forms.Panel

@@ -1,4 +1,4 @@
-Namespace TorvoRio
+﻿Namespace TorvoRio
 Public Class BANKA_DETAYLI_ARA
 
 
@@ -25,14 +25,14 @@ Public Class BANKA_DETAYLI_ARA
         Combo_HesapTuru.Items.Clear()
         Combo_HesapTuru.Items.Add("")
         If AY.Tables(0).Rows.Count > 0 Then
-            MyFunc.CagriYap(Combo_HesapTuru, AY, "HESAPTURU", True, False)
+            MyFunc.COMBO_DOLDUR(Combo_HesapTuru, AY, "HESAPTURU", True, False)
         End If
         Combo_HesapTuru.SelectedIndex = 0
 
         Combo_Durum.Items.Clear()
         Combo_Durum.Items.Add("")
         If AY.Tables(1).Rows.Count > 0 Then
-            MyFunc.CagriYap(Combo_Durum, AY, "DURUM", True, False)
+            MyFunc.COMBO_DOLDUR(Combo_Durum, AY, "DURUM", True, False)
         End If
         Combo_Durum.SelectedIndex = 0
         Combo_Filtre.SelectedIndex = 0
@@ -74,11 +74,11 @@ Public Class BANKA_DETAYLI_ARA
     End Sub
 
     Private Sub Text_HesapNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_HesapNo.KeyPress
-        MyFunc.SadeceSayiGir(Text_HesapNo, sender, e)
+        MyFunc.SADECE_RAKAM(Text_HesapNo, sender, e)
     End Sub
 
     Private Sub Text_IBANNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_IBANNo.KeyPress
-        MyFunc.SadeceSayiGir(Text_IBANNo, sender, e)
+        MyFunc.SADECE_RAKAM(Text_IBANNo, sender, e)
     End Sub
 
 End Class

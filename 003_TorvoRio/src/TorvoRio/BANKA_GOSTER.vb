@@ -1,4 +1,4 @@
-Namespace TorvoRio
+﻿Namespace TorvoRio
 Public Class BANKA_GOSTER
     Dim MAKBUZ As New Class1
     Dim BANKA_SORGULAT As Boolean
@@ -31,7 +31,7 @@ Public Class BANKA_GOSTER
         Combo_HesapTuru.Kilitli = False
     End Sub
 
-    Private Sub Text_Kodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Text_Kodu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text_Kodu.TextChanged
         If Text_Kodu.Text <> SATIRID Then
             BANKA_SORGULAT = True
         Else
@@ -41,31 +41,31 @@ Public Class BANKA_GOSTER
 
     Private Sub Button_Sonraki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Sonraki.Click
         ' Moves forward only when the current grid row is not the last one.
-        If (BANKA_LISTESI.DataGridView1.CurrentRow.Index < BANKA_LISTESI.DataGridView1.Rows.Count - 1) = False Then
+        If (BANKA_ANA.DGV_BANKA.CurrentRow.Index < BANKA_ANA.DGV_BANKA.Rows.Count - 1) = False Then
         Else
-            BANKA_LISTESI.DataGridView1.Item(0, BANKA_LISTESI.DataGridView1.CurrentRow.Index + 1).Selected = True
-            SECILIKAYIT = CStr(BANKA_LISTESI.DataGridView1.SelectedCells(0).Value)
+            BANKA_ANA.DGV_BANKA.Item(0, BANKA_ANA.DGV_BANKA.CurrentRow.Index + 1).Selected = True
+            SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.SelectedCells(0).Value)
             Dim DS As New DataSet
             Do
                 ' Single quotes are doubled so the value stays inside a quoted SQL literal.
-                DS = SORGULA("" & Replace(SECILIKAYIT, "'", "''") & "")
+                DS = SORGU_CALISTIR("" & Replace(SECILIKAYIT, "'", "''") & "")
             Loop Until DS.Tables(0).Rows.Count <> 0
             ' CInt needs the first cell of the selected row to hold a number.
-            T_Banka.BANKA_GETIR(CInt(SECILIKAYIT), True, False)
+            T_Banka.BANKA_KART_BILGILERI_GOSTER(CInt(SECILIKAYIT), True, False)
         End If
     End Sub
 
     Private Sub Button_Onceki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Onceki.Click
         ' Row 0 has no previous row, so nothing happens there.
-        If BANKA_LISTESI.DataGridView1.CurrentRow.Index < 1 Then
+        If BANKA_ANA.DGV_BANKA.CurrentRow.Index < 1 Then
         Else
-            BANKA_LISTESI.DataGridView1.Item(0, BANKA_LISTESI.DataGridView1.CurrentRow.Index - 1).Selected = True
-            SECILIKAYIT = CStr(BANKA_LISTESI.DataGridView1.SelectedCells(0).Value)
+            BANKA_ANA.DGV_BANKA.Item(0, BANKA_ANA.DGV_BANKA.CurrentRow.Index - 1).Selected = True
+            SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.SelectedCells(0).Value)
             Dim DS As New DataSet
             Do
-                DS = SORGULA("" & Replace(SECILIKAYIT, "'", "''") & "")
+                DS = SORGU_CALISTIR("" & Replace(SECILIKAYIT, "'", "''") & "")
             Loop Until DS.Tables(0).Rows.Count <> 0
-            T_Banka.BANKA_GETIR(CInt(SECILIKAYIT), True, False)
+            T_Banka.BANKA_KART_BILGILERI_GOSTER(CInt(SECILIKAYIT), True, False)
         End If
     End Sub
 
@@ -82,7 +82,7 @@ Public Class BANKA_GOSTER
         Else
             If BANKA_SORGULAT Then
                 DS = New DataSet
-                DS = SORGULA("" & Replace(Text_Kodu.Text, "'", "''") & "")
+                DS = SORGU_CALISTIR("" & Replace(Text_Kodu.Text, "'", "''") & "")
                 If DS.Tables(0).Rows.Count <> 0 Then
                     MsgBox("", MsgBoxStyle.Exclamation, "")
                     Text_Kodu.Focus()
@@ -92,19 +92,19 @@ Public Class BANKA_GOSTER
             End If
             ' The old record is read and logged before KAYDET, so the log holds the values from
             ' before the change.
-            ISLEM_BILGI = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.KAYIT)
+            ISLEM_BILGI = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
             Try
-                ESKI_KAYIT = ESKI_KAYIT_GETIR(CInt(SECILIKAYIT), "", "")
-                ISLEM_LOG("", "", Class_KayitGoster.ISLEM_BILGI_ID.KAYIT, ISLEM_TURU.KAYDET, ESKI_KAYIT, Nothing, KULLANICI_ADI)
+                ESKI_KAYIT = ElleFen.SelectionLoader.SonNumaraGetir(CInt(SECILIKAYIT), "", "")
+                ElleFen.SelectionLoader.IslemKaydet("", "", Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle, ISLEM_TURU.KAYDET, ESKI_KAYIT, Nothing, KULLANICI_ADI)
                 ' DURUM starts at 0, so the record is saved as passive unless Aktif is checked;
                 ' CBool(1) gives True.
                 If Option_Aktif.Checked Then DURUM = 1
                 If Option_Pasif.Checked Then DURUM = 0
-                BANKA_ISLEM.KAYDET(CInt(SECILIKAYIT), "", Text_Kodu.Text, Text_BankaAdi.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IbanNo.Text, Combo_HesapTuru.Text, Text_Sube.Text, Text_Telefon.Text, Text_Adres.Text, "", CBool(DURUM))
+                ElleFen.SelectionLoader.dok.BANKA_KARTI_GUNCELLE(CInt(SECILIKAYIT), "", Text_Kodu.Text, Text_BankaAdi.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IbanNo.Text, Combo_HesapTuru.Text, Text_Sube.Text, Text_Telefon.Text, Text_Adres.Text, "", CBool(DURUM))
             Catch ex As Exception
                 Exit Sub
             End Try
-            BANKA_LISTESI.Button_Yenile.PerformClick()
+            BANKA_ANA.BTN_SORGULA.PerformClick()
             MsgBox("", MsgBoxStyle.Information, PROGRAM_ADI)
             ISLEM_BITIR()
             Me.Visible = False
@@ -112,7 +112,7 @@ Public Class BANKA_GOSTER
     End Sub
 
     Private Sub Button_KodUret_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_KodUret.Click
-        Text_Kodu.Text = BANKA_ISLEM.YENI_KOD
+        Text_Kodu.Text = ElleFen.SelectionLoader.dok.BANKA_KODU_URET
         Combo_HesapTuru.Focus()
     End Sub
 
@@ -121,7 +121,7 @@ Public Class BANKA_GOSTER
     End Sub
 
     Private Sub Text_Telefon_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_Telefon.KeyPress
-        MAKBUZ.TELEFONNO_KARAKTER_KONTROLU(Text_Telefon, sender, e)
+        MAKBUZ.SADECE_RAKAM(Text_Telefon, sender, e)
     End Sub
 
     Private Sub Button_Vazgec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vazgec.Click

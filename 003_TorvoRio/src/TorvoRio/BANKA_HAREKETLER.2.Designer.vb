@@ -18,7 +18,7 @@ Partial Class BANKA_HAREKETLER
     Friend WithEvents ÖnceEnDüşükÇıkanTutarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SıfırlaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuButton_GenelGelirEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_GenelGiderEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator

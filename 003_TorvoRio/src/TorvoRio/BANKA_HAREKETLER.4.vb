@@ -78,7 +78,7 @@ Partial Public Class BANKA_HAREKETLER
             ' outside Banka_Hareket_Tipi is stored as it is.
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109284), Cls_BankaHareket.Banka_Hareket_Tipi)
             ' The record identifier is set before the dialog opens, just like bym and byn.
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109288), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109288), Class_KayitGoster.ISLEM_BILGI_ID)))
             ' ActivityTable.SplitMenu runs last and the handler waits on it, so every value set
             ' above is already in place.
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
@@ -93,7 +93,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109308))), ElleFen.IconSet.SplitMenu(109312)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109316), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109320), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109320), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -106,7 +106,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109340))), ElleFen.IconSet.SplitMenu(109344)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109348), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109352), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109352), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -121,7 +121,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109372))), ElleFen.IconSet.SplitMenu(109376)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109380), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109384), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109384), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -134,7 +134,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109404))), ElleFen.IconSet.SplitMenu(109408)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109412), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109416), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109416), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -147,7 +147,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109436))), ElleFen.IconSet.SplitMenu(109440)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109444), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109448), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109448), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -160,7 +160,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109468))), ElleFen.IconSet.SplitMenu(109472)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109476), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109480), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109480), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -173,7 +173,7 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109500))), ElleFen.IconSet.SplitMenu(109504)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109508), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(109512), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109512), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub

@@ -4,7 +4,7 @@ Partial Class BANKA_HAREKET_EKLE
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         ' Builds the whole window in one pass. First come twenty-nine calls that each pass the
         ' form together with a value from a factory member. Then children are placed under three
         ' containers, and each member gets its settings in a group of its own. After that the form

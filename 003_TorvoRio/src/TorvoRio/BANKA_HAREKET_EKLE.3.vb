@@ -12,7 +12,7 @@ Partial Public Class BANKA_HAREKET_EKLE
     Private Sub SplitMenu(e As Object, m As EventArgs)
         ' Applied to the form before the per-kind layout, so this flag holds for every movement
         ' kind, including one that matches no case.
-        Global.ElleFen.SelectionLoader.SplitMenu(Me, Global.ElleFen.IconSet.SplitMenu(113648) <> 0)
+        Global.ElleFen.SelectionLoader.FormEfekt(Me, Global.ElleFen.IconSet.SplitMenu(113648) <> 0)
         ' A byn value that matches none of the eight cases skips all sizing and flags. Only the
         ' flag set above and the list loading below still apply.
         Select Case Global.ElleFen.ConfigOptions.byn

@@ -540,7 +540,7 @@ Partial Public Class BANKA_HAREKET_EKLE
         Dim Mesaj As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(115132), FormCollectionPartitionSettings.nextVersion)
         ' Called after the user has dismissed or answered the confirmation, and before the form is
         ' reset.
-        SelectionLoader.ResolveMenu()
+        SelectionLoader.TahsilatMod()
         ' Chooses between two paths. One resets the entry controls individually; the Else calls
         ' Dialog.ClearContext and FormResolverConditionTable.SplitMenu on the form itself.
         If PcitureContext.SplitMenu(OutlineEventArgsConditionTable.SplitMenu(Me)) Then

@@ -14,7 +14,7 @@ Public Class BARKOD_YAZDIR
     End Sub
 
     Private Sub BARKOD_YAZDIR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ElleFen.SelectionLoader.SplitMenu(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
         ' Both values are taken once when the form loads and serve as the baseline for the Leave
         ' handlers.
         eskiversiyon = ElleFen.AssemblyInfo.SplitMenu(ElleFen.DomainConverter.SplitMenu(Me))

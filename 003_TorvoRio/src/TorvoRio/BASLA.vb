@@ -8,7 +8,7 @@ Public Class BASLA
         InitializeComponent()
         ' These run after InitializeComponent, so the form's controls already exist.
         ElleFen.MenuItemSettings.SplitMenu()
-        ElleFen.SelectionLoader.doe.SplitMenu(CType(ElleFen.IconSet.SplitMenu(364120), ElleFen.MenuItemSettings.BookmarkService))
+        ElleFen.SelectionLoader.doe.Kullanıcı_Kayit_Defteri_Tasi(CType(ElleFen.IconSet.SplitMenu(364120), SabitDegerler.Kullanıcı_Kayit_Defteri_Bagla))
     End Sub
     Public Sub YUKLE()
         ' The timer state is set before either branch runs.
@@ -19,12 +19,12 @@ Public Class BASLA
         ' this form. Only the Else branch makes two extra calls first.
         Select Case ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.BuilderSettings.bzs), ElleFen.IconSet.SplitMenu(364092))))
             Case (ElleFen.IconSet.SplitMenu(364096))
-                ElleFen.ContextInfo.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.ContextInfo.SplitMenu(My.Forms.GIRIS)
                 ElleFen.DialogPartitionSettings.SplitMenu(Me, ElleFen.IconSet.SplitMenu(364100) <> 0)
             Case Else
                 ElleFen.BitmapService.SplitMenu(ElleFen.IconSet.SplitMenu(364104))
-                ElleFen.ContextInfo.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
-                ElleFen.ComponentSettingsToolboxLayout.ClearContext(ElleFen.ComponentDictionary.SplitMenu.SplitMenu, ElleFen.IconSet.SplitMenu(364108) <> 0)
+                ElleFen.ContextInfo.SplitMenu(My.Forms.GIRIS)
+                ElleFen.ComponentSettingsToolboxLayout.ClearContext(My.Forms.GIRIS, ElleFen.IconSet.SplitMenu(364108) <> 0)
                 ElleFen.DialogPartitionSettings.SplitMenu(Me, ElleFen.IconSet.SplitMenu(364112) <> 0)
         End Select
     End Sub
@@ -37,7 +37,7 @@ Public Class BASLA
     End Sub
 
     Private Sub BASLA_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        ElleFen.SelectionLoader.DisableSolution()
+        ElleFen.SelectionLoader.START_load()
         Timer1.Enabled = ElleFen.IconSet.SplitMenu(364116) <> 0
     End Sub
 

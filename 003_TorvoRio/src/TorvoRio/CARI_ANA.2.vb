@@ -16,7 +16,7 @@ Partial Public Class CARI_ANA
     ''' </summary>
     Sub CARI_SORGU_LISTESI_YUKLE(ByVal DS As DataSet)
         Me.DS = DS
-        CARI_LISTESI.Rows.Clear()
+        DGV_CARI.Rows.Clear()
 
         ' The counters are cleared first, so an empty result leaves the record count at 0.
         ARA_CARI_BAS = 0
@@ -26,7 +26,7 @@ Partial Public Class CARI_ANA
         ' With no rows, CARI_YETKI_0 runs and the loop is skipped.
         If DS.Tables(0).Rows.Count = 0 Then
             CARI_YETKI_0()
-            CARI_LISTESI.Rows.Clear()
+            DGV_CARI.Rows.Clear()
             Exit Sub
 
         End If
@@ -34,39 +34,39 @@ Partial Public Class CARI_ANA
         ' The grid was cleared above, so the row added on each pass sits at index SAY2, the index
         ' the cell writes use.
         For SAY2 As Integer = 0 To DS.Tables(0).Rows.Count - 1
-            CARI_LISTESI.Rows.Add(1)
+            DGV_CARI.Rows.Add(1)
 
             ' Columns are looked up by name, so renaming a grid column or a query field breaks the
             ' load at run time.
-            Dim columnIndex As Integer = CARI_LISTESI.Columns("C_ID").Index
+            Dim columnIndex As Integer = DGV_CARI.Columns("C_ID").Index
             Dim CELLTEXT As String = DS.Tables(0).Rows(SAY2).Item("C_ID").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_KURMAY)
 
-            columnIndex = CARI_LISTESI.Columns("C_KODU").Index
+            columnIndex = DGV_CARI.Columns("C_KODU").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_KODU").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_METIN)
 
-            columnIndex = CARI_LISTESI.Columns("C_UNVANI").Index
+            columnIndex = DGV_CARI.Columns("C_UNVANI").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_UNVANI").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_METIN)
 
-            columnIndex = CARI_LISTESI.Columns("C_YETKILI").Index
+            columnIndex = DGV_CARI.Columns("C_YETKILI").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_YETKILI").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_METIN)
 
-            columnIndex = CARI_LISTESI.Columns("C_GRUP").Index
+            columnIndex = DGV_CARI.Columns("C_GRUP").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_GRUP").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_METIN)
 
-            columnIndex = CARI_LISTESI.Columns("C_TELEFON").Index
+            columnIndex = DGV_CARI.Columns("C_TELEFON").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_TELEFON").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_TELEFON)
 
-            columnIndex = CARI_LISTESI.Columns("C_EPOSTA").Index
+            columnIndex = DGV_CARI.Columns("C_EPOSTA").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_EPOSTA").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_EPOSTA)
 
-            columnIndex = CARI_LISTESI.Columns("C_BAKIYEDURUM").Index
+            columnIndex = DGV_CARI.Columns("C_BAKIYEDURUM").Index
             CELLTEXT = DS.Tables(0).Rows(SAY2).Item("C_BAKIYEDURUM").ToString
             Call CARI_LISTESI_SATIR_DATAGRIDVIEW_HUCRE_YAZDIR(SAY2, columnIndex, CELLTEXT, SIFRE_METIN)
         Next
@@ -84,7 +84,7 @@ Partial Public Class CARI_ANA
     Private Sub CARI_ANA_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
         ' Runs before the shared search and sort values are reset, while the grid still holds the
         ' list.
-        Call CARI_EKSTRA_INFO(Me, CARI_LISTESI)
+        Call CARI_EKSTRA_INFO(Me, DGV_CARI)
         dpi.CARI_KARTLAR_LISTESI_ARAMA___DEGER = False
         dpi.CARI_SECILEN_CARI_ID = 0
         dpi.CARI_KARTLAR_LISTESI_ARAMA___SORGU = False
@@ -104,7 +104,7 @@ Partial Public Class CARI_ANA
         End If
 
         Call TOPLAM_CARI_MEBLAG(Me)
-        Call CARI_LISTESI_KONTROL_DURUM(CARI_LISTESI)
+        Call CARI_LISTESI_KONTROL_DURUM(DGV_CARI)
 
         ' The default sort and the cleared search are set before the list is filled, so the load
         ' uses them.

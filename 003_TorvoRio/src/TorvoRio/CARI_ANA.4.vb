@@ -41,7 +41,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288688), Cls_CariHareket.Cari_Hareket_Tipi)
                 ' The cast to Class_KayitGoster.ISLEM_BILGI_ID, like the one for byr, passes any
                 ' number through unchecked.
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(288692), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288692), Class_KayitGoster.ISLEM_BILGI_ID)))
                 ' The handler ends after this call, whatever DialogResult it returns.
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
@@ -64,7 +64,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288728))), ElleFen.IconSet.SplitMenu(288732)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288736))), ElleFen.IconSet.SplitMenu(288740)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288744), Cls_CariHareket.Cari_Hareket_Tipi)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(288748), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288748), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -85,7 +85,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288784))), ElleFen.IconSet.SplitMenu(288788)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288792))), ElleFen.IconSet.SplitMenu(288796)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288800), Cls_CariHareket.Cari_Hareket_Tipi)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(288804), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288804), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -106,7 +106,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288840))), ElleFen.IconSet.SplitMenu(288844)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288848))), ElleFen.IconSet.SplitMenu(288852)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288856), Cls_CariHareket.Cari_Hareket_Tipi)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(288860), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288860), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -127,7 +127,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288896))), ElleFen.IconSet.SplitMenu(288900)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288904))), ElleFen.IconSet.SplitMenu(288908)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288912), Cls_CariHareket.Cari_Hareket_Tipi)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(288916), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288916), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -148,7 +148,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288952))), ElleFen.IconSet.SplitMenu(288956)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288960))), ElleFen.IconSet.SplitMenu(288964)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288968), Cls_CariHareket.Cari_Hareket_Tipi)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(288972), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288972), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -169,7 +169,7 @@ Partial Public Class CARI_ANA
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(289008))), ElleFen.IconSet.SplitMenu(289012)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(289016))), ElleFen.IconSet.SplitMenu(289020)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(289024), Cls_CariHareket.Cari_Hareket_Tipi)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(289028), Class_KayitGoster.ISLEM_BILGI_ID)))
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(289028), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
             End If
         End If
@@ -214,9 +214,9 @@ Partial Public Class CARI_ANA
         ' Sort gets ProjectTypePartitionSettings.nextVersion, the same value passed in the first
         ' line of this handler.
         ElleFen.SelectionLoader.dpi.CARI_KARTLAR_LISTESI_SIRALAMA = ElleFen.ProjectTypePartitionSettings.nextVersion
-        ' cif is handed over together with two values taken from the form, after all three
+        ' CHKLst is handed over together with two values taken from the form, after all three
         ' settings above have been reset.
-        ElleFen.PageServiceConditionTable.SplitMenu(cif, ElleFen.MenuItemLoaderToolboxLayout.SplitMenu(Me), ElleFen.BookmarkEditorConditionTable.SplitMenu(ElleFen.NodeHelperToolboxLayout.SplitMenu(Me)))
+        ElleFen.PageServiceConditionTable.SplitMenu(CHKLst, ElleFen.MenuItemLoaderToolboxLayout.SplitMenu(Me), ElleFen.BookmarkEditorConditionTable.SplitMenu(ElleFen.NodeHelperToolboxLayout.SplitMenu(Me)))
         ' Runs last, after the list call has been given the reset settings.
         ElleFen.AssemblySettings.SplitMenu(ElleFen.AspectSetProjectScope.SplitMenu(Me))
     End Sub

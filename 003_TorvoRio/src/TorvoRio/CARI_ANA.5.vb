@@ -9,56 +9,56 @@ Partial Public Class CARI_ANA
 
     Private Sub BuildWindow(sender As Object, e As EventArgs)
         ' Runs the menu item's own Click handler, so both paths share one behaviour.
-        SET_CARI_KARTI_TO.PerformClick()
+        Button_DetayliAra.PerformClick()
     End Sub
 
     Private Sub ViewIcon(sender As Object, e As EventArgs)
-        ToolStripMenuItem31.PerformClick()
+        BTN_YAZDIR.PerformClick()
     End Sub
 
     Private Sub InsertMenu(sender As Object, e As EventArgs)
         ' The grouping is stored before the list is rebuilt and exported. The six handlers below
         ' differ only in this value.
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.SUBE
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.SUBE
         ' sender.Text is late bound, so sender must be an object with a Text property, normally
         ' the clicked menu item; its caption is passed on. Anything else fails at run time.
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
     Private Sub RegisterTextFile(sender As Object, e As EventArgs)
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.IL
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.IL
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
     Private Sub EnableProcess(sender As Object, e As EventArgs)
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.PLASIYER
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.PLASIYER
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
     Private Sub DeletePane(sender As Object, e As EventArgs)
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.SEKTOR
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.SEKTOR
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
     Private Sub ReducePciture(sender As Object, e As EventArgs)
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.GRUP
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.GRUP
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
     Private Sub OrderBuilder(sender As Object, e As EventArgs)
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.OZEL_KOD_1
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.OZEL_KOD_1
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
     Private Sub DisposeConnection(sender As Object, e As EventArgs)
-        ayarlar.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.OZEL_KOD_2
-        cif.CARI_KARTI_LISTESI(GEZGIN_TREE, CStr(sender.Text))
+        ElleFen.SelectionLoader.dpb.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.OZEL_KOD_2
+        CHKLst.CARI_KARTI_LISTESI(DGV_CARI, CStr(sender.Text))
         SQL_DOSYASINDAN_IHRACAT(Me)
     End Sub
 
@@ -67,7 +67,7 @@ Partial Public Class CARI_ANA
     End Sub
 
     Private Sub UnregisterMethod(sender As Object, e As EventArgs)
-        filtre_iptal(Me, FILTRE_KUTUSU)
+        filtre_iptal(Me, TEXT1)
     End Sub
 
     Private Sub ConnectGroup(sender As Object, e As EventArgs)
@@ -101,7 +101,7 @@ Partial Public Class CARI_ANA
 
     Private Sub ClearContext(sender As Object, e As MouseEventArgs)
         ' Only the right button opens the menu. e.X and e.Y are placed relative to CARI_GRID.
-        If e.Button = Windows.Forms.MouseButtons.Right Then CARI_KART_SAG_TIK_MENU.Show(CARI_GRID, New Point(e.X, e.Y))
+        If e.Button = Windows.Forms.MouseButtons.Right Then ContextMenuStrip2.Show(DGV_CARI, New Point(e.X, e.Y))
     End Sub
 
     Private Sub AllocateView(sender As Object, e As EventArgs)
@@ -117,7 +117,7 @@ Partial Public Class CARI_ANA
     Private Sub IncreaseSelection(sender As Object, e As EventArgs)
         ' The card type is set before the dialog opens.
         AKTIF_KART_TURU = TABLO_NO.CARI_FISI
-        Dim dialogs As DialogResult = BACKGROUNDLOOKS_UI.ShowDialog()
+        Dim dialogs As DialogResult = My.Forms.FORM_GRID_DIZAYN.ShowDialog()
     End Sub
 End Class
 End Namespace

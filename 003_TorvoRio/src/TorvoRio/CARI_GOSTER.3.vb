@@ -21,14 +21,14 @@ Partial Public Class CARI_GOSTER
     Private Sub CARI_GOSTER_Load(ByVal s As Object, ByVal k As System.EventArgs)
         FORMFEATURESHOW(Me, True)
 
-        cmbcari.Items.Clear()
-        cmbcari.Items.Add("")
+        Combo_Grup.Items.Clear()
+        Combo_Grup.Items.Add("")
 
         Dim ds As New DataSet
 
         ds = str_mdlEllefen1.File_Access_Select_SQL("SELECT * FROM GRUPLAR")
         If ds.Tables(0).Rows.Count > 0 Then
-            Cls_Cari.COMBO_CARI_DOLDUR(ckq, cmbcari, ds, "GRUP_ADI", True, False)
+            Cls_Cari.COMBO_CARI_DOLDUR(CLS_FORMLAMA, Combo_Grup, ds, "GRUP_ADI", True, False)
         End If
 
         ckr = False
@@ -38,14 +38,14 @@ Partial Public Class CARI_GOSTER
 
     Private Sub TextBox2_TextChanged(s As Object, k As EventArgs)
 
-        If TextBox2.Text <> cku Then
+        If Text_Unvani.Text <> cku Then
             ckr = True
         Else
             ckr = False
         End If
     End Sub
     Private Sub TextBox1_TextChanged(s As Object, k As EventArgs)
-        If TextBox1.Text <> ckv Then
+        If Text_Kodu.Text <> ckv Then
             cks = True
         Else
             cks = False
@@ -54,7 +54,7 @@ Partial Public Class CARI_GOSTER
     End Sub
 
     Private Sub TextBox3_TextChanged(s As Object, k As EventArgs)
-        If TextBox3.Text <> ckw Then
+        If Text_Bonus_Barkodu.Text <> ckw Then
             ckt = True
         Else
             ckt = False
@@ -62,111 +62,111 @@ Partial Public Class CARI_GOSTER
     End Sub
 
     Private Sub btnSonraki_Click(s As Object, k As EventArgs)
-        If My.Forms.CARI_LISTE.DataGridView1.CurrentRow.Index >= (My.Forms.CARI_LISTE.DataGridView1.Rows.Count - 1) Then
+        If My.Forms.CARI_ANA.DGV_CARI.CurrentRow.Index >= (My.Forms.CARI_ANA.DGV_CARI.Rows.Count - 1) Then
             Exit Sub
         End If
 
-        My.Forms.CARI_LISTE.DataGridView1(0, My.Forms.CARI_LISTE.DataGridView1.CurrentRow.Index + 1).Selected = True
+        My.Forms.CARI_ANA.DGV_CARI(0, My.Forms.CARI_ANA.DGV_CARI.CurrentRow.Index + 1).Selected = True
 
-        SECILI_CARI_ID = My.Forms.CARI_LISTE.DataGridView1.SelectedCells(0).Value
+        ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = My.Forms.CARI_ANA.DGV_CARI.SelectedCells(0).Value
         Dim ds As New DataSet
         Dim kayit_sayisi As Integer
 
         Do
             ds = New DataSet
-            ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("Iscari_id", CStr(SECILI_CARI_ID), "Iscari"))
+            ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("Iscari_id", CStr(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID), "Iscari"))
 
             kayit_sayisi = ds.Tables(0).Rows.Count
         Loop Until kayit_sayisi > 0
 
-        Call Cls_Cari.SERVIS_ARAMA(ckx, SECILI_CARI_ID, False, False)
+        Call Cls_Cari.SERVIS_ARAMA(CLS_CARI, ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, False, False)
 
     End Sub
     Private Sub btnOnceki_Click(s As Object, k As EventArgs)
 
-        If My.Forms.CARI_LISTE.DataGridView1.CurrentRow.Index < 1 Then
+        If My.Forms.CARI_ANA.DGV_CARI.CurrentRow.Index < 1 Then
             Exit Sub
         End If
 
-        My.Forms.CARI_LISTE.DataGridView1(0, My.Forms.CARI_LISTE.DataGridView1.CurrentRow.Index - 1).Selected = True
+        My.Forms.CARI_ANA.DGV_CARI(0, My.Forms.CARI_ANA.DGV_CARI.CurrentRow.Index - 1).Selected = True
 
-        SECILI_CARI_ID = My.Forms.CARI_LISTE.DataGridView1.SelectedCells(0).Value
+        ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = My.Forms.CARI_ANA.DGV_CARI.SelectedCells(0).Value
         Dim ds As New DataSet
         Dim kayit_sayisi As Integer
 
         Do
             ds = New DataSet
-            ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("Iscari_id", CStr(SECILI_CARI_ID), "Iscari"))
+            ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("Iscari_id", CStr(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID), "Iscari"))
 
             kayit_sayisi = ds.Tables(0).Rows.Count
         Loop Until kayit_sayisi > 0
 
-        Call Cls_Cari.SERVIS_ARAMA(ckx, SECILI_CARI_ID, False, False)
+        Call Cls_Cari.SERVIS_ARAMA(CLS_CARI, ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, False, False)
 
 
     End Sub
 
     Private Sub btnKaydet_Click(s As Object, k As EventArgs)
-        Dim kod As String = Trim(TextBox1.Text)
-        Dim unvan As String = Trim(TextBox2.Text)
-        Dim vergi_no As String = Trim(TextBox3.Text)
+        Dim kod As String = Trim(Text_Kodu.Text)
+        Dim unvan As String = Trim(Text_Unvani.Text)
+        Dim vergi_no As String = Trim(Text_Bonus_Barkodu.Text)
         Dim ds As DataSet
         Dim pasif As Boolean
 
-        If TextBox1.Text = "" Then
+        If Text_Kodu.Text = "" Then
             MsgBox("Raporunuzu tamamlayınız. Yada rapor sekmesinde kapat düğmesiyle çıkınız.", MsgBoxStyle.Information, "Uyarı")
-            TextBox1.Focus()
-        ElseIf TextBox2.Text = "" Then
+            Text_Kodu.Focus()
+        ElseIf Text_Unvani.Text = "" Then
             MsgBox("Raporunuzu tamamlayınız. Yada rapor sekmesinde kapat düğmesiyle çıkınız.", MsgBoxStyle.Information, "Uyarı")
-            TextBox2.Focus()
+            Text_Unvani.Focus()
         Else
             ds = New DataSet
 
             If (cks) Then
                 ds = New DataSet
-                ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("SrcCnt", TextBox1.Text, "Iscari"))
+                ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("SrcCnt", Text_Kodu.Text, "Iscari"))
                 If ds.Tables(0).Rows.Count > 0 Then
 
                     MsgBox("Servis Takiptekilerle ilgili bir iş olduğundan silemezsiniz", MsgBoxStyle.Information, "Uyarı")
-                    TextBox1.Focus()
-                    TextBox1.SelectAll()
+                    Text_Kodu.Focus()
+                    Text_Kodu.SelectAll()
                     Exit Sub
                 End If
             End If
 
             If (ckr) Then
                 ds = New DataSet
-                ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("SrcCmdEx", TextBox2.Text, "Iscari"))
+                ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("SrcCmdEx", Text_Unvani.Text, "Iscari"))
                 If ds.Tables(0).Rows.Count > 0 Then
 
                     MsgBox("Tedarikçilerle ilgili bir iş olduğundan silemezsiniz", MsgBoxStyle.Information, "Uyarı")
-                    TextBox2.Focus()
-                    TextBox2.SelectAll()
+                    Text_Unvani.Focus()
+                    Text_Unvani.SelectAll()
                     Exit Sub
                 End If
             End If
 
             If (ckt) Then
                 ds = New DataSet
-                ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("SrcCntAs", TextBox3.Text, "Iscari"))
+                ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("SrcCntAs", Text_Bonus_Barkodu.Text, "Iscari"))
                 If ds.Tables(0).Rows.Count > 0 Then
 
                     MsgBox("Takdir Aklar ile ilgili bir iş olduğundan silemezsiniz", MsgBoxStyle.Information, "Uyarı")
-                    TextBox3.Focus()
-                    TextBox3.SelectAll()
+                    Text_Bonus_Barkodu.Focus()
+                    Text_Bonus_Barkodu.SelectAll()
                     Exit Sub
                 End If
             End If
 
             ISLEM_BILGI = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE)
             Try
-                ESKI_KAYIT = KAYIT_OKU(SECILI_CARI_ID, "Cari", "Id")
+                ESKI_KAYIT = KAYIT_OKU(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, "Cari", "Id")
                 ISLEM_KAYDET("Cari kaydı güncellendi", "Cari", Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE, ISLEM_TURU.GUNCELLEME, ESKI_KAYIT, Nothing, KULLANICI_ADI)
-                If CheckBox1.Checked Then pasif = True
-                If CheckBox2.Checked Then pasif = True
-                If TextBox13.Text = "" Then TextBox3.Text = "0"
-                CARI_ISLEM.CARI_GUNCELLE(SECILI_CARI_ID, "Cari", TextBox1.Text, TextBox2.Text, TextBox4.Text, cmbcari.SelectedValue, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text, TextBox12.Text, "", pasif, TextBox3.Text, TextBox13.Text)
-                My.Forms.CARI_LISTE.btnYenile.PerformClick()
+                If Option_Aktif.Checked Then pasif = True
+                If Option_Pasif.Checked Then pasif = False
+                If Text_Bonus_Yuzdesi.Text = "" Then Text_Bonus_Barkodu.Text = "0"
+                CARI_ISLEM.CARI_GUNCELLE(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, "Cari", Text_Kodu.Text, Text_Unvani.Text, Text_Yetkili.Text, Combo_Grup.SelectedValue, Text_Telefon.Text, Text_Faks.Text, Text_Eposta.Text, Text_Adres.Text, Text_Il.Text, Text_Ilce.Text, Text_VergiNo.Text, Text_VergiDairesi.Text, "", pasif, Text_Bonus_Barkodu.Text, Text_Bonus_Yuzdesi.Text)
+                My.Forms.CARI_ANA.BTN_SORGULA.PerformClick()
             Catch ex As Exception
                 Exit Sub
 
@@ -182,28 +182,28 @@ Partial Public Class CARI_GOSTER
     End Sub
 
     Private Sub btnKodVer_Click(s As Object, k As EventArgs)
-        TextBox1.Text = CARI_ISLEM.YeniKod()
-        Dim odak As Boolean = TextBox4.Focus()
+        Text_Kodu.Text = CARI_ISLEM.YeniKod()
+        Dim odak As Boolean = Text_Yetkili.Focus()
     End Sub
     Private Sub TextBox5_Enter(s As Object, k As EventArgs)
-        RowEnter(ckq, TextBox5, "Srv_No")
+        RowEnter(CLS_FORMLAMA, Text_Telefon, "Srv_No")
     End Sub
 
     Private Sub TextBox5_KeyPress(s As Object, k As KeyPressEventArgs)
-        REV(ckq, TextBox5, str_mdlEllefen1.GET_CONTROL_EVENT(s), k)
+        REV(CLS_FORMLAMA, Text_Telefon, str_mdlEllefen1.GET_CONTROL_EVENT(s), k)
     End Sub
     Private Sub TextBox3_KeyPress(s As Object, k As KeyPressEventArgs)
-        REV(ckq, TextBox3, str_mdlEllefen1.GET_CONTROL_EVENT(s), k)
+        REV(CLS_FORMLAMA, Text_Bonus_Barkodu, str_mdlEllefen1.GET_CONTROL_EVENT(s), k)
     End Sub
     Private Sub btnKapat_Click(s As Object, k As EventArgs)
         FORM_KAPAT(Me, True)
     End Sub
     Private Sub TextBox6_Enter(s As Object, k As EventArgs)
-        RowEnter(ckq, TextBox6, "Srv_No")
+        RowEnter(CLS_FORMLAMA, Text_Faks, "Srv_No")
     End Sub
 
     Private Sub TextBox6_KeyPress(s As Object, k As KeyPressEventArgs)
-        REV(ckq, TextBox6, str_mdlEllefen1.GET_CONTROL_EVENT(s), k)
+        REV(CLS_FORMLAMA, Text_Faks, str_mdlEllefen1.GET_CONTROL_EVENT(s), k)
     End Sub
 
     Private Sub Label1_Click(s As Object, k As EventArgs)

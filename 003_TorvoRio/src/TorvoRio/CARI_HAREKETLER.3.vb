@@ -7,7 +7,7 @@ Partial Class CARI_HAREKETLER
     ''' inside it is the only way to stop here while stepping.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         nextVersion = ElleFen.ControlSet.SplitMenu
         Dim cellStyle1 As DataGridViewCellStyle = ElleFen.AddinConverterConditionTable.SplitMenu
         Dim cellStyle2 As DataGridViewCellStyle = ElleFen.AddinConverterConditionTable.SplitMenu

@@ -118,12 +118,12 @@ Partial Public Class CARI_HAREKETLER
             ' those controls keep what they showed before.
             If ClientType.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(mp), IconSet.SplitMenu(121252)))) > IconSet.SplitMenu(121256) Then
                 Dim totals As DataSet = SymbolScope.SplitMenu
-                PartitionScope.SplitMenu(SolutionStreamConditionTable.SplitMenu(Me), SelectionLoader.SplitMenu(mp, NodeService.SplitMenu(337735), NodeService.SplitMenu(337800)))
-                PartitionScope.SplitMenu(PaneListConditionTable.SplitMenu(Me), SelectionLoader.SplitMenu(mp, NodeService.SplitMenu(337855), NodeService.SplitMenu(337916)))
+                PartitionScope.SplitMenu(SolutionStreamConditionTable.SplitMenu(Me), SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(337735), NodeService.SplitMenu(337800)))
+                PartitionScope.SplitMenu(PaneListConditionTable.SplitMenu(Me), SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(337855), NodeService.SplitMenu(337916)))
                 ' Missing sums come back as an empty string and are then formatted. The formatter
                 ' must accept that value.
-                PartitionScope.SplitMenu(PageConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, SelectionLoader.SplitMenu(mp, NodeService.SplitMenu(337967), ""), CType(IconSet.SplitMenu(121260), Class1.FORMATLAMATIPI))))
-                PartitionScope.SplitMenu(ViewDictionaryConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, SelectionLoader.SplitMenu(mp, NodeService.SplitMenu(338024), ""), CType(IconSet.SplitMenu(121264), Class1.FORMATLAMATIPI))))
+                PartitionScope.SplitMenu(PageConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(337967), ""), CType(IconSet.SplitMenu(121260), Class1.FORMATLAMATIPI))))
+                PartitionScope.SplitMenu(ViewDictionaryConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(338024), ""), CType(IconSet.SplitMenu(121264), Class1.FORMATLAMATIPI))))
                 ' The count label is built from the grid's row count, not the data set, so it
                 ' matches what is actually shown.
                 PartitionScope.SplitMenu(ComponentStreamConditionTable.SplitMenu(Me), PageInvoker.SplitMenu(NodeService.SplitMenu(338085), FunctionInvoker.SplitMenu(ImageSettings.SplitMenu(DockingPaneInvoker.SplitMenu(ToolbarEditorConditionTable.SplitMenu(Me))))))
@@ -219,11 +219,11 @@ Partial Public Class CARI_HAREKETLER
         Dim message As System.Data.DataSet = SymbolScope.SplitMenu
         ' This call and the one after the load are a pair. The closing call runs only if loading
         ' returns normally.
-        SelectionLoader.ClearContext(Me, IconSet.SplitMenu(121352) <> 0)
+        SelectionLoader.FormKilitle(Me, IconSet.SplitMenu(121352) <> 0)
         message = ControlTokenConditionTable.SplitMenu(SelectionLoader.dpb, SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID, mr, ms, AssemblyInfo.SplitMenu(TextFileInvokerConditionTable.SplitMenu(Me)), AssemblyInfo.SplitMenu(TextFileInvokerConditionTable.SplitMenu(Me)), AssemblyInfo.SplitMenu(TextFileInvokerConditionTable.SplitMenu(Me)))
         ' Replaces mp with the new result before the grid and totals are rebuilt.
         SplitMenu(message)
-        SelectionLoader.ClearContext(Me, IconSet.SplitMenu(121356) <> 0)
+        SelectionLoader.FormKilitle(Me, IconSet.SplitMenu(121356) <> 0)
     End Sub
 
     Private Overloads Sub ShowDialog(ByVal e As Object, ByVal m As System.EventArgs)
@@ -251,7 +251,7 @@ Partial Public Class CARI_HAREKETLER
         ' opened after them and nothing is passed to it directly.
         StoreFactory.bys = NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(121376))), IconSet.SplitMenu(121380)), NodeService.SplitMenu(8725)))
         StoreFactory.byr = CType(IconSet.SplitMenu(121384), Cls_CariHareket.Cari_Hareket_Tipi)
-        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu), SelectionLoader.SplitMenu(CType(IconSet.SplitMenu(121388), Class_KayitGoster.ISLEM_BILGI_ID)))
+        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121388), Class_KayitGoster.ISLEM_BILGI_ID)))
         Dim result As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu)
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class CARI_HAREKETLER
         End If
         StoreFactory.bys = NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(121408))), IconSet.SplitMenu(121412)), NodeService.SplitMenu(8725)))
         StoreFactory.byr = CType(IconSet.SplitMenu(121416), Cls_CariHareket.Cari_Hareket_Tipi)
-        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu), SelectionLoader.SplitMenu(CType(IconSet.SplitMenu(121420), Class_KayitGoster.ISLEM_BILGI_ID)))
+        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121420), Class_KayitGoster.ISLEM_BILGI_ID)))
         Dim result As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu)
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class CARI_HAREKETLER
             ' passed to it as arguments, so keep the assignments ahead of that call.
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121440))), ElleFen.IconSet.SplitMenu(121444)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121448), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(121452), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121452), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -36,7 +36,7 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121472))), ElleFen.IconSet.SplitMenu(121476)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121480), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(121484), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121484), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -52,7 +52,7 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121504))), ElleFen.IconSet.SplitMenu(121508)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121512), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(121516), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121516), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -68,7 +68,7 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121536))), ElleFen.IconSet.SplitMenu(121540)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121544), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(121548), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121548), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -84,7 +84,7 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121568))), ElleFen.IconSet.SplitMenu(121572)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121576), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(121580), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121580), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -100,7 +100,7 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121600))), ElleFen.IconSet.SplitMenu(121604)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121608), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(121612), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121612), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
         End If
     End Sub
@@ -127,7 +127,7 @@ Partial Public Class CARI_HAREKETLER
                     ' This branches on a value taken from the selected row. The two branches build
                     ' their query from different constants. Only this branch passes a row value to
                     ' the action; the other passes an empty string.
-                    If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(121640)))), ElleFen.NodeService.SplitMenu(62254)) Then
+                    If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(121640)))), ElleFen.NodeService.SplitMenu(62254)) Then
                         tablo = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(338278), ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(121644)))), "")))
                         ' When the looked-up value matches, the user gets a message and the method
                         ' returns before any prompt.
@@ -200,7 +200,7 @@ Partial Public Class CARI_HAREKETLER
                 Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(338914), CType(ElleFen.IconSet.SplitMenu(121756), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
             Else
                 Dim tablo As DataSet = ElleFen.SymbolScope.SplitMenu()
-                If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(121760)))), ElleFen.NodeService.SplitMenu(62254)) Then
+                If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(121760)))), ElleFen.NodeService.SplitMenu(62254)) Then
                     tablo = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(338278), ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(121764)))), "")))
                     ' When the looked-up value matches, only the message is shown. The action in
                     ' the Else branch is skipped.

@@ -75,7 +75,7 @@ Partial Public Class CARI_HAREKETLER
     Private Sub CARI_HAREKETLER_Load(sender As Object, e As EventArgs)
         ElleFen.DeviceTypeConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me)
         ElleFen.ActivityLayoutConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, ElleFen.ToolbarEditorConditionTable.SplitMenu(Me))
-        ElleFen.SelectionLoader.SplitMenu(CType(Me, Form), ElleFen.IconSet.SplitMenu(121924) <> 0)
+        ElleFen.SelectionLoader.FormEfekt(CType(Me, Form), ElleFen.IconSet.SplitMenu(121924) <> 0)
         ' The Boolean flag becomes 1 or 0 before the comparison, so True compares as 1.
         If If(CARI_HAREKETLER_GUNCELLE_IZIN, 1, 0) = ElleFen.IconSet.SplitMenu(121928) Then
             ElleFen.ConditionScope.SplitMenu(ElleFen.ToolbarEditorConditionTable.SplitMenu(Me), ElleFen.ConditionScope.firstSession)

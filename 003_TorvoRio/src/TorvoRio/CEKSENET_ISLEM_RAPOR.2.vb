@@ -118,14 +118,14 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
                 ' NodeService(382185). Each uses the same filter key for the same index, so adetN
                 ' and tutarN always describe the same note type. If a filter changes, change both
                 ' lines.
-                adet1 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(381953)))
-                adet2 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(382008)))
-                adet3 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(382065)))
-                adet4 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(382124)))
-                tutar1 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(381953)))
-                tutar2 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(382008)))
-                tutar3 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(382065)))
-                tutar4 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(382124)))
+                adet1 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(381953)))
+                adet2 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(382008)))
+                adet3 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(382065)))
+                adet4 = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(381910), ElleFen.NodeService.SplitMenu(382124)))
+                tutar1 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(381953)))
+                tutar2 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(382008)))
+                tutar3 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(382065)))
+                tutar4 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(ds, ElleFen.NodeService.SplitMenu(382185), ElleFen.NodeService.SplitMenu(382124)))
             End If
             ' This second label pass is the one the user sees after a listing. The first label
             ' again reflects the grid after rows were added.
@@ -146,7 +146,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
     ''' separate queries. Last, it applies the column-layout setting.
     ''' </summary>
     Private Sub CEKSENET_ISLEM_RAPOR_Load(sender As Object, e As EventArgs)
-        ElleFen.SelectionLoader.SplitMenu(Me, ElleFen.IconSet.SplitMenu(193724) <> 0)
+        ElleFen.SelectionLoader.FormEfekt(Me, ElleFen.IconSet.SplitMenu(193724) <> 0)
         ElleFen.ClientContextConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me, ElleFen.MethodEditorProjectScope.SplitMenu(Me))
         ElleFen.DeviceTypeConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me)
         ElleFen.ActivityLayoutConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, ElleFen.MethodEditorProjectScope.SplitMenu(Me))

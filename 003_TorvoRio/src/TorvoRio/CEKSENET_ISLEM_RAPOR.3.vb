@@ -52,7 +52,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
         rl = ElleFen.SymbolScope.SplitMenu()
         ' These two calls wrap the query and the display of its result. Put any new work on the
         ' result between them so the pair still encloses the whole load.
-        ElleFen.SelectionLoader.ClearContext(Me, CBool(ElleFen.IconSet.SplitMenu(193920)))
+        ElleFen.SelectionLoader.FormKilitle(Me, CBool(ElleFen.IconSet.SplitMenu(193920)))
 
         ' Arguments are positional: SelectionLoader.dpb, the two dates, then the remaining
         ' controls and the three optional filters in a fixed order. A new filter has to go in at
@@ -61,7 +61,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
 
         SplitMenu(rl)
 
-        ElleFen.SelectionLoader.ClearContext(Me, CBool(ElleFen.IconSet.SplitMenu(193924)))
+        ElleFen.SelectionLoader.FormKilitle(Me, CBool(ElleFen.IconSet.SplitMenu(193924)))
 
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
 
 
             Dim sonuc2 = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134569), ElleFen.IconSet.SplitMenu(194284), ElleFen.FormCollectionPartitionSettings.nextVersion)
-            ElleFen.SelectionLoader.ResolveMenu()
+            ElleFen.SelectionLoader.TahsilatMod()
         Catch ex As Exception
             Exit Sub
         End Try

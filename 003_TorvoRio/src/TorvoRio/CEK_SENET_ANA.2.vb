@@ -9,7 +9,7 @@ Namespace TorvoRio
         ''' this body when stepping in from the caller.
         ''' </summary>
         <DebuggerStepThrough()>
-        Private Sub SplitMenu()
+        Private Sub InitializeComponent()
             nextVersion = ElleFen.ControlSet.SplitMenu()
             Dim cellStyle1 As DataGridViewCellStyle = ElleFen.AddinConverterConditionTable.SplitMenu()
             Dim cellStyle2 As DataGridViewCellStyle = ElleFen.AddinConverterConditionTable.SplitMenu()

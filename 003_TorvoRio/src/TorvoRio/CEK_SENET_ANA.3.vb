@@ -2,7 +2,7 @@ Namespace TorvoRio
 Partial Public Class CEK_SENET_ANA
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
 
 #Region "Cek Senet Sorgu Listesine Kayıt Yükleme"
     ''' <summary>
@@ -20,15 +20,15 @@ Partial Public Class CEK_SENET_ANA
         DS_CEK_SORGU = DS 'datasetimizi form değişkenimize gönderdik
         ' Rows.Add appends, so without this a new search would stack its rows under the previous
         ' results.
-        DataGridView_CEK_SORGULATIP.Rows.Clear()
+        DGV_CEKSENET.Rows.Clear()
 
         If DS.Tables(0).Rows.Count = 0 Then
 
-            LBL_ARAMA_OZETI.Text = "Listelenen Kayıt Sayısı: 0"
-            LBL_TUTAR_OZETI.Text = "Toplam Tutar: 0,00"
+            LBL_TOPLAMKAYIT.Text = "Listelenen Kayıt Sayısı: 0"
+            LBL_VERILENCEK.Text = "Toplam Tutar: 0,00"
             LBL_VERILENSENET.Text = "Verilen Senet Tutar Ozeti: 0,00"
             LBL_ALINANSENET.Text = "Alınan Senet Tutar Ozeti: 0,00"
-            LBL_CEK_TUTAR_OZETI.Text = "Çek Tutar Ozeti: 0,00"
+            LBL_ALINANCEK.Text = "Çek Tutar Ozeti: 0,00"
 
         Else
 
@@ -38,34 +38,34 @@ Partial Public Class CEK_SENET_ANA
 
             For I As Integer = 0 To DS_CEK_SORGU.Tables(0).Rows.Count - 1
 
-                With DataGridView_CEK_SORGULATIP
+                With DGV_CEKSENET
 
                     Dim SATIR As Integer = .Rows.Add()
 
-                    For J As Integer = 0 To DataGridView_CEK_SORGULATIP.Columns.Count - 1
+                    For J As Integer = 0 To DGV_CEKSENET.Columns.Count - 1
 
                         Dim DEGER As String = ""
 
                         ' DBNull.ToString gives "", and VB treats "" as equal to Nothing, so null
                         ' cells become "". CStr on DBNull would throw, so this check must stay
                         ' before the CStr call.
-                        If DS_CEK_SORGU.Tables(0).Rows(I).Item(DataGridView_CEK_SORGULATIP.Columns(J).Name).ToString = Nothing Then
+                        If DS_CEK_SORGU.Tables(0).Rows(I).Item(DGV_CEKSENET.Columns(J).Name).ToString = Nothing Then
                             DEGER = ""
                         Else
-                            DEGER = CStr(DS_CEK_SORGU.Tables(0).Rows(I).Item(DataGridView_CEK_SORGULATIP.Columns(J).Name))
+                            DEGER = CStr(DS_CEK_SORGU.Tables(0).Rows(I).Item(DGV_CEKSENET.Columns(J).Name))
                         End If
 
                         .Rows(SATIR).Cells(J).Value = DEGER
 
-                        If DataGridView_CEK_SORGULATIP.Columns(J).Name = "C_TUTAR" Then
+                        If DGV_CEKSENET.Columns(J).Name = "C_TUTAR" Then
                             ' Only C_TUTAR is passed through money formatting; every other cell
                             ' keeps the raw string.
-                            .Rows(SATIR).Cells(J).Value = CStr(SAYI_FORMAT.FORMATLA(DEGER, SAYI_FORMATLAMA.FORMATLAMATIPI.PARA))
+                            .Rows(SATIR).Cells(J).Value = CStr(MyLang.FORMATLA(DEGER, Class1.FORMATLAMATIPI.PARA))
                             .Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         ' The value is already set above; only the centre alignment is added here.
-                        If DataGridView_CEK_SORGULATIP.Columns(J).Name = "C_GUN" Then
+                        If DGV_CEKSENET.Columns(J).Name = "C_GUN" Then
                             .Rows(SATIR).Cells(J).Value = DEGER
                             .Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                         End If
@@ -83,19 +83,19 @@ Partial Public Class CEK_SENET_ANA
                 ' The totals read ISLEM_PARA, ISLEM_DURUMU and ISLEM_ADI, which are dataset
                 ' columns with no grid column. Rows with a negative ISLEM_DURUMU are still listed
                 ' but left out of the overall total.
-                LBL_TUTAR_OZETI.Text = "Toplam Tutar: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_DURUMU >= 0")
+                LBL_VERILENCEK.Text = "Toplam Tutar: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_DURUMU >= 0")
                 LBL_VERILENSENET.Text = "Verilen Senet Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI = 'Verilen Senet'")
                 LBL_ALINANSENET.Text = "Alınan Senet Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI = 'Alınan Senet'")
                 ' LIKE '%Çek%' matches every ISLEM_ADI containing Çek, so given and received
                 ' cheques are summed together, unlike the two note totals.
-                LBL_CEK_TUTAR_OZETI.Text = "Çek Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI LIKE '%Çek%'")
-                LBL_ARAMA_OZETI.Text = "Listelenen Kayıt Sayısı: " & CStr(DS_CEK_SORGU.Tables(0).Rows.Count)
+                LBL_ALINANCEK.Text = "Çek Tutar Ozeti: " & DATASET_TOPLAMI(DS_CEK_SORGU, "ISLEM_PARA", "ISLEM_ADI LIKE '%Çek%'")
+                LBL_TOPLAMKAYIT.Text = "Listelenen Kayıt Sayısı: " & CStr(DS_CEK_SORGU.Tables(0).Rows.Count)
 
             End If
 
             ' Leaves no row selected after a refill, so a later action cannot pick up a row by
             ' default.
-            DataGridView_CEK_SORGULATIP.ClearSelection()
+            DGV_CEKSENET.ClearSelection()
 
         End If
 
@@ -103,7 +103,7 @@ Partial Public Class CEK_SENET_ANA
 #End Region
 
 #Region "Sorgulatma"
-    Sub CEK_SENET_ARA()
+    Sub CEK_SENET_ARA() Handles BTN_SORGULA.Click
 
         Try
             Dim I_CARI As String = İşlem(CARI).CariClear()

@@ -7,13 +7,13 @@ Partial Public Class CEK_SENET_ANA
     Private nextVersion As System.ComponentModel.IContainer
     Private cnv As Cls_CekSenet
 
-    Private Sub DeployDialog(e As Object, m As EventArgs)
+    Private Sub DeployDialog(e As Object, m As EventArgs) Handles Button_IslemYap.Click
         ' The row count is checked first so that CurrentRow is only read when the grid has rows.
-        If Me.CekSenetGrid.Rows.Count = 0 Then Exit Sub
-        If Me.CekSenetGrid.CurrentRow.Index = -1 Then Exit Sub
-        If Me.CekSenetGrid.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
+        If Me.DGV_CEKSENET.Rows.Count = 0 Then Exit Sub
+        If Me.DGV_CEKSENET.CurrentRow.Index = -1 Then Exit Sub
+        If Me.DGV_CEKSENET.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
         If LisansGecerli(LisansBilgisi) = False Then
-            Dim cvb = MsgBox(Mesajlar(0), MsgBoxStyle.Question, ProgramBasligi)
+            Dim cvb = MsgBox(Mesajlar(0), MsgBoxStyle.Question, MESAJ_BASLIGI)
             Exit Sub
         End If
 
@@ -21,23 +21,23 @@ Partial Public Class CEK_SENET_ANA
         Dim dsFatura As New DataSet
         Dim dsHesap As New DataSet
         Dim FaturaData As New Cls_Fatura
-        dsBelge = VeriGetir("SELECT * FROM CEK_SENET WHERE CEK_SENET_INDEX_ID = '" & SqlMetni(Me.CekSenetGrid.CurrentRow.Cells(0).Value) & "'")
+        dsBelge = VeriGetir("SELECT * FROM CEK_SENET WHERE CEK_SENET_INDEX_ID = '" & SqlMetni(Me.DGV_CEKSENET.CurrentRow.Cells(0).Value) & "'")
         If dsBelge.Tables(0).Rows.Count = 0 Then
-            MsgBox(Mesajlar(23), MsgBoxStyle.Exclamation, ProgramBasligi)
+            MsgBox(Mesajlar(23), MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Exit Sub
         End If
 
         ' This stays 0 and is passed unchanged to every processing call.
         Dim islemTipi As Long = 0
         Dim hesapId As Long = 0
-        If cnv.IslemGormus(CLng(dsBelge.Tables(0).Rows(0).Item("CEK_SENET_INDEX_ID"))) Then
-            MsgBox(Mesajlar(24), MsgBoxStyle.Exclamation, ProgramBasligi)
+        If CekSenet.CEK_SENET_ISLEM_HAREKET_VARMI(CLng(dsBelge.Tables(0).Rows(0).Item("CEK_SENET_INDEX_ID"))) Then
+            MsgBox(Mesajlar(24), MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Exit Sub
         End If
 
         dsHesap = VeriGetir("SELECT * FROM HESAPLAR WHERE SATIRID = '" & SqlMetni(dsBelge.Tables(0).Rows(0).Item("SATIRID")) & "'")
         If dsHesap.Tables(0).Rows.Count = 0 Then
-            MsgBox(Mesajlar(26), MsgBoxStyle.Exclamation, ProgramBasligi)
+            MsgBox(Mesajlar(26), MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Exit Sub
         End If
 
@@ -47,35 +47,35 @@ Partial Public Class CEK_SENET_ANA
         If dsFatura.Tables(0).Rows.Count > 0 Then
             ' Only the first payment row is checked.
             If FaturaData.OdemesiVar(CLng(dsFatura.Tables(0).Rows(0).Item("FATURAID"))) Then
-                If MsgBox(Mesajlar(27), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, ProgramBasligi) = MsgBoxResult.No Then Exit Sub
+                If MsgBox(Mesajlar(27), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MESAJ_BASLIGI) = MsgBoxResult.No Then Exit Sub
             End If
         Else
             If MsgBox(Mesajlar(28), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Mesajlar(22)) = MsgBoxResult.No Then Exit Sub
         End If
 
         ' This is set before the type is checked, so an unknown type still leaves it changed.
-        SeciliCekSenetId = CLng(dsBelge.Tables(0).Rows(0).Item("CEK_SENET_INDEX_ID"))
+        ElleFen.SymbolService.bzd = CLng(dsBelge.Tables(0).Rows(0).Item("CEK_SENET_INDEX_ID"))
         Try
             ' TIP is matched as text; any value other than "1" to "4" exits without processing.
             Select Case CStr(dsBelge.Tables(0).Rows(0).Item("TIP"))
                 Case "1"
-                    cnv.DevirYap(SeciliCekSenetId, hesapId, islemTipi)
+                    CekSenet.SplitMenu(ElleFen.SymbolService.bzd, hesapId, islemTipi)
                 Case "2"
-                    cnv.TahsilEt(SeciliCekSenetId, hesapId, islemTipi)
+                    CekSenet.TahsilEt(ElleFen.SymbolService.bzd, hesapId, islemTipi)
                 Case "3"
-                    cnv.CiroEt(SeciliCekSenetId, hesapId, islemTipi)
+                    CekSenet.CiroEt(ElleFen.SymbolService.bzd, hesapId, islemTipi)
                 Case "4"
-                    cnv.IadeEt(SeciliCekSenetId, hesapId, islemTipi)
+                    CekSenet.ClearContext(ElleFen.SymbolService.bzd, hesapId, islemTipi)
                 Case Else
                     MsgBox(Mesajlar(29), MsgBoxStyle.Exclamation, Mesajlar(21))
                     Exit Sub
             End Select
-            MsgBox(Mesajlar(25), MsgBoxStyle.Information, ProgramBasligi)
+            MsgBox(Mesajlar(25), MsgBoxStyle.Information, MESAJ_BASLIGI)
             AnaFormuYenile()
         Catch ex As Exception
             Exit Sub
         End Try
-        Me.BtnListele.PerformClick()
+        Me.BTN_SORGULA.PerformClick()
     End Sub
 
     ''' <summary>
@@ -86,12 +86,12 @@ Partial Public Class CEK_SENET_ANA
         Return Convert.ToString(deger).Replace("'", "''")
     End Function
 
-    Private Sub CloneView(e As Object, m As EventArgs)
-        If Me.CekSenetGrid.CurrentRow.Index = -1 Then Exit Sub
+    Private Sub CloneView(e As Object, m As EventArgs) Handles BTN_MENU.Click
+        If Me.DGV_CEKSENET.CurrentRow.Index = -1 Then Exit Sub
         If KopyalamaYetkisi(LisansBilgisi) = False Then
-            Dim cvb = MsgBox(Mesajlar(0), MsgBoxStyle.Question, ProgramBasligi)
+            Dim cvb = MsgBox(Mesajlar(0), MsgBoxStyle.Question, MESAJ_BASLIGI)
         Else
-            Me.KopyalaMenu.Show(Me.KopyalaButon, New Point(Me.KopyalaButon.Left - Me.KopyalaMenu.Left, Me.KopyalaButon.Top - Me.KopyalaMenu.Top - Me.KopyalaButon.Top))
+            Me.ContextMenuStrip2.Show(Me.BTN_MENU, New Point(Me.BTN_MENU.Left - Me.ContextMenuStrip2.Left, Me.BTN_MENU.Top - Me.ContextMenuStrip2.Top - Me.BTN_MENU.Top))
         End If
     End Sub
 

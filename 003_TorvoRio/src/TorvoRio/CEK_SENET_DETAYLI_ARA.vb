@@ -80,19 +80,19 @@ Public Class CEK_SENET_DETAYLI_ARA
         ' Only CekSenetAna fills a list; for any other search type the result set is dropped.
         Select Case CEK_SENET_ARAMA_TURU
             Case AramaTuru.CekSenetAna
-                FN_HAREKET_LISTE_DOLDUR(CEK_SENET_ANA, TEMP)
+                CEK_SENET_ANA.CEK_SENET_SORGU_LISTESI_YUKLE(TEMP)
         End Select
         FRM = Nothing
         VTemizle(Me, True)
     End Sub
     Private Sub Text_IslemNo_KEYPRESS(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Text_IslemNo.KeyPress
-        TopluClass.DC_TEXTBOX_RAKAM_TEXT_DENETLE(Text_IslemNo, sender, e)
+        TopluClass.SADECE_RAKAM(Text_IslemNo, sender, e)
     End Sub
     Private Sub SORGUYA_DON(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Vazgec.Click
         SplashFormYaziDegistir(Me, False) : VTemizle(Me, True)
     End Sub
     Private Sub Button_CariSec_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_CariSec.Click
-        Tum_Kayitlar_Listesi_Form = FRM_CARI_BUL : Dim SONUC As DialogResult = TUM_KAYITLAR_LISTESI.ShowDialog()
+        Tum_Kayitlar_Listesi_Form = FRM_CARI_BUL : Dim SONUC As DialogResult = CARI_SEC.ShowDialog()
     End Sub
 End Class
 End Namespace

@@ -18,7 +18,7 @@ Public Class CEK_SENET_EKBILGI
     End Sub
 
     Private Sub CEK_SENET_EKBILGI_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        BAG_Temalar.TEMA_FORM_UYGULA(Me, True)
+        FORM_TEMA_UYGULA(Me, True)
         ' The designer sets Kilitli to True on all three combos. It is cleared only here, after
         ' the theme has been applied.
         Combo_Banka.Kilitli = False
@@ -28,7 +28,7 @@ Public Class CEK_SENET_EKBILGI
         ' Removed pages are never added back, so they stay hidden if this same instance is shown
         ' again. Empty Case bodies do not fall through in VB: those types, and any type not
         ' listed, keep all three tabs.
-        Select Case (gl_Fatura_Hareket_Tipi)
+        Select Case (ElleFen.ToolboxToken.Islem_Tipi)
             Case Cls_Fatura.Fatura_Hareket_Tipi.Cek
                 TabControl1.TabPages.Remove(TabPage_Kefil)
                 TabControl1.TabPages.Remove(TabPageBorclu)

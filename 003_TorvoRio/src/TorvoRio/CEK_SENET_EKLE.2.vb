@@ -8,7 +8,7 @@ Partial Class CEK_SENET_EKLE
     ''' the window in a single pass, and the order of its steps matters in the places marked below.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         nextVersion = ElleFen.ControlSet.SplitMenu()
         ' This resource manager is only read in this method, at the seven ComponentToken calls.
         ' Each of those calls looks up its own NodeService key through PathCollection.

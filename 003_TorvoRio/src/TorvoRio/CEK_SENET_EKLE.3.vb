@@ -7,7 +7,7 @@ Partial Public Class CEK_SENET_EKLE
     ''' shows a message and returns before anything is saved. The save step runs inside the Try, and
     ''' the completion message and reset run only after it.
     ''' </summary>
-    Private Sub DisableSolution(e As Object, m As EventArgs)
+    Private Sub DisableSolution(e As Object, m As EventArgs) Handles Button_Kaydet.Click
         Try
             If ElleFen.DomainStack.SplitMenu(ElleFen.ClientLayout.SplitMenu(ElleFen.ActionSet.SplitMenu(Me)), Nothing, ElleFen.IconSet.SplitMenu(176048) <> 0) = ElleFen.IconSet.SplitMenu(176052) Then
                 ' The message result is kept but never read, and the handler returns right after,
@@ -54,7 +54,7 @@ Partial Public Class CEK_SENET_EKLE
                             Exit Sub
                         Else
                             ' Which parameterless alb method runs depends only on the entry type.
-                            alb.SplitMenu()
+                            CekSenetFonksiyonlari.Kayit_Formu_Ac_ve_Doldur()
                         End If
                     Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Alinan_Senet
                         ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.DialogAttribute.SplitMenu(Me))
@@ -63,7 +63,7 @@ Partial Public Class CEK_SENET_EKLE
                             ElleFen.ActivitySerializer.SplitMenu(ElleFen.DialogAttribute.SplitMenu(Me))
                             Exit Sub
                         Else
-                            alb.BuildActivator()
+                            CekSenetFonksiyonlari.KaydetGiris()
                         End If
                     Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Verilen_Cek
                         ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.DialogAttribute.SplitMenu(Me))
@@ -72,7 +72,7 @@ Partial Public Class CEK_SENET_EKLE
                             ElleFen.ActivitySerializer.SplitMenu(ElleFen.DialogAttribute.SplitMenu(Me))
                             Exit Sub
                         Else
-                            alb.ClearContext()
+                            CekSenetFonksiyonlari.Kayit_Formu_Genislet()
                         End If
 
                     Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Verilen_Senet
@@ -82,7 +82,7 @@ Partial Public Class CEK_SENET_EKLE
                             ElleFen.ActivitySerializer.SplitMenu(ElleFen.DialogAttribute.SplitMenu(Me))
                             Exit Sub
                         Else
-                            alb.DisableSolution()
+                            CekSenetFonksiyonlari.KaydetCikis()
                         End If
                 End Select
             ElseIf ElleFen.SymbolService.SourceType = ElleFen.IconSet.SplitMenu(176128) Then
@@ -144,32 +144,32 @@ Partial Public Class CEK_SENET_EKLE
                         End If
                         ' This reads from the data reloaded through categoryCache. When it holds,
                         ' a message is shown and this type's save call is skipped.
-                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176232))), ElleFen.IconSet.SplitMenu(176236)), ElleFen.NodeService.SplitMenu(134190)))) Then
+                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176232))), ElleFen.IconSet.SplitMenu(176236)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176240), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                         Else
                             ' stok_adi is computed once from alb and the reloaded value. The same
                             ' number is then passed to both the existence check and the save call,
                             ' so both work on one value.
-                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(alb, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176244))), ElleFen.IconSet.SplitMenu(176248)), ElleFen.NodeService.SplitMenu(134190))))
+                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176244))), ElleFen.IconSet.SplitMenu(176248)), ElleFen.NodeService.SplitMenu(134190))))
                             ' FIRMA_ADI keeps this default unless the condition below holds, in
                             ' which case it takes the reloaded value.
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176252)
                             ' If(...,1,0) turns the Boolean into 1 or 0 before the numeric
                             ' comparison. A plain VB conversion of True gives -1, so here True
                             ' gives 1 and False gives 0.
-                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176256))), ElleFen.IconSet.SplitMenu(176260)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176264) Then
-                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176268))), ElleFen.IconSet.SplitMenu(176272)), ElleFen.NodeService.SplitMenu(133659)))
+                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176256))), ElleFen.IconSet.SplitMenu(176260)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176264) Then
+                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176268))), ElleFen.IconSet.SplitMenu(176272)), ElleFen.NodeService.SplitMenu(133659)))
                             End If
                             ' When this check is true a message is shown and the handler returns,
                             ' so this type's save method is never called.
-                            If ElleFen.TemplateStack.SplitMenu(alb, stok_adi) Then
+                            If ElleFen.TemplateStack.SplitMenu(CekSenetFonksiyonlari, stok_adi) Then
                                 Dim Belge_No As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134227), CType(ElleFen.IconSet.SplitMenu(176276), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                                 Exit Sub
                             Else
                                 ' All four types pass the same arguments in the same order
                                 ' (stok_adi, two reloaded values, FIRMA_ADI). Only the alb method
                                 ' differs: AddPage, SplitMemory, ResolveMenu or DisposeOptions.
-                                alb.AddPage(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176280))), ElleFen.IconSet.SplitMenu(176284)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176288))), ElleFen.IconSet.SplitMenu(176292)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
+                                CekSenetFonksiyonlari.AddPage(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176280))), ElleFen.IconSet.SplitMenu(176284)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176288))), ElleFen.IconSet.SplitMenu(176292)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
                             End If
                         End If
                     Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Alinan_Senet
@@ -188,19 +188,19 @@ Partial Public Class CEK_SENET_EKLE
                                 Exit Sub
                             End If
                         End If
-                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176336))), ElleFen.IconSet.SplitMenu(176340)), ElleFen.NodeService.SplitMenu(134190)))) Then
+                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176336))), ElleFen.IconSet.SplitMenu(176340)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176344), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                         Else
-                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(alb, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176348))), ElleFen.IconSet.SplitMenu(176352)), ElleFen.NodeService.SplitMenu(134190))))
+                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176348))), ElleFen.IconSet.SplitMenu(176352)), ElleFen.NodeService.SplitMenu(134190))))
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176356)
-                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176360))), ElleFen.IconSet.SplitMenu(176364)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176368) Then
-                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176372))), ElleFen.IconSet.SplitMenu(176376)), ElleFen.NodeService.SplitMenu(133659)))
+                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176360))), ElleFen.IconSet.SplitMenu(176364)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176368) Then
+                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176372))), ElleFen.IconSet.SplitMenu(176376)), ElleFen.NodeService.SplitMenu(133659)))
                             End If
-                            If ElleFen.TemplateStack.SplitMenu(alb, stok_adi) Then
+                            If ElleFen.TemplateStack.SplitMenu(CekSenetFonksiyonlari, stok_adi) Then
                                 Dim Belge_No As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134227), CType(ElleFen.IconSet.SplitMenu(176380), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                                 Exit Sub
                             Else
-                                alb.SplitMemory(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176384))), ElleFen.IconSet.SplitMenu(176388)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176392))), ElleFen.IconSet.SplitMenu(176396)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
+                                CekSenetFonksiyonlari.SplitMemory(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176384))), ElleFen.IconSet.SplitMenu(176388)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176392))), ElleFen.IconSet.SplitMenu(176396)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
                             End If
                         End If
                     Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Verilen_Cek
@@ -220,19 +220,19 @@ Partial Public Class CEK_SENET_EKLE
                             End If
                         End If
 
-                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176440))), ElleFen.IconSet.SplitMenu(176444)), ElleFen.NodeService.SplitMenu(134190)))) Then
+                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176440))), ElleFen.IconSet.SplitMenu(176444)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176448), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                         Else
-                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(alb, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176452))), ElleFen.IconSet.SplitMenu(176456)), ElleFen.NodeService.SplitMenu(134190))))
+                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176452))), ElleFen.IconSet.SplitMenu(176456)), ElleFen.NodeService.SplitMenu(134190))))
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176460)
-                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176464))), ElleFen.IconSet.SplitMenu(176468)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176472) Then
-                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176476))), ElleFen.IconSet.SplitMenu(176480)), ElleFen.NodeService.SplitMenu(133659)))
+                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176464))), ElleFen.IconSet.SplitMenu(176468)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176472) Then
+                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176476))), ElleFen.IconSet.SplitMenu(176480)), ElleFen.NodeService.SplitMenu(133659)))
                             End If
-                            If ElleFen.TemplateStack.SplitMenu(alb, stok_adi) Then
+                            If ElleFen.TemplateStack.SplitMenu(CekSenetFonksiyonlari, stok_adi) Then
                                 Dim Belge_No As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134227), CType(ElleFen.IconSet.SplitMenu(176484), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                                 Exit Sub
                             Else
-                                alb.ResolveMenu(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176488))), ElleFen.IconSet.SplitMenu(176492)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176496))), ElleFen.IconSet.SplitMenu(176500)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
+                                CekSenetFonksiyonlari.ResolveMenu(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176488))), ElleFen.IconSet.SplitMenu(176492)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176496))), ElleFen.IconSet.SplitMenu(176500)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
                             End If
                         End If
                     Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Verilen_Senet
@@ -251,19 +251,19 @@ Partial Public Class CEK_SENET_EKLE
                                 Exit Sub
                             End If
                         End If
-                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176544))), ElleFen.IconSet.SplitMenu(176548)), ElleFen.NodeService.SplitMenu(134190)))) Then
+                        If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176544))), ElleFen.IconSet.SplitMenu(176548)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176552), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                         Else
-                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(alb, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176556))), ElleFen.IconSet.SplitMenu(176560)), ElleFen.NodeService.SplitMenu(134190))))
+                            Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176556))), ElleFen.IconSet.SplitMenu(176560)), ElleFen.NodeService.SplitMenu(134190))))
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176564)
-                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176568))), ElleFen.IconSet.SplitMenu(176572)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176576) Then
-                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176580))), ElleFen.IconSet.SplitMenu(176584)), ElleFen.NodeService.SplitMenu(133659)))
+                            If If(ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176568))), ElleFen.IconSet.SplitMenu(176572)), ElleFen.NodeService.SplitMenu(133659)))), 1, 0) = ElleFen.IconSet.SplitMenu(176576) Then
+                                FIRMA_ADI = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176580))), ElleFen.IconSet.SplitMenu(176584)), ElleFen.NodeService.SplitMenu(133659)))
                             End If
-                            If ElleFen.TemplateStack.SplitMenu(alb, stok_adi) Then
+                            If ElleFen.TemplateStack.SplitMenu(CekSenetFonksiyonlari, stok_adi) Then
                                 Dim Belge_No As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134227), CType(ElleFen.IconSet.SplitMenu(176588), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                                 Exit Sub
                             Else
-                                alb.DisposeOptions(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176592))), ElleFen.IconSet.SplitMenu(176596)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.Connection, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176600))), ElleFen.IconSet.SplitMenu(176604)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
+                                CekSenetFonksiyonlari.DisposeOptions(stok_adi, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176592))), ElleFen.IconSet.SplitMenu(176596)), ElleFen.NodeService.SplitMenu(134190))), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176600))), ElleFen.IconSet.SplitMenu(176604)), ElleFen.NodeService.SplitMenu(62254))), FIRMA_ADI)
                             End If
                         End If
                 End Select
@@ -278,7 +278,7 @@ Partial Public Class CEK_SENET_EKLE
         ' This point is reached only when the Try block finished without throwing and without
         ' taking one of the Exit Sub paths above.
         Dim Kayit_Mesaji As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(220476), CType(ElleFen.IconSet.SplitMenu(176608), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
-        ElleFen.SelectionLoader.ResolveMenu()
+        ElleFen.SelectionLoader.TahsilatMod()
         ' This branch chooses between keeping the form for another entry with its dates reset, and
         ' clearing the form completely.
         If ElleFen.PcitureContext.SplitMenu(ElleFen.ToolbarSetProjectScope.SplitMenu(Me)) Then
@@ -314,7 +314,7 @@ Partial Public Class CEK_SENET_EKLE
             ' This is the clearing path, taken when the form is not kept for a further entry.
             ElleFen.Dialog.ClearContext(Me, ElleFen.IconSet.SplitMenu(176616) <> 0)
             ElleFen.TreeNodeSettingsProjectScope.SplitMenu(Me, ElleFen.IconSet.SplitMenu(176620) <> 0)
-            ElleFen.AssemblySettings.SplitMenu(ElleFen.ContextDesigner.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))
+            ElleFen.AssemblySettings.SplitMenu(ElleFen.ContextDesigner.SplitMenu(My.Forms.CEK_SENET_ANA))
         End If
     End Sub
 

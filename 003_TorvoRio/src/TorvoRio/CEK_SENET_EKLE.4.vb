@@ -12,7 +12,7 @@ Partial Public Class CEK_SENET_EKLE
     ''' Both dates go through the same conversion chain, so o and x are compared in the same form.
     ''' The result is wrapped in a Decimal before it is written to the form.
     ''' </summary>
-    Private Sub Tarih_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub Tarih_ValueChanged(sender As Object, e As EventArgs) Handles DT_TARIH.ValueChanged, DT_VADE.ValueChanged
         Dim o, x As DateTime
         Dim y As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Me))
         o = ElleFen.FormLayoutProjectScope.SplitMenu(ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(y)))
@@ -25,7 +25,7 @@ Partial Public Class CEK_SENET_EKLE
     ''' <summary>
     ''' Received and issued cheques share one setting, and received and issued notes share another.
     ''' </summary>
-    Private Sub ShowListByType(sender As Object, e As EventArgs)
+    Private Sub ShowListByType(sender As Object, e As EventArgs) Handles Button_CariSec.Click
         ' Only the four cheque and note types assign byt. Any other value leaves the previous byt
         ' in place when the list opens.
         Select Case ElleFen.SymbolService.nextVersion
@@ -39,33 +39,32 @@ Partial Public Class CEK_SENET_EKLE
         Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
     End Sub
 
-    Private Sub ShowSecondList(sender As Object, e As EventArgs)
+    Private Sub ShowSecondList(sender As Object, e As EventArgs) Handles Button_BorcluCariSec.Click
         ' byt is assigned before the list call, so this value replaces whatever an earlier list
         ' left.
         ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(176644)
         Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
     End Sub
 
-    Private Sub ShowThirdList(sender As Object, e As EventArgs)
+    Private Sub ShowThirdList(sender As Object, e As EventArgs) Handles Button_KefilCariSec.Click
         ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(176648)
         Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
     End Sub
 
-    Private Sub ShowFourthList(sender As Object, e As EventArgs)
+    Private Sub ShowFourthList(sender As Object, e As EventArgs) Handles Button_BankaSec.Click
         ' This sets ConfigOptions.byk rather than StoreFactory.byt, so byt keeps whatever value
         ' the last list handler left in it.
         ElleFen.ConfigOptions.byk = ElleFen.IconSet.SplitMenu(176652)
         Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
     End Sub
 
-    Private Sub Recalculate(sender As Object, e As EventArgs)
-        ' The flag is set before the call on alb so that the call sees it. alb must already be
-        ' assigned when this handler runs.
-        alb.bp = ElleFen.IconSet.SplitMenu(176656) <> 0
-        alb.SplitMenu(ElleFen.SymbolService.bzd, ElleFen.IconSet.SplitMenu(176660))
+    Private Sub Recalculate(sender As Object, e As EventArgs) Handles BTN_IADE.Click
+        ' The flag is set before the call on CekSenetFonksiyonlari so that the call sees it.
+        CekSenetFonksiyonlari.bp = ElleFen.IconSet.SplitMenu(176656) <> 0
+        CekSenetFonksiyonlari.SplitMenu(ElleFen.SymbolService.bzd, ElleFen.IconSet.SplitMenu(176660))
     End Sub
 
-    Private Sub LookupFirstCode(sender As Object, e As EventArgs)
+    Private Sub LookupFirstCode(sender As Object, e As EventArgs) Handles Combo_Banka.SelectedIndexChanged
         ' When this check matches nextVersion the handler does nothing. All lookup work sits in
         ' the Else branch.
         If ElleFen.LineTokenConditionTable.SplitMenu(ElleFen.StubSettings.SplitMenu(Me)) = ElleFen.FormCollectionPartitionSettings.nextVersion Then
@@ -88,7 +87,7 @@ Partial Public Class CEK_SENET_EKLE
         End If
     End Sub
 
-    Private Sub LookupSecondCode(sender As Object, e As EventArgs)
+    Private Sub LookupSecondCode(sender As Object, e As EventArgs) Handles Combo_Borclu_Cari.SelectedIndexChanged
         If ElleFen.LineTokenConditionTable.SplitMenu(ElleFen.DriveSet.SplitMenu(Me)) = ElleFen.FormCollectionPartitionSettings.nextVersion Then
         Else
             ' This mirrors LookupFirstCode with a different source control, query text and target
@@ -104,7 +103,7 @@ Partial Public Class CEK_SENET_EKLE
         End If
     End Sub
 
-    Private Sub LookupThirdCode(sender As Object, e As EventArgs)
+    Private Sub LookupThirdCode(sender As Object, e As EventArgs) Handles Combo_Kefil_Cari.SelectedIndexChanged
         If ElleFen.LineTokenConditionTable.SplitMenu(ElleFen.NodeList.SplitMenu(Me)) = ElleFen.FormCollectionPartitionSettings.nextVersion Then
         Else
             If ElleFen.ActivatorContext.SplitMenu(ElleFen.NodeList.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(176760) Or ElleFen.ActivatorContext.SplitMenu(ElleFen.NodeList.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(176764) Then Exit Sub

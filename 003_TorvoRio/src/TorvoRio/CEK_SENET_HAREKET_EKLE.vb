@@ -39,7 +39,7 @@ Public Class CEK_SENET_HAREKET_EKLE
         ' Kasa, banka and cari combos sit at the same spot, so each case must show exactly one of
         ' them. A type not listed here leaves all three visible and stacked, with the label still
         ' reading KASA.
-        Select Case CekSenetHareketTipi
+        Select Case ElleFen.SymbolService.bzb
             Case Cls_CekSenet.Cek_Senet_Hareket_Tipi.Cek_Kasadan_Tahsilat
                 '//Cek Kasadan Tahsilat
                 Label11.Text = "KASA"
@@ -122,9 +122,9 @@ Public Class CEK_SENET_HAREKET_EKLE
         Dim Tablo_Banka As New DataSet
         Dim Tablo_Kasa As New DataSet
 
-        ' Row 0 is read without a check, so a SIRKETLER row must exist for CEK_FIRMA_KODU or Load
+        ' Row 0 is read without a check, so a SIRKETLER row must exist for FIRMA_ID or Load
         ' throws. Str puts a leading space before a non-negative number, which SQL ignores.
-        Tablo_Yerel = TabloDoldur("SELECT * FROM SIRKETLER WHERE S_SIRKETKODU=" + Str(CEK_FIRMA_KODU))
+        Tablo_Yerel = TabloDoldur("SELECT * FROM SIRKETLER WHERE S_SIRKETKODU=" + Str(FIRMA_ID))
         ' When CEK_ENT_KAYIT_ACILMASIN is not 0, none of the three combos gets a data source.
         If CEK_ENT_KAYIT_ACILMASIN = 0 Then
 
@@ -134,7 +134,7 @@ Public Class CEK_SENET_HAREKET_EKLE
             Combo_Cari.DataSource = Tablo_Cari.Tables(0)
             Combo_Cari.DisplayMember = "CARI_ADI"
             Combo_Cari.ValueMember = "CARI_KOD"
-            Combo_Cari.Kod = CEK_SENET_CARI_KODU
+            Combo_Cari.SelectedValue = CEK_SENET_CARI_KODU
 
             Tablo_Banka = TabloDoldur("SELECT * FROM BA_BANKA")
             Combo_Banka.DataSource = Tablo_Banka.Tables(0)
@@ -160,7 +160,7 @@ Public Class CEK_SENET_HAREKET_EKLE
 
     Private Sub Button_Kaydet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Kaydet.Click
         Try
-            Select Case CekSenetHareketTipi
+            Select Case ElleFen.SymbolService.bzb
 
                 Case Cls_CekSenet.Cek_Senet_Hareket_Tipi.Cek_Kasadan_Tahsilat
                     ' In VB an empty string equals Nothing, so a blank combo text also stops the
@@ -258,7 +258,7 @@ Public Class CEK_SENET_HAREKET_EKLE
             Exit Sub
         End Try
 
-        MsgBox("Kayıt işlemi tamamlandı.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Form_Bilgi.STR_BILGI)
+        MsgBox("Kayıt işlemi tamamlandı.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, MESAJ_BASLIGI)
         ' Runs only after a posting returned without an exception.
         CariKartiGunceller()
         Me.Visible = False
@@ -266,7 +266,7 @@ Public Class CEK_SENET_HAREKET_EKLE
         ' The list is refreshed through its default instance, not through Me, so this line still
         ' runs after this form is disposed. The refresh happens only when CekSenetCagiranForm is
         ' 1.
-        If CekSenetCagiranForm = 1 Then My.Forms.CEK_SENET_LISTESI.Button_Yenile.PerformClick()
+        If CekSenetCagiranForm = 1 Then My.Forms.CEK_SENET_ANA.BTN_SORGULA.PerformClick()
 
     End Sub
 
@@ -277,7 +277,7 @@ Public Class CEK_SENET_HAREKET_EKLE
 
     Private Sub Button_KayitAc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_KayitAc.Click
         ' Opens the record for the current company and note number. This form stays open.
-        ClsCekSenet.CekGetir(CEK_FIRMA_KODU, CEK_NUMARASI)
+        ClsCekSenet.CekGetir(FIRMA_ID, CEK_NUMARASI)
     End Sub
 End Class
 End Namespace

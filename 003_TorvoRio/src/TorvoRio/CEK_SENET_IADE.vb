@@ -3,7 +3,7 @@ Partial Public Class CEK_SENET_IADE
     Dim clsFonksiyon As New Cls_CekSenet
 
     Private Sub Button_Kaydet_Click(sender As Object, e As EventArgs) Handles Button_Kaydet.Click
-        clsFonksiyon.SENET_IADE_ET(SECILI_EVRAK_ID, True, Text_EvrakNo.Text)
+        clsFonksiyon.Odeme_Iade_Et(ElleFen.SymbolService.bzd, True, Text_EvrakNo.Text)
     End Sub
 
     Private Sub Button_Vazgec_Click(sender As Object, e As EventArgs) Handles Button_Vazgec.Click
@@ -22,7 +22,7 @@ Partial Public Class CEK_SENET_IADE
     End Sub
 
     Private Sub Button_KayitAc_Click(sender As Object, e As EventArgs) Handles Button_KayitAc.Click
-        clsFonksiyon.EVRAK_KAYDI_AC(SECILI_EVRAK_ID, SECILI_EVRAK_TURU)
+        clsFonksiyon.CEK_SENET_GORUNTULE(ElleFen.SymbolService.bzd, ElleFen.SymbolService.nextVersion)
     End Sub
 
     Private Sub DISABLE_SOLUTION(sender As Object, e As EventArgs) Handles Me.Disposed

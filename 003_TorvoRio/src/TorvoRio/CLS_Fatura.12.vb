@@ -77,22 +77,23 @@ Partial Public Class Cls_Fatura
     End Sub
 
     ''' <summary>
-    ''' This has the same four members as FATURA_ISLEM_EKLE_ISLEM_TIPI, which is the enum
-    ''' FATURA_ISLEM_EKLE takes.
+    ''' Its first four members are those of FATURA_ISLEM_EKLE_ISLEM_TIPI, which is the enum
+    ''' FATURA_ISLEM_EKLE takes; the others name what is done to an invoice's movements.
     ''' </summary>
-    Public Enum FATURA_HAREKET_ISLEM_TIPI : KASA : BANKA : CEK : SENET : End Enum
+    Public Enum FATURA_HAREKET_ISLEM_TIPI : KASA : BANKA : CEK : SENET : FATURA_HAREKET_EKLE : FATURA_HAREKET_DUZENLE : FATURA_HAREKET_SIL : FATURA_HAREKET_DETAY : YENI_KAYIT_ISLEMI = FATURA_HAREKET_EKLE : HAREKET_DUZENLEME_FATURASI = FATURA_HAREKET_DUZENLE : FATURA_YOK = FATURA_HAREKET_DETAY : End Enum
     ''' <summary>
-    ''' Members take implicit values 0 to 23 in declaration order, in blocks of six per method.
-    ''' Inserting or reordering a member renumbers every later one.
+    ''' The first 24 members take implicit values 0 to 23 in declaration order, in blocks of six per
+    ''' method. Inserting or reordering one of them renumbers every later one.
     ''' </summary>
-    Public Enum Fatura_Hareket_Tipi : Kasa_Mal_Alis_Faturasi_Odeme : Kasa_Toptan_Satis_Faturasi_Tahsilat : Kasa_Perakende_Satis_Faturasi_Tahsilat : Kasa_Mal_Alis_Iade_Faturasi_Tahsilat : Kasa_Toptan_Satis_Iade_Faturasi_Odeme : Kasa_Perakende_Satis_Iade_Faturasi_Odeme : Banka_Mal_Alis_Faturası_Odeme : Banka_Toptan_Satis_Faturasi_Tahsilat : Banka_Perakende_Satis_Faturasi_Tahsilat : Banka_Mal_Alis_Iade_Faturasi_Tahsilat : Banka_Toptan_Satis_Iade_Faturasi_Odeme : Banka_Perakende_Satis_Iade_Faturasi_Odeme : Cek_Mal_Alis_Faturası_Odeme : Cek_Toptan_Satis_Faturasi_Tahsilat : Cek_Perakende_Satis_Faturasi_Tahsilat : Cek_Mal_Alis_Iade_Faturasi_Tahsilat : Cek_Toptan_Satis_Iade_Faturasi_Odeme : Cek_Perakende_Satis_Iade_Faturasi_Odeme : Senet_Mal_Alis_Faturası_Odeme : Senet_Toptan_Satis_Faturasi_Tahsilat : Senet_Perakende_Satis_Faturasi_Tahsilat : Senet_Mal_Alis_Iade_Faturasi_Tahsilat : Senet_Toptan_Satis_Iade_Faturasi_Odeme : Senet_Perakende_Satis_Iade_Faturasi_Odeme : End Enum
+    Public Enum Fatura_Hareket_Tipi : Kasa_Mal_Alis_Faturasi_Odeme : Kasa_Toptan_Satis_Faturasi_Tahsilat : Kasa_Perakende_Satis_Faturasi_Tahsilat : Kasa_Mal_Alis_Iade_Faturasi_Tahsilat : Kasa_Toptan_Satis_Iade_Faturasi_Odeme : Kasa_Perakende_Satis_Iade_Faturasi_Odeme : Banka_Mal_Alis_Faturası_Odeme : Banka_Toptan_Satis_Faturasi_Tahsilat : Banka_Perakende_Satis_Faturasi_Tahsilat : Banka_Mal_Alis_Iade_Faturasi_Tahsilat : Banka_Toptan_Satis_Iade_Faturasi_Odeme : Banka_Perakende_Satis_Iade_Faturasi_Odeme : Cek_Mal_Alis_Faturası_Odeme : Cek_Toptan_Satis_Faturasi_Tahsilat : Cek_Perakende_Satis_Faturasi_Tahsilat : Cek_Mal_Alis_Iade_Faturasi_Tahsilat : Cek_Toptan_Satis_Iade_Faturasi_Odeme : Cek_Perakende_Satis_Iade_Faturasi_Odeme : Senet_Mal_Alis_Faturası_Odeme : Senet_Toptan_Satis_Faturasi_Tahsilat : Senet_Perakende_Satis_Faturasi_Tahsilat : Senet_Mal_Alis_Iade_Faturasi_Tahsilat : Senet_Toptan_Satis_Iade_Faturasi_Odeme : Senet_Perakende_Satis_Iade_Faturasi_Odeme : Alim_Fatura_Hareket : Alim_Iade_Hareket : Mal_Alim_Hareket : Mal_Iade_Hareket : Satis_Fatura_Hareket : Satis_Iade_Hareket : MALALIMIOP : MALSATISOP : SATISIADEOP : IADESATISOP : ALIS_FATURA : FATURA : Cek : Senet : AKCEKI : ALINAN_SENET : IADE_CEKI : IADE_SENEDI : ODEME_CEKI : ODEME_SENEDI : SATINALMA_CEKI : SATINALMA_SENEDI : TAHSILAT_CEKI : TAHSILAT_SENEDI : End Enum
     ''' <summary>
-    ''' Values run from 0 to 7.
+    ''' The invoice kinds run from 0 to 7; the delivery-note kinds and the other documents follow, and
+    ''' the members after NAKLIYE are other names of earlier ones.
     ''' </summary>
-    Public Enum Fatura_Tipi : Mal_Alis_Faturasi : Toptan_Satis_Faturasi : Perakende_satis_Faturasi : Alinan_Hizmet_Faturasi : Verilen_Hizmet_Faturasi : Mal_Alis_Iade_Faturasi : Toptan_Satis_Iade_Faturasi : Perakende_Satis_Iade_Faturasi : End Enum
+    Public Enum Fatura_Tipi : Mal_Alis_Faturasi : Toptan_Satis_Faturasi : Perakende_satis_Faturasi : Alinan_Hizmet_Faturasi : Verilen_Hizmet_Faturasi : Mal_Alis_Iade_Faturasi : Toptan_Satis_Iade_Faturasi : Perakende_Satis_Iade_Faturasi : Mal_Alis_Irsaliyesi : Toptan_Satis_Irsaliyesi : Perakende_satis_Irsaliyesi : Mal_Alis_Iade_Irsaliyesi : Toptan_Satis_Iade_Irsaliyesi : Perakende_Satis_Iade_Irsaliyesi : FARKLI_AMBARDAN_SATIS : FARKLI_AMBARA_ALIS : OZELLESTIRILMIS : NAKLIYE : ALIS = Mal_Alis_Faturasi : SATIS = Toptan_Satis_Faturasi : ALIS_IADE = Mal_Alis_Iade_Faturasi : SATIS_IADE = Toptan_Satis_Iade_Faturasi : Alis_Fatura = Mal_Alis_Faturasi : Satis_Fatura = Toptan_Satis_Faturasi : Alis_Iade_Fatura = Mal_Alis_Iade_Faturasi : Satis_Iade_Fatura = Toptan_Satis_Iade_Faturasi : Alis_Irsaliye = Mal_Alis_Irsaliyesi : Satis_Irsaliye = Toptan_Satis_Irsaliyesi : Alis_Iade_Irsaliye = Mal_Alis_Iade_Irsaliyesi : Satis_Iade_Irsaliye = Toptan_Satis_Iade_Irsaliyesi : End Enum
     Public Enum FATURA_ISLEM_EKLE_ISLEM_TIPI : KASA : BANKA : CEK : SENET : End Enum
-    Public Enum KDVDURUMU : DAHİL : HARİÇ : End Enum
-    Public Enum ISKONTODURUMU : YUZDE : TUTAR : End Enum
+    Public Enum KDVDURUMU : DAHİL : HARİÇ : KDV_Dahil = DAHİL : KDV_Haric = HARİÇ : KDVDAHI = DAHİL : KdvHaricUygula = HARİÇ : End Enum
+    Public Enum ISKONTODURUMU : YUZDE : TUTAR : Iskontolu = YUZDE : Iskontosuz = TUTAR : End Enum
 
 
 End Class

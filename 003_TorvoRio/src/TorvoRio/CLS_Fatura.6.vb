@@ -19,7 +19,7 @@ Partial Public Class Cls_Fatura
 
         ' This sets the shared dpd before the branch so each case can read it into its local copy.
         ' It runs even when x matches neither case, and then nothing else in the method runs.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(e, NodeService.SplitMenu(46091), NodeService.SplitMenu(59291))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(e, NodeService.SplitMenu(46091), NodeService.SplitMenu(59291))
 
         Select Case x
             Case Fatura_Hareket_Tipi.ALIS_FATURA
@@ -33,7 +33,7 @@ Partial Public Class Cls_Fatura
                 Dim mtarih As DateTime = BitmapEditor.SplitMenu()
                 Dim aciklama As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(mtarih))
                 Dim tarih As DateTime = BitmapEditor.SplitMenu()
-                SelectionLoader.SplitMenu(label, text, CType(imageIndex, Class_KayitGoster.ISLEM_BILGI_ID), CType(selectedImageIndex, SelectionLoader.ViewSerializer), dpd, aciklama, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(tarih)))
+                SelectionLoader.IslemKaydet(label, text, CType(imageIndex, Class_KayitGoster.ISLEM_BILGI_ID), CType(selectedImageIndex, SelectionLoader.ViewSerializer), dpd, aciklama, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(tarih)))
                 y = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(231166), DeviceResolver.SplitMenu(m), NodeService.SplitMenu(2067)))
                 ' The last argument is a Boolean taken from a comparison with zero. y is read
                 ' three times on this line and the next, each time with different keys through the
@@ -60,7 +60,7 @@ Partial Public Class Cls_Fatura
                 Dim mtarih2 As DateTime = BitmapEditor.SplitMenu()
                 Dim aciklama2 As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(mtarih2))
                 Dim dateTime2 As DateTime = BitmapEditor.SplitMenu()
-                SelectionLoader.SplitMenu(label2, text2, CType(imageIndex2, Class_KayitGoster.ISLEM_BILGI_ID), CType(selectedImageIndex2, SelectionLoader.ViewSerializer), dpd2, aciklama2, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(dateTime2)))
+                SelectionLoader.IslemKaydet(label2, text2, CType(imageIndex2, Class_KayitGoster.ISLEM_BILGI_ID), CType(selectedImageIndex2, SelectionLoader.ViewSerializer), dpd2, aciklama2, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(dateTime2)))
                 ' Unlike the purchase path, this branch loads m's data with a different key and
                 ' fills dok, not doi. doi is left untouched here.
                 y = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(232579), DeviceResolver.SplitMenu(m), NodeService.SplitMenu(2067)))

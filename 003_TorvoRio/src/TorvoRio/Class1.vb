@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Imports DC
 Imports ElleFen
 Namespace TorvoRio
-Public Class Class1
+Partial Public Class Class1
     Private registryAnahtari As Microsoft.Win32.RegistryKey
     Private bayrakBir As Boolean
     Private bayrakIki As Boolean
@@ -532,6 +532,64 @@ Public Class Class1
 
     End Function
 
+
+    ''' <summary>
+    ''' One tick of the splash BASLA: its progress bar moves one step, and once the bar is full
+    ''' YUKLE opens the next window.
+    ''' </summary>
+    Public Sub ACIKFIRMALAR()
+        With My.Forms.BASLA
+            If .ProgressBar1.Value < .ProgressBar1.Maximum Then
+                .ProgressBar1.PerformStep()
+            Else
+                .YUKLE()
+            End If
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' The stored form of a text such as a licence: its UTF-8 bytes in Base64, read back by SifreCoz.
+    ''' </summary>
+    Public Function Sifrele(ByVal METIN As String) As String
+        Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(METIN))
+    End Function
+
+    ''' <summary>
+    ''' Reads back a text that Sifrele stored. A database null gives an empty text.
+    ''' </summary>
+    Public Function SifreCoz(ByVal SIFRELI As Object) As String
+        Return System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(Convert.ToString(SIFRELI)))
+    End Function
+
+    ''' <summary>
+    ''' Turns an amount as the user types it ("1.234,56", "1234,56" or "1234.56") into a SQL
+    ''' numeric literal ("1234.56").
+    ''' </summary>
+    Public Function SAYI_DUZELT(ByVal SAYI As String) As String
+        Dim METIN As String = Replace(Replace(Trim(SAYI), "_", ""), " ", "")
+        If InStr(METIN, ",") > 0 Then METIN = Replace(Replace(METIN, ".", ""), ",", ".")
+        Return Decimal.Parse(METIN, CultureInfo.InvariantCulture).ToString(CultureInfo.InvariantCulture)
+    End Function
+
+    Public Function DATASET_DOLDUR(ByVal SORGU As String) As DataSet
+        Return SorguDataSet(SORGU)
+    End Function
+
+    ''' <summary>
+    ''' Fills LISTE with the lines of the file DOSYA.
+    ''' </summary>
+    Public Function DosyadanOku(ByVal DOSYA As String, ByVal LISTE As ListBox) As Boolean
+        LISTE.Items.AddRange(System.IO.File.ReadAllLines(DOSYA))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Writes the items of LISTE to the file DOSYA, one a line.
+    ''' </summary>
+    Public Function DosyayaYaz(ByVal DOSYA As String, ByVal LISTE As ListBox) As Boolean
+        System.IO.File.WriteAllLines(DOSYA, LISTE.Items.Cast(Of Object).Select(Function(SATIR) CStr(SATIR)).ToArray())
+        Return True
+    End Function
 
 
     Public Enum FORMATLAMATIPI

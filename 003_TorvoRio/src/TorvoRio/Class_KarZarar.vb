@@ -2,7 +2,7 @@ Imports ElleFen
 
 Namespace TorvoRio
 Partial Public Class Class_KarZarar
-    Dim Class1 As New Class1
+    Dim nextVersion As New Class1
     Dim ak As Integer = IconSet.SplitMenu(46956)
     Dim inc As Integer = IconSet.SplitMenu(46960)
 

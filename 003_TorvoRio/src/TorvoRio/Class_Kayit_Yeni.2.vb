@@ -18,7 +18,7 @@ Partial Public Class Class_Kayit_Yeni
                     Dim result As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(134569), IconSet.SplitMenu(53308), FormCollectionPartitionSettings.nextVersion)
                     ' The refresh sits inside the showMessage check, so a success with showMessage
                     ' False leaves the selection view as it was.
-                    Call SelectionLoader.ResolveMenu()
+                    Call SelectionLoader.TahsilatMod()
                 End If
             End If
         Else

@@ -1,4 +1,38 @@
+Imports FirebirdSql.Data.FirebirdClient
+
 Namespace TorvoRio
-Public Class Class_KullaniciYetki
+''' <summary>
+''' The signed-in user's rights, one flag per right, named as the check boxes of
+''' KULLANICI_HESAPLARI. A flag stays False until YETKILERI_YUKLE finds it set for the user.
+''' </summary>
+Partial Public Class Class_KullaniciYetki
+    Public STOK_EKRANI As Boolean
+    Public CARI_EKRANI As Boolean
+    Public KASA_EKRANI As Boolean
+    Public BANKA_EKRANI As Boolean
+    Public CEK_SENET_EKRANI As Boolean
+    Public FATURA_EKRANI As Boolean
+    Public FATURA_ISLEM As Boolean
+    Public IRSALIYE_EKRANI As Boolean
+    Public RAPOR_GORME As Boolean
+    Public GIDERLER_EKRANI As Boolean
+    Public GIDERLER_ISLEM As Boolean
+
+    ''' <summary>
+    ''' Reads the user's row of KULLANICILAR and sets every flag whose name is one of its columns.
+    ''' </summary>
+    Public Sub YETKILERI_YUKLE(ByVal KULLANICI As Long)
+        Dim KOMUT As New FbCommand("SELECT * FROM KULLANICILAR WHERE ID = @ID", ElleFen.Baglanti.SqlCon)
+        KOMUT.Parameters.AddWithValue("@ID", KULLANICI)
+        Dim TABLO As New DataTable
+        Dim ADAPTOR As New FbDataAdapter(KOMUT)
+        ADAPTOR.Fill(TABLO)
+        If TABLO.Rows.Count = 0 Then Exit Sub
+        For Each ALAN As Reflection.FieldInfo In Me.GetType().GetFields()
+            If TABLO.Columns.Contains(ALAN.Name) AndAlso Not IsDBNull(TABLO.Rows(0)(ALAN.Name)) Then
+                ALAN.SetValue(Me, CInt(TABLO.Rows(0)(ALAN.Name)) <> 0)
+            End If
+        Next
+    End Sub
 End Class
 End Namespace

@@ -66,24 +66,24 @@ Partial Public Class Class_Query
         If KUCUK_TUTAR > 0 And BUYUK_TUTAR > 0 Then
 
             If ALT_QUERY.Length > 0 Then
-                ALT_QUERY = String.Format(" ({0} and GIDER_HAREKET_TUTAR BETWEEN '{1}' and '{2}')", ALT_QUERY, nextVersion.Fix_Dot_Underline_Comma(KUCUK_TUTAR), nextVersion.Fix_Dot_Underline_Comma(BUYUK_TUTAR))
+                ALT_QUERY = String.Format(" ({0} and GIDER_HAREKET_TUTAR BETWEEN '{1}' and '{2}')", ALT_QUERY, nextVersion.SAYI_DUZELT(KUCUK_TUTAR), nextVersion.SAYI_DUZELT(BUYUK_TUTAR))
             Else
-                ALT_QUERY = String.Format(" (GIDER_HAREKET_TUTAR BETWEEN '{0}' and '{1}')", nextVersion.Fix_Dot_Underline_Comma(KUCUK_TUTAR), nextVersion.Fix_Dot_Underline_Comma(BUYUK_TUTAR))
+                ALT_QUERY = String.Format(" (GIDER_HAREKET_TUTAR BETWEEN '{0}' and '{1}')", nextVersion.SAYI_DUZELT(KUCUK_TUTAR), nextVersion.SAYI_DUZELT(BUYUK_TUTAR))
             End If
 
         ElseIf KUCUK_TUTAR = 0 And BUYUK_TUTAR > 0 Then
 
             If ALT_QUERY.Length > 0 Then
-                ALT_QUERY = String.Format(" ({0} and GIDER_HAREKET_TUTAR <= '{1}')", ALT_QUERY, nextVersion.Fix_Dot_Underline_Comma(BUYUK_TUTAR))
+                ALT_QUERY = String.Format(" ({0} and GIDER_HAREKET_TUTAR <= '{1}')", ALT_QUERY, nextVersion.SAYI_DUZELT(BUYUK_TUTAR))
             Else
-                ALT_QUERY = String.Format(" (GIDER_HAREKET_TUTAR <= '{0}')", nextVersion.Fix_Dot_Underline_Comma(BUYUK_TUTAR))
+                ALT_QUERY = String.Format(" (GIDER_HAREKET_TUTAR <= '{0}')", nextVersion.SAYI_DUZELT(BUYUK_TUTAR))
             End If
         ElseIf KUCUK_TUTAR > 0 And BUYUK_TUTAR = 0 Then
 
             If ALT_QUERY.Length > 0 Then
-                ALT_QUERY = String.Format(" ({0} and GIDER_HAREKET_TUTAR >= '{1}')", ALT_QUERY, nextVersion.Fix_Dot_Underline_Comma(KUCUK_TUTAR))
+                ALT_QUERY = String.Format(" ({0} and GIDER_HAREKET_TUTAR >= '{1}')", ALT_QUERY, nextVersion.SAYI_DUZELT(KUCUK_TUTAR))
             Else
-                ALT_QUERY = String.Format(" (GIDER_HAREKET_TUTAR >= '{0}')", nextVersion.Fix_Dot_Underline_Comma(KUCUK_TUTAR))
+                ALT_QUERY = String.Format(" (GIDER_HAREKET_TUTAR >= '{0}')", nextVersion.SAYI_DUZELT(KUCUK_TUTAR))
             End If
         End If
 

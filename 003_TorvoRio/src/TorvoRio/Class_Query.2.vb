@@ -1,7 +1,7 @@
 Namespace TorvoRio
 Partial Public Class Class_Query
 
-    Private nextVersion As Class1
+    Private nextVersion As New Class1
 
 #Region "STOK HAREKETLERİ RAPORLAR"
 

@@ -1,8 +1,8 @@
-Imports FirebirdSql.Data.FirebirdClient
+﻿Imports FirebirdSql.Data.FirebirdClient
 
 Namespace TorvoRio
 Public Class Class_SQL_Banka
-    Public SQL_CONNECTX As New FirebirdSql.Data.FirebirdClient.FbConnection(SQL_CONNECTION_STRING)
+    Public SQL_CONNECTX As New FirebirdSql.Data.FirebirdClient.FbConnection(ElleFen.SelectionLoader.userDataToken)
     Dim Firebird_ExecuteNonQueryX As FirebirdSql.Data.FirebirdClient.FbCommand
     Dim SDA As New FirebirdSql.Data.FirebirdClient.FbDataAdapter
     Dim DS As New DataSet
@@ -49,9 +49,9 @@ Public Class Class_SQL_Banka
         Get
             SQL_DATABASE_SOURCE_X("SELECT MAX(ID) FROM KASABANKA")
             If DS.Tables(0).Rows.Count = 0 OrElse IsDBNull(DS.Tables(0).Rows(0)(0)) Then
-                BANKA_KODU_URET = CL_SQL_HELPER.SQL_NUMERIC_INCREASER(0, 9)
+                BANKA_KODU_URET = CL_SQL_HELPER.SIRALI_KOD_NUMARA_URET(0, 9)
             Else
-                BANKA_KODU_URET = CL_SQL_HELPER.SQL_NUMERIC_INCREASER(DS.Tables(0).Rows(0)(0), 9)
+                BANKA_KODU_URET = CL_SQL_HELPER.SIRALI_KOD_NUMARA_URET(DS.Tables(0).Rows(0)(0), 9)
             End If
         End Get
     End Property
@@ -83,16 +83,16 @@ Public Class Class_SQL_Banka
                    SQL_METIN(ISLEM_NO) & "','" &
                    SQL_METIN(ISLEM_TURU) & "','" &
                    SQL_METIN(ACIKLAMA) & "','" &
-                   CL_SQL_HELPER.SQL_NUMERIC(GIREN) & "','" &
-                   CL_SQL_HELPER.SQL_NUMERIC(CIKAN) & "','" &
+                   CL_SQL_HELPER.SAYI_DUZELT(GIREN) & "','" &
+                   CL_SQL_HELPER.SAYI_DUZELT(CIKAN) & "','" &
                    BANKA_ID & "','" &
                    SQL_METIN(BANKA_KODU) & "','" &
                    SQL_METIN(BANKA_ADI) & "','" &
-                   GLOBAL_SUBENO & "','" &
-                   GLOBAL_KULLANICI_ADI & "','" &
-                   GLOBAL_ID & "','" &
-                   Convert.ToInt32(GLOBAL_DURUM) & "','" &
-                   GLOBAL_FIRMA_NO & "','" &
+                   ElleFen.SelectionLoader.dms & "','" &
+                   ElleFen.SelectionLoader.idCount & "','" &
+                   ElleFen.SelectionLoader.nextİd & "','" &
+                   Convert.ToInt32(ElleFen.SelectionLoader.dob) & "','" &
+                   ElleFen.SelectionLoader.dml & "','" &
                    CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" &
                    CType(SQL_DATE_FULL(Now), String) & "')"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -122,15 +122,15 @@ Public Class Class_SQL_Banka
                    SQL_METIN(ISLEM_NO) & "','" &
                    SQL_METIN(ISLEM_TURU) & "','" &
                    SQL_METIN(ACIKLAMA) & "','" &
-                   CL_SQL_HELPER.SQL_NUMERIC(GIREN) & "','" &
+                   CL_SQL_HELPER.SAYI_DUZELT(GIREN) & "','" &
                    BANKA_ID & "','" &
                    SQL_METIN(BANKA_KODU) & "','" &
                    SQL_METIN(BANKA_ADI) & "','" &
-                   GLOBAL_SUBENO & "','" &
-                   GLOBAL_KULLANICI_ADI & "','" &
-                   GLOBAL_ID & "','" &
-                   Convert.ToInt32(GLOBAL_DURUM) & "','" &
-                   GLOBAL_FIRMA_NO & "','" &
+                   ElleFen.SelectionLoader.dms & "','" &
+                   ElleFen.SelectionLoader.idCount & "','" &
+                   ElleFen.SelectionLoader.nextİd & "','" &
+                   Convert.ToInt32(ElleFen.SelectionLoader.dob) & "','" &
+                   ElleFen.SelectionLoader.dml & "','" &
                    CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" &
                    CType(SQL_DATE_FULL(Now), String) & "')"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -160,15 +160,15 @@ Public Class Class_SQL_Banka
                    SQL_METIN(ISLEM_NO) & "','" &
                    SQL_METIN(ISLEM_TURU) & "','" &
                    SQL_METIN(ACIKLAMA) & "','" &
-                   CL_SQL_HELPER.SQL_NUMERIC(CIKAN) & "','" &
+                   CL_SQL_HELPER.SAYI_DUZELT(CIKAN) & "','" &
                    BANKA_ID & "','" &
                    SQL_METIN(BANKA_KODU) & "','" &
                    SQL_METIN(BANKA_ADI) & "','" &
-                   GLOBAL_SUBENO & "','" &
-                   GLOBAL_KULLANICI_ADI & "','" &
-                   GLOBAL_ID & "','" &
-                   Convert.ToInt32(GLOBAL_DURUM) & "','" &
-                   GLOBAL_FIRMA_NO & "','" &
+                   ElleFen.SelectionLoader.dms & "','" &
+                   ElleFen.SelectionLoader.idCount & "','" &
+                   ElleFen.SelectionLoader.nextİd & "','" &
+                   Convert.ToInt32(ElleFen.SelectionLoader.dob) & "','" &
+                   ElleFen.SelectionLoader.dml & "','" &
                    CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" &
                    CType(SQL_DATE_FULL(Now), String) & "')"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -178,14 +178,14 @@ Public Class Class_SQL_Banka
         If ARTI = True Then
             Dim DATA As String
             DATA = "UPDATE KASABANKA SET " &
-                      "TOPLAM_CEKILEN=TOPLAM_CEKILEN+'" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "' " &
+                      "TOPLAM_CEKILEN=TOPLAM_CEKILEN+'" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "' " &
                       "WHERE " & SORGUKOLON & " " &
                       "= " & SORGU_ID
             SQL_DATABASE_SELECT_EXECUTER(DATA, False)
         Else
             Dim DATA As String
             DATA = "UPDATE KASABANKA SET " &
-                      "TOPLAM_CEKILEN=TOPLAM_CEKILEN-'" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "' " &
+                      "TOPLAM_CEKILEN=TOPLAM_CEKILEN-'" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "' " &
                       "WHERE " & SORGUKOLON & " " &
                       "= " & SORGU_ID
             SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -195,14 +195,14 @@ Public Class Class_SQL_Banka
         If ARTI = True Then
             Dim DATA As String
             DATA = "UPDATE KASABANKA SET " &
-                       "TOPLAM_YATIRILAN=TOPLAM_YATIRILAN+'" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "' " &
+                       "TOPLAM_YATIRILAN=TOPLAM_YATIRILAN+'" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "' " &
                       "WHERE " & SORGUKOLON & " " &
                       "= " & SORGU_ID
             SQL_DATABASE_SELECT_EXECUTER(DATA, False)
         Else
             Dim DATA As String
             DATA = "UPDATE KASABANKA SET " &
-                       "TOPLAM_YATIRILAN=TOPLAM_YATIRILAN-'" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "" & CL_SQL_HELPER.SQL_NUMERIC(TUTAR) & "' " &
+                       "TOPLAM_YATIRILAN=TOPLAM_YATIRILAN-'" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "" & CL_SQL_HELPER.SAYI_DUZELT(TUTAR) & "' " &
                       "WHERE " & SORGUKOLON & " " &
                       "= " & SORGU_ID
             SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -212,7 +212,7 @@ Public Class Class_SQL_Banka
         Dim DATA As String
 
         DATA = "DELETE FROM KASABANKA WHERE " &
-                   "ID='" & GLOBAL_FIRMA_NO & "' " &
+                   "ID='" & ElleFen.SelectionLoader.dml & "' " &
                    SORGUKOLON & " " &
                    "='" & SORGU_ID & "'"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -225,7 +225,7 @@ Public Class Class_SQL_Banka
         Dim DATA As String
 
         DATA = "DELETE FROM KASABANKA_HAREKET WHERE " &
-                   "ID='" & GLOBAL_FIRMA_NO & "' " &
+                   "ID='" & ElleFen.SelectionLoader.dml & "' " &
                    SORGUKOLON & " " &
                    "='" & SQL_METIN(SORGU_ID) & "'"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -273,15 +273,15 @@ Public Class Class_SQL_Banka
                    SQL_METIN(SUBE) & "','" &
                    SQL_METIN(TELEFON) & "','" &
                    SQL_METIN(ADRES) & "','" &
-                   GLOBAL_SUBENO & "','" &
+                   ElleFen.SelectionLoader.dms & "','" &
                    SQL_METIN(BANKA_NOT) & "','" &
                    Convert.ToInt32(DURUMU) & "','" &
-                   GLOBAL_KULLANICI_ADI & "','" &
+                   ElleFen.SelectionLoader.idCount & "','" &
                    CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" &
                    CType(SQL_DATE_FULL(Now), String) & "','" &
-                   GLOBAL_ID & "','" &
-                   Convert.ToInt32(GLOBAL_DURUM) & "','" &
-                   GLOBAL_FIRMA_NO & "')"
+                   ElleFen.SelectionLoader.nextİd & "','" &
+                   Convert.ToInt32(ElleFen.SelectionLoader.dob) & "','" &
+                   ElleFen.SelectionLoader.dml & "')"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
     End Sub
     Public Sub BANKA_KARTI_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String,
@@ -328,12 +328,12 @@ Public Class Class_SQL_Banka
             SetAdd = SetAdd & "BANKA_NOT='" & SQL_METIN(BANKA_NOT) & "' ,"
         End If
         SetAdd = SetAdd & "KULLANIMDA='" & Convert.ToInt32(DURUMU) & "' ,"
-        SetAdd = SetAdd & "KULLANICI_ADI='" & GLOBAL_KULLANICI_ADI & "' ,"
-        SetAdd = SetAdd & "ID='" & GLOBAL_ID & "' ,"
+        SetAdd = SetAdd & "KULLANICI_ADI='" & ElleFen.SelectionLoader.idCount & "' ,"
+        SetAdd = SetAdd & "ID='" & ElleFen.SelectionLoader.nextİd & "' ,"
         SetAdd = SetAdd & ""
         SetAdd = SetAdd & "" & CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" & CType(SQL_DATE_FULL(Now), String) & "' ,"
-        SetAdd = SetAdd & "SUBENO='" & GLOBAL_SUBENO & "' ,"
-        SetAdd = SetAdd & "WHERE ID='" & GLOBAL_FIRMA_NO & "' "
+        SetAdd = SetAdd & "SUBENO='" & ElleFen.SelectionLoader.dms & "' ,"
+        SetAdd = SetAdd & "WHERE ID='" & ElleFen.SelectionLoader.dml & "' "
         SetAdd = SetAdd & "AND " & SORGUKOLON & " " &
                   "='" & SORGU_ID & "'"
         SQL_DATABASE_SELECT_EXECUTER(SetAdd, False)
@@ -363,7 +363,7 @@ Public Class Class_SQL_Banka
             SetAdd = SetAdd & "ACILAMA='" & SQL_METIN(ACILAMA) & "' ,"
         End If
         If GIREN <> Nothing Then
-            SetAdd = SetAdd & "GIREN='" & CL_SQL_HELPER.SQL_NUMERIC(GIREN) & "' ,"
+            SetAdd = SetAdd & "GIREN='" & CL_SQL_HELPER.SAYI_DUZELT(GIREN) & "' ,"
         End If
         If BANKA_ID <> Nothing Then
             SetAdd = SetAdd & "BANKA_ID='" & BANKA_ID & "' ,"
@@ -374,12 +374,12 @@ Public Class Class_SQL_Banka
         If BANKA_ADI <> Nothing Then
             SetAdd = SetAdd & "BANKA_ADI='" & SQL_METIN(BANKA_ADI) & "' ,"
         End If
-        SetAdd = SetAdd & "KULLANICI_ADI='" & GLOBAL_KULLANICI_ADI & "' ,"
-        SetAdd = SetAdd & "ID='" & GLOBAL_ID & "' ,"
+        SetAdd = SetAdd & "KULLANICI_ADI='" & ElleFen.SelectionLoader.idCount & "' ,"
+        SetAdd = SetAdd & "ID='" & ElleFen.SelectionLoader.nextİd & "' ,"
         SetAdd = SetAdd & ""
         SetAdd = SetAdd & "" & CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" & CType(SQL_DATE_FULL(Now), String) & "' ,"
-        SetAdd = SetAdd & "SUBENO='" & GLOBAL_SUBENO & "' ,"
-        SetAdd = SetAdd & "WHERE ID='" & GLOBAL_FIRMA_NO & "' "
+        SetAdd = SetAdd & "SUBENO='" & ElleFen.SelectionLoader.dms & "' ,"
+        SetAdd = SetAdd & "WHERE ID='" & ElleFen.SelectionLoader.dml & "' "
         SetAdd = SetAdd & "AND " & SORGUKOLON & " " &
                   "='" & SORGU_ID & "'"
         SQL_DATABASE_SELECT_EXECUTER(SetAdd, False)
@@ -409,7 +409,7 @@ Public Class Class_SQL_Banka
             SetAdd = SetAdd & "ACILAMA='" & SQL_METIN(ACILAMA) & "' ,"
         End If
         If CIKAN <> Nothing Then
-            SetAdd = SetAdd & "CIKAN='" & CL_SQL_HELPER.SQL_NUMERIC(CIKAN) & "' ,"
+            SetAdd = SetAdd & "CIKAN='" & CL_SQL_HELPER.SAYI_DUZELT(CIKAN) & "' ,"
         End If
         If BANKA_ID <> Nothing Then
             SetAdd = SetAdd & "BANKA_ID='" & BANKA_ID & "' ,"
@@ -420,12 +420,12 @@ Public Class Class_SQL_Banka
         If BANKA_ADI <> Nothing Then
             SetAdd = SetAdd & "BANKA_ADI='" & SQL_METIN(BANKA_ADI) & "' ,"
         End If
-        SetAdd = SetAdd & "KULLANICI_ADI='" & GLOBAL_KULLANICI_ADI & "' ,"
-        SetAdd = SetAdd & "ID='" & GLOBAL_ID & "' ,"
+        SetAdd = SetAdd & "KULLANICI_ADI='" & ElleFen.SelectionLoader.idCount & "' ,"
+        SetAdd = SetAdd & "ID='" & ElleFen.SelectionLoader.nextİd & "' ,"
         SetAdd = SetAdd & ""
         SetAdd = SetAdd & "" & CType(SQL_DATE_NORMAL_WITHOUTMINUTE(Now), String) & "','" & CType(SQL_DATE_FULL(Now), String) & "' ,"
-        SetAdd = SetAdd & "SUBENO='" & GLOBAL_SUBENO & "' ,"
-        SetAdd = SetAdd & "WHERE ID='" & GLOBAL_FIRMA_NO & "' "
+        SetAdd = SetAdd & "SUBENO='" & ElleFen.SelectionLoader.dms & "' ,"
+        SetAdd = SetAdd & "WHERE ID='" & ElleFen.SelectionLoader.dml & "' "
         SetAdd = SetAdd & "AND " & SORGUKOLON & " " &
                   "='" & SORGU_ID & "'"
         SQL_DATABASE_SELECT_EXECUTER(SetAdd, False)

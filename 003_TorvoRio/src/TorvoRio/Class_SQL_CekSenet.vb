@@ -1,7 +1,7 @@
 Imports FirebirdSql.Data.FirebirdClient
 Namespace TorvoRio
 Public Class Class_SQL_CekSenet
-    Public SQL_CONNECTX As New FbConnection(My.Settings.dbBaglantiString)
+    Public SQL_CONNECTX As New FbConnection(ElleFen.SelectionLoader.userDataToken)
     Dim CMD As FbCommand
     Dim DA As New FbDataAdapter
     Dim DS As New DataSet
@@ -24,7 +24,9 @@ Public Class Class_SQL_CekSenet
         CIRO_EDILDI
         IPTAL_IADE_ALINDI
         CIRODAN_IADE_ALINDI
-
+        Kasa
+        Kasa_Girisi_Yapldi
+        Devir_Cari_Teslim
     End Enum
 
     Public ReadOnly Property CEK_SENET_ID_AL As Long
@@ -47,17 +49,17 @@ Public Class Class_SQL_CekSenet
 "@SENET_TURU", "'" & CEK_TURU & "'",
 "@VADE_GUN", "'" & GUN & "'",
 "@KESIDEYERI", "'" & KESIDEYERI & "'",
-"@TUTAR", "'" & SIFRE.şifrele(TUTAR) & "'",
-"@KULLANICI_ID", "'" & My.Settings.dms & "'",
+"@TUTAR", "'" & SIFRE.Sifrele(TUTAR) & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dms & "'",
 "@CARI_ID", "'" & CARI_ID & "'",
 "@CARI_KODU", "'" & CARI_KODU & "'",
 "@CARI_UNVANI", "'" & CARI_UNVANI & "'",
-"@FIRMA_ID", "'" & My.Settings.dml & "'",
-"@SUBE_ID", "'" & My.Settings.idCount & "'",
-"@DONEM_ID", "'" & Class_Main.SIRKET_AKTIF_DONEM_ID & "'",
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dml & "'",
+"@SUBE_ID", "'" & ElleFen.SelectionLoader.idCount & "'",
+"@DONEM_ID", "'" & ElleFen.OturumBilgileri.DonemID & "'",
 "@ETKINLIK_TARIHI", "'" & Format(BLK_TARIH, "dd.MM.yyyy") & "'",
 "@ETKINLIK_SAATI", "'" & Format(BLK_TARIH, "HH:mm:ss") & "'",
-"@ETKINLIK_NO", "'" & My.Settings.nextİd & "'"}
+"@ETKINLIK_NO", "'" & ElleFen.SelectionLoader.nextİd & "'"}
         DATABASE_INSERT(FIRMADEPO, SQLTABLE.CEK_SENET)
 
 
@@ -83,7 +85,7 @@ Public Class Class_SQL_CekSenet
 "@KEFIL_YETKILI", "'" & KEFIL_YETKILI & "'",
 "@KEFIL_TELEFON", "'" & KEFIL_TELEFON & "'",
 "@KEFIL_ADRES", "'" & KEFIL_ADRES & "'",
-"@FIRMA_ID", "'" & My.Settings.nextİd & "'"}
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.nextİd & "'"}
         DATABASE_INSERT(FIRMADEPO, SQLTABLE.CEK_SENET_EKBİLGİ)
 
 
@@ -94,14 +96,14 @@ Public Class Class_SQL_CekSenet
 "@ISLEM_TURU", "'" & ISLEM_TURU & "'",
 "@ISLEM_HAREKET_ID", "'" & ISLEM_HAREKET_ID & "'",
 "@ISLEM_HAREKET_ADI", "'" & ISLEM_HAREKET_ADI & "'",
-"@ISLEM_TUTAR", "'" & SIFRE.şifrele(ISLEM_TUTAR) & "'",
-"@KULLANICI_ID", "'" & My.Settings.dml & "'",
-"@FIRMA_ID", "'" & My.Settings.dms & "'",
-"@SUBE_ID", "'" & My.Settings.nextİd & "'",
-"@DONEM_ID", "'" & Class_Main.SIRKET_AKTIF_DONEM_ID & "'",
+"@ISLEM_TUTAR", "'" & SIFRE.Sifrele(ISLEM_TUTAR) & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dml & "'",
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dms & "'",
+"@SUBE_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
+"@DONEM_ID", "'" & ElleFen.OturumBilgileri.DonemID & "'",
 "@ETKINLIK_TARIHI", "'" & Format(BLK_TARIH, "dd.MM.yyyy") & "'",
 "@ETKINLIK_SAATI", "'" & Format(BLK_TARIH, "HH:mm:ss") & "'",
-"@ETKINLIK_NO", "'" & My.Settings.nextİd & "'"}
+"@ETKINLIK_NO", "'" & ElleFen.SelectionLoader.nextİd & "'"}
         DATABASE_INSERT(FIRMADEPO, SQLTABLE.CEK_SENET_ISLEM_HAREKET_STOK)
 
 
@@ -112,10 +114,10 @@ Public Class Class_SQL_CekSenet
 "@ISLEM_TURU", "'" & ISLEM_TURU & "'",
 "@ISLEM_HAREKET_ID", "'" & ISLEM_HAREKET_ID & "'",
 "@ISLEM_HAREKET_ADI", "'" & ISLEM_HAREKET_ADI & "'",
-"@ISLEM_TUTAR", "'" & SIFRE.şifrele(ISLEM_TUTAR) & "'",
-"@KULLANICI_ID", "'" & My.Settings.dml & "'",
-"@FIRMA_ID", "'" & My.Settings.dms & "'",
-"@SUBE_ID", "'" & My.Settings.nextİd & "'",
+"@ISLEM_TUTAR", "'" & SIFRE.Sifrele(ISLEM_TUTAR) & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dml & "'",
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dms & "'",
+"@SUBE_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@DONEM_ID", "'" & ID & "'"}
         DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_ISLEM_HAREKET_STOK)
 
@@ -131,17 +133,17 @@ Public Class Class_SQL_CekSenet
 "@SENET_TURU", "'" & SENET_TURU & "'",
 "@VADE_GUN", "'" & GUN & "'",
 "@KESIDEYERI", "'" & KESIDEYERI & "'",
-"@TUTAR", "'" & SIFRE.şifrele(TUTAR) & "'",
-"@KULLANICI_ID", "'" & My.Settings.dms & "'",
+"@TUTAR", "'" & SIFRE.Sifrele(TUTAR) & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dms & "'",
 "@CARI_ID", "'" & CARI_ID & "'",
 "@CARI_KODU", "'" & CARI_KODU & "'",
 "@CARI_UNVANI", "'" & CARI_UNVANI & "'",
-"@FIRMA_ID", "'" & My.Settings.dml & "'",
-"@SUBE_ID", "'" & My.Settings.idCount & "'",
-"@DONEM_ID", "'" & Class_Main.SIRKET_AKTIF_DONEM_ID & "'",
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dml & "'",
+"@SUBE_ID", "'" & ElleFen.SelectionLoader.idCount & "'",
+"@DONEM_ID", "'" & ElleFen.OturumBilgileri.DonemID & "'",
 "@ETKINLIK_TARIHI", "'" & Format(BLK_TARIH, "dd.MM.yyyy") & "'",
 "@ETKINLIK_SAATI", "'" & Format(BLK_TARIH, "HH:mm:ss") & "'",
-"@ETKINLIK_NO", "'" & My.Settings.nextİd & "'"}
+"@ETKINLIK_NO", "'" & ElleFen.SelectionLoader.nextİd & "'"}
         DATABASE_INSERT(FIRMADEPO, SQLTABLE.SENET)
 
     End Sub
@@ -149,37 +151,37 @@ Public Class Class_SQL_CekSenet
         Select Case DURUM
             Case CEK_SENET_DURUMU.TAHSIL_EDILDI
                 Dim FIRMADEPO() As String = {"@DURUMU", "'" & "ÇEKİLDİ" & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
                 DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_DURUM_ISLEMI)
             Case CEK_SENET_DURUMU.ODENDI
                 Dim FIRMADEPO() As String = {"@DURUMU", "'" & "ÖDENDİ" & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
                 DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_DURUM_ISLEMI)
             Case CEK_SENET_DURUMU.IPTAL_IADE_EDILDI
                 Dim FIRMADEPO() As String = {"@DURUMU", "'" & "İPTAL EDİLDİ" & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
                 DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_DURUM_ISLEMI)
             Case CEK_SENET_DURUMU.CIRO_EDILDI
                 Dim FIRMADEPO() As String = {"@DURUMU", "'" & "CİROLANDI" & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
                 DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_DURUM_ISLEMI)
             Case CEK_SENET_DURUMU.IPTAL_IADE_ALINDI
                 Dim FIRMADEPO() As String = {"@DURUMU", "'" & "İPTAL İADE ALINDI" & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
                 DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_DURUM_ISLEMI)
             Case CEK_SENET_DURUMU.CIRODAN_IADE_ALINDI
                 Dim FIRMADEPO() As String = {"@DURUMU", "'" & "CİRODAN İADE ALINDI" & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
                 DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_DURUM_ISLEMI)
@@ -189,14 +191,14 @@ Public Class Class_SQL_CekSenet
 
     Sub CEK_SENET_SIL(SORGU_ID As Long, SORGUKOLON As String, SIL As Boolean)
 
-        Dim FIRMADEPO() As String = {"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+        Dim FIRMADEPO() As String = {"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
         DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_SİL)
 
     End Sub
     Sub CEK_SENET_DEVIRDEN_SIL(DEVREDILECEK_YIL As String)
-        STUB_DATABASE_UPDATE(CEK_SENET_SİL2, DEVREDILECEK_YIL, My.Settings.dml)
+        STUB_DATABASE_UPDATE(CEK_SENET_SİL2, DEVREDILECEK_YIL, ElleFen.SelectionLoader.dml)
     End Sub
     Sub CEK_SENET_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, Optional TARIH As String = Nothing, Optional ISLEM_NO As String = Nothing, Optional NUMARASI As String = Nothing, Optional VADE_TARIHI As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional DURUMU As String = Nothing, Optional GUN As Integer = Nothing, Optional KESIDEYERI As String = Nothing, Optional TUTAR As String = Nothing, Optional CARI_ID As Long = Nothing, Optional CARI_KODU As String = Nothing, Optional CARI_UNVANI As String = Nothing)
         Dim CMDUPDATE As String
@@ -209,15 +211,15 @@ Public Class Class_SQL_CekSenet
         If DURUMU <> Nothing Then CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE13 & "'" & DURUMU & "'" & CEK_SENET_GUNCELLE3
         If GUN > 0 Then CMDUPDATE = CMDUPDATE & TAB & "VADE_GUNU='" & GUN & "'" & CEK_SENET_GUNCELLE3
         If KESIDEYERI <> Nothing Then CMDUPDATE = CMDUPDATE & TAB & "KESIDEYERI='" & KESIDEYERI & "'" & CEK_SENET_GUNCELLE3
-        If TUTAR <> Nothing Then CMDUPDATE = CMDUPDATE & TAB & "TUTAR='" & SIFRE.şifrele(TUTAR) & "'" & CEK_SENET_GUNCELLE3
+        If TUTAR <> Nothing Then CMDUPDATE = CMDUPDATE & TAB & "TUTAR='" & SIFRE.Sifrele(TUTAR) & "'" & CEK_SENET_GUNCELLE3
         If CARI_ID > 0 Then CMDUPDATE = CMDUPDATE & TAB & "CARI_ID='" & CARI_ID & "'" & CEK_SENET_GUNCELLE3
         If CARI_KODU <> Nothing Then CMDUPDATE = CMDUPDATE & TAB & "CARI_KODU='" & CARI_KODU & "'" & CEK_SENET_GUNCELLE3
         If CARI_UNVANI <> Nothing Then CMDUPDATE = CMDUPDATE & TAB & "CARI_UNVANI='" & CARI_UNVANI & "'" & CEK_SENET_GUNCELLE3
-        CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE7 & My.Settings.dml & "'" & CEK_SENET_GUNCELLE8
-        CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE9 & My.Settings.idCount & "'" & CEK_SENET_GUNCELLE10
-        CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE11 & Class_Main.SIRKET_AKTIF_DONEM_ID & "'" & CEK_SENET_GUNCELLE12
+        CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE7 & ElleFen.SelectionLoader.dml & "'" & CEK_SENET_GUNCELLE8
+        CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE9 & ElleFen.SelectionLoader.idCount & "'" & CEK_SENET_GUNCELLE10
+        CMDUPDATE = CMDUPDATE & TAB & CEK_SENET_GUNCELLE11 & ElleFen.OturumBilgileri.DonemID & "'" & CEK_SENET_GUNCELLE12
         Dim FIRMADEPO1() As String = {"@CMDUPDATE", "'" & CMDUPDATE & "'",
-"@KULLANICI_ID", "'" & My.Settings.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
 "@ETKINLIK_NO", "'" & SORGUKOLON & "'",
 "@ID", "'" & SORGU_ID & "'"}
         DATABASE_UPDATE(FIRMADEPO1, SQLTABLE.DİNAMİK_KODDA_TABLO_DUZENLEME)

@@ -3,7 +3,7 @@ Imports ElleFen
 
 Namespace TorvoRio
 Public Class Class_SQL_Fatura
-    Public SQL_CONNECTX As New FbConnection(BAGLANTI_CUMLESI)
+    Public SQL_CONNECTX As New FbConnection(userDataToken)
     Dim yeniksorgu As FbCommand
     Dim da As FbDataAdapter = New FbDataAdapter
     Dim ds As New DataSet()
@@ -67,23 +67,23 @@ Public Class Class_SQL_Fatura
 
     Public ReadOnly Property MAL_ALIS_FATURA_NO_URET As String
         Get
-            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.MAL_ALIS_FATURASI)
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.FATURA___Mal_Alis_Faturasi_Ekle)
         End Get
     End Property
     Public ReadOnly Property PERAKENDE_SATIS_FATURA_NO_URET As String
         Get
-            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.PERAKENDE_SATIS_FATURASI)
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.FATURA___Perakende_Satis_Faturasi_Ekle)
         End Get
     End Property
 
     Public ReadOnly Property MAL_ALISIADE_FATURA_NO_URET As String
         Get
-            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.MAL_ALIS_IADE_FATURASI)
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.FATURA___IADE_Mal_Alis_Faturasi_Ekle)
         End Get
     End Property
     Public ReadOnly Property PERAKENDE_SATISIADE_FATURA_NO_URET As String
         Get
-            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.PERAKENDE_SATIS_IADE_FATURASI)
+            Return BELGE_NO_URET(Class_KayitGoster.ISLEM_BILGI_ID.FATURA___IADE_Perakende_Satis_Faturasi_Ekle)
         End Get
     End Property
 
@@ -589,5 +589,50 @@ Public Class Class_SQL_Fatura
             SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID), True)
 
     End Sub
+
+    ''' <summary>
+    ''' Runs one statement on this class's connection. With MESAJ a failure is shown to the user;
+    ''' without it the failure is passed on to the caller.
+    ''' </summary>
+    Sub SQL_KOMUT(ByVal KOMUT As String, Optional ByVal MESAJ As Boolean = False)
+        Try
+            SQL_DATABASE_SOURCE_X(KOMUT)
+        Catch ex As Exception
+            If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
+            If Not MESAJ Then Throw
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Function SQL_SORGU(ByVal SORGU As String) As DataSet
+        SQL_DATABASE_SOURCE_X(SORGU)
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' The last invoice that the user KULLANICI saved, 0 when there is none.
+    ''' </summary>
+    Function SON_ISLEM_ID_AL(ByVal KULLANICI As String) As Long
+        Using KOMUT As New FbCommand("SELECT MAX(FATURA_ID) FROM FATURA WHERE KULLANICI_ADI = @KULLANICI", SQL_CONNECTX)
+            KOMUT.Parameters.AddWithValue("@KULLANICI", KULLANICI)
+            SQL_CONNECTX.Open()
+            Try
+                Dim SONUC As Object = KOMUT.ExecuteScalar()
+                Return If(IsDBNull(SONUC), 0, CLng(SONUC))
+            Finally
+                SQL_CONNECTX.Close()
+            End Try
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The number after the last invoice number saved. As with the delivery notes, all kinds of
+    ''' invoice share one number series.
+    ''' </summary>
+    Private Function BELGE_NO_URET(ByVal ISLEM As Class_KayitGoster.ISLEM_BILGI_ID) As String
+        SQL_DATABASE_SOURCE_X("SELECT FIRST 1 FATURA_NO FROM FATURA ORDER BY FATURA_ID DESC")
+        If ds.Tables(0).Rows.Count = 0 Then Return islemlerkayit.SONRAKI_BELGE_NO(0, 1)
+        Return islemlerkayit.SONRAKI_BELGE_NO(CStr(ds.Tables(0).Rows(0).Item(0)), 1)
+    End Function
 End Class
 End Namespace

@@ -4,7 +4,7 @@ Imports FirebirdSql.Data.FirebirdClient
 Namespace TorvoRio
 Public Class Class_SQL_Irsaliye
 
-    Public SQL_CONNECTX As New FbConnection(MySqlConnection)
+    Public SQL_CONNECTX As New FbConnection(ElleFen.SelectionLoader.userDataToken)
     Dim SQL_COMMANDX As FbCommand
     Dim SQL_DATAADAPTER As New FbDataAdapter
     Dim SQL_DATASET As New DataSet
@@ -23,6 +23,8 @@ Public Class Class_SQL_Irsaliye
     End Sub
 
     Dim CLASS_X As New Class1
+    Dim Degerler As New Class1
+    Dim CLASS_SQL_ALTBUTTON_VERITABANI_X As New Class1
     Dim BELGE_NO1 As String = Degerler.BelgeNoYaz
     Dim BELGE_NO2 As String = Degerler.BelgeNoYaz
     Public ReadOnly Property IRSALIYE_ID_AL As Long

@@ -1,4 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
+﻿Imports FirebirdSql.Data.FirebirdClient
 Imports ElleFen
 
 Namespace TorvoRio
@@ -42,9 +42,9 @@ Public Class Class_SQL_Kasa
         Get
             SQL_DATABASE_SOURCE_X("Class1.vb")
             If DT.Tables(0).Rows.Count = 0 Then
-                Return CX.Selection_QUERY_VALUE(CStr(14), 1)
+                Return CX.SIRALI_KOD_NUMARA_URET(CStr(14), 1)
             Else
-                Return CX.Selection_QUERY_VALUE(CStr(DT.Tables(0).Rows(0).Item(0)), 1)
+                Return CX.SIRALI_KOD_NUMARA_URET(CStr(DT.Tables(0).Rows(0).Item(0)), 1)
             End If
         End Get
     End Property
@@ -62,9 +62,9 @@ Public Class Class_SQL_Kasa
         cmd(6) = "','"
         cmd(7) = SQL_METIN(ACIKLAMA)
         cmd(8) = "','"
-        cmd(9) = CX.Selection_QUERY_VALUE(GIREN)
+        cmd(9) = CX.SAYI_DUZELT(GIREN)
         cmd(10) = "','"
-        cmd(11) = CX.Selection_QUERY_VALUE(CIKAN)
+        cmd(11) = CX.SAYI_DUZELT(CIKAN)
         cmd(12) = "','"
         cmd(13) = CStr(KASA_ID)
         cmd(14) = "','"
@@ -102,7 +102,7 @@ Public Class Class_SQL_Kasa
         cmd(6) = "','"
         cmd(7) = SQL_METIN(ACIKLAMA)
         cmd(8) = "','"
-        cmd(9) = CX.Selection_QUERY_VALUE(GIREN)
+        cmd(9) = CX.SAYI_DUZELT(GIREN)
         cmd(10) = "','0','"
         cmd(11) = CStr(KASA_ID)
         cmd(12) = "','"
@@ -140,7 +140,7 @@ Public Class Class_SQL_Kasa
         cmd(6) = "','"
         cmd(7) = SQL_METIN(ACIKLAMA)
         cmd(8) = "','0','"
-        cmd(9) = CX.Selection_QUERY_VALUE(CIKAN)
+        cmd(9) = CX.SAYI_DUZELT(CIKAN)
         cmd(10) = "','"
         cmd(11) = CStr(KASA_ID)
         cmd(12) = "','"
@@ -172,9 +172,9 @@ Public Class Class_SQL_Kasa
                 Dim cmd(12) As String
 
                 cmd(0) = "UPDATE KASA SET GIREN = GIREN + "
-                cmd(1) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(1) = CX.SAYI_DUZELT(TUTAR)
                 cmd(2) = ",BAKIYE = BAKIYE + "
-                cmd(3) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(3) = CX.SAYI_DUZELT(TUTAR)
                 cmd(4) = " WHERE "
                 cmd(5) = SORGUKOLON
                 cmd(6) = " = "
@@ -183,9 +183,9 @@ Public Class Class_SQL_Kasa
             Case False
                 Dim cmd(12) As String
                 cmd(0) = "UPDATE KASA SET GIREN = GIREN - "
-                cmd(1) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(1) = CX.SAYI_DUZELT(TUTAR)
                 cmd(2) = ",BAKIYE = BAKIYE - "
-                cmd(3) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(3) = CX.SAYI_DUZELT(TUTAR)
                 cmd(4) = " WHERE "
                 cmd(5) = SORGUKOLON
                 cmd(6) = " = "
@@ -203,9 +203,9 @@ Public Class Class_SQL_Kasa
 
 
                 cmd(0) = "UPDATE KASA SET CIKAN = CIKAN + "
-                cmd(1) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(1) = CX.SAYI_DUZELT(TUTAR)
                 cmd(2) = ",BAKIYE = BAKIYE - "
-                cmd(3) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(3) = CX.SAYI_DUZELT(TUTAR)
                 cmd(4) = " WHERE "
                 cmd(5) = SORGUKOLON
                 cmd(6) = " = "
@@ -218,9 +218,9 @@ Public Class Class_SQL_Kasa
 
 
                 cmd(0) = "UPDATE KASA SET CIKAN = CIKAN - "
-                cmd(1) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(1) = CX.SAYI_DUZELT(TUTAR)
                 cmd(2) = ",BAKIYE = BAKIYE + "
-                cmd(3) = CX.Selection_QUERY_VALUE(TUTAR)
+                cmd(3) = CX.SAYI_DUZELT(TUTAR)
                 cmd(4) = " WHERE "
                 cmd(5) = SORGUKOLON
                 cmd(6) = " = "
@@ -338,7 +338,7 @@ Public Class Class_SQL_Kasa
             cmd = cmd & "ACIKLAMA = '" & SQL_METIN(ACIKLAMA) & "',"
         End If
         If GIREN <> Nothing Then
-            cmd = cmd & "GIREN = '" & CX.Selection_QUERY_VALUE(GIREN) & "',"
+            cmd = cmd & "GIREN = '" & CX.SAYI_DUZELT(GIREN) & "',"
         End If
         If KASA_ID <> 0 Then
             cmd = cmd & "KASA_ID = '" & CStr(KASA_ID) & "',"
@@ -376,7 +376,7 @@ Public Class Class_SQL_Kasa
             cmd = cmd & "ACIKLAMA = '" & SQL_METIN(ACIKLAMA) & "',"
         End If
         If CIKAN <> Nothing Then
-            cmd = cmd & "CIKAN = '" & CX.Selection_QUERY_VALUE(CIKAN) & "',"
+            cmd = cmd & "CIKAN = '" & CX.SAYI_DUZELT(CIKAN) & "',"
         End If
         If KASA_ID <> 0 Then
             cmd = cmd & "KASA_ID = '" & CStr(KASA_ID) & "',"

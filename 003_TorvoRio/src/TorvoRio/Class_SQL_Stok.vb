@@ -1,3 +1,5 @@
+Imports ElleFen
+
 Namespace TorvoRio
 Public Class Class_SQL_Stok
     Public SQL_CONNECTX As New FirebirdSql.Data.FirebirdClient.FbConnection(userDataToken)
@@ -38,9 +40,9 @@ Public Class Class_SQL_Stok
         Get
             SQL_DATABASE_SOURCE_X("SELECT MAX(ID) + 1 AS ID_URET FROM TIGER3STOK")
             If DS_X.Tables(0).Rows.Count = 0 Then
-                Return CStr(CLS.STOK_URET_KOD(1, 6))
+                Return CStr(CLS.SIRALI_KOD_NUMARA_URET(1, 6))
             Else
-                Return CStr(CLS.STOK_URET_KOD(CStr(DS_X.Tables(0).Rows(0).Item(0)), 6))
+                Return CStr(CLS.SIRALI_KOD_NUMARA_URET(CStr(DS_X.Tables(0).Rows(0).Item(0)), 6))
             End If
         End Get
     End Property
@@ -55,19 +57,19 @@ Public Class Class_SQL_Stok
         bildir(6) = "','"
         bildir(7) = ACIKLAMA
         bildir(8) = "','"
-        bildir(9) = CLS.VIRGUL_TER(GIRENMIKTAR)
+        bildir(9) = CLS.SAYI_DUZELT(GIRENMIKTAR)
         bildir(10) = "','"
-        bildir(11) = CLS.VIRGUL_TER(CIKAN_MIKTAR)
+        bildir(11) = CLS.SAYI_DUZELT(CIKAN_MIKTAR)
         bildir(12) = "','"
-        bildir(13) = CLS.VIRGUL_TER(ALIS_FIYATI)
+        bildir(13) = CLS.SAYI_DUZELT(ALIS_FIYATI)
         bildir(14) = "','"
-        bildir(15) = CLS.VIRGUL_TER(ALIS_ISKONTO)
+        bildir(15) = CLS.SAYI_DUZELT(ALIS_ISKONTO)
         bildir(16) = "','"
-        bildir(17) = CLS.VIRGUL_TER(TOPLAM_ALIS_TUTAR)
+        bildir(17) = CLS.SAYI_DUZELT(TOPLAM_ALIS_TUTAR)
         bildir(18) = "','"
         bildir(19) = ALIS_KDV
         bildir(20) = "','"
-        bildir(21) = CLS.VIRGUL_TER(ALIS_KDV_TUTAR)
+        bildir(21) = CLS.SAYI_DUZELT(ALIS_KDV_TUTAR)
         bildir(22) = "','"
         bildir(23) = dms
         bildir(24) = "','"
@@ -95,7 +97,7 @@ Public Class Class_SQL_Stok
         bildir(46) = "','"
         bildir(47) = nextİd
         bildir(48) = "')"
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
     Public Sub STOK_HAREKET_KAYIT_GIRIS_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEM_TURU As String, ByVal ACIKLAMA As String, ByVal GIRENMIKTAR As String, ByVal ALIS_FIYATI As String, ByVal ALIS_ISKONTO As String, ByVal TOPLAM_ALIS_TUTAR As String, ByVal ALIS_KDV As String, ByVal ALIS_KDV_TUTAR As String, ByVal STOK_ID As Integer, ByVal STOK_KODU As String, ByVal STOK_ADI As String, ByVal STOK_GRUP As String, Optional ByVal FIYAT_TIPI As Integer = 0, Optional ByVal IADE As Boolean = False)
         Dim bildir(46) As String
@@ -108,17 +110,17 @@ Public Class Class_SQL_Stok
         bildir(6) = "','"
         bildir(7) = ACIKLAMA
         bildir(8) = "','"
-        bildir(9) = CLS.VIRGUL_TER(GIRENMIKTAR)
+        bildir(9) = CLS.SAYI_DUZELT(GIRENMIKTAR)
         bildir(10) = "','"
-        bildir(11) = CLS.VIRGUL_TER(ALIS_FIYATI)
+        bildir(11) = CLS.SAYI_DUZELT(ALIS_FIYATI)
         bildir(12) = "','"
-        bildir(13) = CLS.VIRGUL_TER(ALIS_ISKONTO)
+        bildir(13) = CLS.SAYI_DUZELT(ALIS_ISKONTO)
         bildir(14) = "','"
-        bildir(15) = CLS.VIRGUL_TER(TOPLAM_ALIS_TUTAR)
+        bildir(15) = CLS.SAYI_DUZELT(TOPLAM_ALIS_TUTAR)
         bildir(16) = "','"
         bildir(17) = ALIS_KDV
         bildir(18) = "','"
-        bildir(19) = CLS.VIRGUL_TER(ALIS_KDV_TUTAR)
+        bildir(19) = CLS.SAYI_DUZELT(ALIS_KDV_TUTAR)
         bildir(20) = "','"
         bildir(21) = dms
         bildir(22) = "','"
@@ -146,7 +148,7 @@ Public Class Class_SQL_Stok
         bildir(44) = "','"
         bildir(45) = nextİd
         bildir(46) = "')"
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
     Public Sub STOK_HAREKET_KAYIT_CIKIS_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEM_TURU As String, ByVal ACIKLAMA As String, ByVal CIKANMIKTAR As String, ByVal SATIS_FIYATI As String, ByVal SATIS_ISKONTO As String, ByVal TOPLAM_SATIS_TUTAR As String, ByVal SATIS_KDV As String, ByVal SATIS_KDV_TUTAR As String, ByVal STOK_ID As Integer, ByVal STOK_KODU As String, ByVal STOK_ADI As String, ByVal STOK_GRUP As String, Optional ByVal FIYAT_TIPI As Integer = 0, Optional ByVal IADE As Boolean = False)
         Dim bildir(46) As String
@@ -159,17 +161,17 @@ Public Class Class_SQL_Stok
         bildir(6) = "','"
         bildir(7) = ACIKLAMA
         bildir(8) = "','"
-        bildir(9) = CLS.VIRGUL_TER(CIKANMIKTAR)
+        bildir(9) = CLS.SAYI_DUZELT(CIKANMIKTAR)
         bildir(10) = "','"
-        bildir(11) = CLS.VIRGUL_TER(SATIS_FIYATI)
+        bildir(11) = CLS.SAYI_DUZELT(SATIS_FIYATI)
         bildir(12) = "','"
-        bildir(13) = CLS.VIRGUL_TER(SATIS_ISKONTO)
+        bildir(13) = CLS.SAYI_DUZELT(SATIS_ISKONTO)
         bildir(14) = "','"
-        bildir(15) = CLS.VIRGUL_TER(TOPLAM_SATIS_TUTAR)
+        bildir(15) = CLS.SAYI_DUZELT(TOPLAM_SATIS_TUTAR)
         bildir(16) = "','"
         bildir(17) = SATIS_KDV
         bildir(18) = "','"
-        bildir(19) = CLS.VIRGUL_TER(SATIS_KDV_TUTAR)
+        bildir(19) = CLS.SAYI_DUZELT(SATIS_KDV_TUTAR)
         bildir(20) = "','"
         bildir(21) = dms
         bildir(22) = "','"
@@ -197,7 +199,7 @@ Public Class Class_SQL_Stok
         bildir(44) = "','"
         bildir(45) = nextİd
         bildir(46) = "')"
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
 
     Public Sub STOK_KARTI_GIREN_MIKTAR_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, ByVal MIKTAR As String, ByVal ARTI As Boolean)
@@ -205,25 +207,25 @@ Public Class Class_SQL_Stok
             Case True
                 Dim bildir(7) As String
                 bildir(0) = "UPDATE TIGER3STOK SET MIKTAR = MIKTAR + "
-                bildir(1) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(1) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(2) = ", GIREN = GIREN + "
-                bildir(3) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(3) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(4) = " WHERE "
                 bildir(5) = SORGUKOLON
                 bildir(6) = " = "
                 bildir(7) = CStr(SORGU_ID)
-                ACTION__(String.Concat(bildir) & "", False)
+                SorguCalistir(String.Concat(bildir) & "", False)
             Case Else
                 Dim bildir(7) As String
                 bildir(0) = "UPDATE TIGER3STOK SET MIKTAR = MIKTAR - "
-                bildir(1) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(1) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(2) = ", GIREN = GIREN - "
-                bildir(3) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(3) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(4) = " WHERE "
                 bildir(5) = SORGUKOLON
                 bildir(6) = " = "
                 bildir(7) = CStr(SORGU_ID)
-                ACTION__(String.Concat(bildir) & "", False)
+                SorguCalistir(String.Concat(bildir) & "", False)
         End Select
     End Sub
     Public Sub STOK_KARTI_CIKAN_MIKTAR_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, ByVal MIKTAR As String, ByVal ARTI As Boolean)
@@ -231,25 +233,25 @@ Public Class Class_SQL_Stok
             Case True
                 Dim bildir(7) As String
                 bildir(0) = "UPDATE TIGER3STOK SET MIKTAR = MIKTAR - "
-                bildir(1) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(1) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(2) = ", CIKAN = CIKAN + "
-                bildir(3) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(3) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(4) = " WHERE "
                 bildir(5) = SORGUKOLON
                 bildir(6) = " = "
                 bildir(7) = CStr(SORGU_ID)
-                ACTION__(String.Concat(bildir) & "", False)
+                SorguCalistir(String.Concat(bildir) & "", False)
             Case Else
                 Dim bildir(7) As String
                 bildir(0) = "UPDATE TIGER3STOK SET MIKTAR = MIKTAR + "
-                bildir(1) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(1) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(2) = ", CIKAN = CIKAN - "
-                bildir(3) = CLS.VIRGUL_TER(MIKTAR)
+                bildir(3) = CLS.SAYI_DUZELT(MIKTAR)
                 bildir(4) = " WHERE "
                 bildir(5) = SORGUKOLON
                 bildir(6) = " = "
                 bildir(7) = CStr(SORGU_ID)
-                ACTION__(String.Concat(bildir) & "", False)
+                SorguCalistir(String.Concat(bildir) & "", False)
         End Select
     End Sub
     Public Sub STOK_KARTI_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
@@ -260,10 +262,10 @@ Public Class Class_SQL_Stok
         bildir(3) = SORGUKOLON
         bildir(4) = " = "
         bildir(5) = CStr(SORGU_ID)
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
     Public Sub STOK_KARTI_DEVIRDEN_SIL(ByVal DEVREDILECEK_YIL As String)
-        ACTION__("DELETE FROM TIGER3STOK WHERE YIL = '" & DEVREDILECEK_YIL & "'", True)
+        SorguCalistir("DELETE FROM TIGER3STOK WHERE YIL = '" & DEVREDILECEK_YIL & "'", True)
     End Sub
     Public Sub STOK_HAREKET_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
         Dim bildir(5) As String
@@ -273,16 +275,16 @@ Public Class Class_SQL_Stok
         bildir(3) = SORGUKOLON
         bildir(4) = " = "
         bildir(5) = CStr(SORGU_ID)
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
     Public Sub STOK_HAREKET_SIL_DELETE(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String)
-        ACTION__("DELETE FROM TIGER3STOKHAREKET WHERE " & SORGU_KOLON & " = " & SORGU_ID, True)
+        SorguCalistir("DELETE FROM TIGER3STOKHAREKET WHERE " & SORGU_KOLON & " = " & SORGU_ID, True)
     End Sub
     Public Sub STOK_HAREKET_ISLEM_IPTAL(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String)
-        ACTION__("DELETE FROM TIGER3STOKHAREKET WHERE " & SORGU_KOLON & " = " & SORGU_ID, True)
+        SorguCalistir("DELETE FROM TIGER3STOKHAREKET WHERE " & SORGU_KOLON & " = " & SORGU_ID, True)
     End Sub
     Public Sub STOK_HAREKET_DEVIRDEN_SIL(ByVal DEVREDILECEK_YIL As String)
-        ACTION__("DELETE FROM TIGER3STOKHAREKET WHERE YIL = '" & DEVREDILECEK_YIL & "'", True)
+        SorguCalistir("DELETE FROM TIGER3STOKHAREKET WHERE YIL = '" & DEVREDILECEK_YIL & "'", True)
     End Sub
     Public Sub STOK_KARTI_EK_BILGI_EKLE(ByVal STOK_KART_ID As Long, ByVal STOK_KART_ACIKLAMA As String, ByVal STOK_KART_OZELLIK As String, ByVal STOK_KART_RESIM As String)
         Dim bildir(10) As String
@@ -297,10 +299,10 @@ Public Class Class_SQL_Stok
         bildir(8) = "','"
         bildir(9) = nextİd
         bildir(10) = "')"
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
     Public Sub STOK_KARTI_EK_BILGI_SIL(ByVal SORGU_ID As Long)
-        ACTION__("DELETE FROM TIGER3STOKEKBILGI WHERE ID = " & SORGU_ID, True)
+        SorguCalistir("DELETE FROM TIGER3STOKEKBILGI WHERE ID = " & SORGU_ID, True)
     End Sub
     Public Sub STOK_KARTI_EK_BILGI_GUNCELLE(ByVal STOK_KART_ID As Long, ByVal STOK_KART_ACIKLAMA As String, ByVal STOK_KART_OZELLIK As String, ByVal STOK_KART_RESIM As String)
         'GÜNCELLEME İLE İLGİLİ ***
@@ -315,7 +317,7 @@ Public Class Class_SQL_Stok
         bildir(7) = nextİd
         bildir(8) = "' WHERE ID = "
         bildir(9) = CStr(STOK_KART_ID)
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
     Public Sub STOK_KARTI_EKLE(ByVal KODU As String, ByVal BARKODU As String, ByVal ADI As String, ByVal TURU As String, ByVal GRUP As String, ByVal ALT_GRUP As String, ByVal BIRIM As String, ByVal ALT_BIRIM As String, ByVal BIRIMCARPAN As String, ByVal MIKTAR As String, ByVal KRITIKMIKTAR As String, ByVal URETICI As String, ByVal GARANTI As String, ByVal GARANTI_SURESI As String, ByVal KDV_YUZDE As Integer, ByVal ALIS_KDVSI As String, ByVal SATIS_KDVSI As String, ByVal ALIS_FIYATI As String, ByVal ALIS_FIYATI_2 As String, ByVal ALIS_FIYATI_3 As String, ByVal ALIS_FIYATI_4 As String, ByVal ALIS_FIYATI_5 As String, ByVal SATIS_FIYATI As String, ByVal SATIS_FIYATI_2 As String, ByVal SATIS_FIYATI_3 As String, ByVal SATIS_FIYATI_4 As String, ByVal SATIS_FIYATI_5 As String, ByVal STOK_DURUM As Boolean, ByVal STOK_NOT As String, ByVal ARA_GRUP As String)
         Dim bildir(74) As String
@@ -336,11 +338,11 @@ Public Class Class_SQL_Stok
         bildir(14) = "','"
         bildir(15) = ALT_BIRIM
         bildir(16) = "','"
-        bildir(17) = CLS.VIRGUL_TER(BIRIMCARPAN)
+        bildir(17) = CLS.SAYI_DUZELT(BIRIMCARPAN)
         bildir(18) = "','"
-        bildir(19) = CLS.VIRGUL_TER(MIKTAR)
+        bildir(19) = CLS.SAYI_DUZELT(MIKTAR)
         bildir(20) = "','"
-        bildir(21) = CLS.VIRGUL_TER(KRITIKMIKTAR)
+        bildir(21) = CLS.SAYI_DUZELT(KRITIKMIKTAR)
         bildir(22) = "','"
         bildir(23) = URETICI
         bildir(24) = "','"
@@ -354,25 +356,25 @@ Public Class Class_SQL_Stok
         bildir(32) = "','"
         bildir(33) = SATIS_KDVSI
         bildir(34) = "','"
-        bildir(35) = CLS.VIRGUL_TER(ALIS_FIYATI)
+        bildir(35) = CLS.SAYI_DUZELT(ALIS_FIYATI)
         bildir(36) = "','"
-        bildir(37) = CLS.VIRGUL_TER(ALIS_FIYATI_2)
+        bildir(37) = CLS.SAYI_DUZELT(ALIS_FIYATI_2)
         bildir(38) = "','"
-        bildir(39) = CLS.VIRGUL_TER(ALIS_FIYATI_3)
+        bildir(39) = CLS.SAYI_DUZELT(ALIS_FIYATI_3)
         bildir(40) = "','"
-        bildir(41) = CLS.VIRGUL_TER(ALIS_FIYATI_4)
+        bildir(41) = CLS.SAYI_DUZELT(ALIS_FIYATI_4)
         bildir(42) = "','"
-        bildir(43) = CLS.VIRGUL_TER(ALIS_FIYATI_5)
+        bildir(43) = CLS.SAYI_DUZELT(ALIS_FIYATI_5)
         bildir(44) = "','"
-        bildir(45) = CLS.VIRGUL_TER(SATIS_FIYATI)
+        bildir(45) = CLS.SAYI_DUZELT(SATIS_FIYATI)
         bildir(46) = "','"
-        bildir(47) = CLS.VIRGUL_TER(SATIS_FIYATI_2)
+        bildir(47) = CLS.SAYI_DUZELT(SATIS_FIYATI_2)
         bildir(48) = "','"
-        bildir(49) = CLS.VIRGUL_TER(SATIS_FIYATI_3)
+        bildir(49) = CLS.SAYI_DUZELT(SATIS_FIYATI_3)
         bildir(50) = "','"
-        bildir(51) = CLS.VIRGUL_TER(SATIS_FIYATI_4)
+        bildir(51) = CLS.SAYI_DUZELT(SATIS_FIYATI_4)
         bildir(52) = "','"
-        bildir(53) = CLS.VIRGUL_TER(SATIS_FIYATI_5)
+        bildir(53) = CLS.SAYI_DUZELT(SATIS_FIYATI_5)
         bildir(54) = "','"
         bildir(55) = CStr(Evet_Hayir(STOK_DURUM))
         bildir(56) = "','"
@@ -394,7 +396,7 @@ Public Class Class_SQL_Stok
         bildir(72) = "','"
         bildir(73) = nextİd
         bildir(74) = "')"
-        ACTION__(String.Concat(bildir), False)
+        SorguCalistir(String.Concat(bildir), False)
     End Sub
 
     Public Sub STOK_KARTI_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, Optional ByVal KODU As String = Nothing, Optional ByVal BARKODU As String = Nothing, Optional ByVal ADI As String = Nothing, Optional ByVal TURU As String = Nothing, Optional ByVal GRUP As String = Nothing, Optional ByVal ALT_GRUP As String = Nothing, Optional ByVal BIRIM As String = Nothing, Optional ByVal ALT_BIRIM As String = Nothing, Optional ByVal BIRIMCARPAN As String = Nothing, Optional ByVal KRITIKMIKTAR As String = Nothing, Optional ByVal URETICI As String = Nothing, Optional ByVal GARANTI As String = Nothing, Optional ByVal GARANTI_SURESI As String = Nothing, Optional ByVal KDV_YUZDE As Integer = 0, Optional ByVal ALIS_KDVSI As String = Nothing, Optional ByVal SATIS_KDVSI As String = Nothing, Optional ByVal ALIS_FIYATI As String = Nothing, Optional ByVal ALIS_FIYATI_2 As String = Nothing, Optional ByVal ALIS_FIYATI_3 As String = Nothing, Optional ByVal ALIS_FIYATI_4 As String = Nothing, Optional ByVal ALIS_FIYATI_5 As String = Nothing, Optional ByVal SATIS_FIYATI As String = Nothing, Optional ByVal SATIS_FIYATI_2 As String = Nothing, Optional ByVal SATIS_FIYATI_3 As String = Nothing, Optional ByVal SATIS_FIYATI_4 As String = Nothing, Optional ByVal SATIS_FIYATI_5 As String = Nothing, Optional ByVal STOK_DURUM As Boolean = True, Optional ByVal STOK_NOT As String = Nothing, Optional ByVal ARA_GRUP As String = Nothing)
@@ -409,24 +411,24 @@ Public Class Class_SQL_Stok
         If ALT_GRUP <> Nothing Then BILDIR = BILDIR & " ALT_GRUP = '" & ALT_GRUP & "',"
         If BIRIM <> Nothing Then BILDIR = BILDIR & " BIRIM = '" & BIRIM & "',"
         If ALT_BIRIM <> Nothing Then BILDIR = BILDIR & " ALT_BIRIM = '" & ALT_BIRIM & "',"
-        If BIRIMCARPAN <> Nothing Then BILDIR = BILDIR & " BIRIMCARPAN = '" & CLS.VIRGUL_TER(BIRIMCARPAN) & "',"
-        If KRITIKMIKTAR <> Nothing Then BILDIR = BILDIR & " KRITIKMIKTAR = '" & CLS.VIRGUL_TER(KRITIKMIKTAR) & "',"
+        If BIRIMCARPAN <> Nothing Then BILDIR = BILDIR & " BIRIMCARPAN = '" & CLS.SAYI_DUZELT(BIRIMCARPAN) & "',"
+        If KRITIKMIKTAR <> Nothing Then BILDIR = BILDIR & " KRITIKMIKTAR = '" & CLS.SAYI_DUZELT(KRITIKMIKTAR) & "',"
         If URETICI <> Nothing Then BILDIR = BILDIR & " URETICI = '" & URETICI & "',"
         If GARANTI <> Nothing Then BILDIR = BILDIR & " GARANTI = '" & GARANTI & "',"
         If GARANTI_SURESI <> Nothing Then BILDIR = BILDIR & " GARANTI_SURESI = '" & GARANTI_SURESI & "',"
         BILDIR = BILDIR & " KDV_YUZDE = '" & KDV_YUZDE & "',"
         If ALIS_KDVSI <> Nothing Then BILDIR = BILDIR & " ALIS_KDVSI = '" & ALIS_KDVSI & "',"
         If SATIS_KDVSI <> Nothing Then BILDIR = BILDIR & " SATIS_KDVSI = '" & SATIS_KDVSI & "',"
-        If ALIS_FIYATI <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI = '" & CLS.VIRGUL_TER(ALIS_FIYATI) & "',"
-        If ALIS_FIYATI_2 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_2 = '" & CLS.VIRGUL_TER(ALIS_FIYATI_2) & "',"
-        If ALIS_FIYATI_3 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_3 = '" & CLS.VIRGUL_TER(ALIS_FIYATI_3) & "',"
-        If ALIS_FIYATI_4 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_4 = '" & CLS.VIRGUL_TER(ALIS_FIYATI_4) & "',"
-        If ALIS_FIYATI_5 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_5 = '" & CLS.VIRGUL_TER(ALIS_FIYATI_5) & "',"
-        If SATIS_FIYATI <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI = '" & CLS.VIRGUL_TER(SATIS_FIYATI) & "',"
-        If SATIS_FIYATI_2 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_2 = '" & CLS.VIRGUL_TER(SATIS_FIYATI_2) & "',"
-        If SATIS_FIYATI_3 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_3 = '" & CLS.VIRGUL_TER(SATIS_FIYATI_3) & "',"
-        If SATIS_FIYATI_4 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_4 = '" & CLS.VIRGUL_TER(SATIS_FIYATI_4) & "',"
-        If SATIS_FIYATI_5 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_5 = '" & CLS.VIRGUL_TER(SATIS_FIYATI_5) & "',"
+        If ALIS_FIYATI <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI = '" & CLS.SAYI_DUZELT(ALIS_FIYATI) & "',"
+        If ALIS_FIYATI_2 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_2 = '" & CLS.SAYI_DUZELT(ALIS_FIYATI_2) & "',"
+        If ALIS_FIYATI_3 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_3 = '" & CLS.SAYI_DUZELT(ALIS_FIYATI_3) & "',"
+        If ALIS_FIYATI_4 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_4 = '" & CLS.SAYI_DUZELT(ALIS_FIYATI_4) & "',"
+        If ALIS_FIYATI_5 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_5 = '" & CLS.SAYI_DUZELT(ALIS_FIYATI_5) & "',"
+        If SATIS_FIYATI <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI = '" & CLS.SAYI_DUZELT(SATIS_FIYATI) & "',"
+        If SATIS_FIYATI_2 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_2 = '" & CLS.SAYI_DUZELT(SATIS_FIYATI_2) & "',"
+        If SATIS_FIYATI_3 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_3 = '" & CLS.SAYI_DUZELT(SATIS_FIYATI_3) & "',"
+        If SATIS_FIYATI_4 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_4 = '" & CLS.SAYI_DUZELT(SATIS_FIYATI_4) & "',"
+        If SATIS_FIYATI_5 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_5 = '" & CLS.SAYI_DUZELT(SATIS_FIYATI_5) & "',"
         BILDIR = BILDIR & " STOK_DURUM = '" & Evet_Hayir(STOK_DURUM) & "',"
         If STOK_NOT <> Nothing Then BILDIR = BILDIR & " STOK_NOT = '" & STOK_NOT & "',"
         If ARA_GRUP <> Nothing Then BILDIR = BILDIR & " ARA_GRUP = '" & ARA_GRUP & "',"
@@ -437,7 +439,7 @@ Public Class Class_SQL_Stok
         BILDIR = BILDIR & " SABIT = '" & dms & "',"
         BILDIR = BILDIR & " FIRMA_ID = '" & nextİd & "'"
         BILDIR = BILDIR & " WHERE " & SORGUKOLON & "='" & SORGU_ID & "'"
-        ACTION__(BILDIR, False)
+        SorguCalistir(BILDIR, False)
     End Sub
 
     Public Sub STOK_HAREKET_GIRIS_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, Optional ByVal TARIH As String = Nothing, Optional ByVal ISLEMNO As String = Nothing, Optional ByVal ISLEM_TURU As String = Nothing, Optional ByVal ACIKLAMA As String = Nothing, Optional ByVal GIRENMIKTAR As String = Nothing, Optional ByVal ALIS_FIYATI As String = Nothing, Optional ByVal ALIS_ISKONTO As String = Nothing, Optional ByVal TOPLAM_ALIS_TUTAR As String = Nothing, Optional ByVal ALIS_KDV As String = Nothing, Optional ByVal ALIS_KDV_TUTAR As String = Nothing, Optional ByVal STOK_ID As Long = 0, Optional ByVal STOK_KODU As String = Nothing, Optional ByVal STOK_ADI As String = Nothing, Optional ByVal STOK_GRUP As String = Nothing, Optional ByVal FIYAT_TIPI As Integer = 0, Optional ByVal IADE As Boolean = False)
@@ -447,12 +449,12 @@ Public Class Class_SQL_Stok
         If ISLEMNO <> Nothing Then BILDIR = BILDIR & " ISLEMNO = '" & ISLEMNO & "',"
         If ISLEM_TURU <> Nothing Then BILDIR = BILDIR & " ISLEM_TURU = '" & ISLEM_TURU & "',"
         If ACIKLAMA <> Nothing Then BILDIR = BILDIR & " ACIKLAMA = '" & ACIKLAMA & "',"
-        If GIRENMIKTAR <> Nothing Then BILDIR = BILDIR & " GIRENMIKTAR = '" & CLS.VIRGUL_TER(GIRENMIKTAR) & "',"
-        If ALIS_FIYATI <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI = '" & CLS.VIRGUL_TER(ALIS_FIYATI) & "',"
-        If ALIS_ISKONTO <> Nothing Then BILDIR = BILDIR & " ALIS_ISKONTO = '" & CLS.VIRGUL_TER(ALIS_ISKONTO) & "',"
-        If TOPLAM_ALIS_TUTAR <> Nothing Then BILDIR = BILDIR & " TOPLAM_ALIS_TUTAR = '" & CLS.VIRGUL_TER(TOPLAM_ALIS_TUTAR) & "',"
+        If GIRENMIKTAR <> Nothing Then BILDIR = BILDIR & " GIRENMIKTAR = '" & CLS.SAYI_DUZELT(GIRENMIKTAR) & "',"
+        If ALIS_FIYATI <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI = '" & CLS.SAYI_DUZELT(ALIS_FIYATI) & "',"
+        If ALIS_ISKONTO <> Nothing Then BILDIR = BILDIR & " ALIS_ISKONTO = '" & CLS.SAYI_DUZELT(ALIS_ISKONTO) & "',"
+        If TOPLAM_ALIS_TUTAR <> Nothing Then BILDIR = BILDIR & " TOPLAM_ALIS_TUTAR = '" & CLS.SAYI_DUZELT(TOPLAM_ALIS_TUTAR) & "',"
         If ALIS_KDV <> Nothing Then BILDIR = BILDIR & " ALIS_KDV = '" & ALIS_KDV & "',"
-        If ALIS_KDV_TUTAR <> Nothing Then BILDIR = BILDIR & " ALIS_KDV_TUTAR = '" & CLS.VIRGUL_TER(ALIS_KDV_TUTAR) & "',"
+        If ALIS_KDV_TUTAR <> Nothing Then BILDIR = BILDIR & " ALIS_KDV_TUTAR = '" & CLS.SAYI_DUZELT(ALIS_KDV_TUTAR) & "',"
         If STOK_ID <> 0 Then BILDIR = BILDIR & " STOK_ID = '" & STOK_ID & "',"
         If STOK_KODU <> Nothing Then BILDIR = BILDIR & " STOK_KODU = '" & STOK_KODU & "',"
         If STOK_ADI <> Nothing Then BILDIR = BILDIR & " STOK_ADI = '" & STOK_ADI & "',"
@@ -466,7 +468,7 @@ Public Class Class_SQL_Stok
         BILDIR = BILDIR & " SABIT = '" & dms & "',"
         BILDIR = BILDIR & " FIRMA_ID = '" & nextİd & "'"
         BILDIR = BILDIR & " WHERE " & SORGUKOLON & "='" & SORGU_ID & "'"
-        ACTION__(BILDIR, False)
+        SorguCalistir(BILDIR, False)
     End Sub
     Public Sub STOK_HAREKET_CIKIS_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, Optional ByVal TARIH As String = Nothing, Optional ByVal ISLEMNO As String = Nothing, Optional ByVal ISLEM_TURU As String = Nothing, Optional ByVal ACIKLAMA As String = Nothing, Optional ByVal CIKANMIKTAR As String = Nothing, Optional ByVal SATIS_FIYATI As String = Nothing, Optional ByVal SATIS_ISKONTO As String = Nothing, Optional ByVal TOPLAM_SATIS_TUTAR As String = Nothing, Optional ByVal SATIS_KDV As String = Nothing, Optional ByVal SATIS_KDV_TUTAR As String = Nothing, Optional ByVal STOK_ID As Long = 0, Optional ByVal STOK_KODU As String = Nothing, Optional ByVal STOK_ADI As String = Nothing, Optional ByVal STOK_GRUP As String = Nothing, Optional ByVal FIYAT_TIPI As Integer = 0, Optional ByVal IADE As Boolean = False)
         Dim BILDIR As String
@@ -475,12 +477,12 @@ Public Class Class_SQL_Stok
         If ISLEMNO <> Nothing Then BILDIR = BILDIR & " ISLEMNO = '" & ISLEMNO & "',"
         If ISLEM_TURU <> Nothing Then BILDIR = BILDIR & " ISLEM_TURU = '" & ISLEM_TURU & "',"
         If ACIKLAMA <> Nothing Then BILDIR = BILDIR & " ACIKLAMA = '" & ACIKLAMA & "',"
-        If CIKANMIKTAR <> Nothing Then BILDIR = BILDIR & " CIKANMIKTAR = '" & CLS.VIRGUL_TER(CIKANMIKTAR) & "',"
-        If SATIS_FIYATI <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI = '" & CLS.VIRGUL_TER(SATIS_FIYATI) & "',"
-        If SATIS_ISKONTO <> Nothing Then BILDIR = BILDIR & " SATIS_ISKONTO = '" & CLS.VIRGUL_TER(SATIS_ISKONTO) & "',"
-        If TOPLAM_SATIS_TUTAR <> Nothing Then BILDIR = BILDIR & " TOPLAM_SATIS_TUTAR = '" & CLS.VIRGUL_TER(TOPLAM_SATIS_TUTAR) & "',"
+        If CIKANMIKTAR <> Nothing Then BILDIR = BILDIR & " CIKANMIKTAR = '" & CLS.SAYI_DUZELT(CIKANMIKTAR) & "',"
+        If SATIS_FIYATI <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI = '" & CLS.SAYI_DUZELT(SATIS_FIYATI) & "',"
+        If SATIS_ISKONTO <> Nothing Then BILDIR = BILDIR & " SATIS_ISKONTO = '" & CLS.SAYI_DUZELT(SATIS_ISKONTO) & "',"
+        If TOPLAM_SATIS_TUTAR <> Nothing Then BILDIR = BILDIR & " TOPLAM_SATIS_TUTAR = '" & CLS.SAYI_DUZELT(TOPLAM_SATIS_TUTAR) & "',"
         If SATIS_KDV <> Nothing Then BILDIR = BILDIR & " SATIS_KDV = '" & SATIS_KDV & "',"
-        If SATIS_KDV_TUTAR <> Nothing Then BILDIR = BILDIR & " SATIS_KDV_TUTAR = '" & CLS.VIRGUL_TER(SATIS_KDV_TUTAR) & "',"
+        If SATIS_KDV_TUTAR <> Nothing Then BILDIR = BILDIR & " SATIS_KDV_TUTAR = '" & CLS.SAYI_DUZELT(SATIS_KDV_TUTAR) & "',"
         If STOK_ID <> 0 Then BILDIR = BILDIR & " STOK_ID = '" & STOK_ID & "',"
         If STOK_KODU <> Nothing Then BILDIR = BILDIR & " STOK_KODU = '" & STOK_KODU & "',"
         If STOK_ADI <> Nothing Then BILDIR = BILDIR & " STOK_ADI = '" & STOK_ADI & "',"
@@ -495,7 +497,7 @@ Public Class Class_SQL_Stok
         BILDIR = BILDIR & " SABIT = '" & dms & "',"
         BILDIR = BILDIR & " FIRMA_ID = '" & nextİd & "'"
         BILDIR = BILDIR & " WHERE " & SORGUKOLON & "='" & SORGU_ID & "'"
-        ACTION__(BILDIR, False)
+        SorguCalistir(BILDIR, False)
     End Sub
 
 End Class

@@ -1,11 +1,11 @@
-Namespace TorvoRio
+﻿Namespace TorvoRio
 Public Class Cls_Banka
     Private SINIF_NESNESI As New Class1
 
     Sub BANKA_KART_BILGILERI_GOSTER(ByVal BANKA_ID As Long, ByVal FORMU_AC As Boolean, ByVal BANKAKARTIGECISBUTTON As Boolean)
         Dim Ds_Banka As New DataSet
         ' BANKA_ID is a Long, so only a number can be concatenated into the SQL text.
-        Ds_Banka = DATASET_DOLDUR("SELECT * FROM BANKA WHERE ID=" & BANKA_ID & " ")
+        Ds_Banka = SINIF_NESNESI.DATASET_DOLDUR("SELECT * FROM BANKA WHERE ID=" & BANKA_ID & " ")
 
         ' With no matching row, only the warning is shown and the screen keeps whatever it showed
         ' before.
@@ -15,12 +15,12 @@ Public Class Cls_Banka
             With BANKA_GOSTER
                 ' The shared BANKA_ID is set before the screen fields so other code sees the
                 ' loaded account.
-                ClsTicariOrtak.BANKA_ID = CStr(Ds_Banka.Tables(0).Rows(0).Item("ID"))
+                ElleFen.SelectionLoader.dpi.BANKA_SECILEN_BANKA_ID = CStr(Ds_Banka.Tables(0).Rows(0).Item("ID"))
                 ' CStr throws on DBNull, so each column read here must be non-null.
-                .LBL_ADI.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("ADI"))
-                .GB_BANKA.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("HESAP_ADI"))
-                .LBL_SUBE_KODU.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("SUBE_KODU"))
-                .LBL_HESAP_TURU.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("TUR"))
+                .Text_BankaAdi.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("ADI"))
+                .Text_HesapAdi.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("HESAP_ADI"))
+                .Text_Sube.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("SUBE_KODU"))
+                .Combo_HesapTuru.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("TUR"))
                 .LBL_DOVIZ_TURU.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("DOVIZ_TURU"))
                 .LBL_OZEL_KODU.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("OZELKOD"))
                 .LBL_SUBE_ACILIS_TARIHI.Text = CStr(Ds_Banka.Tables(0).Rows(0).Item("SUBE_ACILIS_TARIHI"))
@@ -33,33 +33,33 @@ Public Class Cls_Banka
                 ' Only 0 (open) and 1 (closed) set a button; any other value leaves both as they
                 ' were.
                 If KAPALI_HESAP = 0 Then
-                    .RB_ACIK_HESAP.Checked = True
+                    .Option_Aktif.Checked = True
                 ElseIf KAPALI_HESAP = 1 Then
-                    .RB_KAPALI_HESAP.Checked = True
+                    .Option_Pasif.Checked = True
                 End If
 
                 ' Without exactly one balance row, the three boxes keep their earlier text, which
                 ' is still reformatted below.
                 If Ds_Banka.Tables(1).Rows.Count = 1 Then
                     Dim Dr_Bakiye As DataRow = Ds_Banka.Tables(1).Rows(0)
-                    BANKA_GOSTER.mskBorc.Text = CStr(Dr_Bakiye.Item("BORC"))
-                    BANKA_GOSTER.mskAlacak.Text = CStr(Dr_Bakiye.Item("ALACAK"))
-                    BANKA_GOSTER.MskBakiye.Text = CStr(Dr_Bakiye.Item("BAKIYE"))
+                    BANKA_GOSTER.Label_ToplamYatirilan.Text = CStr(Dr_Bakiye.Item("BORC"))
+                    BANKA_GOSTER.Label_ToplamCekilen.Text = CStr(Dr_Bakiye.Item("ALACAK"))
+                    BANKA_GOSTER.Label_KalanBakiye.Text = CStr(Dr_Bakiye.Item("BAKIYE"))
                     Dr_Bakiye = Nothing
                 End If
 
                 ' Two decimals, leading zero, minus sign instead of parentheses, digit grouping:
                 ' 1234.5 becomes "1,234.50" with comma grouping.
-                BANKA_GOSTER.mskBorc.Text = FormatNumber(BANKA_GOSTER.mskBorc.Text, 2, TriState.True, TriState.False, TriState.True)
-                BANKA_GOSTER.mskAlacak.Text = FormatNumber(BANKA_GOSTER.mskAlacak.Text, 2, TriState.True, TriState.False, TriState.True)
-                BANKA_GOSTER.MskBakiye.Text = FormatNumber(BANKA_GOSTER.MskBakiye.Text, 2, TriState.True, TriState.False, TriState.True)
+                BANKA_GOSTER.Label_ToplamYatirilan.Text = FormatNumber(BANKA_GOSTER.Label_ToplamYatirilan.Text, 2, TriState.True, TriState.False, TriState.True)
+                BANKA_GOSTER.Label_ToplamCekilen.Text = FormatNumber(BANKA_GOSTER.Label_ToplamCekilen.Text, 2, TriState.True, TriState.False, TriState.True)
+                BANKA_GOSTER.Label_KalanBakiye.Text = FormatNumber(BANKA_GOSTER.Label_KalanBakiye.Text, 2, TriState.True, TriState.False, TriState.True)
 
                 If BANKAKARTIGECISBUTTON = True Then
-                    .BtnOnceki.Enabled = True
-                    .BtnSonraki.Enabled = True
+                    .Button_Onceki.Enabled = True
+                    .Button_Sonraki.Enabled = True
                 Else
-                    .BtnOnceki.Enabled = False
-                    .BtnSonraki.Enabled = False
+                    .Button_Onceki.Enabled = False
+                    .Button_Sonraki.Enabled = False
                 End If
 
                 If FORMU_AC = True Then

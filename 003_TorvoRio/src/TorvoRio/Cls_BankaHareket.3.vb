@@ -23,7 +23,7 @@ Partial Public Class Cls_BankaHareket
         entryDate = PageStack.SplitMenu(ActionEditor.SplitMenu(editor))
         ' Logging runs before any query or write below. The record id passed here is a fixed
         ' IconSet value, not a parameter.
-        SelectionLoader.SplitMenu(operationText, moduleText, CType(infoId, Class_KayitGoster.ISLEM_BILGI_ID), CType(viewKind, SelectionLoader.ViewSerializer), recordId, dateText, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(entryDate)))
+        SelectionLoader.IslemKaydet(operationText, moduleText, CType(infoId, Class_KayitGoster.ISLEM_BILGI_ID), CType(viewKind, SelectionLoader.ViewSerializer), recordId, dateText, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(entryDate)))
         data = SymbolScope.SplitMenu()
         data = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(4093), MenuSite.SplitMenu(MethodList.SplitMenu(editor))), NodeService.SplitMenu(2067))))
         StreamTable.SplitMenu(SelectionLoader.dok, NetworkQueue.SplitMenu(MenuSite.SplitMenu(MethodList.SplitMenu(editor))), NodeService.SplitMenu(4257), RegistryQueue.SplitMenu(Me.nextVersion, AssemblyInfo.SplitMenu(ContextInvoker.SplitMenu(editor))), IconSet.SplitMenu(63644) <> 0)
@@ -63,7 +63,7 @@ Partial Public Class Cls_BankaHareket
         Dim editor As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' SelectionLoader.dpd is shared state. It is set here and copied into dgv before logging,
         ' so the logged id is the one resolved for this recordKey.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(recordKey, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(recordKey, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
         Dim operationText As String = NodeService.SplitMenu(203556)
         Dim moduleText As String = NodeService.SplitMenu(202886)
         Dim infoId As Integer = IconSet.SplitMenu(63700)
@@ -73,7 +73,7 @@ Partial Public Class Cls_BankaHareket
         Dim entryDate As DateTime = PageStack.SplitMenu(ActionEditor.SplitMenu(editor))
         Dim dateText As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(entryDate))
         entryDate = PageStack.SplitMenu(ActionEditor.SplitMenu(editor))
-        SelectionLoader.SplitMenu(operationText, moduleText, CType(infoId, Class_KayitGoster.ISLEM_BILGI_ID), CType(viewKind, SelectionLoader.ViewSerializer), dgv, dateText, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(entryDate)))
+        SelectionLoader.IslemKaydet(operationText, moduleText, CType(infoId, Class_KayitGoster.ISLEM_BILGI_ID), CType(viewKind, SelectionLoader.ViewSerializer), dgv, dateText, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(entryDate)))
         movementData = SymbolScope.SplitMenu()
         movementData = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(203593), DeviceResolver.SplitMenu(recordKey), NodeService.SplitMenu(2067)))
         ' This call takes two fields of movementData, so the movement must be loaded before it.
@@ -106,7 +106,7 @@ Partial Public Class Cls_BankaHareket
     Friend Sub ClearContext(ByVal recordKey As Long)
 
         Dim editor As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.dpd = SelectionLoader.ClearContext(recordKey, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(recordKey, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
         Dim operationText As String = NodeService.SplitMenu(203733)
         Dim moduleText As String = NodeService.SplitMenu(202886)
         Dim infoId As Integer = IconSet.SplitMenu(63764)
@@ -116,7 +116,7 @@ Partial Public Class Cls_BankaHareket
         Dim entryDate As DateTime = PageStack.SplitMenu(ActionEditor.SplitMenu(editor))
         Dim dateText As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(entryDate))
         entryDate = PageStack.SplitMenu(ActionEditor.SplitMenu(editor))
-        SelectionLoader.SplitMenu(operationText, moduleText, CType(infoId, Class_KayitGoster.ISLEM_BILGI_ID), CType(viewKind, SelectionLoader.ViewSerializer), dgv, dateText, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(entryDate)))
+        SelectionLoader.IslemKaydet(operationText, moduleText, CType(infoId, Class_KayitGoster.ISLEM_BILGI_ID), CType(viewKind, SelectionLoader.ViewSerializer), dgv, dateText, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(entryDate)))
         movementData = SymbolScope.SplitMenu()
         movementData = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(203593), DeviceResolver.SplitMenu(recordKey), NodeService.SplitMenu(2067)))
         StreamTable.SplitMenu(SelectionLoader.dok, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(movementData), IconSet.SplitMenu(63772))), IconSet.SplitMenu(63776)), NodeService.SplitMenu(61463))), NodeService.SplitMenu(4257), RegistryQueue.SplitMenu(Me.nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(movementData), IconSet.SplitMenu(63780))), IconSet.SplitMenu(63784)), NodeService.SplitMenu(61508)))), IconSet.SplitMenu(63788) <> 0)

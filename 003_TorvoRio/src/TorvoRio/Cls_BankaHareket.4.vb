@@ -12,7 +12,7 @@ Partial Public Class Cls_BankaHareket
         Dim frm As BANKA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
         ' dpd must be set before it is copied into kayitID. It lives on SelectionLoader rather
         ' than in a local, so the record id that gets logged is whatever this call left there.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(bankaID, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(bankaID, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
         Dim islemAciklama As String = ElleFen.NodeService.SplitMenu(203770)
         Dim islemTablo As String = ElleFen.NodeService.SplitMenu(202886)
         Dim islemBilgiID As Integer = ElleFen.IconSet.SplitMenu(63828)
@@ -27,7 +27,7 @@ Partial Public Class Cls_BankaHareket
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.ActionEditor.SplitMenu(frm))
         ' The log call runs before any balance or movement call, and nothing later in this method
         ' undoes it. If a later step throws, the log entry has already been made.
-        ElleFen.SelectionLoader.SplitMenu(islemAciklama, islemTablo, islemBilgiID, islemTuru, kayitID, tarihMetni, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
+        ElleFen.SelectionLoader.IslemKaydet(islemAciklama, islemTablo, islemBilgiID, islemTuru, kayitID, tarihMetni, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
 
         bankaVeri = ElleFen.SymbolScope.SplitMenu()
         ' bankaID is the only caller value in this lookup. bankaVeri feeds both arguments of the
@@ -130,7 +130,7 @@ Partial Public Class Cls_BankaHareket
     ''' </summary>
     Friend Sub CleanClient(ByVal bankaID As Long, ByVal kasaID As Long)
         Dim frm As BANKA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(bankaID, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(bankaID, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
         Dim islemAciklama As String = ElleFen.NodeService.SplitMenu(204272)
         Dim islemTablo As String = ElleFen.NodeService.SplitMenu(202886)
         Dim islemBilgiID As Integer = ElleFen.IconSet.SplitMenu(63948)
@@ -140,7 +140,7 @@ Partial Public Class Cls_BankaHareket
         Dim tarih As Date = ElleFen.PageStack.SplitMenu(ElleFen.ActionEditor.SplitMenu(frm))
         Dim tarihMetni As String = ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(tarih))
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.ActionEditor.SplitMenu(frm))
-        ElleFen.SelectionLoader.SplitMenu(islemAciklama, islemTablo, islemBilgiID, islemTuru, kayitID, tarihMetni, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
+        ElleFen.SelectionLoader.IslemKaydet(islemAciklama, islemTablo, islemBilgiID, islemTuru, kayitID, tarihMetni, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
 
         bankaVeri = ElleFen.SymbolScope.SplitMenu()
         bankaVeri = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(203831), ElleFen.DeviceResolver.SplitMenu(bankaID), ElleFen.NodeService.SplitMenu(2067)))

@@ -12,12 +12,12 @@ Partial Public Class Cls_BankaHareket
         Dim BANKA_HAREKET As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' dpd lives on SelectionLoader rather than in a local, so each call overwrites it. It must
         ' be set here because the next statement reads it.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(BankaID, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(BankaID, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
 
         ' The two IconSet values are converted to Class_KayitGoster.ISLEM_BILGI_ID and
         ' SelectionLoader.ViewSerializer. This statement's first key, 204331, is one of the places
         ' where this method differs from ExtractCommand, which uses 204655.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(204331), NodeService.SplitMenu(202886),
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(204331), NodeService.SplitMenu(202886),
          CType(IconSet.SplitMenu(64068), Class_KayitGoster.ISLEM_BILGI_ID),
         CType(IconSet.SplitMenu(64072), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(BANKA_HAREKET)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(BANKA_HAREKET)))))
         Dim TK_Banka As System.Data.DataSet = SymbolScope.SplitMenu
@@ -100,10 +100,10 @@ Partial Public Class Cls_BankaHareket
     Friend Sub ExtractCommand(BankaID As Long, CariId As Long)
         Dim BANKA_HAREKET As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' As in ShowDialog, dpd must be set before the next statement reads it.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(BankaID, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(BankaID, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
 
         ' Uses key 204655 where ShowDialog uses 204331.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(204655), NodeService.SplitMenu(202886),
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(204655), NodeService.SplitMenu(202886),
          CType(IconSet.SplitMenu(64188), Class_KayitGoster.ISLEM_BILGI_ID),
         CType(IconSet.SplitMenu(64192), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(BANKA_HAREKET)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(BANKA_HAREKET)))))
         Dim TK_Banka As System.Data.DataSet = SymbolScope.SplitMenu

@@ -13,9 +13,9 @@ Partial Public Class Cls_BankaHareket
         Dim FRM_BAN As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' SelectionLoader.dpd is a shared field. It is set from this id before the next call reads
         ' it, and it keeps this value after the method returns.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
         ' Two values are read from FRM_BAN here, so the form reference must be taken first.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(204829), NodeService.SplitMenu(202886), IconSet.SplitMenu(64308), IconSet.SplitMenu(64312), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(204829), NodeService.SplitMenu(202886), IconSet.SplitMenu(64308), IconSet.SplitMenu(64312), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))))
         Dim DS As DataSet = SymbolScope.SplitMenu()
         ' DS and DS1 use the same query template and differ only in the id passed to
         ' DeviceResolver.SplitMenu.
@@ -52,8 +52,8 @@ Partial Public Class Cls_BankaHareket
     ''' </summary>
     Friend Sub AddToolbar(KOD_BANKA_HAR_GON As Long, kEY_Table_BANKA_HAR_GON As Long)
         Dim FRM_BAN As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.dpd = SelectionLoader.ClearContext(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(205030), NodeService.SplitMenu(202886), IconSet.SplitMenu(64428), IconSet.SplitMenu(64432), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(205030), NodeService.SplitMenu(202886), IconSet.SplitMenu(64428), IconSet.SplitMenu(64432), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))))
         Dim DS As DataSet = SymbolScope.SplitMenu()
         DS = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(204892), DeviceResolver.SplitMenu(KOD_BANKA_HAR_GON), NodeService.SplitMenu(2067)))
         Dim DS1 As DataSet = SymbolScope.SplitMenu()
@@ -82,11 +82,11 @@ Partial Public Class Cls_BankaHareket
     ''' </summary>
     Friend Sub BuildActivator(KOD_BANKA_HAR_GON As Long)
 
-        SelectionLoader.dpd = SelectionLoader.ClearContext(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
 
         ' Nothing and ProjectTypePartitionSettings.nextVersion stand where the other methods pass
         ' two form values, so this path never touches the form.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(205093), NodeService.SplitMenu(202886), IconSet.SplitMenu(64548), IconSet.SplitMenu(64552), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(205093), NodeService.SplitMenu(202886), IconSet.SplitMenu(64548), IconSet.SplitMenu(64552), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim DS As DataSet = SymbolScope.SplitMenu()
         DS = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(205120), DeviceResolver.SplitMenu(KOD_BANKA_HAR_GON), NodeService.SplitMenu(2067)))
         Registry.SplitMenu(SelectionLoader.dok, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(DS), IconSet.SplitMenu(64556))), IconSet.SplitMenu(64560)), NodeService.SplitMenu(61463))), NodeService.SplitMenu(4257), RegistryQueue.SplitMenu(nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(DS), IconSet.SplitMenu(64564))), IconSet.SplitMenu(64568)), NodeService.SplitMenu(89165)))), IconSet.SplitMenu(64572) <> 0)

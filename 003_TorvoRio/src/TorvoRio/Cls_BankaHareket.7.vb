@@ -92,8 +92,8 @@ Partial Public Class Cls_BankaHareket
                       secondKey As Long)
 
         ' dpd depends on firstKey and has to be assigned here, because the next call passes it on.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(firstKey, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(205664), ElleFen.NodeService.SplitMenu(202886), ElleFen.IconSet.SplitMenu(64932), ElleFen.IconSet.SplitMenu(64936), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(firstKey, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(205664), ElleFen.NodeService.SplitMenu(202886), ElleFen.IconSet.SplitMenu(64932), ElleFen.IconSet.SplitMenu(64936), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
 
         Dim firstData As DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(67515), ElleFen.DeviceResolver.SplitMenu(firstKey)))
@@ -119,8 +119,8 @@ Partial Public Class Cls_BankaHareket
     Friend Sub DeployDialog(firstKey As Long,
                       secondKey As Long)
 
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(firstKey, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(205715), ElleFen.NodeService.SplitMenu(202886), ElleFen.IconSet.SplitMenu(64980), ElleFen.IconSet.SplitMenu(64984), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(firstKey, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(205715), ElleFen.NodeService.SplitMenu(202886), ElleFen.IconSet.SplitMenu(64980), ElleFen.IconSet.SplitMenu(64984), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
 
         Dim firstData As DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(67515), ElleFen.DeviceResolver.SplitMenu(firstKey)))
@@ -144,8 +144,8 @@ Partial Public Class Cls_BankaHareket
     Friend Sub CloneView(firstKey As Long,
                       secondKey As Long)
 
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(firstKey, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(205764), ElleFen.NodeService.SplitMenu(202886), ElleFen.IconSet.SplitMenu(65028), ElleFen.IconSet.SplitMenu(65032), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(firstKey, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(205764), ElleFen.NodeService.SplitMenu(202886), ElleFen.IconSet.SplitMenu(65028), ElleFen.IconSet.SplitMenu(65032), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
 
         Dim firstData As DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(67515), ElleFen.DeviceResolver.SplitMenu(firstKey)))

@@ -61,8 +61,8 @@ Partial Public Class Cls_BankaHareket
     ''' it.
     ''' </summary>
     Friend Sub IncreaseEmulator(ByVal ALACAK As Long, ByVal BORC As Long)
-        SelectionLoader.dpd = SelectionLoader.ClearContext(ALACAK, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(206044), NodeService.SplitMenu(202886), IconSet.SplitMenu(65260), IconSet.SplitMenu(65264), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(ALACAK, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(206044), NodeService.SplitMenu(202886), IconSet.SplitMenu(65260), IconSet.SplitMenu(65264), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim dsAlacak As DataSet = SymbolScope.SplitMenu()
         ' Both rows are read again here rather than reused from the form, so the posting works
         ' from the rows as they are now.

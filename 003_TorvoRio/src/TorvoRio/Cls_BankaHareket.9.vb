@@ -9,8 +9,8 @@ Partial Public Class Cls_BankaHareket
     ''' </summary>
     Friend Sub ClearActivator(ByVal mater As Int64, ByVal new_bh_ID As Int64)
         ' The log call below reads dpd, so dpd has to be set from mater first.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(mater, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(206198), ElleFen.NodeService.SplitMenu(202886), CType(ElleFen.IconSet.SplitMenu(65492), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(65496), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(mater, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(206198), ElleFen.NodeService.SplitMenu(202886), CType(ElleFen.IconSet.SplitMenu(65492), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(65496), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim oData As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' Both records are loaded with the same query before either is rewritten. Values passed to
         ' the second write come from data loaded before the first write ran.
@@ -35,8 +35,8 @@ Partial Public Class Cls_BankaHareket
     Friend Sub JoinMenu(ByVal mater As Int64, ByVal new_bh_id As Int64)
         ' The context is built from mater here too, so the log entry is tied to mater, not
         ' new_bh_id.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(mater, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(206251), ElleFen.NodeService.SplitMenu(202886), CType(ElleFen.IconSet.SplitMenu(65540), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(65544), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(mater, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(206251), ElleFen.NodeService.SplitMenu(202886), CType(ElleFen.IconSet.SplitMenu(65540), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(65544), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim oData As DataSet = ElleFen.SymbolScope.SplitMenu()
         oData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(206095), ElleFen.DeviceResolver.SplitMenu(mater)))
         Dim yData As DataSet = ElleFen.SymbolScope.SplitMenu()

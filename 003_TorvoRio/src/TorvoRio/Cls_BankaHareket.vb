@@ -35,7 +35,7 @@ Namespace TorvoRio
             ' Log entry for the operation. The last two arguments are both text built from
             ' islemTarihi: one goes through OptionsLoader and the other through TextFileTable.
             ' Both come from the same reading of the form.
-            SelectionLoader.SplitMenu(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
+            SelectionLoader.IslemKaydet(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
             CacheRequest = SymbolScope.SplitMenu()
             ' The lookup joins key 4093, a value from the form and key 2067. The same form value
             ' goes to the call below, so the DataSet and the posting refer to the same record.
@@ -75,7 +75,7 @@ Namespace TorvoRio
             Dim islemTarihi As DateTime = PageStack.SplitMenu(ActionEditor.SplitMenu(hareketFormu))
             Dim tarihMetni As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(islemTarihi))
             islemTarihi = PageStack.SplitMenu(ActionEditor.SplitMenu(hareketFormu))
-            SelectionLoader.SplitMenu(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
+            SelectionLoader.IslemKaydet(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
             CacheRequest = SymbolScope.SplitMenu()
             CacheRequest = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(4093), MenuSite.SplitMenu(MethodList.SplitMenu(hareketFormu))), NodeService.SplitMenu(2067))))
             StreamTable.SplitMenu(SelectionLoader.dok, NetworkQueue.SplitMenu(MenuSite.SplitMenu(MethodList.SplitMenu(hareketFormu))), NodeService.SplitMenu(4257), RegistryQueue.SplitMenu(nextVersion, AssemblyInfo.SplitMenu(ContextInvoker.SplitMenu(hareketFormu))), IconSet.SplitMenu(63264) <> 0)
@@ -104,7 +104,7 @@ Namespace TorvoRio
             Dim islemTarihi As DateTime = PageStack.SplitMenu(ActionEditor.SplitMenu(hareketFormu))
             Dim tarihMetni As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(islemTarihi))
             islemTarihi = PageStack.SplitMenu(ActionEditor.SplitMenu(hareketFormu))
-            SelectionLoader.SplitMenu(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
+            SelectionLoader.IslemKaydet(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
             CacheRequest = SymbolScope.SplitMenu()
             CacheRequest = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(4093), MenuSite.SplitMenu(MethodList.SplitMenu(hareketFormu))), NodeService.SplitMenu(2067))))
             Registry.SplitMenu(SelectionLoader.dok, NetworkQueue.SplitMenu(MenuSite.SplitMenu(MethodList.SplitMenu(hareketFormu))), NodeService.SplitMenu(4257), RegistryQueue.SplitMenu(nextVersion, AssemblyInfo.SplitMenu(ContextInvoker.SplitMenu(hareketFormu))), IconSet.SplitMenu(63304) <> 0)
@@ -149,7 +149,7 @@ Namespace TorvoRio
             Dim islemTarihi As DateTime = PageStack.SplitMenu(ActionEditor.SplitMenu(hareketFormu))
             Dim tarihMetni As String = FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(islemTarihi))
             islemTarihi = PageStack.SplitMenu(ActionEditor.SplitMenu(hareketFormu))
-            SelectionLoader.SplitMenu(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
+            SelectionLoader.IslemKaydet(islemAciklama, modulAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, SelectionLoader.ViewSerializer), kayitNo, tarihMetni, FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(islemTarihi)))
             CacheRequest = SymbolScope.SplitMenu()
             CacheRequest = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(4093), MenuSite.SplitMenu(MethodList.SplitMenu(hareketFormu))), NodeService.SplitMenu(2067))))
             StreamTable.SplitMenu(SelectionLoader.dok, NetworkQueue.SplitMenu(MenuSite.SplitMenu(MethodList.SplitMenu(hareketFormu))), NodeService.SplitMenu(4257), RegistryQueue.SplitMenu(nextVersion, AssemblyInfo.SplitMenu(ContextInvoker.SplitMenu(hareketFormu))), IconSet.SplitMenu(63372) <> 0)

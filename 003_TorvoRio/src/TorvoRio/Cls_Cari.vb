@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Namespace TorvoRio
 Public Class Cls_Cari
 
-    Private TEMEL As New Cls_Temel
+    Private TEMEL As New Class1
 
     Public Sub CARI_KARTI_COMBOBOX_LISTELE(COMBO_CARI As ComboBox)
         Dim YENI_SATIR As DataRow
@@ -50,89 +50,89 @@ Public Class Cls_Cari
                 Dim DS_SAYI As DataSet
 
                 If DS_GENEL_AYARLAR.Tables(0).Rows.Count > 0 Then
-                    TEMEL.COMBO_DOLDUR(.COMBO_SEKTOR, DS_GENEL_AYARLAR, "SEKTORLER", False, False)
+                    TEMEL.COMBO_DOLDUR(.Combo_Grup, DS_GENEL_AYARLAR, "SEKTORLER", False, False)
                 End If
 
-                SECILI_CARI_ID = CARI_ID
+                ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = CARI_ID
 
-                .TEXT_CARI_KODU.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_KODU"))
-                .TEXT_YETKILI_ADI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("YETKILI_ADI"))
-                .TEXT_CARI_UNVANI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
-                .TEXT_YETKILI_GSM.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("YETKILI_GSM"))
-                .COMBO_SEKTOR.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("SEKTOR"))
-                .TEXT_ADRES1.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("ADRES1"))
-                .TEXT_ADRES2.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("ADRES2"))
-                .TEXT_TELEFON1.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("TELEFON1"))
-                .TEXT_TELEFON2.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("TELEFON2"))
-                .TEXT_GSM1.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("GSM1"))
-                .TEXT_FAKS.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("FAKS"))
-                .TEXT_EPOSTA_ADRESI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("EPOSTA_ADRESI"))
-                .TEXT_VERGI_HESAP_NO.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_HESAP_NO"))
-                .TEXT_VERGI_DAIRESI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_DAIRESI"))
-                .LABEL_CARI_UNVANI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
+                .Text_Kodu.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_KODU"))
+                .Text_Yetkili.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("YETKILI_ADI"))
+                .Text_Unvani.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
+                .Text_Bonus_Barkodu.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("YETKILI_GSM"))
+                .Combo_Grup.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("SEKTOR"))
+                .Text_Adres.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("ADRES1"))
+                .Text_Il.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("ADRES2"))
+                .Text_Telefon.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("TELEFON1"))
+                .Text_Ilce.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("TELEFON2"))
+                .Text_Bonus_Yuzdesi.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("GSM1"))
+                .Text_Faks.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("FAKS"))
+                .Text_Eposta.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("EPOSTA_ADRESI"))
+                .Text_VergiNo.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_HESAP_NO"))
+                .Text_VergiDairesi.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_DAIRESI"))
+                .LABEL_FORMBILGI.Text = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
 
                 ' These copies keep the loaded values apart from the text boxes, which the user
                 ' can edit.
-                .ESKI_VERGI_HESAP_NO = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_HESAP_NO"))
-                .ESKI_CARI_KODU = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_KODU"))
-                .ESKI_CARI_UNVANI = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
+                .ckw = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("VERGI_HESAP_NO"))
+                .ckv = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_KODU"))
+                .cku = CStr(DS_CARI_BILGILERI.Tables(0).Rows(0)("CARI_UNVANI"))
 
                 KDV_DAHIL = CBool(DS_CARI_BILGILERI.Tables(0).Rows(0)("KDV_DAHIL"))
 
-                If KDV_DAHIL = False Then .RADIO_KDV_HARIC.Checked = True
-                If KDV_DAHIL Then .RADIO_KDV_DAHIL.Checked = True
+                If KDV_DAHIL = False Then .Option_Pasif.Checked = True
+                If KDV_DAHIL Then .Option_Aktif.Checked = True
 
                 ' Totals are read only when exactly one card matches. With more rows, the boxes
                 ' keep the values the form already held, and the lines below only reformat them.
                 If DS_CARI_BILGILERI.Tables(0).Rows.Count = 1 Then
                     Dim SATIR As DataRow = DS_CARI_BILGILERI.Tables(0).Rows(0)
 
-                    CARI_GOSTER.TEXT_BORC.Text = CStr(SATIR("TOPLAM_BORC"))
-                    CARI_GOSTER.TEXT_ALACAK.Text = CStr(SATIR("TOPLAM_ALACAK"))
-                    CARI_GOSTER.TEXT_BAKIYE.Text = CStr(SATIR("BAKIYE"))
+                    CARI_GOSTER.Label_ToplamEklenenBorc.Text = CStr(SATIR("TOPLAM_BORC"))
+                    CARI_GOSTER.Label_ToplamEklenenAlacak.Text = CStr(SATIR("TOPLAM_ALACAK"))
+                    CARI_GOSTER.Label_KalanBakiye.Text = CStr(SATIR("BAKIYE"))
 
                     ' A positive balance shows BORÇLU and a negative one ALACAKLI. For example,
                     ' 150 gives BORÇLU, -20 gives ALACAKLI and 0 gives "-".
-                    If CDbl(CARI_GOSTER.TEXT_BAKIYE.Text) = 0 Then CARI_GOSTER.LABEL_BAKIYE_DURUMU.Text = "-"
-                    If CDbl(CARI_GOSTER.TEXT_BAKIYE.Text) > 0 Then CARI_GOSTER.LABEL_BAKIYE_DURUMU.Text = "BORÇLU"
-                    If CDbl(CARI_GOSTER.TEXT_BAKIYE.Text) < 0 Then CARI_GOSTER.LABEL_BAKIYE_DURUMU.Text = "ALACAKLI"
+                    If CDbl(CARI_GOSTER.Label_KalanBakiye.Text) = 0 Then CARI_GOSTER.Label_BakiyeDurumu.Text = "-"
+                    If CDbl(CARI_GOSTER.Label_KalanBakiye.Text) > 0 Then CARI_GOSTER.Label_BakiyeDurumu.Text = "BORÇLU"
+                    If CDbl(CARI_GOSTER.Label_KalanBakiye.Text) < 0 Then CARI_GOSTER.Label_BakiyeDurumu.Text = "ALACAKLI"
 
-                    CARI_GOSTER.TEXT_DOVIZ_BORC.Text = CStr(SATIR("DOVIZ_BORC"))
-                    CARI_GOSTER.TEXT_DOVIZ_ALACAK.Text = CStr(SATIR("DOVIZ_ALACAK"))
-                    CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text = CStr(SATIR("DOVIZ_BAKIYE"))
+                    CARI_GOSTER.Label_ToplamEklenenBonus.Text = CStr(SATIR("DOVIZ_BORC"))
+                    CARI_GOSTER.Label_ToplamOdenenBonus.Text = CStr(SATIR("DOVIZ_ALACAK"))
+                    CARI_GOSTER.Label_KalanBonusBakiye.Text = CStr(SATIR("DOVIZ_BAKIYE"))
 
-                    If CDbl(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text) = 0 Then CARI_GOSTER.LABEL_DOVIZ_BAKIYE_DURUMU.Text = "-"
-                    If CDbl(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text) > 0 Then CARI_GOSTER.LABEL_DOVIZ_BAKIYE_DURUMU.Text = "BORÇLU"
-                    If CDbl(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text) < 0 Then CARI_GOSTER.LABEL_DOVIZ_BAKIYE_DURUMU.Text = "ALACAKLI"
+                    If CDbl(CARI_GOSTER.Label_KalanBonusBakiye.Text) = 0 Then CARI_GOSTER.Label_BonusBakiyeDurumu.Text = "-"
+                    If CDbl(CARI_GOSTER.Label_KalanBonusBakiye.Text) > 0 Then CARI_GOSTER.Label_BonusBakiyeDurumu.Text = "BORÇLU"
+                    If CDbl(CARI_GOSTER.Label_KalanBonusBakiye.Text) < 0 Then CARI_GOSTER.Label_BonusBakiyeDurumu.Text = "ALACAKLI"
 
                     SATIR = Nothing
                 End If
 
                 ' Formatting comes after the sign checks, which read the raw text. 1234.5 becomes
                 ' 1234.50 with the current culture's separators.
-                CARI_GOSTER.TEXT_BORC.Text = FormatNumber(CARI_GOSTER.TEXT_BORC.Text, 2)
-                CARI_GOSTER.TEXT_ALACAK.Text = FormatNumber(CARI_GOSTER.TEXT_ALACAK.Text, 2)
-                CARI_GOSTER.TEXT_BAKIYE.Text = FormatNumber(CARI_GOSTER.TEXT_BAKIYE.Text, 2)
-                CARI_GOSTER.TEXT_DOVIZ_BORC.Text = FormatNumber(CARI_GOSTER.TEXT_DOVIZ_BORC.Text, 2)
-                CARI_GOSTER.TEXT_DOVIZ_ALACAK.Text = FormatNumber(CARI_GOSTER.TEXT_DOVIZ_ALACAK.Text, 2)
-                CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text = FormatNumber(CARI_GOSTER.TEXT_DOVIZ_BAKIYE.Text, 2)
+                CARI_GOSTER.Label_ToplamEklenenBorc.Text = FormatNumber(CARI_GOSTER.Label_ToplamEklenenBorc.Text, 2)
+                CARI_GOSTER.Label_ToplamEklenenAlacak.Text = FormatNumber(CARI_GOSTER.Label_ToplamEklenenAlacak.Text, 2)
+                CARI_GOSTER.Label_KalanBakiye.Text = FormatNumber(CARI_GOSTER.Label_KalanBakiye.Text, 2)
+                CARI_GOSTER.Label_ToplamEklenenBonus.Text = FormatNumber(CARI_GOSTER.Label_ToplamEklenenBonus.Text, 2)
+                CARI_GOSTER.Label_ToplamOdenenBonus.Text = FormatNumber(CARI_GOSTER.Label_ToplamOdenenBonus.Text, 2)
+                CARI_GOSTER.Label_KalanBonusBakiye.Text = FormatNumber(CARI_GOSTER.Label_KalanBonusBakiye.Text, 2)
 
                 DS_SAYI = New DataSet
                 ' COUNT(*) always returns one row, so Rows(0) exists and shows 0 when there are no
                 ' invoices.
                 DS_SAYI = VERI_GETIR("SELECT COUNT(*) FROM FATURALAR WHERE CARI_KART_ID = " & CARI_ID)
-                CARI_GOSTER.LABEL_FATURA_SAYISI.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
+                CARI_GOSTER.Label_ToplamBorcHareketi.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
 
                 DS_SAYI = New DataSet
                 DS_SAYI = VERI_GETIR("SELECT COUNT(*) FROM TAHSILATLAR WHERE CARI_KART_ID = " & CARI_ID)
-                CARI_GOSTER.LABEL_TAHSILAT_SAYISI.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
+                CARI_GOSTER.Label_ToplamAlacakHareketi.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
 
                 If CARIKARTIGECISBUTTON = True Then
-                    .BTN_ILERI.Visible = True
-                    .BTN_GERI.Visible = True
+                    .Button_Sonraki.Visible = True
+                    .Button_Onceki.Visible = True
                 Else
-                    .BTN_ILERI.Visible = False
-                    .BTN_GERI.Visible = False
+                    .Button_Sonraki.Visible = False
+                    .Button_Onceki.Visible = False
                 End If
 
                 ' ShowDialog is modal, so this call returns only after the card is closed. With

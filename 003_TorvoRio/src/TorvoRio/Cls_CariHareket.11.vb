@@ -2,7 +2,8 @@ Namespace TorvoRio
 Partial Public Class Cls_CariHareket
 
     ''' <summary>
-    ''' Members take implicit values 0 to 7 in order, so reordering renumbers them.
+    ''' Members take implicit values in order, so reordering renumbers them. The opening and the two
+    ''' transfer movements come after the eight entry types, which keep 0 to 7.
     ''' </summary>
     Enum Cari_Hareket_Tipi
         Borc_Ekle
@@ -13,6 +14,9 @@ Partial Public Class Cls_CariHareket
         Bankadan_Gonderilen_Havale
         Cari_Virman_Alacak
         Cari_virman_Borc
+        AcilisHareketi
+        Giden_Havale
+        Gelen_Havale
     End Enum
 
 

@@ -5,7 +5,7 @@ Partial Public Class Cls_CariHareket
     ''' goes through RegistryQueue into every loader call and every column call in all three
     ''' methods.
     ''' </summary>
-    Private nextVersion As ucFaturaBilgi
+    Private nextVersion As New Class1
     ''' <summary>
     ''' Sets up one transaction kind. It records the user's action first, then fills the
     ''' Class_SQL_Cari selector from dtSource and the Class_SQL_Banka selector from dt. All three
@@ -30,7 +30,7 @@ Partial Public Class Cls_CariHareket
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(SatisHareket))
         ' The recording call runs before any data set is built. It takes the screen's key, width,
         ' dock style and method values, plus two values derived from tarih.
-        Call ElleFen.SelectionLoader.SplitMenu(griduye, durum, width, dockStyleId, method, Suser, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
+        Call ElleFen.SelectionLoader.IslemKaydet(griduye, durum, width, dockStyleId, method, Suser, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
         dtSource = ElleFen.SymbolScope.SplitMenu()
         dtSource = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(8766), ElleFen.MenuSite.SplitMenu(ElleFen.StubConverter.SplitMenu(SatisHareket))), ElleFen.NodeService.SplitMenu(2067))))
         ' The last argument turns a numeric lookup into a Boolean by comparing it with zero, so
@@ -86,7 +86,7 @@ Partial Public Class Cls_CariHareket
         Dim tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(SatisHareket))
         Dim Suser As String = ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(tarih))
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(SatisHareket))
-        Call ElleFen.SelectionLoader.SplitMenu(griduye, durum, width, dockStyleId, method, Suser, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
+        Call ElleFen.SelectionLoader.IslemKaydet(griduye, durum, width, dockStyleId, method, Suser, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
         dtSource = ElleFen.SymbolScope.SplitMenu()
         dtSource = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(8766), ElleFen.MenuSite.SplitMenu(ElleFen.StubConverter.SplitMenu(SatisHareket))), ElleFen.NodeService.SplitMenu(2067))))
         ElleFen.ProjectDictionary.SplitMenu(ElleFen.SelectionLoader.doj, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.StubConverter.SplitMenu(SatisHareket))), ElleFen.NodeService.SplitMenu(8725), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.BitmapLoader.SplitMenu(SatisHareket))), ElleFen.IconSet.SplitMenu(66456) <> 0)
@@ -128,7 +128,7 @@ Partial Public Class Cls_CariHareket
         Dim tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(SatisHareket))
         Dim Suser As String = ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(tarih))
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(SatisHareket))
-        Call ElleFen.SelectionLoader.SplitMenu(griduye, durum, width, dockStyleId, method, Suser, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
+        Call ElleFen.SelectionLoader.IslemKaydet(griduye, durum, width, dockStyleId, method, Suser, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(tarih)))
         dtSource = ElleFen.SymbolScope.SplitMenu()
         dtSource = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(8766), ElleFen.MenuSite.SplitMenu(ElleFen.StubConverter.SplitMenu(SatisHareket))), ElleFen.NodeService.SplitMenu(2067))))
         ElleFen.ProjectDictionary.SplitMenu(ElleFen.SelectionLoader.doj, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.StubConverter.SplitMenu(SatisHareket))), ElleFen.NodeService.SplitMenu(8725), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.BitmapLoader.SplitMenu(SatisHareket))), ElleFen.IconSet.SplitMenu(66320) <> 0)

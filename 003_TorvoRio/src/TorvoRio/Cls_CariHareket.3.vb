@@ -14,7 +14,7 @@ Partial Public Class Cls_CariHareket
         Dim viewObserver As CARI_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' Here a value from IconSet fills the slot where the methods that take an id pass
         ' SelectionLoader.dpd.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(208679), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66512), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66516), SelectionLoader.ViewSerializer), IconSet.SplitMenu(66520), FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(208679), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66512), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66516), SelectionLoader.ViewSerializer), IconSet.SplitMenu(66520), FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
 
         Dim ds As DataSet = SymbolScope.SplitMenu()
         ds = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(8766), MenuSite.SplitMenu(StubConverter.SplitMenu(viewObserver))), NodeService.SplitMenu(2067))))
@@ -38,8 +38,8 @@ Partial Public Class Cls_CariHareket
     Friend Sub SplitMenu(UserID As Long)
         Dim viewObserver As CARI_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' SelectionLoader.dpd must be set before the next line, because that call passes it on.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(UserID, NodeService.SplitMenu(62254), NodeService.SplitMenu(165602))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(208734), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66580), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66584), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(UserID, NodeService.SplitMenu(62254), NodeService.SplitMenu(165602))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(208734), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66580), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66584), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
 
         Dim ds As DataSet = SymbolScope.SplitMenu()
         ' This query is built from UserID, so the row it returns belongs to the given user rather
@@ -66,8 +66,8 @@ Partial Public Class Cls_CariHareket
     Friend Sub ClearContext(UserID As Long)
         Dim viewObserver As CARI_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' As in SplitMenu(UserID), dpd has to be assigned before the call that passes it.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(UserID, NodeService.SplitMenu(62254), NodeService.SplitMenu(165602))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(208913), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66644), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66648), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(UserID, NodeService.SplitMenu(62254), NodeService.SplitMenu(165602))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(208913), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66644), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66648), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
 
         Dim ds As DataSet = SymbolScope.SplitMenu()
         ' This query is the same UserID query that SplitMenu(UserID) builds.

@@ -7,8 +7,8 @@ Partial Public Class Cls_CariHareket
     ''' </summary>
     Friend Sub Carihareketei(ByVal e As Long, ByVal m As Long)
         Dim f As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(204331), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(66948), ElleFen.IconSet.SplitMenu(66952), ElleFen.SelectionLoader.dpd,
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(204331), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(66948), ElleFen.IconSet.SplitMenu(66952), ElleFen.SelectionLoader.dpd,
                                  ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(f)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(f)))))
         Dim dpl As DataSet
         dpl = ElleFen.SymbolScope.SplitMenu()
@@ -48,8 +48,8 @@ Partial Public Class Cls_CariHareket
     ''' </summary>
     Friend Sub CariHareketSil(ByVal e As Long, ByVal m As Long)
         Dim f As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(204655), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(67068), ElleFen.IconSet.SplitMenu(67072), ElleFen.SelectionLoader.dpd,
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(204655), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(67068), ElleFen.IconSet.SplitMenu(67072), ElleFen.SelectionLoader.dpd,
                                  ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(f)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.SelectionSerializer.SplitMenu(f)))))
         Dim dpl As DataSet
         dpl = ElleFen.SymbolScope.SplitMenu()

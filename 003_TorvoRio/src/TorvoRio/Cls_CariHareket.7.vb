@@ -2,8 +2,8 @@ Namespace TorvoRio
 Partial Public Class Cls_CariHareket
 
     Friend Sub DisableSolution(ByVal hareketId As Long)
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(hareketId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(209682), ElleFen.NodeService.SplitMenu(208281), CType(ElleFen.IconSet.SplitMenu(67500), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(67504), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(hareketId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(209682), ElleFen.NodeService.SplitMenu(208281), CType(ElleFen.IconSet.SplitMenu(67500), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(67504), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(208779), ElleFen.DeviceResolver.SplitMenu(hareketId), ElleFen.NodeService.SplitMenu(2067)))
         ' The last argument is a Boolean built from a numeric setting: any non-zero value gives
@@ -46,8 +46,8 @@ Partial Public Class Cls_CariHareket
     End Sub
 
     Friend Sub ResolveMenu(ByVal hareketId As Long)
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(hareketId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(209717), ElleFen.NodeService.SplitMenu(208281), CType(ElleFen.IconSet.SplitMenu(67600), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(67604), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(hareketId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(209717), ElleFen.NodeService.SplitMenu(208281), CType(ElleFen.IconSet.SplitMenu(67600), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(67604), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(208779), ElleFen.DeviceResolver.SplitMenu(hareketId), ElleFen.NodeService.SplitMenu(2067)))
         ElleFen.ProjectDictionary.SplitMenu(ElleFen.SelectionLoader.doj, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(67608))), ElleFen.IconSet.SplitMenu(67612)), ElleFen.NodeService.SplitMenu(62166))), ElleFen.NodeService.SplitMenu(8725), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(67616))), ElleFen.IconSet.SplitMenu(67620)), ElleFen.NodeService.SplitMenu(84227)))), ElleFen.IconSet.SplitMenu(67624) <> 0)
@@ -127,8 +127,8 @@ Partial Public Class Cls_CariHareket
     End Sub
 
     Friend Sub AddDeployment(ByVal hareketId As Long, ByVal altHareketId As Long)
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(hareketId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(209993), ElleFen.NodeService.SplitMenu(208281), CType(ElleFen.IconSet.SplitMenu(67780), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(67784), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(hareketId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(209993), ElleFen.NodeService.SplitMenu(208281), CType(ElleFen.IconSet.SplitMenu(67780), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(67784), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim dsHareket As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsHareket = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(hareketId)))
         Dim dsAltHareket As DataSet = ElleFen.SymbolScope.SplitMenu()

@@ -8,10 +8,10 @@ Partial Public Class Cls_CariHareket
     ''' </summary>
     Friend Sub DeployDialog(firstId As Long, secondId As Long)
         ' dpd has to be assigned before the next call, which takes it as an argument.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(firstId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(firstId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
         ' DeployDialog, OpenToolbar and IncreaseEmulator differ here only in the first argument
         ' and the two IconSet values.
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(210038), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(67828), ElleFen.IconSet.SplitMenu(67832), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(210038), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(67828), ElleFen.IconSet.SplitMenu(67832), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim firstData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         ' The DataSet from SymbolScope is replaced at once by the query result for firstId. The
         ' same query key is used for firstId in every method here.
@@ -128,8 +128,8 @@ Partial Public Class Cls_CariHareket
     ''' uses for detailData, and the second control is dok.
     ''' </summary>
     Friend Sub OpenToolbar(firstId As Long, secondId As Long)
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(firstId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(205764), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(68028), ElleFen.IconSet.SplitMenu(68032), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(firstId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(205764), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(68028), ElleFen.IconSet.SplitMenu(68032), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim firstData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(firstId)))
         Dim secondData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
@@ -150,8 +150,8 @@ Partial Public Class Cls_CariHareket
     ''' keys, the call that fills dok and one key read from secondData.
     ''' </summary>
     Friend Sub IncreaseEmulator(firstId As Long, secondId As Long)
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(firstId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(206044), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(68076), ElleFen.IconSet.SplitMenu(68080), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(firstId, ElleFen.NodeService.SplitMenu(62254), ElleFen.NodeService.SplitMenu(165602))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(206044), ElleFen.NodeService.SplitMenu(208281), ElleFen.IconSet.SplitMenu(68076), ElleFen.IconSet.SplitMenu(68080), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim firstData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(firstId)))
         Dim secondData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()

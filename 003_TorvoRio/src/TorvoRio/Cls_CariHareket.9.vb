@@ -11,16 +11,16 @@ Partial Public Class Cls_CariHareket
         IslemYonu = 1
         Dim o As New DataSet
         o = VeriGetir("SELECT SIRANO, ADI FROM CARI ORDER BY ADI")
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.DataSource = o.Tables(0)
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.DisplayMember = "ADI"
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.ValueMember = "SIRANO"
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.Text = String.Empty
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = o.Tables(0)
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DisplayMember = "ADI"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.ValueMember = "SIRANO"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.Text = String.Empty
         ' The second list offers only accounts with DURUM = 1, while the first list offers all
         ' accounts.
         o = VeriGetir("SELECT SIRANO, ADI FROM CARI WHERE DURUM = 1 ORDER BY ADI")
-        My.Forms.CARI_HAREKET_EKLE.cmbCari2.DataSource = o.Tables(0)
-        My.Forms.CARI_HAREKET_EKLE.cmbCari2.DisplayMember = "ADI"
-        My.Forms.CARI_HAREKET_EKLE.cmbCari2.ValueMember = "SIRANO"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DataSource = o.Tables(0)
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DisplayMember = "ADI"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.ValueMember = "SIRANO"
         Dim x As New DataSet
         x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim y As New DataSet
@@ -28,17 +28,17 @@ Partial Public Class Cls_CariHareket
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' Only e's number is kept as the record being edited.
         DuzenlenenSiraNo = e
-        frm.dtpTarih.Value = CDate(x.Tables(0).Rows(0)("TARIH"))
-        frm.txtEvrakNo.Text = CStr(x.Tables(0).Rows(0)("EVRAK_NO"))
-        frm.txtAciklama.Text = CStr(x.Tables(0).Rows(0)("ACIKLAMA"))
-        frm.cmbCari2.Text = CStr(x.Tables(0).Rows(0)("CARI_ADI"))
-        frm.cmbCari2.SelectedValue = CInt(x.Tables(0).Rows(0)("CARI_SIRANO"))
-        frm.cmbCari1.Text = CStr(y.Tables(0).Rows(0)("CARI_ADI"))
-        frm.cmbCari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
+        frm.DT_TARIH.Value = CDate(x.Tables(0).Rows(0)("TARIH"))
+        frm.Text_EvrakNo.Text = CStr(x.Tables(0).Rows(0)("EVRAK_NO"))
+        frm.Text_Aciklama.Text = CStr(x.Tables(0).Rows(0)("ACIKLAMA"))
+        frm.Combo_Cari2.Text = CStr(x.Tables(0).Rows(0)("CARI_ADI"))
+        frm.Combo_Cari2.SelectedValue = CInt(x.Tables(0).Rows(0)("CARI_SIRANO"))
+        frm.Combo_Cari1.Text = CStr(y.Tables(0).Rows(0)("CARI_ADI"))
+        frm.Combo_Cari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
         ' The outgoing side carries the amount in ALACAK.
-        frm.txtTutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("ALACAK")), Class1.FORMATLAMATIPI.PARA))
+        frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("ALACAK")), Class1.FORMATLAMATIPI.PARA))
         CariHareketTipi = Cls_CariHareket.Cari_Hareket_Tipi.Giden_Havale
-        EskiAciklama = frm.txtAciklama.Text
+        EskiAciklama = frm.Text_Aciklama.Text
         ' Blocks until the form closes.
         Dim sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
         frm = Nothing
@@ -52,30 +52,30 @@ Partial Public Class Cls_CariHareket
         IslemYonu = 2
         Dim o As New DataSet
         o = VeriGetir("SELECT SIRANO, ADI FROM CARI ORDER BY ADI")
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.DataSource = o.Tables(0)
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.DisplayMember = "ADI"
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.ValueMember = "SIRANO"
-        My.Forms.CARI_HAREKET_EKLE.cmbCari1.Text = String.Empty
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = o.Tables(0)
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DisplayMember = "ADI"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.ValueMember = "SIRANO"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.Text = String.Empty
         o = VeriGetir("SELECT SIRANO, ADI FROM CARI WHERE DURUM = 1 ORDER BY ADI")
-        My.Forms.CARI_HAREKET_EKLE.cmbCari2.DataSource = o.Tables(0)
-        My.Forms.CARI_HAREKET_EKLE.cmbCari2.DisplayMember = "ADI"
-        My.Forms.CARI_HAREKET_EKLE.cmbCari2.ValueMember = "SIRANO"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DataSource = o.Tables(0)
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DisplayMember = "ADI"
+        My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.ValueMember = "SIRANO"
         Dim x As New DataSet
         x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim y As New DataSet
         y = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         DuzenlenenSiraNo = e
-        frm.dtpTarih.Value = CDate(x.Tables(0).Rows(0)("TARIH"))
-        frm.txtEvrakNo.Text = CStr(x.Tables(0).Rows(0)("EVRAK_NO"))
-        frm.txtAciklama.Text = CStr(x.Tables(0).Rows(0)("ACIKLAMA"))
-        frm.cmbCari2.Text = CStr(x.Tables(0).Rows(0)("CARI_ADI"))
-        frm.cmbCari2.SelectedValue = CInt(x.Tables(0).Rows(0)("CARI_SIRANO"))
-        frm.cmbCari1.Text = CStr(y.Tables(0).Rows(0)("CARI_ADI"))
-        frm.cmbCari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
-        frm.txtTutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("BORC")), Class1.FORMATLAMATIPI.PARA))
+        frm.DT_TARIH.Value = CDate(x.Tables(0).Rows(0)("TARIH"))
+        frm.Text_EvrakNo.Text = CStr(x.Tables(0).Rows(0)("EVRAK_NO"))
+        frm.Text_Aciklama.Text = CStr(x.Tables(0).Rows(0)("ACIKLAMA"))
+        frm.Combo_Cari2.Text = CStr(x.Tables(0).Rows(0)("CARI_ADI"))
+        frm.Combo_Cari2.SelectedValue = CInt(x.Tables(0).Rows(0)("CARI_SIRANO"))
+        frm.Combo_Cari1.Text = CStr(y.Tables(0).Rows(0)("CARI_ADI"))
+        frm.Combo_Cari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
+        frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("BORC")), Class1.FORMATLAMATIPI.PARA))
         CariHareketTipi = Cls_CariHareket.Cari_Hareket_Tipi.Gelen_Havale
-        EskiAciklama = frm.txtAciklama.Text
+        EskiAciklama = frm.Text_Aciklama.Text
         Dim sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
         frm = Nothing
     End Sub
@@ -91,8 +91,8 @@ Partial Public Class Cls_CariHareket
         x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         ' Reads the amounts before the KayitSil calls below, since the rows are gone afterwards.
         ' The e side is reversed by its ALACAK, the m side by its BORC.
-        CariIslem.AlacakGuncelle(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.SayiyaCevir(CStr(o.Tables(0).Rows(0)("ALACAK"))), True)
-        CariIslem.BorcGuncelle(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.SayiyaCevir(CStr(x.Tables(0).Rows(0)("BORC"))), True)
+        CariIslem.AlacakGuncelle(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("ALACAK"))), True)
+        CariIslem.BorcGuncelle(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("BORC"))), True)
         CariIslem.KayitSil(CStr(e), "CARI_HAREKET")
         CariIslem.KayitSil(CStr(m), "CARI_HAREKET")
     End Sub
@@ -107,8 +107,8 @@ Partial Public Class Cls_CariHareket
         Dim x As New DataSet
         x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         ' Mirror of ClearActivator: here e is reversed by its BORC and m by its ALACAK.
-        CariIslem.BorcGuncelle(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.SayiyaCevir(CStr(o.Tables(0).Rows(0)("BORC"))), True)
-        CariIslem.AlacakGuncelle(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.SayiyaCevir(CStr(x.Tables(0).Rows(0)("ALACAK"))), True)
+        CariIslem.BorcGuncelle(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("BORC"))), True)
+        CariIslem.AlacakGuncelle(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("ALACAK"))), True)
         CariIslem.KayitSil(CStr(e), "CARI_HAREKET")
         CariIslem.KayitSil(CStr(m), "CARI_HAREKET")
     End Sub

@@ -9,8 +9,8 @@ Partial Public Class Cls_CekSenet
     ''' first.
     ''' </summary>
     Friend Sub CloneView(ByVal e As Long, ByVal m As Long)
-        Dim bu As CEK_SENET_IADE = ComponentDictionary.SplitMenu
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(220040), NodeService.SplitMenu(212403), IconSet.SplitMenu(71536), IconSet.SplitMenu(71540), IconSet.SplitMenu(71544), Nothing, ProjectTypePartitionSettings.nextVersion)
+        Dim bu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(220040), NodeService.SplitMenu(212403), IconSet.SplitMenu(71536), IconSet.SplitMenu(71540), IconSet.SplitMenu(71544), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = SymbolScope.SplitMenu()
         ' The lookup key is SymbolService.bzd, not e. If it still holds an earlier note's id, the
         ' entries below use that note's data.
@@ -42,8 +42,8 @@ Partial Public Class Cls_CekSenet
     ''' other.
     ''' </summary>
     Friend Sub RemoveXmlFile(ByVal e As Long, ByVal m As Long)
-        Dim bu As CEK_SENET_IADE = ComponentDictionary.SplitMenu
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(220118), NodeService.SplitMenu(212403), IconSet.SplitMenu(71624), IconSet.SplitMenu(71628), IconSet.SplitMenu(71632), Nothing, ProjectTypePartitionSettings.nextVersion)
+        Dim bu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(220118), NodeService.SplitMenu(212403), IconSet.SplitMenu(71624), IconSet.SplitMenu(71628), IconSet.SplitMenu(71632), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = SymbolScope.SplitMenu()
         ' As in CloneView, the lookup uses SymbolService.bzd. It must already hold the note id.
         Dim sirketDB As String = PageInvoker.SplitMenu(NodeService.SplitMenu(219113), DeviceResolver.SplitMenu(SymbolService.bzd))
@@ -87,22 +87,22 @@ Partial Public Class Cls_CekSenet
                         SelectionLoader.syncObjectDisposed = Aciklama
                         SplitMenu(CekSenetID, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71748))), IconSet.SplitMenu(71752)), NodeService.SplitMenu(62285))), IconSet.SplitMenu(71756) <> 0)
                         Dim sonuc As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(71760), FormCollectionPartitionSettings.nextVersion)
-                        SelectionLoader.ResolveMenu()
-                        ConditionToken.SplitMenu(ComponentDictionary.SplitMenu)
+                        SelectionLoader.TahsilatMod()
+                        ConditionToken.SplitMenu(My.Forms.CEK_SENET_IADE)
                         ' AddPage runs only after the entries for this note are written and the
                         ' message is shown.
                         If VarSayilmasin = True Then AddPage(CekSenetID)
-                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(ComponentDictionary.SplitMenu))
+                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(My.Forms.CEK_SENET_ANA))
                     ' Same flow as the first Case.
                     Case IconSet.SplitMenu(71732)
                         If PartitionTable.SplitMenu(NodeService.SplitMenu(220511), IconSet.SplitMenu(71764), FormCollectionPartitionSettings.nextVersion) = IconSet.SplitMenu(71768) Then Return
                         SelectionLoader.syncObjectDisposed = Aciklama
                         SplitMenu(CekSenetID, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71772))), IconSet.SplitMenu(71776)), NodeService.SplitMenu(62285))), IconSet.SplitMenu(71780) <> 0)
                         Dim sonuc As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(71784), FormCollectionPartitionSettings.nextVersion)
-                        SelectionLoader.ResolveMenu()
-                        ConditionToken.SplitMenu(ComponentDictionary.SplitMenu)
+                        SelectionLoader.TahsilatMod()
+                        ConditionToken.SplitMenu(My.Forms.CEK_SENET_IADE)
                         If VarSayilmasin = True Then AddPage(CekSenetID)
-                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(ComponentDictionary.SplitMenu))
+                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(My.Forms.CEK_SENET_ANA))
                     ' This status goes to CloneView, which loads its own data and does not take
                     ' the flag that the other writers get.
                     Case IconSet.SplitMenu(71724) + 1
@@ -111,8 +111,8 @@ Partial Public Class Cls_CekSenet
                         SelectionLoader.syncObjectDisposed = Aciklama
                         CloneView(CekSenetID, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71796))), IconSet.SplitMenu(71800)), NodeService.SplitMenu(62285))))
                         Dim sonuc As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(71804), FormCollectionPartitionSettings.nextVersion)
-                        SelectionLoader.ResolveMenu()
-                        ConditionToken.SplitMenu(ComponentDictionary.SplitMenu)
+                        SelectionLoader.TahsilatMod()
+                        ConditionToken.SplitMenu(My.Forms.CEK_SENET_IADE)
                         If VarSayilmasin = True Then AddPage(CekSenetID)
                     ' This status and the next one both go to ClearContext.
                     Case IconSet.SplitMenu(71724) + 2
@@ -120,28 +120,28 @@ Partial Public Class Cls_CekSenet
                         SelectionLoader.syncObjectDisposed = Aciklama
                         ClearContext(CekSenetID, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71816))), IconSet.SplitMenu(71820)), NodeService.SplitMenu(62285))), IconSet.SplitMenu(71824) <> 0)
                         Dim sonuc As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(71828), FormCollectionPartitionSettings.nextVersion)
-                        SelectionLoader.ResolveMenu()
-                        ConditionToken.SplitMenu(ComponentDictionary.SplitMenu)
+                        SelectionLoader.TahsilatMod()
+                        ConditionToken.SplitMenu(My.Forms.CEK_SENET_IADE)
                         If VarSayilmasin = True Then AddPage(CekSenetID)
-                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(ComponentDictionary.SplitMenu))
+                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(My.Forms.CEK_SENET_ANA))
                     ' Same flow as the previous Case.
                     Case IconSet.SplitMenu(71736)
                         If PartitionTable.SplitMenu(NodeService.SplitMenu(220726), IconSet.SplitMenu(71832), FormCollectionPartitionSettings.nextVersion) = IconSet.SplitMenu(71836) Then Return
                         SelectionLoader.syncObjectDisposed = Aciklama
                         ClearContext(CekSenetID, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71840))), IconSet.SplitMenu(71844)), NodeService.SplitMenu(62285))), IconSet.SplitMenu(71848) <> 0)
                         Dim sonuc As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(71852), FormCollectionPartitionSettings.nextVersion)
-                        SelectionLoader.ResolveMenu()
-                        ConditionToken.SplitMenu(ComponentDictionary.SplitMenu)
+                        SelectionLoader.TahsilatMod()
+                        ConditionToken.SplitMenu(My.Forms.CEK_SENET_IADE)
                         If VarSayilmasin = True Then AddPage(CekSenetID)
-                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(ComponentDictionary.SplitMenu))
+                        AssemblySettings.SplitMenu(ContextDesigner.SplitMenu(My.Forms.CEK_SENET_ANA))
                     ' This status goes to RemoveXmlFile.
                     Case IconSet.SplitMenu(71724) + 3
                         If PartitionTable.SplitMenu(NodeService.SplitMenu(220829), IconSet.SplitMenu(71856), FormCollectionPartitionSettings.nextVersion) = IconSet.SplitMenu(71860) Then Return
                         SelectionLoader.syncObjectDisposed = Aciklama
                         RemoveXmlFile(CekSenetID, NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71864))), IconSet.SplitMenu(71868)), NodeService.SplitMenu(62285))))
                         Dim sonuc As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(71872), FormCollectionPartitionSettings.nextVersion)
-                        SelectionLoader.ResolveMenu()
-                        ConditionToken.SplitMenu(ComponentDictionary.SplitMenu)
+                        SelectionLoader.TahsilatMod()
+                        ConditionToken.SplitMenu(My.Forms.CEK_SENET_IADE)
                         ' As in the CloneView branch, the AssemblySettings call that the other
                         ' branches end with is not made here.
                         If VarSayilmasin = True Then AddPage(CekSenetID)

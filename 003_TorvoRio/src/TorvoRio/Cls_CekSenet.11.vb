@@ -40,7 +40,7 @@ Partial Public Class Cls_CekSenet
                     ' ds is filled from a query keyed by e. In this Case, and in every Case except
                     ' 3 and 11, it uses the same NodeService key.
                     ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                    Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                    Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                     ' GroupDictionary, EditorToken, View and DiskEventArgs are filled from ds in
                     ' the same order in every branch. A new branch should copy this whole
                     ' sequence.
@@ -71,19 +71,19 @@ Partial Public Class Cls_CekSenet
                         ' For this m value, the info passed in is a
                         ' Class_KayitGoster.ISLEM_BILGI_ID taken from IconSet rather than a field
                         ' from ds.
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(71948), Class_KayitGoster.ISLEM_BILGI_ID)))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(71948), Class_KayitGoster.ISLEM_BILGI_ID)))
                     ElseIf m = ElleFen.IconSet.SplitMenu(71952) Then
                         ' For this m value, the field is read from ds instead, and the Dialog flag
                         ' below is set as well.
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(71956))), ElleFen.IconSet.SplitMenu(71960)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(71964) <> 0)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(71956))), ElleFen.IconSet.SplitMenu(71960)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(71964) <> 0)
                     End If
-                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
+                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
                     ' PackageQueue gives a Boolean, which is mapped to 1 or 0 so it can be
                     ' compared with the integer from IconSet. ActivityTable runs only when they
                     ' match.
-                    If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(71968) Then
-                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                    If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(71968) Then
+                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                     End If
                 ' Records in this range share one layout with Case 0, including the same
                 ' DirectorySettings and StubTree keys.
@@ -102,7 +102,7 @@ Partial Public Class Cls_CekSenet
                         ' ds is loaded only after the refusal check has passed, so a refused call
                         ' never queries this record.
                         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                        Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                        Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                         ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(71984))), ElleFen.IconSet.SplitMenu(71988)), ElleFen.NodeService.SplitMenu(90632))))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(71992))), ElleFen.IconSet.SplitMenu(71996)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72000), DateFormat)))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72004))), ElleFen.IconSet.SplitMenu(72008)), ElleFen.NodeService.SplitMenu(71700))))
@@ -115,11 +115,11 @@ Partial Public Class Cls_CekSenet
                         ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72028))
                         ' The field here always comes from ds, since there is no ISLEM_BILGI_ID
                         ' alternative in this branch.
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72032))), ElleFen.IconSet.SplitMenu(72036)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72040) <> 0)
-                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                        If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72044) Then
-                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72032))), ElleFen.IconSet.SplitMenu(72036)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72040) <> 0)
+                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                        If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72044) Then
+                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                         End If
                         iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                     End If
@@ -128,7 +128,7 @@ Partial Public Class Cls_CekSenet
                 Case 12, 13
                     ds = ElleFen.SymbolScope.SplitMenu()
                     ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                    Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                    Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                     ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72048))), ElleFen.IconSet.SplitMenu(72052)), ElleFen.NodeService.SplitMenu(90632))))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72056))), ElleFen.IconSet.SplitMenu(72060)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72064), DateFormat)))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72068))), ElleFen.IconSet.SplitMenu(72072)), ElleFen.NodeService.SplitMenu(71700))))
@@ -142,16 +142,16 @@ Partial Public Class Cls_CekSenet
                     ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72100))
                     iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                     If m = ElleFen.IconSet.SplitMenu(72104) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(72108), Class_KayitGoster.ISLEM_BILGI_ID)))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(72108), Class_KayitGoster.ISLEM_BILGI_ID)))
                     ElseIf m = ElleFen.IconSet.SplitMenu(72112) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72116))), ElleFen.IconSet.SplitMenu(72120)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72124) <> 0)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72116))), ElleFen.IconSet.SplitMenu(72120)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72124) <> 0)
                     End If
                     ' The StubTree key is the same as in Case 0. The StubTree key and the
                     ' DirectorySettings key do not always change together.
-                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                    If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72128) Then
-                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                    If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72128) Then
+                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                     End If
                 ' Cases 14 to 19 open only for one m value, and then pick one of five layouts by
                 ' reading a value from _yeni again.
@@ -172,7 +172,7 @@ Partial Public Class Cls_CekSenet
                         ' used for BelgeNo, with its own IconSet keys. Each ElseIf compares it
                         ' against a different looked-up value.
                         If ElleFen.BitmapSite.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(_yeni), ElleFen.IconSet.SplitMenu(72144))), ElleFen.IconSet.SplitMenu(72148)), ElleFen.NodeService.SplitMenu(61000)))) = ElleFen.IconSet.SplitMenu(72152) Then
-                            Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                            Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                             ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72156))), ElleFen.IconSet.SplitMenu(72160)), ElleFen.NodeService.SplitMenu(90632))))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72164))), ElleFen.IconSet.SplitMenu(72168)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72172), DateFormat)))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72176))), ElleFen.IconSet.SplitMenu(72180)), ElleFen.NodeService.SplitMenu(71700))))
@@ -186,17 +186,17 @@ Partial Public Class Cls_CekSenet
                             ElleFen.PartitionScope.SplitMenu(ElleFen.DirectorySettings.SplitMenu(iadeFormu), ElleFen.NodeService.SplitMenu(218104))
                             ElleFen.MenuItemConverter.SplitMenu(ElleFen.DeviceDictionary.SplitMenu(iadeFormu), ElleFen.IconSet.SplitMenu(72204) <> 0)
                             ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72208))
-                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72212))), ElleFen.IconSet.SplitMenu(72216)), ElleFen.NodeService.SplitMenu(90595))))
-                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72220) <> 0)
+                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72212))), ElleFen.IconSet.SplitMenu(72216)), ElleFen.NodeService.SplitMenu(90595))))
+                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72220) <> 0)
                             ' This sub-branch and the fourth use the first StubTree key. The other
                             ' three use the key shared with Cases 2 and 3.
-                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                            If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72224) Then
-                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                            If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72224) Then
+                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                             End If
                             iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                         ElseIf ElleFen.BitmapSite.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(_yeni), ElleFen.IconSet.SplitMenu(72228))), ElleFen.IconSet.SplitMenu(72232)), ElleFen.NodeService.SplitMenu(61000)))) = ElleFen.IconSet.SplitMenu(72236) Then
-                            Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                            Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                             ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72240))), ElleFen.IconSet.SplitMenu(72244)), ElleFen.NodeService.SplitMenu(90632))))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72248))), ElleFen.IconSet.SplitMenu(72252)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72256), DateFormat)))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72260))), ElleFen.IconSet.SplitMenu(72264)), ElleFen.NodeService.SplitMenu(71700))))
@@ -206,15 +206,15 @@ Partial Public Class Cls_CekSenet
                             ElleFen.PartitionScope.SplitMenu(ElleFen.DirectorySettings.SplitMenu(iadeFormu), ElleFen.NodeService.SplitMenu(221669))
                             ElleFen.MenuItemConverter.SplitMenu(ElleFen.DeviceDictionary.SplitMenu(iadeFormu), ElleFen.IconSet.SplitMenu(72288) <> 0)
                             ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72292))
-                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72296))), ElleFen.IconSet.SplitMenu(72300)), ElleFen.NodeService.SplitMenu(90595))))
-                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72304) <> 0)
-                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                            If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72308) Then
-                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72296))), ElleFen.IconSet.SplitMenu(72300)), ElleFen.NodeService.SplitMenu(90595))))
+                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72304) <> 0)
+                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                            If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72308) Then
+                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                             End If
                             iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                         ElseIf ElleFen.BitmapSite.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(_yeni), ElleFen.IconSet.SplitMenu(72312))), ElleFen.IconSet.SplitMenu(72316)), ElleFen.NodeService.SplitMenu(61000)))) = ElleFen.IconSet.SplitMenu(72320) Then
-                            Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                            Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                             ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72324))), ElleFen.IconSet.SplitMenu(72328)), ElleFen.NodeService.SplitMenu(90632))))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72332))), ElleFen.IconSet.SplitMenu(72336)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72340), DateFormat)))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72344))), ElleFen.IconSet.SplitMenu(72348)), ElleFen.NodeService.SplitMenu(71700))))
@@ -224,17 +224,17 @@ Partial Public Class Cls_CekSenet
                             ElleFen.PartitionScope.SplitMenu(ElleFen.DirectorySettings.SplitMenu(iadeFormu), ElleFen.NodeService.SplitMenu(219064))
                             ElleFen.MenuItemConverter.SplitMenu(ElleFen.DeviceDictionary.SplitMenu(iadeFormu), ElleFen.IconSet.SplitMenu(72372) <> 0)
                             ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72376))
-                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72380))), ElleFen.IconSet.SplitMenu(72384)), ElleFen.NodeService.SplitMenu(90595))))
-                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72388) <> 0)
+                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72380))), ElleFen.IconSet.SplitMenu(72384)), ElleFen.NodeService.SplitMenu(90595))))
+                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72388) <> 0)
                             ' From this sub-branch on, the StubTree key changes to the one shared
                             ' with Cases 2, 3, 10 and 11. The fourth sub-branch switches back.
-                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                            If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72392) Then
-                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                            If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72392) Then
+                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                             End If
                             iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                         ElseIf ElleFen.BitmapSite.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(_yeni), ElleFen.IconSet.SplitMenu(72396))), ElleFen.IconSet.SplitMenu(72400)), ElleFen.NodeService.SplitMenu(61000)))) = ElleFen.IconSet.SplitMenu(72404) Then
-                            Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                            Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                             ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72408))), ElleFen.IconSet.SplitMenu(72412)), ElleFen.NodeService.SplitMenu(90632))))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72416))), ElleFen.IconSet.SplitMenu(72420)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72424), DateFormat)))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72428))), ElleFen.IconSet.SplitMenu(72432)), ElleFen.NodeService.SplitMenu(71700))))
@@ -244,15 +244,15 @@ Partial Public Class Cls_CekSenet
                             ElleFen.PartitionScope.SplitMenu(ElleFen.DirectorySettings.SplitMenu(iadeFormu), ElleFen.NodeService.SplitMenu(221735))
                             ElleFen.MenuItemConverter.SplitMenu(ElleFen.DeviceDictionary.SplitMenu(iadeFormu), ElleFen.IconSet.SplitMenu(72456) <> 0)
                             ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72460))
-                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72464))), ElleFen.IconSet.SplitMenu(72468)), ElleFen.NodeService.SplitMenu(90595))))
-                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72472) <> 0)
-                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                            If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72476) Then
-                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72464))), ElleFen.IconSet.SplitMenu(72468)), ElleFen.NodeService.SplitMenu(90595))))
+                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72472) <> 0)
+                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                            If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72476) Then
+                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                             End If
                             iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                         ElseIf ElleFen.BitmapSite.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(_yeni), ElleFen.IconSet.SplitMenu(72480))), ElleFen.IconSet.SplitMenu(72484)), ElleFen.NodeService.SplitMenu(61000)))) = ElleFen.IconSet.SplitMenu(72488) Then
-                            Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                            Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                             ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72492))), ElleFen.IconSet.SplitMenu(72496)), ElleFen.NodeService.SplitMenu(90632))))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72500))), ElleFen.IconSet.SplitMenu(72504)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72508), DateFormat)))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72512))), ElleFen.IconSet.SplitMenu(72516)), ElleFen.NodeService.SplitMenu(71700))))
@@ -262,17 +262,17 @@ Partial Public Class Cls_CekSenet
                             ElleFen.PartitionScope.SplitMenu(ElleFen.DirectorySettings.SplitMenu(iadeFormu), ElleFen.NodeService.SplitMenu(218636))
                             ElleFen.MenuItemConverter.SplitMenu(ElleFen.DeviceDictionary.SplitMenu(iadeFormu), ElleFen.IconSet.SplitMenu(72540) <> 0)
                             ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72544))
-                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72548))), ElleFen.IconSet.SplitMenu(72552)), ElleFen.NodeService.SplitMenu(90595))))
-                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72556) <> 0)
+                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72548))), ElleFen.IconSet.SplitMenu(72552)), ElleFen.NodeService.SplitMenu(90595))))
+                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72556) <> 0)
                             ' This sub-branch returns to the first StubTree key, unlike its
                             ' neighbours on either side.
-                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                            If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72560) Then
-                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                            If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72560) Then
+                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                             End If
                             iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                         ElseIf ElleFen.BitmapSite.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(_yeni), ElleFen.IconSet.SplitMenu(72564))), ElleFen.IconSet.SplitMenu(72568)), ElleFen.NodeService.SplitMenu(61000)))) = ElleFen.IconSet.SplitMenu(72572) Then
-                            Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                            Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                             ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72576))), ElleFen.IconSet.SplitMenu(72580)), ElleFen.NodeService.SplitMenu(90632))))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72584))), ElleFen.IconSet.SplitMenu(72588)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72592), DateFormat)))
                             ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72596))), ElleFen.IconSet.SplitMenu(72600)), ElleFen.NodeService.SplitMenu(71700))))
@@ -282,13 +282,13 @@ Partial Public Class Cls_CekSenet
                             ElleFen.PartitionScope.SplitMenu(ElleFen.DirectorySettings.SplitMenu(iadeFormu), ElleFen.NodeService.SplitMenu(219442))
                             ElleFen.MenuItemConverter.SplitMenu(ElleFen.DeviceDictionary.SplitMenu(iadeFormu), ElleFen.IconSet.SplitMenu(72624) <> 0)
                             ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72628))
-                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72632))), ElleFen.IconSet.SplitMenu(72636)), ElleFen.NodeService.SplitMenu(90595))))
-                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72640) <> 0)
+                            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72632))), ElleFen.IconSet.SplitMenu(72636)), ElleFen.NodeService.SplitMenu(90595))))
+                            ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72640) <> 0)
                             ' This sub-branch uses the StubTree key shared with Cases 2, 3, 10 and
                             ' 11.
-                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                            If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72644) Then
-                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                            ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                            If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72644) Then
+                                Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                             End If
                             iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                         End If
@@ -298,7 +298,7 @@ Partial Public Class Cls_CekSenet
                 Case 1
                     ds = ElleFen.SymbolScope.SplitMenu()
                     ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                    Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                    Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                     ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72648))), ElleFen.IconSet.SplitMenu(72652)), ElleFen.NodeService.SplitMenu(90632))))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72656))), ElleFen.IconSet.SplitMenu(72660)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72664), DateFormat)))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72668))), ElleFen.IconSet.SplitMenu(72672)), ElleFen.NodeService.SplitMenu(71700))))
@@ -311,14 +311,14 @@ Partial Public Class Cls_CekSenet
                     ' The m handling is identical to Case 0. Only the DirectorySettings key set
                     ' above differs.
                     If m = ElleFen.IconSet.SplitMenu(72696) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(72700), Class_KayitGoster.ISLEM_BILGI_ID)))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(72700), Class_KayitGoster.ISLEM_BILGI_ID)))
                     ElseIf m = ElleFen.IconSet.SplitMenu(72704) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72708))), ElleFen.IconSet.SplitMenu(72712)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72716) <> 0)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72708))), ElleFen.IconSet.SplitMenu(72712)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72716) <> 0)
                     End If
-                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                    If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72720) Then
-                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                    If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72720) Then
+                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                     End If
                 ' This is the refused-type counterpart of Case 1. It uses the same
                 ' DirectorySettings and StubTree keys but a separate refusal message key.
@@ -333,7 +333,7 @@ Partial Public Class Cls_CekSenet
                         ds = ElleFen.SymbolScope.SplitMenu()
                         ' This dataset is loaded only after the refusal check has passed.
                         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                        Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                        Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                         ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72736))), ElleFen.IconSet.SplitMenu(72740)), ElleFen.NodeService.SplitMenu(90632))))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72744))), ElleFen.IconSet.SplitMenu(72748)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72752), DateFormat)))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72756))), ElleFen.IconSet.SplitMenu(72760)), ElleFen.NodeService.SplitMenu(71700))))
@@ -346,11 +346,11 @@ Partial Public Class Cls_CekSenet
                         ' through ComponentDictionary.SplitMenu.SplitMenu and run without any m
                         ' sub-check.
                         iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72784))), ElleFen.IconSet.SplitMenu(72788)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72792) <> 0)
-                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221449))
-                        If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72796) Then
-                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72784))), ElleFen.IconSet.SplitMenu(72788)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72792) <> 0)
+                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221449))
+                        If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72796) Then
+                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                         End If
                     End If
                 ' This Case opens for any m. It shares its DirectorySettings key with Case 10, and
@@ -358,7 +358,7 @@ Partial Public Class Cls_CekSenet
                 Case 2
                     ds = ElleFen.SymbolScope.SplitMenu()
                     ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                    Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                    Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                     ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72800))), ElleFen.IconSet.SplitMenu(72804)), ElleFen.NodeService.SplitMenu(90632))))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72808))), ElleFen.IconSet.SplitMenu(72812)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72816), DateFormat)))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72820))), ElleFen.IconSet.SplitMenu(72824)), ElleFen.NodeService.SplitMenu(71700))))
@@ -369,15 +369,15 @@ Partial Public Class Cls_CekSenet
                     ElleFen.ProcessTree.SplitMenu(iadeFormu, ElleFen.IconSet.SplitMenu(72844))
                     iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                     If m = ElleFen.IconSet.SplitMenu(72848) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(72852), Class_KayitGoster.ISLEM_BILGI_ID)))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(72852), Class_KayitGoster.ISLEM_BILGI_ID)))
                     ElseIf m = ElleFen.IconSet.SplitMenu(72856) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72860))), ElleFen.IconSet.SplitMenu(72864)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72868) <> 0)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72860))), ElleFen.IconSet.SplitMenu(72864)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72868) <> 0)
                     End If
                     ' The StubTree key here differs from the one used by Cases 0 and 1.
-                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                    If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72872) Then
-                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                    If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72872) Then
+                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                     End If
                 ' This is the refused-type counterpart of Case 2. It uses the same
                 ' DirectorySettings and StubTree keys and has its own refusal message key.
@@ -391,7 +391,7 @@ Partial Public Class Cls_CekSenet
                     If m = ElleFen.IconSet.SplitMenu(72884) Then
                         ds = ElleFen.SymbolScope.SplitMenu()
                         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(221072), ElleFen.DeviceResolver.SplitMenu(e)))
-                        Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                        Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                         ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72888))), ElleFen.IconSet.SplitMenu(72892)), ElleFen.NodeService.SplitMenu(90632))))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72896))), ElleFen.IconSet.SplitMenu(72900)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72904), DateFormat)))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72908))), ElleFen.IconSet.SplitMenu(72912)), ElleFen.NodeService.SplitMenu(71700))))
@@ -403,11 +403,11 @@ Partial Public Class Cls_CekSenet
                         ' The local is cleared before the remaining steps. Those steps run without
                         ' an m sub-check, because only one m value reaches this branch.
                         iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72936))), ElleFen.IconSet.SplitMenu(72940)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(72944) <> 0)
-                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                        If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(72948) Then
-                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72936))), ElleFen.IconSet.SplitMenu(72940)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(72944) <> 0)
+                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                        If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(72948) Then
+                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                         End If
                     End If
                 ' Case 3 is one of only two Cases that load ds from a different NodeService query
@@ -417,7 +417,7 @@ Partial Public Class Cls_CekSenet
                     ' This query key is shared only with Case 11. All other Cases use the key seen
                     ' in Case 0.
                     ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(222050), ElleFen.DeviceResolver.SplitMenu(e)))
-                    Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                    Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                     ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72952))), ElleFen.IconSet.SplitMenu(72956)), ElleFen.NodeService.SplitMenu(90632))))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72960))), ElleFen.IconSet.SplitMenu(72964)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(72968), DateFormat)))
                     ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(72972))), ElleFen.IconSet.SplitMenu(72976)), ElleFen.NodeService.SplitMenu(71700))))
@@ -429,14 +429,14 @@ Partial Public Class Cls_CekSenet
                     iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
                     ' The m handling is the same as in Cases 0, 1 and 2.
                     If m = ElleFen.IconSet.SplitMenu(73000) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(73004), Class_KayitGoster.ISLEM_BILGI_ID)))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(73004), Class_KayitGoster.ISLEM_BILGI_ID)))
                     ElseIf m = ElleFen.IconSet.SplitMenu(73008) Then
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73012))), ElleFen.IconSet.SplitMenu(73016)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(73020) <> 0)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73012))), ElleFen.IconSet.SplitMenu(73016)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(73020) <> 0)
                     End If
-                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                    If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(73024) Then
-                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                    ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                    If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(73024) Then
+                        Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                     End If
                 ' This is the refused-type counterpart of Case 3. It uses the same alternative
                 ' query key, DirectorySettings key and StubTree key.
@@ -451,7 +451,7 @@ Partial Public Class Cls_CekSenet
                         ds = ElleFen.SymbolScope.SplitMenu()
                         ' This query key is the same one used by Case 3.
                         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(222050), ElleFen.DeviceResolver.SplitMenu(e)))
-                        Dim iadeFormu As CEK_SENET_IADE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+                        Dim iadeFormu As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
                         ElleFen.PartitionScope.SplitMenu(ElleFen.GroupDictionary.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73040))), ElleFen.IconSet.SplitMenu(73044)), ElleFen.NodeService.SplitMenu(90632))))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.EditorToken.SplitMenu(iadeFormu), ElleFen.ContextStack.SplitMenu(ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73048))), ElleFen.IconSet.SplitMenu(73052)), ElleFen.NodeService.SplitMenu(71659))), CType(ElleFen.IconSet.SplitMenu(73056), DateFormat)))
                         ElleFen.PartitionScope.SplitMenu(ElleFen.View.SplitMenu(iadeFormu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73060))), ElleFen.IconSet.SplitMenu(73064)), ElleFen.NodeService.SplitMenu(71700))))
@@ -463,11 +463,11 @@ Partial Public Class Cls_CekSenet
                         ' The local is cleared before the remaining steps. Those steps reach the
                         ' form through ComponentDictionary.SplitMenu.SplitMenu.
                         iadeFormu = ElleFen.CommandLayoutPartitionSettings.nextVersion
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73088))), ElleFen.IconSet.SplitMenu(73092)), ElleFen.NodeService.SplitMenu(90595))))
-                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(73096) <> 0)
-                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(221716))
-                        If If(ElleFen.PackageQueue.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), 1, 0) = ElleFen.IconSet.SplitMenu(73100) Then
-                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueService.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(73088))), ElleFen.IconSet.SplitMenu(73092)), ElleFen.NodeService.SplitMenu(90595))))
+                        ElleFen.Dialog.SplitMenu(ElleFen.MenuItemType.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.IconSet.SplitMenu(73096) <> 0)
+                        ElleFen.StubTree.SplitMenu(ElleFen.AssistantCollection.SplitMenu(My.Forms.CEK_SENET_IADE), ElleFen.NodeService.SplitMenu(221716))
+                        If If(ElleFen.PackageQueue.SplitMenu(My.Forms.CEK_SENET_IADE), 1, 0) = ElleFen.IconSet.SplitMenu(73100) Then
+                            Dim DONUS_SONUC As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_IADE)
                         End If
                     End If
             End Select

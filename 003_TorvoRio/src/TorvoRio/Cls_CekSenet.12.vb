@@ -123,8 +123,8 @@ Partial Public Class Cls_CekSenet
             If Kontrol(IIf(Val(SR_SQL("CARI_CEK_SENET_ID") & "") > SIFIR, "DOGRU", "HATALI")) Then
                 ' Val gives a number, and assigning it to a Boolean makes any nonzero id True.
                 ' Inside this check the id is already above SIFIR.
-                MyFrm_CEK_SENET_EKLE.Btn_CEKSENETISLEMLERI.Enabled = Val(SR_SQL("CARI_CEK_SENET_ID") & "")
-                MyFrm_CEK_SENET_EKLE.Btn_CEKSENETISLEMLERI.Visible = Val(SR_SQL("CARI_CEK_SENET_ID") & "")
+                MyFrm_CEK_SENET_EKLE.BTN_IADE.Enabled = Val(SR_SQL("CARI_CEK_SENET_ID") & "")
+                MyFrm_CEK_SENET_EKLE.BTN_IADE.Visible = Val(SR_SQL("CARI_CEK_SENET_ID") & "")
 
                 If Val(SR_SQL("CARI_CEK_SENET_ID") & "") > SIFIR Then
                     MyFrm_CEK_SENET_EKLE.M_Cari_Cek_Senet_ID = Val(SR_SQL("CARI_CEK_SENET_ID") & "")
@@ -165,6 +165,10 @@ Partial Public Class Cls_CekSenet
         Verilen_Cek = 1
         Alinan_Senet = 2
         Verilen_Senet = 3
+        RESMI_SENET = 4
+        GONER_SENET = 5
+        ARABA_SATIS = 6
+        CARI_HESAP = 7
     End Enum
 
     ''' <summary>
@@ -183,6 +187,17 @@ Partial Public Class Cls_CekSenet
         Senet_Bankadan_Tahsilat = 7
         Senet_Bankadan_Odeme = 8
         Senet_Cariye_Ciro = 9
+        ALINAN_CEK = 10
+        ALINAN_SENET = 11
+        VERILEN_CEK = 12
+        VERILEN_SENET = 13
+        GidenCek = 14
+        GelenCek = 15
+        Cirolu_Alınan_Çek = 16
+        Cirolu_Verilen_Çek = 17
+        Alınan_Senet = 18
+        Garanti_Bankasi_Kıymetleri = 19
+        Bordro_Alınan_Senet = 20
     End Enum
 
 End Class

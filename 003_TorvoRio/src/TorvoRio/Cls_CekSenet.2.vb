@@ -1,7 +1,7 @@
 Namespace TorvoRio
 Partial Public Class Cls_CekSenet
 
-    Private nextVersion As Class1
+    Private nextVersion As New Class1
 
     Friend Sub KaydetGiris()
         Dim frm As CEK_SENET_EKLE = ElleFen.FormAccess.CekSenetEkle
@@ -15,7 +15,7 @@ Partial Public Class Cls_CekSenet
         Dim tarih As Date = ElleFen.ValueConversion.ToDate(ElleFen.CekSenetFields.IslemTarihi(frm))
         Dim tarihMetni As String = ElleFen.ValueConversion.ToText(ElleFen.DateText.DatePart(tarih))
         tarih = ElleFen.ValueConversion.ToDate(ElleFen.CekSenetFields.IslemTarihi(frm))
-        ElleFen.AppState.WriteLog(islemAdi, formAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(logTuru, ElleFen.AppState.LogKind), kayitId, tarihMetni, ElleFen.ValueConversion.ToText(ElleFen.DateText.TimePart(tarih)))
+        ElleFen.AppState.WriteLog(islemAdi, formAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(logTuru, ElleFen.SelectionLoader.ViewSerializer), kayitId, tarihMetni, ElleFen.ValueConversion.ToText(ElleFen.DateText.TimePart(tarih)))
         ds = ElleFen.TableOps.NewDataSet()
         ds = ElleFen.TableOps.Query(ElleFen.ValueConversion.ObjectToText(ElleFen.TextOps.Join(ElleFen.TextOps.Join(ElleFen.TextResources.GetText(212422), ElleFen.ControlOps.GetText(ElleFen.CekSenetFields.Cari(frm))), ElleFen.TextResources.GetText(2067))))
         Dim cekSenetSql As Class_SQL_CekSenet = ElleFen.AppState.CekSenetSql
@@ -62,7 +62,7 @@ Partial Public Class Cls_CekSenet
         Dim tarih As Date = ElleFen.ValueConversion.ToDate(ElleFen.CekSenetFields.IslemTarihi(frm))
         Dim tarihMetni As String = ElleFen.ValueConversion.ToText(ElleFen.DateText.DatePart(tarih))
         tarih = ElleFen.ValueConversion.ToDate(ElleFen.CekSenetFields.IslemTarihi(frm))
-        ElleFen.AppState.WriteLog(islemAdi, formAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(logTuru, ElleFen.AppState.LogKind), kayitId, tarihMetni, ElleFen.ValueConversion.ToText(ElleFen.DateText.TimePart(tarih)))
+        ElleFen.AppState.WriteLog(islemAdi, formAdi, CType(islemId, Class_KayitGoster.ISLEM_BILGI_ID), CType(logTuru, ElleFen.SelectionLoader.ViewSerializer), kayitId, tarihMetni, ElleFen.ValueConversion.ToText(ElleFen.DateText.TimePart(tarih)))
         ds = ElleFen.TableOps.NewDataSet()
         ds = ElleFen.TableOps.Query(ElleFen.ValueConversion.ObjectToText(ElleFen.TextOps.Join(ElleFen.TextOps.Join(ElleFen.TextResources.GetText(8766), ElleFen.ControlOps.GetText(ElleFen.CekSenetFields.Cari(frm))), ElleFen.TextResources.GetText(2067))))
         Dim cekSenetSql As Class_SQL_CekSenet = ElleFen.AppState.CekSenetSql

@@ -1,6 +1,6 @@
 Namespace TorvoRio
 Partial Public Class Cls_CekSenet
-    Private SayiCevir As Class_SayiCevir
+    Private SayiCevir As New Class1
 
 #Region "Functions - [Sayfa Ekle]"
     Friend Sub AddPage(e As Long, m As Long, o As Long, Optional x As Long = 0)
@@ -16,8 +16,8 @@ Partial Public Class Cls_CekSenet
         islem_tip = Class_KayitGoster.ISLEM_BILGI_ID.CEKSENET_DUZELT : tabload = CEK_SENET_TABLO.CekSenetleri
         ' The log entry is filed under the year and month of the note date, not the current date.
         LogKaydet(TblAdi, SQLStr, islem_tip, tabload, islem_Id,
-                  CStr(Y.DTP_Tarih.Value.Year),
-                  CStr(Y.DTP_Tarih.Value.Month))
+                  CStr(Y.DT_TARIH.Value.Year),
+                  CStr(Y.DT_TARIH.Value.Month))
         DtSetCari = New DataSet
         DtSetCari = DsGetir("" & e & "")
         DtSet = New DataSet
@@ -28,56 +28,56 @@ Partial Public Class Cls_CekSenet
             Dim YM As Long = Class_KayitGoster.ISLEM_BILGI_ID.FATURA_SATISIADE_DUZENLE
             If DtSet.Tables(0).Rows.Count > 0 Then YM = CLng(DtSet.Tables(0).Rows(0)(""))
             If DtSet.Tables(0).Rows.Count > 0 Then
-                SQL_Fatura.CariHareketGuncelle(CLng(DtSet.Tables(0).Rows(0)("")), "", YM, Kullanici_Adi,
-                                               TarihCevir(Y.DTP_Tarih.Value.ToShortDateString) & "" & Y.DTP_Saat.Value.ToLongTimeString,
+                ElleFen.SelectionLoader.dol.FATURA_ISLEM_HAREKET_GUNCELLE(CLng(DtSet.Tables(0).Rows(0)("")), "", YM, KULLANICI_ADI_SOYADI,
+                                               TarihCevir(Y.DT_TARIH.Value.ToShortDateString) & "" & Y.DT_SAAT.Value.ToLongTimeString,
                                                CStr(DtSet.Tables(0).Rows(0)("")),
                                                CLng(DtSetCari.Tables(0).Rows(0)("cek_senetleri")),
                                                CStr(DtSetCari.Tables(0).Rows(0)("")),
-                                               SayiCevir.Cevir(Y.TXT_Tutar.Text), True, True)
+                                               SayiCevir.SAYI_DUZELT(Y.Text_Tutar.Text), True, True)
             End If
         End If
         ' Rows(0) is read without a row count check, so the lookup for e must return a row or this
         ' line throws.
-        SQL_Cari.BakiyeGuncelle(CLng(DtSetCari.Tables(0).Rows(0)("")), "",
-                                SayiCevir.Cevir(CStr(DtSetCari.Tables(0).Rows(0)(""))), True)
+        ElleFen.SelectionLoader.doj.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CLng(DtSetCari.Tables(0).Rows(0)("")), "",
+                                SayiCevir.SAYI_DUZELT(CStr(DtSetCari.Tables(0).Rows(0)(""))), True)
         DtSetTemp = New DataSet
         DtSetTemp = DsGetir("" & o & "")
         DtSet2 = New DataSet
-        DtSet2 = DsGetir(CStr("" & Y.CMB_Cari.SelectedValue & ""))
-        SQL_Cari.HareketEkle(CLng(DtSetTemp.Tables(0).Rows(0)("")), "",
-                             TarihCevir(Y.DTP_Tarih.Value.ToShortDateString) & "" & Y.DTP_Saat.Value.ToLongTimeString,
-                             Kullanici_Adi, "", Y.TXT_Aciklama.Text,
-                             SayiCevir.Cevir(Y.TXT_Tutar.Text),
+        DtSet2 = DsGetir(CStr("" & Y.COMBO_CARI.SelectedValue & ""))
+        ElleFen.SelectionLoader.doj.CARI_HAREKET_ALACAK_GUNCELLE(CLng(DtSetTemp.Tables(0).Rows(0)("")), "",
+                             TarihCevir(Y.DT_TARIH.Value.ToShortDateString) & "" & Y.DT_SAAT.Value.ToLongTimeString,
+                             KULLANICI_ADI_SOYADI, "", Y.Text_Aciklama.Text,
+                             SayiCevir.SAYI_DUZELT(Y.Text_Tutar.Text),
                              CLng(DtSet2.Tables(0).Rows(0)("")),
                              CStr(DtSet2.Tables(0).Rows(0)("")),
                              CStr(DtSet2.Tables(0).Rows(0)("")))
-        SQL_CekSenet.IslemEkle(CLng(DtSetCari.Tables(0).Rows(0)("cek_senetleri")), "cek_senetleri",
-                               TarihCevir(Y.DTP_Tarih.Value.ToShortDateString) & "" & Y.DTP_Saat.Value.ToLongTimeString,
-                               Kullanici_Adi, Y.TXT_CekSenetNo.Text,
-                               TarihCevir(Y.DTP_Vade.Value.ToShortDateString) & "" & Y.DTP_Saat.Value.ToLongTimeString,
-                               Y.TXT_Aciklama.Text, Nothing,
+        ElleFen.SelectionLoader.doo.CEK_SENET_GUNCELLE(CLng(DtSetCari.Tables(0).Rows(0)("cek_senetleri")), "cek_senetleri",
+                               TarihCevir(Y.DT_TARIH.Value.ToShortDateString) & "" & Y.DT_SAAT.Value.ToLongTimeString,
+                               KULLANICI_ADI_SOYADI, Y.Text_Numarasi.Text,
+                               TarihCevir(Y.DT_VADE.Value.ToShortDateString) & "" & Y.DT_SAAT.Value.ToLongTimeString,
+                               Y.Text_Aciklama.Text, Nothing,
                                CStr(Y.CHK_Ciro.Checked),
-                               Y.TXT_SeriNo.Text,
-                               SayiCevir.Cevir(Y.TXT_Tutar.Text),
+                               Y.Text_EvrakNo.Text,
+                               SayiCevir.SAYI_DUZELT(Y.Text_Tutar.Text),
                                CLng(DtSet2.Tables(0).Rows(0)("")),
                                CStr(DtSet2.Tables(0).Rows(0)("")),
                                CStr(DtSet2.Tables(0).Rows(0)("")))
-        SQL_CekSenet.Guncelle(CLng(DtSetCari.Tables(0).Rows(0)("cek_senetleri")), 0,
-                              CLng(Y.CMB_Banka.SelectedValue), Y.CMB_Banka.Text,
-                              Y.TXT_BankaSube.Text, Y.TXT_BankaHesapNo.Text, Y.TXT_BankaAdres.Text,
-                              CLng(Y.CMB_Borclu.SelectedValue), Y.CMB_Borclu.Text,
-                              Y.TXT_BorcluAdres.Text, Y.TXT_BorcluTel.Text, Y.TXT_BorcluVergiNo.Text,
-                              CLng(Y.CMB_Kefil.SelectedValue), Y.CMB_Kefil.Text,
-                              Y.TXT_KefilAdres.Text, Y.TXT_KefilTel.Text, Y.TXT_KefilVergiNo.Text)
+        ElleFen.SelectionLoader.doo.CEK_SENET_EKBILGI_EKLE(CLng(DtSetCari.Tables(0).Rows(0)("cek_senetleri")), 0,
+                              CLng(Y.Combo_Banka.SelectedValue), Y.Combo_Banka.Text,
+                              Y.Text_BankaSubesi.Text, Y.Text_BankaHesapNo.Text, Y.Text_BankaIBANNo.Text,
+                              CLng(Y.Combo_Borclu_Cari.SelectedValue), Y.Combo_Borclu_Cari.Text,
+                              Y.Text_Borclu_Adres.Text, Y.Text_Borclu_Telefon.Text, Y.Text_Borclu_Yetkili.Text,
+                              CLng(Y.Combo_Kefil_Cari.SelectedValue), Y.Combo_Kefil_Cari.Text,
+                              Y.Text_Kefil_Adres.Text, Y.Text_Kefil_Telefon.Text, Y.Text_Kefil_Yetkili.Text)
         DtSetTemp2 = New DataSet
         DtSetTemp2 = DsGetir(CStr("" & DtSetCari.Tables(0).Rows(0)("cek_senetleri") & ""))
-        SQL_CekSenet.HareketGuncelle(e, CLng(DtSetTemp2.Tables(0).Rows(0)("")),
-                                     TarihCevir(Y.DTP_Tarih.Value.ToShortDateString) & "" & Y.DTP_Saat.Value.ToLongTimeString,
+        ElleFen.SelectionLoader.doo.CEK_SENET_ISLEM_HAREKET_GUNCELLE(e, CLng(DtSetTemp2.Tables(0).Rows(0)("")),
+                                     TarihCevir(Y.DT_TARIH.Value.ToShortDateString) & "" & Y.DT_SAAT.Value.ToLongTimeString,
                                      CStr(0),
-                                     CLng(Y.CMB_Cari.SelectedValue), Y.CMB_Cari.Text,
-                                     SayiCevir.Cevir(Y.TXT_Tutar.Text))
-        SQL_Cari.BakiyeGuncelle(CLng(Y.CMB_Cari.SelectedValue), "",
-                                SayiCevir.Cevir(Y.TXT_Tutar.Text), True)
+                                     CLng(Y.COMBO_CARI.SelectedValue), Y.COMBO_CARI.Text,
+                                     SayiCevir.SAYI_DUZELT(Y.Text_Tutar.Text))
+        ElleFen.SelectionLoader.doj.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CLng(Y.COMBO_CARI.SelectedValue), "",
+                                SayiCevir.SAYI_DUZELT(Y.Text_Tutar.Text), True)
         ' Only the local reference is cleared; the default form instance stays alive.
         Y = Nothing
     End Sub

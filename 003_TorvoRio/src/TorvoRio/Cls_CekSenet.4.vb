@@ -2,8 +2,8 @@ Namespace TorvoRio
     Partial Public Class Cls_CekSenet
 
         Friend Sub ResolveMenu(e As Int64, m As Int64, o As Int64, Optional x As Int64 = 0)
-            Dim CekSenet As CEK_SENET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
-            ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(40773), ElleFen.NodeService.SplitMenu(71622))
+            Dim CekSenet As CEK_SENET_EKLE = My.Forms.CEK_SENET_EKLE
+            ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(40773), ElleFen.NodeService.SplitMenu(71622))
             Dim TCMB As String = ElleFen.NodeService.SplitMenu(213369)
             Dim TMSF As String = ElleFen.NodeService.SplitMenu(212403)
             Dim IDYC As Integer = ElleFen.IconSet.SplitMenu(69396)
@@ -12,7 +12,7 @@ Namespace TorvoRio
             ' ISLEM_TARIHI and the last argument on the next line both come from the same form
             ' value, read through different accessors.
             Dim ISLEM_TARIHI As String = ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(CekSenet))))
-            ElleFen.SelectionLoader.SplitMenu(TCMB, TMSF, IDYC, IDYCSIRA, CARI_ID, ISLEM_TARIHI, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(CekSenet)))))
+            ElleFen.SelectionLoader.IslemKaydet(TCMB, TMSF, IDYC, IDYCSIRA, CARI_ID, ISLEM_TARIHI, ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(CekSenet)))))
 
             Dim DS As DataSet
             DS = ElleFen.SymbolScope.SplitMenu()

@@ -9,10 +9,10 @@ Partial Public Class Cls_CekSenet
     Friend Sub SplitMemory(ByVal e As Long, ByVal m As Long, ByVal o As Long, Optional ByVal x As Long = 0)
         ' Every value written below is read from this one form reference. The form has to be
         ' filled in before this method is called.
-        Dim frmCekSenet As CEK_SENET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frmCekSenet As CEK_SENET_EKLE = My.Forms.CEK_SENET_EKLE
         ' dpd is set here and read back into kayitId below. Moving this call after that read would
         ' log the operation against whatever dpd held before.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(40773), ElleFen.NodeService.SplitMenu(71622))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(40773), ElleFen.NodeService.SplitMenu(71622))
         Dim islemBaslik As String = ElleFen.NodeService.SplitMenu(213643)
         Dim islemAciklama As String = ElleFen.NodeService.SplitMenu(212403)
         Dim islemBilgiId As Integer = ElleFen.IconSet.SplitMenu(69580)
@@ -25,7 +25,7 @@ Partial Public Class Cls_CekSenet
         Dim dsHareket As DataSet
         ' The operation is logged before any dataset is loaded or any record written. Its entry
         ' uses kayitId and two values read from the form.
-        ElleFen.SelectionLoader.SplitMenu(islemBaslik, islemAciklama, CType(islemBilgiId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, ElleFen.SelectionLoader.ViewSerializer), kayitId, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(frmCekSenet)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(frmCekSenet)))))
+        ElleFen.SelectionLoader.IslemKaydet(islemBaslik, islemAciklama, CType(islemBilgiId, Class_KayitGoster.ISLEM_BILGI_ID), CType(islemTipi, ElleFen.SelectionLoader.ViewSerializer), kayitId, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(frmCekSenet)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(frmCekSenet)))))
         dsCekSenet = ElleFen.SymbolScope.SplitMenu
         dsCekSenet = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(212725), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
         dsFatura = ElleFen.SymbolScope.SplitMenu

@@ -6,7 +6,7 @@ Partial Public Class Cls_CekSenet
     ''' the next sequence number and CariID is set as a side effect.
     ''' </summary>
     Friend Sub DisposeOptions(ByVal FisID As Long, ByVal CekSenetID As Long, ByVal FisTuru As Long, Optional ByVal KasaFisID As Long = 0)
-        Dim FRM As CEK_SENET_EKLE = Temp_Form_CEKSENET_EKLE
+        Dim FRM As CEK_SENET_EKLE = My.Forms.CEK_SENET_EKLE
         FisNo = FIS_SIRANO_AL(FISTUR_SAHsisCekSenetFisi)
         Dim CekSenetDurum As Integer = ST_CEKSENET_BUL(CekSenetID, "DURUM")
         Dim CekSenetTur As Integer = ST_CEKSENET_BUL(CekSenetID, "CEKSENETTURU")
@@ -69,7 +69,7 @@ Partial Public Class Cls_CekSenet
         ' An entry-side id is swapped for its exit-side counterpart before any lookup, so
         ' CikisEfektGirisID never reaches the queries below.
         If KasaFisID = CikisEfektGirisID Then KasaFisID = CikisEfektCikisID
-        Dim FRM As CEK_SENET_EKLE = Temp_Form_CEKSENET_EKLE
+        Dim FRM As CEK_SENET_EKLE = My.Forms.CEK_SENET_EKLE
 
 
         Dim CekSenetDurum1 As Integer = ST_CEKSENET_BUL(CekSenetID, "DURUM")
@@ -81,11 +81,11 @@ Partial Public Class Cls_CekSenet
         If FisTuru = 1 And CekSenetBelgeTur = 1 Then ODEME_TIP_ID2 = ODEYONT_CEK_VERILENCEK
         If FisTuru = 1 And CekSenetBelgeTur = 6 Then ODEME_TIP_ID2 = ODEYONT_CEK_VERILENSENET
         If CekSenetDurum1 = SENET_KULLANILDI Then
-            BILGI_KAYIT_DOKUM_AKTAR(FISTUR_SAHsisCekSenetFisi, FisID, FisID,, 7, FRM.TP_BILGI, Class_CekSenet_Listesi.nextVersion)
+            BILGI_KAYIT_DOKUM_AKTAR(FISTUR_SAHsisCekSenetFisi, FisID, FisID,, 7, FRM.TabPage_Bilgileri, Class_CekSenet_Listesi.nextVersion)
 
 
         Else
-            BILGI_KAYIT_DOKUM_AKTAR(FISTUR_SAHsisCekSenetFisi, FisID, FisID,, 7, FRM.TP_BILGI, Class_CekSenet_Listesi.nextVersion)
+            BILGI_KAYIT_DOKUM_AKTAR(FISTUR_SAHsisCekSenetFisi, FisID, FisID,, 7, FRM.TabPage_Bilgileri, Class_CekSenet_Listesi.nextVersion)
         End If
         Dim DT_FIS As DataSet = ST_FIS_GENEL(, FisID,, FISTUR_SAHsisCekSenetFisi, , Class_CekSenet_Listesi.nextVersion)
         Dim DT_FIS1 As DataSet = ST_FIS_GENEL(, DT_FIS.Tables(0).Rows(0).Item("SIRANO"),, FISTUR_Kasa_CekFisi, , Kasalar.nextVersion)
@@ -120,8 +120,8 @@ Partial Public Class Cls_CekSenet
                 Dim FisTurID As Long = FISTUR_Kasa_CekFisi
                 Dim CekSenetFisTurID As Long = FISTUR_CekSenetCekFisi
 
-                Kasalar.FisKaydetDokum(DT_FIS1, FisTurID, FRM.TP_BILGI, KurBilgiSabitle)
-                Class_CekSenet_Listesi.FisKaydetDokum(DT_FIS, CekSenetFisTurID, FRM.TP_BILGI, KurBilgiSabitle)
+                Kasalar.FisKaydetDokum(DT_FIS1, FisTurID, FRM.TabPage_Bilgileri, KurBilgiSabitle)
+                Class_CekSenet_Listesi.FisKaydetDokum(DT_FIS, CekSenetFisTurID, FRM.TabPage_Bilgileri, KurBilgiSabitle)
                 ' DT_FIS is reloaded after the save so later steps see the stored receipt.
                 DT_FIS = ST_FIS_GENEL(, FisID,, FISTUR_SAHsisCekSenetFisi, , Class_CekSenet_Listesi.nextVersion)
                 ListelemeTarihAraligi = 0
@@ -188,10 +188,10 @@ Partial Public Class Cls_CekSenet
                 Dim CekSenetFisTurID As Long = FISTUR_CekSenetCekFisi
                 ' DT_CekSenet2 must have a row here, or Rows(0) throws before anything is saved.
                 Dim DT_CekSenetFis As DataSet = ST_FIS_GENEL(FISTUR_CekSenetCekFisi, DT_CekSenet2.Tables(0).Rows(0).Item("BAGLI_FISID"),, FISTUR_CekSenetCekFisi,, 1)
-                Kasalar.FisKaydetDokum(DT_FIS1, FisTurID1, FRM.TP_BILGI, KurBilgiSabitle)
+                Kasalar.FisKaydetDokum(DT_FIS1, FisTurID1, FRM.TabPage_Bilgileri, KurBilgiSabitle)
                 ' This branch saves the list receipt under FISTUR_SAHsisCekSenetFisi, whereas the
                 ' zero-id branch saves it under FISTUR_CekSenetCekFisi.
-                Class_CekSenet_Listesi.FisKaydetDokum(DT_FIS, FisTurID, FRM.TP_BILGI, KurBilgiSabitle)
+                Class_CekSenet_Listesi.FisKaydetDokum(DT_FIS, FisTurID, FRM.TabPage_Bilgileri, KurBilgiSabitle)
 
                 CariID = CariIDBul(FisID, FISTUR_SAHsisCekSenetFisi, "CARIID")
 

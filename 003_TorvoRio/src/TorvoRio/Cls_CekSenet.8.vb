@@ -10,7 +10,7 @@ Partial Public Class Cls_CekSenet
         ' My.Forms yields one shared default instance, so every entry point reconfigures the same
         ' window; all fields are set before Show.
         With My.Forms.CEK_SENET_HAREKET_EKLE
-            .SAYFA_KODU = GroupServicePartitionSettings.SAYFA_KODU
+            .SAYFA_KODU = ElleFen.GroupServicePartitionSettings.SAYFA_KODU
             .TEMPLATE_ADI = "ÇEK SENET HAREKET GİRİŞİ"
             .BIRINCI_TABLO_ADI = "CEK_SENET_HAREKETLERI"
             .ARAMA_TABLO_ADI = "KASA_ADI"
@@ -25,7 +25,7 @@ Partial Public Class Cls_CekSenet
     ''' </summary>
     Friend Sub YeniKayitEkraniAc2()
         With My.Forms.CEK_SENET_HAREKET_EKLE
-            .SAYFA_KODU = GroupServicePartitionSettings.SAYFA_KODU
+            .SAYFA_KODU = ElleFen.GroupServicePartitionSettings.SAYFA_KODU
             .TEMPLATE_ADI = "ÇEK SENET SİLME SEBEBİ"
             .BIRINCI_TABLO_ADI = "CEK_SENET_HAREKETLERI"
             .ARAMA_TABLO_ADI = "KASA_ADI"
@@ -40,7 +40,7 @@ Partial Public Class Cls_CekSenet
     ''' </summary>
     Friend Sub YeniKayitEkraniAc3()
         With My.Forms.CEK_SENET_HAREKET_EKLE
-            .SAYFA_KODU = GroupServicePartitionSettings.SAYFA_KODU
+            .SAYFA_KODU = ElleFen.GroupServicePartitionSettings.SAYFA_KODU
             .TEMPLATE_ADI = "ÇEK SENET İPTAL SEBEBİ"
             .BIRINCI_TABLO_ADI = "CEK_SENET_HAREKETLERI"
             .ARAMA_TABLO_ADI = "KASA_ADI"
@@ -55,7 +55,7 @@ Partial Public Class Cls_CekSenet
     ''' </summary>
     Friend Sub YeniKayitEkraniAc4()
         With My.Forms.CEK_SENET_HAREKET_EKLE
-            .SAYFA_KODU = GroupServicePartitionSettings.SAYFA_KODU
+            .SAYFA_KODU = ElleFen.GroupServicePartitionSettings.SAYFA_KODU
             .TEMPLATE_ADI = "ÇEK SENET TAHİLSAT SIRASI İPTAL SEBEBİ"
             .BIRINCI_TABLO_ADI = "CEK_SENET_HAREKETLERI"
             .ARAMA_TABLO_ADI = "KASA_ADI"

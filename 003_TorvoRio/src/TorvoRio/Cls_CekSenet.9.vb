@@ -14,13 +14,13 @@ Partial Public Class Cls_CekSenet
 
         ' The fields of this object feed the movement line posted in either branch, so it is read
         ' once, before the branch.
-        Dim CARI_DEVIR As CEK_SENET_IADE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim CARI_DEVIR As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
         ' Comparing the Boolean with 0 selects the False path. The ElseIf then takes every True
         ' value, so exactly one branch runs on each call.
         If trnsct = 0 Then
             ' The log entry is written before any posting. The entry type and view constant are
             ' what distinguish this direction from the other branch.
-            SelectionLoader.SplitMenu(NodeService.SplitMenu(218104), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_CIKIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_ADDED, IconSet.SplitMenu(71140), Nothing, ProjectTypePartitionSettings.nextVersion)
+            SelectionLoader.IslemKaydet(NodeService.SplitMenu(218104), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_CIKIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_ADDED, IconSet.SplitMenu(71140), Nothing, ProjectTypePartitionSettings.nextVersion)
             Dim DT As DataSet = SymbolScope.SplitMenu()
             ' Appending "" turns the built query text into a String. This also makes a Nothing
             ' result an empty string rather than a null argument.
@@ -47,7 +47,7 @@ Partial Public Class Cls_CekSenet
 
         ElseIf trnsct Then
 
-            SelectionLoader.SplitMenu(NodeService.SplitMenu(218636), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_GIRIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_POST, IconSet.SplitMenu(71236), Nothing, ProjectTypePartitionSettings.nextVersion)
+            SelectionLoader.IslemKaydet(NodeService.SplitMenu(218636), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_GIRIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_POST, IconSet.SplitMenu(71236), Nothing, ProjectTypePartitionSettings.nextVersion)
             Dim DT2 As DataSet = SymbolScope.SplitMenu()
             ' DT2 must be loaded before DT1, because the query for DT1 is built from a value taken
             ' out of DT2.
@@ -82,11 +82,11 @@ Partial Public Class Cls_CekSenet
 
         ' As in SplitMenu, the fields of this object supply the amount and description for the
         ' movement line in either branch.
-        Dim CEK_CARI_DEVIR As CEK_SENET_IADE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim CEK_CARI_DEVIR As CEK_SENET_IADE = My.Forms.CEK_SENET_IADE
         ' Only False takes this path. The ElseIf below covers every True value.
         If trnsct = 0 Then
 
-            SelectionLoader.SplitMenu(NodeService.SplitMenu(219064), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_IADE_CIKIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_RETURN_ADDED, IconSet.SplitMenu(71344), Nothing, ProjectTypePartitionSettings.nextVersion)
+            SelectionLoader.IslemKaydet(NodeService.SplitMenu(219064), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_IADE_CIKIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_RETURN_ADDED, IconSet.SplitMenu(71344), Nothing, ProjectTypePartitionSettings.nextVersion)
             Dim DT As DataSet = SymbolScope.SplitMenu()
             ' Appending "" keeps the argument a String even when the built query text is Nothing.
             DT = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(219113), DeviceResolver.SplitMenu(CAR_MON_ID)) & "")
@@ -105,7 +105,7 @@ Partial Public Class Cls_CekSenet
 
         ElseIf trnsct Then
 
-            SelectionLoader.SplitMenu(NodeService.SplitMenu(219442), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_IADE_GIRIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_RETURN_POST, IconSet.SplitMenu(71440), Nothing, ProjectTypePartitionSettings.nextVersion)
+            SelectionLoader.IslemKaydet(NodeService.SplitMenu(219442), NodeService.SplitMenu(212403), Class_KayitGoster.ISLEM_BILGI_ID.CEK_SENET_DEVIR_IADE_GIRIS, SelectionLoader.ViewSerializer.CEK_SENET_DEVIR_RETURN_POST, IconSet.SplitMenu(71440), Nothing, ProjectTypePartitionSettings.nextVersion)
             Dim DT2 As DataSet = SymbolScope.SplitMenu()
             ' DT2 has to be read first, because the query for DT1 is built from one of its fields.
             DT2 = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(219507), DeviceResolver.SplitMenu(PRJ_ID)))

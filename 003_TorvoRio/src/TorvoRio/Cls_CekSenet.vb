@@ -19,7 +19,7 @@ Partial Public Class Cls_CekSenet
     ''' kayit_id, and two calls on SelectionLoader.doj.
     ''' </summary>
     Sub Kayit_Formu_Ac_ve_Doldur()
-        Dim Kayit_Formu As CEK_SENET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim Kayit_Formu As CEK_SENET_EKLE = My.Forms.CEK_SENET_EKLE
 
         Dim kayit_bilgi_id As Integer = ElleFen.IconSet.SplitMenu(68908)
         Dim kayit_model As Integer = ElleFen.IconSet.SplitMenu(68912) '0 seçilirse List -1 Seçilirse Kartlar Açılır
@@ -29,7 +29,7 @@ Partial Public Class Cls_CekSenet
 
         ' This runs before anything reads SelectionLoader.doo, doj or firstCaption. It is the only
         ' place the three values read above are used.
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(212360), ElleFen.NodeService.SplitMenu(212403), kayit_bilgi_id, kayit_model, kayit_oid, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Kayit_Formu)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Kayit_Formu)))))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(212360), ElleFen.NodeService.SplitMenu(212403), kayit_bilgi_id, kayit_model, kayit_oid, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Kayit_Formu)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Kayit_Formu)))))
         ds = ElleFen.SymbolScope.SplitMenu() 'Kayıtlar okundu güncel tablo elde edilmiş ve bir dataset döndürülmüş
 
         ' ds is replaced here, so every later lookup on ds in this method reads this data set, not
@@ -63,7 +63,7 @@ Partial Public Class Cls_CekSenet
     ''' in the other too.
     ''' </summary>
     Sub Kayit_Formu_Genislet()
-        Dim Cek_Senet_Card As CEK_SENET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim Cek_Senet_Card As CEK_SENET_EKLE = My.Forms.CEK_SENET_EKLE
 
         Dim kayit_bilgi_id As Integer = ElleFen.IconSet.SplitMenu(68980)
         Dim kayit_model As Integer = ElleFen.IconSet.SplitMenu(68984) '0 seçilirse List -1 Seçilirse Kartlar Açılır
@@ -73,7 +73,7 @@ Partial Public Class Cls_CekSenet
 
         ' Only the first NodeService key differs from the matching call in
         ' Kayit_Formu_Ac_ve_Doldur. The second key, 212403, is the same in both.
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(212537), ElleFen.NodeService.SplitMenu(212403), kayit_bilgi_id, kayit_model, kayit_oid, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Cek_Senet_Card)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Cek_Senet_Card)))))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(212537), ElleFen.NodeService.SplitMenu(212403), kayit_bilgi_id, kayit_model, kayit_oid, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Cek_Senet_Card)))), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.PageStack.SplitMenu(ElleFen.DialogSettings.SplitMenu(Cek_Senet_Card)))))
         ds = ElleFen.SymbolScope.SplitMenu()
         ' ds is replaced here, so every later lookup on ds in this method reads this data set, not
         ' the one returned on the line above.

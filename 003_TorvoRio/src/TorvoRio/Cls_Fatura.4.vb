@@ -15,8 +15,8 @@ Partial Public Class Cls_Fatura
 
         ' dpd must be assigned before the next call, which takes it as an argument; reversing the
         ' two lines would pass whatever dpd held before.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(229147), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77468), ElleFen.IconSet.SplitMenu(77472), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(229147), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77468), ElleFen.IconSet.SplitMenu(77472), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(229190), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
         ' Read once into a Long so that PaneResolver, StoreContext, FunctionOptions and
@@ -64,8 +64,8 @@ Partial Public Class Cls_Fatura
     ''' </summary>
     Friend Sub ClearContext(ByVal e As Long)
         ' dpd is read by the next call, so this assignment has to stay first.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230030), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77552), ElleFen.IconSet.SplitMenu(77556), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230030), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77552), ElleFen.IconSet.SplitMenu(77556), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(229190), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
         ' Read once and shared by every dol call below.
@@ -103,8 +103,8 @@ Partial Public Class Cls_Fatura
     ''' </summary>
     Friend Sub BuildActivator(ByVal e As Long)
         ' dpd has to be assigned before the next call reads it.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230089), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77636), ElleFen.IconSet.SplitMenu(77640), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230089), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77636), ElleFen.IconSet.SplitMenu(77640), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(229190), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
         Dim parametresonekran As Long = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(77644))), ElleFen.IconSet.SplitMenu(77648)), ElleFen.NodeService.SplitMenu(46091)))
@@ -138,8 +138,8 @@ Partial Public Class Cls_Fatura
     ''' </summary>
     Friend Sub DisableSolution(ByVal e As Long)
         ' dpd has to be assigned before the next call reads it.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230154), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77720), ElleFen.IconSet.SplitMenu(77724), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230154), ElleFen.NodeService.SplitMenu(59291), ElleFen.IconSet.SplitMenu(77720), ElleFen.IconSet.SplitMenu(77724), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(229190), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
         Dim parametresonekran As Long = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(77728))), ElleFen.IconSet.SplitMenu(77732)), ElleFen.NodeService.SplitMenu(46091)))

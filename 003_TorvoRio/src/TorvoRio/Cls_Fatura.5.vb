@@ -9,10 +9,10 @@ Partial Public Class Cls_Fatura
 
         ' dpd must be set before the next call, which receives it as an argument. Moving this line
         ' below the call would open the screen with the previous record's context.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(pLNG_ID, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(pLNG_ID, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
         ' Unlike the movement-type screens in SplitMenu, this call passes Nothing and
         ' ProjectTypePartitionSettings.nextVersion as its last two arguments.
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230207), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(77804), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(77808), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230207), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(77804), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(77808), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
 
         Dim dsKayit As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' The empty DataSet created on the previous line is replaced here. Every read below uses
@@ -58,8 +58,8 @@ Partial Public Class Cls_Fatura
 
     Friend Sub ResolveMenu(ByVal pLNG_ID As Long)
 
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(pLNG_ID, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230276), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(77888), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(77892), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(pLNG_ID, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230276), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(77888), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(77892), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
 
         Dim dsKayit As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' pLNG_ID is not used in this query. The fields are filled from whatever row
@@ -108,7 +108,7 @@ Partial Public Class Cls_Fatura
 
         ' This runs before the Select, so dpd is updated even when the movement type matches no
         ' Case and no screen is opened.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(pLNG_ID, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(pLNG_ID, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
 
         ' The enum is compared as an Integer against values computed at runtime. Only the first
         ' matching Case runs, even if both Case values turn out to be equal.
@@ -119,7 +119,7 @@ Partial Public Class Cls_Fatura
                 ' Unlike AddPage and ResolveMenu, this call passes values from
                 ' FunctionInvoker.SplitMenu as its last two arguments, instead of Nothing and
                 ' ProjectTypePartitionSettings.nextVersion.
-                ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230351), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(77980), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(77984), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.BitmapEditor.SplitMenu())))
+                ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230351), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(77980), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(77984), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.BitmapEditor.SplitMenu())))
 
                 ' In this Case the account is queried by pLNG_ID_1 and written to doi. The second
                 ' Case writes it to dok instead.
@@ -149,7 +149,7 @@ Partial Public Class Cls_Fatura
             ' movement query.
             Case ElleFen.IconSet.SplitMenu(77976)
 
-                ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(230890), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(78052), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(78056), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.BitmapEditor.SplitMenu())))
+                ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(230890), ElleFen.NodeService.SplitMenu(59291), CType(ElleFen.IconSet.SplitMenu(78052), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(78056), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, ElleFen.FunctionInvoker.SplitMenu(ElleFen.OptionsLoader.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.FunctionInvoker.SplitMenu(ElleFen.TextFileTable.SplitMenu(ElleFen.BitmapEditor.SplitMenu())))
 
                 ' The account query and the calls below are specific to this Case. The
                 ' counter-account and movement steps that follow are shared with the first Case.

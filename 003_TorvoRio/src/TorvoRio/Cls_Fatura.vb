@@ -26,7 +26,7 @@ Partial Public Class Cls_Fatura
     ''' holds.
     ''' </summary>
     Public Sub FATURA_ISLEM_EKLE_FORM_AC(ByVal ISLEM As FATURA_ISLEM_EKLE_ISLEM_TIPI)
-        Dim FRM_FATURA_ISLEM_EKLE As FATURA_ISLEM_EKLE = FATURA_ISLEM_EKLE.Instance
+        Dim FRM_FATURA_ISLEM_EKLE As FATURA_ISLEM_EKLE = TorvoRio.FATURA_ISLEM_EKLE.Instance
         ' A value that matches none of the cases skips all setup, but the type is still stored and
         ' the dialog still opens.
         Select Case ISLEM

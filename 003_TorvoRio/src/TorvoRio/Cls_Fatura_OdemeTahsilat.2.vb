@@ -29,7 +29,7 @@ Partial Public Class Cls_Fatura_OdemeTahsilat
         ' SelectionLoader.dpd is set for every Hareket_Tipi, even one that no Case matches, and
         ' nothing in this method reads it again. It lives on SelectionLoader, not in a local, so
         ' each call replaces the value from the previous one.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(Kullanici_Kodu, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(Kullanici_Kodu, ElleFen.NodeService.SplitMenu(46091), ElleFen.NodeService.SplitMenu(59291))
         Dim DepoKodu As Long = ElleFen.IconSet.SplitMenu(8560)
         ' SelectionLoader.dml is set here, before the Select, because the sale, purchase-return
         ' and sale-return branches read it back. They use it as the lookup key for FaturaFisi or

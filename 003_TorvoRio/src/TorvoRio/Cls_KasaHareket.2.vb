@@ -16,7 +16,7 @@ Partial Public Class Cls_KasaHareket
         Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
         ' The log call runs before any row is loaded. Its record argument is a fixed value here,
         ' while SplitMenu(H_ID) passes an id looked up from H_ID.
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(202952), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86796), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86800), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86804)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(202952), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86796), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86800), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86804)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim Ds1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Ds1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(59482), ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(2067))))
         ElleFen.DockingPaneList.SplitMenu(ElleFen.SelectionLoader.doi, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(26465), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86808) <> 0)
@@ -58,7 +58,7 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub SplitMemory()
         Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(251351), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86864), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86868), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86872)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(251351), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86864), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86868), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86872)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim Ds1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Ds1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(59482), ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(2067))))
         ' For the ActionContext(f) register this uses MenuSettings, while ResolveMenu and
@@ -98,7 +98,7 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub DisposeOptions()
         Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(251398), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86932), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86936), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86940)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(251398), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86932), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86936), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86940)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim Ds1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Ds1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(59482), ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(2067))))
         ElleFen.DockingPaneList.SplitMenu(ElleFen.SelectionLoader.doi, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(26465), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86944) <> 0)
@@ -133,8 +133,8 @@ Partial Public Class Cls_KasaHareket
         Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
         ' Set dpd before the log call on the next line, which passes it as the record argument. A
         ' stale dpd from an earlier call would tie the log entry to the wrong record.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(H_ID, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(203556), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(87000), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(87004), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(H_ID, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(203556), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(87000), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(87004), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim Ds1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' Ds1 is filtered on H_ID itself, not on a form field. Every value read from Ds1 below
         ' belongs to that stored row.

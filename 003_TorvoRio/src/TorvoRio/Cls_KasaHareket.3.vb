@@ -18,8 +18,8 @@ Partial Public Class Cls_KasaHareket
         ' called.
         Dim dc As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' dpd must be assigned before the next call, which passes it as an argument.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(pShortName, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(251581), NodeService.SplitMenu(251198), IconSet.SplitMenu(87064), IconSet.SplitMenu(87068), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(pShortName, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(251581), NodeService.SplitMenu(251198), IconSet.SplitMenu(87064), IconSet.SplitMenu(87068), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
 
         Dim _ds As DataSet = SymbolScope.SplitMenu
@@ -55,8 +55,8 @@ Partial Public Class Cls_KasaHareket
     Friend Sub JoinToolbox(ByVal pShortName As Long, ByVal pcust As Long)
 
         Dim dc As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.dpd = SelectionLoader.ClearContext(pShortName, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(208962), NodeService.SplitMenu(251198), IconSet.SplitMenu(87128), IconSet.SplitMenu(87132), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(pShortName, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(208962), NodeService.SplitMenu(251198), IconSet.SplitMenu(87128), IconSet.SplitMenu(87132), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim _ds As DataSet = SymbolScope.SplitMenu
         ' _ds (pShortName) and _ds2 (pcust) are both loaded before any write, so every write in
@@ -107,8 +107,8 @@ Partial Public Class Cls_KasaHareket
 
         Dim dc As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
 
-        SelectionLoader.dpd = SelectionLoader.ClearContext(pShortName, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(209151), NodeService.SplitMenu(251198), IconSet.SplitMenu(87248), IconSet.SplitMenu(87252), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(pShortName, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(209151), NodeService.SplitMenu(251198), IconSet.SplitMenu(87248), IconSet.SplitMenu(87252), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim _ds As DataSet = SymbolScope.SplitMenu
         _ds = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(251445), DeviceResolver.SplitMenu(pShortName), NodeService.SplitMenu(2067)))

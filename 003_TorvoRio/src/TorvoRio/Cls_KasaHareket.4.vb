@@ -12,8 +12,8 @@ Partial Public Class Cls_KasaHareket
         Dim frm As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
         ' The log context is built from e, not m, so the log entry is tied to the cash record. It
         ' must be set before the next call, which takes dpd as an argument.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(204272), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(87368), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(87372), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(204272), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(87368), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(87372), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim dsKasa As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' The cash record is looked up by e. Only this result is kept; the DataSet created on the
         ' line above is replaced.
@@ -79,8 +79,8 @@ Partial Public Class Cls_KasaHareket
         Dim frm As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
         ' The log context is keyed by e, the same way as in ShowDialog, before the log call that
         ' takes dpd.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(203770), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(87488), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(87492), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(203770), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(87488), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(87492), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim dsKasa As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsKasa = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(251445), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
         Dim dsBanka As DataSet = ElleFen.SymbolScope.SplitMenu()

@@ -14,8 +14,8 @@ Partial Public Class Cls_KasaHareket
         Dim KasaHareketKaydetForm As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' dpd is shared state, set here and read on the next line, so nothing may be placed
         ' between the two.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(kasayer, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(252027), NodeService.SplitMenu(251198), IconSet.SplitMenu(87608), IconSet.SplitMenu(87612), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(kasayer, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(252027), NodeService.SplitMenu(251198), IconSet.SplitMenu(87608), IconSet.SplitMenu(87612), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim ds, cari_ds As DataSet
         ds = SymbolScope.SplitMenu()
@@ -56,10 +56,10 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub AddToolbar(ByVal kasayer As Long, ByVal kasayer_cari As Long)
         Dim KasaHareketKaydetForm As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.dpd = SelectionLoader.ClearContext(kasayer, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(kasayer, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
         ' 252078 is the only difference from the matching call in SaveSymbol, which uses 252027;
         ' BuildActivator uses 252129.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(252078), NodeService.SplitMenu(251198), IconSet.SplitMenu(87728), IconSet.SplitMenu(87732), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(252078), NodeService.SplitMenu(251198), IconSet.SplitMenu(87728), IconSet.SplitMenu(87732), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim ds, cari_ds As DataSet
         ds = SymbolScope.SplitMenu()
@@ -95,8 +95,8 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub BuildActivator(genelKampKodu As Long)
         ' dpd must be set before the next line reads it, as in the two methods above.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(genelKampKodu, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(252129), NodeService.SplitMenu(251198), IconSet.SplitMenu(87848), IconSet.SplitMenu(87852), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(genelKampKodu, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(252129), NodeService.SplitMenu(251198), IconSet.SplitMenu(87848), IconSet.SplitMenu(87852), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim kasa_ds As DataSet = SymbolScope.SplitMenu()
         kasa_ds = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(251445), DeviceResolver.SplitMenu(genelKampKodu), NodeService.SplitMenu(2067)))

@@ -65,8 +65,8 @@ Partial Public Class Cls_KasaHareket
     Friend Sub DeployDialog(ByVal e As Long, ByVal m As Long)
         ' dpd must be assigned first, because the SelectionLoader.SplitMenu call on the next line
         ' takes it as an argument.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(e, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(210038), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(88264), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(88268), SelectionLoader.ViewSerializer), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(e, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(210038), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(88264), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(88268), SelectionLoader.ViewSerializer), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim dsDevir As DataSet = SymbolScope.SplitMenu()
         dsDevir = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(252345), DeviceResolver.SplitMenu(e)))
@@ -92,8 +92,8 @@ Partial Public Class Cls_KasaHareket
     Friend Sub SplitMenu(ByVal e As Long, ByVal m As String)
         ' dpd is computed the same way as in DeployDialog, but the next call passes a different
         ' NodeService name as its first argument.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(e, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(205715), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(88312), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(88316), SelectionLoader.ViewSerializer), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(e, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(205715), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(88312), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(88316), SelectionLoader.ViewSerializer), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim dsDevir As DataSet = SymbolScope.SplitMenu()
         dsDevir = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(252345), DeviceResolver.SplitMenu(e)))
@@ -167,8 +167,8 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub ClearContext(ByVal e As Long, ByVal m As String)
         ' Must precede the SelectionLoader.SplitMenu call, which reads dpd.
-        SelectionLoader.dpd = SelectionLoader.ClearContext(e, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(205664), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(88444), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(88448), SelectionLoader.ViewSerializer), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(e, NodeService.SplitMenu(61268), NodeService.SplitMenu(167474))
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(205664), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(88444), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(88448), SelectionLoader.ViewSerializer), SelectionLoader.dpd, Nothing, ProjectTypePartitionSettings.nextVersion)
 
         Dim dsDevir As DataSet = SymbolScope.SplitMenu()
         dsDevir = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(252345), DeviceResolver.SplitMenu(e)))

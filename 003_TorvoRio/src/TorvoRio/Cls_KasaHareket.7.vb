@@ -39,8 +39,8 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub DisableCommand(ByVal e As Long, ByVal m As Long)
         ' dpd has to be assigned here because the next call passes it on.
-        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
-        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(252930), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(88888), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(88892), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
+        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(252930), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(88888), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(88892), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim count As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' Both records are loaded before either update runs, so every value used below was read
         ' before this method changed anything.

@@ -27,7 +27,7 @@ Partial Public Class Cls_KasaHareket
         Dim FormTercihleri As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
         ' CLng throws OverflowException if its value falls outside the Long range. Since this is
         ' the first step, no record below is written in that case.
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(202853), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86512), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86516), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86520)), Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(202853), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86512), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86516), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86520)), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim dtHareketListesi As DataSet = SymbolScope.SplitMenu
         ' dtHareketListesi must be filled before the DeploymentInfo call below, because that call
         ' reads three separate values out of it.
@@ -48,7 +48,7 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub ClearContext()
         Dim FormTercihleri As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(202908), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86552), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86556), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86560)), Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(202908), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86552), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86556), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86560)), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim dtHareketListesi As DataSet = SymbolScope.SplitMenu
         ' The TemplateAttribute call below reads three values from this DataSet, so it has to be
         ' filled first.
@@ -64,7 +64,7 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub BuildActivator()
         Dim FormTercihleri As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(208357), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86592), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86596), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86600)), Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(208357), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86592), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86596), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86600)), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim dtHareketListesi As DataSet = SymbolScope.SplitMenu
         dtHareketListesi = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), MenuSite.SplitMenu(ActionContext.SplitMenu(FormTercihleri))), NodeService.SplitMenu(2067))))
 
@@ -91,7 +91,7 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub DisableSolution()
         Dim FormTercihleri As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(208408), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86660), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86664), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86668)), Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(208408), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86660), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86664), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86668)), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim dtHareketListesi As DataSet = SymbolScope.SplitMenu
         dtHareketListesi = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), MenuSite.SplitMenu(ActionContext.SplitMenu(FormTercihleri))), NodeService.SplitMenu(2067))))
 
@@ -115,7 +115,7 @@ Partial Public Class Cls_KasaHareket
     ''' </summary>
     Friend Sub AddPage()
         Dim FormTercihleri As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        SelectionLoader.SplitMenu(NodeService.SplitMenu(203044), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86728), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86732), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86736)), Nothing, ProjectTypePartitionSettings.nextVersion)
+        SelectionLoader.IslemKaydet(NodeService.SplitMenu(203044), NodeService.SplitMenu(251198), CType(IconSet.SplitMenu(86728), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(86732), SelectionLoader.ViewSerializer), CLng(IconSet.SplitMenu(86736)), Nothing, ProjectTypePartitionSettings.nextVersion)
         Dim dtHareketListesi As DataSet = SymbolScope.SplitMenu
         dtHareketListesi = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), MenuSite.SplitMenu(ActionContext.SplitMenu(FormTercihleri))), NodeService.SplitMenu(2067))))
 

@@ -11,7 +11,7 @@ Partial Public Class FATURA_ANA
     ''' the debugger step over this method instead of into it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         ' This has to stay first. The field it sets is passed to four creation calls below, and
         ' moving this line after them would hand those calls whatever the field held before.
         nextVersion = Global.ElleFen.ControlSet.SplitMenu()

@@ -22,7 +22,7 @@ Partial Class FATURA_ANA
     Friend WithEvents MenuButton_MalAlimIadeFaturasi As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_ToptanSatisIadeFaturasi As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_PerakendeSatisIadeFaturasi As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuButton_Yenile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_HizliAra As System.Windows.Forms.ToolStripMenuItem
@@ -49,7 +49,7 @@ Partial Class FATURA_ANA
     Friend WithEvents TümFaturalarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TEXT1 As DC_TEXT
-    Private WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip 
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip 
     Friend WithEvents MenuButton_Kasa_Tahsilat_Odeme As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator 
 End Class

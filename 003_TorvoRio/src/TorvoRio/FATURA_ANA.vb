@@ -13,7 +13,7 @@ Partial Public Class FATURA_ANA
         ' FATURA_ANA_GUNCELLE_IZIN already sees the final value. It is never re-read, so a
         ' permission change made while the form is open has no effect until a new instance is
         ' created. Any nonzero value grants update rights, and only zero denies them.
-        FATURA_ANA_GUNCELLE_IZIN = ElleFen.YETKI_MODULU.YETKI_DEGERI(306204) <> 0
+        FATURA_ANA_GUNCELLE_IZIN = ElleFen.IconSet.SplitMenu(306204) <> 0
         InitializeComponent()
     End Sub
 

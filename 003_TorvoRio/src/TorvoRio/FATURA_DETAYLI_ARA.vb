@@ -1,9 +1,9 @@
 Namespace TorvoRio
 ''' <summary>
-''' Search dialog that runs FATURA_ARA with the chosen filters and passes the result to
-''' BASLANGIC_FATURA_MENU, but only when ARAMA_KAYNAGI is LISTE.
+''' Search dialog that runs the detailed invoice query with the chosen filters and passes the result to
+''' the invoice list FATURA_ANA, but only when ARAMA_KAYNAGI is LISTE.
 ''' </summary>
-Public Class FATURA_DETAYLI_ARA
+Partial Public Class FATURA_DETAYLI_ARA
     Dim IslemKontrol As New Class1
     Private Sub FATURA_DETAYLI_ARA_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose(True)
@@ -95,13 +95,13 @@ Public Class FATURA_DETAYLI_ARA
 
         PLSINIF.Cursor_Wait(Me, True)
         VERITABANI = FIRMA_VERITABANI()
-        VERITABANI = PLSINIF.Sorgu.FATURA_ARA(TARIH1, TARIH2, Text_FaturaNo.Text, Combo_FaturaTuru.Text, Combo_Durum.Text, CARI, Combo_Kdv.Text, Text_Aciklama.Text)
-        PLSINIF.Cursor_Wait(My.Forms.BASLANGIC_FATURA_MENU, False)
+        VERITABANI = PLSINIF.Sorgu.FATURA_LISTESI_DETAYLI_QUERY(TARIH1, TARIH2, Text_FaturaNo.Text, Combo_FaturaTuru.Text, Combo_Durum.Text, CARI, Combo_Kdv.Text, Text_Aciklama.Text)
+        PLSINIF.Cursor_Wait(My.Forms.FATURA_ANA, False)
         ' The result is held in a local, so it can still be used after the dialog is disposed.
         Me.Dispose(True)
 
         If FATURA_ARAMA.ARAMA_KAYNAGI = FATURA_ARAMA.AramaKaynagi.LISTE Then
-            My.Forms.BASLANGIC_FATURA_MENU.LISTEYI_DOLDUR(VERITABANI)
+            My.Forms.FATURA_ANA.FATURA_SORGU_LISTESI_YUKLE(VERITABANI)
         End If
     End Sub
 
@@ -114,10 +114,10 @@ Public Class FATURA_DETAYLI_ARA
     End Sub
 
     Private Sub Button_CariSec_Click(sender As Object, e As EventArgs) Handles Button_CariSec.Click
-        ' This is set before the modal MUSTERILER dialog opens.
+        ' This is set before the modal CARI_SEC dialog opens.
         MUSTERI_SECIMI.ACILIS_SEKLI = MUSTERI_SECIMI.AcilisSekli.FATURA
 
-        Dim CariSelectResult As System.Windows.Forms.DialogResult = My.Forms.MUSTERILER.ShowDialog()
+        Dim CariSelectResult As System.Windows.Forms.DialogResult = My.Forms.CARI_SEC.ShowDialog()
     End Sub
 End Class
 End Namespace

@@ -12,7 +12,7 @@ Partial Public Class FATURA_HAREKET
     Private Sub ClearContext(ByVal e As Object, ByVal m As System.EventArgs)
         ' This form-wide call runs before the Select so that the per-type setup below is applied
         ' on top of it. Moving it later could undo the type-specific settings.
-        Call ElleFen.SelectionLoader.SplitMenu(Me, ElleFen.IconSet.SplitMenu(319904) <> 0)
+        Call ElleFen.SelectionLoader.FormEfekt(Me, ElleFen.IconSet.SplitMenu(319904) <> 0)
         ' This runs before any per-type work, so the cases below start from the state it
         ' establishes rather than from whatever was left by the previous record.
         Call ElleFen.ActivityLayoutConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, ElleFen.LineContext.SplitMenu(Me))
@@ -20,7 +20,7 @@ Partial Public Class FATURA_HAREKET
         ' The payment type picks one of twenty-four cases. There is no Case Else, so a value not
         ' listed here skips all field setup. The lookup lists and the status refresh after End
         ' Select still run.
-        Select Case ElleFen.ToolboxToken.bzv
+        Select Case ElleFen.ToolboxToken.Hareket_Tipi
             ' All six cash cases follow the same shape. They apply one header key, four flag calls
             ' in a fixed control order, an invoice-kind key, an optional override when cvj is set,
             ' and a closing key.

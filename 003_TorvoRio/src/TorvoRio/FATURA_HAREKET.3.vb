@@ -300,13 +300,13 @@ Partial Public Class FATURA_HAREKET
                                    ElleFen.FormCollectionPartitionSettings.nextVersion)
 
         ' This runs only when the Select finished without an exception or an early exit.
-        ElleFen.SelectionLoader.ResolveMenu()
+        ElleFen.SelectionLoader.TahsilatMod()
         ElleFen.ImageFactoryPartitionSettings.SplitMenu(Me, ElleFen.IconSet.SplitMenu(320532) <> 0)
         ' Acilis_Yeri goes through CInt so it can be compared with the integer from IconSet. Only
         ' one opener value leads to the follow-up call. For every other value the method stops
         ' after the refresh above.
         If CInt(ElleFen.ToolboxToken.Acilis_Yeri) = ElleFen.IconSet.SplitMenu(320536) Then
-            ElleFen.AssemblySettings.SplitMenu(ElleFen.ResourceDictionaryToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))
+            ElleFen.AssemblySettings.SplitMenu(ElleFen.ResourceDictionaryToolboxLayout.SplitMenu(My.Forms.FATURA_ANA))
         End If
     End Sub
 
@@ -339,7 +339,7 @@ Partial Public Class FATURA_HAREKET
         ' Islem_Tipi lives on the shared ToolboxToken. It is set before the call on the next line
         ' rather than passed to it, so the order of these two lines matters.
         ElleFen.ToolboxToken.Islem_Tipi = CType(ElleFen.IconSet.SplitMenu(320540), ElleFen.ToolboxToken.OptionsInfo)
-        Dim Sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim Sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CEK_SENET_EKBILGI)
     End Sub
 
     ''' <summary>

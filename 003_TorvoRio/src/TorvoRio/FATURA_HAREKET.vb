@@ -49,7 +49,7 @@ Partial Public Class FATURA_HAREKET
     Sub New()
         ' Field initializers run before this line, so every field above already holds its starting
         ' value when SplitMenu is called.
-        SplitMenu()
+        InitializeComponent()
     End Sub
  
 End Class

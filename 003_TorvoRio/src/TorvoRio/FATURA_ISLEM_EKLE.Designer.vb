@@ -31,5 +31,8 @@ Partial Class FATURA_ISLEM_EKLE
     Friend WithEvents Panel4 As Panel
     Friend WithEvents Text_Aciklama As DC_TEXT
     Friend WithEvents Label3 As Label
+    Friend WithEvents TAB_ISLEM As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
 End Class
 End Namespace

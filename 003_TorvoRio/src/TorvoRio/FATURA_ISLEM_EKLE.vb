@@ -1,5 +1,5 @@
 Namespace TorvoRio
-Public Class FATURA_ISLEM_EKLE
+Partial Public Class FATURA_ISLEM_EKLE
 
     Dim islem As New Cls_Fatura
 
@@ -19,7 +19,7 @@ Public Class FATURA_ISLEM_EKLE
         ' Anker is assigned before the modal dialog opens; ShowDialog blocks until that dialog
         ' closes.
         Anker = KUR
-        Dim GidilenSayfa As DialogResult = HesapStoklari.ShowDialog
+        Dim GidilenSayfa As DialogResult = CEK_SENET_EKBILGI.ShowDialog
 
     End Sub
 

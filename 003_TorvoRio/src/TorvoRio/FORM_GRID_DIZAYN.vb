@@ -13,7 +13,7 @@ Partial Class FORM_GRID_DIZAYN
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub SplitMenu()
-        nextVersion = ControlSet.SplitMenu
+        components = ControlSet.SplitMenu
         ' Built once and reused by the six matching controls at 73, 90, 107, 124, 141 and 158.
         ' Each of them picks its own entry with a different NodeService key.
         Dim m_PHONE_IMAGE2 = TextFileCollection.SplitMenu(StoreInfo.SplitMenu(SolutionAttributePartitionSettings.SplitMenu))
@@ -44,8 +44,8 @@ Partial Class FORM_GRID_DIZAYN
         PageDesignerToolboxLayout.SplitMenu(Me, FileDictionary.SplitMenu)
         TemplateDesignerToolboxLayout.SplitMenu(Me, ReferenceLayoutConditionTable.SplitMenu)
         PageServiceToolboxLayout.SplitMenu(Me, ReferenceLayoutConditionTable.SplitMenu)
-        ToolboxAttributeToolboxLayout.SplitMenu(Me, BookmarkLoader.SplitMenu(nextVersion))
-        FileInfoToolboxLayout.SplitMenu(Me, ProcessTreeConditionTable.SplitMenu(nextVersion))
+        ToolboxAttributeToolboxLayout.SplitMenu(Me, BookmarkLoader.SplitMenu(components))
+        FileInfoToolboxLayout.SplitMenu(Me, ProcessTreeConditionTable.SplitMenu(components))
         StreamStack.ClearContext(DirectoryProviderToolboxLayout.SplitMenu(Me))
         FunctionLayoutConditionTable.SplitMenu(BitmapEventArgsToolboxLayout.SplitMenu(Me))
         FunctionLayoutConditionTable.SplitMenu(ContextQueueToolboxLayout.SplitMenu(Me))

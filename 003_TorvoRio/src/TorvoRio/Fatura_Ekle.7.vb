@@ -3,7 +3,7 @@ Namespace TorvoRio
         Inherits System.Windows.Forms.Form
 
         ''' <summary>
-        ''' Event handler that prepares the invoice form. Control setup and BuildActivator run
+        ''' Event handler that prepares the invoice form. Control setup and Fatura_Tipi_Baglant run
         ''' first, then the invoice type and the Duzenleme flag pick what fills the header and
         ''' customer controls. The last line reads ElleFen.ToolboxToken.queryList back from a
         ''' control, so any step that changes that control must stay above it.
@@ -44,10 +44,10 @@ Namespace TorvoRio
             ElleFen.ProcessTree.SplitMenu(ElleFen.DeploymentAttribute.SplitMenu(Me), ElleFen.IconSet.SplitMenu(313964))
             ElleFen.ProcessTree.SplitMenu(ElleFen.ViewEventArgs.SplitMenu(Me), ElleFen.IconSet.SplitMenu(313968))
             ElleFen.MenuItemConverter.SplitMenu(ElleFen.OutlineCollection.SplitMenu(Me), ElleFen.IconSet.SplitMenu(313972) <> 0)
-            ElleFen.ActivityLayoutConditionTable.SplitMenu(ElleFen.SelectionLoader.GridStyle, ElleFen.GroupInfo.SplitMenu(Me))
-            ' BuildActivator runs after all control settings above and before any lookup list is
-            ' loaded.
-            BuildActivator()
+            ElleFen.ActivityLayoutConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, ElleFen.GroupInfo.SplitMenu(Me))
+            ' Fatura_Tipi_Baglant runs after all control settings above and before any lookup list
+            ' is loaded.
+            Fatura_Tipi_Baglant()
 
             ' If(Duzenleme, 1, 0) turns the Boolean into 1 or 0 so it can be compared with the
             ' integer from ElleFen.IconSet. If that lookup returns anything other than 0 or 1,
@@ -79,42 +79,42 @@ Namespace TorvoRio
                         ' SolutionConverterPartitionSettings serves the two satis types.
                         ' MemoryCollectionPartitionSettings serves Mal_Alis_Iade_Faturasi.
                         ' DirectoryScopePartitionSettings serves the two satis iade types.
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DialogLoaderPartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DialogLoaderPartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Toptan_Satis_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(224321))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75851)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.SolutionConverterPartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.SolutionConverterPartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Perakende_satis_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(224062))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75851)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.SolutionConverterPartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.SolutionConverterPartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Alinan_Hizmet_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(236360))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75783)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DialogLoaderPartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DialogLoaderPartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Verilen_Hizmet_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(236405))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75851)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DialogLoaderPartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DialogLoaderPartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Mal_Alis_Iade_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(224550))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75783)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.MemoryCollectionPartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.MemoryCollectionPartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Toptan_Satis_Iade_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(225086))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75851)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DirectoryScopePartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DirectoryScopePartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                     Case Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi
                         ElleFen.PartitionScope.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me), ElleFen.NodeService.SplitMenu(224777))
                         KISALTMA = ElleFen.NodeService.SplitMenu(75851)
-                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DirectoryScopePartitionSettings.SplitMenu(ElleFen.SelectionLoader.ResourceCulture))
+                        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me), ElleFen.DirectoryScopePartitionSettings.SplitMenu(My.Resources.Culture))
                         Dim odak As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ConnectionHelper.SplitMenu(Me))
                 End Select
                 ' This call takes a value derived from the control set in the chosen case, so it

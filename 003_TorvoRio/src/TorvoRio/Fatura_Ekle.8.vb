@@ -18,7 +18,7 @@ Partial Public Class Fatura_Ekle
         ' during or after the dialog sees this value until another handler overwrites it.
         FATURA_STOK_EKLE_GUNCELLE = CByte(ElleFen.IconSet.SplitMenu(314628))
         ElleFen.StubFactory.cbc = CType(ElleFen.IconSet.SplitMenu(314632), ElleFen.StubFactory.OptionsEditor)
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.STOK_SEC)
     End Sub
 
     Private Sub SplitMenu(sender As Object, e As DataGridViewCellEventArgs)
@@ -44,7 +44,7 @@ Partial Public Class Fatura_Ekle
         ' This follows the same sequence as DisableSolution; only the looked-up values differ.
         FATURA_STOK_EKLE_GUNCELLE = CByte(ElleFen.IconSet.SplitMenu(314996))
         ElleFen.StubFactory.cbc = CType(ElleFen.IconSet.SplitMenu(315000), ElleFen.StubFactory.OptionsEditor)
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.STOK_SEC)
     End Sub
 
     Private Sub ResolveMenu(sender As Object, e As EventArgs)

@@ -25,7 +25,7 @@ Partial Public Class GIDER_GOSTER
     End Sub
 
     Private Sub OnFormAction(sender As Object, e As EventArgs)
-        SelectionLoader.SplitMenu(Me, IconSet.SplitMenu(144460))
+        SelectionLoader.FormEfekt(Me, IconSet.SplitMenu(144460))
 
     End Sub
 

@@ -32,7 +32,7 @@ Public Class GIRIS
     End Sub
 
     Private Sub BTN_OK_Click(sender As Object, e As EventArgs) Handles BTN_OK.Click
-        sifLib.SifreAc(Me)
+        sifLib.TUM_OBJELER_ENABLE_AC(Me)
 
         If COMBO_KULLANICI.Text = "" Then
             MsgBox("KULLANICI ADI BOŞ OLAMAZ !", MsgBoxStyle.Exclamation)
@@ -50,11 +50,11 @@ Public Class GIRIS
 
             Dim GUNCELLEME As Guncelleme = New Guncelleme
 
-            My.Forms.ANA_SAYFA.BTN_KULLANICI.Text = "KULLANICI : " & KULLANICI_ADI_SOYADI
+            My.Forms.ANA.BTN_AKTIFKULLANICI.Text = "KULLANICI : " & KULLANICI_ADI_SOYADI
             GIRIS_YAPILDI = True
             OTURUM_ACIK = True
-            My.Forms.ANA_SAYFA.Show()
-            My.Forms.ANA_SAYFA.BringToFront()
+            My.Forms.ANA.Show()
+            My.Forms.ANA.BringToFront()
             Me.ShowInTaskbar = False
             Me.Hide()
         Else
@@ -67,7 +67,7 @@ Public Class GIRIS
 
     Private Sub COMBO_KULLANICI_SelectedIndexChanged(sender As Object, e As EventArgs) Handles COMBO_KULLANICI.SelectedIndexChanged
         Dim _dataset As DataSet = New DataSet
-        _dataset = SQL_GET_DATASET("SELECT * FROM KULLANICILAR WHERE KULLANICI_ADI = '" & Replace(COMBO_KULLANICI.Text, "'", "''") & "'")
+        _dataset = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KULLANICILAR WHERE KULLANICI_ADI = '" & Replace(COMBO_KULLANICI.Text, "'", "''") & "'")
 
         KULLANICI_ID = CInt(_dataset.Tables(0).Rows(0).Item(0))
         KULLANICI_ADI_SOYADI = CStr(_dataset.Tables(0).Rows(0).Item(2))
@@ -168,14 +168,14 @@ Public Class GIRIS
         GET_CONFIG_VARIABLES()
 
         SQL_DATASET_LISANS = New DataSet
-        SQL_DATASET_LISANS = SQL_GET_DATASET("SELECT * FROM FIRMA_LISANS WHERE FIRMA_ID = '" & FIRMA_ID & "' AND CALISMA_YILI = '" & Replace(COMBO_CALISMAYILI.Text, "'", "''") & "'")
+        SQL_DATASET_LISANS = ElleFen.Baglanti.SorguDataSet("SELECT * FROM FIRMA_LISANS WHERE FIRMA_ID = '" & FIRMA_ID & "' AND CALISMA_YILI = '" & Replace(COMBO_CALISMAYILI.Text, "'", "''") & "'")
 
         If SQL_DATASET_LISANS.Tables(0).Rows.Count > 0 Then
             Dim LISANS_PARCALARI() As String = sifLib.SifreCoz(SQL_DATASET_LISANS.Tables(0).Rows(0).Item(1).ToString()).Split(";"c)
 
             If CInt(Trim(LISANS_PARCALARI(0))) < 1 Then
                 Dim YENI_LISANS As String = sifLib.Sifrele(FIRMA_LISANS & ";1")
-                SQL_DATASET_LISANS = SQL_GET_DATASET("UPDATE FIRMA_LISANS SET LISANS = '" & YENI_LISANS & "' WHERE FIRMA_ID = '" & FIRMA_ID & "' AND CALISMA_YILI = '" & Replace(COMBO_CALISMAYILI.Text, "'", "''") & "'")
+                SQL_DATASET_LISANS = ElleFen.Baglanti.SorguDataSet("UPDATE FIRMA_LISANS SET LISANS = '" & YENI_LISANS & "' WHERE FIRMA_ID = '" & FIRMA_ID & "' AND CALISMA_YILI = '" & Replace(COMBO_CALISMAYILI.Text, "'", "''") & "'")
             End If
         End If
 
@@ -186,14 +186,14 @@ Public Class GIRIS
         AYARLARI_UYGULA(PROGRAM_AYARLARI)
 
         SQL_DATASET_AYAR = New DataSet
-        SQL_DATASET_AYAR = SQL_GET_DATASET("SELECT * FROM AYARLAR")
+        SQL_DATASET_AYAR = ElleFen.Baglanti.SorguDataSet("SELECT * FROM AYARLAR")
         If SQL_DATASET_AYAR.Tables(0).Rows.Count = 0 Then
-            SQL_DATASET_AYAR = SQL_GET_DATASET("INSERT INTO AYARLAR (ID) VALUES (1)")
-            SQL_DATASET_AYAR = SQL_GET_DATASET("SELECT * FROM AYARLAR")
+            SQL_DATASET_AYAR = ElleFen.Baglanti.SorguDataSet("INSERT INTO AYARLAR (ID) VALUES (1)")
+            SQL_DATASET_AYAR = ElleFen.Baglanti.SorguDataSet("SELECT * FROM AYARLAR")
         End If
 
         SQL_DATASET_AYAR = New DataSet
-        SQL_DATASET_AYAR = SQL_GET_DATASET("SELECT * FROM KULLANICILAR ORDER BY KULLANICI_ADI")
+        SQL_DATASET_AYAR = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KULLANICILAR ORDER BY KULLANICI_ADI")
         COMBO_KULLANICI.DisplayMember = "KULLANICI_ADI"
         COMBO_KULLANICI.ValueMember = "ID"
         COMBO_KULLANICI.DataSource = SQL_DATASET_AYAR.Tables(0)

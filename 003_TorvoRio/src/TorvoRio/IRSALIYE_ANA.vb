@@ -16,17 +16,17 @@ Partial Class IRSALIYE_ANA
         ' The document type goes into a shared field before the dialog opens, so the dialog reads
         ' it from there. Setting it after the call would open the window with the previous type.
         ElleFen.ToolboxToken.nextVersion = CType(ElleFen.IconSet.SplitMenu(270372), Cls_Fatura.Fatura_Tipi)
-        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_EKLE)
     End Sub
 
     Private Sub IrsaliyeMenu2_Click(sender As Object, e As System.EventArgs)
         ElleFen.ToolboxToken.nextVersion = CType(ElleFen.IconSet.SplitMenu(270376), Cls_Fatura.Fatura_Tipi)
-        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_EKLE)
     End Sub
 
     Private Sub IrsaliyeMenu3_Click(sender As Object, e As System.EventArgs)
         ElleFen.ToolboxToken.nextVersion = CType(ElleFen.IconSet.SplitMenu(270380), Cls_Fatura.Fatura_Tipi)
-        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_EKLE)
     End Sub
 
     ''' <summary>
@@ -35,17 +35,17 @@ Partial Class IRSALIYE_ANA
     ''' </summary>
     Private Sub MenuButton_MalAlisIadeIrsaliyesi_Click(sender As Object, e As System.EventArgs) Handles MenuButton_MalAlisIadeIrsaliyesi.Click
         ElleFen.ToolboxToken.nextVersion = CType(ElleFen.IconSet.SplitMenu(270384), Cls_Fatura.Fatura_Tipi)
-        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_EKLE)
     End Sub
 
     Private Sub MenuButton_ToptanSatisIadeIrsaliyesi_Click(sender As Object, e As System.EventArgs) Handles MenuButton_ToptanSatisIadeIrsaliyesi.Click
         ElleFen.ToolboxToken.nextVersion = CType(ElleFen.IconSet.SplitMenu(270388), Cls_Fatura.Fatura_Tipi)
-        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_EKLE)
     End Sub
 
     Private Sub MenuButton_PerakendeSatisIadeIrsaliyesi_Click(sender As Object, e As System.EventArgs) Handles MenuButton_PerakendeSatisIadeIrsaliyesi.Click
         ElleFen.ToolboxToken.nextVersion = CType(ElleFen.IconSet.SplitMenu(270392), Cls_Fatura.Fatura_Tipi)
-        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.IRSALIYE_EKLE)
     End Sub
 End Class
 End Namespace

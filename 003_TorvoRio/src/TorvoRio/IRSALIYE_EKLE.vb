@@ -6,11 +6,11 @@ Partial Public Class IRSALIYE_EKLE
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Runs during construction, so whatever SplitMenu sets up is in place before the form's Load
-    ''' event fires.
+    ''' Runs during construction, so whatever InitializeComponent sets up is in place before the form's
+    ''' Load event fires.
     ''' </summary>
     Public Sub New()
-        SplitMenu()
+        InitializeComponent()
     End Sub
 
 End Class

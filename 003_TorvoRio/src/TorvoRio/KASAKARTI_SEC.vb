@@ -1,4 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
+﻿Imports FirebirdSql.Data.FirebirdClient
 Namespace TorvoRio
 Public Class KASAKARTI_SEC
     Dim Islem As New Class1
@@ -13,8 +13,8 @@ Public Class KASAKARTI_SEC
     ''' Grid and window layout are saved before the form is disposed.
     ''' </summary>
     Sub KASAKARTI_SEC_FormClosing(sender As System.Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        FORMISLEMLERI.FormAyar.DGV_Kaydet(Me, DGV_KASA)
-        FORMISLEMLERI.FormAyar.Form_Kaydet(Me)
+        GRID_AYAR_KAYDET(AYAR_DOSYASI, Me, DGV_KASA)
+        FORM_AYAR_KAYDET(AYAR_DOSYASI, Me)
         Me.Dispose(True)
     End Sub
     ''' <summary>
@@ -36,9 +36,9 @@ Public Class KASAKARTI_SEC
     ''' </summary>
     Private Sub KASAKARTI_SEC_Load(sender As Object, e As EventArgs) Handles Me.Load
         FORMISLEMLERI.FormAyarla(Me, True)
-        FORMISLEMLERI.FormAyar.DGV_Yukle(Me, DGV_KASA)
-        FORMISLEMLERI.FormAyar.Form_Yukle(Me)
-        FORMISLEMLERI.FormAyar.DGV_Bicimle(DGV_KASA)
+        GRID_AYAR_YUKLE(AYAR_DOSYASI, Me, DGV_KASA)
+        FORM_AYAR_YUKLE(AYAR_DOSYASI, Me)
+        FORM_TEMA_UYGULA(DGV_KASA, True)
         KASAKARTI_SEC_LISTESI_YUKLE()
     End Sub
 
@@ -46,7 +46,7 @@ Public Class KASAKARTI_SEC
 
     Sub KASAKARTI_SEC_LISTESI_YUKLE()
         Dim ds As New DataSet
-        ds = SQLOPERATIONS.GETDATASET("SELECT * FROM KASA_TANIMLARI")
+        ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KASA_TANIMLARI")
 
         DGV_KASA.Rows.Clear()
 
@@ -87,72 +87,72 @@ Public Class KASAKARTI_SEC
 
             ' Both transfer selections are read before rebinding, because clearing and resetting
             ' DataSource drops the current SelectedValue.
-            Dim KASA1_ID As Long = CLng(KASA_ISLEMLERI.CMB_VIRMAN_KASA1.SelectedValue)
-            Dim KASA2_ID As Long = CLng(KASA_ISLEMLERI.CMB_VIRMAN_KASA2.SelectedValue)
+            Dim KASA1_ID As Long = CLng(KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue)
+            Dim KASA2_ID As Long = CLng(KASA_HAREKET_EKLE.Combo_Kasa2.SelectedValue)
 
             ' Two separate tables are loaded so the two transfer boxes don't share one binding
             ' position; on one shared table, picking a register in one box would move the other.
             Dim ds As New DataSet
-            ds = SQLOPERATIONS.GETDATASET("SELECT * FROM KASA_TANIMLARI")
+            ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KASA_TANIMLARI")
             Dim dsT As New DataSet
-            dsT = SQLOPERATIONS.GETDATASET("SELECT * FROM KASA_TANIMLARI")
+            dsT = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KASA_TANIMLARI")
             If ds.Tables(0).Rows.Count() = 0 Then Exit Sub
 
             ' KASA_SECIM decides which box on the cash-transaction screen receives the chosen
             ' register.
             Select Case MODULEKASA.KASA_SECIM
                 Case MODULEKASA.KASA_SECIM_TURU.VIRMAN
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA1.DataSource = Nothing
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA1.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA1.DisplayMember = "KS_ADI"
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA1.ValueMember = "KS_ID"
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA2.DataSource = Nothing
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA2.DataSource = dsT.Tables(0)
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA2.DisplayMember = "KS_ADI"
-                    KASA_ISLEMLERI.CMB_VIRMAN_KASA2.ValueMember = "KS_ID"
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = Nothing
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DisplayMember = "KS_ADI"
+                    KASA_HAREKET_EKLE.Combo_Kasa1.ValueMember = "KS_ID"
+                    KASA_HAREKET_EKLE.Combo_Kasa2.DataSource = Nothing
+                    KASA_HAREKET_EKLE.Combo_Kasa2.DataSource = dsT.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa2.DisplayMember = "KS_ADI"
+                    KASA_HAREKET_EKLE.Combo_Kasa2.ValueMember = "KS_ID"
                     ' Direction 1 puts the chosen register in the first box, 2 in the second; the
                     ' other box gets its earlier value back. Any other direction leaves both boxes
                     ' rebound without restoring a selection.
-                    If KASA_ISLEMLERI.VirmanYonu = 1 Then
-                        KASA_ISLEMLERI.CMB_VIRMAN_KASA1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
-                        KASA_ISLEMLERI.CMB_VIRMAN_KASA2.SelectedValue = KASA2_ID
-                    ElseIf KASA_ISLEMLERI.VirmanYonu = 2 Then
-                        KASA_ISLEMLERI.CMB_VIRMAN_KASA2.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
-                        KASA_ISLEMLERI.CMB_VIRMAN_KASA1.SelectedValue = KASA1_ID
+                    If KASA_HAREKET_EKLE.aoj = 1 Then
+                        KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                        KASA_HAREKET_EKLE.Combo_Kasa2.SelectedValue = KASA2_ID
+                    ElseIf KASA_HAREKET_EKLE.aoj = 2 Then
+                        KASA_HAREKET_EKLE.Combo_Kasa2.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                        KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = KASA1_ID
                     End If
                 Case MODULEKASA.KASA_SECIM_TURU.TAHSILAT
-                    KASA_ISLEMLERI.CMB_TAHSILAT_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_TAHSILAT_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.TEDIYE
-                    KASA_ISLEMLERI.CMB_TEDIYE_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_TEDIYE_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.GELIR
-                    KASA_ISLEMLERI.CMB_GELIR_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_GELIR_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.GIDER
-                    KASA_ISLEMLERI.CMB_GIDER_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_GIDER_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.BANKAYA_YATAN
-                    KASA_ISLEMLERI.CMB_BANKAYA_YATAN_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_BANKAYA_YATAN_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.BANKADAN_CEKILEN
-                    KASA_ISLEMLERI.CMB_BANKADAN_CEKILEN_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_BANKADAN_CEKILEN_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.CEK_TAHSIL
-                    KASA_ISLEMLERI.CMB_CEK_TAHSIL_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_CEK_TAHSIL_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.SENET_TAHSIL
-                    KASA_ISLEMLERI.CMB_SENET_TAHSIL_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_SENET_TAHSIL_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.SATIS
-                    KASA_ISLEMLERI.CMB_SATIS_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_SATIS_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.ALIS
-                    KASA_ISLEMLERI.CMB_ALIS_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_ALIS_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
                 Case MODULEKASA.KASA_SECIM_TURU.PERSONEL
-                    KASA_ISLEMLERI.CMB_PERSONEL_KASA.DataSource = ds.Tables(0)
-                    KASA_ISLEMLERI.CMB_PERSONEL_KASA.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
+                    KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)
+                    KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue = DGV_KASA.CurrentRow.Cells(0).Value
             End Select
 
             Me.Dispose(True)
@@ -186,7 +186,7 @@ Public Class KASAKARTI_SEC
         MODULEKASA.KASA_GELIR_GIDER = MODULEKASA.KASA_GELIR_GIDER_TURU.KASA_ACILIS
         MODULEKASA.KASA_GELIR_GIDER_GIRIS_CIKIS = MODULEKASA.KASA_GIRIS_CIKIS_TURU.KASA_ACILIS_BAKIYE
 
-        Dim result As DialogResult = KASAKARTI.ShowDialog()
+        Dim result As DialogResult = KASA_KARTI_EKLE.ShowDialog()
     End Sub
 
 #End Region

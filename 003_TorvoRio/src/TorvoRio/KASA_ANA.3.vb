@@ -19,7 +19,7 @@ Partial Public Class KASA_ANA
     ''' unit instead of stepping into it line by line.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         ' nextVersion is stored first because the ImageFactory, ProcessTree and BookmarkLoader
         ' lines in the next group pass it on. Moving this line below any of them would hand those
         ' calls whatever the field held before.

@@ -26,7 +26,7 @@ Partial Public Class KASA_ANA
                     ' The branch is chosen by SelectionLoader.ecd on a value read from the grid
                     ' row under the cursor. The two branches use different queries, checks and
                     ' confirmation prompts.
-                    If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(167474), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.PartitionTreeConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(152156)))), ElleFen.NodeService.SplitMenu(61268)) Then
+                    If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(167474), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.PartitionTreeConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(152156)))), ElleFen.NodeService.SplitMenu(61268)) Then
                         ' The key read from the grid row is joined into the query text. The result
                         ' set it returns feeds every later lookup in this branch.
                         kasaVeri = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(360033), ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.PartitionTreeConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(152160)))), "")))

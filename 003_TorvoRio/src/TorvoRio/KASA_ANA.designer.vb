@@ -13,7 +13,7 @@ Partial Class KASA_ANA
     Friend WithEvents MenuButton_Kasa_Kartlari As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuButton_Kasa_Sec As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents DGV_KASA As System.Windows.Forms.DataGridView
     Friend WithEvents TEXT1 As DC_TEXT
     Friend WithEvents LBL_KASATOPLAMI As System.Windows.Forms.Label
@@ -47,7 +47,7 @@ Partial Class KASA_ANA
     Friend WithEvents TümHareketlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuButton_Sirala As System.Windows.Forms.ToolStripMenuItem
-    Private WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuButton_GelirEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_GiderEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator

@@ -1,4 +1,4 @@
-Imports TorvoRio.GenelIslemler
+﻿Imports TorvoRio.GenelIslemler
 Imports TorvoRio.FaturaIslemleri
 Imports ElleFen.MySetProp
 Imports ElleFen.MySetFunc
@@ -13,7 +13,7 @@ Partial Public Class KASA_HAREKET_EKLE
     ''' moves focus and leaves before anything is saved or printed. An IslemTuru other than 1 or 2
     ''' saves nothing, yet it still reaches the print, prompt and reset steps below.
     ''' </summary>
-    Private Sub btnKaydet_Click(sender As Object, e As EventArgs)
+    Private Sub btnKaydet_Click(sender As Object, e As EventArgs) Handles Button_Kaydet.Click
 
         Try
 
@@ -22,9 +22,9 @@ Partial Public Class KASA_HAREKET_EKLE
             ' Every case checks in the same order: the document, then the type's own field, then
             ' the cash account, then the linked-document lookup. The save call is reached only
             ' when all of these pass.
-            If KasaIslemBilgi.IslemTuru = 1 Then
+            If ElleFen.ToolboxProvider.nextVersion = 1 Then
 
-                Select Case KasaIslemBilgi.HareketTipi
+                Select Case ElleFen.ToolboxProvider.cas
 
                     ' General income and general expense need only a document and a cash account.
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gelir
@@ -42,27 +42,27 @@ Partial Public Class KASA_HAREKET_EKLE
                         ' Val reads only leading digits. An empty box, "0" and "abc" all give 0
                         ' and count as no cash account, while "12abc" passes as 12. Or evaluates
                         ' both sides, and neither side throws.
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
                         ' This is stored before the lookup. It keeps this number even when the
                         ' lookup rejects it and the method leaves.
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
                         ' Each case passes its own ISLEM_BILGI_ID. A new movement type needs its
                         ' own ID both here and in the update block.
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.GENEL_GELIR) Then
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Gelir_Ekle) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.GenelGelirKaydet()
+                            KSHR.SplitMenu()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gider
@@ -75,23 +75,23 @@ Partial Public Class KASA_HAREKET_EKLE
 
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.GENEL_GIDER) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Gider_Ekle) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.GenelGiderKaydet()
+                            KSHR.ClearContext()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Cari_Nakit_Tahsilat
@@ -111,23 +111,23 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.CARI_TAHSILAT) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Cari_Nakit_Tahsilat) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.CariTahsilatKaydet()
+                            KSHR.BuildActivator()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Cari_Nakit_Odeme
@@ -145,23 +145,23 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.CARI_ODEME) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Cari_Nakit_Odeme) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.CariOdemeKaydet()
+                            KSHR.DisableSolution()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Bankadan_Cekilen
@@ -181,23 +181,23 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.BANKADAN_CEKILEN) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Banka_Cekilen) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.BankadanCekilenKaydet()
+                            KSHR.AddPage()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Bankaya_Yatirilan
@@ -215,67 +215,67 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.BANKAYA_YATIRILAN) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Banka_Yatirilan) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.BankayaYatirilanKaydet()
+                            KSHR.ResolveMenu()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Kasa_Virman_Giris
 
                         ' Cash transfers in and out also need the other cash account chosen in
-                        ' cmbVirmanKasa.
+                        ' Combo_Kasa2.
                         If cmbBelge.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Belge seçilmelidir !.", MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim odak As Boolean = cmbBelge.Focus()
                             Exit Sub
 
-                        ElseIf cmbVirmanKasa.Text = "" Then
+                        ElseIf Combo_Kasa2.Text = "" Then
                             Dim cevap As MsgBoxResult = MsgBox("Belge seçilmelidir !.",
                                                               MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = cmbVirmanKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa2.Focus()
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        If cmbBelge.SelectedValue = cmbVirmanKasa.SelectedValue Then
+                        If cmbBelge.SelectedValue = Combo_Kasa2.SelectedValue Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Virman yapılacak kasa ile aynı kasa seçilemez.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = cmbVirmanKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa2.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA_VIRMAN_GIRIS) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Virman_Giris) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.VirmanGirisKaydet()
+                            KSHR.SplitMemory()
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Kasa_virman_Cikis
@@ -286,38 +286,38 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim odak As Boolean = cmbBelge.Focus()
                             Exit Sub
 
-                        ElseIf cmbVirmanKasa.Text = "" Then
+                        ElseIf Combo_Kasa2.Text = "" Then
                             Dim cevap As MsgBoxResult = MsgBox("Belge seçilmelidir !.",
                                                               MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = cmbVirmanKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa2.Focus()
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        If cmbBelge.SelectedValue = cmbVirmanKasa.SelectedValue Then
+                        If cmbBelge.SelectedValue = Combo_Kasa2.SelectedValue Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Virman yapılacak kasa ile aynı kasa seçilemez.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = cmbVirmanKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa2.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA_VIRMAN_CIKIS) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Virman_Cikis) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...", MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                            Dim odak As Boolean = txtBelgeNo.Focus()
+                            Dim odak As Boolean = Text_EvrakNo.Focus()
                             Exit Sub
 
                         Else
-                            kasaHareket.VirmanCikisKaydet()
+                            KSHR.DisposeOptions()
                         End If
 
                 End Select
@@ -326,11 +326,11 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 
 #Region "Second Phase Validation"
 
-            ElseIf KasaIslemBilgi.IslemTuru = 2 Then
+            ElseIf ElleFen.ToolboxProvider.nextVersion = 2 Then
 
                 ' The update path repeats the same field checks. It adds the link lookup only for
                 ' a changed number, and an invoice check before each Guncelle call.
-                Select Case KasaIslemBilgi.HareketTipi
+                Select Case ElleFen.ToolboxProvider.cas
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gelir
 
@@ -342,23 +342,23 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
                         ' Only a changed document number is checked for an existing link. Keeping
                         ' the record's stored number skips the lookup.
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.GENEL_GELIR) Then
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Gelir_Ekle) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                      MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -378,7 +378,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             ' CInt rounds to the nearest even integer and throws above
                             ' 2,147,483,647. A decimal ID of 12.5 would become 12. An overflow
                             ' would end in the silent Catch exit.
-                            kasaHareket.GenelGelirGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
+                            KSHR.SplitMenu(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gider
@@ -392,21 +392,21 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.GENEL_GIDER) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Gider_Ekle) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                       MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -419,7 +419,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
 
                         Else
-                            kasaHareket.GenelGiderGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
+                            KSHR.ClearContext(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
                         End If
 
 
@@ -438,21 +438,21 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.CARI_TAHSILAT) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Cari_Nakit_Tahsilat) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                         MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -467,7 +467,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                         Else
                             ' Each argument runs the query again. The movement ID and CARI_ID
                             ' therefore come from two separate reads, and both take the first row.
-                            kasaHareket.CariTahsilatGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")), CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("CARI_ID")))
+                            KSHR.JoinToolbox(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")), CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("CARI_ID")))
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Cari_Nakit_Odeme
@@ -486,21 +486,21 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.CARI_ODEME) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Cari_Nakit_Odeme) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                      MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -513,7 +513,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
 
                         Else
-                            kasaHareket.CariOdemeGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")), CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("CARI_ID")))
+                            KSHR.CleanClient(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")), CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("CARI_ID")))
                         End If
 
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Bankadan_Cekilen
@@ -531,21 +531,21 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.BANKADAN_CEKILEN) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Banka_Cekilen) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                          MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -560,7 +560,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                         Else
                             ' The movement ID and BANKA_ID come from two separate runs of the same
                             ' query, each reading its first row.
-                            kasaHareket.BankadanCekilenGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
+                            KSHR.ShowDialog(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
                                        CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("BANKA_ID")))
 
                         End If
@@ -580,21 +580,21 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.BANKAYA_YATIRILAN) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Banka_Yatirilan) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                           MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -607,7 +607,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
 
                         Else
-                            kasaHareket.BankayaYatirilanGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
+                            KSHR.ExtractCommand(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
                                          CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("BANKA_ID")))
                         End If
 
@@ -619,28 +619,28 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim odak As Boolean = cmbBelge.Focus()
                             Exit Sub
 
-                        ElseIf cmbVirmanKasa.Text = "" Then
+                        ElseIf Combo_Kasa2.Text = "" Then
                             Dim cevap As MsgBoxResult = MsgBox("Belge seçilmelidir !.",
                                                               MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = cmbVirmanKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa2.Focus()
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA_VIRMAN_GIRIS) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Virman_Giris) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                        MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -653,7 +653,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
 
                         Else
-                            kasaHareket.VirmanGirisGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
+                            KSHR.SaveSymbol(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
                                          CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
                         End If
 
@@ -665,28 +665,28 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim odak As Boolean = cmbBelge.Focus()
                             Exit Sub
 
-                        ElseIf cmbVirmanKasa.Text = "" Then
+                        ElseIf Combo_Kasa2.Text = "" Then
                             Dim cevap As MsgBoxResult = MsgBox("Belge seçilmelidir !.",
                                                               MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = cmbVirmanKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa2.Focus()
                             Exit Sub
                         End If
 
-                        If Val(txtKasa.Text) = 0 Or txtKasa.Text = "" Then
+                        If Val(Combo_Kasa1.Text) = 0 Or Combo_Kasa1.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Kasa seçimi yapmalısınız.", MsgBoxStyle.Exclamation, "DİKKAT")
-                            Dim odak As Boolean = txtKasa.Focus()
+                            Dim odak As Boolean = Combo_Kasa1.Focus()
                             Exit Sub
 
                         End If
 
-                        Class_KayitGoster.SeciliBelgeNo = txtBelgeNo.Text
-                        If txtBelgeNo.Text <> Class_KayitGoster.EskiBelgeNo Then
-                            If Class_KayitGoster.BagliBelgeVarMi(txtBelgeNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA_VIRMAN_CIKIS) Then
+                        Class_KayitGoster.SeciliBelgeNo = Text_EvrakNo.Text
+                        If Text_EvrakNo.Text <> Class_KayitGoster.EskiBelgeNo Then
+                            If Class_KayitGoster.BagliBelgeVarMi(Text_EvrakNo.Text, Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Virman_Cikis) Then
 
                                 Dim cevap As MsgBoxResult = MsgBox("Zaten Bağlı Başka Bir Belgeniz Var!...",
                                                                        MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
-                                Dim odak As Boolean = txtBelgeNo.Focus()
+                                Dim odak As Boolean = Text_EvrakNo.Focus()
                                 Exit Sub
 
                             End If
@@ -699,7 +699,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
 
                         Else
-                            kasaHareket.VirmanCikisGuncelle(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
+                            KSHR.AddToolbar(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
                                          CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
                         End If
 
@@ -717,36 +717,36 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 
         ' This point is reached only when the Try finished without an exception and no check left
         ' early.
-        If chkYazdir.Checked Then
-            KasaFisiYazdir(kasaHareket, 1, KasaIslemBilgi.HareketTipi)
+        If CheckBox_Yazdir.Checked Then
+            KSHR.MAKBUZ_YAZDIR(1, ElleFen.ToolboxProvider.cas)
         End If
         Dim sonuc As MsgBoxResult = MsgBox(TSDiler.gstrBuBsGuncellemekIst, MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
         ' KasaHarGetir runs after every completed save or update, before the form is reset or
         ' closed.
         Class_KayitGoster.KasaHarGetir()
-        ' When chkYeniKayit is checked, the form stays open and is cleared for another entry.
+        ' When Check_Temizle is checked, the form stays open and is cleared for another entry.
         ' Otherwise it closes.
-        If chkYeniKayit.Checked Then
-            dtpTarih.Value = Now.Date
+        If Check_Temizle.Checked Then
+            DT_TARIH.Value = Now.Date
             ' VB turns a Date with a midnight time into date-only text. This line therefore joins
             ' today's date with the long time string and parses the result back using the current
             ' culture.
-            dtpSaat.Value = CDate(Now.Date & " " & Now.ToLongTimeString)
-            txtAciklama.Text = ""
+            DT_SAAT.Value = CDate(Now.Date & " " & Now.ToLongTimeString)
+            Text_Aciklama.Text = ""
             ' A value of "0" fails the Val check above, so the next entry must pick a cash account
             ' again.
-            txtKasa.Text = CStr(0)
+            Combo_Kasa1.Text = CStr(0)
             ' The document returns to the default rather than being cleared, so the next entry
             ' starts with it selected.
             cmbBelge.SelectedValue = KasaIslemBilgi.VarsayilanBelge
             cmbEslesenBelge.Text = ""
             cmbKaynak.Text = ""
-            cmbVirmanKasa.Text = ""
+            Combo_Kasa2.Text = ""
         Else
             ' Close does not end this method, so the list refresh on the next line still runs
             ' after the form closes.
             Me.Close()
-            KASA_HAREKET_LISTE.KasaHareketleriniYenile()
+            KASA_ANA.KASA_HAREKET_ARA()
         End If
     End Sub
 End Class

@@ -1,4 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
+﻿Imports FirebirdSql.Data.FirebirdClient
 
 Imports System.ComponentModel
 Imports System.Data.SqlClient
@@ -24,45 +24,45 @@ Partial Public Class KASA_HAREKET_EKLE
     Private Sub AddPage(ByVal e As Object, ByVal m As EventArgs)
         ' Uses And, not AndAlso, so the mode check is evaluated even when the form check fails;
         ' the entry is saved only when both are True.
-        If ModifyPresentation(ReadControls(Me)) = True And ReadSettings = ResolveValue(186200) Then KasaKalemGirisi(aoi, ReadPresentation, ReadTarget)
+        If PcitureContext.SplitMenu(CheckBox_Yazdir) = True And ToolboxProvider.nextVersion = IconSet.SplitMenu(186200) Then KSHR.MAKBUZ_YAZDIR(ToolboxProvider.firstCaption, ToolboxProvider.cas)
     End Sub
 
-    Private Sub ResolveMenu(ByVal e As Object, ByVal m As EventArgs)
-        otherHelper = ResolveValue(186204)
-        Dim SecimPenceresi = ThemeWebSplitterPanel(WindowsFormExtentions)
+    Private Sub ResolveMenu(ByVal e As Object, ByVal m As EventArgs) Handles Button_CariSec.Click
+        otherHelper = IconSet.SplitMenu(186204)
+        Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 
-    Private Sub SplitMemory(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub SplitMemory(ByVal e As Object, ByVal m As EventArgs) Handles Button_KasaSec.Click
         ' Everything below runs only when the prompt call returns True; otherwise nothing is
         ' assigned and no selection window is created.
         If ControlsSystemImages("Kaba kasa işlemi için kaynak kasalar yetkiniz çerçevesinde geçerli olacaktır.", vbInformation) = True Then
-            aoj = ResolveValue(186208)
-            OncekiKaynakKasa = ResolveValue(186212)
-            Dim SecimPenceresi = ThemeWebSplitterPanel(WindowsFormExtentions)
+            aoj = IconSet.SplitMenu(186208)
+            MODULEKASA.KASA_SECIM = IconSet.SplitMenu(186212)
+            Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.KASAKARTI_SEC)
         End If
     End Sub
 
-    Private Sub DisposeOptions(ByVal e As Object, ByVal m As EventArgs)
+    Private Sub DisposeOptions(ByVal e As Object, ByVal m As EventArgs) Handles Button_KasaSec2.Click
         ' Same prompt and flow as the previous handler; only the values assigned to aoj and
-        ' OncekiKaynakKasa differ.
+        ' KASA_SECIM differ.
         If ControlsSystemImages("Kaba kasa işlemi için kaynak kasalar yetkiniz çerçevesinde geçerli olacaktır.", vbInformation) = True Then
-            aoj = ResolveValue(186216)
-            OncekiKaynakKasa = ResolveValue(186220)
-            Dim SecimPenceresi = ThemeWebSplitterPanel(WindowsFormExtentions)
+            aoj = IconSet.SplitMenu(186216)
+            MODULEKASA.KASA_SECIM = IconSet.SplitMenu(186220)
+            Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.KASAKARTI_SEC)
         End If
     End Sub
 
-    Private Sub JoinToolbox(ByVal e As Object, ByVal m As EventArgs)
-        EskiBakiyeGosterimiGirisi = ResolveValue(186224)
-        Dim SecimPenceresi = ThemeWebSplitterPanel(WindowsFormExtentions)
+    Private Sub JoinToolbox(ByVal e As Object, ByVal m As EventArgs) Handles Button_BankaSec.Click
+        BANKA_SECIM_TIPI = IconSet.SplitMenu(186224)
+        Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
     End Sub
 
-    Private Sub CleanClient(ByVal e As Object, ByVal m As EventArgs)
-        YeniBakiyeGosterimiGirisi = ResolveValue(186228)
-        Dim SecimPenceresi = ThemeWebSplitterPanel(WindowsFormExtentions)
+    Private Sub CleanClient(ByVal e As Object, ByVal m As EventArgs) Handles BTN_MENU.Click
+        YeniBakiyeGosterimiGirisi = IconSet.SplitMenu(186228)
+        Dim SecimPenceresi = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
     End Sub
 
-    Private Sub SplitMenu(ByVal e As Object, ByVal m As PaintEventArgs)
+    Private Sub SplitMenu(ByVal e As Object, ByVal m As PaintEventArgs) Handles Panel1.Paint
     End Sub
 
 End Class

@@ -1,4 +1,4 @@
-Imports ElleFen
+﻿Imports ElleFen
 
 Namespace TorvoRio
 ''' <summary>
@@ -56,7 +56,7 @@ Public Class KASA_KARTI_EKLE
         ' Only mode 0 pre-fills a generated code; other modes keep the fields as the caller set
         ' them.
         If Kasa_Karti_Modu = 0 Then
-            Text_Kodu.Text = Yeni_Kasa_Kodu(Veritabani)
+            Text_Kodu.Text = SelectionLoader.doi.KASA_KODU_URET
             LABEL_FORMBILGI.Text = ""
             Me.Text = ""
             LABEL_FORMBILGI.Text = ""
@@ -92,11 +92,11 @@ Public Class KASA_KARTI_EKLE
 #Region "Kart üret_Kaydet_Vazgeç"
 
     Private Sub KartUret_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_KodUret.Click
-        Text_Kodu.Text = Yeni_Kasa_Kodu(Veritabani)
+        Text_Kodu.Text = SelectionLoader.doi.KASA_KODU_URET
         Text_KasaAdi.Focus()
     End Sub
 
-    Private Sub KodVer(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KodVer(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text_Kodu.DoubleClick
         KodVerPage(Me)
     End Sub
 
@@ -153,9 +153,9 @@ Public Class KASA_KARTI_EKLE
                     Exit Sub
                 End If
 
-                Islem_Bilgisi = Islem_Bilgisi_Al(Class_KayitGoster.ISLEM_BILGI_ID.YENI_KAYIT_EKLE)
-                Islem_Kaydi_Ekle("", "", Class_KayitGoster.ISLEM_BILGI_ID.YENI_KAYIT_EKLE, Islem_Turleri.Kasa, 0, Nothing, "")
-                KASA_KARTI_KAYDET(Veritabani, Text_Kodu.Text, Text_KasaAdi.Text, Aktif)
+                Islem_Bilgisi = SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Karti_Ekle)
+                SelectionLoader.IslemKaydet("", "", Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Karti_Ekle, Islem_Turleri.Kasa, 0, Nothing, "")
+                SelectionLoader.doi.KASA_KARTI_EKLE(Text_Kodu.Text, Text_KasaAdi.Text, Aktif)
 
             ElseIf Kasa_Karti_Modu = 1 Then
                 ' Only a changed code is checked, because the unchanged one would match the record
@@ -181,25 +181,25 @@ Public Class KASA_KARTI_EKLE
                     End If
                 End If
 
-                Islem_Bilgisi = Islem_Bilgisi_Al(Class_KayitGoster.ISLEM_BILGI_ID.GUNCELLE)
-                Kayit_ID = Kayit_ID_Bul(Secili_Kayit, "", "")
-                Islem_Kaydi_Ekle("", "", Class_KayitGoster.ISLEM_BILGI_ID.GUNCELLE, Islem_Turleri.Kasa, Kayit_ID, Nothing, "")
-                KASA_KARTI_GUNCELLE(Veritabani, Secili_Kayit, "", Text_Kodu.Text, Text_KasaAdi.Text, Aktif)
+                Islem_Bilgisi = SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Karti_Ekle)
+                Kayit_ID = SelectionLoader.SonNumaraGetir(Secili_Kayit, "", "")
+                SelectionLoader.IslemKaydet("", "", Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Karti_Ekle, Islem_Turleri.Kasa, Kayit_ID, Nothing, "")
+                SelectionLoader.doi.KASA_KARTI_GUNCELLE(Secili_Kayit, "", Text_Kodu.Text, Text_KasaAdi.Text, Aktif)
             End If
 
             ' If the source matches neither value, no message is shown, no list is refreshed and
             ' the form stays open.
             If Kasa_Karti_Kaynagi = Kasa_Karti_Kaynaklari.Kasa_Listesi Then
-                MsgBox("", MsgBoxStyle.Information, Program_Basligi)
+                MsgBox("", MsgBoxStyle.Information, PROGRAM_ADI)
                 Kasalari_Yenile()
                 Me.Visible = False
-                Kasa_Listesi_Doldur(My.Forms.KASA_LISTESI)
+                Kasa_Listesi_Doldur(My.Forms.KASA_KARTLARI)
                 Me.Dispose(True)
             ElseIf Kasa_Karti_Kaynagi = Kasa_Karti_Kaynaklari.Kasa_Secimi Then
-                MsgBox("", MsgBoxStyle.Information, Program_Basligi)
+                MsgBox("", MsgBoxStyle.Information, PROGRAM_ADI)
                 Kasalari_Yenile()
                 Me.Visible = False
-                Kasa_Secimi_Doldur(My.Forms.KASA_LISTESI)
+                Kasa_Secimi_Doldur(My.Forms.KASA_KARTLARI)
                 Me.Dispose(True)
             End If
 

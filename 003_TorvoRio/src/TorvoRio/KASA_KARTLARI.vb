@@ -1,4 +1,4 @@
-Namespace TorvoRio
+﻿Namespace TorvoRio
 Partial Public Class KASA_KARTLARI
 
     Public Sub New()
@@ -33,8 +33,8 @@ Partial Public Class KASA_KARTLARI
     ''' Grid and form settings are saved before the form is disposed.
     ''' </summary>
     Private Sub KASA_KARTLARI_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        FormAyarlari.GridAyarlariniKaydet(Me, DGV_KASA)
-        FormAyarlari.FormAyarlariniKaydet(Me)
+        GRID_AYAR_KAYDET(AYAR_DOSYASI, Me, DGV_KASA)
+        FORM_AYAR_KAYDET(AYAR_DOSYASI, Me)
         Me.Dispose(True)
     End Sub
 
@@ -55,9 +55,9 @@ Partial Public Class KASA_KARTLARI
     ''' </summary>
     Private Sub KASA_KARTLARI_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         AKTIF_FORM_AYARLA(Me, True)
-        FormAyarlari.GridAyarlariniYukle(Me, DGV_KASA)
-        FormAyarlari.FormAyarlariniYukle(Me)
-        FormAyarlari.GridStiliniUygula(DGV_KASA)
+        GRID_AYAR_YUKLE(AYAR_DOSYASI, Me, DGV_KASA)
+        FORM_AYAR_YUKLE(AYAR_DOSYASI, Me)
+        FORM_TEMA_UYGULA(DGV_KASA, True)
         KASA_KARTILARI_LISTESI_YUKLE()
     End Sub
 
@@ -65,7 +65,7 @@ Partial Public Class KASA_KARTLARI
         If DEMO_SURUM Then
             Dim TUR As MsgBoxResult = MsgBox("Bu sürümde yeni kasa kartı eklenemez.", MsgBoxStyle.Exclamation)
         Else
-            KASAKARTEKLE_BASLANGIC_NESNE = 0
+            Kasa_Karti_Modu = 0
             KASAKARTEKLE_ISLEM_TURU = KasaIslemTuru.YeniKayit
             Dim RESULT As DialogResult = KASA_KARTI_EKLE.ShowDialog()
         End If
@@ -121,20 +121,20 @@ Partial Public Class KASA_KARTLARI
             ' last values. The carry-over's movement is found through KASA_DEVIRLERI, so it is
             ' deleted before those carry-over rows are removed.
             Try
-                SILINEN_KAYIT = KAYIT_BILGISI_AL(CLng(DGV_KASA.CurrentRow.Cells(0).Value), "ID", "KASA_KARTLARI")
-                ISLEM_GECMISI_YAZ("KASA KARTI", "SİLME", Class_KayitGoster.ISLEM_BILGI_ID.KASA_KARTI, IslemTuru.Silme, SILINEN_KAYIT, Nothing, Nothing)
-                KASA_KARTI_SIL(PERIYOTDB, CLng(DGV_KASA.CurrentRow.Cells(0).Value), "ID")
+                SILINEN_KAYIT = ElleFen.SelectionLoader.SonNumaraGetir(CLng(DGV_KASA.CurrentRow.Cells(0).Value), "ID", "KASA_KARTLARI")
+                ElleFen.SelectionLoader.IslemKaydet("KASA KARTI", "SİLME", Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Karti_Ekle, IslemTuru.Silme, SILINEN_KAYIT, Nothing, Nothing)
+                ElleFen.SelectionLoader.doi.KASA_KARTI_SIL(CLng(DGV_KASA.CurrentRow.Cells(0).Value), "ID")
                 TESTTABLE2 = DATASET_GETIR(CStr("SELECT * FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & AKTIF_DONEM & "'"))
                 If TESTTABLE2.Tables(0).Rows.Count <> 0 Then
                     Dim HAREKET_ID As Long = CLng(TESTTABLE2.Tables(0).Rows(0).Item("HAREKET_ID"))
-                    KASA_HAREKETI_SIL(PERIYOTDB, CStr(HAREKET_ID), "HAREKET_ID")
+                    ElleFen.SelectionLoader.doi.KASA_HAREKET_SIL(CStr(HAREKET_ID), "HAREKET_ID")
                 End If
                 ' This delete has no DONEM filter, so carry-over rows of every period go. The
                 ' movement above is removed only for the active period.
                 TESTTABLE2 = DATASET_GETIR(CStr("DELETE FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
                 KASA_KARTILARI_LISTESI_YUKLE()
                 Dim TURSILME As MsgBoxResult = MsgBox("Kayıt silindi.", MsgBoxStyle.Information)
-                ANA_FORM_YENILE()
+                My.Forms.ANA.ANA_FORM_LOAD()
             Catch ex As Exception
             End Try
         End If
@@ -150,19 +150,19 @@ Partial Public Class KASA_KARTLARI
             Dim TUR As MsgBoxResult = MsgBox("Kasa kartı bulunamadı.", MsgBoxStyle.Exclamation)
         Else
             With KASA_KARTI_EKLE
-                .TextBox_Kasakodu.Text = CStr(TESTTABLE.Tables(0).Rows(0).Item("KODU"))
-                .TextBox_Kasaismi.Text = CStr(TESTTABLE.Tables(0).Rows(0).Item("TANIM"))
+                .Text_Kodu.Text = CStr(TESTTABLE.Tables(0).Rows(0).Item("KODU"))
+                .Text_KasaAdi.Text = CStr(TESTTABLE.Tables(0).Rows(0).Item("TANIM"))
                 ' Only AKTIF = 1 selects Aktif; any other number selects Pasif.
                 If CInt(CStr(TESTTABLE.Tables(0).Rows(0).Item("AKTIF"))) = 1 Then
-                    .RadioButton_Aktif.Checked = True
+                    .Option_Aktif.Checked = True
                 Else
-                    .RadioButton_Pasif.Checked = True
+                    .Option_Pasif.Checked = True
                 End If
-                .ESKI_KODU = CStr(TESTTABLE.Tables(0).Rows(0).Item("KODU"))
-                .ESKI_TANIM = CStr(TESTTABLE.Tables(0).Rows(0).Item("TANIM"))
-                SECILI_KASA_ID = CLng(TESTTABLE.Tables(0).Rows(0).Item("ID"))
+                .ilk_Kodu = CStr(TESTTABLE.Tables(0).Rows(0).Item("KODU"))
+                .ilk_KasaAdi = CStr(TESTTABLE.Tables(0).Rows(0).Item("TANIM"))
+                Secili_Kayit = CLng(TESTTABLE.Tables(0).Rows(0).Item("ID"))
                 ' 1 marks an existing record, against 0 for a new one in BTN_EKLE_Click.
-                KASAKARTEKLE_BASLANGIC_NESNE = 1
+                Kasa_Karti_Modu = 1
                 Dim DURUM As DialogResult = KASA_KARTI_EKLE.ShowDialog()
             End With
         End If

@@ -1,4 +1,5 @@
 Imports FirebirdSql.Data.FirebirdClient
+Imports ElleFen
 Namespace TorvoRio
 Public Class PARA_SAYMA
     Dim cn As New Class1

@@ -83,8 +83,8 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
                     Try
                         ' This assigns the shared ElleFen.SelectionLoader.dpd, and the call
                         ' below reads it, so this line has to stay first.
-                        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.DomainSetConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(156056)))), ElleFen.NodeService.SplitMenu(4257), ElleFen.NodeService.SplitMenu(165206))
-                        ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(364123), ElleFen.NodeService.SplitMenu(202886), CType(ElleFen.IconSet.SplitMenu(156060), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(156064), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+                        ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.DomainSetConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(156056)))), ElleFen.NodeService.SplitMenu(4257), ElleFen.NodeService.SplitMenu(165206))
+                        ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(364123), ElleFen.NodeService.SplitMenu(202886), CType(ElleFen.IconSet.SplitMenu(156060), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(156064), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
                         ElleFen.StoreConverter.SplitMenu(ElleFen.SelectionLoader.dok, ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.DomainSetConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(156068)))), ElleFen.NodeService.SplitMenu(4257))
                         ' This repeats the lookup from the earlier check after the call above has
                         ' run, so its count reflects the data as that call left it.
@@ -98,7 +98,7 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
                         ElleFen.AssemblySettings.SplitMenu(ElleFen.OptionsHelperConditionTable.SplitMenu(Me))
                         ' The message is shown before ResolveMenu runs.
                         ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134569), CType(ElleFen.IconSet.SplitMenu(156092), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
-                        ElleFen.SelectionLoader.ResolveMenu()
+                        ElleFen.SelectionLoader.TahsilatMod()
                     Catch ex As Exception
                     End Try
                 End If

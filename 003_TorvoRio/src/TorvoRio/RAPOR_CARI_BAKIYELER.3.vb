@@ -115,7 +115,7 @@ Partial Public Class RAPOR_CARI_BAKIYELER
                     Dim done As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134569), CType(ElleFen.IconSet.SplitMenu(163428), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                     ' This runs only after the completion message, and only if every earlier step
                     ' in the Try completed without an exception.
-                    ElleFen.SelectionLoader.ResolveMenu()
+                    ElleFen.SelectionLoader.TahsilatMod()
                 Catch yeserror As Exception
                 End Try
             End If

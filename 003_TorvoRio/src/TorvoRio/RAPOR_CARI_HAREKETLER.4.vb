@@ -22,7 +22,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
     ''' combo whose query does not pass its row-count check keeps its designer state.
     ''' </summary>
     Private Sub SplitMenu(ByVal e As Object, ByVal m As System.EventArgs)
-        ElleFen.SelectionLoader.SplitMenu(Me, ElleFen.IconSet.SplitMenu(166796) <> 0)
+        ElleFen.SelectionLoader.FormEfekt(Me, ElleFen.IconSet.SplitMenu(166796) <> 0)
         ElleFen.ClientContextConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me, ElleFen.WindowLoaderConditionTable.SplitMenu(Me))
         ElleFen.DeviceTypeConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me)
         ElleFen.ActivityLayoutConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, ElleFen.WindowLoaderConditionTable.SplitMenu(Me))
@@ -216,12 +216,12 @@ Partial Public Class RAPOR_CARI_HAREKETLER
             If CUInt(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(e), ElleFen.IconSet.SplitMenu(167152))))) > CUInt(ElleFen.IconSet.SplitMenu(167156)) Then
                 ' Each total is read from the whole dataset with a field expression and a filter,
                 ' not summed from the grid cells.
-                ahm = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(337855), ElleFen.NodeService.SplitMenu(337916)))
-                ahl = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(337735), ElleFen.NodeService.SplitMenu(337800)))
+                ahm = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(337855), ElleFen.NodeService.SplitMenu(337916)))
+                ahl = ElleFen.PcitureScope.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(337735), ElleFen.NodeService.SplitMenu(337800)))
                 ' An empty second argument is passed for these two, where the numeric totals above
                 ' pass a filter.
-                aho = ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(337967), "")
-                ahn = ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(338024), "")
+                aho = ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(337967), "")
+                ahn = ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(338024), "")
             End If
             ' This count comes from the grid, so it reflects the rows actually added above.
             ElleFen.PartitionScope.SplitMenu(ElleFen.NodeDictionaryConditionTable.SplitMenu(Me), ElleFen.FunctionInvoker.SplitMenu(ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.WindowLoaderConditionTable.SplitMenu(Me)))))
@@ -267,7 +267,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
         Dim dsRapor As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         ' Paired with the call after the fill, using a different flag. Nothing here catches an
         ' exception from the query or the fill, so on failure the second call is not reached.
-        ElleFen.SelectionLoader.ClearContext(Me, ElleFen.IconSet.SplitMenu(167200) <> 0)
+        ElleFen.SelectionLoader.FormKilitle(Me, ElleFen.IconSet.SplitMenu(167200) <> 0)
         ' Arguments are positional and most are strings. Swapping two of them, for example the
         ' group and region codes, still compiles but filters on the wrong field. Note that the
         ' group code comes before the region code here, though they are read in the other order
@@ -276,7 +276,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
         ' Overload resolution picks the DataSet version, so the grid and labels are rebuilt from
         ' this result.
         SplitMenu(dsRapor)
-        ElleFen.SelectionLoader.ClearContext(Me, ElleFen.IconSet.SplitMenu(167204) <> 0)
+        ElleFen.SelectionLoader.FormKilitle(Me, ElleFen.IconSet.SplitMenu(167204) <> 0)
     End Sub
 End Class
 End Namespace

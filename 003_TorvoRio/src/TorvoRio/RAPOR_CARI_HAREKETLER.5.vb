@@ -22,7 +22,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
             ' Both branches run the same steps: build a query, fetch, check the result, then open.
             ' They differ only in the query text and in whether a value from the result is passed
             ' along.
-            If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.WindowLoaderConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(167232)))), ElleFen.NodeService.SplitMenu(62254)) Then
+            If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.WindowLoaderConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(167232)))), ElleFen.NodeService.SplitMenu(62254)) Then
                 DS = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(367705), ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.WindowLoaderConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(167236)))), "")))
                 ' When this value matches, the same message as in the other branch is shown and
                 ' the record is not opened. The open call below therefore never runs for a result
@@ -165,7 +165,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
         Else
             Try
                 Dim ale As DataSet = ElleFen.SymbolScope.SplitMenu()
-                If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.WindowLoaderConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(167424)))), ElleFen.NodeService.SplitMenu(62254)) Then
+                If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(165602), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.WindowLoaderConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(167424)))), ElleFen.NodeService.SplitMenu(62254)) Then
                     ' Each branch fetches, checks the result, asks for confirmation, acts, then
                     ' calls AssemblySettings on the form. The branches differ only in the query
                     ' text and the second argument of the action call.

@@ -31,7 +31,7 @@ Partial Public Class RAPOR_KASA_HAREKETLER
         Dim olmayanbelgeliste As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' Both branches rebuild olmayanbelgeliste from a fresh query. The DataSet created just
         ' above is always replaced before it is read.
-        If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(167474), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ActionTypeProjectScope.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(207524)))), ElleFen.NodeService.SplitMenu(61268)) Then
+        If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(167474), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ActionTypeProjectScope.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(207524)))), ElleFen.NodeService.SplitMenu(61268)) Then
             olmayanbelgeliste = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(389589), ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ActionTypeProjectScope.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(207528)))), "")))
             ' When the returned count equals the compared value, only a message is shown and
             ' nothing is sent.
@@ -185,7 +185,7 @@ Partial Public Class RAPOR_KASA_HAREKETLER
             ' Both branches send through XmlFileConverterConditionTable with SelectionLoader.dou.
             ' Only this branch passes a value read from ds1 as the second argument; the other
             ' branch always passes "".
-            If ElleFen.SelectionLoader.ecd(ElleFen.NodeService.SplitMenu(167474), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ActionTypeProjectScope.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(207724)))), ElleFen.NodeService.SplitMenu(61268)) Then
+            If ElleFen.SelectionLoader.KayitVarMi(ElleFen.NodeService.SplitMenu(167474), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ActionTypeProjectScope.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(207724)))), ElleFen.NodeService.SplitMenu(61268)) Then
                 ds1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(360033), ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ActionTypeProjectScope.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(207728)))), "")))
                 ' When ds1's count equals the compared value, a message is shown and the method
                 ' exits. Every later lookup reads a field of ds1, so this check has to stay ahead

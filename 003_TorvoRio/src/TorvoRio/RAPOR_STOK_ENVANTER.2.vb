@@ -151,15 +151,15 @@ Namespace TorvoRio
                 ElleFen.PartitionScope.SplitMenu(ElleFen.ToolbarFactoryProjectScope.SplitMenu(Me), ElleFen.FunctionInvoker.SplitMenu(ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.ViewHelperProjectScope.SplitMenu(Me)))))
                 ' Each total is computed over the whole table with an empty filter, so it covers
                 ' every row of e.
-                toplam1 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(404864), ""))
-                toplam2 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(404889), ""))
-                toplam3 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(404914), ""))
-                toplam4 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(404945), ""))
-                toplam5 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(404978), ""))
-                toplam6 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(405011), ""))
-                toplam7 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(405048), ""))
-                toplam8 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(405085), ""))
-                toplam9 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(e, ElleFen.NodeService.SplitMenu(405130), ""))
+                toplam1 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(404864), ""))
+                toplam2 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(404889), ""))
+                toplam3 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(404914), ""))
+                toplam4 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(404945), ""))
+                toplam5 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(404978), ""))
+                toplam6 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(405011), ""))
+                toplam7 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(405048), ""))
+                toplam8 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(405085), ""))
+                toplam9 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(e, ElleFen.NodeService.SplitMenu(405130), ""))
             End If
             ' The labels are refreshed after filling so they show the recomputed totals. The
             ' swapped order of the seventh and eighth labels matches the first pass.

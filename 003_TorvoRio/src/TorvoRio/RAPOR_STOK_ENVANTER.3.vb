@@ -47,21 +47,21 @@ Partial Public Class RAPOR_STOK_ENVANTER
         Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' This call and the one after the grid is filled use the same helper with different flags.
         ' Keep them on either side of the query and the grid update.
-        ElleFen.SelectionLoader.ClearContext(Me, ElleFen.IconSet.SplitMenu(228148) <> 0)
+        ElleFen.SelectionLoader.FormKilitle(Me, ElleFen.IconSet.SplitMenu(228148) <> 0)
         ' The query takes its filters by position. The three AssemblyInfo values, the four
         ' ClientLayout values, secim1, secim2, the next two ClientLayout values, secim3 and secim4
         ' must stay in this order.
         ds = ElleFen.PageProviderProjectScope.SplitMenu(ElleFen.SelectionLoader.dpb, ElleFen.AssemblyInfo.SplitMenu(ElleFen.GroupSettingsProjectScope.SplitMenu(Me)), ElleFen.AssemblyInfo.SplitMenu(ElleFen.BuilderManagerProjectScope.SplitMenu(Me)), ElleFen.AssemblyInfo.SplitMenu(ElleFen.StoreScopeProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.MethodServiceProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.QueueDesignerProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.RegistryCollectionProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.TextFileStreamProjectScope.SplitMenu(Me)), secim1, secim2, ElleFen.ClientLayout.SplitMenu(ElleFen.TreeNodeLayoutProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.ClientListProjectScope.SplitMenu(Me)), secim3, secim4)
         ' The result goes straight to the grid through the form's own SplitMenu overload.
         SplitMenu(ds)
-        ElleFen.SelectionLoader.ClearContext(Me, ElleFen.IconSet.SplitMenu(228152) <> 0)
+        ElleFen.SelectionLoader.FormKilitle(Me, ElleFen.IconSet.SplitMenu(228152) <> 0)
     End Sub
 
     ''' <summary>
     ''' Restores saved filter state, then rebuilds each filter combo from the settings dataset.
     ''' </summary>
     Private Sub RAPOR_STOK_ENVANTER_Load(e As Object, m As EventArgs)
-        ElleFen.SelectionLoader.SplitMenu(Me, ElleFen.IconSet.SplitMenu(228156) <> 0)
+        ElleFen.SelectionLoader.FormEfekt(Me, ElleFen.IconSet.SplitMenu(228156) <> 0)
         ' Uses the same dor object and argument shape as the save in FormClosing. Change the two
         ' together.
         ElleFen.ClientContextConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me, ElleFen.ViewHelperProjectScope.SplitMenu(Me))

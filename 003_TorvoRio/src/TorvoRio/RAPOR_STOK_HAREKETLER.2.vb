@@ -159,14 +159,14 @@ Partial Public Class RAPOR_STOK_HAREKETLER
             ' The totals are recomputed only when this check passes. Otherwise they keep the
             ' values they already had, and the labels below show those again.
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(STK), ElleFen.IconSet.SplitMenu(232984)))) > ElleFen.IconSet.SplitMenu(232988) Then
-                toplam1 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407130), ""))
-                toplam2 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407201), ""))
-                toplam3 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407274), ""))
-                toplam4 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407339), ""))
-                toplam5 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407406), ""))
-                toplam6 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407471), ""))
-                toplam7 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407538), ""))
-                toplam8 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.SplitMenu(STK, ElleFen.NodeService.SplitMenu(407599), ""))
+                toplam1 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407130), ""))
+                toplam2 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407201), ""))
+                toplam3 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407274), ""))
+                toplam4 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407339), ""))
+                toplam5 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407406), ""))
+                toplam6 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407471), ""))
+                toplam7 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407538), ""))
+                toplam8 = ElleFen.SelectionResolver.SplitMenu(ElleFen.SelectionLoader.ToplamGetir(STK, ElleFen.NodeService.SplitMenu(407599), ""))
             End If
             ' Set after the row loop, so it reads the grid once all listed rows have been written.
             ElleFen.PartitionScope.SplitMenu(ElleFen.PluginSerializerProjectScope.SplitMenu(Me), ElleFen.FunctionInvoker.SplitMenu(ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.XmlFileProviderProjectScope.SplitMenu(Me)))))

@@ -26,7 +26,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
     ''' one block.
     ''' </summary>
     Private Sub SplitMenu(e As Object, m As EventArgs)
-        SelectionLoader.SplitMenu(Me, IconSet.SplitMenu(233024) <> 0)
+        SelectionLoader.FormEfekt(Me, IconSet.SplitMenu(233024) <> 0)
         ClientContextConditionTable.SplitMenu(SelectionLoader.dor, Me, XmlFileProviderProjectScope.SplitMenu(Me))
         DeviceTypeConditionTable.SplitMenu(SelectionLoader.dor, Me)
         ActivityLayoutConditionTable.SplitMenu(SelectionLoader.dor, XmlFileProviderProjectScope.SplitMenu(Me))
@@ -133,7 +133,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
         ' The two ClearContext calls wrap the query with different flag values. Nothing catches
         ' errors here, so if the query throws, the second call never runs and the form stays in
         ' the state set by this first call.
-        SelectionLoader.ClearContext(Me, IconSet.SplitMenu(233196) <> 0)
+        SelectionLoader.FormKilitle(Me, IconSet.SplitMenu(233196) <> 0)
         ' The thirteen arguments are positional. Several are strings taken from the same kind of
         ' control, so swapping two of them still compiles but sends a filter to the wrong
         ' parameter.
@@ -141,7 +141,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
         ' The query result goes to the SplitMenu overload that takes a DataSet, not back into this
         ' handler.
         SplitMenu(v17)
-        SelectionLoader.ClearContext(Me, IconSet.SplitMenu(233200) <> 0)
+        SelectionLoader.FormKilitle(Me, IconSet.SplitMenu(233200) <> 0)
     End Sub
     Private Sub BuildActivator(e As Object, m As EventArgs)
         ' The shared field is set before the dialog call so that it is already in place when the
@@ -197,7 +197,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
             Dim v20 As DataSet = SymbolScope.SplitMenu()
             ' The SelectionLoader.ecd check picks which of two queries is built. Both queries use
             ' the same cell of the current row.
-            If SelectionLoader.ecd(NodeService.SplitMenu(167945), Selection.SplitMenu(DiskManager.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(BookmarkEventArgsConditionTable.SplitMenu(XmlFileProviderProjectScope.SplitMenu(Me))), IconSet.SplitMenu(233308)))), NodeService.SplitMenu(77973)) Then
+            If SelectionLoader.KayitVarMi(NodeService.SplitMenu(167945), Selection.SplitMenu(DiskManager.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(BookmarkEventArgsConditionTable.SplitMenu(XmlFileProviderProjectScope.SplitMenu(Me))), IconSet.SplitMenu(233308)))), NodeService.SplitMenu(77973)) Then
                 v20 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(409750), DiskManager.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(BookmarkEventArgsConditionTable.SplitMenu(XmlFileProviderProjectScope.SplitMenu(Me))), IconSet.SplitMenu(233312)))), "")))
                 ' If the lookup check matches, only a message is shown and no record is opened.
                 If ClientType.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(v20), IconSet.SplitMenu(233316)))) = IconSet.SplitMenu(233320) Then

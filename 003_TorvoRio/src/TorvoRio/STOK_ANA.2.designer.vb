@@ -4,7 +4,7 @@ Partial Class STOK_ANA
 
     Friend WithEvents BTN_RAPOR As System.Windows.Forms.Button
     Friend WithEvents Button_IslemYap As System.Windows.Forms.Button
-    Private WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MenuButton_StokAlis As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuButton_StokSatis As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator

@@ -3,7 +3,7 @@ Partial Public Class STOK_ANA
     Inherits System.Windows.Forms.Form
 
 #Region "STOK_ANA Tanımlamaları"
-    Private nesne As Class1
+    Private nesne As New Class1
     Private STOK_SORGU_TABLO As DataSet
 
     ''' <summary>
@@ -15,15 +15,15 @@ Partial Public Class STOK_ANA
 
         ' Clearing first keeps each new row's index equal to x, which the lines below rely on when
         ' they use Rows(x) in place of yeniSatir.
-        STOK_DETAY_GRIDI.Rows.Clear()
+        DGV_STOK.Rows.Clear()
 
         Dim ENDERUN As Decimal
 
         ' When the table is empty, the labels show zero and GridRengiDegistir is not called.
         If STOK_SORGU_TABLO.Tables(0).Rows.Count = 0 Then
-            KAYIT_SAYISI_LABEL.Text = "Kayıt Sayısı : 0"
-            TOPLAM_MIKTAR_LABEL.Text = "Toplam Miktar : 0"
-            STOK_DETAY_GRIDI.Rows.Clear()
+            LBL_LISTESTOK.Text = "Kayıt Sayısı : 0"
+            LBL_LISTEADET.Text = "Toplam Miktar : 0"
+            DGV_STOK.Rows.Clear()
         Else
             ENDERUN = 0
 
@@ -32,79 +32,79 @@ Partial Public Class STOK_ANA
             If Me.IsDisposed = True Then Exit Sub
 
             For x As Integer = 0 To STOK_SORGU_TABLO.Tables(0).Rows.Count - 1
-                With STOK_DETAY_GRIDI
+                With DGV_STOK
                     Dim yeniSatir As Integer = .Rows.Add()
 
-                    For y As Integer = 0 To STOK_DETAY_GRIDI.Columns.Count - 1
+                    For y As Integer = 0 To DGV_STOK.Columns.Count - 1
                         Dim veri As String = Nothing
                         ' In VB, comparing a string to Nothing with = is true for an empty string,
                         ' so DBNull values (whose ToString is empty) become "".
-                        If STOK_SORGU_TABLO.Tables(0).Rows(x).Item(STOK_DETAY_GRIDI.Columns(y).Name).ToString = Nothing Then
+                        If STOK_SORGU_TABLO.Tables(0).Rows(x).Item(DGV_STOK.Columns(y).Name).ToString = Nothing Then
                             veri = ""
                         Else
-                            veri = STOK_SORGU_TABLO.Tables(0).Rows(x).Item(STOK_DETAY_GRIDI.Columns(y).Name).ToString
+                            veri = STOK_SORGU_TABLO.Tables(0).Rows(x).Item(DGV_STOK.Columns(y).Name).ToString
                         End If
                         .Rows(yeniSatir).Cells(y).Value = veri
 
                         'STOK ADEDI
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "STOK_ADEDI" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.DEGER_HARICI_SIFIRLAR_KALSIN)
+                        If DGV_STOK.Columns(y).Name = "STOK_ADEDI" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Numeric)
 
                             'STOK BITEN STOKLARI VURGULA
-                            If KULLANICI_AYARLARI.STOK_BITEN_STOKLARI_VURGULA And CDec(STOK_DETAY_GRIDI.Rows(x).Cells(y).Value) = 0 Then STOK_DETAY_GRIDI.Rows(x).Cells(y).Style.ForeColor = Color.Orange
+                            If ElleFen.SelectionLoader.dog.STOK_BITEN_STOKLARI_VURGULA And CDec(DGV_STOK.Rows(x).Cells(y).Value) = 0 Then DGV_STOK.Rows(x).Cells(y).Style.ForeColor = Color.Orange
 
                             'STOK EKSI STOKLARI VURGULA
-                            If KULLANICI_AYARLARI.STOK_EKSI_STOKLARI_VURGULA And CDec(STOK_DETAY_GRIDI.Rows(x).Cells(y).Value) < 0 Then STOK_DETAY_GRIDI.Rows(x).Cells(y).Style.ForeColor = Color.Red
+                            If ElleFen.SelectionLoader.dog.STOK_EKSI_STOKLARI_VURGULA And CDec(DGV_STOK.Rows(x).Cells(y).Value) < 0 Then DGV_STOK.Rows(x).Cells(y).Style.ForeColor = Color.Red
 
                             ' Only positive quantities count toward the total, so negative stock
                             ' does not reduce it. For quantities 5, -2 and 3, the total is 8.
-                            If CDec(STOK_DETAY_GRIDI.Rows(x).Cells(y).Value) > 0 Then ENDERUN = ENDERUN + CDec(STOK_DETAY_GRIDI.Rows(x).Cells(y).Value)
+                            If CDec(DGV_STOK.Rows(x).Cells(y).Value) > 0 Then ENDERUN = ENDERUN + CDec(DGV_STOK.Rows(x).Cells(y).Value)
                         End If
 
                         'SON GIRIS FIYATI
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SON_GIRIS_FIYATI" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SON_GIRIS_FIYATI" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'SATIS FIYATI 1
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SATIS_FIYATI_1" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SATIS_FIYATI_1" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'SATIS FIYATI 2
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SATIS_FIYATI_2" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SATIS_FIYATI_2" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'SATIS FIYATI 3
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SATIS_FIYATI_3" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SATIS_FIYATI_3" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'SATIS FIYATI 4
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SATIS_FIYATI_4" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SATIS_FIYATI_4" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'SATIS FIYATI 5
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SATIS_FIYATI_5" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SATIS_FIYATI_5" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'SATIS FIYATI 6
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "SATIS_FIYATI_6" Then
-                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.VIRGUL_EKLENSIN)
+                        If DGV_STOK.Columns(y).Name = "SATIS_FIYATI_6" Then
+                            .Rows(yeniSatir).Cells(y).Value = nesne.FORMATLA(veri, Class1.FORMATLAMATIPI.Para)
                             .Columns(y).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
 
                         'STOK DURUMU
-                        If STOK_DETAY_GRIDI.Columns(y).Name = "DURUMU" Then
+                        If DGV_STOK.Columns(y).Name = "DURUMU" Then
                             ' Val of empty or non-numeric text is 0, so a blank status shows
                             ' PASİF. Values other than 0 or 1 keep their raw text.
                             If Val(Trim(veri)) = 0 Then .Rows(yeniSatir).Cells(y).Value = "PASİF"
@@ -114,15 +114,15 @@ Partial Public Class STOK_ANA
                         ' This reads DURUMU from the source row, so inactive rows turn gray even
                         ' when DURUMU is not a grid column. Cell colors set above (orange or red)
                         ' take precedence over this row color.
-                        If Val(STOK_SORGU_TABLO.Tables(0).Rows(x).Item("DURUMU").ToString) = 0 Then STOK_DETAY_GRIDI.Rows(x).DefaultCellStyle.ForeColor = Color.Gray
+                        If Val(STOK_SORGU_TABLO.Tables(0).Rows(x).Item("DURUMU").ToString) = 0 Then DGV_STOK.Rows(x).DefaultCellStyle.ForeColor = Color.Gray
                     Next
                 End With
             Next
 
-            TOPLAM_MIKTAR_LABEL.Text = "Toplam Miktar : " & ENDERUN
-            KAYIT_SAYISI_LABEL.Text = "Kayıt Sayısı : " & STOK_DETAY_GRIDI.Rows.Count
+            LBL_LISTEADET.Text = "Toplam Miktar : " & ENDERUN
+            LBL_LISTESTOK.Text = "Kayıt Sayısı : " & DGV_STOK.Rows.Count
 
-            GridRengiDegistir(STOK_DETAY_GRIDI)
+            FORM_AYARLARI.GRID_STILI_UYGULA(DGV_STOK)
         End If
     End Sub
 
@@ -139,57 +139,57 @@ Partial Public Class STOK_ANA
     ''' empty search, no selected stock and no sort order.
     ''' </summary>
     Private Sub FORM_KAPANIRKEN_KONTROL_ET(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
-        Call AYARLARI_KAYDET(AYARLAR_DOSYASI, Me)
+        Call FORM_AYARLARI.FORM_AYARLARINI_KAYDET(Me)
 
-        Call SEKME_KONTROLU(AYARLAR_DOSYASI, Me, STOK_DETAY_GRIDI)
+        Call FORM_AYARLARI.GRID_AYARLARINI_KAYDET(Me, DGV_STOK)
 
-        KULLANICI_AYARLARI.STOK_KARTLAR_LISTESI_ARAMA___DEGER.Clear()
-        KULLANICI_AYARLARI.STOK_SECILEN_STOK_ID = 0
+        ElleFen.SelectionLoader.dpi.STOK_KARTLAR_LISTESI_ARAMA___DEGER.Clear()
+        ElleFen.SelectionLoader.dpi.STOK_SECILEN_STOK_ID = 0
 
-        KULLANICI_AYARLARI.STOK_KARTLAR_LISTESI_ARAMA___SORGU.Clear()
-        KULLANICI_AYARLARI.STOK_KARTLAR_LISTESI_SIRALAMA = Nothing
+        ElleFen.SelectionLoader.dpi.STOK_KARTLAR_LISTESI_ARAMA___SORGU.Clear()
+        ElleFen.SelectionLoader.dpi.STOK_KARTLAR_LISTESI_SIRALAMA = Nothing
 
-        Call EKRANI_YENILE(Me, False)
+        Call ElleFen.SelectionLoader.FormEfekt(Me, False)
     End Sub
 
     Private Sub STOK_DETAY_KONTROL_ET(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = Keys.F5 Then Call EKRANI_YENILE(Me, True)
+        If e.KeyCode = Keys.F5 Then Call ElleFen.SelectionLoader.FormEfekt(Me, True)
         ' F7 does the same as F6.
         If e.KeyCode = Keys.F6 Or e.KeyCode = Keys.F7 Then
-            F6_BUTONU.PerformClick()
+            BTN_SORGULA.PerformClick()
         End If
         If e.KeyCode = Keys.F8 Then
-            F8_BUTONU.PerformClick()
+            Button_DetayliAra.PerformClick()
         End If
         If e.KeyCode = Keys.F9 Then
-            F9_BUTONU.PerformClick()
+            BTN_EKLE.PerformClick()
         End If
         If e.KeyCode = Keys.F10 Then
-            F10_BUTONU.PerformClick()
+            BTN_GOSTER.PerformClick()
         End If
         If e.KeyCode = Keys.F11 Then
-            F11_BUTONU.PerformClick()
+            BTN_SIL.PerformClick()
         End If
 
         If e.KeyCode = Keys.F12 Then
-            F12_BUTONU.PerformClick()
+            BTN_YAZDIR.PerformClick()
         End If
 
         If e.KeyCode = Keys.X Then
-            X_BUTONU.PerformClick()
+            BTN_BARKOD.PerformClick()
         End If
 
         ' In VB, = binds tighter than And, so this means Control held and the key is D1.
         If e.Control And e.KeyCode = Keys.D1 Then
-            CTRL_1_BUTONU.PerformClick()
+            BTN_RAPOR.PerformClick()
         End If
 
         ' D5 and D0 ignore modifier keys, so Ctrl+5 and Ctrl+0 also trigger these buttons.
         If e.KeyCode = Keys.D5 Then
-            D5_BUTONU.PerformClick()
+            Button_IslemYap.PerformClick()
         End If
         If e.KeyCode = Keys.D0 Then
-            D0_BUTONU.PerformClick()
+            BTN_MENU.PerformClick()
         End If
     End Sub
 
@@ -202,35 +202,35 @@ Partial Public Class STOK_ANA
         Call FORM_AYARLA(Me, True)
 
         If GRID_GUNCELLE_IZIN = True Then
-            Call IZGARAYI_GUNCELLE(STOK_DETAY_GRIDI, VARSAYILAN_IZGARA_STILI)
+            Call FORM_AYARLARI.GRID_STILI_UYGULA(DGV_STOK)
             GRID_GUNCELLE_IZIN = False
         End If
 
-        Call AYARLARI_YUKLE(AYARLAR_DOSYASI, Me)
-        Call GRID_AYARLARI_YUKLE(AYARLAR_DOSYASI, STOK_DETAY_GRIDI)
+        Call FORM_AYARLARI.FORM_AYARLARINI_YUKLE(Me)
+        Call FORM_AYARLARI.GRID_AYARLARINI_YUKLE(Me, DGV_STOK)
 
         ' The sort order is reset to unsorted before the sort choices are filled.
-        SORGU_AYARLARI.STOK___STOK_KARTI_SECILEN_SIRALAMA = Class_Query.STOK_KARTI_SIRALAMA.SIRALANMAMIS
+        ElleFen.SelectionLoader.dpb.STOK___STOK_KARTI_SECILEN_SIRALAMA = Class_Query.STOK_KARTI_SIRALAMA.SIFIRLA
 
-        Call nesne.KONTROL_DOLDUR(SIRALAMA_SECIMI, "STOK_KARTLARI")
+        Call nesne.KONTROL_DOLDUR(MenuButton_Sirala, "STOK_KARTLARI")
 
         ' This runs last, after settings and sort choices are in place.
-        F6_BUTONU.PerformClick()
+        BTN_SORGULA.PerformClick()
     End Sub
 
     Public Sub STOK_ARA()
-        Dim MevcutSOZCUK As String = BOSLUklari_KALDIR(STOK_DETAY_ARA_TEXT.Text)
+        Dim MevcutSOZCUK As String = BOSLUklari_KALDIR(TEXT1.Text)
 
-        Call BEKLEME_MODU(Me, True)
+        Call ElleFen.SelectionLoader.FormKilitle(Me, True)
 
         Dim tablo As DataSet = New DataSet
 
         ' The same search text is passed for all six search criteria.
-        tablo = STOK_KARTINA_AIT_SORGU_OLUSTUR(SORGU_AYARLARI, STOK_DETAY_ARA_TEXT.Text, STOK_DETAY_ARA_TEXT.Text, STOK_DETAY_ARA_TEXT.Text, STOK_DETAY_ARA_TEXT.Text, STOK_DETAY_ARA_TEXT.Text, STOK_DETAY_ARA_TEXT.Text)
+        tablo = ElleFen.SelectionLoader.dpb.STOK_KARTLAR_LISTESI_QUERY(TEXT1.Text, TEXT1.Text, TEXT1.Text, TEXT1.Text, TEXT1.Text, TEXT1.Text)
 
         Call STOK_SORGU_LISTESI_YUKLE(tablo)
 
-        Call BEKLEME_MODU(Me, False)
+        Call ElleFen.SelectionLoader.FormKilitle(Me, False)
     End Sub
 #End Region
 
@@ -238,22 +238,22 @@ Partial Public Class STOK_ANA
     Private Sub STOK_SORGU_TEMIZLE(ByVal sender As Object, ByVal e As System.EventArgs)
         Call FORMU_TEMIZLE(Me)
 
-        Dim odaklandi As Boolean = STOK_DETAY_ARA_TEXT.Focus()
+        Dim odaklandi As Boolean = TEXT1.Focus()
 
-        STOK_DETAY_ARA_TEXT.SelectAll()
+        TEXT1.SelectAll()
     End Sub
 
-    Private Sub YENI_STOK_EKLE(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub YENI_STOK_EKLE(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_EKLE.Click, MenuButton_StokEkle.Click
         ' The user must be logged in and have sales permission before a new card can be opened.
-        If giris_yapildimi = False Then
+        If GIRIS_YAPILDI = False Then
             Dim sonuc As MsgBoxResult = MsgBox("Lütfen önce giriş yapınız.", MsgBoxStyle.Exclamation, Nothing)
         Else
-            If PERSONEL_SATIS_YETKISI_VARMI(kullanici_bilgileri) = False Then
+            If ElleFen.SelectionLoader.dof.STOK_EKRANI = False Then
                 Dim yetkiSonucu As MsgBoxResult = MsgBox("Bu işlem için yetkiniz bulunmamaktadır.", MsgBoxStyle.Critical, Nothing)
             Else
                 ' The mode is set before ShowDialog so that STOK_KARTI opens in new-record mode.
-                STOK_KARTI_ISLEM_MODU = ISLEM_MODU.YENI_KAYIT
-                Dim pencereSonucu As DialogResult = My.Forms.STOK_KARTI.ShowDialog()
+                STOK_KARTI_ACILIS_TIPI = STOK_KARTI_ACILIS_TIPLERI.YENI_KAYIT
+                Dim pencereSonucu As DialogResult = My.Forms.STOK_EKLE.ShowDialog()
             End If
         End If
     End Sub

@@ -32,7 +32,7 @@ Partial Public Class STOK_ANA
     ''' </summary>
     Public Sub New()
         MyBase.New()
-        InitializeComponent()
+        SplitMenu()
     End Sub
 
 End Class

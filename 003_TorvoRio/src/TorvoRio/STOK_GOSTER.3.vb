@@ -3,7 +3,7 @@ Partial Public Class STOK_GOSTER
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
-    Dim BAGLANTI As Class1
+    Dim BAGLANTI As New Class1
     ''' <summary>
     ''' When True, saving first runs the duplicate query on the PathOptions box and stops on a
     ''' match.
@@ -25,7 +25,7 @@ Partial Public Class STOK_GOSTER
     ''' <summary>
     ''' Passed to the save and update calls, and reloaded by record navigation.
     ''' </summary>
-    Dim SinifStok As Cls_Stok
+    Dim SinifStok As New Cls_Stok
 
     ''' <summary>
     ''' Each check below runs only when every check before it has passed, because each one lives in
@@ -33,7 +33,7 @@ Partial Public Class STOK_GOSTER
     ''' the failing box and then falls through to the end of the method, so nothing is saved. Keep
     ''' new checks inside this nesting or they will run after a failure.
     ''' </summary>
-    Private Sub AramaultiRapor_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AramaultiRapor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Kaydet.Click
         Dim Prg_Baslik As String = ElleFen.NodeStack.SplitMenu(ElleFen.AssemblyInfo.SplitMenu(ElleFen.TreeNodeSite.SplitMenu(Me)))
         Dim Firma_Tip As String = ElleFen.NodeStack.SplitMenu(ElleFen.AssemblyInfo.SplitMenu(ElleFen.PathOptions.SplitMenu(Me)))
         If ElleFen.DomainStack.SplitMenu(ElleFen.AssemblyInfo.SplitMenu(ElleFen.TreeNodeSite.SplitMenu(Me)), Nothing, ElleFen.IconSet.SplitMenu(342392) <> 0) = ElleFen.IconSet.SplitMenu(342396) Then
@@ -119,10 +119,10 @@ Partial Public Class STOK_GOSTER
                         End If
                         ' syncObjectDisposed and then dpd must be set before the call at 84, which
                         ' takes dpd as an argument.
-                        ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.SelectionLoader.SplitMenu(CType(ElleFen.IconSet.SplitMenu(342504), Class_KayitGoster.ISLEM_BILGI_ID))
+                        ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(342504), Class_KayitGoster.ISLEM_BILGI_ID))
                         Try
-                            ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.ClearContext(ElleFen.StubFactory.nextVersion, ElleFen.NodeService.SplitMenu(16251), ElleFen.NodeService.SplitMenu(149480))
-                            ElleFen.SelectionLoader.SplitMenu(ElleFen.NodeService.SplitMenu(513351), ElleFen.NodeService.SplitMenu(306781), CType(ElleFen.IconSet.SplitMenu(342508), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(342512), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
+                            ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(ElleFen.StubFactory.nextVersion, ElleFen.NodeService.SplitMenu(16251), ElleFen.NodeService.SplitMenu(149480))
+                            ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(513351), ElleFen.NodeService.SplitMenu(306781), CType(ElleFen.IconSet.SplitMenu(342508), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(342512), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
                             Dim Ana_Prg As String = ElleFen.ProjectTypePartitionSettings.nextVersion
                             Dim IMECE_BULUNAMADI As String = ElleFen.ClientLoaderConditionTable.SplitMenu(ElleFen.ClientLayout.SplitMenu(ElleFen.PcitureManager.SplitMenu(Me)))
                             ' Ana_Prg always ends up as one of two fixed texts. The initial value
@@ -171,29 +171,29 @@ Partial Public Class STOK_GOSTER
                         ' This flag is set by Grup_TextChanged, so dow.SplitMenu runs only when
                         ' that handler last found a change.
                         If GrupBirimlerThread_Stok_Genel_Grup_Tanimlar = True Then
-                            ElleFen.SelectionLoader.dow.SplitMenu()
+                            ElleFen.SelectionLoader.dow.TaraziDosyasinaYaz()
                         End If
                         ElleFen.AspectSerializerPartitionSettings.SplitMenu(Me, ElleFen.IconSet.SplitMenu(342608) <> 0)
                         ' The confirmation is shown before ResolveMenu and the AssemblySettings
                         ' call, so those run only after the user closes it.
                         Dim Cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(220476), CType(ElleFen.IconSet.SplitMenu(342612), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
-                        ElleFen.SelectionLoader.ResolveMenu()
-                        ElleFen.AssemblySettings.SplitMenu(ElleFen.DirectoryScopeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))
+                        ElleFen.SelectionLoader.TahsilatMod()
+                        ElleFen.AssemblySettings.SplitMenu(ElleFen.DirectoryScopeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))
                     End If
                 End If
             End If
         End If
     End Sub
 
-    Private Sub btnSonrakiKayit_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnSonrakiKayit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Sonraki.Click
         ' The Then branch is empty. The move happens only when the comparison against the count
         ' minus a constant fails, which keeps Next from stepping past the end.
-        If If(ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))) < ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))) - ElleFen.IconSet.SplitMenu(342616), 1, 0) = ElleFen.IconSet.SplitMenu(342620) Then
+        If If(ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) < ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) - ElleFen.IconSet.SplitMenu(342616), 1, 0) = ElleFen.IconSet.SplitMenu(342620) Then
         Else
             ' Moving the position must come first, because the key on the next line is read from
             ' the row at the new position.
-            ElleFen.PcitureFactory.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(342624), ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))) + ElleFen.IconSet.SplitMenu(342628)), ElleFen.IconSet.SplitMenu(342632) <> 0)
-            ElleFen.StubFactory.nextVersion = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)), ElleFen.IconSet.SplitMenu(342636))))
+            ElleFen.PcitureFactory.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA), ElleFen.IconSet.SplitMenu(342624), ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) + ElleFen.IconSet.SplitMenu(342628)), ElleFen.IconSet.SplitMenu(342632) <> 0)
+            ElleFen.StubFactory.nextVersion = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA)), ElleFen.IconSet.SplitMenu(342636))))
             Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
             Dim Adet As Integer
             Do
@@ -207,15 +207,15 @@ Partial Public Class STOK_GOSTER
         End If
     End Sub
 
-    Private Sub btnOncekiKayit_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnOncekiKayit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Onceki.Click
         ' As with Next, the empty Then branch blocks the move when the position is below the lower
         ' bound.
-        If ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))) < ElleFen.IconSet.SplitMenu(342656) Then
+        If ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) < ElleFen.IconSet.SplitMenu(342656) Then
         Else
             ' The position is moved back by a constant, and then the key is read from that row at
             ' 151.
-            ElleFen.PcitureFactory.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(342660), ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))) - ElleFen.IconSet.SplitMenu(342664)), ElleFen.IconSet.SplitMenu(342668) <> 0)
-            ElleFen.StubFactory.nextVersion = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)), ElleFen.IconSet.SplitMenu(342672))))
+            ElleFen.PcitureFactory.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA), ElleFen.IconSet.SplitMenu(342660), ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) - ElleFen.IconSet.SplitMenu(342664)), ElleFen.IconSet.SplitMenu(342668) <> 0)
+            ElleFen.StubFactory.nextVersion = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA)), ElleFen.IconSet.SplitMenu(342672))))
             Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
             Dim Adet As Integer
             Do
@@ -227,13 +227,13 @@ Partial Public Class STOK_GOSTER
         End If
     End Sub
 
-    Private Sub YeniKod_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub YeniKod_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_KodUret.Click
         ' The new code comes from SelectionLoader.don and is written into the TreeNodeSite box.
         ' The box's earlier text is replaced.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.TreeNodeSite.SplitMenu(Me), ElleFen.SymbolServicePartitionSettings.SplitMenu(ElleFen.SelectionLoader.don))
     End Sub
 
-    Private Sub Barkod_Duzenle(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Barkod_Duzenle(ByVal sender As Object, ByVal e As System.EventArgs) Handles Text_Barkodu.Leave
         ' Barcode editing is skipped when this setting check on BAGLANTI matches.
         If ElleFen.DomainStack.SplitMenu(ElleFen.ToolboxTokenPartitionSettings.SplitMenu(BAGLANTI), ElleFen.NodeService.SplitMenu(461472), ElleFen.IconSet.SplitMenu(342692) <> 0) <> ElleFen.IconSet.SplitMenu(342696) Then
             Dim Kutu As DC_TEXT
@@ -265,14 +265,14 @@ Partial Public Class STOK_GOSTER
         End If
     End Sub
 
-    Private Sub Konum_Ayarla(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Konum_Ayarla(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonBarkodUret.Click
         ' X is the first value of the ConnectionContext control minus the same value of the
         ' ActivatorInfo control, and Y is copied from ConnectionContext. For example, 300 and 80
         ' give X = 220.
         ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.ActivatorInfoPartitionSettings.SplitMenu(Me), ElleFen.ConnectionContextPartitionSettings.SplitMenu(Me), New Point(ElleFen.ActionConverter.SplitMenu(ElleFen.ConnectionContextPartitionSettings.SplitMenu(Me)) - ElleFen.ActionConverter.SplitMenu(ElleFen.ActivatorInfoPartitionSettings.SplitMenu(Me)), ElleFen.DriveHelper.SplitMenu(ElleFen.ConnectionContextPartitionSettings.SplitMenu(Me))))
     End Sub
 
-    Private Sub Ean8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ean8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         ' The prefix comes from the STOK_EAN8_ILK3_HANE setting, so changing that setting changes
         ' every new EAN-8 code.
         ElleFen.GroupSetPartitionSettings.SplitMenu(BAGLANTI, ElleFen.PathOptions.SplitMenu(Me), ElleFen.SelectionLoader.dog.STOK_EAN8_ILK3_HANE)
@@ -280,20 +280,20 @@ Partial Public Class STOK_GOSTER
         Dim Sonuc As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.QueueLoader.SplitMenu(Me))
     End Sub
 
-    Private Sub Ean13_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Ean13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         ' EAN-13 takes both the STOK_EAN13_ILK3_HANE prefix and STOK_EAN13_FIRMA_KODU, in that
         ' order.
         ElleFen.OptionsInfoPartitionSettings.SplitMenu(BAGLANTI, ElleFen.PathOptions.SplitMenu(Me), ElleFen.SelectionLoader.dog.STOK_EAN13_ILK3_HANE, ElleFen.SelectionLoader.dog.STOK_EAN13_FIRMA_KODU)
         Dim Sonuc As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.QueueLoader.SplitMenu(Me))
     End Sub
 
-    Private Sub BarkodUret_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BarkodUret_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         ' This path uses no settings prefix. Only BAGLANTI and the target box are passed.
         ElleFen.PackageScopePartitionSettings.SplitMenu(BAGLANTI, ElleFen.PathOptions.SplitMenu(Me))
         Dim Sonuc As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.QueueLoader.SplitMenu(Me))
     End Sub
 
-    Private Sub Grup_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Grup_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Text_SatisFiyati.TextChanged
         ' The flag is rewritten on every text change, so only the result for the latest text
         ' counts when saving.
         If ElleFen.DomainStack.SplitMenu(ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandSettings.SplitMenu(Me)), ReBarToolbarHander, ElleFen.IconSet.SplitMenu(342724) <> 0) <> ElleFen.IconSet.SplitMenu(342728) Then
@@ -303,7 +303,7 @@ Partial Public Class STOK_GOSTER
         End If
     End Sub
 
-    Private Sub Sayi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sayi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_BirimCarpan.KeyPress
         ' sender and e are passed on unchanged so the keystroke can be filtered there. This
         ' handler differs from Sayi2_KeyPress only in the control passed.
         ElleFen.ReferenceManager.SplitMenu(BAGLANTI, ElleFen.ControlSettings.SplitMenu(Me), sender, e)
@@ -313,7 +313,7 @@ Partial Public Class STOK_GOSTER
 
     End Sub
 
-    Private Sub Sayi2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Sayi2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text_Kdv.KeyPress
         ' Same as Sayi_KeyPress, but checked against the MethodConverter control.
         ElleFen.ReferenceManager.SplitMenu(BAGLANTI, ElleFen.MethodConverter.SplitMenu(Me), sender, e)
     End Sub
@@ -322,7 +322,7 @@ Partial Public Class STOK_GOSTER
 
     End Sub
 
-    Private Sub Secim_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Secim_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         ' Only the checked direction acts. When the test fails, this handler does nothing.
         If ElleFen.PluginQueue.SplitMenu(ElleFen.ActivityContextPartitionSettings.SplitMenu(Me)) Then
             ElleFen.ContextPartitionSettings.SplitMenu(ElleFen.BuilderHelperPartitionSettings.SplitMenu(Me))

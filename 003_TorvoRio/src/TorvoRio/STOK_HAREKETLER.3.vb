@@ -11,7 +11,7 @@ Partial Public Class STOK_HAREKETLER
         ' The container must exist before the vbs_Label, vbs_Panel, VbsDropDownList and
         ' CalismaModuLisans constructors below receive it. FromToDate and CompStokAraToplam are
         ' built without being passed it.
-        Me.components = New System.ComponentModel.Container()
+        Me.nextVersion = New System.ComponentModel.Container()
         ' The resource manager finds the form's resources through the type's name. Renaming
         ' STOK_HAREKETLER, or moving it out of TorvoRio without moving its resource file, makes
         ' every GetObject below throw MissingManifestResourceException. Each Columns list is
@@ -33,34 +33,34 @@ Partial Public Class STOK_HAREKETLER
         Me.CMBKAYNAK_ADI.Name = "CMBKAYNAK_ADI"
         Me.CMBKAYNAK_ADI_ADRES.Name = "CMBKAYNAK_ADI_ADRES"
         Me.CMBHAR_KASA_KODU.Name = "CMBHAR_KASA_KODU"
-        Me.LabelServis1 = New TorvoRio.vbs_Label(Me.components)
-        Me.LabelServis = New TorvoRio.vbs_Label(Me.components)
-        Me.Panel1 = New TorvoRio.vbs_Panel(Me.components)
+        Me.LabelServis1 = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.LabelServis = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.Panel1 = New TorvoRio.vbs_Panel(Me.nextVersion)
         Me.FromToDate29 = New TorvoRio.FromToDate()
         Me.FromToDate30 = New TorvoRio.FromToDate()
-        Me.LabelOzel29 = New TorvoRio.vbs_Label(Me.components)
-        Me.LabelKayitTarihi16 = New TorvoRio.vbs_Label(Me.components)
+        Me.LabelOzel29 = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.LabelKayitTarihi16 = New TorvoRio.vbs_Label(Me.nextVersion)
         Me.CompStokAraToplam30 = New TorvoRio.CompStokAraToplam()
-        Me.CmbHarGrubu_Gidis_Depo_Kodu = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBHAR_ALT_GRUBU_GIDIS_DEPO_KODU = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBKAYNAK_GIDIS_DEPO_KODU = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBKAYNAK_KODU_ADRES = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBKAYNAK_KODU = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBFIS_NO = New TorvoRio.VbsDropDownList(Me.components)
-        Me.Panel5 = New TorvoRio.vbs_Panel(Me.components)
-        Me.LabelServis33 = New TorvoRio.vbs_Label(Me.components)
-        Me.CmbISTIHSAT_KODU_ADI = New TorvoRio.VbsDropDownList(Me.components)
-        Me.LabelServis32 = New TorvoRio.vbs_Label(Me.components)
-        Me.CmbISTIHSAT_KODU = New TorvoRio.VbsDropDownList(Me.components)
-        Me.LabelServis31 = New TorvoRio.vbs_Label(Me.components)
-        Me.CmbCariKodu_Adres = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBHAR_ARACI_PLAKA = New TorvoRio.VbsDropDownList(Me.components)
-        Me.LabelServis30 = New TorvoRio.vbs_Label(Me.components)
-        Me.CMBGUMRUK_ADI = New TorvoRio.VbsDropDownList(Me.components)
-        Me.CMBGUMRUK_KODU = New TorvoRio.VbsDropDownList(Me.components)
-        Me.GridBirimOzellikleri = New TorvoRio.CalismaModuLisans(Me.components)
-        Me.GridHareketDetay = New TorvoRio.CalismaModuLisans(Me.components)
-        Me.CMBHAR_KASA_ADI = New TorvoRio.VbsDropDownList(Me.components)
+        Me.CmbHarGrubu_Gidis_Depo_Kodu = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBHAR_ALT_GRUBU_GIDIS_DEPO_KODU = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBKAYNAK_GIDIS_DEPO_KODU = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBKAYNAK_KODU_ADRES = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBKAYNAK_KODU = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBFIS_NO = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.Panel5 = New TorvoRio.vbs_Panel(Me.nextVersion)
+        Me.LabelServis33 = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.CmbISTIHSAT_KODU_ADI = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.LabelServis32 = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.CmbISTIHSAT_KODU = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.LabelServis31 = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.CmbCariKodu_Adres = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBHAR_ARACI_PLAKA = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.LabelServis30 = New TorvoRio.vbs_Label(Me.nextVersion)
+        Me.CMBGUMRUK_ADI = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.CMBGUMRUK_KODU = New TorvoRio.VbsDropDownList(Me.nextVersion)
+        Me.GridBirimOzellikleri = New TorvoRio.CalismaModuLisans(Me.nextVersion)
+        Me.GridHareketDetay = New TorvoRio.CalismaModuLisans(Me.nextVersion)
+        Me.CMBHAR_KASA_ADI = New TorvoRio.VbsDropDownList(Me.nextVersion)
         ' Layout is suspended on every container before children are added and properties set, so
         ' docking runs once per container rather than after each assignment. Each SuspendLayout
         ' here needs a matching ResumeLayout at the end; an unmatched one leaves that control's

@@ -13,12 +13,12 @@ Partial Class STOK_HAREKETLER
     Friend WithEvents BTN_YAZDIR As System.Windows.Forms.Button
     Friend WithEvents VSeperator2 As ElleFen.ContextManager
     Friend WithEvents BTN_MENU As System.Windows.Forms.Button
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As vbs_Panel
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents LBL_SATISTUTARI As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As vbs_Panel
     Friend WithEvents LBL_ALISTUTARI As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -23,7 +23,7 @@ Partial Public Class STOK_ISLEMYAP
     End Sub
 
     Private Sub STOK_ISLEMYAP_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Call SayfaFonksiyonlariniYukle(Me, True)
+        Call ElleFen.SelectionLoader.FormEfekt(Me, True)
         ' Only sales invoices and dispatch notes show GroupBox1, and their taller height of 400
         ' leaves room for it. Any other ISLEM_ID keeps the designer layout.
         Select Case ISLEM_ID
@@ -65,26 +65,26 @@ Partial Public Class STOK_ISLEMYAP
             DS_STOK = SORGU_CALISTIR("" & CStr(SECILEN_STOK_ID))
             ' Purchase and order movements take the price from this branch and sales and dispatch
             ' from the next one; any other ISLEM_ID leaves the price blank.
-            If ISLEM_ID = ISLEM_TURU.ALIS_FATURASI Or ISLEM_ID = ISLEM_TURU.SIPARIS_FISI Then Text_BirimFiyat.Text = CStr(Formatlayici.Formatla(CStr(DS_STOK.Tables(0).Rows(0).Item("")), Class_Formatlama.FORMATLAMATIPI.PARA))
-            If ISLEM_ID = ISLEM_TURU.SATIS_FATURASI Or ISLEM_ID = ISLEM_TURU.IRSALIYE Then Text_BirimFiyat.Text = CStr(Formatlayici.Formatla(CStr(DS_STOK.Tables(0).Rows(0).Item("")), Class_Formatlama.FORMATLAMATIPI.PARA))
+            If ISLEM_ID = ISLEM_TURU.ALIS_FATURASI Or ISLEM_ID = ISLEM_TURU.SIPARIS_FISI Then Text_BirimFiyat.Text = CStr(ISL.FORMATLA(CStr(DS_STOK.Tables(0).Rows(0).Item("")), Class1.FORMATLAMATIPI.Para))
+            If ISLEM_ID = ISLEM_TURU.SATIS_FATURASI Or ISLEM_ID = ISLEM_TURU.IRSALIYE Then Text_BirimFiyat.Text = CStr(ISL.FORMATLA(CStr(DS_STOK.Tables(0).Rows(0).Item("")), Class1.FORMATLAMATIPI.Para))
             Text_Miktar.Text = ""
             ' Each movement type draws its document number from its own sequence.
             Select Case ISLEM_ID
                 Case ISLEM_TURU.ALIS_FATURASI
-                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.ALIS_FATURASI_ID)
+                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.STOK___Stok_Islem_HareketGiris)
                 Case ISLEM_TURU.SATIS_FATURASI
-                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.SATIS_FATURASI_ID)
+                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.STOK___Stok_Islem_HareketCikis)
                 Case ISLEM_TURU.SIPARIS_FISI
-                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.SIPARIS_FISI_ID)
+                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.STOK___Stok_Islem_HareketGiris)
                 Case ISLEM_TURU.IRSALIYE
-                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.IRSALIYE_ID)
+                    Text_EvrakNo.Text = EVRAK_NO_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.STOK___Stok_Islem_HareketCikis)
             End Select
         End If
         Text_Miktar.Focus()
     End Sub
 
     Private Sub Button_Vazgec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vazgec.Click
-        Call FORM_TEMIZLE(Me, True)
+        Call FORMU_TEMIZLE(Me)
         Call GENEL_KAYIT_FORMCLOSING(Me, True)
     End Sub
 
@@ -92,14 +92,14 @@ Partial Public Class STOK_ISLEMYAP
         ' CDbl throws on empty or non-numeric text, and the catch then leaves the previous total
         ' in place. Example: 3 × 12.50 gives 37.50 before formatting.
         Try
-            Label_Toplam.Text = CStr(Formatlayici.Formatla(CStr(CDbl(Text_Miktar.Text) * CDbl(Text_BirimFiyat.Text)), Class_Formatlama.FORMATLAMATIPI.PARA))
+            Label_Toplam.Text = CStr(ISL.FORMATLA(CStr(CDbl(Text_Miktar.Text) * CDbl(Text_BirimFiyat.Text)), Class1.FORMATLAMATIPI.Para))
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub Text_BirimFiyat_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text_BirimFiyat.Leave
         Try
-            Label_Toplam.Text = CStr(Formatlayici.Formatla(CStr(CDbl(Text_Miktar.Text) * CDbl(Text_BirimFiyat.Text)), Class_Formatlama.FORMATLAMATIPI.PARA))
+            Label_Toplam.Text = CStr(ISL.FORMATLA(CStr(CDbl(Text_Miktar.Text) * CDbl(Text_BirimFiyat.Text)), Class1.FORMATLAMATIPI.Para))
         Catch ex As Exception
         End Try
     End Sub

@@ -8,7 +8,7 @@ Partial Public Class STOK_ISLEMYAP
     ''' Opens the stock document in the layout chosen by StubFactory.cbe, using settings loaded from
     ''' the stored data.
     ''' </summary>
-    Private Sub ResolveMenu(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub ResolveMenu(ByVal e As Object, ByVal m As System.EventArgs) Handles Option_1SatisFiyati.CheckedChanged
         ' Nothing below runs unless this check returns True, so the data is never read and no
         ' document opens for a refused user.
         If ElleFen.PluginQueue.SplitMenu(ElleFen.ViewFactory.SplitMenu(Me)) Then
@@ -42,7 +42,7 @@ Partial Public Class STOK_ISLEMYAP
     ''' Works like ResolveMenu but has its own access check, its own branch arguments and an extra
     ''' setting that can stop it before a layout is picked.
     ''' </summary>
-    Private Sub SplitMemory(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub SplitMemory(ByVal e As Object, ByVal m As System.EventArgs) Handles Option_2SatisFiyati.CheckedChanged
         ' The access check runs before any settings are read; if it fails, the handler does
         ' nothing.
         If ElleFen.PluginQueue.SplitMenu(ElleFen.PartitionDictionary.SplitMenu(Me)) Then
@@ -75,7 +75,7 @@ Partial Public Class STOK_ISLEMYAP
     ''' <summary>
     ''' Starts a new record and asks the user to confirm.
     ''' </summary>
-    Private Sub DisposeOptions(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub DisposeOptions(ByVal e As Object, ByVal m As System.EventArgs) Handles Button_CariSec.Click
         ' Set before the dialog is shown, so the value is already in place whatever the user
         ' answers.
         ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(247280)

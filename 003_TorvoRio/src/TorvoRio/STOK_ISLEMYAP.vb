@@ -72,7 +72,7 @@ Partial Public Class STOK_ISLEMYAP
     Sub New()
         ISL = New Class1
         STK = New Cls_Stok
-        InitializeComponent()
+        SplitMenu()
     End Sub
 End Class
 End Namespace

@@ -25,7 +25,7 @@ Public Class STOK_SEC
     End Sub
 
     Private Sub STOK_SEC_Load(sender As Object, e As EventArgs) Handles MyBase.Load         'Form_Load Sub-Procedure is called
-        FORM_GORUNUMU_AYARLA(Me, True)
+        FormEfekt(Me, True)
         FORM_AYARLARI.GRID_AYARLARINI_YUKLE(Me, DGV_STOK)
         FORM_AYARLARI.FORM_AYARLARINI_YUKLE(Me)
         FORM_AYARLARI.GRID_STILI_UYGULA(DGV_STOK)
@@ -50,9 +50,9 @@ Public Class STOK_SEC
                 With DGV_STOK
                     ' Values must follow the grid's column order, C_ID through C_SATISFIYATI.
                     ' Prices go in as formatted text, and a null price fails CDec.
-                    Dim COLOR_ROW As Integer = .Rows.Add(DSX.Tables(0).Rows(i).Item("ID"), DSX.Tables(0).Rows(i).Item("KODU"), DSX.Tables(0).Rows(i).Item("ADI"), DSX.Tables(0).Rows(i).Item("BIRIM"), DSX.Tables(0).Rows(i).Item("MIKTAR"), DSX.Tables(0).Rows(i).Item("KDV"), FIRMA_BAKIYE_OZELLIKLERI.SAYI_FORMATLA(CDec(DSX.Tables(0).Rows(i).Item("ALIS_FIYATI")), Class1.FORMATLAMATIPI.PARA), FIRMA_BAKIYE_OZELLIKLERI.SAYI_FORMATLA(CDec(DSX.Tables(0).Rows(i).Item("SATIS_FIYATI")), Class1.FORMATLAMATIPI.PARA))
+                    Dim COLOR_ROW As Integer = .Rows.Add(DSX.Tables(0).Rows(i).Item("ID"), DSX.Tables(0).Rows(i).Item("KODU"), DSX.Tables(0).Rows(i).Item("ADI"), DSX.Tables(0).Rows(i).Item("BIRIM"), DSX.Tables(0).Rows(i).Item("MIKTAR"), DSX.Tables(0).Rows(i).Item("KDV"), FIRMA_BAKIYE_OZELLIKLERI.FORMATLA(CDec(DSX.Tables(0).Rows(i).Item("ALIS_FIYATI")), Class1.FORMATLAMATIPI.PARA), FIRMA_BAKIYE_OZELLIKLERI.FORMATLA(CDec(DSX.Tables(0).Rows(i).Item("SATIS_FIYATI")), Class1.FORMATLAMATIPI.PARA))
 
-                    If SELECTION_GRIDI.STOK_BITEN_STOKLARI_VURGULA = True Then         'If STOK_BITEN_STOKLARI_VURGULA parameter is true=>
+                    If dog.STOK_BITEN_STOKLARI_VURGULA = True Then         'If STOK_BITEN_STOKLARI_VURGULA parameter is true=>
                         ' Rows(i) is the row just added, because the grid was cleared and rows are
                         ' added in order. Cell 4 is the quantity: zero turns yellow, below zero
                         ' turns red, and no value can get both.
@@ -61,7 +61,7 @@ Public Class STOK_SEC
                         End If
                     End If
 
-                    If SELECTION_GRIDI.STOK_EKSI_STOKLARI_VURGULA = True Then          'If STOK_EKSI_STOKLARI_VURGULA parameter is true=>
+                    If dog.STOK_EKSI_STOKLARI_VURGULA = True Then          'If STOK_EKSI_STOKLARI_VURGULA parameter is true=>
                         If CDbl(DGV_STOK.Rows(i).Cells(4).Value) < 0 Then
                             DGV_STOK.Rows(i).Cells(4).Style.BackColor = Color.Red
                         End If
@@ -79,7 +79,7 @@ Public Class STOK_SEC
 
         ' This tests the untrimmed text, so text of only spaces goes to the LIKE search as typed.
         If TEXT1.Text = Nothing Then
-            STOK_DS = GET_DATASET("SELECT * FROM STOK_LISTESI ORDER BY KODU")     'All stocks are listed
+            STOK_DS = SorguDataSet("SELECT * FROM STOK_LISTESI ORDER BY KODU")     'All stocks are listed
             Me.STOK_SEC_LISTESI_YUKLE(STOK_DS)
         Else
             STOK_DS = New DataSet
@@ -89,7 +89,7 @@ Public Class STOK_SEC
 
             ' The text is matched anywhere inside any of these columns, so one hit in any column
             ' lists the item.
-            STOK_DS = GET_DATASET("SELECT * FROM STOK_LISTESI WHERE UPPER(KODU) LIKE '%" & ARANAN &
+            STOK_DS = SorguDataSet("SELECT * FROM STOK_LISTESI WHERE UPPER(KODU) LIKE '%" & ARANAN &
                                   "%' OR UPPER(ADI) LIKE '%" & ARANAN &
                                   "%' OR UPPER(BARKOD) LIKE '%" & ARANAN &
                                   "%' OR UPPER(BARKOD2) LIKE '%" & ARANAN &
@@ -123,18 +123,18 @@ Public Class STOK_SEC
             Dim STOK_ARA_DS As DataSet = New DataSet
             ' The full stock list is read again only to feed the order form's combo box, and an
             ' empty list stops the selection.
-            STOK_ARA_DS = GET_DATASET("SELECT * FROM STOK_LISTESI ORDER BY KODU")
+            STOK_ARA_DS = SorguDataSet("SELECT * FROM STOK_LISTESI ORDER BY KODU")
             If STOK_ARA_DS.Tables(0).Rows.Count = 0 Then Exit Sub
 
             ' STOK_SECIM_TIPI must be set by the caller before this form opens. For invoices, 1
             ' adds and 2 updates. Any other value, and the STOK_LISTESI case, pass nothing but
             ' still close.
-            Select Case STOK_SECIM_TIPI
+            Select Case StubFactory.cbc
                 Case STOK_SECIM_TIPLERI.FATURA
-                    If My.Forms.FATURALAR.FATURA_STOK_EKLE_GUNCELLE = 1 Then
-                        My.Forms.FATURALAR.STOK_EKLE(CInt(DGV_STOK.CurrentRow.Cells(0).Value))
-                    ElseIf My.Forms.FATURALAR.FATURA_STOK_EKLE_GUNCELLE = 2 Then
-                        My.Forms.FATURALAR.STOK_GUNCELLE(CInt(DGV_STOK.CurrentRow.Cells(0).Value), True)
+                    If My.Forms.Fatura_Ekle.FATURA_STOK_EKLE_GUNCELLE = 1 Then
+                        My.Forms.Fatura_Ekle.STOK_KARTINI_EKLE(CInt(DGV_STOK.CurrentRow.Cells(0).Value))
+                    ElseIf My.Forms.Fatura_Ekle.FATURA_STOK_EKLE_GUNCELLE = 2 Then
+                        My.Forms.Fatura_Ekle.STOK_KATINI_DEGISTIR(CInt(DGV_STOK.CurrentRow.Cells(0).Value), True)
                     End If
                 Case STOK_SECIM_TIPLERI.STOK_LISTESI
 
@@ -206,7 +206,7 @@ Public Class STOK_SEC
         ' The stock card opens in new-record mode.
         STOK_KARTI_ACILIS_TIPI = STOK_KARTI_ACILIS_TIPLERI.YENI_KAYIT
 
-        Dim SONUC As DialogResult = My.Forms.STOK_KARTI.ShowDialog()
+        Dim SONUC As DialogResult = My.Forms.STOK_EKLE.ShowDialog()
     End Sub
 
 End Class

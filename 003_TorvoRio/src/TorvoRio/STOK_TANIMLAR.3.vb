@@ -13,7 +13,7 @@ Partial Public Class STOK_TANIMLAR
     'Windows Form Designer tarafından gerektirilir
     Private nextVersion As System.ComponentModel.IContainer
 
-    Dim dgd As Cls_Stok
+    Dim dgd As New Cls_Stok
 
 
     Private Sub DataGridView1_DetayCellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)

@@ -20,7 +20,7 @@ Partial Public Class STOK_TANIMLAR
     ''' the user's confirmation. A definition past the in-use threshold is only warned about and
     ''' never reaches the final query.
     ''' </summary>
-    Private Sub DisableSolution(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DisableSolution(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_ARA_GRUP.CellContentClick
         ' The Then branch is empty, so when this check holds the handler does nothing at all.
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.FormTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(346116) Then
         Else
@@ -57,7 +57,7 @@ Partial Public Class STOK_TANIMLAR
     ''' AddPage follows the same order as DisableSolution but has no in-use count, so after the
     ''' first lookup the only guard left is the confirmation.
     ''' </summary>
-    Private Sub AddPage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub AddPage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_ALT_GRUP.CellContentClick
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.IconContext.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(346172) Then
         Else
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346176))), Nothing, ElleFen.IconSet.SplitMenu(346180) <> 0) Then Exit Sub
@@ -78,11 +78,11 @@ Partial Public Class STOK_TANIMLAR
     ''' This editing-control handler has the same body as the other four editing-control handlers on
     ''' this form, so a change to one should go to all of them.
     ''' </summary>
-    Private Sub SplitMenu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub SplitMenu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DGV_BIRIM.EditingControlShowing
         ElleFen.ConfigLoaderConditionTable.SplitMenu(ElleFen.MethodEventArgsPartitionSettings.SplitMenu(e), ElleFen.StubInvokerPartitionSettings.SplitMenu())
     End Sub
 
-    Private Sub ResolveMenu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ResolveMenu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_BIRIM.CellEndEdit
         ' The body runs only when the cell at the recorded indices now differs from dge, so
         ' leaving a cell unchanged causes no prompt and no query.
         If ElleFen.WindowToken.SplitMenu(ElleFen.EditorSettings.SplitMenu(ElleFen.ReferenceHelper.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.WindowSet.SplitMenu(Me), dgg, dgf)), dge, ElleFen.IconSet.SplitMenu(346212) <> 0))) Then
@@ -105,7 +105,7 @@ Partial Public Class STOK_TANIMLAR
     ''' dge is reset first. If reading the current value throws, dge then holds the reset value
     ''' rather than a value left over from an earlier edit.
     ''' </summary>
-    Private Sub SplitMenu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub SplitMenu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DGV_BIRIM.CellBeginEdit
         dge = ElleFen.ProjectTypePartitionSettings.nextVersion
         dge = ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.WindowSet.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346224))))
     End Sub
@@ -114,13 +114,13 @@ Partial Public Class STOK_TANIMLAR
     ''' This handler records both indices before anything else, so later end-edit handlers on this
     ''' grid find them set.
     ''' </summary>
-    Private Sub SplitMemory(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub SplitMemory(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_BIRIM.CellEnter
         dgf = ElleFen.PluginSettingsToolboxLayout.SplitMenu(e)
         dgg = ElleFen.QueueResolverToolboxLayout.SplitMenu(e)
         ElleFen.ComponentProvider.SplitMenu(ElleFen.FunctionInvoker.SplitMenu(dgf))
     End Sub
 
-    Private Sub ClearContext(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub ClearContext(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DGV_TUR.EditingControlShowing
         ElleFen.ConfigLoaderConditionTable.SplitMenu(ElleFen.MethodEventArgsPartitionSettings.SplitMenu(e), ElleFen.StubInvokerPartitionSettings.SplitMenu())
     End Sub
 
@@ -128,12 +128,12 @@ Partial Public Class STOK_TANIMLAR
     ''' This begin-edit handler is the same as the one above but reads from the second grid. Each
     ''' grid needs its own handler so that dge comes from the grid being edited.
     ''' </summary>
-    Private Sub ClearContext(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub ClearContext(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DGV_TUR.CellBeginEdit
         dge = ElleFen.ProjectTypePartitionSettings.nextVersion
         dge = ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.AssemblyCollection.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346228))))
     End Sub
 
-    Private Sub DisposeOptions(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DisposeOptions(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_TUR.CellEndEdit
         ' Same flow as ResolveMenu, applied to the second grid, with dgd handed to yet another
         ' call at the end.
         If ElleFen.WindowToken.SplitMenu(ElleFen.EditorSettings.SplitMenu(ElleFen.ReferenceHelper.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.AssemblyCollection.SplitMenu(Me), dgg, dgf)), dge, ElleFen.IconSet.SplitMenu(346232) <> 0))) Then
@@ -151,17 +151,17 @@ Partial Public Class STOK_TANIMLAR
     ''' <summary>
     ''' This handler only records the indices and calls nothing else, unlike SplitMemory.
     ''' </summary>
-    Private Sub JoinToolbox(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub JoinToolbox(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_TUR.CellEnter
         dgf = ElleFen.PluginSettingsToolboxLayout.SplitMenu(e)
         dgg = ElleFen.QueueResolverToolboxLayout.SplitMenu(e)
     End Sub
 
-    Private Sub BuildActivator(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub BuildActivator(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DGV_GRUP.CellBeginEdit
         dge = ElleFen.ProjectTypePartitionSettings.nextVersion
         dge = ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.ToolbarStack.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346244))))
     End Sub
 
-    Private Sub CleanClient(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub CleanClient(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_GRUP.CellEndEdit
         ' Same flow as ResolveMenu, applied to the third grid.
         If ElleFen.WindowToken.SplitMenu(ElleFen.EditorSettings.SplitMenu(ElleFen.ReferenceHelper.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.ToolbarStack.SplitMenu(Me), dgg, dgf)), dge, ElleFen.IconSet.SplitMenu(346248) <> 0))) Then
             If ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(517272), ElleFen.IconSet.SplitMenu(346252), ElleFen.FormCollectionPartitionSettings.nextVersion) = ElleFen.IconSet.SplitMenu(346256) Then
@@ -178,12 +178,12 @@ Partial Public Class STOK_TANIMLAR
         End If
     End Sub
 
-    Private Sub ShowDialog(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ShowDialog(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_GRUP.CellEnter
         dgf = ElleFen.PluginSettingsToolboxLayout.SplitMenu(e)
         dgg = ElleFen.QueueResolverToolboxLayout.SplitMenu(e)
     End Sub
 
-    Private Sub BuildActivator(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub BuildActivator(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DGV_GRUP.EditingControlShowing
         ElleFen.ConfigLoaderConditionTable.SplitMenu(ElleFen.MethodEventArgsPartitionSettings.SplitMenu(e), ElleFen.StubInvokerPartitionSettings.SplitMenu())
     End Sub
 
@@ -191,7 +191,7 @@ Partial Public Class STOK_TANIMLAR
     ''' This is the begin-edit side for the grid that the CellEventArgs DisableSolution handles
     ''' removals on, and it reads from that same grid.
     ''' </summary>
-    Private Sub DisableSolution(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub DisableSolution(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DGV_ARA_GRUP.CellBeginEdit
         dge = ElleFen.ProjectTypePartitionSettings.nextVersion
         dge = ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346260))))
     End Sub
@@ -200,7 +200,7 @@ Partial Public Class STOK_TANIMLAR
     ''' Same comparison and restore flow as ResolveMenu. Two statements run with matching
     ''' parameters, and y receives the second one.
     ''' </summary>
-    Private Sub ExtractCommand(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ExtractCommand(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_ARA_GRUP.CellEndEdit
         If ElleFen.WindowToken.SplitMenu(ElleFen.EditorSettings.SplitMenu(ElleFen.ReferenceHelper.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.FormTable.SplitMenu(Me), dgg, dgf)), dge, ElleFen.IconSet.SplitMenu(346264) <> 0))) Then
             If ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(517492), ElleFen.IconSet.SplitMenu(346268), ElleFen.FormCollectionPartitionSettings.nextVersion) = ElleFen.IconSet.SplitMenu(346272) Then
                 ElleFen.CommandList.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.FormTable.SplitMenu(Me), dgg, dgf), dge)
@@ -214,16 +214,16 @@ Partial Public Class STOK_TANIMLAR
         End If
     End Sub
 
-    Private Sub SaveSymbol(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub SaveSymbol(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_ARA_GRUP.CellEnter
         dgf = ElleFen.PluginSettingsToolboxLayout.SplitMenu(e)
         dgg = ElleFen.QueueResolverToolboxLayout.SplitMenu(e)
     End Sub
 
-    Private Sub DisableSolution(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub DisableSolution(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DGV_ARA_GRUP.EditingControlShowing
         ElleFen.ConfigLoaderConditionTable.SplitMenu(ElleFen.MethodEventArgsPartitionSettings.SplitMenu(e), ElleFen.StubInvokerPartitionSettings.SplitMenu())
     End Sub
 
-    Private Sub AddPage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
+    Private Sub AddPage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DGV_ALT_GRUP.CellBeginEdit
         dge = ElleFen.ProjectTypePartitionSettings.nextVersion
         dge = ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346276))))
     End Sub
@@ -231,7 +231,7 @@ Partial Public Class STOK_TANIMLAR
     ''' <summary>
     ''' The confirmation prompt here is the same one ExtractCommand shows.
     ''' </summary>
-    Private Sub AddToolbar(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub AddToolbar(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_ALT_GRUP.CellEndEdit
         If ElleFen.WindowToken.SplitMenu(ElleFen.EditorSettings.SplitMenu(ElleFen.ReferenceHelper.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.IconContext.SplitMenu(Me), dgg, dgf)), dge, ElleFen.IconSet.SplitMenu(346280) <> 0))) Then
             ' Declining restores dge into the cell and exits before any statement runs.
             If ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(517492), ElleFen.IconSet.SplitMenu(346284), ElleFen.FormCollectionPartitionSettings.nextVersion) = ElleFen.IconSet.SplitMenu(346288) Then
@@ -245,12 +245,12 @@ Partial Public Class STOK_TANIMLAR
         End If
     End Sub
 
-    Private Sub TestPackage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub TestPackage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_ALT_GRUP.CellEnter
         dgf = ElleFen.PluginSettingsToolboxLayout.SplitMenu(e)
         dgg = ElleFen.QueueResolverToolboxLayout.SplitMenu(e)
     End Sub
 
-    Private Sub AddPage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+    Private Sub AddPage(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DGV_ALT_GRUP.EditingControlShowing
         ElleFen.ConfigLoaderConditionTable.SplitMenu(ElleFen.MethodEventArgsPartitionSettings.SplitMenu(e), ElleFen.StubInvokerPartitionSettings.SplitMenu())
     End Sub
 
@@ -265,7 +265,7 @@ Partial Public Class STOK_TANIMLAR
     ''' Tab setup depends on the installed edition. No Case Else exists, so an unmatched edition
     ''' skips all tab setup but still reaches the call after End Select.
     ''' </summary>
-    Private Sub SplitMemory(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SplitMemory(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Select Case ElleFen.StubFactory.cba
             ' The first two editions get identical setup, so keep these two branches in step.
             Case ElleFen.StubFactory.NetworkFactory.nextVersion

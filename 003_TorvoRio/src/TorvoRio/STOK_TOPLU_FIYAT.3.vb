@@ -35,10 +35,10 @@ Partial Public Class STOK_TOPLU_FIYAT
                                             DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(50178)),
                                             DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(50195)),
                                             DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(50214)),
-                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75783))), Class1.FORMATLAMATIPI.FIYAT),
-                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75816))), Class1.FORMATLAMATIPI.FIYAT),
-                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75851))), Class1.FORMATLAMATIPI.FIYAT),
-                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75886))), Class1.FORMATLAMATIPI.FIYAT)})
+                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75783))), Class1.FORMATLAMATIPI.Para),
+                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75816))), Class1.FORMATLAMATIPI.Para),
+                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75851))), Class1.FORMATLAMATIPI.Para),
+                                            ElleFen.DirectoryStack.SplitMenu(dhd, ElleFen.Selection.SplitMenu(DS.Tables(0).Rows(K).Item(ElleFen.NodeService.SplitMenu(75886))), Class1.FORMATLAMATIPI.Para)})
 
                 End With
 
@@ -66,7 +66,7 @@ Partial Public Class STOK_TOPLU_FIYAT
     ''' </summary>
     Private Sub STOK_TOPLU_FIYAT_Load(sender As Object, e As EventArgs)
         ElleFen.Database.ClearContext(Me, ElleFen.IconSet.SplitMenu(347732) <> 0)
-        ElleFen.SelectionLoader.SplitMenu(Me, ElleFen.IconSet.SplitMenu(347736) <> 0)
+        ElleFen.SelectionLoader.FormEfekt(Me, ElleFen.IconSet.SplitMenu(347736) <> 0)
 
         ElleFen.ClientContextConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me, DGV_STOK)
         ElleFen.DeviceTypeConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me)

@@ -1,19 +1,19 @@
 Namespace TorvoRio
 Partial Public Class STOK_TOPLU_FIYAT
 
-    Private Sub FIYAT_TUTAR_ITEM_Click(sender As Object, e As EventArgs)
-        TIC_Islemler.TEXT_TIPI_AYARLA(FIYAT_TEXT, DCF_TEXT.TIP.TUTAR)
+    Private Sub FIYAT_TUTAR_ITEM_Click(sender As Object, e As EventArgs) Handles OPT_TUTAR.CheckedChanged
+        TEXT_TUTAR.FORMAT_TIP = DCF_TEXT.TIP.PARA
         ' Refreshed after the type change, so it shows the text as it then stands.
-        FIYAT_DURUM_Label.Text = "" & FIYAT_TEXT.Text & ""
+        LBL_ISLEMBILGI.Text = "" & TEXT_TUTAR.Text & ""
     End Sub
 
-    Private Sub FIYAT_YUZDE_ITEM_Click(sender As Object, e As EventArgs)
-        TIC_Islemler.TEXT_TIPI_AYARLA(FIYAT_TEXT, DCF_TEXT.TIP.YUZDE)
-        FIYAT_DURUM_Label.Text = "" & FIYAT_TEXT.Text & ""
+    Private Sub FIYAT_YUZDE_ITEM_Click(sender As Object, e As EventArgs) Handles OPT_YUZDE.CheckedChanged
+        TEXT_TUTAR.FORMAT_TIP = DCF_TEXT.TIP.NUMERIC
+        LBL_ISLEMBILGI.Text = "" & TEXT_TUTAR.Text & ""
     End Sub
 
     Private Sub UZAKTAN_DESTEK_ITEM_Click(sender As Object, e As EventArgs)
-        TIC_Islemler.UZAKTAN_DESTEK(Me)
+        My.Forms.ANA.UZAKTANDESTEKToolStripMenuItem.PerformClick()
     End Sub
 
     Private Sub STOK_KARTLARI_LOAD_ITEM_Click(sender As Object, e As EventArgs)
@@ -39,7 +39,7 @@ Partial Public Class STOK_TOPLU_FIYAT
         End Select
         ' Runs for every click, even positions matching neither case, so the column is shown
         ' without any update.
-        TIC_Grid_Sutun_Goster(MAMULLER_DataGridView, "FIYAT", TIC_ID_DEGISKENLERI.HAYIR, E_Faturasi_Kullaniyormu)
+        TIC_Grid_Sutun_Goster(DGV_STOK, "FIYAT", TIC_ID_DEGISKENLERI.HAYIR, E_Faturasi_Kullaniyormu)
     End Sub
 End Class
 End Namespace

@@ -5,10 +5,10 @@ Partial Public Class STOK_TOPLU_FIYAT
 
         MyBase.New()
 
-        ' The SplitMenu overload bound here must take FormClosingEventArgs parameters.
-        ElleFen.AssistantType.SplitMenu(Me, New System.Windows.Forms.FormClosingEventHandler(AddressOf SplitMenu))
+        ' The handler bound here takes FormClosingEventArgs parameters.
+        ElleFen.AssistantType.SplitMenu(Me, New System.Windows.Forms.FormClosingEventHandler(AddressOf STOK_TOPLU_FIYAT_FormClosing))
 
-        ElleFen.VectorService.SplitMenu(Me, New System.EventHandler(AddressOf SplitMenu))
+        ElleFen.VectorService.SplitMenu(Me, New System.EventHandler(AddressOf STOK_TOPLU_FIYAT_Load))
 
         CLS = New Class1
 

@@ -2,7 +2,7 @@ Namespace TorvoRio
 Partial Public Class STOK_HAREKETLER
     Inherits System.Windows.Forms.Form
 
-    Dim RaporTanim As Class1
+    Dim RaporTanim As New Class1
     Friend IslemTamam As DataSet
     Dim SecilenFormatAdi As String
     Dim SecilenTanimAdi As String
@@ -11,7 +11,7 @@ Partial Public Class STOK_HAREKETLER
     ''' The menu's x position is the difference of two horizontal measurements. The y value comes
     ''' from the same source as the first of them.
     ''' </summary>
-    Private Sub RaporMenu_Opening(sender As Object, e As EventArgs)
+    Private Sub RaporMenu_Opening(sender As Object, e As EventArgs) Handles BTN_MENU.Click
         ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.AssistantOptionsProjectScope.SplitMenu(Me), ElleFen.EmulatorSerializerProjectScope.SplitMenu(Me), New Point(ElleFen.ActionConverter.SplitMenu(ElleFen.EmulatorSerializerProjectScope.SplitMenu(Me)) - ElleFen.ActionConverter.SplitMenu(ElleFen.AssistantOptionsProjectScope.SplitMenu(Me)), ElleFen.DriveHelper.SplitMenu(ElleFen.EmulatorSerializerProjectScope.SplitMenu(Me))))
     End Sub
 
@@ -19,49 +19,49 @@ Partial Public Class STOK_HAREKETLER
     ''' Each report handler sets both report names before calling Temizle, because Temizle reads
     ''' them. In the other order the list would reload with the previous report's names.
     ''' </summary>
-    Private Sub TumuRapor_Click(sender As Object, e As EventArgs)
+    Private Sub TumuRapor_Click(sender As Object, e As EventArgs) Handles BugünküHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241488)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub RaporFiltre1_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre1_Click(sender As Object, e As EventArgs) Handles SonBirHaftadakiHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.BookmarkResolver.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu(), ElleFen.IconSet.ebg(241492)))
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241500)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub RaporFiltre2_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre2_Click(sender As Object, e As EventArgs) Handles SonİkiHaftadakiHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.BookmarkResolver.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu(), ElleFen.IconSet.ebg(241504)))
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241512)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub RaporFiltre3_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre3_Click(sender As Object, e As EventArgs) Handles SonBirAydakiHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu(), ElleFen.IconSet.SplitMenu(241516)))
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241520)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub RaporFiltre4_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre4_Click(sender As Object, e As EventArgs) Handles SonÜçAydakiHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu(), ElleFen.IconSet.SplitMenu(241524)))
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241528)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub RaporFiltre5_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre5_Click(sender As Object, e As EventArgs) Handles SonAltıAydakiHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu(), ElleFen.IconSet.SplitMenu(241532)))
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241536)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub RaporFiltre6_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre6_Click(sender As Object, e As EventArgs) Handles SonBirYıldakiHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.ActivityManagerConditionTable.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu(), ElleFen.IconSet.SplitMenu(241540)))
         SecilenTanimAdi = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241544)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
@@ -72,7 +72,7 @@ Partial Public Class STOK_HAREKETLER
     ''' Unlike the other filters, this one takes both names from fixed lookups rather than deriving
     ''' them from the current selection.
     ''' </summary>
-    Private Sub RaporFiltre7_Click(sender As Object, e As EventArgs)
+    Private Sub RaporFiltre7_Click(sender As Object, e As EventArgs) Handles TümHareketlerToolStripMenuItem.Click
         SecilenFormatAdi = ElleFen.NodeService.SplitMenu(325109)
         SecilenTanimAdi = ElleFen.NodeService.SplitMenu(325130)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.SolutionTreeProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241548)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
@@ -89,20 +89,20 @@ Partial Public Class STOK_HAREKETLER
         Dim dtx As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' This call and the one after MediaColor bracket the reload, each with a different flag.
         ' Keep any new loading step between the two.
-        ElleFen.SelectionLoader.ClearContext(Me, ElleFen.IconSet.SplitMenu(241552) <> 0)
+        ElleFen.SelectionLoader.FormKilitle(Me, ElleFen.IconSet.SplitMenu(241552) <> 0)
         dtx = ElleFen.DriveLoaderToolboxLayout.SplitMenu(ElleFen.SelectionLoader.dpb, ElleFen.SelectionLoader.dpi.STOK_HAREKET_SECILEN_STOK_ID, SecilenFormatAdi, SecilenTanimAdi, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ToolboxSettingsProjectScope.SplitMenu(Me)), ElleFen.AssemblyInfo.SplitMenu(ElleFen.ToolboxSettingsProjectScope.SplitMenu(Me)) _
             , ElleFen.AssemblyInfo.SplitMenu(ElleFen.ToolboxSettingsProjectScope.SplitMenu(Me)))
 
         ' The newly loaded DataSet is handed on here. The list shows nothing new until this step
         ' runs.
         MediaColor(dtx)
-        ElleFen.SelectionLoader.ClearContext(Me, ElleFen.IconSet.SplitMenu(241556) <> 0)
+        ElleFen.SelectionLoader.FormKilitle(Me, ElleFen.IconSet.SplitMenu(241556) <> 0)
     End Sub
 
     ''' <summary>
     ''' Temizle runs first, so the list is loaded before the later calls on the same control.
     ''' </summary>
-    Private Sub STOK_HAREKETLER_Load(sender As Object, e As EventArgs)
+    Private Sub STOK_HAREKETLER_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Temizle()
         Dim x As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.ToolboxSettingsProjectScope.SplitMenu(Me))
         ElleFen.ImageOptions.ClearContext(ElleFen.ToolboxSettingsProjectScope.SplitMenu(Me))
@@ -113,7 +113,7 @@ Partial Public Class STOK_HAREKETLER
     ''' dpi object. Load reads the stock ID through Temizle, so the next opening uses whatever a
     ''' caller puts there, not this session's value.
     ''' </summary>
-    Private Sub STOK_HAREKETLER_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub STOK_HAREKETLER_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' This runs before the resets below, so it still sees the form's current values.
         ElleFen.MenuItemFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me, ElleFen.XmlFileOptionsProjectScope.SplitMenu(Me))
         ElleFen.ActivatorResolverConditionTable.SplitMenu(ElleFen.SelectionLoader.dor, Me)
@@ -131,67 +131,67 @@ Partial Public Class STOK_HAREKETLER
     ''' The sort choice is written to dpb before Temizle runs. Temizle passes dpb to the loader, so
     ''' the reload uses the new order.
     ''' </summary>
-    Private Sub Siralama1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÖnceEnEskiKaydedilenToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241572)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241576)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÖnceEnYeniKaydedilenlerToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241580)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241584)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles İşlemTürüAlfabetikAZToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241588)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241592)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles İşlemTürüAlfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241596)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241600)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AçıklamaAlfabetikAZToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241604)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241608)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama6ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AçıklamaAkfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241612)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241616)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama7ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÖnceEnYüksekAlisTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241620)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241624)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama8ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÖnceEnDüşükAlisTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241628)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241632)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama9ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama9ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÖnceEnYüksekSatisTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241636)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241640)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama10ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama10ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÖnceEnDüşükSatisTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241644)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241648)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
     End Sub
 
-    Private Sub Siralama11ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub Siralama11ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SıfırlaToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.STOK___STOK_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(241652)
         ElleFen.PageServiceConditionTable.SplitMenu(RaporTanim, ElleFen.ActivatorServiceProjectScope.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(241656)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         Temizle()
@@ -201,7 +201,7 @@ Partial Public Class STOK_HAREKETLER
     ''' Prints the current list with its totals. The printer, copy count and print preference come
     ''' from dog.
     ''' </summary>
-    Private Sub YazdirToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub YazdirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuButton_Yazdir.Click
         ' When this value matches, the handler returns before any report values are built, and no
         ' message is shown.
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.XmlFileOptionsProjectScope.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(241660) Then Exit Sub

@@ -33,7 +33,7 @@ Partial Public Class STOK_TANIMLAR
     ''' Controls exist only after InitializeComponent returns.
     ''' </summary>
     Sub New()
-        InitializeComponent()
+        SplitMenu()
     End Sub
 End Class
 End Namespace

@@ -1,0 +1,38 @@
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Partial Friend NotInheritable Class Action
+
+        Friend Shared Function SplitMenu() As String
+            Return Application.ProductVersion
+        End Function
+
+    End Class
+
+    Friend NotInheritable Class ActionCollection
+
+        Friend Shared Sub SplitMenu()
+            Application.DoEvents()
+        End Sub
+
+    End Class
+
+    Friend NotInheritable Class ActionInfoToolboxLayout
+
+        Friend Shared Sub SplitMenu(ByVal mesaj As Class_Mesaj)
+            mesaj.YENI_MESAJ_VARMI()
+        End Sub
+
+    End Class
+
+    Friend NotInheritable Class ActionLayout
+
+        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
+        Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
+            Return New DataSet()
+        End Function
+
+    End Class
+
+End Namespace

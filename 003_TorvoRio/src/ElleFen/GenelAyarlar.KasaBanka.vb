@@ -1,0 +1,5 @@
+Namespace ElleFen
+Partial Module GenelAyarlar
+    Public HazirKagit As Boolean
+End Module
+End Namespace

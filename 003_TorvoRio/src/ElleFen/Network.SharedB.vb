@@ -1,0 +1,19 @@
+Namespace ElleFen
+
+    Friend NotInheritable Class NetworkEventArgs
+
+        Friend Shared Sub SplitMenu(ByVal row As DataGridViewRow, ByVal value As DataGridViewTriState)
+            row.Resizable = value
+        End Sub
+
+    End Class
+
+    Friend NotInheritable Class NetworkQueue
+
+        Friend Shared Function SplitMenu(ByVal value As Object) As Long
+            Return CLng(value)
+        End Function
+
+    End Class
+
+End Namespace

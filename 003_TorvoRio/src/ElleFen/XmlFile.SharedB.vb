@@ -1,0 +1,27 @@
+Namespace ElleFen
+
+    Friend NotInheritable Class XmlFileAttributeConditionTable
+
+        Friend Shared Sub SplitMenu(ByVal textBox As TextBoxBase, ByVal value As Boolean)
+            textBox.Multiline = value
+        End Sub
+
+    End Class
+
+    Friend NotInheritable Class XmlFileEventArgsConditionTable
+
+        Friend Shared Sub SplitMenu(ByVal column As DataGridViewColumn, ByVal value As String)
+            column.Name = value
+        End Sub
+
+    End Class
+
+    Partial Friend NotInheritable Class XmlFileStream
+
+        Friend Shared Sub SplitMenu(ByVal toolTip As ToolTip, ByVal value As Integer)
+            toolTip.AutoPopDelay = value
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,43 @@
+Imports FirebirdSql.Data.FirebirdClient
+
+Namespace TorvoRio
+Partial Public Class Class_SQL_Cari
+    ''' <summary>
+    ''' Runs a query on SQL_CONNECTX with its values as parameters @P0, @P1 … in the order given.
+    ''' </summary>
+    Public Function SORGU(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As DataSet
+        Dim SONUC As New DataSet
+        Using KOMUT As New FbCommand(SQL, SQL_CONNECTX)
+            For I As Integer = 0 To DEGERLER.Length - 1
+                KOMUT.Parameters.AddWithValue("@P" & I, If(DEGERLER(I), DBNull.Value))
+            Next
+            SQL_CONNECTX.Open()
+            Try
+                Using ADAPTOR As New FbDataAdapter(KOMUT)
+                    ADAPTOR.Fill(SONUC)
+                End Using
+            Finally
+                SQL_CONNECTX.Close()
+            End Try
+        End Using
+        Return SONUC
+    End Function
+
+    ''' <summary>
+    ''' Runs one write command on SQL_CONNECTX with its values as parameters @P0, @P1 ….
+    ''' </summary>
+    Public Sub KOMUT(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object)
+        Using KMT As New FbCommand(SQL, SQL_CONNECTX)
+            For I As Integer = 0 To DEGERLER.Length - 1
+                KMT.Parameters.AddWithValue("@P" & I, If(DEGERLER(I), DBNull.Value))
+            Next
+            SQL_CONNECTX.Open()
+            Try
+                KMT.ExecuteNonQuery()
+            Finally
+                SQL_CONNECTX.Close()
+            End Try
+        End Using
+    End Sub
+End Class
+End Namespace

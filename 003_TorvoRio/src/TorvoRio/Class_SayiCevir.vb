@@ -1,4 +1,0 @@
-Namespace TorvoRio
-Public Class Class_SayiCevir
-End Class
-End Namespace

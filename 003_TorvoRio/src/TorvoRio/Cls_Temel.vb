@@ -1,4 +1,0 @@
-Namespace TorvoRio
-Public Class Cls_Temel
-End Class
-End Namespace

@@ -1,0 +1,12 @@
+Namespace TorvoRio
+Partial Public Class KASAKARTI_SEC
+
+    ''' <summary>
+    ''' A click in the list makes Enter choose the clicked cash account.
+    ''' </summary>
+    Private Sub DGV_KASA_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Me.AcceptButton = Button_Sec
+    End Sub
+
+End Class
+End Namespace

@@ -1,4 +1,0 @@
-Namespace TorvoRio
-Public Class ucFaturaBilgi
-End Class
-End Namespace

@@ -1,0 +1,47 @@
+Imports FirebirdSql.Data.FirebirdClient
+
+''' <summary>
+''' The test database that .ci/run makes from 003_TorvoRio/src/Database/TorvoRio.sql on the local
+''' Firebird server. TORVORIO_TEST_DB names its file (default /tmp/torvorio_test.fdb); the SYSDBA
+''' password comes from ISC_PASSWORD or the server's own password file.
+''' </summary>
+Public Module TestDatabase
+
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Dim b As New FbConnectionStringBuilder With {
+                .DataSource = "localhost",
+                .Database = If(Environment.GetEnvironmentVariable("TORVORIO_TEST_DB"), "/tmp/torvorio_test.fdb"),
+                .UserID = "SYSDBA",
+                .Password = Password(),
+                .Charset = "UTF8",
+                .Pooling = False}
+            Return b.ToString()
+        End Get
+    End Property
+
+    Private Function Password() As String
+        Dim p As String = Environment.GetEnvironmentVariable("ISC_PASSWORD")
+        If Not String.IsNullOrEmpty(p) Then Return p
+        For Each line As String In IO.File.ReadAllLines("/etc/firebird/3.0/SYSDBA.password")
+            If line.StartsWith("ISC_PASSWORD=") Then Return line.Substring(13).Trim(""""c)
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>Runs one statement against the test database (for a test's own setup and checks).</summary>
+    Public Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Using con As New FbConnection(ConnectionString), cmd As New FbCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            con.Open()
+            Dim t As New DataTable
+            Using r = cmd.ExecuteReader()
+                t.Load(r)
+            End Using
+            Return t
+        End Using
+    End Function
+
+End Module
