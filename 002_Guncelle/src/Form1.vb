@@ -7,7 +7,7 @@ Public Class Form1
     Private WithEvents BG_INDIRGUNCELLE As New BackgroundWorker
     Private WithEvents BG_REMOTEGUNCELLE As New BackgroundWorker
     Private WithEvents WC As New WebClient
-    Dim h As New CLS_MSSQL
+    Dim h As New TorvoRio.Class_MSQL
 
     Public Sub New()
         ' This call is required by the designer.
@@ -90,7 +90,14 @@ Public Class Form1
 
     Private Function ArsiviAc(ByVal ZipDosya As String, ByVal Hedef As String) As Boolean
         Try
-            ZipFile.ExtractToDirectory(ZipDosya, Hedef)
+            ' Each entry is written over the file it replaces; ExtractToDirectory refuses to overwrite.
+            Using Arsiv As ZipArchive = ZipFile.OpenRead(ZipDosya)
+                For Each Oge As ZipArchiveEntry In Arsiv.Entries
+                    Dim Yol As String = Path.Combine(Hedef, Oge.FullName)
+                    Directory.CreateDirectory(Path.GetDirectoryName(Yol))
+                    If Oge.Name.Length > 0 Then Oge.ExtractToFile(Yol, True)
+                Next
+            End Using
             Return True
         Catch ex As Exception
             Return False
@@ -189,8 +196,8 @@ Public Class Form1
             Dim YerlingPerson1 As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.StartupPath & "")
             Dim YerlingPerson2 As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.StartupPath & "")
             Dim YerlingPerson3 As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.StartupPath & "")
-            If YerlingPerson.FileVersion <> SunucuSurumu1 Or YerlingPerson1.FileVersion <> SunucuSurumu2 Or
-               YerlingPerson2.FileVersion <> SunucuSurumu3 Or YerlingPerson3.FileVersion <> SunucuSurumu4 Then
+            If YerlingPerson.FileVersion <> ElleFen.SelectionLoader.activeİd Or YerlingPerson1.FileVersion <> ElleFen.SelectionLoader.handlerEnabled Or
+               YerlingPerson2.FileVersion <> ElleFen.SelectionLoader.lockMap Or YerlingPerson3.FileVersion <> ElleFen.SelectionLoader.propStoreSet Then
                 Return True
             End If
             Return False
@@ -212,7 +219,7 @@ Public Class Form1
             End If
         End If
         Me.Enabled = True
-        VersiyonBilgileriniAl()
+        h.SURUM_BILGI_AL()
         Prosesleri_Kapat("")
         Prosesleri_Kapat("")
         Prosesleri_Kapat("")

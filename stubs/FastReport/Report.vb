@@ -1,52 +1,158 @@
 ' Stand-in for FastReport .NET (the report engine), which no registry serves: only the types and
 ' members that the three programs call. Load reads the .frx file it is given, so what the code
-' reads back from a report (its version, its objects) comes from that file; nothing is rendered.
+' reads back from a report (its version, its objects, its connections) comes from that file; the
+' data registered with a report is kept by name; nothing is rendered or sent to a printer.
 Namespace FastReport
 
     ''' <summary>An object of a report page, named as in the .frx file.</summary>
-    Public Class Base
+    Partial Public Class Base
         Public Property Name As String = ""
+        ''' <summary>The report that holds this object (a report is its own report).</summary>
+        Public Property Report As Report
     End Class
 
-    Public Class ReportInfo
+    Partial Public Class ReportInfo
         Public Property Version As String = ""
     End Class
 
-    Public Class Report
+    Partial Public Class PrintSettings
+        Public Property Copies As Integer = 1
+        Public Property Printer As String = ""
+        Public Property ShowDialog As Boolean = True
+    End Class
+
+    Partial Public Class Report
         Inherits Base
         Public ReadOnly Property ReportInfo As New ReportInfo
+        Public ReadOnly Property PrintSettings As New PrintSettings
+        Public ReadOnly Property Dictionary As New Data.Dictionary
         Public Property FileName As String = ""
+        Public Property Preview As Preview.PreviewControl
+        ''' <summary>The parameters declared in the report file, in their order.</summary>
+        Public ReadOnly Property Parameters As New List(Of Data.Parameter)
+        Private ReadOnly NESNELER As New List(Of Base)
+        Private ReadOnly VERILER As New Dictionary(Of String, System.Data.DataTable)(StringComparer.OrdinalIgnoreCase)
 
-        ''' <summary>Reads the report file: the attributes of its root element and its named objects.</summary>
+        Public Sub New()
+            Report = Me
+        End Sub
+
+        ''' <summary>Reads the report file: the attributes of its root element, its named objects and the
+        ''' connections of its dictionary.</summary>
         Public Sub Load(ByVal fileName As String)
             Dim root As XElement = XDocument.Load(fileName).Root
             Me.FileName = fileName
             ReportInfo.Version = If(CStr(root.Attribute("ReportInfo.Version")), "")
+            NESNELER.Clear()
+            Parameters.Clear()
+            Dictionary.Connections.Clear()
+            For Each element As XElement In root.Descendants()
+                Dim nesneAdi As String = If(CStr(element.Attribute("Name")), "")
+                If element.Name.LocalName = "Parameter" Then
+                    Parameters.Add(New Data.Parameter With {.Name = nesneAdi})
+                ElseIf element.Name.LocalName.EndsWith("Connection") Then
+                    Dictionary.Connections.Add(New Data.DataConnectionBase With {.Name = nesneAdi, .Report = Me,
+                        .ConnectionString = If(CStr(element.Attribute("ConnectionString")), "")})
+                ElseIf nesneAdi <> "" Then
+                    Dim nesne As Base
+                    Select Case element.Name.LocalName
+                        Case "TextObject" : nesne = New TextObject With {.Text = If(CStr(element.Attribute("Text")), "")}
+                        Case "DataBand" : nesne = New DataBand
+                        Case "DataHeaderBand" : nesne = New DataHeaderBand
+                        Case "DataFooterBand" : nesne = New DataFooterBand
+                        Case Else : nesne = New Base
+                    End Select
+                    nesne.Name = nesneAdi
+                    nesne.Report = Me
+                    NESNELER.Add(nesne)
+                End If
+            Next
         End Sub
+
+        ''' <summary>The object of the loaded file with this name, or Nothing.</summary>
+        Public Function FindObject(ByVal name As String) As Base
+            Return NESNELER.Find(Function(n) String.Equals(n.Name, name, StringComparison.OrdinalIgnoreCase))
+        End Function
+
+        ''' <summary>Keeps the table as the report's data source of that name.</summary>
+        Public Sub RegisterData(ByVal data As System.Data.DataTable, ByVal name As String)
+            VERILER(name) = data
+        End Sub
+
+        ''' <summary>The table registered under the name, or Nothing.</summary>
+        Public Function GetDataSource(ByVal [alias] As String) As System.Data.DataTable
+            Dim tablo As System.Data.DataTable = Nothing
+            VERILER.TryGetValue([alias], tablo)
+            Return tablo
+        End Function
+
+        ''' <summary>Nothing is laid out; a report counts as prepared once a file was loaded.</summary>
+        Public Function Prepare() As Boolean
+            Return FileName <> ""
+        End Function
+
+        Public Sub ShowPrepared()
+        End Sub
+
+        ''' <summary>The designer is not part of the stand-in: nothing opens.</summary>
+        Public Sub Design()
+        End Sub
+
+        ''' <summary>The value given to the parameter with SetParameterValue, or Nothing.</summary>
+        Public Function GetParameterValue(ByVal complexName As String) As Object
+            Dim deger As Object = Nothing
+            PARAMETRELER.TryGetValue(complexName, deger)
+            Return deger
+        End Function
     End Class
 
-    Public Class TextObject
+    Partial Public Class TextObject
         Inherits Base
+        Public Property Text As String = ""
     End Class
 
-    Public Class DataBand
+    Partial Public Class BandBase
         Inherits Base
+        Public Property Visible As Boolean = True
     End Class
 
-    Public Class DataHeaderBand
-        Inherits Base
+    Partial Public Class DataBand
+        Inherits BandBase
     End Class
 
-    Public Class DataFooterBand
-        Inherits Base
+    Partial Public Class DataHeaderBand
+        Inherits BandBase
+    End Class
+
+    Partial Public Class DataFooterBand
+        Inherits BandBase
     End Class
 
 End Namespace
 
 Namespace FastReport.Data
 
-    Public Class TableDataSource
+    Partial Public Class TableDataSource
         Inherits FastReport.Base
+    End Class
+
+    Partial Public Class DataConnectionBase
+        Inherits FastReport.Base
+        Public Property ConnectionString As String = ""
+    End Class
+
+    Partial Public Class ConnectionCollection
+        Inherits List(Of DataConnectionBase)
+    End Class
+
+    ''' <summary>A parameter declared in a report file.</summary>
+    Partial Public Class Parameter
+        Public Property Name As String = ""
+    End Class
+
+    ''' <summary>The data dictionary of a report: the connections read from its file.</summary>
+    Partial Public Class Dictionary
+        Public ReadOnly Property Connections As New ConnectionCollection
     End Class
 
 End Namespace
@@ -76,7 +182,7 @@ End Namespace
 Namespace FastReport.Preview
 
     ''' <summary>The preview window's control: it shows nothing, as nothing is rendered.</summary>
-    Public Class PreviewControl
+    Partial Public Class PreviewControl
         Inherits System.Windows.Forms.UserControl
     End Class
 
@@ -84,7 +190,7 @@ End Namespace
 
 Namespace FastReport.Barcode
 
-    Public Class BarcodeObject
+    Partial Public Class BarcodeObject
         Inherits FastReport.Base
     End Class
 

@@ -44,4 +44,23 @@ Public Module TestDatabase
         End Using
     End Function
 
+    ''' <summary>
+    ''' Points the program's own connections at the test database, as SelectionLoader.connection_new
+    ''' does for the company's database file.
+    ''' </summary>
+    Public Sub UseTestDatabase()
+        Dim cs As String = ConnectionString
+        ElleFen.SelectionLoader.userDataToken = cs
+        ElleFen.Baglanti.SqlCon.ConnectionString = cs
+        ElleFen.Baglanti.SqlCon5.ConnectionString = cs
+        ElleFen.SelectionLoader.doi.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.dok.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.doj.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.dol.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.dom.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.don.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.doo.SQL_CONNECTX.ConnectionString = cs
+        ElleFen.SelectionLoader.dop.SQL_CONNECTX.ConnectionString = cs
+    End Sub
+
 End Module

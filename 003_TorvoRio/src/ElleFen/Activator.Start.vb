@@ -13,7 +13,7 @@ Namespace ElleFen
     Friend NotInheritable Class ActivatorLoader
 
         Friend Shared Function SplitMenu(ByVal form As CEK_SENET_HAREKET_EKLE) As Control
-            Return form.txtTutar
+            Return form.Label_Tutar
         End Function
 
     End Class

@@ -50,7 +50,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class ActivitySet
 
-        Friend Shared Sub ClearContext(ByVal form As Form, ByVal button As IButtonControl)
+        Friend Shared Sub ClearContext(ByVal form As System.Windows.Forms.Form, ByVal button As IButtonControl)
             form.AcceptButton = button
         End Sub
 
@@ -58,7 +58,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class ActivityTable
 
-        Friend Shared Function SplitMenu(ByVal form As Form) As DialogResult
+        Friend Shared Function SplitMenu(ByVal form As System.Windows.Forms.Form) As DialogResult
             Return form.ShowDialog()
         End Function
 

@@ -10,7 +10,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class AddinConverterToolboxLayout
 
-        Friend Shared Sub SplitMenu(ByVal timer As Timer, ByVal value As Integer)
+        Friend Shared Sub SplitMenu(ByVal timer As System.Windows.Forms.Timer, ByVal value As Integer)
             timer.Interval = value
         End Sub
 

@@ -34,7 +34,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class AssistantType
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal handler As FormClosingEventHandler)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal handler As FormClosingEventHandler)
             AddHandler form.FormClosing, handler
         End Sub
 

@@ -8,14 +8,6 @@ Namespace ElleFen
 
     End Class
 
-    Friend NotInheritable Class BookmarkEditorConditionTable
-
-        Friend Shared Function SplitMenu(ByVal comboBox As ComboBox) As String
-            Return comboBox.Text
-        End Function
-
-    End Class
-
     Friend NotInheritable Class BookmarkEventArgsConditionTable
 
         Friend Shared Function SplitMenu(ByVal grid As DataGridView) As DataGridViewRow

@@ -12,7 +12,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class BuilderContextConditionTable
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As FormWindowState)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal value As FormWindowState)
             form.WindowState = value
         End Sub
 
@@ -24,7 +24,7 @@ Namespace ElleFen
             control.Name = value
         End Sub
 
-        Friend Shared Sub ClearContext(ByVal form As Form, ByVal value As String)
+        Friend Shared Sub ClearContext(ByVal form As System.Windows.Forms.Form, ByVal value As String)
             form.Name = value
         End Sub
 

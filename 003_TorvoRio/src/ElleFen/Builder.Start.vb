@@ -13,7 +13,7 @@ Namespace ElleFen
     Friend NotInheritable Class BuilderQueue
 
         Friend Shared Function SplitMenu(ByVal form As CEK_SENET_HAREKET_EKLE) As Control
-            Return form.txtAciklama
+            Return form.Text_Aciklama
         End Function
 
     End Class

@@ -2,7 +2,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class ClientContextConditionTable
 
-        Friend Shared Sub SplitMenu(ByVal design As TorvoRio.Class_FormDizayn, ByVal form As Form, ByVal grid As DataGridView)
+        Friend Shared Sub SplitMenu(ByVal design As TorvoRio.Class_FormDizayn, ByVal form As System.Windows.Forms.Form, ByVal grid As DataGridView)
             design.FORM_ACILIRKEN(form, grid)
         End Sub
 
@@ -18,8 +18,8 @@ Namespace ElleFen
 
     Friend NotInheritable Class ClientLayout
 
-        Friend Shared Function SplitMenu(ByVal textBox As TextBoxBase) As String
-            Return textBox.Text
+        Friend Shared Function SplitMenu(ByVal control As Control) As String
+            Return control.Text
         End Function
 
     End Class

@@ -10,7 +10,7 @@ Namespace ElleFen
 
     End Class
 
-    Friend NotInheritable Class ComponentInvokerConditionTable
+    Partial Friend NotInheritable Class ComponentInvokerConditionTable
 
         Friend Shared Function SplitMenu(ByVal form As BANKA_HAREKETLER) As ToolStripSeparator
             Return form.ToolStripSeparator14

@@ -34,7 +34,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class ConfigSerializer
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As Boolean)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal value As Boolean)
             form.MaximizeBox = value
         End Sub
 

@@ -26,7 +26,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class ContextInfo
 
-        Friend Shared Sub SplitMenu(ByVal form As Form)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form)
             form.Show()
         End Sub
 
@@ -50,8 +50,16 @@ Namespace ElleFen
 
     Friend NotInheritable Class ContextStack
 
-        Friend Shared Function SplitMenu(ByVal value As Date, ByVal format As DateFormat) As String
+        Friend Shared Function SplitMenu(ByVal value As Date, ByVal format As Microsoft.VisualBasic.DateFormat) As String
             Return FormatDateTime(value, format)
+        End Function
+
+    End Class
+
+    Partial Friend NotInheritable Class ContextStreamConditionTable
+
+        Friend Shared Function SplitMenu(ByVal rights As TorvoRio.Class_KullaniciYetki) As Boolean
+            Return rights.KASA_HAREKET_SILME
         End Function
 
     End Class

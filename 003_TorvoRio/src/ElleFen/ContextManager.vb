@@ -1,12 +1,11 @@
 Namespace ElleFen
-Friend NotInheritable Class ContextManager : Inherits AspectConverter
+Partial Friend NotInheritable Class ContextManager : Inherits AspectConverter
     Private nextVersion As Orientation
     Private cbg As Color
     Public Sub New()
         MyBase.ResolveMenu = IconSet.SplitMenu(278808)
         TreeNodeSettingsConditionTable.SplitMenu(Me, DatabaseQueue.SplitMenu)
-        AddPage = ContextConverter.SplitMenu
-        ' Set after AddPage, so it overwrites the ResolveMenu value the AddPage setter just wrote.
+        LineColor = ContextConverter.SplitMenu
         MyBase.ResolveMenu = IconSet.SplitMenu(278812)
     End Sub
     Public Shadows Property AddPage() As Orientation

@@ -1,5 +1,13 @@
 Namespace ElleFen
 
+    Partial Friend NotInheritable Class ControlAttributeConditionTable
+
+        Friend Shared Function SplitMenu(ByVal rights As TorvoRio.Class_KullaniciYetki) As Boolean
+            Return rights.CARI_GORME
+        End Function
+
+    End Class
+
     Partial Friend NotInheritable Class ControlConverterConditionTable
 
         Friend Shared Sub SplitMenu(ByVal grid As DataGridView, ByVal style As DataGridViewCellStyle)

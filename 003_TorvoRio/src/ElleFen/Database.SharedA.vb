@@ -26,7 +26,7 @@ Namespace ElleFen
 
     Partial Friend NotInheritable Class DatabaseScope
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal performLayout As Boolean)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal performLayout As Boolean)
             form.ResumeLayout(performLayout)
         End Sub
 

@@ -10,7 +10,7 @@ Namespace ElleFen
 
     Partial Friend NotInheritable Class DeploymentHelper
 
-        Friend Shared Sub SplitMenu(ByVal timer As Timer, ByVal value As Boolean)
+        Friend Shared Sub SplitMenu(ByVal timer As System.Windows.Forms.Timer, ByVal value As Boolean)
             timer.Enabled = value
         End Sub
 

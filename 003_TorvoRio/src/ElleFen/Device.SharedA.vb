@@ -18,7 +18,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class DeviceTypeConditionTable
 
-        Friend Shared Sub SplitMenu(ByVal design As TorvoRio.Class_FormDizayn, ByVal form As Form)
+        Friend Shared Sub SplitMenu(ByVal design As TorvoRio.Class_FormDizayn, ByVal form As System.Windows.Forms.Form)
             design.FORM_ACILIRKEN_AYARLAR(form)
         End Sub
 

@@ -6,7 +6,7 @@ Namespace ElleFen
             control.Visible = value
         End Sub
 
-        Friend Shared Sub ClearContext(ByVal form As Form, ByVal value As Boolean)
+        Friend Shared Sub ClearContext(ByVal form As System.Windows.Forms.Form, ByVal value As Boolean)
             form.Visible = value
         End Sub
 

@@ -24,6 +24,14 @@ Namespace ElleFen
 
     End Class
 
+    Friend NotInheritable Class DomainServiceConditionTable
+
+        Friend Shared Function SplitMenu(ByVal rights As TorvoRio.Class_KullaniciYetki) As Boolean
+            Return rights.CARI_ISLEM
+        End Function
+
+    End Class
+
     Friend NotInheritable Class DomainSettings
 
         Friend Shared Sub SplitMenu(ByVal list As ListControl, ByVal value As String)

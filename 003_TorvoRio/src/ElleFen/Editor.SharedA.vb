@@ -50,7 +50,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class EditorSet
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As Size)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal value As Size)
             form.ClientSize = value
         End Sub
 

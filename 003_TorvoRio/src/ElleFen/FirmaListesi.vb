@@ -9,7 +9,7 @@ Module FirmaListesi
     Public Sub FirmaBilgileriniOku()
         ' The file holds three numeric lines in order: FirmaID, byl, queryList. A missing file is
         ' first created with three zeros.
-        If File.Exists(Application.StartupPath & "\KULLANICI_ADMIN.txt") = False Then VarsayilanFirmaOlustur()
+        If IO.File.Exists(Application.StartupPath & "\KULLANICI_ADMIN.txt") = False Then VarsayilanFirmaOlustur()
         FirmList.Items.Clear()
         Dim p As Object = clsTbl.DosyadanOku(Application.StartupPath & "\KULLANICI_ADMIN.txt", FirmList)
         ' Fewer than three lines, or a non-numeric line, throws here.

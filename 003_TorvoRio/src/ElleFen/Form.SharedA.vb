@@ -5,7 +5,7 @@ Namespace ElleFen
         ' The two entry forms that the cheque and account routines read, and the empty value they
         ' release them with.
         Friend Shared ReadOnly Instance As New FormAccess
-        Friend Shared ReadOnly NoForm As Form = Nothing
+        Friend Shared ReadOnly NoForm As System.Windows.Forms.Form = Nothing
 
         Friend ReadOnly Property CariHareketEkle As TorvoRio.CARI_HAREKET_EKLE
             Get

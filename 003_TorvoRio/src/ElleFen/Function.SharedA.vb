@@ -2,7 +2,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class FunctionCollection
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As Boolean)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal value As Boolean)
             form.MinimizeBox = value
         End Sub
 

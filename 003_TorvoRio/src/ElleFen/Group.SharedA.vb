@@ -10,7 +10,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class GroupService
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As Boolean)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal value As Boolean)
             form.ShowIcon = value
         End Sub
 

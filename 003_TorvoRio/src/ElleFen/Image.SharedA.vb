@@ -30,7 +30,7 @@ Namespace ElleFen
             Return control.Controls
         End Function
 
-        Friend Shared Function ClearContext(ByVal form As Form) As Control.ControlCollection
+        Friend Shared Function ClearContext(ByVal form As System.Windows.Forms.Form) As Control.ControlCollection
             Return form.Controls
         End Function
 

@@ -42,7 +42,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class LineSerializerConditionTable
 
-        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As Boolean)
+        Friend Shared Sub SplitMenu(ByVal form As System.Windows.Forms.Form, ByVal value As Boolean)
             form.KeyPreview = value
         End Sub
 

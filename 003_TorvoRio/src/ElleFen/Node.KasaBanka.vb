@@ -58,4 +58,12 @@ Namespace ElleFen
 
     End Class
 
+    Partial Friend NotInheritable Class NodeTokenConditionTable
+
+        Friend Shared Sub SplitMenu(ByVal form As BANKA_HAREKET_EKLE, ByVal value As System.Drawing.Size)
+            form.Size = value
+        End Sub
+
+    End Class
+
 End Namespace

@@ -18,6 +18,14 @@ Namespace ElleFen
 
     End Class
 
+    Friend NotInheritable Class OptionsEventArgsToolboxLayout
+
+        Friend Shared Function SplitMenu(ByVal rights As TorvoRio.Class_KullaniciYetki) As Boolean
+            Return rights.CARI_TANIMLAR
+        End Function
+
+    End Class
+
     Partial Friend NotInheritable Class OptionsHelper
 
         Friend Shared Function SplitMenu(ByVal form As CARI_HAREKET_EKLE) As DC_COMBO

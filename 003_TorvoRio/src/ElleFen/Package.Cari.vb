@@ -2,6 +2,14 @@ Imports TorvoRio
 
 Namespace ElleFen
 
+    Partial Friend NotInheritable Class PackageEventArgsConditionTable
+
+        Friend Shared Function SplitMenu(ByVal rights As TorvoRio.Class_KullaniciYetki) As Boolean
+            Return rights.CARI_HAREKETLERI_YAZDIR
+        End Function
+
+    End Class
+
     Partial Friend NotInheritable Class PackageScopeConditionTable
 
         Friend Shared Sub SplitMenu(ByVal form As CARI_HAREKETLER, ByVal value As ToolStripMenuItem)

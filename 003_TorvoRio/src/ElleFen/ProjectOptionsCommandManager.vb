@@ -1,8 +1,8 @@
 Namespace ElleFen
 Friend NotInheritable Class ProjectOptionsCommandManager
 
-    Friend Shared Sub SplitMenu(ByRef e As System.Windows.Forms.ImageList)
-        ' Clears only the caller's variable; the ImageList object itself is not disposed here.
+    Friend Shared Sub SplitMenu(ByRef e As ImageList)
+        ' Resets the caller's entry to its empty value.
         e = Nothing
     End Sub
 End Class

@@ -117,6 +117,10 @@ Partial Module SelectionLoader
         designRef4 = 4
         designRef5 = 5
         designRef6 = 6
+        CEK_SENET_DEVIR_ADDED
+        CEK_SENET_DEVIR_POST
+        CEK_SENET_DEVIR_RETURN_ADDED
+        CEK_SENET_DEVIR_RETURN_POST
     End Enum
     Public Enum ActivitySite
         islem_tablo_ekle = 0
@@ -208,7 +212,7 @@ Partial Module SelectionLoader
     End Sub
 
     Public Sub connection_new()
-        If File.Exists(Application.StartupPath & "" & dmw & "" & currentOutput & "") = False Then
+        If IO.File.Exists(Application.StartupPath & "" & dmw & "" & currentOutput & "") = False Then
             Dim dr As MsgBoxResult = MsgBox("", vbCritical, "UYARI")
             DriveTable.SplitMenu(dnu)
             End
@@ -253,14 +257,14 @@ Partial Module SelectionLoader
         dnm = False
         ActionCollection.SplitMenu()
         If (InStr(My.Computer.Info.OSFullName, "", CompareMethod.Text) Or InStr(My.Computer.Info.OSFullName, "", CompareMethod.Text)) <> 0 Then
-            If File.Exists(Application.StartupPath & "") Then
+            If IO.File.Exists(Application.StartupPath & "") Then
                 Dim islem As New Process
                 islem = Process.Start(Application.StartupPath & "", "")
                 AddinStackPartitionSettings.SplitMenu()
-                File.Delete(Application.StartupPath & "")
+                IO.File.Delete(Application.StartupPath & "")
             End If
         Else
-            If File.Exists(Application.StartupPath & "") Then File.Delete(Application.StartupPath & "")
+            If IO.File.Exists(Application.StartupPath & "") Then IO.File.Delete(Application.StartupPath & "")
         End If
     End Sub
 

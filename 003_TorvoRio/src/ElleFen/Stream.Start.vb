@@ -5,7 +5,7 @@ Namespace ElleFen
     Friend NotInheritable Class StreamManager
 
         Friend Shared Function SplitMenu(ByVal form As CEK_SENET_HAREKET_EKLE) As Control
-            Return form.txtVadeTarihi
+            Return form.Label_VadeTarihi
         End Function
 
     End Class

@@ -13,7 +13,7 @@ Namespace ElleFen
     Friend NotInheritable Class ToolboxType
 
         Friend Shared Function SplitMenu(ByVal form As CEK_SENET_HAREKET_EKLE) As Control
-            Return form.txtBelgeNo
+            Return form.Text_EvrakNo
         End Function
 
     End Class

@@ -99,7 +99,7 @@ Partial Public Class ANA
 
         ' The permission check runs before any movement action. A refused user only gets the
         ' warning.
-        If YetkiKontrol(KULLANICI_YETKI) = False Then
+        If YetkiKontrol(ElleFen.SelectionLoader.dof) = False Then
 
             MsgBox(bkz_UyariVer(uyari_5), MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information, bkz_UyariVer(uyari_3))
             Return
@@ -115,7 +115,7 @@ Partial Public Class ANA
 
         If secilen_fatura_id = KAYIT_YOK Or secilen_fatura_id = 0 Then Return
 
-        If YetkiKontrol(KULLANICI_YETKI) = False Then
+        If YetkiKontrol(ElleFen.SelectionLoader.dof) = False Then
 
             MsgBox(bkz_UyariVer(uyari_5), MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information, bkz_UyariVer(uyari_3))
             Return
@@ -130,7 +130,7 @@ Partial Public Class ANA
 
         If secilen_fatura_id = KAYIT_YOK Or secilen_fatura_id = 0 Then Return
 
-        If YetkiKontrol(KULLANICI_YETKI) = False Then
+        If YetkiKontrol(ElleFen.SelectionLoader.dof) = False Then
 
             MsgBox(bkz_UyariVer(uyari_5), MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information, bkz_UyariVer(uyari_3))
             Return
@@ -148,7 +148,7 @@ Partial Public Class ANA
 
         If secilen_fatura_id = KAYIT_YOK Or secilen_fatura_id = 0 Then Return
 
-        If YetkiKontrol(KULLANICI_YETKI) = False Then
+        If YetkiKontrol(ElleFen.SelectionLoader.dof) = False Then
 
             MsgBox(bkz_UyariVer(uyari_5), MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information, bkz_UyariVer(uyari_3))
             Return
@@ -186,12 +186,12 @@ Partial Public Class ANA
         If secilen_hareket_id = KAYIT_YOK Or secilen_hareket_id = 0 Then Return
 
         Dim ds_hareket As DataSet = New DataSet
-        ds_hareket = VeriSetiGetir("" & secilen_hareket_id & "")
+        ds_hareket = ElleFen.SorguDataSet("" & secilen_hareket_id & "")
 
         secili_cek_senet_hareket_id = secilen_hareket_id
 
         Dim ds_durum As DataSet = New DataSet
-        ds_durum = VeriSetiGetir("" & secili_cek_senet_hareket_id & "")
+        ds_durum = ElleFen.SorguDataSet("" & secili_cek_senet_hareket_id & "")
 
         ' With no status row, only a message is shown and no editing form opens.
         If ds_durum.Tables(0).Rows.Count = 0 Then
@@ -245,7 +245,7 @@ Partial Public Class ANA
 
             satirlar = Nothing
             ds_hareket = New DataSet
-            ds_hareket = VeriSetiGetir("" & secilen_hareket_id & "")
+            ds_hareket = ElleFen.SorguDataSet("" & secilen_hareket_id & "")
 
             ' The type is set only when one of these branches matches. If neither outer branch
             ' matches, secili_cek_senet_tipi keeps whatever value it already had, and no label is
@@ -277,18 +277,18 @@ Partial Public Class ANA
             ' This is the default form instance, so the fields filled here are the ones shown by
             ' the later ShowDialog. Setting frm to Nothing only drops the local reference.
             Dim frm As CEK_SENET_HAREKET_EKLE = CEK_SENET_HAREKET_EKLE
-            frm.txtBelgeNo.Text = CStr(ds_hareket.Tables(0).Rows(0).Item(""))
-            frm.txtVadeTarihi.Text = FormatDateTime(CDate(ds_hareket.Tables(0).Rows(0).Item("")), DateFormat.ShortDate)
-            frm.txtAciklama.Text = CStr(ds_hareket.Tables(0).Rows(0).Item(""))
-            frm.txtTutar.Text = CStr(ds_hareket.Tables(0).Rows(0).Item(""))
+            frm.Text_EvrakNo.Text = CStr(ds_hareket.Tables(0).Rows(0).Item(""))
+            frm.Label_VadeTarihi.Text = FormatDateTime(CDate(ds_hareket.Tables(0).Rows(0).Item("")), DateFormat.ShortDate)
+            frm.Text_Aciklama.Text = CStr(ds_hareket.Tables(0).Rows(0).Item(""))
+            frm.Label_Tutar.Text = CStr(ds_hareket.Tables(0).Rows(0).Item(""))
             ' Two decimals, a leading zero, no parentheses for negatives, with digit grouping. For
             ' example, 1234.5 becomes "1,234.50" under an en-US culture.
-            frm.txtTutar.Text = FormatNumber(CEK_SENET_HAREKET_EKLE.txtTutar.Text, 2, TriState.True, TriState.False, TriState.True)
+            frm.Label_Tutar.Text = FormatNumber(CEK_SENET_HAREKET_EKLE.Label_Tutar.Text, 2, TriState.True, TriState.False, TriState.True)
 
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_CEK Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_CEK_DUZENLE)
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_SENET Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_SENET_DUZENLE)
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_CEK Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_CEK_DUZENLE)
-            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_SENET Then frm.lblIslemBilgisi.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_SENET_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_CEK Then frm.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_CEK_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.ALINAN_SENET Then frm.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.ALINAN_SENET_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_CEK Then frm.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_CEK_DUZENLE)
+            If secili_cek_senet_tipi = Cls_CekSenet.Cek_Senet_Hareket_Tipi.VERILEN_SENET Then frm.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.VERILEN_SENET_DUZENLE)
 
             frm = Nothing
 

@@ -1,4 +1,4 @@
-Namespace TorvoRio
+﻿Namespace TorvoRio
 Partial Public Class BANKA_ANA
     Inherits System.Windows.Forms.Form
 
@@ -13,7 +13,7 @@ Partial Public Class BANKA_ANA
     ''' click has no effect. Otherwise the guard on 16 runs and a data set is loaded. The handler
     ''' then either shows a message or assigns the shared bym and byn values and opens a dialog.
     ''' </summary>
-    Private Sub B120_TOOLBAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_TOOLBAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_GenelGelirEkle.Click
         ' The Then branch is empty, so a match here ends the click with no effect and no message.
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(283488) Then
         Else
@@ -37,8 +37,8 @@ Partial Public Class BANKA_ANA
                 ' This runs before the dialog on 25 and takes the same
                 ' ComponentDictionary.SplitMenu.SplitMenu object that is then passed to
                 ' ActivityTable.SplitMenu.
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283532)))
-                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283532)))
+                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If
         End If
     End Sub
@@ -46,7 +46,7 @@ Partial Public Class BANKA_ANA
     ''' Same steps as B120_TOOLBAR_Click. The query on 34 starts from NodeService.SplitMenu(467368)
     ''' instead of 467179, and every IconSet argument differs.
     ''' </summary>
-    Private Sub B120_TOOLBARI_ILISKILENDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_TOOLBARI_ILISKILENDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_CariGelenHavale.Click
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(283536) Then
         Else
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283540))), Nothing, ElleFen.IconSet.SplitMenu(283544) <> 0) Then Exit Sub
@@ -59,8 +59,8 @@ Partial Public Class BANKA_ANA
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283568))), ElleFen.IconSet.SplitMenu(283572)), ElleFen.NodeService.SplitMenu(4257)))
                 ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283576)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283580)))
-                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283580)))
+                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If
         End If
     End Sub
@@ -68,7 +68,7 @@ Partial Public Class BANKA_ANA
     ''' Same steps and query source as B120_TOOLBAR_Click, with only the IconSet constants
     ''' differing. A change to the shared flow has to be repeated in all four handlers.
     ''' </summary>
-    Private Sub B120_TEST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_TEST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_VirmanGiris.Click
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(283584) Then
         Else
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283588))), Nothing, ElleFen.IconSet.SplitMenu(283592) <> 0) Then Exit Sub
@@ -79,15 +79,15 @@ Partial Public Class BANKA_ANA
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283616))), ElleFen.IconSet.SplitMenu(283620)), ElleFen.NodeService.SplitMenu(4257)))
                 ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283624)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283628)))
-                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283628)))
+                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If
         End If
     End Sub
     ''' <summary>
     ''' Same as B120_TEST_Click apart from its IconSet constants.
     ''' </summary>
-    Private Sub B120_TOOLBARDAN_AYIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_TOOLBARDAN_AYIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_VirmanCikis.Click
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(283632) Then
         Else
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283636))), Nothing, ElleFen.IconSet.SplitMenu(283640) <> 0) Then Exit Sub
@@ -98,13 +98,13 @@ Partial Public Class BANKA_ANA
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283664))), ElleFen.IconSet.SplitMenu(283668)), ElleFen.NodeService.SplitMenu(4257)))
                 ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283672)
-                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283676)))
-                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283676)))
+                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If
         End If
     End Sub
 
-    Private Sub B120_PANEL_EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_PANEL_EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_MENU.Click
         ' The horizontal position is the difference of the two ActionConverter values. The
         ' vertical one comes from DriveHelper on the same control. For example, 500 and 120 give x
         ' = 380.
@@ -115,7 +115,7 @@ Partial Public Class BANKA_ANA
     ''' opening a dialog. The tests run in order, and the database is queried only in the last
     ''' branch.
     ''' </summary>
-    Private Sub B120_CIKIS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_CIKIS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGV_BANKA.DoubleClick
         If ElleFen.MenuTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(283680) Then
         ElseIf If(ElleFen.SymbolLayoutToolboxLayout.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(283684) Then
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(467512), ElleFen.IconSet.SplitMenu(283688), ElleFen.FormCollectionPartitionSettings.nextVersion)
@@ -135,23 +135,23 @@ Partial Public Class BANKA_ANA
                 ' before the calls on 98 and 99.
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283720))))
                 ElleFen.ConfigOptions.queryList = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283724))))
-                ElleFen.PartitionScope.SplitMenu(ElleFen.SymbolHelperConditionTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283728)))))
+                ElleFen.PartitionScope.SplitMenu(ElleFen.SymbolHelperConditionTable.SplitMenu(My.Forms.BANKA_HAREKETLER), ElleFen.Selection.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283728)))))
                 ' Both ids are written in the same branch, so neither keeps a value from an
                 ' earlier selection when the dialog on 99 opens.
                 ElleFen.SelectionLoader.dpi.BANKA_SECILEN_BANKA_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283732))))
                 ElleFen.SelectionLoader.dpi.BANKA_HAREKET_SECILEN_BANKA_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.TextFileResolverConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(283736))))
-                ElleFen.AssemblySettings.SplitMenu(ElleFen.ViewManagerConditionTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))
-                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.AssemblySettings.SplitMenu(ElleFen.ViewManagerConditionTable.SplitMenu(My.Forms.BANKA_HAREKETLER))
+                Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKETLER)
             End If
         End If
     End Sub
-    Private Sub DOSYALARI_TOOLBARDAN_AC_Click(sender As Object, e As EventArgs)
+    Private Sub DOSYALARI_TOOLBARDAN_AC_Click(sender As Object, e As EventArgs) Handles MenuButton_HizliAra.Click
         ' The result is kept in sonuc. ClearContext on the next line runs regardless of that
         ' result.
         Dim sonuc As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.AspectEventArgsToolboxLayout.SplitMenu(Me))
         ElleFen.ImageOptions.ClearContext(ElleFen.AspectEventArgsToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_PANELDEN_KALDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_PANELDEN_KALDIR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_Yenile.Click
         ' Both search values and the sort setting are reset here, before the reload on 112, so
         ' that reload runs with them already cleared.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AspectEventArgsToolboxLayout.SplitMenu(Me), ElleFen.ProjectTypePartitionSettings.nextVersion)
@@ -163,25 +163,25 @@ Partial Public Class BANKA_ANA
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.BookmarkEditorConditionTable.SplitMenu(ElleFen.TemplateContextToolboxLayout.SplitMenu(Me)))
         ElleFen.AssemblySettings.SplitMenu(ElleFen.BitmapResolverConditionTable.SplitMenu(Me))
     End Sub
-    Private Sub B120_DOSYALARI_TOOLBARDAN_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_DOSYALARI_TOOLBARDAN_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_DetayliAra.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.RegistryProviderToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_PANELDEN_BUYUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_PANELDEN_BUYUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_Yazdir.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.LineStreamToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_DOSYALARI_PANELDEN_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_DOSYALARI_PANELDEN_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_BankaEkle.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.TemplateTableToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_PANELDEN_KUCULT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_PANELDEN_KUCULT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_Goster.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.XmlFileToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_MENUYE_EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_MENUYE_EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_Sil.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.FileDictionaryToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_PANEL_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_PANEL_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_IslemYap.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.PackageToolboxLayout.SplitMenu(Me))
     End Sub
-    Private Sub B120_LISTE_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B120_LISTE_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton_Rapor.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.AspectLayoutToolboxLayout.SplitMenu(Me))
     End Sub
 #End Region
@@ -192,66 +192,66 @@ Partial Public Class BANKA_ANA
     ''' sender to ReferenceLoader.SplitMenu, and the handlers differ only in their IconSet
     ''' constants.
     ''' </summary>
-    Private Sub BANKA_KARTI_BANKA_SIRALAMA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_BANKA_SIRALAMA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BankaAdıAlfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283740)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283744)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ' This runs on the form only after the reload call has returned.
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_KART_NO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_KART_NO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HesapAdıAlfabetikAZToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283748)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283752)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_BANKA_ADI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_BANKA_ADI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HesapAdıAlfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283756)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283760)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_ANA_FONX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_ANA_FONX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HesapTürüAlfabetikAZToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283764)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283768)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_PARA_BIRIMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_PARA_BIRIMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HesapTürüAlfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283772)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283776)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_KAPALI_PANEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_KAPALI_PANEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖnceEnYüksekBakiyeToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283780)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283784)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_KAPALI_PANEL_SAYFASINDAN_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_KAPALI_PANEL_SAYFASINDAN_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖnceEnDüşükBakiyeToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283788)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283792)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_HESAP_SEC_PANELI_SAKLA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_HESAP_SEC_PANELI_SAKLA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖnceEskiKaydedilenlerToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283796)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283800)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
-    Private Sub BANKA_KARTI_ARAMA_PANELI_SAKLA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BANKA_KARTI_ARAMA_PANELI_SAKLA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖnceYeniKaydedilenlerToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(283804)
         ElleFen.PageServiceConditionTable.SplitMenu(cfp, ElleFen.SolutionTokenToolboxLayout.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(sender, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(283808)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.PluginTypeToolboxLayout.SplitMenu(Me)
     End Sub
 #End Region
 
-    Private Sub AYARLARI_KAYDET_Click(sender As Object, e As EventArgs)
+    Private Sub AYARLARI_KAYDET_Click(sender As Object, e As EventArgs) Handles ListeDizaynToolStripMenuItem.Click
         ' nextVersion is assigned before the dialog on 187 opens, so the dialog call runs with the
         ' new value already stored.
         ElleFen.ConfigOptions.nextVersion = ElleFen.IconSet.SplitMenu(283812)
-        Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
-    Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_BANKA.CellContentClick
 
     End Sub
 
-    Private Sub DataGridView2_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub DataGridView2_MouseDown(sender As Object, e As MouseEventArgs) Handles DGV_BANKA.MouseDown
         ' The menu opens only when the event matches the IconSet value. Its position is built from
         ' two values read from the same event.
         If ElleFen.AspectConditionTable.SplitMenu(e) = ElleFen.IconSet.SplitMenu(283816) Then ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.AspectTypeToolboxLayout.SplitMenu(Me), ElleFen.TextFileResolverConditionTable.SplitMenu(Me), New Point(ElleFen.OutlineServiceConditionTable.SplitMenu(e), ElleFen.IconEditorConditionTable.SplitMenu(e)))

@@ -1,4 +1,4 @@
-Imports System.ComponentModel
+﻿Imports System.ComponentModel
 Imports FastReport
 Imports FastReport.Data
 Imports System.Drawing.Text
@@ -13,7 +13,7 @@ Namespace TorvoRio
     Partial Public Class BANKA_ANA
         Inherits Form
 
-        Private Sub SAG_TU_ISLEMLERI(sender As Object, e As MouseEventArgs)
+        Private Sub SAG_TU_ISLEMLERI(sender As Object, e As MouseEventArgs) Handles DGV_BANKA.MouseUp
             Dim HangiButon = e.Button
             If HangiButon = MouseButtons.Middle Then
                 Exit Sub
@@ -21,15 +21,15 @@ Namespace TorvoRio
             If HangiButon = Windows.Forms.MouseButtons.Right Then
                 ' MousePosition gives screen coordinates, matching Show(x, y) with no owner
                 ' control, so the menu opens at the cursor.
-                ContextMenuStrip1.Show(MousePosition.X, MousePosition.Y)
+                ContextMenuStrip2.Show(MousePosition.X, MousePosition.Y)
             End If
         End Sub
 
-        Private Sub BİLEŞİM(sender As Object, e As DataGridViewColumnEventArgs)
+        Private Sub BİLEŞİM(sender As Object, e As DataGridViewColumnEventArgs) Handles DGV_BANKA.ColumnWidthChanged
             ' Header clicks recalculate only while BANKA_ANA_GUNCELLE_IZIN is True; otherwise they
             ' are ignored.
             If BANKA_ANA_GUNCELLE_IZIN = True Then
-                DILIM_MALIYET(doz, DataGridView1)
+                ElleFen.SelectionLoader.doz.BANKA_KARTLAR_LISTESI_DIZAYN_GUNCELLE(DGV_BANKA)
             End If
         End Sub
 
@@ -45,15 +45,15 @@ Namespace TorvoRio
         End Sub
 
 
-        Private Sub LIST_SELECT1_TIKLANDI(sender As Object, e As EventArgs)
-            dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = Class_Query.BANKA_KARTI_SIRALAMA.KOD_ALFABETIK
-            kodsiras(cfp, CType(Me, Object), LIST_SELECT(LIST_SELECT1, LIST_VIEW1))
+        Private Sub LIST_SELECT1_TIKLANDI(sender As Object, e As EventArgs) Handles SıfırlaToolStripMenuItem.Click
+            ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = Class_Query.BANKA_KARTI_SIRALAMA.ALFABETIK_A_Z
+            kodsiras(cfp, CType(Me, Object), LIST_SELECT(SıfırlaToolStripMenuItem, MenuButton_Sirala))
             SECILI_ORDER_BY_LIST(CType(Me, Object))
         End Sub
 
-        Private Sub LIST_SELECT2_TIKLANDI(sender As Object, e As EventArgs)
-            dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = Class_Query.BANKA_KARTI_SIRALAMA.ADI_ALFABETIK
-            kodsiras(cfp, CType(Me, Object), LIST_SELECT(LIST_SELECT2, LIST_VIEW1))
+        Private Sub LIST_SELECT2_TIKLANDI(sender As Object, e As EventArgs) Handles BankaAdıAlfabetikAZToolStripMenuItem.Click
+            ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = Class_Query.BANKA_KARTI_SIRALAMA.BANKA_ADI_ALFABETIK_A_Z
+            kodsiras(cfp, CType(Me, Object), LIST_SELECT(BankaAdıAlfabetikAZToolStripMenuItem, MenuButton_Sirala))
             SECILI_ORDER_BY_LIST(CType(Me, Object))
         End Sub
     End Class

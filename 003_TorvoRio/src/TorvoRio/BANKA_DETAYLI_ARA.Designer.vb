@@ -164,7 +164,7 @@ Partial Class BANKA_DETAYLI_ARA
         Me.Combo_Filtre.FormattingEnabled = True
         Me.Combo_Filtre.Items.AddRange(New Object() {"", "BAŞLAYAN", "İÇEREN", "BİTEN"})
         Me.Combo_Filtre.KeyEnter = True
-        Me.Combo_Filtre.Kilit = False
+        Me.Combo_Filtre.Kilitli = False
         Me.Combo_Filtre.Location = New System.Drawing.Point(138, 34)
         Me.Combo_Filtre.Name = "Combo_Filtre"
         Me.Combo_Filtre.Size = New System.Drawing.Size(279, 29)
@@ -219,7 +219,7 @@ Partial Class BANKA_DETAYLI_ARA
         Me.Combo_Durum.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Combo_Durum.FormattingEnabled = True
         Me.Combo_Durum.KeyEnter = True
-        Me.Combo_Durum.Kilit = False
+        Me.Combo_Durum.Kilitli = False
         Me.Combo_Durum.Location = New System.Drawing.Point(137, 152)
         Me.Combo_Durum.Name = "Combo_Durum"
         Me.Combo_Durum.Size = New System.Drawing.Size(280, 29)
@@ -268,7 +268,7 @@ Partial Class BANKA_DETAYLI_ARA
         Me.Combo_HesapTuru.FormattingEnabled = True
         Me.Combo_HesapTuru.Items.AddRange(New Object() {"", "VADESİZ", "VADELİ", "KREDİ"})
         Me.Combo_HesapTuru.KeyEnter = True
-        Me.Combo_HesapTuru.Kilit = False
+        Me.Combo_HesapTuru.Kilitli = False
         Me.Combo_HesapTuru.Location = New System.Drawing.Point(137, 113)
         Me.Combo_HesapTuru.Name = "Combo_HesapTuru"
         Me.Combo_HesapTuru.Size = New System.Drawing.Size(279, 29)

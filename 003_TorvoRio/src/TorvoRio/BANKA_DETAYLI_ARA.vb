@@ -15,10 +15,10 @@ Public Class BANKA_DETAYLI_ARA
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.F10 Then Button_Ara.PerformClick()
     End Sub
     Private Sub BANKA_DETAYLI_ARA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Call FORM_AYARLA(Me, True)
+        Call ElleFen.SelectionLoader.FormEfekt(Me, True)
 
         Dim AY As DataSet = New DataSet
-        AY = VERI_GETIR("BANKA_ARAMA_LISTELERI")
+        AY = ElleFen.SorguDataSet("BANKA_ARAMA_LISTELERI")
 
         ' Replaces the designer's type list with Tables(0); the leading blank keeps index 0 valid
         ' even when the table has no rows.
@@ -51,21 +51,21 @@ Public Class BANKA_DETAYLI_ARA
         If Combo_Filtre.Text = Combo_Filtre.Items(2) Then Filtre = "IC"
         If Combo_Filtre.Text = Combo_Filtre.Items(3) Then Filtre = "BT"
 
-        Call IMLEC_BEKLE(Me, True)
+        Call ElleFen.SelectionLoader.FormKilitle(Me, True)
 
         Dim Sonuc As DataSet = New DataSet
-        Sonuc = BANKA_ARA(BAGLANTI, Text_Kodu.Text, Text_BankaAdi.Text, Combo_HesapTuru.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IBANNo.Text, Filtre, Durum)
+        Sonuc = BANKA_ARA(ElleFen.Baglanti.SqlCon, Text_Kodu.Text, Text_BankaAdi.Text, Combo_HesapTuru.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IBANNo.Text, Filtre, Durum)
 
         Select Case ARAMA_SEKLI
             Case ARAMA_SEKILLERI.Liste
-                LISTEYI_DOLDUR(My.Forms.BANKA_ARAMA, Sonuc)
+                My.Forms.BANKA_ANA.BANKA_SORGU_LISTESI_YUKLE(Sonuc)
             Case ARAMA_SEKILLERI.Detay
-                DETAYI_DOLDUR(My.Forms.BANKA_ARAMA, Sonuc)
+                DETAYI_DOLDUR(My.Forms.BANKA_ANA, Sonuc)
             ' With Yok the results are not shown anywhere.
             Case ARAMA_SEKILLERI.Yok
         End Select
 
-        Call IMLEC_BEKLE(My.Forms.BANKA_ARAMA, False)
+        Call ElleFen.SelectionLoader.FormKilitle(My.Forms.BANKA_ANA, False)
         ' Hidden, not closed, so the entered criteria remain for the next search.
         Me.Visible = False
     End Sub

@@ -24,7 +24,7 @@ Public Class BANKA_GOSTER
     End Sub
 
     Private Sub BANKA_GOSTER_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        FORM_AYARLA(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
         ' Starts as True so the duplicate-code check runs on save unless the code text matches
         ' SATIRID.
         BANKA_SORGULAT = True
@@ -48,7 +48,7 @@ Public Class BANKA_GOSTER
             Dim DS As New DataSet
             Do
                 ' Single quotes are doubled so the value stays inside a quoted SQL literal.
-                DS = SORGU_CALISTIR("" & Replace(SECILIKAYIT, "'", "''") & "")
+                DS = ElleFen.SorguDataSet("" & Replace(SECILIKAYIT, "'", "''") & "")
             Loop Until DS.Tables(0).Rows.Count <> 0
             ' CInt needs the first cell of the selected row to hold a number.
             T_Banka.BANKA_KART_BILGILERI_GOSTER(CInt(SECILIKAYIT), True, False)
@@ -63,7 +63,7 @@ Public Class BANKA_GOSTER
             SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.SelectedCells(0).Value)
             Dim DS As New DataSet
             Do
-                DS = SORGU_CALISTIR("" & Replace(SECILIKAYIT, "'", "''") & "")
+                DS = ElleFen.SorguDataSet("" & Replace(SECILIKAYIT, "'", "''") & "")
             Loop Until DS.Tables(0).Rows.Count <> 0
             T_Banka.BANKA_KART_BILGILERI_GOSTER(CInt(SECILIKAYIT), True, False)
         End If
@@ -82,7 +82,7 @@ Public Class BANKA_GOSTER
         Else
             If BANKA_SORGULAT Then
                 DS = New DataSet
-                DS = SORGU_CALISTIR("" & Replace(Text_Kodu.Text, "'", "''") & "")
+                DS = ElleFen.SorguDataSet("" & Replace(Text_Kodu.Text, "'", "''") & "")
                 If DS.Tables(0).Rows.Count <> 0 Then
                     MsgBox("", MsgBoxStyle.Exclamation, "")
                     Text_Kodu.Focus()
@@ -92,15 +92,19 @@ Public Class BANKA_GOSTER
             End If
             ' The old record is read and logged before KAYDET, so the log holds the values from
             ' before the change.
-            ISLEM_BILGI = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
+            ISLEM_BILGI = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
             Try
                 ESKI_KAYIT = ElleFen.SelectionLoader.SonNumaraGetir(CInt(SECILIKAYIT), "", "")
-                ElleFen.SelectionLoader.IslemKaydet("", "", Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle, ISLEM_TURU.KAYDET, ESKI_KAYIT, Nothing, KULLANICI_ADI)
+                ElleFen.SelectionLoader.IslemKaydet("", "", Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle, ISLEM_TURU.KAYDET, ESKI_KAYIT, Nothing, KULLANICI_ADI_SOYADI)
                 ' DURUM starts at 0, so the record is saved as passive unless Aktif is checked;
                 ' CBool(1) gives True.
                 If Option_Aktif.Checked Then DURUM = 1
                 If Option_Pasif.Checked Then DURUM = 0
-                ElleFen.SelectionLoader.dok.BANKA_KARTI_GUNCELLE(CInt(SECILIKAYIT), "", Text_Kodu.Text, Text_BankaAdi.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IbanNo.Text, Combo_HesapTuru.Text, Text_Sube.Text, Text_Telefon.Text, Text_Adres.Text, "", CBool(DURUM))
+                If KART_ACILIS_TIPI = KART_ACILIS_TURU.YENI_KAYIT Then
+                    ElleFen.SelectionLoader.dok.BANKA_KARTI_EKLE(Text_Kodu.Text, Text_BankaAdi.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IbanNo.Text, Combo_HesapTuru.Text, Text_Sube.Text, Text_Telefon.Text, Text_Adres.Text, "", CBool(DURUM))
+                Else
+                    ElleFen.SelectionLoader.dok.BANKA_KARTI_GUNCELLE(CInt(SECILIKAYIT), "", Text_Kodu.Text, Text_BankaAdi.Text, Text_HesapAdi.Text, Text_HesapNo.Text, Text_IbanNo.Text, Combo_HesapTuru.Text, Text_Sube.Text, Text_Telefon.Text, Text_Adres.Text, "", CBool(DURUM))
+                End If
             Catch ex As Exception
                 Exit Sub
             End Try

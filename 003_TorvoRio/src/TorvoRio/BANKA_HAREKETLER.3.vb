@@ -890,16 +890,16 @@ Partial Class BANKA_HAREKETLER
         ' ResolveMenu.
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.ConditionStackConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
 
-        ElleFen.ConditionStackConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(106532))
+        ElleFen.ConditionStackConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(106532))
 
-        ElleFen.ConditionStackConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.ConditionStackConditionTable.SplitMenu(Me).Caption = ""
 
         ElleFen.ConnectionToken.SplitMenu(ElleFen.ConditionStackConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(106536))
 
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.ConditionStackConditionTable.SplitMenu(Me),
         ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(106540)))
 
-        ElleFen.ConditionStackConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.ConditionStackConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
 
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.ConditionStackConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(106544), ElleFen.IconSet.SplitMenu(106548)))
 
@@ -912,7 +912,7 @@ Partial Class BANKA_HAREKETLER
 
         ElleFen.ConditionStackConditionTable.SplitMenu(Me).AddPage = ElleFen.IconSet.SplitMenu(106556)
 
-        ElleFen.ConditionStackConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.ConditionStackConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
 
         ElleFen.FileConverter.SplitMenu(ElleFen.ConditionStackConditionTable.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(106560), ElleFen.IconSet.SplitMenu(106564)))
 
@@ -957,16 +957,16 @@ Partial Class BANKA_HAREKETLER
 
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.FormInvokerConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
 
-        ElleFen.FormInvokerConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(106644))
+        ElleFen.FormInvokerConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(106644))
 
-        ElleFen.FormInvokerConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.FormInvokerConditionTable.SplitMenu(Me).Caption = ""
 
         ElleFen.ConnectionToken.SplitMenu(ElleFen.FormInvokerConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(106648))
 
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.FormInvokerConditionTable.SplitMenu(Me),
         ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(106652)))
 
-        ElleFen.FormInvokerConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.FormInvokerConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
 
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.FormInvokerConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(106656), ElleFen.IconSet.SplitMenu(106660)))
 
@@ -979,7 +979,7 @@ Partial Class BANKA_HAREKETLER
 
         ElleFen.FormInvokerConditionTable.SplitMenu(Me).AddPage = ElleFen.IconSet.SplitMenu(106668)
 
-        ElleFen.FormInvokerConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.FormInvokerConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
 
         ElleFen.FileConverter.SplitMenu(ElleFen.FormInvokerConditionTable.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(106672), ElleFen.IconSet.SplitMenu(106676)))
 
@@ -1044,16 +1044,16 @@ Partial Class BANKA_HAREKETLER
 
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.ComponentConverterConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
 
-        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(106792))
+        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(106792))
 
-        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).Caption = ""
 
         ElleFen.ConnectionToken.SplitMenu(ElleFen.ComponentConverterConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(106796))
 
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.ComponentConverterConditionTable.SplitMenu(Me),
         ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(106800)))
 
-        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
 
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.ComponentConverterConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(106804), ElleFen.IconSet.SplitMenu(106808)))
 
@@ -1064,7 +1064,7 @@ Partial Class BANKA_HAREKETLER
 
         ElleFen.ComponentConverterConditionTable.SplitMenu(Me).AddPage = ElleFen.IconSet.SplitMenu(106816)
 
-        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.ComponentConverterConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
 
         ElleFen.FileConverter.SplitMenu(ElleFen.ComponentConverterConditionTable.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(106820), ElleFen.IconSet.SplitMenu(106824)))
 

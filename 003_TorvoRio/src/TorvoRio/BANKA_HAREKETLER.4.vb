@@ -1,4 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
+﻿Imports FirebirdSql.Data.FirebirdClient
 Imports FastReport
 Imports FastReport.Data
 Imports System.Data
@@ -9,7 +9,7 @@ Partial Public Class BANKA_HAREKETLER
 
     'Bileşen Tasarımcısı tarafından gerekli
 
-    Private Sub DeployDialog(e As Object, m As EventArgs)
+    Private Sub DeployDialog(e As Object, m As EventArgs) Handles ÖnceEnEskiKaydedilenToolStripMenuItem.Click
         ' The sort value is stored before the call below and before ClearContext, so both see the
         ' new order. Swapping the steps would leave them working with the previous order.
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_HAREKET_SECILEN_SIRALAMA = CType(ElleFen.IconSet.SplitMenu(109224), Class_Query.BANKA_HAREKETLER_SIRALAMA)
@@ -23,19 +23,19 @@ Partial Public Class BANKA_HAREKETLER
     ''' Same steps as DeployDialog, with different constants for the sort value and the call
     ''' argument.
     ''' </summary>
-    Private Sub CloneView(e As Object, m As EventArgs)
+    Private Sub CloneView(e As Object, m As EventArgs) Handles ÖnceEnYeniKaydedilenlerToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.BANKA___BANKA_HAREKET_SECILEN_SIRALAMA = CType(ElleFen.IconSet.SplitMenu(109232), Class_Query.BANKA_HAREKETLER_SIRALAMA)
         ElleFen.PageServiceConditionTable.SplitMenu(gt, ElleFen.TreeNodeDictionaryConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(109236)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
 
-    Private Sub RemoveXmlFile(e As Object, m As EventArgs)
+    Private Sub RemoveXmlFile(e As Object, m As EventArgs) Handles BTN_MENU.Click
         ' The X coordinate is the difference of two values taken from the form, so the control is
         ' placed relative to another control, not at a fixed position.
         ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.ClientSetConditionTable.SplitMenu(Me), ElleFen.AssemblySetConditionTable.SplitMenu(Me), New Point(ElleFen.ActionConverter.SplitMenu(ElleFen.AssemblySetConditionTable.SplitMenu(Me)) - ElleFen.ActionConverter.SplitMenu(ElleFen.ClientSetConditionTable.SplitMenu(Me)), ElleFen.DriveHelper.SplitMenu(ElleFen.AssemblySetConditionTable.SplitMenu(Me))))
     End Sub
 
-    Private Sub OpenToolbar(e As Object, m As EventArgs)
+    Private Sub OpenToolbar(e As Object, m As EventArgs) Handles BTN_EKLE.Click
         ' The Boolean is mapped to 1 or 0 before it is compared with a number, so the message
         ' branch can only run when that constant is 1 or 0; any other value always takes the Else
         ' branch.
@@ -59,7 +59,7 @@ Partial Public Class BANKA_HAREKETLER
     ''' This handler and the six below differ only in their constants and, for ClearActivator, the
     ''' query text. A change to the check or to the chooser steps must be repeated in each of them.
     ''' </summary>
-    Private Sub IncreaseEmulator(e As Object, m As EventArgs)
+    Private Sub IncreaseEmulator(e As Object, m As EventArgs) Handles MenuButton_GenelGelirEkle.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' The DataSet is built from queryList, so its result depends on what queryList held when
         ' the menu entry was clicked.
@@ -78,14 +78,14 @@ Partial Public Class BANKA_HAREKETLER
             ' outside Banka_Hareket_Tipi is stored as it is.
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109284), Cls_BankaHareket.Banka_Hareket_Tipi)
             ' The record identifier is set before the dialog opens, just like bym and byn.
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109288), Class_KayitGoster.ISLEM_BILGI_ID)))
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109288), Class_KayitGoster.ISLEM_BILGI_ID)))
             ' ActivityTable.SplitMenu runs last and the handler waits on it, so every value set
             ' above is already in place.
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub OpenStream(e As Object, m As EventArgs)
+    Private Sub OpenStream(e As Object, m As EventArgs) Handles MenuButton_GenelGiderEkle.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         dr = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(209200), ElleFen.DeviceResolver.SplitMenu(ElleFen.ConfigOptions.queryList), ElleFen.NodeService.SplitMenu(2067)))
         If If(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109292)))) = ElleFen.IconSet.SplitMenu(109296), 1, 0) = ElleFen.IconSet.SplitMenu(109300) Then
@@ -93,12 +93,12 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109308))), ElleFen.IconSet.SplitMenu(109312)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109316), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109320), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109320), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub DisableCommand(e As Object, m As EventArgs)
+    Private Sub DisableCommand(e As Object, m As EventArgs) Handles MenuButton_KasaBankayaYatirilan.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         dr = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(209200), ElleFen.DeviceResolver.SplitMenu(ElleFen.ConfigOptions.queryList), ElleFen.NodeService.SplitMenu(2067)))
         If If(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109324)))) = ElleFen.IconSet.SplitMenu(109328), 1, 0) = ElleFen.IconSet.SplitMenu(109332) Then
@@ -106,12 +106,12 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109340))), ElleFen.IconSet.SplitMenu(109344)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109348), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109352), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109352), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub ClearActivator(e As Object, m As EventArgs)
+    Private Sub ClearActivator(e As Object, m As EventArgs) Handles MenuButton_KasaBankadanCekilen.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' This query text differs from the one used by the six sibling handlers, so this handler
         ' must not be merged with them without keeping its own query.
@@ -121,12 +121,12 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109372))), ElleFen.IconSet.SplitMenu(109376)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109380), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109384), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109384), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub JoinMenu(e As Object, m As EventArgs)
+    Private Sub JoinMenu(e As Object, m As EventArgs) Handles MenuButton_CariGelenHavale.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         dr = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(209200), ElleFen.DeviceResolver.SplitMenu(ElleFen.ConfigOptions.queryList), ElleFen.NodeService.SplitMenu(2067)))
         If If(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109388)))) = ElleFen.IconSet.SplitMenu(109392), 1, 0) = ElleFen.IconSet.SplitMenu(109396) Then
@@ -134,12 +134,12 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109404))), ElleFen.IconSet.SplitMenu(109408)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109412), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109416), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109416), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub ListRegistry(e As Object, m As EventArgs)
+    Private Sub ListRegistry(e As Object, m As EventArgs) Handles MenuButton_CariGonderilenHavale.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         dr = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(209200), ElleFen.DeviceResolver.SplitMenu(ElleFen.ConfigOptions.queryList), ElleFen.NodeService.SplitMenu(2067)))
         If If(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109420)))) = ElleFen.IconSet.SplitMenu(109424), 1, 0) = ElleFen.IconSet.SplitMenu(109428) Then
@@ -147,12 +147,12 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109436))), ElleFen.IconSet.SplitMenu(109440)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109444), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109448), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109448), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub BuildWindow(e As Object, m As EventArgs)
+    Private Sub BuildWindow(e As Object, m As EventArgs) Handles MenuButton_VirmanGiris.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         dr = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(209200), ElleFen.DeviceResolver.SplitMenu(ElleFen.ConfigOptions.queryList), ElleFen.NodeService.SplitMenu(2067)))
         If If(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109452)))) = ElleFen.IconSet.SplitMenu(109456), 1, 0) = ElleFen.IconSet.SplitMenu(109460) Then
@@ -160,12 +160,12 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109468))), ElleFen.IconSet.SplitMenu(109472)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109476), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109480), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109480), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 
-    Private Sub ViewIcon(e As Object, m As EventArgs)
+    Private Sub ViewIcon(e As Object, m As EventArgs) Handles MenuButton_VirmanCikis.Click
         Dim dr As DataSet = ElleFen.SymbolScope.SplitMenu()
         dr = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(209200), ElleFen.DeviceResolver.SplitMenu(ElleFen.ConfigOptions.queryList), ElleFen.NodeService.SplitMenu(2067)))
         If If(ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109484)))) = ElleFen.IconSet.SplitMenu(109488), 1, 0) = ElleFen.IconSet.SplitMenu(109492) Then
@@ -173,8 +173,8 @@ Partial Public Class BANKA_HAREKETLER
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109500))), ElleFen.IconSet.SplitMenu(109504)), ElleFen.NodeService.SplitMenu(4257)))
             ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109508), Cls_BankaHareket.Banka_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109512), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109512), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
     End Sub
 

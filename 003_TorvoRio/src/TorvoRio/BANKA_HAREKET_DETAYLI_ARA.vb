@@ -100,7 +100,7 @@ Public Class BANKA_HAREKET_DETAYLI_ARA
         Dim NEW_SIRALAMA As String = Fonk_Secili_Rapor_Siralama(Combo_Filtre)
 
         If Fonk_TIKLI_MI(Check_TarihEkle) = E_Var.Var Then
-            STR_SQL_F5 = STR_SQL_F5 & STR_AND + STR_TARIH + TARIH1 & " and " & " '" & TARIH2 & "' "
+            STR_SQL_F5 = STR_SQL_F5 & STR_AND + STR_TARIH + TARIH1 & "' and " & " '" & TARIH2 & "' "
         End If
 
         Dim _Degisken As New Class_Banka_Hareketleri

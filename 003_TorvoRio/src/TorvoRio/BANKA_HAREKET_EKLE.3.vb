@@ -1,4 +1,4 @@
-Namespace TorvoRio
+﻿Namespace TorvoRio
 Partial Public Class BANKA_HAREKET_EKLE
     Inherits System.Windows.Forms.Form
 
@@ -9,7 +9,7 @@ Partial Public Class BANKA_HAREKET_EKLE
     ''' matches one looked-up value, it fills four lists from stored data. Every size and on/off
     ''' flag here is read from IconSet.SplitMenu by key, so the stored values decide the layout.
     ''' </summary>
-    Private Sub SplitMenu(e As Object, m As EventArgs)
+    Private Sub SplitMenu(e As Object, m As EventArgs) Handles MyBase.Load
         ' Applied to the form before the per-kind layout, so this flag holds for every movement
         ' kind, including one that matches no case.
         Global.ElleFen.SelectionLoader.FormEfekt(Me, Global.ElleFen.IconSet.SplitMenu(113648) <> 0)
@@ -193,7 +193,7 @@ Partial Public Class BANKA_HAREKET_EKLE
     ''' Resets one window option by passing FormResolverConditionTable a flag that is True only when
     ''' the looked-up number is nonzero.
     ''' </summary>
-    Private Sub ClearContext(e As Object, m As EventArgs)
+    Private Sub ClearContext(e As Object, m As EventArgs) Handles Button_Vazgec.Click
         Global.ElleFen.FormResolverConditionTable.SplitMenu(Me, Global.ElleFen.IconSet.SplitMenu(114092) <> 0)
     End Sub
 

@@ -1,4 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
+﻿Imports FirebirdSql.Data.FirebirdClient
 Imports ElleFen
 
 Namespace TorvoRio
@@ -10,11 +10,11 @@ Partial Public Class BANKA_HAREKET_EKLE
     ''' Saves the bank transaction entered on the form. Its signature is an event handler's, but
     ''' neither parameter is read. ConfigOptions.byo selects one of two branches and
     ''' ConfigOptions.byn selects the transaction type. Each type checks its own controls and then
-    ''' makes one call on iw. On any failed check a message is shown, ActivitySerializer.SplitMenu
-    ''' is called with the rejected control, and Exit Sub runs before any call on iw. A rejected
+    ''' makes one call on HRK. On any failed check a message is shown, ActivitySerializer.SplitMenu
+    ''' is called with the rejected control, and Exit Sub runs before any call on HRK. A rejected
     ''' entry therefore writes nothing and skips the confirmation and reset at the end.
     ''' </summary>
-    Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs) Handles Button_Kaydet.Click
         ' Every check and every iw call is inside this Try. An exception from any of them lands in
         ' the Catch, and the confirmation below is not shown.
         Try
@@ -59,7 +59,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Exit Sub
                         End If
                         ' This line is reached only when every check in this case has passed.
-                        iw.SplitMenu()
+                        HRK.SplitMenu()
 
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Genel_Gider
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114136) <> 0) = IconSet.SplitMenu(114140) Then
@@ -78,7 +78,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.ClearContext()
+                        HRK.ClearContext()
 
                     ' Bankaya_Yatirilan and Bankadan_Cekilen use the control from DomainSet as
                     ' their second control, with its own message.
@@ -106,7 +106,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.BuildActivator()
+                        HRK.BuildActivator()
 
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114220) <> 0) = IconSet.SplitMenu(114224) Then
@@ -130,7 +130,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.DisableSolution()
+                        HRK.DisableSolution()
 
                     ' Gelen_Havale and Gonderilen_Havale use the control from ClientAttribute as
                     ' their second control.
@@ -156,7 +156,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.AddPage()
+                        HRK.AddPage()
 
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Gonderilen_Havale
 
@@ -181,7 +181,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.ResolveMenu()
+                        HRK.ResolveMenu()
 
                     ' Both virman types use the control from GroupSite as their second control.
                     ' That check reuses the MethodList check's message, so both failures show the
@@ -218,7 +218,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.SplitMemory()
+                        HRK.SplitMemory()
                     ' Same checks as Banka_Virman_Giris, including the MenuSite comparison; only
                     ' the iw call differs.
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Banka_virman_Cikis
@@ -248,7 +248,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim dd As Boolean = ActivitySerializer.SplitMenu(MenuItemManager.SplitMenu(Me))
                             Exit Sub
                         End If
-                        iw.DisposeOptions()
+                        HRK.DisposeOptions()
                 End Select
             ElseIf ConfigOptions.byo = IconSet.SplitMenu(114476) Then
                 ' The checks in this branch mirror the first branch except in two places. The
@@ -288,7 +288,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         Else
                             ' The Genel types pass a single value, read exactly as in the check
                             ' above.
-                            iw.SplitMenu(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114536))), IconSet.SplitMenu(114540)), NodeService.SplitMenu(61559))))
+                            HRK.SplitMenu(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114536))), IconSet.SplitMenu(114540)), NodeService.SplitMenu(61559))))
                         End If
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Genel_Gider
 
@@ -315,7 +315,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114588))), IconSet.SplitMenu(114592)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114596), FormCollectionPartitionSettings.nextVersion)
                         Else
-                            iw.ClearContext(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114600))), IconSet.SplitMenu(114604)), NodeService.SplitMenu(61559))))
+                            HRK.ClearContext(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114600))), IconSet.SplitMenu(114604)), NodeService.SplitMenu(61559))))
                         End If
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Bankaya_Yatirilan
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114608) <> 0) = IconSet.SplitMenu(114612) Then
@@ -348,7 +348,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         Else
                             ' The second argument goes through the same chain but ends in
                             ' NodeService.SplitMenu(61268) instead of 61559.
-                            iw.JoinToolbox(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114676))), IconSet.SplitMenu(114680)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114684))), IconSet.SplitMenu(114688)), NodeService.SplitMenu(61268))))
+                            HRK.JoinToolbox(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114676))), IconSet.SplitMenu(114680)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114684))), IconSet.SplitMenu(114688)), NodeService.SplitMenu(61268))))
                         End If
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114692) <> 0) = IconSet.SplitMenu(114696) Then
@@ -379,7 +379,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         Else
                             ' The argument pair is built the same way as for Bankaya_Yatirilan:
                             ' 61559 for the first value and 61268 for the second.
-                            iw.CleanClient(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114760))), IconSet.SplitMenu(114764)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114768))), IconSet.SplitMenu(114772)), NodeService.SplitMenu(61268))))
+                            HRK.CleanClient(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114760))), IconSet.SplitMenu(114764)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114768))), IconSet.SplitMenu(114772)), NodeService.SplitMenu(61268))))
                         End If
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Gelen_Havale
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114776) <> 0) = IconSet.SplitMenu(114780) Then
@@ -412,7 +412,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         Else
                             ' For the havale types the second argument ends in
                             ' NodeService.SplitMenu(62254).
-                            iw.ShowDialog(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114844))), IconSet.SplitMenu(114848)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114852))), IconSet.SplitMenu(114856)), NodeService.SplitMenu(62254))))
+                            HRK.ShowDialog(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114844))), IconSet.SplitMenu(114848)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114852))), IconSet.SplitMenu(114856)), NodeService.SplitMenu(62254))))
                         End If
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Gonderilen_Havale
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114860) <> 0) = IconSet.SplitMenu(114864) Then
@@ -442,7 +442,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114924), FormCollectionPartitionSettings.nextVersion)
                         Else
                             ' Same argument pair as Gelen_Havale: 61559 and 62254.
-                            iw.ExtractCommand(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114928))), IconSet.SplitMenu(114932)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114936))), IconSet.SplitMenu(114940)), NodeService.SplitMenu(62254))))
+                            HRK.ExtractCommand(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114928))), IconSet.SplitMenu(114932)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114936))), IconSet.SplitMenu(114940)), NodeService.SplitMenu(62254))))
                         End If
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Banka_Virman_Giris
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114944) <> 0) = IconSet.SplitMenu(114948) Then
@@ -481,7 +481,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                             ' Both arguments end in NodeService.SplitMenu(61559). They differ only
                             ' in the IconSet.SplitMenu values passed to DirectoryContext and
                             ' PartitionInvoker.
-                            iw.SaveSymbol(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115020))), IconSet.SplitMenu(115024)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115028))), IconSet.SplitMenu(115032)), NodeService.SplitMenu(61559))))
+                            HRK.SaveSymbol(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115020))), IconSet.SplitMenu(115024)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115028))), IconSet.SplitMenu(115032)), NodeService.SplitMenu(61559))))
                         End If
 
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Banka_virman_Cikis
@@ -519,7 +519,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         Else
                             ' Built like the Banka_Virman_Giris pair, with both values ending in
                             ' 61559.
-                            iw.AddToolbar(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115112))), IconSet.SplitMenu(115116)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115120))), IconSet.SplitMenu(115124)), NodeService.SplitMenu(61559))))
+                            HRK.AddToolbar(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115112))), IconSet.SplitMenu(115116)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115120))), IconSet.SplitMenu(115124)), NodeService.SplitMenu(61559))))
                         End If
                 End Select
             End If
@@ -534,7 +534,7 @@ Partial Public Class BANKA_HAREKET_EKLE
         ' This runs only once the Try has finished without an exception. It passes iw and the
         ' transaction type ConfigOptions.byn on together.
         If PcitureContext.SplitMenu(MenuOptionsConditionTable.SplitMenu(Me)) Then
-            OutlineInfoConditionTable.SplitMenu(iw, IconSet.SplitMenu(115128), ConfigOptions.byn)
+            OutlineInfoConditionTable.SplitMenu(HRK, IconSet.SplitMenu(115128), ConfigOptions.byn)
         End If
         ' Shown for both branches and every type once the Try has finished.
         Dim Mesaj As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(115132), FormCollectionPartitionSettings.nextVersion)
@@ -576,11 +576,11 @@ Partial Public Class BANKA_HAREKET_EKLE
             ' This If and the next are independent, not ElseIf. Each compares ConfigOptions.byq
             ' with its own value and makes its own AssemblySettings.SplitMenu call.
             If ConfigOptions.byq = IconSet.SplitMenu(115148) Then
-                AssemblySettings.SplitMenu(BitmapResolverConditionTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu))
+                AssemblySettings.SplitMenu(BitmapResolverConditionTable.SplitMenu(My.Forms.BANKA_ANA))
             End If
 
             If ConfigOptions.byq = IconSet.SplitMenu(115152) Then
-                AssemblySettings.SplitMenu(ViewManagerConditionTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu))
+                AssemblySettings.SplitMenu(ViewManagerConditionTable.SplitMenu(My.Forms.BANKA_HAREKETLER))
             End If
 
         End If

@@ -1,4 +1,4 @@
-Imports System.Data.SqlClient
+﻿Imports System.Data.SqlClient
 Namespace TorvoRio
 Partial Public Class BANKA_HAREKETLER
     Inherits System.Windows.Forms.Form
@@ -8,7 +8,7 @@ Partial Public Class BANKA_HAREKETLER
 
     Private Sub btn_yeni_Click(sender As Object, e As EventArgs)
         ' Owner plus ShowDialog keep the picker modal above this form; code waits until it closes.
-        Dim Banka_Hareket_Sec As New BANKA_HAREKETLER_SEC With {
+        Dim Banka_Hareket_Sec As New BANKA_HAREKET_EKLE With {
             .StartPosition = FormStartPosition.CenterScreen,
             .Owner = Me,
             .ShowInTaskbar = False
@@ -20,7 +20,7 @@ Partial Public Class BANKA_HAREKETLER
         ' Defaults to False, so double-clicking does nothing until edit permission is set on this
         ' form.
         If BANKA_HAREKET_GUNCELLE_IZIN Then
-            Dim Panel4_BANKA_HAREKETLER_detay As New BANKA_HAREKETLER_detay With {
+            Dim Panel4_BANKA_HAREKETLER_detay As New BANKA_HAREKET_EKLE With {
                 .StartPosition = FormStartPosition.CenterScreen,
                 .Owner = Me,
                 .ShowInTaskbar = False,

@@ -1,4 +1,4 @@
-Imports ElleFen
+﻿Imports ElleFen
 
 Namespace TorvoRio
 Public Class BANKA_SEC
@@ -35,7 +35,7 @@ Public Class BANKA_SEC
         ' The text is uppercased and each quote is doubled so it stays inside the literal, e.g.
         ' A'B becomes 'A''B'. It is matched against five columns, and the newest ID comes first.
         ' An empty box gives '%%', which matches every non-null value.
-        DS = SORGU_CALISTIR("SELECT * FROM BANKA WHERE UPPER(HESAP_NO) LIKE '%" & UCase(TEXT1.Text).Replace("'", "''") &
+        DS = ElleFen.SorguDataSet("SELECT * FROM BANKA WHERE UPPER(HESAP_NO) LIKE '%" & UCase(TEXT1.Text).Replace("'", "''") &
                             "%' OR UPPER(HESAP_ADI) LIKE '%" & UCase(TEXT1.Text).Replace("'", "''") &
                             "%' OR UPPER(HESAP_TURU) LIKE '%" & UCase(TEXT1.Text).Replace("'", "''") &
                             "%' OR UPPER(BANKA_ADI) LIKE '%" & UCase(TEXT1.Text).Replace("'", "''") &
@@ -63,7 +63,7 @@ Public Class BANKA_SEC
     Private Sub BANKA_SEC_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Permissions are applied first. Saved grid, form and column settings load before the
         ' theme, and the final query fills the grid at open.
-        YETKI_UYGULA(YETKI_TABLOSU, Me, True, BTN_SORGULA, Button_Vazgec)
+        YETKI_UYGULA(ElleFen.SelectionLoader.dof, Me, True, BTN_SORGULA, Button_Vazgec)
         GRID_AYAR_YUKLE(AYAR_DOSYASI, Me, DGV_BANKA)
         FORM_AYAR_YUKLE(AYAR_DOSYASI, Me)
         SUTUN_AYAR_YUKLE(AYAR_DOSYASI, DGV_BANKA)
@@ -102,57 +102,57 @@ Public Class BANKA_SEC
         ' Each target combo is given the full bank list, sorted by HESAP_NO, and its Text is set
         ' to cell 1 (HESAP_NO) of the current row. If the table holds no banks, nothing is filled
         ' and the dialog stays open.
-        DS = SORGU_CALISTIR("SELECT * FROM BANKA ORDER BY HESAP_NO")
+        DS = ElleFen.SorguDataSet("SELECT * FROM BANKA ORDER BY HESAP_NO")
         If DS.Tables(0).Rows.Count = 0 Then Exit Sub
-        ' BANKA_SECIM_TIPI, set by the calling form, decides which form's combo receives the
+        ' ConfigOptions.byk, set by the calling form, decides which form's combo receives the
         ' choice. A value not listed here fills nothing, but the dialog still hides.
-        Select Case BANKA_SECIM_TIPI
-            Case SECIM_TURU.CARI_KART
-                CARI_KART.COMBO_BANKA.DataSource = DS.Tables(0)
-                CARI_KART.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.CARI_KASA
-                CARI_KASA.COMBO_BANKA.DataSource = DS.Tables(0)
-                CARI_KASA.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.BANKA_VIRMAN
-                BANKA_VIRMAN.COMBO_CIKIS_BANKA.DataSource = DS.Tables(0)
+        Select Case ElleFen.ConfigOptions.byk
+            Case MODULEBANKA.SECIM_TURU.CARI_KART
+                CARI_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                CARI_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.CARI_KASA
+                CARI_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                CARI_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.BANKA_VIRMAN
+                BANKA_HAREKET_EKLE.Combo_Banka1.DataSource = DS.Tables(0)
                 ' Both transfer combos get the list. SECIM then picks which one takes the value: 1
                 ' sets the outgoing bank and 2 sets the incoming bank.
-                BANKA_VIRMAN.COMBO_GIRIS_BANKA.DataSource = DS.Tables(0)
-                If BANKA_VIRMAN.SECIM = 1 Then BANKA_VIRMAN.COMBO_CIKIS_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-                If BANKA_VIRMAN.SECIM = 2 Then BANKA_VIRMAN.COMBO_GIRIS_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.CEK_GIRIS
-                CEK_GIRIS.COMBO_BANKA.DataSource = DS.Tables(0)
-                CEK_GIRIS.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.CEK_CIKIS
-                CEK_CIKIS.COMBO_BANKA.DataSource = DS.Tables(0)
-                CEK_CIKIS.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.SENET_GIRIS
-                SENET_GIRIS.COMBO_BANKA.DataSource = DS.Tables(0)
-                SENET_GIRIS.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.SENET_CIKIS
-                SENET_CIKIS.COMBO_BANKA.DataSource = DS.Tables(0)
-                SENET_CIKIS.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.KREDI_KARTI
-                KREDI_KARTI.COMBO_BANKA.DataSource = DS.Tables(0)
-                KREDI_KARTI.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.BANKA_HAREKET
-                BANKA_HAREKET.COMBO_BANKA.DataSource = DS.Tables(0)
-                BANKA_HAREKET.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.POS_TAHSILAT
-                POS_TAHSILAT.COMBO_BANKA.DataSource = DS.Tables(0)
-                POS_TAHSILAT.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.MASRAF_FISI
-                MASRAF_FISI.COMBO_BANKA.DataSource = DS.Tables(0)
-                MASRAF_FISI.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.GELIR_FISI
-                GELIR_FISI.COMBO_BANKA.DataSource = DS.Tables(0)
-                GELIR_FISI.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.ALIS_FATURA
-                ALIS_FATURA.COMBO_BANKA.DataSource = DS.Tables(0)
-                ALIS_FATURA.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
-            Case SECIM_TURU.SATIS_FATURA
-                SATIS_FATURA.COMBO_BANKA.DataSource = DS.Tables(0)
-                SATIS_FATURA.COMBO_BANKA.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+                BANKA_HAREKET_EKLE.Combo_Banka2.DataSource = DS.Tables(0)
+                If BANKA_HAREKET_EKLE.KAYIT = 1 Then BANKA_HAREKET_EKLE.Combo_Banka1.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+                If BANKA_HAREKET_EKLE.KAYIT = 2 Then BANKA_HAREKET_EKLE.Combo_Banka2.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.CEK_GIRIS
+                CEK_SENET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                CEK_SENET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.CEK_CIKIS
+                CEK_SENET_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                CEK_SENET_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.SENET_GIRIS
+                CEK_SENET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                CEK_SENET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.SENET_CIKIS
+                CEK_SENET_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                CEK_SENET_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.KREDI_KARTI
+                FATURA_HAREKET.Combo_Banka.DataSource = DS.Tables(0)
+                FATURA_HAREKET.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.BANKA_HAREKET
+                BANKA_HAREKET_EKLE.Combo_Banka1.DataSource = DS.Tables(0)
+                BANKA_HAREKET_EKLE.Combo_Banka1.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.POS_TAHSILAT
+                FATURA_HAREKET.Combo_Banka.DataSource = DS.Tables(0)
+                FATURA_HAREKET.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.MASRAF_FISI
+                GIDERLER_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                GIDERLER_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.GELIR_FISI
+                KASA_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
+                KASA_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.ALIS_FATURA
+                FATURA_HAREKET.Combo_Banka.DataSource = DS.Tables(0)
+                FATURA_HAREKET.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
+            Case MODULEBANKA.SECIM_TURU.SATIS_FATURA
+                FATURA_HAREKET.Combo_Banka.DataSource = DS.Tables(0)
+                FATURA_HAREKET.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)
         End Select
         Me.Visible = False
     End Sub
@@ -169,8 +169,8 @@ Public Class BANKA_SEC
 
     Private Sub Button_DetayliAra_Click(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click
         ' The type must be set before showing, so the detailed search knows to look in banks.
-        DETAYLI_ARA_TIPI = DETAYLI_ARA_TURU.BANKA
-        Dim SONUC As DialogResult = DETAYLI_ARA.ShowDialog()
+        MODULEBANKA.DETAYLI_ARA_TIPI = DETAYLI_ARA_TURU.BANKA
+        Dim SONUC As DialogResult = BANKA_DETAYLI_ARA.ShowDialog()
     End Sub
 
     Private Sub DGV_BANKA_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles DGV_BANKA.MouseDoubleClick
@@ -185,7 +185,7 @@ Public Class BANKA_SEC
 
     Private Sub BTN_EKLE_Click(sender As Object, e As EventArgs) Handles BTN_EKLE.Click
         KART_ACILIS_TIPI = KART_ACILIS_TURU.YENI_KAYIT
-        Dim SONUC As DialogResult = BANKA_KART.ShowDialog()
+        Dim SONUC As DialogResult = BANKA_GOSTER.ShowDialog()
     End Sub
 End Class
 End Namespace

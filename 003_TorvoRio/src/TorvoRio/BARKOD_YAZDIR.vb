@@ -38,7 +38,7 @@ Public Class BARKOD_YAZDIR
     Private Sub Combo_Etiketler_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Combo_Etiketler.SelectedIndexChanged
         ' Exits before the refresh when the check returns False.
         If ElleFen.EditorOptions.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(192024), ElleFen.ClientLayout.SplitMenu(ElleFen.BuilderConverter.SplitMenu(Me)))) = False Then Exit Sub
-        ElleFen.SelectionLoader.doq.ClearContext()
+        ElleFen.SelectionLoader.doq.Onizle()
     End Sub
 
     Private Sub TEXT_SATISFIYATI1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXT_SATISFIYATI1.Leave
@@ -46,7 +46,7 @@ Public Class BARKOD_YAZDIR
         ' within this class, so after one change every later Leave refreshes again.
         Select Case ElleFen.DomainStack.SplitMenu(eskiversiyon, ElleFen.AssemblyInfo.SplitMenu(ElleFen.DomainConverter.SplitMenu(Me)), False)
             Case Is <> 0
-                ElleFen.SelectionLoader.doq.ClearContext()
+                ElleFen.SelectionLoader.doq.Onizle()
         End Select
     End Sub
 
@@ -55,14 +55,14 @@ Public Class BARKOD_YAZDIR
         ' second source.
         Select Case ElleFen.DomainStack.SplitMenu(yeniversiyon, ElleFen.AssemblyInfo.SplitMenu(ElleFen.PartitionLoader.SplitMenu(Me)), False)
             Case Is <> 0
-                ElleFen.SelectionLoader.doq.ClearContext()
+                ElleFen.SelectionLoader.doq.Onizle()
         End Select
     End Sub
 
     Private Sub Button_Vazgec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vazgec.Click
         ' Uses the same first arguments as the last call in Load, so keep the two in step.
         ElleFen.SymbolInfo.SplitMenu(ElleFen.NodeService.SplitMenu(461506), ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(110377), ElleFen.NetworkTable.SplitMenu(Me)) & "", ElleFen.NodeService.SplitMenu(501131), ElleFen.FunctionInvoker.SplitMenu(ElleFen.ActivatorContext.SplitMenu(ElleFen.BuilderConverter.SplitMenu(Me))))
-        ElleFen.SelectionLoader.doq.SplitMenu()
+        ElleFen.SelectionLoader.doq.Kapat()
         ElleFen.ClientTablePartitionSettings.SplitMenu(Me, True)
 
     End Sub

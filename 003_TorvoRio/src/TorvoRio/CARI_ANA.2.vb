@@ -1,3 +1,4 @@
+Imports ElleFen
 Imports FirebirdSql.Data.FirebirdClient
 
 Namespace TorvoRio
@@ -85,9 +86,9 @@ Partial Public Class CARI_ANA
         ' Runs before the shared search and sort values are reset, while the grid still holds the
         ' list.
         Call CARI_EKSTRA_INFO(Me, DGV_CARI)
-        dpi.CARI_KARTLAR_LISTESI_ARAMA___DEGER = False
+        dpi.CARI_KARTLAR_LISTESI_ARAMA___DEGER.Clear()
         dpi.CARI_SECILEN_CARI_ID = 0
-        dpi.CARI_KARTLAR_LISTESI_ARAMA___SORGU = False
+        dpi.CARI_KARTLAR_LISTESI_ARAMA___SORGU.Clear()
         dpi.CARI_KARTLAR_LISTESI_SIRALAMA = ""
 
         Call ARAMA_TEMIZLE(sender, e)

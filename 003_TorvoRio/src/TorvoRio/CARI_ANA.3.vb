@@ -12,7 +12,7 @@ Partial Public Class CARI_ANA
     Dim cii, cij, cik As Decimal
 
     Private Sub YAZDIR(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If AKTIF_KULLANICI.YETKI_YAZDIR = False Then
+        If ElleFen.SelectionLoader.dof.CARI_KARTLARI_YAZDIR = False Then
             Dim msgx As MsgBoxResult
             msgx = MsgBox(YETKINIZ_YOK, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
         Else
@@ -55,16 +55,16 @@ Partial Public Class CARI_ANA
             ' to Nothing and ends the action.
             If DGV_CARI.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
 
-            If AKTIF_KULLANICI.YETKI_SIL = False Then
+            If ElleFen.SelectionLoader.dof.CARI_SILME = False Then
                 Dim msgx As MsgBoxResult
                 msgx = MsgBox(YETKINIZ_YOK, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
             Else
                 Dim tablolar As DataSet = New DataSet
-                tablolar = SQL_SORGU(CStr(SQL_FATURA_KONTROL & DGV_CARI.CurrentRow.Cells(0).Value & SQL_DONEM_KOSULU & AKTIF_DONEM & SQL_SON))
+                tablolar = ElleFen.SorguDataSet(CStr(SQL_FATURA_KONTROL & DGV_CARI.CurrentRow.Cells(0).Value & SQL_DONEM_KOSULU & CALISMA_YILI & SQL_SON))
                 ' Any invoice for this account in the active period blocks deletion outright.
                 ' Existing movements only ask the user to confirm.
                 If tablolar.Tables(0).Rows.Count = 0 Then
-                    tablolar = SQL_SORGU(CStr(SQL_HAREKET_KONTROL & DGV_CARI.CurrentRow.Cells(0).Value & SQL_DONEM_KOSULU & AKTIF_DONEM & SQL_SON))
+                    tablolar = ElleFen.SorguDataSet(CStr(SQL_HAREKET_KONTROL & DGV_CARI.CurrentRow.Cells(0).Value & SQL_DONEM_KOSULU & CALISMA_YILI & SQL_SON))
                     If tablolar.Tables(0).Rows.Count > 0 Then
                         If MsgBox(HAREKET_VAR_BILGI, MsgBoxStyle.Question + MsgBoxStyle.YesNo, MESAJ_BASLIGI) = MsgBoxResult.No Then Exit Sub
                     End If
@@ -76,13 +76,13 @@ Partial Public Class CARI_ANA
 
                 If MsgBox(SILME_ONAY_BILGI, MsgBoxStyle.Question + MsgBoxStyle.YesNo, MESAJ_BASLIGI) = MsgBoxResult.Yes Then
                     Try
-                        KAYIT_SIL(BAGLANTI, CLng(DGV_CARI.CurrentRow.Cells(0).Value), KOLON_ID, 0)
+                        KAYIT_SIL(ElleFen.Baglanti.SqlCon, CLng(DGV_CARI.CurrentRow.Cells(0).Value), KOLON_ID, 0)
                         ' Movements are looked up again after the account record is deleted. Only
                         ' the first returned row's id goes to HAREKET_SIL.
-                        tablolar = SQL_SORGU(CStr(SQL_HAREKET_KONTROL & DGV_CARI.CurrentRow.Cells(0).Value & SQL_DONEM_KOSULU & AKTIF_DONEM & SQL_SON))
+                        tablolar = ElleFen.SorguDataSet(CStr(SQL_HAREKET_KONTROL & DGV_CARI.CurrentRow.Cells(0).Value & SQL_DONEM_KOSULU & CALISMA_YILI & SQL_SON))
                         If tablolar.Tables(0).Rows.Count > 0 Then
                             Dim hareketId As Long = CLng(tablolar.Tables(0).Rows(0)(KOLON_HAREKET_ID))
-                            HAREKET_SIL(BAGLANTI, CStr(hareketId), KOLON_HAREKET_ID)
+                            HAREKET_SIL(ElleFen.Baglanti.SqlCon, CStr(hareketId), KOLON_HAREKET_ID)
                         End If
                         Me.LBL_TOPLAMCARI.Refresh()
                         Dim YENIMSG As MsgBoxResult
@@ -95,39 +95,39 @@ Partial Public Class CARI_ANA
         End If
     End Sub
     Private Sub LISTELE(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If AKTIF_KULLANICI.YETKI_LISTELE = False Then
+        If ElleFen.SelectionLoader.dof.CARI_EKLEME = False Then
             Dim msgx As MsgBoxResult
             msgx = MsgBox(YETKINIZ_YOK, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
         Else
             ' New-record mode is set before the modal detail form opens.
-            CARI_GOSTER.ISLEM = CARI_GOSTER.ISLEM_TURLERI.YENI
-            Dim sonuc As DialogResult = My.Forms.CARI_GOSTER.ShowDialog()
+            CARI_EKLE.KAYIT_MODU = CARI_EKLE.ISLEM_TIPI.EKLE
+            Dim sonuc As DialogResult = My.Forms.CARI_EKLE.ShowDialog()
         End If
     End Sub
     Private Sub CARI_KART_ARA(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' An Index of −1 does nothing and shows no message, not even the permission warning.
         If DGV_CARI.CurrentRow.Index = -1 Then
-        ElseIf AKTIF_KULLANICI.YETKI_HAREKET = False Then
+        ElseIf ElleFen.SelectionLoader.dof.CARI_GORME = False Then
             Dim msgx As MsgBoxResult
             msgx = MsgBox(YETKINIZ_YOK, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
         Else
             If DGV_CARI.RowCount = 0 Then Exit Sub
             If DGV_CARI.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
             Dim tablolar As DataSet = New DataSet
-            tablolar = SQL_SORGU(CStr(SQL_CARI_BUL & DGV_CARI.CurrentRow.Cells(0).Value))
+            tablolar = ElleFen.SorguDataSet(CStr(SQL_CARI_BUL & DGV_CARI.CurrentRow.Cells(0).Value))
             If tablolar.Tables(0).Rows.Count = 0 Then
                 Dim msgx As MsgBoxResult
                 msgx = MsgBox(KAYIT_BULUNAMADI, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
             Else
                 ' Every id field is set before ShowDialog, which blocks until the detail form
                 ' closes.
-                CARI_GOSTER.SECILEN_ID = CLng(DGV_CARI.CurrentRow.Cells(0).Value)
-                CARI_GOSTER.SECILEN_HAREKET_ID = CLng(DGV_CARI.CurrentRow.Cells(0).Value)
-                My.Forms.CARI_GOSTER.Text_Kodu.Text = CStr(DGV_CARI.CurrentRow.Cells(0).Value)
+                ElleFen.StoreFactory.messageID = CLng(DGV_CARI.CurrentRow.Cells(0).Value)
+                ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_HAREKET_ID = CLng(DGV_CARI.CurrentRow.Cells(0).Value)
+                My.Forms.CARI_HAREKETLER.LABEL_FORMBILGI.Text = CStr(DGV_CARI.CurrentRow.Cells(0).Value)
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = CLng(DGV_CARI.CurrentRow.Cells(0).Value)
                 ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID = CLng(DGV_CARI.CurrentRow.Cells(0).Value)
-                My.Forms.CARI_GOSTER.TabControl1.Refresh()
-                Dim sonuc As DialogResult = My.Forms.CARI_GOSTER.ShowDialog()
+                My.Forms.CARI_HAREKETLER.DGV_CARI.Refresh()
+                Dim sonuc As DialogResult = My.Forms.CARI_HAREKETLER.ShowDialog()
             End If
         End If
     End Sub
@@ -136,12 +136,12 @@ Partial Public Class CARI_ANA
         Else
             If DGV_CARI.CurrentRow.Index = -1 Then Exit Sub
             If DGV_CARI.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
-            If AKTIF_KULLANICI.YETKI_DUZENLE = False Then
+            If ElleFen.SelectionLoader.dof.CARI_ISLEM = False Then
                 Dim msgx As MsgBoxResult
                 msgx = MsgBox(YETKINIZ_YOK, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
             Else
                 Dim tablolar As DataSet = New DataSet
-                tablolar = SQL_SORGU(CStr(SQL_CARI_KART & DGV_CARI.CurrentRow.Cells(0).Value & SQL_SON))
+                tablolar = ElleFen.SorguDataSet(CStr(SQL_CARI_KART & DGV_CARI.CurrentRow.Cells(0).Value & SQL_SON))
                 If tablolar.Tables(0).Rows.Count = 0 Then
                     Dim msgx As MsgBoxResult
                     msgx = MsgBox(KAYIT_BULUNAMADI, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
@@ -155,7 +155,7 @@ Partial Public Class CARI_ANA
     End Sub
     Private Sub KAYDETILERI(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If DGV_CARI.CurrentRow.Index = -1 Then
-        ElseIf AKTIF_KULLANICI.YETKI_ISLEM = False Then
+        ElseIf ElleFen.SelectionLoader.dof.CARI_ISLEM = False Then
             Dim msgx As MsgBoxResult
             msgx = MsgBox(YETKINIZ_YOK, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
         Else
@@ -174,7 +174,7 @@ Partial Public Class CARI_ANA
         Else
             If DGV_CARI.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
             Dim tablolar As DataSet = New DataSet
-            tablolar = SQL_SORGU(CStr(SQL_CARI_DETAY & DGV_CARI.CurrentRow.Cells(0).Value & SQL_SON))
+            tablolar = ElleFen.SorguDataSet(CStr(SQL_CARI_DETAY & DGV_CARI.CurrentRow.Cells(0).Value & SQL_SON))
             If (tablolar.Tables(0).Rows.Count = 0) = True Then
                 Dim msgx As MsgBoxResult
                 msgx = MsgBox(KAYIT_BULUNAMADI, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Application.ProductName)
@@ -183,7 +183,7 @@ Partial Public Class CARI_ANA
                 CARI_GOSTER.SECILEN_ID = CLng(tablolar.Tables(0).Rows(0)(KOLON_ID))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = CLng(tablolar.Tables(0).Rows(0)(KOLON_ID))
                 CARI_GOSTER.HAREKET_TIPI = Cls_CariHareket.Cari_Hareket_Tipi.AcilisHareketi
-                My.Forms.CARI_GOSTER.LABEL_FORMBILGI.Text = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.CARI___DevirHareketi)
+                My.Forms.CARI_GOSTER.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.CARI___DevirHareketi)
                 Dim sonuc As DialogResult = My.Forms.CARI_GOSTER.ShowDialog()
             End If
         End If

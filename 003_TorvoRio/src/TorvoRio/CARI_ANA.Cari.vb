@@ -23,6 +23,10 @@ Partial Public Class CARI_ANA
     Private CARI_KARTI_DOS_ADI As String = ""
     Private ReadOnly FATURA_PATH As String = IO.Path.Combine(Application.StartupPath, "FATURALAR")
     Private AKTIF_KART_TURU As TABLO_NO
+    ' The printed account list: its design in the report folder, its name, and no extra values.
+    Private Const RAPOR_DOSYASI As String = "Cari_Listesi.frx"
+    Private Const RAPOR_ADI As String = "Cari Hesap Listesi"
+    Private ReadOnly RAPOR_BASLIGI As New List(Of String)
     Private ana_doviz_cinsi_islem_cindeksi As Integer
 
     ''' <summary>

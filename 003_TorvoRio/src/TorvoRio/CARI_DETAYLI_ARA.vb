@@ -50,7 +50,7 @@ Public Class CARI_DETAYLI_ARA
         ' search rely on.
         Combo_Filtre.SelectedIndex = 0
 
-        TP_KODU_KEYPRESS(Text_Kodu.TextBox_TPKodu)
+        TP_KODU_KEYPRESS(Text_Kodu)
     End Sub
 
     Private Sub Button_Vazgec_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Vazgec.Click
@@ -67,17 +67,17 @@ Public Class CARI_DETAYLI_ARA
         If Combo_Filtre.Text = Combo_Filtre.Items(3) Then FILTRE = ""
         BEKLE(Me, True)
         Dim DS As New DataSet
-        DS = CARI_SORGU.DETAYLI_ARA(Text_Kodu.Text, Text_Unvani.Text, Text_Yetkili.Text, Combo_Grup.Text, Text_Il.Text, Text_Ilce.Text, FILTRE, DURUM)
+        DS = ElleFen.SelectionLoader.dpb.CARI_KARTLAR_LISTESI_DETAYLI_QUERY(Text_Kodu.Text, Text_Unvani.Text, Text_Yetkili.Text, Combo_Grup.Text, Text_Il.Text, Text_Ilce.Text, FILTRE, DURUM)
         ' CARI_ARAMA_TIPI decides whether results fill the list, the selection, or are dropped.
         Select Case CARI_ARAMA_TIPI
             Case CARI_ARAMA_TIPLERI.LISTE
-                My.Forms.CARI_LISTESI.LISTE_DOLDUR(DS)
+                My.Forms.CARI_ANA.CARI_SORGU_LISTESI_YUKLE(DS)
             Case CARI_ARAMA_TIPLERI.SECIM
-                My.Forms.CARI_LISTESI.SECIM_DOLDUR(DS)
+                My.Forms.CARI_SEC.CARI_SEC_LISTESI_YUKLE(DS)
             Case CARI_ARAMA_TIPLERI.KAPAT
                 Me.Dispose(True)
         End Select
-        BEKLE(My.Forms.CARI_LISTESI, False)
+        BEKLE(My.Forms.CARI_ANA, False)
         ' This runs in every mode, so the window closes after each search.
         Me.Dispose(True)
     End Sub

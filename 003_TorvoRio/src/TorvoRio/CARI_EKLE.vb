@@ -10,7 +10,7 @@ Public Class CARI_EKLE
         Combo_Grup.Items.Add("")
 
         Dim DS As New DataSet
-        DS = VERI_GETIR("")
+        DS = ElleFen.SorguDataSet("")
 
         If DS.Tables(0).Rows.Count > 0 Then
 
@@ -82,7 +82,7 @@ Public Class CARI_EKLE
 
     Private Sub Text_VergiNo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text_VergiNo.KeyPress
 
-        D.ARAMA_OZELLIGI(Text_VergiNo, sender, e)
+        D.SADECE_RAKAM(Text_VergiNo, sender, e)
 
     End Sub
 
@@ -106,7 +106,7 @@ Public Class CARI_EKLE
 
     Private Sub Text_Faks_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text_Faks.KeyPress
 
-        D.ARAMA_OZELLIGI(Text_Faks, sender, e)
+        D.SADECE_RAKAM(Text_Faks, sender, e)
 
     End Sub
 
@@ -114,7 +114,7 @@ Public Class CARI_EKLE
 
         FORM_UZANTI(Me, True)
 
-        Text_Kodu.Text = CARI_ISLEMLERI.YENI_KOD
+        Text_Kodu.Text = ElleFen.SelectionLoader.doj.CARI_KODU_URET
         LABEL_FORMBILGI.Text = ""
         Me.Text = ""
         LABEL_ISLEMBILGI.Text = ""
@@ -125,7 +125,7 @@ Public Class CARI_EKLE
 
     Private Sub Text_Bonus_Yuzdesi_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text_Bonus_Yuzdesi.KeyPress
 
-        D.ARAMA_OZELLIGI(Text_Bonus_Yuzdesi, sender, e)
+        D.SADECE_RAKAM(Text_Bonus_Yuzdesi, sender, e)
 
     End Sub
 
@@ -142,7 +142,7 @@ Public Class CARI_EKLE
 
     Private Sub Button_KodUret_Click(sender As Object, e As EventArgs) Handles Button_KodUret.Click
 
-        Text_Kodu.Text = CARI_ISLEMLERI.YENI_KOD
+        Text_Kodu.Text = ElleFen.SelectionLoader.doj.CARI_KODU_URET
         Text_Yetkili.Focus()
 
     End Sub
@@ -179,7 +179,7 @@ Public Class CARI_EKLE
 
                 ' Single quotes are doubled so the value stays inside a single-quoted literal in
                 ' the query text.
-                DS = VERI_GETIR("" & Replace(Text_Kodu.Text, "'", "''") & "")
+                DS = ElleFen.SorguDataSet("" & Replace(Text_Kodu.Text, "'", "''") & "")
 
                 If DS.Tables(0).Rows.Count > 0 Then
 
@@ -194,7 +194,7 @@ Public Class CARI_EKLE
 
             If Text_Unvani.Text <> "" Then
 
-                DS = VERI_GETIR("" & Replace(Text_Unvani.Text, "'", "''") & "")
+                DS = ElleFen.SorguDataSet("" & Replace(Text_Unvani.Text, "'", "''") & "")
 
                 If DS.Tables(0).Rows.Count > 0 Then
 
@@ -209,7 +209,7 @@ Public Class CARI_EKLE
 
             If Text_Bonus_Barkodu.Text <> "" Then
 
-                DS = VERI_GETIR("" & Replace(Text_Bonus_Barkodu.Text, "'", "''") & "")
+                DS = ElleFen.SorguDataSet("" & Replace(Text_Bonus_Barkodu.Text, "'", "''") & "")
 
                 If DS.Tables(0).Rows.Count > 0 Then
 
@@ -224,8 +224,8 @@ Public Class CARI_EKLE
 
             ' The history entry is added before KAYDET, so it is already written if the save
             ' throws and exits.
-            ISLEM_ID = ISLEM_ID_AL(Class_KayitGoster.ISLEM_BILGI_ID.CARI_EKLE)
-            ISLEM_GECMISI_EKLE("", "", Class_KayitGoster.ISLEM_BILGI_ID.CARI_EKLE, KAYIT_DURUMU.YENI_KAYIT, 0, Nothing, BOS_DEGER)
+            ISLEM_ID = ISLEM_ID_AL(Class_KayitGoster.ISLEM_BILGI_ID.CARI___Cari_Karti_Ekle)
+            ISLEM_GECMISI_EKLE("", "", Class_KayitGoster.ISLEM_BILGI_ID.CARI___Cari_Karti_Ekle, KAYIT_DURUMU.YENI_KAYIT, 0, Nothing, BOS_DEGER)
 
             Dim Durum As Boolean = False
             ' If neither option is checked, the account is saved as passive.
@@ -244,7 +244,7 @@ Public Class CARI_EKLE
 
             Try
 
-                CARI_ISLEMLERI.KAYDET(Text_Kodu.Text, Text_Unvani.Text, Text_Yetkili.Text, Combo_Grup.SelectedValue, Text_Telefon.Text, Text_Faks.Text, Text_Eposta.Text, Text_Adres.Text, Text_Il.Text, Text_Ilce.Text, Text_VergiNo.Text, Text_VergiDairesi.Text, "", Durum, Text_Bonus_Barkodu.Text, CInt(Text_Bonus_Yuzdesi.Text))
+                ElleFen.SelectionLoader.doj.CARI_KARTI_EKLE(Text_Kodu.Text, Text_Unvani.Text, Text_Yetkili.Text, Combo_Grup.SelectedValue, Text_Telefon.Text, Text_Faks.Text, Text_Eposta.Text, Text_Adres.Text, Text_Il.Text, Text_Ilce.Text, Text_VergiNo.Text, Text_VergiDairesi.Text, "", Durum, Text_Bonus_Barkodu.Text, CInt(Text_Bonus_Yuzdesi.Text))
 
             Catch ex As Exception
 
@@ -262,7 +262,7 @@ Public Class CARI_EKLE
                         Me.Visible = False
                         MsgBox("", MsgBoxStyle.Information, MESAJ_BASLIGI)
                         ISLEM_BITIR()
-                        My.Forms.CARI_LISTESI.Button_Yenile.PerformClick()
+                        My.Forms.CARI_ANA.BTN_SORGULA.PerformClick()
                         Ayarlar_Serilestir(Me, True)
 
                     Case CheckState.Checked
@@ -286,7 +286,7 @@ Public Class CARI_EKLE
                         Text_Bonus_Barkodu.Text = BOS_DEGER
                         Text_Bonus_Yuzdesi.Text = BOS_DEGER
                         Option_Aktif.Checked = True
-                        My.Forms.CARI_LISTESI.Button_Yenile.PerformClick()
+                        My.Forms.CARI_ANA.BTN_SORGULA.PerformClick()
 
                 End Select
 
@@ -295,7 +295,7 @@ Public Class CARI_EKLE
                 Me.Visible = False
                 MsgBox("", MsgBoxStyle.Information, MESAJ_BASLIGI)
                 ISLEM_BITIR()
-                My.Forms.CARI_LISTESI.Button_Listele.PerformClick()
+                My.Forms.CARI_ANA.BTN_SORGULA.PerformClick()
                 Ayarlar_Serilestir(Me, True)
 
             End If
@@ -306,20 +306,20 @@ Public Class CARI_EKLE
 
     Private Sub Text_Bonus_Barkodu_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text_Bonus_Barkodu.KeyPress
 
-        D.ARAMA_OZELLIGI(Text_Bonus_Barkodu, sender, e)
+        D.SADECE_RAKAM(Text_Bonus_Barkodu, sender, e)
 
     End Sub
 
     Private Sub Button_Ekle_Grup_Click(sender As Object, e As EventArgs) Handles Button_Ekle_Grup.Click
 
-        If YETKILER.GRUP_EKLE = False Then
+        If ElleFen.SelectionLoader.dof.CARI_TANIMLAR = False Then
 
             MsgBox("", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
 
         Else
 
             GRUP_ISLEM_TURU = ISLEM_TIPI.EKLE
-            My.Forms.CARI_GRUP_EKLE.ShowDialog()
+            My.Forms.CARI_TANIMLAR.ShowDialog()
 
         End If
 

@@ -158,10 +158,10 @@ Partial Public Class CARI_GOSTER
                 End If
             End If
 
-            ISLEM_BILGI = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE)
+            ISLEM_BILGI = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE)
             Try
                 ESKI_KAYIT = KAYIT_OKU(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, "Cari", "Id")
-                ISLEM_KAYDET("Cari kaydı güncellendi", "Cari", Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE, ISLEM_TURU.GUNCELLEME, ESKI_KAYIT, Nothing, KULLANICI_ADI)
+                ElleFen.SelectionLoader.IslemKaydet("Cari kaydı güncellendi", "Cari", Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE, ISLEM_TURU.GUNCELLEME, ESKI_KAYIT, Nothing, KULLANICI_ADI_SOYADI)
                 If Option_Aktif.Checked Then pasif = True
                 If Option_Pasif.Checked Then pasif = False
                 If Text_Bonus_Yuzdesi.Text = "" Then Text_Bonus_Barkodu.Text = "0"

@@ -350,18 +350,18 @@ Partial Class CARI_HAREKETLER
         ' ProcessQueue, DialogList and AddinFactory follow a second shared pattern, different from
         ' the DatabaseStack group.
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu)
-        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(118232))
-        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(118232))
+        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).Caption = ""
         ElleFen.ConnectionToken.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118236))
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(118240)))
-        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), New Point(ElleFen.IconSet.SplitMenu(118244), ElleFen.IconSet.SplitMenu(118248)))
         ' In ProcessQueue, DialogList and AddinFactory, ResourceStream gets the same NodeService
         ' number as BuilderSerializer (318344, 318574 and 318764 respectively).
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318344))
         CType(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(118252) <> 0
         ElleFen.ProcessQueueConditionTable.SplitMenu(Me).AddPage = ElleFen.IconSet.SplitMenu(118256)
-        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu
+        ElleFen.ProcessQueueConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu
         ElleFen.FileConverter.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), New Size(ElleFen.IconSet.SplitMenu(118260), ElleFen.IconSet.SplitMenu(118264)))
         ElleFen.DeviceService.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118268))
         ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.ProcessQueueConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318344))
@@ -382,16 +382,16 @@ Partial Class CARI_HAREKETLER
         ElleFen.ControlScope.SplitMenu(ElleFen.StoreQueueConditionTable.SplitMenu(Me), ElleFen.DialogOptionsConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(335578))
         ElleFen.FunctionManager.SplitMenu(ElleFen.DialogOptionsConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118340) <> 0)
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu)
-        ElleFen.DialogListConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(118344))
-        ElleFen.DialogListConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.DialogListConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(118344))
+        ElleFen.DialogListConditionTable.SplitMenu(Me).Caption = ""
         ElleFen.ConnectionToken.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118348))
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(118352)))
-        ElleFen.DialogListConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.DialogListConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), New Point(ElleFen.IconSet.SplitMenu(118356), ElleFen.IconSet.SplitMenu(118360)))
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318574))
         CType(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(118364) <> 0
         ElleFen.DialogListConditionTable.SplitMenu(Me).AddPage = ElleFen.IconSet.SplitMenu(118368)
-        ElleFen.DialogListConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu
+        ElleFen.DialogListConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu
         ElleFen.FileConverter.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), New Size(ElleFen.IconSet.SplitMenu(118372), ElleFen.IconSet.SplitMenu(118376)))
         ElleFen.DeviceService.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118380))
         ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.DialogListConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318574))
@@ -424,16 +424,16 @@ Partial Class CARI_HAREKETLER
         ElleFen.ControlScope.SplitMenu(ElleFen.StoreQueueConditionTable.SplitMenu(Me), ElleFen.ComponentDictionaryConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(335667))
         ElleFen.FunctionManager.SplitMenu(ElleFen.ComponentDictionaryConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118488) <> 0)
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu)
-        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(118492))
-        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(118492))
+        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).Caption = ""
         ElleFen.ConnectionToken.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118496))
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(118500)))
-        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), New Point(ElleFen.IconSet.SplitMenu(118504), ElleFen.IconSet.SplitMenu(118508)))
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))
         CType(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(118512) <> 0
         ElleFen.AddinFactoryConditionTable.SplitMenu(Me).AddPage = ElleFen.IconSet.SplitMenu(118516)
-        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu
+        ElleFen.AddinFactoryConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu
         ElleFen.FileConverter.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), New Size(ElleFen.IconSet.SplitMenu(118520), ElleFen.IconSet.SplitMenu(118524)))
         ElleFen.DeviceService.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(118528))
         ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.AddinFactoryConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))
@@ -1069,6 +1069,54 @@ Partial Class CARI_HAREKETLER
         ElleFen.DatabaseScope.ClearContext(ElleFen.SolutionHelperConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(121068) <> 0)
         ElleFen.DatabaseScope.ClearContext(ElleFen.DockingPaneContextConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(121072) <> 0)
         ElleFen.DatabaseScope.SplitMenu(Me, ElleFen.IconSet.SplitMenu(121076) <> 0)
+        AddHandler Me.Load, AddressOf CARI_HAREKETLER_Load
+        AddHandler Me.KeyDown, AddressOf CARI_HAREKETLER_KeyDown
+        AddHandler Me.FormClosing, AddressOf SplitMenu
+        AddHandler Me.DGV_CARI.ColumnWidthChanged, AddressOf SplitMenu
+        AddHandler Me.DGV_CARI.MouseClick, AddressOf LISTE_MouseClick
+        AddHandler Me.DGV_CARI.MouseDown, AddressOf LISTE_MouseDown
+        AddHandler Me.BTN_SORGULA.Click, AddressOf ShowDialog
+        AddHandler Me.Button_DetayliAra.Click, AddressOf IncreaseEmulator
+        AddHandler Me.BTN_YAZDIR.Click, AddressOf YAZDIR_Click
+        AddHandler Me.BTN_MENU.Click, AddressOf ClearContext
+        AddHandler Me.BTN_EKLE.Click, AddressOf SplitMenu
+        AddHandler Me.BTN_GOSTER.Click, AddressOf OpenToolbar
+        AddHandler Me.BTN_SIL.Click, AddressOf RemoveXmlFile
+        AddHandler Me.MenuButton_Yenile.Click, AddressOf ISLEM_4_Click
+        AddHandler Me.MenuButton_HizliAra.Click, AddressOf ISLEM_7_Click
+        AddHandler Me.MenuButton_DetayliAra.Click, AddressOf ISLEM_5_Click
+        AddHandler Me.MenuButton_Yazdir.Click, AddressOf ISLEM_6_Click
+        AddHandler Me.MenuButton_FaturaEkle.Click, AddressOf ISLEM_1_Click
+        AddHandler Me.MenuButton_Goruntule.Click, AddressOf ISLEM_2_Click
+        AddHandler Me.MenuButton_IptalSil.Click, AddressOf ISLEM_3_Click
+        AddHandler Me.ListeDizaynToolStripMenuItem.Click, AddressOf FORM_AC_Click
+        AddHandler Me.BugünküHareketlerToolStripMenuItem.Click, AddressOf BuildActivator
+        AddHandler Me.SonBirHaftadakiHareketlerToolStripMenuItem.Click, AddressOf DisableSolution
+        AddHandler Me.SonİkiHaftadakiHareketlerToolStripMenuItem.Click, AddressOf AddPage
+        AddHandler Me.SonBirAydakiHareketlerToolStripMenuItem.Click, AddressOf ResolveMenu
+        AddHandler Me.SonÜçAydakiHareketlerToolStripMenuItem.Click, AddressOf SplitMemory
+        AddHandler Me.SonAltıAydakiHareketlerToolStripMenuItem.Click, AddressOf DisposeOptions
+        AddHandler Me.SonBirYıldakiHareketlerToolStripMenuItem.Click, AddressOf JoinToolbox
+        AddHandler Me.TümHareketlerToolStripMenuItem.Click, AddressOf CleanClient
+        AddHandler Me.ÖnceEnEskiKaydedilenToolStripMenuItem.Click, AddressOf OpenStream
+        AddHandler Me.ÖnceEnYeniKaydedilenlerToolStripMenuItem.Click, AddressOf DisableCommand
+        AddHandler Me.İşlemTürüAlfabetikAZToolStripMenuItem.Click, AddressOf ClearActivator
+        AddHandler Me.İşlemTürüAlfabetikZAToolStripMenuItem.Click, AddressOf JoinMenu
+        AddHandler Me.AçıklamaAlfabetikAZToolStripMenuItem.Click, AddressOf SIRALAMA_1_Click
+        AddHandler Me.AçıklamaAkfabetikZAToolStripMenuItem.Click, AddressOf SIRALAMA_2_Click
+        AddHandler Me.ÖnceEnYüksekGirenTutarToolStripMenuItem.Click, AddressOf SIRALAMA_3_Click
+        AddHandler Me.ÖnceEnDüşükGirenTutarToolStripMenuItem.Click, AddressOf SIRALAMA_4_Click
+        AddHandler Me.ÖnceEnYüksekÇıkanTutarToolStripMenuItem.Click, AddressOf SIRALAMA_5_Click
+        AddHandler Me.ÖnceEnDüşükÇıkanTutarToolStripMenuItem.Click, AddressOf SIRALAMA_6_Click
+        AddHandler Me.SıfırlaToolStripMenuItem.Click, AddressOf SIRALAMA_7_Click
+        AddHandler Me.MenuButton_BorcEkle.Click, AddressOf ExtractCommand
+        AddHandler Me.MenuButton_AlacakEkle.Click, AddressOf SaveSymbol
+        AddHandler Me.MenuButton_NakitTahsilat.Click, AddressOf AddToolbar
+        AddHandler Me.MenuButton_NakitOdeme.Click, AddressOf TestPackage
+        AddHandler Me.MenuButton_BankayaGelen.Click, AddressOf AttachSolution
+        AddHandler Me.MenuButton_BankadanGonderilen.Click, AddressOf AddDeployment
+        AddHandler Me.MenuButton_VirmanGiris.Click, AddressOf DeployDialog
+        AddHandler Me.MenuButton_VirmanCikis.Click, AddressOf CloneView
     End Sub
 
 End Class

@@ -33,7 +33,7 @@ Partial Public Class CARI_HAREKETLER
         If ClientType.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(m), IconSet.SplitMenu(121080)))) = IconSet.SplitMenu(121084) Then
             mu = FunctionInvoker.SplitMenu(IconSet.SplitMenu(121088))
         Else
-            mu = Selection.SplitMenu(DirectoryStack.SplitMenu(mo, Selection.SplitMenu(ClientScope.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(m), IconSet.SplitMenu(121092))), IconSet.SplitMenu(121096)), IconSet.SplitMenu(121100))), CType(IconSet.SplitMenu(121104), Class1.FORMATLAMATIPI)))
+            mu = Selection.SplitMenu(DirectoryStack.SplitMenu(VT, Selection.SplitMenu(ClientScope.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(m), IconSet.SplitMenu(121092))), IconSet.SplitMenu(121096)), IconSet.SplitMenu(121100))), CType(IconSet.SplitMenu(121104), Class1.FORMATLAMATIPI)))
         End If
         If ClientType.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(m), IconSet.SplitMenu(121108)))) > IconSet.SplitMenu(121112) Then
             ' Only runs when the account query returned more than the threshold. Otherwise the
@@ -46,13 +46,13 @@ Partial Public Class CARI_HAREKETLER
             m = SymbolScope.SplitMenu
             m = BuilderSettings.SplitMenu(NodeService.SplitMenu(337489))
 
-            mu = Selection.SplitMenu(DirectoryStack.SplitMenu(mo, Selection.SplitMenu(ClientScope.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(m), IconSet.SplitMenu(121128))), IconSet.SplitMenu(121132)), IconSet.SplitMenu(121136))), CType(IconSet.SplitMenu(121140), Class1.FORMATLAMATIPI)))
+            mu = Selection.SplitMenu(DirectoryStack.SplitMenu(VT, Selection.SplitMenu(ClientScope.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(m), IconSet.SplitMenu(121128))), IconSet.SplitMenu(121132)), IconSet.SplitMenu(121136))), CType(IconSet.SplitMenu(121140), Class1.FORMATLAMATIPI)))
 
             PartitionScope.SplitMenu(PaneProviderConditionTable.SplitMenu(Me), NodeService.SplitMenu(337629))
         End If
         ' mu is shown here before the grid is filled. The totals branch sets the same control
         ' again from mu.
-        PartitionScope.SplitMenu(NetworkOptionsConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, mu, CType(IconSet.SplitMenu(121144), Class1.FORMATLAMATIPI))))
+        PartitionScope.SplitMenu(NetworkOptionsConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(VT, mu, CType(IconSet.SplitMenu(121144), Class1.FORMATLAMATIPI))))
         ' The grid is reset before any rows are added, so reloading for a new period never appends
         ' to old rows.
         ConfigTable.SplitMenu(DockingPaneInvoker.SplitMenu(ToolbarEditorConditionTable.SplitMenu(Me)))
@@ -62,14 +62,14 @@ Partial Public Class CARI_HAREKETLER
             PartitionScope.SplitMenu(ComponentStreamConditionTable.SplitMenu(Me), NodeService.SplitMenu(337688))
             PartitionScope.SplitMenu(SolutionStreamConditionTable.SplitMenu(Me), NodeService.SplitMenu(8740))
             PartitionScope.SplitMenu(PaneListConditionTable.SplitMenu(Me), NodeService.SplitMenu(8740))
-            PartitionScope.SplitMenu(ViewDictionaryConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121156), Class1.FORMATLAMATIPI))))
-            PartitionScope.SplitMenu(PageConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121160), Class1.FORMATLAMATIPI))))
+            PartitionScope.SplitMenu(ViewDictionaryConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(VT, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121156), Class1.FORMATLAMATIPI))))
+            PartitionScope.SplitMenu(PageConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(VT, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121160), Class1.FORMATLAMATIPI))))
             ' mt is set to a constant here. In the other branch it follows the grid row count.
             mt = IconSet.SplitMenu(121164)
             mv = PcitureScope.SplitMenu(NodeService.SplitMenu(8740))
             mw = PcitureScope.SplitMenu(NodeService.SplitMenu(8740))
-            mx = Selection.SplitMenu(DirectoryStack.SplitMenu(mo, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121168), Class1.FORMATLAMATIPI)))
-            my = Selection.SplitMenu(DirectoryStack.SplitMenu(mo, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121172), Class1.FORMATLAMATIPI)))
+            mx = Selection.SplitMenu(DirectoryStack.SplitMenu(VT, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121168), Class1.FORMATLAMATIPI)))
+            my = Selection.SplitMenu(DirectoryStack.SplitMenu(VT, NodeService.SplitMenu(8740), CType(IconSet.SplitMenu(121172), Class1.FORMATLAMATIPI)))
         Else
             Dim firstValue As String = ProjectTypePartitionSettings.nextVersion
             Dim list As ArrayList = ContextEditor.SplitMenu
@@ -97,7 +97,7 @@ Partial Public Class CARI_HAREKETLER
                     If DomainStack.SplitMenu(PageAttribute.SplitMenu(MenuInfo.SplitMenu(OutlineOptions.SplitMenu(ToolbarEditorConditionTable.SplitMenu(Me)), j)), NodeService.SplitMenu(62207), IconSet.SplitMenu(121212) <> 0) = IconSet.SplitMenu(121216) Then
                         ' Matching cells are rewritten through the formatter with the column's
                         ' format type. Empty cells reach the formatter too.
-                        CommandList.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(RegistryTable.SplitMenu(DockingPaneInvoker.SplitMenu(grid), rowIndex)), j), NodeInfo.SplitMenu(DirectoryStack.SplitMenu(mo, cellText, CType(IconSet.SplitMenu(121220), Class1.FORMATLAMATIPI))))
+                        CommandList.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(RegistryTable.SplitMenu(DockingPaneInvoker.SplitMenu(grid), rowIndex)), j), NodeInfo.SplitMenu(DirectoryStack.SplitMenu(VT, cellText, CType(IconSet.SplitMenu(121220), Class1.FORMATLAMATIPI))))
                         ' Alignment is set on the column while handling each row. The last value
                         ' set wins, and it is the same for every row.
                         ControlInvoker.SplitMenu(DirectorySet.SplitMenu(MenuInfo.SplitMenu(OutlineOptions.SplitMenu(grid), j)), CType(IconSet.SplitMenu(121224), DataGridViewContentAlignment))
@@ -106,7 +106,7 @@ Partial Public Class CARI_HAREKETLER
                     If DomainStack.SplitMenu(PageAttribute.SplitMenu(MenuInfo.SplitMenu(OutlineOptions.SplitMenu(ToolbarEditorConditionTable.SplitMenu(Me)), j)), NodeService.SplitMenu(84227), IconSet.SplitMenu(121228) <> 0) = IconSet.SplitMenu(121232) Then
                         ' The second named column gets its own format type and alignment. It
                         ' follows the same rules as the check above.
-                        CommandList.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(RegistryTable.SplitMenu(DockingPaneInvoker.SplitMenu(grid), rowIndex)), j), NodeInfo.SplitMenu(DirectoryStack.SplitMenu(mo, cellText, CType(IconSet.SplitMenu(121236), Class1.FORMATLAMATIPI))))
+                        CommandList.SplitMenu(Partition.SplitMenu(DiskTree.SplitMenu(RegistryTable.SplitMenu(DockingPaneInvoker.SplitMenu(grid), rowIndex)), j), NodeInfo.SplitMenu(DirectoryStack.SplitMenu(VT, cellText, CType(IconSet.SplitMenu(121236), Class1.FORMATLAMATIPI))))
                         ControlInvoker.SplitMenu(DirectorySet.SplitMenu(MenuInfo.SplitMenu(OutlineOptions.SplitMenu(grid), j)), CType(IconSet.SplitMenu(121240), DataGridViewContentAlignment))
                     End If
 
@@ -122,8 +122,8 @@ Partial Public Class CARI_HAREKETLER
                 PartitionScope.SplitMenu(PaneListConditionTable.SplitMenu(Me), SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(337855), NodeService.SplitMenu(337916)))
                 ' Missing sums come back as an empty string and are then formatted. The formatter
                 ' must accept that value.
-                PartitionScope.SplitMenu(PageConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(337967), ""), CType(IconSet.SplitMenu(121260), Class1.FORMATLAMATIPI))))
-                PartitionScope.SplitMenu(ViewDictionaryConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(mo, SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(338024), ""), CType(IconSet.SplitMenu(121264), Class1.FORMATLAMATIPI))))
+                PartitionScope.SplitMenu(PageConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(VT, SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(337967), ""), CType(IconSet.SplitMenu(121260), Class1.FORMATLAMATIPI))))
+                PartitionScope.SplitMenu(ViewDictionaryConditionTable.SplitMenu(Me), Selection.SplitMenu(DirectoryStack.SplitMenu(VT, SelectionLoader.ToplamGetir(mp, NodeService.SplitMenu(338024), ""), CType(IconSet.SplitMenu(121264), Class1.FORMATLAMATIPI))))
                 ' The count label is built from the grid's row count, not the data set, so it
                 ' matches what is actually shown.
                 PartitionScope.SplitMenu(ComponentStreamConditionTable.SplitMenu(Me), PageInvoker.SplitMenu(NodeService.SplitMenu(338085), FunctionInvoker.SplitMenu(ImageSettings.SplitMenu(DockingPaneInvoker.SplitMenu(ToolbarEditorConditionTable.SplitMenu(Me))))))
@@ -160,45 +160,45 @@ Partial Public Class CARI_HAREKETLER
         mr = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
         ' The caption is taken from the sender, so it names the period that was chosen.
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121288)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121288)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub DisableSolution(ByVal e As Object, ByVal m As System.EventArgs)
         mr = DriveEditor.SplitMenu(BookmarkResolver.SplitMenu(TemplateDesignerConditionTable.SplitMenu, IconSet.ebg(121292)))
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121300)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121300)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub AddPage(ByVal e As Object, ByVal m As System.EventArgs)
 
         mr = DriveEditor.SplitMenu(BookmarkResolver.SplitMenu(TemplateDesignerConditionTable.SplitMenu, IconSet.ebg(121304)))
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121312)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121312)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub ResolveMenu(ByVal e As Object, ByVal m As System.EventArgs)
         mr = DriveEditor.SplitMenu(PageDesignerConditionTable.SplitMenu(TemplateDesignerConditionTable.SplitMenu, IconSet.SplitMenu(121316)))
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121320)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121320)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub SplitMemory(ByVal e As Object, ByVal m As System.EventArgs)
         mr = DriveEditor.SplitMenu(PageDesignerConditionTable.SplitMenu(TemplateDesignerConditionTable.SplitMenu, IconSet.SplitMenu(121324)))
 
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121328)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121328)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub DisposeOptions(ByVal e As Object, ByVal m As System.EventArgs)
         mr = DriveEditor.SplitMenu(PageDesignerConditionTable.SplitMenu(TemplateDesignerConditionTable.SplitMenu, IconSet.SplitMenu(121332)))
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121336)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121336)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub JoinToolbox(ByVal e As Object, ByVal m As System.EventArgs)
         mr = DriveEditor.SplitMenu(ActivityManagerConditionTable.SplitMenu(TemplateDesignerConditionTable.SplitMenu, IconSet.SplitMenu(121340)))
         ms = DriveEditor.SplitMenu(TemplateDesignerConditionTable.SplitMenu)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121344)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121344)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
         ClearContext()
     End Sub
     Private Sub CleanClient(ByVal e As Object, ByVal m As System.EventArgs)
@@ -206,7 +206,7 @@ Partial Public Class CARI_HAREKETLER
         ' current date.
         mr = NodeService.SplitMenu(325109)
         ms = NodeService.SplitMenu(325130)
-        PageServiceConditionTable.SplitMenu(mo, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121348)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
+        PageServiceConditionTable.SplitMenu(VT, PackageTreeConditionTable.SplitMenu(Me), Selection.SplitMenu(ReferenceLoader.SplitMenu(e, Nothing, NodeService.SplitMenu(325100), AssistantSitePartitionSettings.SplitMenu(IconSet.SplitMenu(121348)), Nothing, Nothing, BuilderTokenPartitionSettings.nextVersion)))
 
         ClearContext()
     End Sub
@@ -251,8 +251,8 @@ Partial Public Class CARI_HAREKETLER
         ' opened after them and nothing is passed to it directly.
         StoreFactory.bys = NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(121376))), IconSet.SplitMenu(121380)), NodeService.SplitMenu(8725)))
         StoreFactory.byr = CType(IconSet.SplitMenu(121384), Cls_CariHareket.Cari_Hareket_Tipi)
-        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121388), Class_KayitGoster.ISLEM_BILGI_ID)))
-        Dim result As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu)
+        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121388), Class_KayitGoster.ISLEM_BILGI_ID)))
+        Dim result As DialogResult = ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
     End Sub
 
     ''' <summary>
@@ -268,8 +268,8 @@ Partial Public Class CARI_HAREKETLER
         End If
         StoreFactory.bys = NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(121408))), IconSet.SplitMenu(121412)), NodeService.SplitMenu(8725)))
         StoreFactory.byr = CType(IconSet.SplitMenu(121416), Cls_CariHareket.Cari_Hareket_Tipi)
-        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121420), Class_KayitGoster.ISLEM_BILGI_ID)))
-        Dim result As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.get_SplitMenu)
+        TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121420), Class_KayitGoster.ISLEM_BILGI_ID)))
+        Dim result As DialogResult = ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
     End Sub
 
 

@@ -20,8 +20,8 @@ Partial Public Class CARI_HAREKETLER
             ' passed to it as arguments, so keep the assignments ahead of that call.
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121440))), ElleFen.IconSet.SplitMenu(121444)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121448), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121452), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121452), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
     End Sub
 
@@ -36,8 +36,8 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121472))), ElleFen.IconSet.SplitMenu(121476)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121480), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121484), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121484), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
     End Sub
 
@@ -52,8 +52,8 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121504))), ElleFen.IconSet.SplitMenu(121508)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121512), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121516), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121516), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
     End Sub
 
@@ -68,8 +68,8 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121536))), ElleFen.IconSet.SplitMenu(121540)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121544), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121548), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121548), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
     End Sub
 
@@ -84,8 +84,8 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121568))), ElleFen.IconSet.SplitMenu(121572)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121576), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121580), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121580), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
     End Sub
 
@@ -100,8 +100,8 @@ Partial Public Class CARI_HAREKETLER
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121600))), ElleFen.IconSet.SplitMenu(121604)), ElleFen.NodeService.SplitMenu(8725)))
             ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121608), Cls_CariHareket.Cari_Hareket_Tipi)
-            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121612), Class_KayitGoster.ISLEM_BILGI_ID)))
-            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121612), Class_KayitGoster.ISLEM_BILGI_ID)))
+            Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
     End Sub
 
@@ -238,7 +238,7 @@ Partial Public Class CARI_HAREKETLER
     ''' </summary>
     Private Sub IncreaseEmulator(e As Object, m As EventArgs)
         ElleFen.StoreFactory.byx = CType(ElleFen.IconSet.SplitMenu(121836), ElleFen.StoreFactory.PathStack)
-        Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_DETAYLI_ARA)
     End Sub
 
     ''' <summary>

@@ -86,12 +86,12 @@ Partial Public Class CARI_HAREKETLER
         Dim tarih As DateTime = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         firma_kodu_ = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(tarih, ElleFen.IconSet.SplitMenu(121936)))
         sube_kodu_ = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
-        ElleFen.PageServiceConditionTable.SplitMenu(nc, ElleFen.PackageTreeConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(320776))
+        ElleFen.PageServiceConditionTable.SplitMenu(VT, ElleFen.PackageTreeConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(320776))
         ' The stored sort order is reset every time the form loads, so a choice made through the
         ' SIRALAMA items does not carry over to the next opening. It is set before ClearContext,
         ' the same order the SIRALAMA handlers use.
         ElleFen.SelectionLoader.dpb.CARI___CARI_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(121940)
-        ElleFen.PageServiceConditionTable.SplitMenu(nc, ElleFen.StubLayoutConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(321689))
+        ElleFen.PageServiceConditionTable.SplitMenu(VT, ElleFen.StubLayoutConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(321689))
         ClearContext()
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class CARI_HAREKETLER
                 ElleFen.StreamDictionary.SplitMenu(liste, CARI_HAREKETLER_COMBO_FILL_STRING_3)
                 ' CInt on the copy count throws OverflowException if the value is outside the
                 ' Integer range.
-                ElleFen.SelectionLoader.doq.SplitMenu(ds, ElleFen.NodeService.SplitMenu(165602), ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(339076)), liste, ElleFen.PageInvoker.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(327007)), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, CInt(ElleFen.SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, ElleFen.SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.WindowSetPartitionSettings.nextVersion)
+                ElleFen.SelectionLoader.doq.SplitMenu(mp, ElleFen.NodeService.SplitMenu(165602), ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(339076)), liste, ElleFen.PageInvoker.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(327007)), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, CInt(ElleFen.SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, ElleFen.SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.WindowSetPartitionSettings.nextVersion)
             Else
                 ElleFen.StreamDictionary.SplitMenu(liste, ElleFen.FunctionInvoker.SplitMenu(CARI_HAREKETLER_COMBO_FILL_INTEGER))
                 ElleFen.StreamDictionary.SplitMenu(liste, CARI_HAREKETLER_COMBO_FILL_STRING)
@@ -122,7 +122,7 @@ Partial Public Class CARI_HAREKETLER
                 ElleFen.StreamDictionary.SplitMenu(liste, ElleFen.FunctionInvoker.SplitMenu(CARI_HAREKETLER_COMBO_FILL_INTEGER_2))
                 ElleFen.StreamDictionary.SplitMenu(liste, CARI_HAREKETLER_COMBO_FILL_STRING_2)
                 ElleFen.StreamDictionary.SplitMenu(liste, CARI_HAREKETLER_COMBO_FILL_STRING_3)
-                ElleFen.SelectionLoader.doq.SplitMenu(ds, ElleFen.NodeService.SplitMenu(165602), ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(339149)), liste, ElleFen.PageInvoker.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(327007)), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, CInt(ElleFen.SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, ElleFen.SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.WindowSetPartitionSettings.nextVersion)
+                ElleFen.SelectionLoader.doq.SplitMenu(mp, ElleFen.NodeService.SplitMenu(165602), ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(339149)), liste, ElleFen.PageInvoker.SplitMenu(ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(327007)), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, CInt(ElleFen.SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, ElleFen.SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, ElleFen.OptionsTable.SplitMenu(ElleFen.PaneProviderConditionTable.SplitMenu(Me)), ElleFen.WindowSetPartitionSettings.nextVersion)
             End If
         End If
     End Sub
@@ -173,7 +173,7 @@ Partial Public Class CARI_HAREKETLER
         ' The shared value is assigned before the dialog opens, so it is already in place when the
         ' dialog is shown.
         ElleFen.ConditionScope.nextVersion = ElleFen.IconSet.SplitMenu(121980)
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     Private Sub ISLEM_3_Click(sender As Object, e As EventArgs)

@@ -52,12 +52,12 @@ Public Class CARI_HAREKET_DETAYLI_ARA
 
         AT_FORM_BEKLE(Me, True)
         Sonuc_ = New DataSet
-        Sonuc_ = INCOMING_DETAYLI_ARA(AT_BAGLANTI, Cari_, Tarih1_, Tarih2_, Text_IslemNo.Text, Combo_IslemTuru.Text,
+        Sonuc_ = ElleFen.SelectionLoader.dpb.CARI_HAREKETLER_LISTESI_DETAYLI_QUERY(Cari_, Tarih1_, Tarih2_, Text_IslemNo.Text, Combo_IslemTuru.Text,
                  Combo_CariGrup.Text, Filtre_, Kasa_, Banka_, Text_Aciklama.Text)
         ' Results are handed over and the dialog closed only when myAramaTuru is 0. Otherwise the
         ' dialog stays open.
-        If CARI_FRM.myAramaTuru = 0 Then
-            CARI_FRM.Cari_Hareket_Ilk_Detay(Sonuc_)
+        If ElleFen.StoreFactory.byx = 0 Then
+            CARI_FRM.SplitMenu(Sonuc_)
             AT_FRMCONTROL_KAPAT(False)
         End If
         AT_FORM_BEKLE(CARI_FRM, False)
@@ -83,10 +83,10 @@ Public Class CARI_HAREKET_DETAYLI_ARA
         Dim IslemTurleri_ As DataSet = New DataSet
         ' -1 or 0 means no customer is selected, so all movement types are listed instead of that
         ' customer's.
-        If CARI_FRM.mySeciliCari = -1 Or CARI_FRM.mySeciliCari = 0 Then
+        If ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID = -1 Or ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID = 0 Then
             IslemTurleri_ = AT_SQL_DATASET("ISLEM_TURU_SORGUSU")
         Else
-            IslemTurleri_ = AT_SQL_DATASET("ISLEM_TURU_CARI_SORGUSU" & CStr(CARI_FRM.mySeciliCari))
+            IslemTurleri_ = AT_SQL_DATASET("ISLEM_TURU_CARI_SORGUSU" & CStr(ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID))
         End If
         Combo_IslemTuru.Items.Clear()
         ' The blank item at index 0 lets SelectedIndex 0 below mean "any type".
@@ -140,7 +140,7 @@ Public Class CARI_HAREKET_DETAYLI_ARA
         End If
 
         ' This must come after the DataSource is bound, or there is no matching value to select.
-        If CARI_FRM.mySeciliCari > 0 Then Combo_Cari.SelectedValue = CARI_FRM.mySeciliCari
+        If ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID > 0 Then Combo_Cari.SelectedValue = ElleFen.SelectionLoader.dpi.CARI_HAREKET_SECILEN_CARI_ID
         Combo_Filtre.SelectedIndex = 0
     End Sub
 
@@ -155,12 +155,12 @@ Public Class CARI_HAREKET_DETAYLI_ARA
 
     Private Sub Button_KasaSec_Click(sender As Object, e As EventArgs) Handles Button_KasaSec.Click
         KASA_FRM.myFormSayi = 1001
-        Dim ac As DialogResult = AT_FORM_AY(CARI_FRM)
+        Dim ac As DialogResult = AT_FORM_AY(KASA_FRM)
     End Sub
 
     Private Sub Button_BankaSec_Click(sender As Object, e As EventArgs) Handles Button_BankaSec.Click
         BANKA_FRM.myFormSayi = 1001
-        Dim ac As DialogResult = AT_FORM_AY(CARI_FRM)
+        Dim ac As DialogResult = AT_FORM_AY(BANKA_FRM)
     End Sub
 End Class
 End Namespace

@@ -8,13 +8,13 @@ Partial Public Class CARI_HAREKET_EKLE
 
     ''' <summary>
     ''' This has an event-handler signature, and neither argument is read. It selects the
-    ''' saved-settings group by the current movement type in ClsNesneler.byr and passes each
+    ''' saved-settings group by the current movement type in ElleFen.StoreFactory.byr and passes each
     ''' position or option to its control through KopmaMenusu. A movement type not listed gets
     ''' nothing from the saved settings; it gets only the database values below, and only when SQL
     ''' Server is in use.
     ''' </summary>
     Private Sub SplitMenu(ByVal e As Object, ByVal m As System.EventArgs)
-        Select Case ClsNesneler.byr
+        Select Case ElleFen.StoreFactory.byr
             Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle
                 ' Every case begins with the form's own X/Y position. The cash, bank and virman
                 ' cases also set the Stok_Kart_X/_Y pair on StandardizeCalculationsToolStripButton
@@ -251,7 +251,7 @@ Partial Public Class CARI_HAREKET_EKLE
                                  My.Settings.Cari_Virman_Alacak_Kalem_Kopyala_Menüsü)
                 ' Only the two virman cases position CariSec, each from its own Cari_Sec_X/_Y
                 ' settings.
-                Call FormIslemleri.KopmaMenusu(CariSec,
+                Call FormIslemleri.KopmaMenusu(Button_CariSec,
                                  My.Settings.Cari_Virman_Alacak_Cari_Sec_X,
                                  My.Settings.Cari_Virman_Alacak_Cari_Sec_Y)
                 Call FormIslemleri.KopmaMenusu(FindOptionsQuickAccessToolBarItem,
@@ -288,7 +288,7 @@ Partial Public Class CARI_HAREKET_EKLE
                                  My.Settings.Cari_Virman_Borc_Stok_Kartı_Text)
                 Call FormIslemleri.KopmaMenusu(NdkSoruKontFasKanColoryetSwatchColorItem,
                                  My.Settings.Cari_Virman_Borc_Kalem_Kopyala_Menüsü)
-                Call FormIslemleri.KopmaMenusu(CariSec,
+                Call FormIslemleri.KopmaMenusu(Button_CariSec,
                                  My.Settings.Cari_Virman_Borc_Cari_Sec_X,
                                  My.Settings.Cari_Virman_Borc_Cari_Sec_Y)
                 Call FormIslemleri.KopmaMenusu(FindOptionsQuickAccessToolBarItem,
@@ -312,7 +312,7 @@ Partial Public Class CARI_HAREKET_EKLE
         ' overrides whatever the saved settings for the movement type just applied. CariSec is not
         ' set here, so on SQL Server the virman cases still position CariSec only from the saved
         ' settings.
-        If ClsNesneler.mikrosoft = Cls_Ayarlar.Mikro_soft_Sql_Kullanıyor Then
+        If ClsNesneler.mikrosoft = Class_Ayarlar.Mikro_soft_Sql_Kullanıyor Then
             Dim SqlSet_1 As DataSet
             SqlSet_1 = New DataSet
             ' Tables(0).Rows(0) is read with no check of the table or row count. If the lookup

@@ -26,7 +26,7 @@ Partial Public Class CARI_HAREKET_EKLE
             ' prompts, and passes the result of OTOMATIK_MUSTERI_ISLEMI to the save.
             If SayfaAcilisi.KullaniciGrubu = SayfaAcilisi.Ayar_Bir Then
 
-                Select Case Hareket.Tip
+                Select Case ElleFen.StoreFactory.byr
 
                     Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle ' CARI BORÇLANDIRMA
 
@@ -37,9 +37,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         ' The account name must be neither empty nor equal to Ayar_Dort. Both
                         ' comparisons are always evaluated because Or does not short-circuit.
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -49,9 +49,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -61,17 +61,17 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
                         ' Cash movements in this group also need a cash account. Without one,
                         ' focus moves to KasaHesabi and nothing is saved.
-                        If KasaHesabi.KasaAdi = "" Then
+                        If Combo_Kasa.Text = "" Then
                             MsgBox(UYARIMESAJ(237), MsgBoxStyle.Critical, UYARI)
-                            KasaHesabi.Focus()
+                            Combo_Kasa.Focus()
                             Exit Sub
                         End If
 
@@ -81,16 +81,16 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
                         ' Same cash account rule as for a cash receipt.
-                        If KasaHesabi.KasaAdi = "" Then
+                        If Combo_Kasa.Text = "" Then
                             MsgBox(UYARIMESAJ(237), MsgBoxStyle.Critical, UYARI)
-                            KasaHesabi.Focus()
+                            Combo_Kasa.Focus()
                             Exit Sub
                         End If
 
@@ -101,9 +101,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -113,9 +113,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -126,18 +126,18 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
                         ' A transfer needs two different accounts. If both lists hold the same
                         ' value the user gets message 35, focus goes to displayCari, and nothing
                         ' is saved.
-                        If CariAdi.SelectedValue = displayCari.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
+                        If Combo_Cari1.SelectedValue = Combo_Cari2.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
                             MsgBox(UYARIMESAJ(35), MsgBoxStyle.Critical, UYARI)
-                            displayCari.Focus()
+                            Combo_Cari2.Focus()
                             Exit Sub
                         End If
 
@@ -147,16 +147,16 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
                         ' Same two-account rule as for the credit-side transfer.
-                        If CariAdi.SelectedValue = displayCari.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
+                        If Combo_Cari1.SelectedValue = Combo_Cari2.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
                             MsgBox(UYARIMESAJ(35), MsgBoxStyle.Critical, UYARI)
-                            displayCari.Focus()
+                            Combo_Cari2.Focus()
                             Exit Sub
                         End If
 
@@ -167,15 +167,15 @@ Partial Public Class CARI_HAREKET_EKLE
 
             ElseIf SayfaAcilisi.KullaniciGrubu = SayfaAcilisi.Ayar_iki Then
 
-                Select Case Hareket.Tip
+                Select Case ElleFen.StoreFactory.byr
 
                     Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle ' CARI BORÇLANDIRMA
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -202,9 +202,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -222,9 +222,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -242,9 +242,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -262,9 +262,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -282,9 +282,9 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
@@ -302,15 +302,15 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
-                        If CariAdi.SelectedValue = displayCari.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
+                        If Combo_Cari1.SelectedValue = Combo_Cari2.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
                             MsgBox(UYARIMESAJ(35), MsgBoxStyle.Critical, UYARI)
-                            displayCari.Focus()
+                            Combo_Cari2.Focus()
                             Exit Sub
                         End If
 
@@ -328,15 +328,15 @@ Partial Public Class CARI_HAREKET_EKLE
 
                         If MessageBox.Show(UYARIMESAJ(52), UYARI, MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
-                        If CariAdi.Text = Ayar_Dort Or CariAdi.Text = "" Then
+                        If Combo_Cari1.Text = Ayar_Dort Or Combo_Cari1.Text = "" Then
                             MsgBox(UYARIMESAJ(9), MsgBoxStyle.Critical, UYARI)
-                            CariAdi.Focus()
+                            Combo_Cari1.Focus()
                             Exit Sub
                         End If
 
-                        If CariAdi.SelectedValue = displayCari.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
+                        If Combo_Cari1.SelectedValue = Combo_Cari2.SelectedValue Then ' AYNI CARI İŞLEM YAPIYOR MU ?
                             MsgBox(UYARIMESAJ(35), MsgBoxStyle.Critical, UYARI)
-                            displayCari.Focus()
+                            Combo_Cari2.Focus()
                             Exit Sub
                         End If
 
@@ -365,7 +365,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
         ' KodVer runs only when Ayar_On equals Ayar_Bir, and only after the print.
         If Ayar_On = Ayar_Bir Then
-            KodVer(Ayar_Altı, Hareket.Tip)
+            KodVer(Ayar_Altı, ElleFen.StoreFactory.byr)
         End If
 
         MsgBox(UYARIMESAJ(148), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, UYARI)
@@ -376,7 +376,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
             ' After the save and the success message, each type runs its own follow-up routine.
             ' Group Ayar_iki uses the OTOMATIK_ routines below instead.
-            Select Case Hareket.Tip
+            Select Case ElleFen.StoreFactory.byr
 
                 Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle
                     BORC_EKLE()
@@ -401,7 +401,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
             ' The case values are distinct, so their order here does not matter. Each transfer
             ' type must stay paired with its own routine.
-            Select Case Hareket.Tip
+            Select Case ElleFen.StoreFactory.byr
 
                 Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle
                     OTOMATIK_BORC_EKLE()
@@ -435,7 +435,7 @@ Partial Public Class CARI_HAREKET_EKLE
             ' The handler is called directly with this event's sender and e, so fields tied to the
             ' selected account are reloaded after Temizle.
             CariAdi_SelectedValueChanged(sender, e)
-            CariAdi.Select()
+            Combo_Cari1.Select()
             ' The log is written here as well, because the Exit Sub below skips the later log
             ' call. PARAKASA_HAREKET is never reached on this path.
             If LOG_TUTUYORUM = EvetHayir_Evet Then ISLEM_LOGU_EKLE(UYARIMESAJ(31), li_02, FrmAlt(0).Text) ' YAPILAN İŞLEM LOGA KAYDEDİLİYOR.

@@ -25,7 +25,7 @@ Public Class CARI_SEC
                               DS.Tables(0).Rows(i)("C_ADI"), _
                               DS.Tables(0).Rows(i)("C_YETKILI"), _
                               DS.Tables(0).Rows(i)("C_BAKIYE"), _
-                              clk.FORMATLAMA5(CDbl(DS.Tables(0).Rows(i)("C_BAKIYE_DOVIZ")), Class1.FORMATLAMATIPI.PARA))
+                              clk.FORMATLA(CDbl(DS.Tables(0).Rows(i)("C_BAKIYE_DOVIZ")), Class1.FORMATLAMATIPI.PARA))
                 End With
             Next i
 
@@ -78,13 +78,13 @@ Public Class CARI_SEC
         Dim ARANAN As String = Trim(TEXT1.Text)
         Dim DS As DataSet = New DataSet
         If Len(Trim(TEXT1.Text)) = 0 Then
-            DS = VERI_GETIR("")
+            DS = ElleFen.SorguDataSet("")
             Me.CARI_SEC_LISTESI_YUKLE(DS)
         Else
             Dim GUVENLI As String = TEXT1.Text.Replace("'", "''")
             If IsNumeric(TEXT1.Text) Then
                 DS = New DataSet
-                DS = VERI_GETIR("" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
+                DS = ElleFen.SorguDataSet("" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
                                 "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
                                 "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
                                 "" & clk.SAYI_DUZELT(UCase(GUVENLI)) & "" & clk.SAYI_DUZELT(UCase(GUVENLI)) & _
@@ -92,7 +92,7 @@ Public Class CARI_SEC
                                 "" & clk.SAYI_DUZELT(UCase(GUVENLI)) & "")
             Else
                 DS = New DataSet
-                DS = VERI_GETIR("" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
+                DS = ElleFen.SorguDataSet("" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
                                 "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
                                 "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & "" & UCase(GUVENLI) & _
                                 "" & UCase(GUVENLI) & "")
@@ -111,91 +111,91 @@ Public Class CARI_SEC
         If DGV_CARI.CurrentRow.Index = -1 Then Exit Sub
         If DGV_CARI.CurrentRow.Cells(0).Value = 0 Then Exit Sub
 
-        Dim BORCLU_ID As Long = CLng(My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.SelectedValue)
-        Dim ALACAKLI_ID As Long = CLng(My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.SelectedValue)
+        Dim BORCLU_ID As Long = CLng(My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.SelectedValue)
+        Dim ALACAKLI_ID As Long = CLng(My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.SelectedValue)
         Dim DS As DataSet = New DataSet
-        DS = VERI_GETIR("")
+        DS = ElleFen.SorguDataSet("")
         Dim DS2 As DataSet = New DataSet
-        DS2 = VERI_GETIR("")
+        DS2 = ElleFen.SorguDataSet("")
         If DS.Tables(0).Rows.Count = 0 Then Exit Sub
 
         Select Case SECIM_DEGISKENLERI.CARI_SEC_ACAN
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.CARI_EKSTRE
-                My.Forms.CARI_EKSTRE.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.CARI_EKSTRE.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.DataSource = DS.Tables(0)
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SATIS_FATURASI
-                My.Forms.SATIS_FATURASI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SATIS_FATURASI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.CARI_VIRMAN
-                My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.DataSource = Nothing
-                My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.DataSource = DS.Tables(0)
-                My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.DisplayMember = "C_ADI"
-                My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.ValueMember = "C_ID"
-                My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.DataSource = Nothing
-                My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.DataSource = DS2.Tables(0)
-                My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.DisplayMember = "C_ADI"
-                My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.ValueMember = "C_ID"
-                If My.Forms.CARI_VIRMAN.SECILEN_TARAF = 1 Then
-                    My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
-                    My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.SelectedValue = ALACAKLI_ID
-                ElseIf My.Forms.CARI_VIRMAN.SECILEN_TARAF = 2 Then
-                    My.Forms.CARI_VIRMAN.CMB_ALACAKLI_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
-                    My.Forms.CARI_VIRMAN.CMB_BORCLU_CARI.SelectedValue = BORCLU_ID
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = Nothing
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = DS.Tables(0)
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DisplayMember = "C_ADI"
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.ValueMember = "C_ID"
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DataSource = Nothing
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DataSource = DS2.Tables(0)
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DisplayMember = "C_ADI"
+                My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.ValueMember = "C_ID"
+                If My.Forms.CARI_HAREKET_EKLE.aip = 1 Then
+                    My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                    My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.SelectedValue = ALACAKLI_ID
+                ElseIf My.Forms.CARI_HAREKET_EKLE.aip = 2 Then
+                    My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                    My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.SelectedValue = BORCLU_ID
                 End If
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.ALIS_FATURASI
-                My.Forms.ALIS_FATURASI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.ALIS_FATURASI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.ALIS_IRSALIYESI
-                My.Forms.ALIS_IRSALIYESI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.ALIS_IRSALIYESI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.IRSALIYE_EKLE.COMBO_CARI.DataSource = DS.Tables(0)
+                My.Forms.IRSALIYE_EKLE.COMBO_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SATIS_IRSALIYESI
-                My.Forms.SATIS_IRSALIYESI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SATIS_IRSALIYESI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.IRSALIYE_EKLE.COMBO_CARI.DataSource = DS.Tables(0)
+                My.Forms.IRSALIYE_EKLE.COMBO_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.KASA_TAHSILAT, SECIM_DEGISKENLERI.CARI_SEC_TIPI.KASA_ODEME
-                My.Forms.KASA_HAREKETI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.KASA_HAREKETI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.KASA_HAREKET_EKLE.Combo_Cari.DataSource = DS.Tables(0)
+                My.Forms.KASA_HAREKET_EKLE.Combo_Cari.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SATIS_SIPARISI
-                My.Forms.SATIS_SIPARISI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SATIS_SIPARISI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.ALIS_SIPARISI
-                My.Forms.ALIS_SIPARISI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.ALIS_SIPARISI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SATIS_TEKLIFI
-                My.Forms.SATIS_TEKLIFI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SATIS_TEKLIFI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.CEK_GIRIS
-                My.Forms.CEK_GIRIS.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.CEK_GIRIS.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.CEK_SENET_EKLE.COMBO_CARI.DataSource = DS.Tables(0)
+                My.Forms.CEK_SENET_EKLE.COMBO_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SENET_GIRIS
-                My.Forms.SENET_GIRIS.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SENET_GIRIS.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.CEK_SENET_EKLE.COMBO_CARI.DataSource = DS.Tables(0)
+                My.Forms.CEK_SENET_EKLE.COMBO_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.BANKA_HAREKETI
-                My.Forms.BANKA_HAREKETI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.BANKA_HAREKETI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.BANKA_HAREKET_EKLE.Combo_Cari.DataSource = DS.Tables(0)
+                My.Forms.BANKA_HAREKET_EKLE.Combo_Cari.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.CARI_HAREKET_RAPORU
-                My.Forms.CARI_HAREKET_RAPORU.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.CARI_HAREKET_RAPORU.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.DataSource = DS.Tables(0)
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SATIS_IADE_FATURASI
-                My.Forms.SATIS_IADE_FATURASI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SATIS_IADE_FATURASI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.ALIS_IADE_FATURASI
-                My.Forms.ALIS_IADE_FATURASI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.ALIS_IADE_FATURASI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.PERAKENDE_SATIS
-                My.Forms.PERAKENDE_SATIS.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.PERAKENDE_SATIS.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.CARI_MUTABAKAT
-                My.Forms.CARI_MUTABAKAT.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.CARI_MUTABAKAT.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.DataSource = DS.Tables(0)
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.CARI_YASLANDIRMA
-                My.Forms.CARI_YASLANDIRMA.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.CARI_YASLANDIRMA.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.DataSource = DS.Tables(0)
+                My.Forms.RAPOR_CARI_HAREKETLER.Combo_Cari.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.TAKSITLI_SATIS
-                My.Forms.TAKSITLI_SATIS.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.TAKSITLI_SATIS.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
             Case SECIM_DEGISKENLERI.CARI_SEC_TIPI.SERVIS_KAYDI
-                My.Forms.SERVIS_KAYDI.CMB_CARI.DataSource = DS.Tables(0)
-                My.Forms.SERVIS_KAYDI.CMB_CARI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.DataSource = DS.Tables(0)
+                My.Forms.Fatura_Ekle.COMBO_CARIKARTI.SelectedValue = DGV_CARI.CurrentRow.Cells(0).Value
         End Select
         Me.Visible = False
     End Sub
@@ -239,7 +239,7 @@ Public Class CARI_SEC
 
     Private Sub BTN_EKLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_EKLE.Click
         SECIM_DEGISKENLERI.CARI_KART_ACAN = SECIM_DEGISKENLERI.CARI_KART_TIPI.CARI_SEC
-        Dim SONUC As DialogResult = My.Forms.CARI_KART.ShowDialog()
+        Dim SONUC As DialogResult = My.Forms.CARI_EKLE.ShowDialog()
     End Sub
 
 End Class

@@ -123,7 +123,7 @@ Public Class CARI_TANIMLAR
     Private Sub CARI_TANIMLAR_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         GRID_AYAR.FORM_KAYDET(Me, DGV_GRUP)
         GRID_AYAR.KONUM_KAYDET(Me)
-        If CInt(CALISMA_MODU) = 1 Then My.Forms.ANA_MENU.Activate()
+        If CInt(CALISMA_MODU) = 1 Then My.Forms.ANA.Activate()
         Me.Visible = False
     End Sub
 

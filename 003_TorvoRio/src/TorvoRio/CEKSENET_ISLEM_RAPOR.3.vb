@@ -59,7 +59,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
         ' the matching position.
         rl = ElleFen.StoreFactoryProjectScope.SplitMenu(ElleFen.SelectionLoader.dpb, ell, FIRMA, ElleFen.AssemblyInfo.SplitMenu(ElleFen.FormManagerProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.ClientSettingsProjectScope.SplitMenu(Me)), ElleFen.ClientLayout.SplitMenu(ElleFen.TemplateScopeProjectScope.SplitMenu(Me)), eyl, bkt, ahr, ElleFen.AssemblyInfo.SplitMenu(ElleFen.MenuContextProjectScope.SplitMenu(Me)), ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorStreamProjectScope.SplitMenu(Me)))
 
-        SplitMenu(rl)
+        LISTELE(rl)
 
         ElleFen.SelectionLoader.FormKilitle(Me, CBool(ElleFen.IconSet.SplitMenu(193924)))
 
@@ -72,20 +72,20 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
     Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs)
 
         ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(193928)
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
 
     End Sub
     Private Sub DisableSolution(ByVal e As Object, ByVal m As System.EventArgs)
 
 
         ElleFen.ToolboxProvider.cav = ElleFen.IconSet.SplitMenu(193932)
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.KASAKARTI_SEC)
     End Sub
     Private Sub AddPage(ByVal e As Object, ByVal m As System.EventArgs)
 
 
         ElleFen.ConfigOptions.byk = ElleFen.IconSet.SplitMenu(193936)
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
 
     End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
 
     Private Sub CleanClient(ByVal e As Object, ByVal m As System.EventArgs)
         ElleFen.ConditionScope.nextVersion = ElleFen.IconSet.SplitMenu(194116)
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     ''' <summary>
@@ -380,9 +380,9 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
             ElseIf ElleFen.DomainStack.SplitMenu(rlIslemSekli, ElleFen.NodeService.SplitMenu(59816), CBool(ElleFen.IconSet.SplitMenu(194268))) = 0 Then
                 arp.ClearContext(rsm, rlTediyat, rlTahsilat)
             ElseIf ElleFen.DomainStack.SplitMenu(rlIslemSekli, ElleFen.NodeService.SplitMenu(60250), CBool(ElleFen.IconSet.SplitMenu(194272))) = 0 Then
-                arp.BuildActivator(rsm, rlTediyat, rlTahsilat)
+                arp.AddPage(rsm, rlTediyat, rlTahsilat)
             ElseIf ElleFen.DomainStack.SplitMenu(rlIslemSekli, ElleFen.NodeService.SplitMenu(60148), CBool(ElleFen.IconSet.SplitMenu(194276))) = 0 Then
-                arp.DisableSolution(rsm, rlTediyat, rlTahsilat)
+                arp.SplitMemory(rsm, rlTediyat, rlTahsilat)
             Else
                 Dim sonuc = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(383877), ElleFen.IconSet.SplitMenu(194280), ElleFen.NodeService.SplitMenu(236598))
                 Exit Sub

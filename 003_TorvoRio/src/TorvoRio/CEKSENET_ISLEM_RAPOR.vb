@@ -40,7 +40,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
         ' The permission is read once, before the controls are built, so designer code and later
         ' handlers always see it already set. A permission granted or revoked after the form is
         ' created is not picked up until a new instance is made.
-        RAPOR_CEK_SENET_ISLEM_GUNCELLE_IZIN = ElleFen.YetkiModul.YETKI_VARMI(194288)
+        RAPOR_CEK_SENET_ISLEM_GUNCELLE_IZIN = YetkiVarmi(194288)
         ' Bu çağrı tasarımcı için gereklidir.
         InitializeComponent()
         ' InitializeComponent() çağrısından sonra Tasarımcı Bileşenini Başlat esini ekleyin.

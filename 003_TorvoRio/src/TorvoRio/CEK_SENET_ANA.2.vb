@@ -426,17 +426,17 @@ Namespace TorvoRio
             ElleFen.ControlScope.SplitMenu(ElleFen.ToolbarStreamToolboxLayout.SplitMenu(Me), ElleFen.ContextDesigner.SplitMenu(Me), ElleFen.NodeService.SplitMenu(477999))
             ElleFen.FunctionManager.SplitMenu(ElleFen.ContextDesigner.SplitMenu(Me), ElleFen.IconSet.SplitMenu(298892) <> 0)
             ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
-            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(298896))
-            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).AddPage = ""
+            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(298896))
+            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).Caption = ""
             ElleFen.ConnectionToken.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), CType(ElleFen.IconSet.SplitMenu(298900), System.Windows.Forms.DockStyle))
             ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(298904)))
-            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
             ElleFen.MenuItemCollection.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(298908), ElleFen.IconSet.SplitMenu(298912)))
             ElleFen.BuilderSerializer.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318574))
             DirectCast(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(298916) <> 0
             ' System.Windows.Forms.Orientation has two members: Horizontal (0) and Vertical (1).
             ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(298920), System.Windows.Forms.Orientation)
-            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+            ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
             ElleFen.FileConverter.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(298924), ElleFen.IconSet.SplitMenu(298928)))
             ElleFen.DeviceService.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), ElleFen.IconSet.SplitMenu(298932))
             ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.ToolboxTreeToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318574))
@@ -457,16 +457,16 @@ Namespace TorvoRio
             ElleFen.ControlScope.SplitMenu(ElleFen.ToolbarStreamToolboxLayout.SplitMenu(Me), ElleFen.BookmarkListToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(478092))
             ElleFen.FunctionManager.SplitMenu(ElleFen.BookmarkListToolboxLayout.SplitMenu(Me), ElleFen.IconSet.SplitMenu(299004) <> 0)
             ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
-            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(299008))
-            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).AddPage = ""
+            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(299008))
+            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).Caption = ""
             ElleFen.ConnectionToken.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), CType(ElleFen.IconSet.SplitMenu(299012), System.Windows.Forms.DockStyle))
             ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(299016)))
-            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
             ElleFen.MenuItemCollection.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(299020), ElleFen.IconSet.SplitMenu(299024)))
             ElleFen.BuilderSerializer.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318344))
             DirectCast(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(299028) <> 0
             ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(299032), System.Windows.Forms.Orientation)
-            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+            ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
             ElleFen.FileConverter.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(299036), ElleFen.IconSet.SplitMenu(299040)))
             ElleFen.DeviceService.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), ElleFen.IconSet.SplitMenu(299044))
             ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.ControlDesignerToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318344))
@@ -518,16 +518,16 @@ Namespace TorvoRio
             ElleFen.ControlScope.SplitMenu(ElleFen.ToolbarStreamToolboxLayout.SplitMenu(Me), ElleFen.GroupTableToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(478254))
             ElleFen.FunctionManager.SplitMenu(ElleFen.GroupTableToolboxLayout.SplitMenu(Me), ElleFen.IconSet.SplitMenu(299208) <> 0)
             ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
-            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(299212))
-            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).AddPage = ""
+            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(299212))
+            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).Caption = ""
             ElleFen.ConnectionToken.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), CType(ElleFen.IconSet.SplitMenu(299216), System.Windows.Forms.DockStyle))
             ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(299220)))
-            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
             ElleFen.MenuItemCollection.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(299224), ElleFen.IconSet.SplitMenu(299228)))
             ElleFen.BuilderSerializer.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))
             DirectCast(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(299232) <> 0
             ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(299236), System.Windows.Forms.Orientation)
-            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+            ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
             ElleFen.FileConverter.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(299240), ElleFen.IconSet.SplitMenu(299244)))
             ElleFen.DeviceService.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), ElleFen.IconSet.SplitMenu(299248))
             ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.BitmapStreamToolboxLayout.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))

@@ -21,7 +21,7 @@ Partial Public Class CEK_SENET_ANA
         Dim dsFatura As New DataSet
         Dim dsHesap As New DataSet
         Dim FaturaData As New Cls_Fatura
-        dsBelge = VeriGetir("SELECT * FROM CEK_SENET WHERE CEK_SENET_INDEX_ID = '" & SqlMetni(Me.DGV_CEKSENET.CurrentRow.Cells(0).Value) & "'")
+        dsBelge = ElleFen.SorguDataSet("SELECT * FROM CEK_SENET WHERE CEK_SENET_INDEX_ID = '" & SqlMetni(Me.DGV_CEKSENET.CurrentRow.Cells(0).Value) & "'")
         If dsBelge.Tables(0).Rows.Count = 0 Then
             MsgBox(Mesajlar(23), MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Exit Sub
@@ -35,7 +35,7 @@ Partial Public Class CEK_SENET_ANA
             Exit Sub
         End If
 
-        dsHesap = VeriGetir("SELECT * FROM HESAPLAR WHERE SATIRID = '" & SqlMetni(dsBelge.Tables(0).Rows(0).Item("SATIRID")) & "'")
+        dsHesap = ElleFen.SorguDataSet("SELECT * FROM HESAPLAR WHERE SATIRID = '" & SqlMetni(dsBelge.Tables(0).Rows(0).Item("SATIRID")) & "'")
         If dsHesap.Tables(0).Rows.Count = 0 Then
             MsgBox(Mesajlar(26), MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Exit Sub
@@ -43,7 +43,7 @@ Partial Public Class CEK_SENET_ANA
 
         ' The first column of the account row is taken as the account id.
         hesapId = CLng(dsHesap.Tables(0).Rows(0).Item(0))
-        dsFatura = VeriGetir("SELECT * FROM SENET_ODEMELERI WHERE SATIRID = '" & SqlMetni(dsBelge.Tables(0).Rows(0).Item("SATIRID")) & "'")
+        dsFatura = ElleFen.SorguDataSet("SELECT * FROM SENET_ODEMELERI WHERE SATIRID = '" & SqlMetni(dsBelge.Tables(0).Rows(0).Item("SATIRID")) & "'")
         If dsFatura.Tables(0).Rows.Count > 0 Then
             ' Only the first payment row is checked.
             If FaturaData.OdemesiVar(CLng(dsFatura.Tables(0).Rows(0).Item("FATURAID"))) Then

@@ -70,11 +70,11 @@ Public Class CEK_SENET_DETAYLI_ARA
         ' ID "0" belongs only to the blank row inserted at index 0 in Load. Choosing that row
         ' leaves CARI_ID Nothing, so the query gets no account.
         If Not Combo_Cari.SelectedValue = 0 Then CARI_ID = CStr(Combo_Cari.SelectedValue)
-        FORM_BEKLET(Me, True)
+        ElleFen.SelectionLoader.FormKilitle(Me, True)
 
         Dim TEMP As New DataSet
-        TEMP = FN_SENET_CEK_SORGULARI(FB_BAGLANTI, TARIH1, TARIH2, Text_Numarasi.Text, Combo_IslemTuru.Text, Text_IslemNo.Text, Combo_Durum.Text, CARI_ID, Text_Aciklama.Text)
-        FORM_BEKLET(CEK_SENET_ANA, False)
+        TEMP = FN_SENET_CEK_SORGULARI(ElleFen.SelectionLoader.userDataToken, TARIH1, TARIH2, Text_Numarasi.Text, Combo_IslemTuru.Text, Text_IslemNo.Text, Combo_Durum.Text, CARI_ID, Text_Aciklama.Text)
+        ElleFen.SelectionLoader.FormKilitle(CEK_SENET_ANA, False)
         VTemizle(Me)
 
         ' Only CekSenetAna fills a list; for any other search type the result set is dropped.

@@ -50,11 +50,11 @@ Partial Public Class CEK_SENET_EKBILGI
     Private NotInheritable Class BAG_Database
 
         Shared Function GET_SABITTANIMLAR_LISTE(ByVal LISTE As Integer) As DataSet
-            Return ElleFen.SelectionLoader.doo.SORGU("SELECT NO, PARABIRIMI FROM SABIT_TANIMLAR WHERE LISTE_ID = @P0 ORDER BY NO", LISTE)
+            Return ElleFen.SelectionLoader.doo.SORGU("SELECT ""NO"", PARABIRIMI FROM SABIT_TANIMLAR WHERE LISTE_ID = @P0 ORDER BY ""NO""", LISTE)
         End Function
 
         Shared Function GET_BANKA_TANIMLARI() As DataSet
-            Return ElleFen.SelectionLoader.doo.SORGU("SELECT NO, BANKA FROM BANKA_TANIMLARI ORDER BY NO")
+            Return ElleFen.SelectionLoader.doo.SORGU("SELECT ""NO"", BANKA FROM BANKA_TANIMLARI ORDER BY ""NO""")
         End Function
 
         Shared Function Dataset_HazirTABLO_SATIRI_OLUSTUR(ByVal TABLO As DataTable) As DataRow

@@ -150,23 +150,23 @@ Public Class CEK_SENET_EKBILGI
         Dim RESULT As System.Windows.Forms.DialogResult
         ' The list form learns where it was opened from through gl_Banka_Secim_Yeri. The dialog
         ' result is not read here.
-        RESULT = BANKA_LISTESI.ShowDialog()
+        RESULT = BANKA_SEC.ShowDialog()
     End Sub
 
     Private Sub Button_BorcluCariSec_Click(sender As Object, e As System.EventArgs) Handles Button_BorcluCariSec.Click
-        ' The same CARI_LISTESI form serves both the debtor and guarantor buttons. Only this flag
+        ' The same CARI_SEC form serves both the debtor and guarantor buttons. Only this flag
         ' tells them apart.
         gl_Cari_Secim_Yeri = Cari_Secim_Yeri.CEK_BORCLU
 
         Dim RESULT As System.Windows.Forms.DialogResult
-        RESULT = CARI_LISTESI.ShowDialog()
+        RESULT = CARI_SEC.ShowDialog()
     End Sub
 
     Private Sub Button_KefilCariSec_Click(sender As Object, e As System.EventArgs) Handles Button_KefilCariSec.Click
         gl_Cari_Secim_Yeri = Cari_Secim_Yeri.CEK_KEFIL
 
         Dim RESULT As System.Windows.Forms.DialogResult
-        RESULT = CARI_LISTESI.ShowDialog()
+        RESULT = CARI_SEC.ShowDialog()
     End Sub
 
     Private Sub Button_Sec_Click(sender As Object, e As System.EventArgs) Handles Button_Sec.Click

@@ -235,7 +235,7 @@ Partial Public Class CEK_SENET_ANA
             If MesajGosterKullanici("Resmi eklemeden önce sisteme kayıtlı bir resmi algılamak için var olan resimleri tarayınız. Var olan resimleri dikkate almak isteyip istemediğinizi seçin.", CStr(DGV_CEKSENET.SelectedCells(0).Value), "Çek/Senet") Then
                 ' The ID is formatted with the invariant culture so no group separators enter the
                 ' SQL. CLng throws if the cell is not numeric.
-                Data = VeriSetiGetir("SELECT CEK_SENET_TURU FROM CEK_SENET WHERE CEK_SENET_ID = " & CLng(DGV_CEKSENET.SelectedCells(0).Value).ToString(Globalization.CultureInfo.InvariantCulture))
+                Data = ElleFen.SorguDataSet("SELECT CEK_SENET_TURU FROM CEK_SENET WHERE CEK_SENET_ID = " & CLng(DGV_CEKSENET.SelectedCells(0).Value).ToString(Globalization.CultureInfo.InvariantCulture))
                 ' When no record matches the ID, a message is shown and nothing is opened.
                 If Data.Tables(0).Rows.Count = 0 Then
                     Dim sonuc As MsgBoxResult = MsgBox("Seçilen kayıt bulunamadı.", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
@@ -245,7 +245,7 @@ Partial Public Class CEK_SENET_ANA
             Else
                 ' This branch reads the ID from the second selected cell, so it needs at least two
                 ' selected cells. With only one, the index is out of range.
-                Data = VeriSetiGetir("SELECT CEK_SENET_TURU FROM CEK_SENET WHERE CEK_SENET_ID = " & CLng(DGV_CEKSENET.SelectedCells(1).Value).ToString(Globalization.CultureInfo.InvariantCulture))
+                Data = ElleFen.SorguDataSet("SELECT CEK_SENET_TURU FROM CEK_SENET WHERE CEK_SENET_ID = " & CLng(DGV_CEKSENET.SelectedCells(1).Value).ToString(Globalization.CultureInfo.InvariantCulture))
                 If Data.Tables(0).Rows.Count = 0 Then
                     Dim sonuc As MsgBoxResult = MsgBox("Seçilen kayıt bulunamadı.", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
                     Exit Sub

@@ -602,6 +602,20 @@ Partial Public Class Class1
         TamSayi = 3
         NumericVirgulsuz = 4
         HICBIRSEY = -1
+        ''' <summary>
+        ''' The names the invoice pieces use: amounts (TutarFormat, ToplamFormat) format as Para, whole
+        ''' numbers (INT) as TamSayi, quantities, numbers, decimals and rates as Numeric. Perakende is compared
+        ''' with the invoice kind, so it holds Cls_Fatura.Fatura_Tipi.Perakende_satis_Faturasi (2).
+        ''' </summary>
+        TutarFormat = Para
+        ToplamFormat = Para
+        INT = TamSayi
+        MIKTAR = Numeric
+        SAYI = Numeric
+        ONDALIK = Numeric
+        YUZDE = Numeric
+        YILAYGUN = 5
+        Perakende = 2
     End Enum
 
 End Class

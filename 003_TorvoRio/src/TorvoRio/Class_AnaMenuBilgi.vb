@@ -140,9 +140,9 @@ Public Class Class_AnaMenuBilgi
         stok_kontrol_menu_metodu(GENELPARABIRIMI)
         ' Rows and columns are cleared first, so each reload rebuilds the grid instead of
         ' appending to it.
-        AnaMenuKRITIKSTOKBASLIK.Rows.Clear()
-        AnaMenuKRITIKSTOKBASLIK.Columns.Clear()
-        Dim ds As DataSet = uzunceDataSetTarziBirseyYap(STRSQL_SORGU.stok_seviye_control(ENUZUNVADELICEKSENETTARIHI))
+        My.Forms.ANA.DGV_KRITIKSTOK.Rows.Clear()
+        My.Forms.ANA.DGV_KRITIKSTOK.Columns.Clear()
+        Dim ds As DataSet = ElleFen.Baglanti.SorguDataSet(STRSQL_SORGU.stok_seviye_control(ENUZUNVADELICEKSENETTARIHI))
         Dim SAYI As Integer = MaxRowCount(ds) - 1
         For i As Integer = 0 To SAYI
             ' Equality counts as critical: a product whose stock equals its minimum level is
@@ -152,19 +152,19 @@ Public Class Class_AnaMenuBilgi
                     KRITIKSTOKSEVIYE_SAYACI_BOOL = True
                 End If
                 KRITIKSTOKSEVIYE_SAYACI = KRITIKSTOKSEVIYE_SAYACI + 1
-                AnaMenuKRITIKSTOKBASLIK.Rows.Add(ds.Tables(0)(i)("ID"), GENELPARABIRIMI, ds.Tables(0)(i)("STK_ADI"), ds.Tables(0)(i)("STK_BARKODNO"), ds.Tables(0)(i)("STK_ISLEMDURUMU"), ds.Tables(0)(i)("STK_STOKMIKTARI"), ds.Tables(0)(i)("STK_KRITIKSTOKSEVIYESI"), ds.Tables(0)(i)("STK_MINISEVIYE"), ds.Tables(0)(i)("STK_SATISFIYAT2"), ds.Tables(0)(i)("STK_STOKYERI"), ds.Tables(0)(i)("STK_STOKGRUBU"), ds.Tables(0)(i)("STK_URETICIKODU"), ds.Tables(0)(i)("STK_OZELKOD1"), ds.Tables(0)(i)("STK_OZELKOD2"), ds.Tables(0)(i)("STK_OZELKOD3"))
+                My.Forms.ANA.DGV_KRITIKSTOK.Rows.Add(ds.Tables(0)(i)("ID"), GENELPARABIRIMI, ds.Tables(0)(i)("STK_ADI"), ds.Tables(0)(i)("STK_BARKODNO"), ds.Tables(0)(i)("STK_ISLEMDURUMU"), ds.Tables(0)(i)("STK_STOKMIKTARI"), ds.Tables(0)(i)("STK_KRITIKSTOKSEVIYESI"), ds.Tables(0)(i)("STK_MINISEVIYE"), ds.Tables(0)(i)("STK_SATISFIYAT2"), ds.Tables(0)(i)("STK_STOKYERI"), ds.Tables(0)(i)("STK_STOKGRUBU"), ds.Tables(0)(i)("STK_URETICIKODU"), ds.Tables(0)(i)("STK_OZELKOD1"), ds.Tables(0)(i)("STK_OZELKOD2"), ds.Tables(0)(i)("STK_OZELKOD3"))
             End If
         Next
-        AnaMenuKRITIKSTOKBASLIK_BASLIK.Text = "Stoklarım(" & KRITIKSTOKSEVIYE_SAYACI & ") "
+        My.Forms.ANA.BUTTON_KRITIKSTOKBILGI.Text = "Stoklarım(" & KRITIKSTOKSEVIYE_SAYACI & ") "
         ' The closed-balloon flag overrides the count: once it is set, the balloon stays hidden
         ' even when products are flagged.
         If MEVCUT_STOK_KRITIK_BALON_KAPATILSINMI = True Then
-            TOOLTIPSTOKKRITIKSTOKSEVIYE.Hide_(AnaMenuPnlKRITIKSTOK)
+            My.Forms.ANA.ToolTip1.Hide_(My.Forms.ANA.P_ANA_KRITIKSTOKBILGI)
         Else
             If KRITIKSTOKSEVIYE_SAYACI_BOOL = True Then
-                TOOLTIPSTOKKRITIKSTOKSEVIYE.Show_(KRITIKSTOKSEVIYE_SAYACI & " adet ürün stoğu minimuma ulaştı", AnaMenuPnlKRITIKSTOK, False)
+                My.Forms.ANA.ToolTip1.Show_(KRITIKSTOKSEVIYE_SAYACI & " adet ürün stoğu minimuma ulaştı", My.Forms.ANA.P_ANA_KRITIKSTOKBILGI, False)
             Else
-                TOOLTIPSTOKKRITIKSTOKSEVIYE.Hide_(AnaMenuPnlKRITIKSTOK)
+                My.Forms.ANA.ToolTip1.Hide_(My.Forms.ANA.P_ANA_KRITIKSTOKBILGI)
             End If
         End If
         ' True only when at least one product is at or below its minimum level.
@@ -176,9 +176,9 @@ Public Class Class_AnaMenuBilgi
         Dim STOKSEVIYEFINDSTRING As String = ""
         Dim MevcutKayit As Integer = 0
         FATURABAKIYESI_kontrol_menu_metodu(GENELPARABIRIMI)
-        ARRAYFATURADURUMU_ANAMENU.Rows.Clear()
-        ARRAYFATURADURUMU_ANAMENU.Columns.Clear()
-        Dim dss As DataSet = uzunceDataSetTarziBirseyYap(STRSQL_SORGU.FATURA_BAKIYE_CHECK)
+        My.Forms.ANA.DGV_FATURADURUM.Rows.Clear()
+        My.Forms.ANA.DGV_FATURADURUM.Columns.Clear()
+        Dim dss As DataSet = ElleFen.Baglanti.SorguDataSet(STRSQL_SORGU.FATURA_BAKIYE_CHECK)
         Dim SAYI1 As Integer = MaxRowCount(dss) - 1
         ' The first seven slots are fixed labels, and slot 7 + kk holds account kk. The same
         ' length and layout are used for each data row and the totals row, so cells line up with
@@ -196,7 +196,7 @@ Public Class Class_AnaMenuBilgi
         Next
 
 
-        ARRAYFATURADURUMU_ANAMENU.Columns.AddRange(dizi)
+        For Each BASLIK As String In dizi : My.Forms.ANA.DGV_FATURADURUM.Columns.Add(BASLIK, BASLIK) : Next
         For i As Integer = 0 To SAYI1 - 1
             Dim ARRAYHESAPBAKIYESI(0 To SAYI1 + 6) As String
             ARRAYHESAPBAKIYESI(0) = "TOPLAM BORÇ:"
@@ -212,12 +212,12 @@ Public Class Class_AnaMenuBilgi
                 ARRAYHESAPBAKIYESI(7 + kk) = FaturaBakiyesiFormatliStringd(dss.Tables(0)(i)("HESAP" & kk), GENELPARABIRIMI, "", False, 2)
             Next
 
-            ARRAYFATURADURUMU_ANAMENU.Rows.Add(ARRAYHESAPBAKIYESI)
+            My.Forms.ANA.DGV_FATURADURUM.Rows.Add(ARRAYHESAPBAKIYESI)
         Next
-        Dim efefqf1 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(ARRAYFATURADURUMU_ANAMENU, "MUSTERI_BORC_BAKIYE", True))
-        Dim efefqf2 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(ARRAYFATURADURUMU_ANAMENU, "TEDARIKCI_BORC_BAKIYE", True))
-        Dim efefqf3 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(ARRAYFATURADURUMU_ANAMENU, "KASA_ALACAK_BAKIYE", True))
-        Dim efefqf4 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(ARRAYFATURADURUMU_ANAMENU, "BANKA_ALACAK_BAKIYE", True))
+        Dim efefqf1 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(My.Forms.ANA.DGV_FATURADURUM, "MUSTERI_BORC_BAKIYE", True))
+        Dim efefqf2 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(My.Forms.ANA.DGV_FATURADURUM, "TEDARIKCI_BORC_BAKIYE", True))
+        Dim efefqf3 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(My.Forms.ANA.DGV_FATURADURUM, "KASA_ALACAK_BAKIYE", True))
+        Dim efefqf4 = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(My.Forms.ANA.DGV_FATURADURUM, "BANKA_ALACAK_BAKIYE", True))
         Dim ARRAYHESAPBAKIYESITOP(0 To SAYI1 + 6) As String
         ARRAYHESAPBAKIYESITOP(0) = "."
         ARRAYHESAPBAKIYESITOP(1) = FaturaBakiyesiFormatliStringd(efefqf1, GENELPARABIRIMI, "", False, 2)
@@ -228,25 +228,25 @@ Public Class Class_AnaMenuBilgi
         ARRAYHESAPBAKIYESITOP(6) = "HESAP BORÇ/ALACAK"
 
         For kk As Integer = 0 To SAYI1 - 1
-            Dim efefqf = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(ARRAYFATURADURUMU_ANAMENU, "HESAP" & kk, True))
+            Dim efefqf = SIFIRDANBUYUKMU(STRtoDataGridTotalSum(My.Forms.ANA.DGV_FATURADURUM, "HESAP" & kk, True))
             ARRAYHESAPBAKIYESITOP(7 + kk) = FaturaBakiyesiFormatliStringd(efefqf, GENELPARABIRIMI, "", False, 2)
         Next
         ' The totals row is added only after every column sum has been read, so the sums cover the
         ' account rows alone.
-        ARRAYFATURADURUMU_ANAMENU.Rows.Add(ARRAYHESAPBAKIYESITOP)
+        My.Forms.ANA.DGV_FATURADURUM.Rows.Add(ARRAYHESAPBAKIYESITOP)
         FATURADURUMU_BOOL = True
         ' This always returns True, and the header shows "-" rather than a count.
-        FATURADURUMU_BASLIK.Text = "Görünüm(" & "-" & ") "
+        My.Forms.ANA.BUTTON_FATURADURUMBILGI.Text = "Görünüm(" & "-" & ") "
         Return (FATURADURUMU_BOOL)
     End Function
     Public Function YEDEKLEME_KONTROL_YUKLE() As Boolean
         Dim YEDEKLEME_BOOL As Boolean = True
         Dim YEDEKLEMEfindstring As String = ""
         Dim yedeklemeyapilacakmi As Boolean = STR_INTER_BOOL(DefaultSayisal(OTOMATIKYEDEKLEME))
-        MsgBox(My.Settings.YEKLEMEKLASORU.FullName & "Yedek_" & My.Settings.YEDEKLEMEONEKI & "_" & MY_SERVER_DETAIL("DATABASE_FILE"))
+        MsgBox(ElleFen.SelectionLoader.cancelCache & "Yedek_" & My.Settings.YEDEKLEMEONEKI & "_" & MY_SERVER_DETAIL("DATABASE_FILE"))
         ' If the backup file already exists, the result is False and the database file's date is
         ' never checked.
-        If FileIO.FileSystem.FileExists(My.Settings.YEKLEMEKLASORU.FullName & "Yedek_" & My.Settings.YEDEKLEMEONEKI & "_" & MY_SERVER_DETAIL("DATABASE_FILE")) Or FileIO.FileSystem.FileExists(My.Settings.YEKLEMEKLASORU.FullName & "Yedek_" & My.Settings.YEDEKLEMEONEKI & "_" & MY_SERVER_DETAIL("DATABASE_FILE")) Then
+        If FileIO.FileSystem.FileExists(ElleFen.SelectionLoader.cancelCache & "Yedek_" & My.Settings.YEDEKLEMEONEKI & "_" & MY_SERVER_DETAIL("DATABASE_FILE")) Or FileIO.FileSystem.FileExists(ElleFen.SelectionLoader.cancelCache & "Yedek_" & My.Settings.YEDEKLEMEONEKI & "_" & MY_SERVER_DETAIL("DATABASE_FILE")) Then
             YEDEKLEME_BOOL = False
         Else
             Try
@@ -259,7 +259,7 @@ Public Class Class_AnaMenuBilgi
                         yedeklemeyapilacakmi = True
                     End If
                     YEDEKLEME_KONTROL()
-                    MEVCUTYEDEK.PERFORM_CLICK()
+                    My.Forms.ANA.BUTTON_YEDEKLEMEBILGI_YEDEKLE.PERFORM_CLICK()
                 End If
                 ' When the file is not old enough, this returns the automatic-backup setting
                 ' exactly as it was read at the start.
@@ -267,7 +267,7 @@ Public Class Class_AnaMenuBilgi
             Catch ex As Exception
                 ' Any failure while reading the file date or running the backup is logged, and the
                 ' function falls through to return False.
-                LogYaz(ex)
+                Hata_Kontrol(ex)
             End Try
         End If
         Return (False)
@@ -285,9 +285,9 @@ Public Class Class_AnaMenuBilgi
             ' The grid is rebuilt only when the fetch setting is on. Otherwise the rows already
             ' present are recoloured and recounted.
             If STR_INTER_BOOL(DefaultSayisal(VADEGELENEVRAK_GETIR)) = True Then
-                ANAMENU_CEK_SENET_DURUM_ID.Rows.Clear()
+                My.Forms.ANA.DGV_CEKSENETBILGI.Rows.Clear()
 
-                Dim dsfaturakalemi As DataSet = uzunceDataSetTarziBirseyYap(STRSQL_SORGU.ANA_MENU_VADEYAKLASAN_CEK_SENET_SORGUSU(Date.Now, CEKSENETTARIHIGUN))
+                Dim dsfaturakalemi As DataSet = ElleFen.Baglanti.SorguDataSet(STRSQL_SORGU.ANA_MENU_VADEYAKLASAN_CEK_SENET_SORGUSU(Date.Now, CEKSENETTARIHIGUN))
                 Dim SAYIfaturakalemi As Integer = MaxRowCount(dsfaturakalemi) - 1
                 For i As Integer = 0 To SAYIfaturakalemi
                     Dim val As String = dsfaturakalemi.Tables(0)(i)("RAPOR_TARIHI")
@@ -305,15 +305,15 @@ Public Class Class_AnaMenuBilgi
                         issonuc = "Alacak"
                     End If
                     CEK_SENET_DURUM_ID_ROW_HIGHLIGHT(
-                    ANAMENU_CEK_SENET_DURUM_ID, dsfaturakalemi.Tables(0)(i)("ID"), dsfaturakalemi.Tables(0)(i)("VR2_MASTERID"), + dsfaturakalemi.Tables(0)(i)("VR3_MASTERID"), val, issonuc, dsfaturakalemi.Tables(0)(i)("NE8"), dsfaturakalemi.Tables(0)(i)("NE9"), dsfaturakalemi.Tables(0)(i)("NE10"), dsfaturakalemi.Tables(0)(i)("NE11"), dsfaturakalemi.Tables(0)(i)("NE12"), dsfaturakalemi.Tables(0)(i)("NE13"), dsfaturakalemi.Tables(0)(i)("NE14"), dsfaturakalemi.Tables(0)(i)("NE15"), dsfaturakalemi.Tables(0)(i)("NE16"), dsfaturakalemi.Tables(0)(i)("NE17"))
+                    My.Forms.ANA.DGV_CEKSENETBILGI, dsfaturakalemi.Tables(0)(i)("ID"), dsfaturakalemi.Tables(0)(i)("VR2_MASTERID"), + dsfaturakalemi.Tables(0)(i)("VR3_MASTERID"), val, issonuc, dsfaturakalemi.Tables(0)(i)("NE8"), dsfaturakalemi.Tables(0)(i)("NE9"), dsfaturakalemi.Tables(0)(i)("NE10"), dsfaturakalemi.Tables(0)(i)("NE11"), dsfaturakalemi.Tables(0)(i)("NE12"), dsfaturakalemi.Tables(0)(i)("NE13"), dsfaturakalemi.Tables(0)(i)("NE14"), dsfaturakalemi.Tables(0)(i)("NE15"), dsfaturakalemi.Tables(0)(i)("NE16"), dsfaturakalemi.Tables(0)(i)("NE17"))
                 Next
                 ' Sorting happens once, after every row is added, ascending on the third column.
-                ANAMENU_CEK_SENET_DURUM_ID.Sort(ANAMENU_CEK_SENET_DURUM_ID.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
+                My.Forms.ANA.DGV_CEKSENETBILGI.Sort(My.Forms.ANA.DGV_CEKSENETBILGI.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
             End If
-            CEK_SENET_DURUM_ID_ROW_COLORED(ANAMENU_CEK_SENET_DURUM_ID)
+            CEK_SENET_DURUM_ID_ROW_COLORED(My.Forms.ANA.DGV_CEKSENETBILGI)
 
             Dim vadefindstring1 As String = "="
-            DataViewGrid(ANAMENU_CEK_SENET_DURUM_ID, vadefindstring1)
+            DataViewGrid(My.Forms.ANA.DGV_CEKSENETBILGI, vadefindstring1)
             GUNCELSATIRSTRING = "0"
             Dim CEKSAYACI1 As Integer = 0
             Dim SENETSAYACI1 As Integer = 0
@@ -334,7 +334,7 @@ Public Class Class_AnaMenuBilgi
             CEKSENET_BASLIK_SAYISI(CEKSAYACI1, SENETSAYACI1, VADEGELENEVRAKSAYISI, VADEGELENEVRAKVAR, CEKSAYACI, SENETSAYACI)
             ' CEKSAYACI and SENETSAYACI start at 0 and are shown as they stand after
             ' CEKSENET_BASLIK_SAYISI runs.
-            CEKSENET_BASLIK.Text = "Çek/Senet" & " (" & CEKSAYACI & "/" & SENETSAYACI & ")" & SONtext
+            My.Forms.ANA.BUTTON_CEKSENETBILGI.Text = "Çek/Senet" & " (" & CEKSAYACI & "/" & SENETSAYACI & ")" & SONtext
 
         End If
         Return (VADEGELENEVRAKVAR)
@@ -346,25 +346,25 @@ Public Class Class_AnaMenuBilgi
     Public Sub ACIKBALONKAPAT()
         ' For each navigation group that reports selected (1), the group is clicked and then its
         ' dashboard panel. Groups that are not selected are left untouched.
-        If NAVIGATION_SECILI_MI(MenuAnaSayfa) = 1 Then
-            MenuAnaSayfa.PROPERTIES_PERFORM_CLICK()
-            AnaMENUpanel.PERFORM_CLICK()
+        If NAVIGATION_SECILI_MI(My.Forms.ANA.BUTTON_YEDEKLEMEBILGI) = 1 Then
+            My.Forms.ANA.BUTTON_YEDEKLEMEBILGI.PROPERTIES_PERFORM_CLICK()
+            My.Forms.ANA.P_ANA_YEDEKLEMEBILGI.PERFORM_CLICK()
         End If
-        If NAVIGATION_SECILI_MI(NAVIGATION) = 1 Then
-            NAVIGATION.PROPERTIES_PERFORM_CLICK()
-            AnaMenuPnlKasaBanka.PERFORM_CLICK()
+        If NAVIGATION_SECILI_MI(My.Forms.ANA.BUTTON_GIDERLERBILGI) = 1 Then
+            My.Forms.ANA.BUTTON_GIDERLERBILGI.PROPERTIES_PERFORM_CLICK()
+            My.Forms.ANA.P_ANAGIDERLERBILGI.PERFORM_CLICK()
         End If
-        If NAVIGATION_SECILI_MI(NavigationHesaplar) = 1 Then
-            NavigationHesaplar.PROPERTIES_PERFORM_CLICK()
-            AnaMenuFaturaBakiyesi.PERFORM_CLICK()
+        If NAVIGATION_SECILI_MI(My.Forms.ANA.BUTTON_FATURADURUMBILGI) = 1 Then
+            My.Forms.ANA.BUTTON_FATURADURUMBILGI.PROPERTIES_PERFORM_CLICK()
+            My.Forms.ANA.P_ANA_FATURADURUMBILGI.PERFORM_CLICK()
         End If
-        If NAVIGATION_SECILI_MI(NavigationStok) = 1 Then
-            NavigationStok.PROPERTIES_PERFORM_CLICK()
-            AnaMenuKrıtıkStokSevıyesı.PERFORM_CLICK()
+        If NAVIGATION_SECILI_MI(My.Forms.ANA.BUTTON_KRITIKSTOKBILGI) = 1 Then
+            My.Forms.ANA.BUTTON_KRITIKSTOKBILGI.PROPERTIES_PERFORM_CLICK()
+            My.Forms.ANA.P_ANA_KRITIKSTOKBILGI.PERFORM_CLICK()
         End If
-        If NAVIGATION_SECILI_MI(NAVIGATIONALACAK) = 1 Then
-            NAVIGATIONALACAK.PROPERTIES_PERFORM_CLICK()
-            AnaMenuPnlVadesiGecenCekSenet.PERFORM_CLICK()
+        If NAVIGATION_SECILI_MI(My.Forms.ANA.BUTTON_CEKSENETBILGI) = 1 Then
+            My.Forms.ANA.BUTTON_CEKSENETBILGI.PROPERTIES_PERFORM_CLICK()
+            My.Forms.ANA.P_ANACEKSENETBILGI.PERFORM_CLICK()
         End If
     End Sub
 End Class

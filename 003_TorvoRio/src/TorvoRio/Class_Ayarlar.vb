@@ -33,6 +33,7 @@ Public Class Class_Ayarlar
     Public FATURALAR_YAZICI As String = ""
     Public FATURALAR_YAZDIRMA_TERCIH As Boolean
     Public FATURALAR_KOPYASAYISI As Int64 = 0
+    Public FATURALAR_PROFORMA_KOPYASAYISI As Int64 = 0
     Public IRSALIYELER_YAZICI As String = ""
     Public IRSALIYELER_YAZDIRMA_TERCIH As Boolean
     Public IRSALIYELER_KOPYASAYISI As Int64 = 0
@@ -61,6 +62,15 @@ Public Class Class_Ayarlar
     End Enum
     Public GIDERLER_ODEME_KASA_ID As Int64 = 0
     Public GIDERLER_ODEME_BANKA_ID As Int64 = 0
+
+    ''' <summary>
+    ''' The font of the boxes that the program makes at run time.
+    ''' </summary>
+    Public ReadOnly Property NORMAL_FONT_AL As Font
+        Get
+            Return Control.DefaultFont
+        End Get
+    End Property
     ''' <summary>
     ''' Shared by every method in this class. Each call to AYARLAR_KAYDI_KONTROL refills it.
     ''' </summary>
@@ -70,12 +80,12 @@ Public Class Class_Ayarlar
     ''' show calls this first, so the DataSet holds the table as it is now.
     ''' </summary>
     Sub AYARLAR_KAYDI_KONTROL()
-        ds_Next = SQLakis("Select * From ayarlar")
+        ds_Next = ElleFen.Baglanti.SorguDataSet("Select * From ayarlar")
         If ds_Next.Tables(0).Rows.Count = 0 Then
             ' kayit yoksa insert işlemi yapıyoruz
             Dim ds3 As New DataSet
-            ds3 = SQLakis("Select * From ayarlar")
-            AYARLAR_OKU()
+            ds3 = ElleFen.Baglanti.SorguDataSet("INSERT INTO AYARLAR (ID) VALUES (1)")
+            ds_Next = ElleFen.Baglanti.SorguDataSet("Select * From ayarlar")
         End If
     End Sub
     ''' <summary>
@@ -128,6 +138,7 @@ Public Class Class_Ayarlar
         If IsDBNull(dr_Next("FATURALAR_YAZICI")) = False Then FATURALAR_YAZICI = dr_Next("FATURALAR_YAZICI")
         FATURALAR_YAZDIRMA_TERCIH = dr_Next("FATURALAR_YAZDIRMA_TERCIH")
         FATURALAR_KOPYASAYISI = dr_Next("FATURALAR_KOPYASAYISI")
+        If IsDBNull(dr_Next("FATURALAR_PROFORMA_KOPYASAYISI")) = False Then FATURALAR_PROFORMA_KOPYASAYISI = dr_Next("FATURALAR_PROFORMA_KOPYASAYISI")
         If IsDBNull(dr_Next("IRSALIYELER_YAZICI")) = False Then IRSALIYELER_YAZICI = dr_Next("IRSALIYELER_YAZICI")
         IRSALIYELER_YAZDIRMA_TERCIH = dr_Next("IRSALIYELER_YAZDIRMA_TERCIH")
         IRSALIYELER_KOPYASAYISI = dr_Next("IRSALIYELER_KOPYASAYISI")
@@ -154,8 +165,8 @@ Public Class Class_Ayarlar
 
         dr_Next = Nothing
         ' In Visual Basic an empty string equals Nothing. An empty or null path therefore leaves
-        ' BackupAndRestore.yedekleme_yolu as it was.
-        If YEDEKLEME_YOLU <> Nothing Then BackupAndRestore.yedekleme_yolu = YEDEKLEME_YOLU
+        ' ElleFen.SelectionLoader.cancelCache as it was.
+        If YEDEKLEME_YOLU <> Nothing Then ElleFen.SelectionLoader.cancelCache = YEDEKLEME_YOLU
     End Sub
     ''' <summary>
     ''' Saves the fields to row AYARLAR_ID=1. Some columns, such as the invoice print choice, copy
@@ -173,9 +184,9 @@ Public Class Class_Ayarlar
         Dim FATURALAR_YAZDIRMA_TERCIHS As Boolean
         ' If both boxes are checked, checkBox2 wins and the result is False. If neither is
         ' checked, the result stays False.
-        If Selection.FATURALAR_KAGIDI_OZELLIKLERI.checkBox1.Checked = True Then FATURALAR_YAZDIRMA_TERCIHS = True
-        If Selection.FATURALAR_KAGIDI_OZELLIKLERI.checkBox2.Checked = True Then FATURALAR_YAZDIRMA_TERCIHS = False
-        Dim sender_KagitAyarlari As KagitAyarlari = Selection.KagitAyarlari
+        If frm_Ayarlar.FATURALAR_KAGIDI_OZELLIKLERI.checkBox1.Checked = True Then FATURALAR_YAZDIRMA_TERCIHS = True
+        If frm_Ayarlar.FATURALAR_KAGIDI_OZELLIKLERI.checkBox2.Checked = True Then FATURALAR_YAZDIRMA_TERCIHS = False
+        Dim sender_KagitAyarlari As KagitAyarlari = frm_Ayarlar.KagitAyarlari
         ' The copy count is the number of entries in ListBox3. AYARLAR_GOSTER adds one entry per
         ' copy, e.g. 3 entries save as 3 copies. An empty list saves as 1.
         Dim FATURALAR_KOPYASAYISIS As Integer = 1
@@ -183,7 +194,7 @@ Public Class Class_Ayarlar
         Dim FATURALAR_PROFORMA_KOPYASAYISIS As Integer = 1
         If sender_KagitAyarlari.ListBox4.Items.Count > 0 Then FATURALAR_PROFORMA_KOPYASAYISIS = sender_KagitAyarlari.ListBox4.Items.Count
         Dim ds_dim As New DataSet
-        ds_dim = SQLakis("Select * From ayarlar")
+        ds_dim = ElleFen.Baglanti.SorguDataSet("Select * From ayarlar")
         Dim Column_update(), Value_update() As String
         ' Both arrays are sized 0..52 and filled out of order. Indexes 43 to 45, 51 and 52 are
         ' never set and stay Nothing. A column name and its value must always share the same
@@ -248,11 +259,11 @@ Public Class Class_Ayarlar
         Column_update(37) = "GIDERLER_ODEME_KASA_ID" : Value_update(37) = GIDERLER_ODEME_KASA_ID
         Column_update(38) = "GIDERLER_ODEME_BANKA_ID" : Value_update(38) = GIDERLER_ODEME_BANKA_ID
 
-        Dim sender_FaturaBasligi As FaturaBasligi = Selection.FaturaBasligi
+        Dim sender_FaturaBasligi As FaturaBasligi = frm_Ayarlar.FaturaBasligi
         Column_update(46) = "FATURA_BASLIGI_GENISLIK" : Value_update(46) = sender_FaturaBasligi.NumericUpDown1_genislik.Value
         Column_update(47) = "FATURA_BASLIGI_YUKSEKLIK" : Value_update(47) = sender_FaturaBasligi.NumericUpDown2_yukseklik.Value
 
-        Dim sender_Harici As Harici = Selection.Harici
+        Dim sender_Harici As Harici = frm_Ayarlar.Harici
         Column_update(48) = "Harici_Opsiyonel_Yazi_1" : Value_update(48) = sender_Harici.TextBox1.Text
         Column_update(49) = "Harici_Opsiyonel_Yazi_2" : Value_update(49) = sender_Harici.TextBox2.Text
         Column_update(39) = "Harici_Opsiyonel_Mesaj_1" : Value_update(39) = sender_Harici.TextBox3.Text
@@ -267,7 +278,7 @@ Public Class Class_Ayarlar
         ' a fresh read.
         PARA_FORMAT = ONDALIK_BASAMAK_PARA
         NUM_FORMAT = ONDALIK_BASAMAK_NUM
-        Ayarlar_Express_Kullanim_Sekme_menusu = Selection.Express_secili_sekme_adi
+        Ayarlar_Express_Kullanim_Sekme_menusu = frm_Ayarlar.Express_secili_sekme_adi
         ds_dim = Nothing
         frm_Ayarlar = Nothing
         ' Reading the row back replaces the fields with the stored values. For example,
@@ -275,106 +286,106 @@ Public Class Class_Ayarlar
         AYARLAR_OKU()
     End Sub
     ''' <summary>
-    ''' Fills the settings form controls from the fields and from Selection, and sets the defaults
+    ''' Fills the settings form controls from the fields and from its pages, and sets the defaults
     ''' for empty choices.
     ''' </summary>
     Sub AYARLAR_GOSTER()
         AYARLAR_KAYDI_KONTROL()
         Dim frm_Ayarlar As AYARLAR = My.Forms.AYARLAR
-        Dim sender_GenelBilgiler As GenelBilgiler = Selection.GenelBilgiler
-        Dim sender_FaturaBasligi As FaturaBasligi = Selection.FaturaBasligi
-        Dim sender_Harici As Harici = Selection.Harici
-        Dim sender_WindowsBaslangici As WindowsBaslangici = Selection.WindowsBaslangici
-        Dim sender_StokSeceneklerKodlar As StokSeceneklerKodlar = Selection.StokSeceneklerKodlar
-        Dim sender_ParaForrmati As ParaForrmati = Selection.ParaForrmati
-        Dim sender_Yazicilar As Yazicilar = Selection.Yazicilar
-        Dim sender_KagitAyarlari As KagitAyarlari = Selection.KagitAyarlari
-        Dim sender_VeritabaniYedekleme As VeritabaniYedekleme = Selection.VeritabaniYedekleme
-        Dim sender_Express As Express = Selection.Express
+        Dim sender_GenelBilgiler As GenelBilgiler = frm_Ayarlar.GenelBilgiler
+        Dim sender_FaturaBasligi As FaturaBasligi = frm_Ayarlar.FaturaBasligi
+        Dim sender_Harici As Harici = frm_Ayarlar.Harici
+        Dim sender_WindowsBaslangici As WindowsBaslangici = frm_Ayarlar.WindowsBaslangici
+        Dim sender_StokSeceneklerKodlar As StokSeceneklerKodlar = frm_Ayarlar.StokSeceneklerKodlar
+        Dim sender_ParaForrmati As ParaForrmati = frm_Ayarlar.ParaForrmati
+        Dim sender_Yazicilar As Yazicilar = frm_Ayarlar.Yazicilar
+        Dim sender_KagitAyarlari As KagitAyarlari = frm_Ayarlar.KagitAyarlari
+        Dim sender_VeritabaniYedekleme As VeritabaniYedekleme = frm_Ayarlar.VeritabaniYedekleme
+        Dim sender_Express As Express = frm_Ayarlar.Express
         ' ListBox2 is cleared before the loop below refills it, so showing the form again does not
         ' repeat entries.
         sender_Express.ListBox2.Items.Clear()
 
-        sender_GenelBilgiler.TextBox1_firmaismi.Text = Selection.GenelBilgiler.TextBox1_firmaismi.Text
-        sender_GenelBilgiler.TextBox2_firma_yetlisi.Text = Selection.GenelBilgiler.TextBox2_firma_yetlisi.Text
-        sender_GenelBilgiler.TextBox3_yetkli_antetli.Text = Selection.GenelBilgiler.TextBox3_yetkli_antetli.Text
-        sender_GenelBilgiler.TextBox4_Unvan.Text = Selection.GenelBilgiler.TextBox4_Unvan.Text
-        sender_GenelBilgiler.TextBox5_adres1.Text = Selection.GenelBilgiler.TextBox5_adres1.Text
-        sender_GenelBilgiler.TextBox6_adres2.Text = Selection.GenelBilgiler.TextBox6_adres2.Text
-        sender_GenelBilgiler.TextBox7_adres3.Text = Selection.GenelBilgiler.TextBox7_adres3.Text
-        sender_GenelBilgiler.TextBox8_adres4.Text = Selection.GenelBilgiler.TextBox8_adres4.Text
-        sender_GenelBilgiler.TextBox9_adres5.Text = Selection.GenelBilgiler.TextBox9_adres5.Text
-        sender_GenelBilgiler.TextBox10_fatura_iletisim_bilgileri.Text = Selection.GenelBilgiler.TextBox10_fatura_iletisim_bilgileri.Text
-        sender_GenelBilgiler.TextBox11_email.Text = Selection.GenelBilgiler.TextBox11_email.Text
-        sender_GenelBilgiler.TextBox12_web.Text = Selection.GenelBilgiler.TextBox12_web.Text
-        sender_GenelBilgiler.TextBox13_ticari_sicil.Text = Selection.GenelBilgiler.TextBox13_ticari_sicil.Text
-        sender_GenelBilgiler.TextBox14_teknik_servis_tel.Text = Selection.GenelBilgiler.TextBox14_teknik_servis_tel.Text
-        sender_GenelBilgiler.TextBox15_fax.Text = Selection.GenelBilgiler.TextBox15_fax.Text
-        sender_GenelBilgiler.TextBox16_gsm.Text = Selection.GenelBilgiler.TextBox16_gsm.Text
+        sender_GenelBilgiler.TextBox1_firmaismi.Text = frm_Ayarlar.GenelBilgiler.TextBox1_firmaismi.Text
+        sender_GenelBilgiler.TextBox2_firma_yetlisi.Text = frm_Ayarlar.GenelBilgiler.TextBox2_firma_yetlisi.Text
+        sender_GenelBilgiler.TextBox3_yetkli_antetli.Text = frm_Ayarlar.GenelBilgiler.TextBox3_yetkli_antetli.Text
+        sender_GenelBilgiler.TextBox4_Unvan.Text = frm_Ayarlar.GenelBilgiler.TextBox4_Unvan.Text
+        sender_GenelBilgiler.TextBox5_adres1.Text = frm_Ayarlar.GenelBilgiler.TextBox5_adres1.Text
+        sender_GenelBilgiler.TextBox6_adres2.Text = frm_Ayarlar.GenelBilgiler.TextBox6_adres2.Text
+        sender_GenelBilgiler.TextBox7_adres3.Text = frm_Ayarlar.GenelBilgiler.TextBox7_adres3.Text
+        sender_GenelBilgiler.TextBox8_adres4.Text = frm_Ayarlar.GenelBilgiler.TextBox8_adres4.Text
+        sender_GenelBilgiler.TextBox9_adres5.Text = frm_Ayarlar.GenelBilgiler.TextBox9_adres5.Text
+        sender_GenelBilgiler.TextBox10_fatura_iletisim_bilgileri.Text = frm_Ayarlar.GenelBilgiler.TextBox10_fatura_iletisim_bilgileri.Text
+        sender_GenelBilgiler.TextBox11_email.Text = frm_Ayarlar.GenelBilgiler.TextBox11_email.Text
+        sender_GenelBilgiler.TextBox12_web.Text = frm_Ayarlar.GenelBilgiler.TextBox12_web.Text
+        sender_GenelBilgiler.TextBox13_ticari_sicil.Text = frm_Ayarlar.GenelBilgiler.TextBox13_ticari_sicil.Text
+        sender_GenelBilgiler.TextBox14_teknik_servis_tel.Text = frm_Ayarlar.GenelBilgiler.TextBox14_teknik_servis_tel.Text
+        sender_GenelBilgiler.TextBox15_fax.Text = frm_Ayarlar.GenelBilgiler.TextBox15_fax.Text
+        sender_GenelBilgiler.TextBox16_gsm.Text = frm_Ayarlar.GenelBilgiler.TextBox16_gsm.Text
 
 
-        sender_GenelBilgiler.TextBox46_ozel_aciklama_1.Text = Selection.GenelBilgiler.TextBox46_ozel_aciklama_1.Text
-        sender_GenelBilgiler.TextBox47_ozel_aciklama_2.Text = Selection.GenelBilgiler.TextBox47_ozel_aciklama_2.Text
-        sender_GenelBilgiler.TextBox48_ozel_aciklama_3.Text = Selection.GenelBilgiler.TextBox48_ozel_aciklama_3.Text
+        sender_GenelBilgiler.TextBox46_ozel_aciklama_1.Text = frm_Ayarlar.GenelBilgiler.TextBox46_ozel_aciklama_1.Text
+        sender_GenelBilgiler.TextBox47_ozel_aciklama_2.Text = frm_Ayarlar.GenelBilgiler.TextBox47_ozel_aciklama_2.Text
+        sender_GenelBilgiler.TextBox48_ozel_aciklama_3.Text = frm_Ayarlar.GenelBilgiler.TextBox48_ozel_aciklama_3.Text
 
-        sender_FaturaBasligi.TextBox1_firmaismi.Text = Selection.FaturaBasligi.TextBox1_firmaismi.Text
-        sender_FaturaBasligi.TextBox2_firma_yetlisi.Text = Selection.FaturaBasligi.TextBox2_firma_yetlisi.Text
-        sender_FaturaBasligi.TextBox3_yetkli_antetli.Text = Selection.FaturaBasligi.TextBox3_yetkli_antetli.Text
-        sender_FaturaBasligi.TextBox4_Unvan.Text = Selection.FaturaBasligi.TextBox4_Unvan.Text
-        sender_FaturaBasligi.TextBox5_adres1.Text = Selection.FaturaBasligi.TextBox5_adres1.Text
-        sender_FaturaBasligi.TextBox6_adres2.Text = Selection.FaturaBasligi.TextBox6_adres2.Text
-        sender_FaturaBasligi.TextBox7_adres3.Text = Selection.FaturaBasligi.TextBox7_adres3.Text
-        sender_FaturaBasligi.TextBox8_adres4.Text = Selection.FaturaBasligi.TextBox8_adres4.Text
-        sender_FaturaBasligi.TextBox9_adres5.Text = Selection.FaturaBasligi.TextBox9_adres5.Text
-        sender_FaturaBasligi.TextBox10_fatura_iletisim_bilgileri.Text = Selection.FaturaBasligi.TextBox10_fatura_iletisim_bilgileri.Text
-        sender_FaturaBasligi.TextBox11_email.Text = Selection.FaturaBasligi.TextBox11_email.Text
-        sender_FaturaBasligi.TextBox12_web.Text = Selection.FaturaBasligi.TextBox12_web.Text
-        sender_FaturaBasligi.TextBox13_ticari_sicil.Text = Selection.FaturaBasligi.TextBox13_ticari_sicil.Text
-        sender_FaturaBasligi.TextBox14_teknik_servis_tel.Text = Selection.FaturaBasligi.TextBox14_teknik_servis_tel.Text
-        sender_FaturaBasligi.TextBox15_fax.Text = Selection.FaturaBasligi.TextBox15_fax.Text
-        sender_FaturaBasligi.TextBox16_gsm.Text = Selection.FaturaBasligi.TextBox16_gsm.Text
+        sender_FaturaBasligi.TextBox1_firmaismi.Text = frm_Ayarlar.FaturaBasligi.TextBox1_firmaismi.Text
+        sender_FaturaBasligi.TextBox2_firma_yetlisi.Text = frm_Ayarlar.FaturaBasligi.TextBox2_firma_yetlisi.Text
+        sender_FaturaBasligi.TextBox3_yetkli_antetli.Text = frm_Ayarlar.FaturaBasligi.TextBox3_yetkli_antetli.Text
+        sender_FaturaBasligi.TextBox4_Unvan.Text = frm_Ayarlar.FaturaBasligi.TextBox4_Unvan.Text
+        sender_FaturaBasligi.TextBox5_adres1.Text = frm_Ayarlar.FaturaBasligi.TextBox5_adres1.Text
+        sender_FaturaBasligi.TextBox6_adres2.Text = frm_Ayarlar.FaturaBasligi.TextBox6_adres2.Text
+        sender_FaturaBasligi.TextBox7_adres3.Text = frm_Ayarlar.FaturaBasligi.TextBox7_adres3.Text
+        sender_FaturaBasligi.TextBox8_adres4.Text = frm_Ayarlar.FaturaBasligi.TextBox8_adres4.Text
+        sender_FaturaBasligi.TextBox9_adres5.Text = frm_Ayarlar.FaturaBasligi.TextBox9_adres5.Text
+        sender_FaturaBasligi.TextBox10_fatura_iletisim_bilgileri.Text = frm_Ayarlar.FaturaBasligi.TextBox10_fatura_iletisim_bilgileri.Text
+        sender_FaturaBasligi.TextBox11_email.Text = frm_Ayarlar.FaturaBasligi.TextBox11_email.Text
+        sender_FaturaBasligi.TextBox12_web.Text = frm_Ayarlar.FaturaBasligi.TextBox12_web.Text
+        sender_FaturaBasligi.TextBox13_ticari_sicil.Text = frm_Ayarlar.FaturaBasligi.TextBox13_ticari_sicil.Text
+        sender_FaturaBasligi.TextBox14_teknik_servis_tel.Text = frm_Ayarlar.FaturaBasligi.TextBox14_teknik_servis_tel.Text
+        sender_FaturaBasligi.TextBox15_fax.Text = frm_Ayarlar.FaturaBasligi.TextBox15_fax.Text
+        sender_FaturaBasligi.TextBox16_gsm.Text = frm_Ayarlar.FaturaBasligi.TextBox16_gsm.Text
 
-        sender_Harici.TextBox1.Text = Selection.Harici.TextBox1.Text
-        sender_Harici.TextBox2.Text = Selection.Harici.TextBox2.Text
+        sender_Harici.TextBox1.Text = frm_Ayarlar.Harici.TextBox1.Text
+        sender_Harici.TextBox2.Text = frm_Ayarlar.Harici.TextBox2.Text
 
-        sender_Harici.TextBox3.Text = Selection.Harici.TextBox3.Text
-        sender_Harici.TextBox4.Text = Selection.Harici.TextBox4.Text
-        sender_Harici.TextBox5.Text = Selection.Harici.TextBox5.Text
-        sender_Harici.TextBox6.Text = Selection.Harici.TextBox6.Text
+        sender_Harici.TextBox3.Text = frm_Ayarlar.Harici.TextBox3.Text
+        sender_Harici.TextBox4.Text = frm_Ayarlar.Harici.TextBox4.Text
+        sender_Harici.TextBox5.Text = frm_Ayarlar.Harici.TextBox5.Text
+        sender_Harici.TextBox6.Text = frm_Ayarlar.Harici.TextBox6.Text
 
 
-        sender_WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked = Selection.WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked
-        sender_WindowsBaslangici.CheckBox2_satis_ekrani.Checked = Selection.WindowsBaslangici.CheckBox2_satis_ekrani.Checked
-        sender_StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text = Selection.StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text
-        sender_StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text = Selection.StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text
-        sender_StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked = Selection.StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked
-        sender_StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked = Selection.StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked
-        sender_StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text = Selection.StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text
-        sender_StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text = Selection.StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text
+        sender_WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked = frm_Ayarlar.WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked
+        sender_WindowsBaslangici.CheckBox2_satis_ekrani.Checked = frm_Ayarlar.WindowsBaslangici.CheckBox2_satis_ekrani.Checked
+        sender_StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text = frm_Ayarlar.StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text
+        sender_StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text = frm_Ayarlar.StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text
+        sender_StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked = frm_Ayarlar.StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked
+        sender_StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked = frm_Ayarlar.StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked
+        sender_StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text = frm_Ayarlar.StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text
+        sender_StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text = frm_Ayarlar.StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text
         ' KDV_ORANLARI runs on ComboBox3 before its text is set, so the text is assigned after
         ' that call has acted on the combo box.
         sender_StokSeceneklerKodlar.KDV_ORANLARI(sender_StokSeceneklerKodlar.NumericUpDown1.Value, sender_StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi)
-        sender_StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text = Selection.StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text
+        sender_StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text = frm_Ayarlar.StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text
         sender_VeritabaniYedekleme.ListView1.Items.Clear()
-        sender_VeritabaniYedekleme.CheckBox1_her_acilista.Checked = Selection.VeritabaniYedekleme.CheckBox1_her_acilista.Checked
-        sender_VeritabaniYedekleme.CheckBox2_her_kapanista.Checked = Selection.VeritabaniYedekleme.CheckBox2_her_kapanista.Checked
-        sender_VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked = Selection.VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked
+        sender_VeritabaniYedekleme.CheckBox1_her_acilista.Checked = frm_Ayarlar.VeritabaniYedekleme.CheckBox1_her_acilista.Checked
+        sender_VeritabaniYedekleme.CheckBox2_her_kapanista.Checked = frm_Ayarlar.VeritabaniYedekleme.CheckBox2_her_kapanista.Checked
+        sender_VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked = frm_Ayarlar.VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked
 
         ' With no selection, the third item becomes the default. This requires the combo box to
         ' hold at least three items, or setting SelectedIndex throws.
-        If Selection.ComboBox4_ondalik_basamak_para.SelectedItem = Nothing Then
-            Selection.ComboBox4_ondalik_basamak_para.SelectedIndex = 2
+        If sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem = Nothing Then
+            sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedIndex = 2
         End If
-        sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem = Selection.ComboBox4_ondalik_basamak_para.SelectedItem
-        If Selection.ComboBox5_ondalik_basamak_num.SelectedItem = Nothing Then
-            Selection.ComboBox5_ondalik_basamak_num.SelectedIndex = 2
+        sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem = sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem
+        If sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem = Nothing Then
+            sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedIndex = 2
         End If
-        sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem = Selection.ComboBox5_ondalik_basamak_num.SelectedItem
+        sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem = sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem
 
         '---------yazicilar
-        sender_Yazicilar.ComboBox1_faturalar_yazici.Text = Selection.ComboBox1_faturalar_yazici.Text
-        sender_Yazicilar.CheckBox6_faturalar.Checked = Selection.CheckBox6_faturalar.Checked
-        sender_Yazicilar.NumericUpDown1_faturalar_kopya.Value = Selection.NumericUpDown1_faturalar_kopya.Value
+        sender_Yazicilar.ComboBox1_faturalar_yazici.Text = frm_Ayarlar.Combo_Yazici_Faturalar.Text
+        sender_Yazicilar.CheckBox6_faturalar.Checked = frm_Ayarlar.CheckBox_Yazici_Faturalar.Checked
+        sender_Yazicilar.NumericUpDown1_faturalar_kopya.Value = frm_Ayarlar.NumericUpDown_Yazici_Faturalar.Value
 
         '-----fatura yazdirma kagit ozellikleri sekmesi
         sender_KagitAyarlari.ListBox3.Items.Clear()
@@ -392,8 +403,8 @@ She:
 
         sender_KagitAyarlari.ListBox4.Items.Clear()
         Dim k As Integer = 1
-        ' The proforma count comes from Selection, not from a field of this class.
-        Dim kopyasayisi_proforma As Integer = CInt(Selection.FATURALAR_PROFORMA_KOPYASAYISI)
+        ' The proforma count comes from its own field, read by AYARLAR_OKU.
+        Dim kopyasayisi_proforma As Integer = CInt(FATURALAR_PROFORMA_KOPYASAYISI)
 k1:
         If k <= kopyasayisi_proforma Then
             sender_KagitAyarlari.ListBox4.Items.Add(FATURALAR_YAZICI)
@@ -402,38 +413,38 @@ k1:
         End If
 
         '---------------------------------------------------
-        sender_Yazicilar.ComboBox2_irsaliyeler_yazici.Text = Selection.ComboBox2_irsaliyeler_yazici.Text
-        sender_Yazicilar.CheckBox7_irsaliyeler.Checked = Selection.CheckBox7_irsaliyeler.Checked
-        sender_Yazicilar.NumericUpDown2_irsaliyeler_kopya.Value = Selection.NumericUpDown2_irsaliyeler_kopya.Value
-        sender_Yazicilar.ComboBox3_islemler_yazici.Text = Selection.ComboBox3_islemler_yazici.Text
-        sender_Yazicilar.CheckBox8_islemler.Checked = Selection.CheckBox8_islemler.Checked
-        sender_Yazicilar.NumericUpDown3_islemler_kopya.Value = Selection.NumericUpDown3_islemler_kopya.Value
-        sender_Yazicilar.ComboBox4_makbuz_yazici.Text = Selection.ComboBox4_makbuz_yazici.Text
-        sender_Yazicilar.CheckBox9_makbuz.Checked = Selection.CheckBox9_makbuz.Checked
-        sender_Yazicilar.NumericUpDown4_makbuz_kopya.Value = Selection.NumericUpDown4_makbuz_kopya.Value
-        sender_Yazicilar.ComboBox5_barkod_yazici.Text = Selection.ComboBox5_barkod_yazici.Text
-        sender_Yazicilar.CheckBox10_barkod.Checked = Selection.CheckBox10_barkod.Checked
-        sender_Yazicilar.ComboBox6_fis_yazici.Text = Selection.ComboBox6_fis_yazici.Text
-        sender_Yazicilar.NumericUpDown5_fis_kopya.Value = Selection.NumericUpDown5_fis_kopya.Value
+        sender_Yazicilar.ComboBox2_irsaliyeler_yazici.Text = frm_Ayarlar.Combo_Yazici_Irsaliyeler.Text
+        sender_Yazicilar.CheckBox7_irsaliyeler.Checked = frm_Ayarlar.CheckBox_Yazici_Irsaliyeler.Checked
+        sender_Yazicilar.NumericUpDown2_irsaliyeler_kopya.Value = frm_Ayarlar.NumericUpDown_Yazici_Irsaliyeler.Value
+        sender_Yazicilar.ComboBox3_islemler_yazici.Text = frm_Ayarlar.Combo_Yazici_Islemler.Text
+        sender_Yazicilar.CheckBox8_islemler.Checked = frm_Ayarlar.CheckBox_Yazici_Islemler.Checked
+        sender_Yazicilar.NumericUpDown3_islemler_kopya.Value = frm_Ayarlar.NumericUpDown_Yazici_Islemler.Value
+        sender_Yazicilar.ComboBox4_makbuz_yazici.Text = frm_Ayarlar.Combo_Yazici_Makbuz.Text
+        sender_Yazicilar.CheckBox9_makbuz.Checked = frm_Ayarlar.CheckBox_Yazici_Makbuz.Checked
+        sender_Yazicilar.NumericUpDown4_makbuz_kopya.Value = frm_Ayarlar.NumericUpDown_Yazici_Makbuz.Value
+        sender_Yazicilar.ComboBox5_barkod_yazici.Text = frm_Ayarlar.Combo_Yazici_Barkod.Text
+        sender_Yazicilar.CheckBox10_barkod.Checked = frm_Ayarlar.CheckBox_Yazici_Barkod.Checked
+        sender_Yazicilar.ComboBox6_fis_yazici.Text = frm_Ayarlar.Combo_Yazici_Fis.Text
+        sender_Yazicilar.NumericUpDown5_fis_kopya.Value = frm_Ayarlar.NumericUpDown_Yazici_Fis.Value
 
         '-----------gider modulunden acilan giderlerin otomatik odeme yapma bilgileri
         If GIDERLER_OTOMATIK_ODEME_YAP = True Then
-            Selection.CheckBox1_giderleri_otomatik_ode.Checked = True
+            frm_Ayarlar.RadioButton_Giderler_OtomatikOdemeYap.Checked = True
         Else
-            Selection.CheckBox1_giderleri_otomatik_ode.Checked = False
+            frm_Ayarlar.RadioButton_Giderler_OtomatikOdemeYap.Checked = False
         End If
         ' The enum value doubles as the combo box index: KASA is 0 and BANKA is 1. A value of 0
         ' never sets the index, so the combo box keeps its current selection in that case.
         If GIDERLER_ODEMESI_OLAN_GIDERLER > 0 Then
-            Selection.ComboBox1_otomatik_odeme_yapilacak_giderler.SelectedIndex = GIDERLER_ODEMESI_OLAN_GIDERLER
+            frm_Ayarlar.Combo_Giderler_OtomatikOdemesiOlanGiderler.SelectedIndex = GIDERLER_ODEMESI_OLAN_GIDERLER
         End If
         ' A stored 0 is shown as 1. The field itself is also set to 1, so the next save writes 1.
         If GIDERLER_ODEME_KASA_ID = 0 Then GIDERLER_ODEME_KASA_ID = 1
         ' NumericUpDown throws ArgumentOutOfRangeException if the value is outside its
         ' Minimum..Maximum range.
-        Selection.NumericUpDown1_kasa_id.Value = GIDERLER_ODEME_KASA_ID
+        frm_Ayarlar.Combo_OdemeYapilacakKasa.SelectedValue = GIDERLER_ODEME_KASA_ID
         If GIDERLER_ODEME_BANKA_ID = 0 Then GIDERLER_ODEME_BANKA_ID = 1
-        Selection.NumericUpDown2_banka_id.Value = GIDERLER_ODEME_BANKA_ID
+        frm_Ayarlar.Combo_OdemeYapilacakBanka.SelectedValue = GIDERLER_ODEME_BANKA_ID
 
         '-----------express menu acikliklari--------------
         For Each item In Ayarlar_Express_Kullanim.ListBox1.Items

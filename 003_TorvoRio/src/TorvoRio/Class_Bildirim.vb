@@ -11,30 +11,30 @@ Public Class Class_Bildirim
     Dim VERITABANI As New Class_MSQL
     Public Sub YENI_BILDIRIM_VARMI()
         OKUNMAYAN_DUYURULAR_ID.Clear()
-        If IsNothing(NOT_DESTEK) = True Then Exit Sub
-        If VERITABANI.OKUNMAYANLAR_SAYILDI_BILDIR(LoginInfo.KULLANICI_ADI) Then
+        If IsNothing(My.Forms.ANA) = True Then Exit Sub
+        If Not VERITABANI.DUYURU_SORGULA(ElleFen.SelectionLoader.dms) Then
             If FORM_DUYURU.Visible = False Then
                 Dim SONUC As DialogResult = FORM_DUYURU.ShowDialog()
             End If
         End If
-        FORM_DUYURU.NOT_BILDIRIM.Text = OKUNMAYAN_DUYURULAR_ID.Count
-        If OKUNMAYAN_DUYURULAR_ID.Count > 99 Then FORM_DUYURU.NOT_BILDIRIM.Text = AtaNull
-        FORM_DUYURU.PANEL_BILDIRIM.Visible = True
+        My.Forms.ANA.BTN_BILDIRIM.Text = OKUNMAYAN_DUYURULAR_ID.Count
+        If OKUNMAYAN_DUYURULAR_ID.Count > 99 Then My.Forms.ANA.BTN_BILDIRIM.Text = String.Empty
+        My.Forms.ANA.Panel1.Visible = True
     End Sub
     Public Sub DUYURU_GORUNTULE(ByVal ID As Int64)
-        If IsNothing(NOT_DESTEK) = True Then Exit Sub
+        If IsNothing(My.Forms.ANA) = True Then Exit Sub
         Try
             DUYURU_ID = 0
-            DUYURU_ACIKLAMA = AtaNull
-            DUYURU_BASLIK = AtaNull
-            VERITABANI.BILDIRIM_DETAY(ID)
+            DUYURU_ACIKLAMA = String.Empty
+            DUYURU_BASLIK = String.Empty
+            VERITABANI.DUYURU_GETIR(ID)
             With FORM_DUYURU
                 DUYURU_ID = ID
-                If DUYURU_BASLIK <> Nothing Then .NOT_BASLIK.Text = DUYURU_BASLIK
+                If DUYURU_BASLIK <> Nothing Then .LABEL_BASLIK.Text = DUYURU_BASLIK
                 Try
-                    .NOT_ACIKLAMA.Rtf = DUYURU_ACIKLAMA
+                    .RichTextBox1.Rtf = DUYURU_ACIKLAMA
                 Catch ex As Exception
-                    .NOT_ACIKLAMA.Text = DUYURU_ACIKLAMA
+                    .RichTextBox1.Text = DUYURU_ACIKLAMA
                 End Try
 
                 If BILDIRIM_ZEMIN_RENGI <> Nothing Then
@@ -43,12 +43,12 @@ Public Class Class_Bildirim
                         Dim ILK_DEGER As String = BILDIRIM_ZEMIN_RENGI
                         Dim eski_deger As String = ILK_DEGER
                         RENKLER = eski_deger.Split(New Char() {","c})
-                        .NOT_ACIKLAMA.BackColor = Color.FromArgb(CInt(RENKLER(0).Trim()), CInt(RENKLER(1).Trim()), CInt(RENKLER(2).Trim()))
+                        .RichTextBox1.BackColor = Color.FromArgb(CInt(RENKLER(0).Trim()), CInt(RENKLER(1).Trim()), CInt(RENKLER(2).Trim()))
                     Catch ex As Exception
-                        .NOT_ACIKLAMA.BackColor = SystemColors.Window
+                        .RichTextBox1.BackColor = SystemColors.Window
                     End Try
                 Else
-                    .NOT_ACIKLAMA.BackColor = SystemColors.Window
+                    .RichTextBox1.BackColor = SystemColors.Window
                 End If
                 Dim SIRA As Int64 = OKUNMAYAN_DUYURULAR_ID.IndexOf(ID)
             End With
@@ -56,36 +56,36 @@ Public Class Class_Bildirim
         End Try
     End Sub
     Public Sub DUYURULAR_LISTESI_YUKLE()
-        If IsNothing(NOT_DESTEK) = True Then Exit Sub
+        If IsNothing(My.Forms.ANA) = True Then Exit Sub
 
-        FORM_DUYURU.GRID_NOTLAR.Rows.Clear()
+        FORM_DUYURU.DGV_DUYURU.Rows.Clear()
         For PageIndex As Integer = 0 To TUM_DUYURULAR_ID.Count - 1
             Dim Tablo As New DataSet
-            Tablo = SQL_DATASET("" & TUM_DUYURULAR_ID(PageIndex))
-            VERITABANI.BILDIRIM_DETAY(TUM_DUYURULAR_ID(PageIndex))
+            Tablo = ElleFen.Baglanti.SorguDataSet("" & TUM_DUYURULAR_ID(PageIndex))
+            VERITABANI.DUYURU_GETIR(TUM_DUYURULAR_ID(PageIndex))
             With FORM_DUYURU
-                Dim BASLIK As String = AtaNull
+                Dim BASLIK As String = String.Empty
                 BASLIK = DUYURU_BASLIK
                 If BASLIK = Nothing Then BASLIK = "Bildirim detayları yükleniyor..."
-                Dim Added As Integer = .GRID_NOTLAR.Rows.Add(DUYURU_ID, BASLIK)
+                Dim Added As Integer = .DGV_DUYURU.Rows.Add(DUYURU_ID, BASLIK)
                 If DUYURU_OKUNMUS = True Then
-                    .GRID_NOTLAR(1, .GRID_NOTLAR.Rows.Count - 1).Style.Font = New Font("", 8.25F, FontStyle.Regular)
+                    .DGV_DUYURU(1, .DGV_DUYURU.Rows.Count - 1).Style.Font = New Font("", 8.25F, FontStyle.Regular)
                 Else
-                    .GRID_NOTLAR(1, .GRID_NOTLAR.Rows.Count - 1).Style.Font = New Font("", 8.25F, FontStyle.Bold)
+                    .DGV_DUYURU(1, .DGV_DUYURU.Rows.Count - 1).Style.Font = New Font("", 8.25F, FontStyle.Bold)
                 End If
             End With
         Next
     End Sub
     Public Sub BILDIRIM_OKUNDU(ByVal DUYURU_ID As Int64, ByVal OKUNDU As Boolean)
-        If IsNothing(NOT_DESTEK) = True Then Exit Sub
+        If IsNothing(My.Forms.ANA) = True Then Exit Sub
         If OKUNDU = True Then
-            VERITABANI.BILDIRIM_OKUT(DUYURU_ID, LoginInfo.KULLANICI_ADI)
+            VERITABANI.DUYURU_OKUNDU(DUYURU_ID, ElleFen.SelectionLoader.dms)
         Else
-            VERITABANI.BILDIRIM_OKUTMA(DUYURU_ID, LoginInfo.KULLANICI_ADI)
+            VERITABANI.DUYURU_OKUNDU_IPTAL(DUYURU_ID, ElleFen.SelectionLoader.dms)
         End If
     End Sub
     Public Sub LOCAL_BILDIRIM_OKUNDU_EKLE(ByVal DUYURU_ID As Int64)
-        Dim Tablo As DataSet = SQL_DATASET("" & DUYURU_ID & "")
+        Dim Tablo As DataSet = ElleFen.Baglanti.SorguDataSet("" & DUYURU_ID & "")
     End Sub
 End Class
 End Namespace

@@ -12,7 +12,7 @@ Partial Public Class Class_DataGrid_Dizayn
     Public Function STOK_HAREKETLER_LISTESI_DIZAYN_OKU() As DataSet
         Dim Dizayn_Ds As New DataSet : Dim Yazi_Ds As New DataSet
 
-        Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM FATURA_DIZAYN")
+        Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM FATURA_DIZAYN")
 
         If Dizayn_Ds.Tables(0).Rows.Count = 0 Then
             Dim SATIR_SAYISI_ITEM As Long = 0
@@ -88,16 +88,16 @@ Partial Public Class Class_DataGrid_Dizayn
             ' and takes Satir + 1 as the order, from 2 to 32.
             For Satir As Integer = 1 To (Kolon_Isimleri.Count - 1)
 
-                Yazi_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM FATURA_DIZAYN_YAZI_BILGILERI WHERE DATAGRIDVIEW_ISMI = '" &
+                Yazi_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM FATURA_DIZAYN_YAZI_BILGILERI WHERE DATAGRIDVIEW_ISMI = '" &
                     Kolon_Isimleri(Satir) & "" & Kolon_Basliklari(Satir) & "" & Satir + 1 & "'")
 
             Next
-            Yazi_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM  FATURA_DIZAYN_YAZI_BILGILERI")
+            Yazi_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM  FATURA_DIZAYN_YAZI_BILGILERI")
         End If
 
         ' Read again after the empty-table branch so the caller gets the table's current rows, not
         ' the first read.
-        Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM FATURA_DIZAYN")
+        Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM FATURA_DIZAYN")
         Return Dizayn_Ds
     End Function
 
@@ -114,15 +114,15 @@ Partial Public Class Class_DataGrid_Dizayn
         ' With SIFIRLA set, nothing is written. The cached STOK_SECIM_DIZAYN_DS is only reloaded
         ' from the table.
         If SIFIRLA = True Then
-            Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN")
+            Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN")
             STOK_SECIM_DIZAYN_DS = Me.STOK_SECIM_LISTESI_DIZAYN_OKU()
         Else
             Dim Dizayn_Yazi_Ds As New DataSet
-            Dizayn_Yazi_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI")
+            Dizayn_Yazi_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI")
             ' Column 0 is never recorded because counting starts at 1. Each column is stored with
             ' display order Sutun + 1, so the grid's second column (index 1) gets order 2.
             For Sutun As Integer = 1 To (DGV.Columns.Count - 1)
-                Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN " &
+                Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN " &
                                                    "WHERE DATAGRIDVIEW_ISMI =" & SQLCharRefine(DGV.Columns(Sutun).Name))
                 ' A column is recorded only when STOK_SECIM_EKRANI_DIZAYN already has a row with
                 ' its name. Every other column is skipped.
@@ -131,7 +131,7 @@ Partial Public Class Class_DataGrid_Dizayn
                 End If
                 ' Values are positional: column name, display order, the name again as header
                 ' text, then 1 and 0.
-                Dizayn_Yazi_Ds = ADO.CmdExecute_Select_Q("INSERT INTO STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI VALUES" &
+                Dizayn_Yazi_Ds = ElleFen.Baglanti.SorguDataSet("INSERT INTO STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI VALUES" &
                              "(" & SQLCharRefine(DGV.Columns(Sutun).Name) &
                              "," & Sutun + 1 &
                              "," & SQLCharRefine(DGV.Columns(Sutun).Name) &
@@ -149,7 +149,7 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim Dizayn_Ds As New DataSet
         Dim Dizayn_Yazi_Ds As New DataSet
         For Sutun As Integer = 1 To (DGV.Columns.Count - 1)
-            Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN WHERE DATAGRIDVIEW_ISMI =" & SQLCharRefine(DGV.Columns(Sutun).Name))
+            Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN WHERE DATAGRIDVIEW_ISMI =" & SQLCharRefine(DGV.Columns(Sutun).Name))
             If Dizayn_Ds.Tables(0).Rows.Count = 0 Then
 
                 Continue For
@@ -169,7 +169,7 @@ Partial Public Class Class_DataGrid_Dizayn
                     ")"
                     }
 
-            Dizayn_Yazi_Ds = ADO.CmdExecute_Select_Q(String.Concat(Sorgu_Parcalari))
+            Dizayn_Yazi_Ds = ElleFen.Baglanti.SorguDataSet(String.Concat(Sorgu_Parcalari))
         Next
 
         ' Reload after the loop so the cached set holds every row just written.
@@ -184,7 +184,7 @@ Partial Public Class Class_DataGrid_Dizayn
     Public Function STOK_SECIM_LISTESI_DIZAYN_OKU() As DataSet
         Dim Dizayn_Ds As New DataSet : Dim Yazi_Ds As New DataSet
 
-        Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN")
+        Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN")
 
         If Dizayn_Ds.Tables(0).Rows.Count = 0 Then
             Dim SATIR_SAYISI_ITEM As Long = 0
@@ -254,15 +254,15 @@ Partial Public Class Class_DataGrid_Dizayn
             ' orders 2 to 30.
             For Satir As Integer = 1 To (Kolon_Isimleri.Count - 1)
 
-                Yazi_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI WHERE DATAGRIDVIEW_ISMI = '" &
+                Yazi_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI WHERE DATAGRIDVIEW_ISMI = '" &
                                                   Kolon_Isimleri(Satir) & "" & Kolon_Basliklari(Satir) & "" & Satir + 1 & "'")
 
             Next
-            Yazi_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM  STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI")
+            Yazi_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM  STOK_SECIM_EKRANI_DIZAYN_YAZI_BILGILERI")
         End If
 
         ' Read again so the returned set reflects the table after the empty-table branch.
-        Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN")
+        Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM STOK_SECIM_EKRANI_DIZAYN")
         Return Dizayn_Ds
     End Function
 
@@ -279,14 +279,14 @@ Partial Public Class Class_DataGrid_Dizayn
 
         ' With SIFIRLA set, nothing is written and only the cached set is reloaded.
         If SIFIRLA = True Then
-            Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN")
+            Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN")
             CARI_KARTLAR_DIZAYN_DS = Me.CARI_KARTLAR_LISTESI_DIZAYN_OKU()
         Else
             Dim Dizayn_Yazi_Ds As New DataSet
-            Dizayn_Yazi_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN_YAZI_BILGILERI")
+            Dizayn_Yazi_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN_YAZI_BILGILERI")
             ' Column 0 is skipped, and each column is stored with order Sutun + 1.
             For Sutun As Integer = 1 To (DGV.Columns.Count - 1)
-                Dizayn_Ds = ADO.CmdExecute_Select_Q("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN " &
+                Dizayn_Ds = ElleFen.Baglanti.SorguDataSet("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN " &
                                                    "WHERE DATAGRIDVIEW_ISMI =" & SQLCharRefine(DGV.Columns(Sutun).Name))
 
                 ' Only columns already named in CARI_KARTLAR_LISTESI_DIZAYN are recorded.
@@ -295,7 +295,7 @@ Partial Public Class Class_DataGrid_Dizayn
                 End If
                 ' Same positional value order as the stock selection insert: name, order, name, 1,
                 ' 0.
-                Dizayn_Yazi_Ds = ADO.CmdExecute_Select_Q("INSERT INTO CARI_KARTLAR_LISTESI_DIZAYN_YAZI_BILGILERI VALUES" &
+                Dizayn_Yazi_Ds = ElleFen.Baglanti.SorguDataSet("INSERT INTO CARI_KARTLAR_LISTESI_DIZAYN_YAZI_BILGILERI VALUES" &
                                                            "(" & SQLCharRefine(DGV.Columns(Sutun).Name) &
                                                            "," & Sutun + 1 &
                                                            "," & SQLCharRefine(DGV.Columns(Sutun).Name) &

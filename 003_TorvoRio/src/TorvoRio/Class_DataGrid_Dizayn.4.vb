@@ -6,7 +6,7 @@ Partial Public Class Class_DataGrid_Dizayn
     Public Function FATURA_LISTESI_DIZAYN_OKU() As DataSet
         Dim ds As New DataSet
         Dim dt As New DataSet
-        ds = SQL_SORGU("")
+        ds = ElleFen.SorguDataSet("")
         If ds.Tables(0).Rows.Count = 0 Then
             Dim CRS As Long = 0
             Dim COLUMN_INISIALIZE As New ArrayList
@@ -45,29 +45,29 @@ Partial Public Class Class_DataGrid_Dizayn
             Dim ACIKLAMA_CT As Integer = COLUMN_TITLE.Add("Açıklama")
             Dim MAXINDEXSAYISI As Integer = COLUMN_INISIALIZE.Count - 1
             For T As Integer = 0 To MAXINDEXSAYISI Step 1
-                dt = SQL_SORGU("" & COLUMN_INISIALIZE(T) & "" & COLUMN_TITLE(T) & "" & T + 1 & "")
+                dt = ElleFen.SorguDataSet("" & COLUMN_INISIALIZE(T) & "" & COLUMN_TITLE(T) & "" & T + 1 & "")
             Next
-            dt = SQL_SORGU("")
+            dt = ElleFen.SorguDataSet("")
         End If
-        ds = SQL_SORGU("")
+        ds = ElleFen.SorguDataSet("")
         Return ds
     End Function
 
     Public Sub GIDER_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
         Dim ds As New DataSet
         If SIFIRLA = True Then
-            ds = SQL_SORGU("")
-            GENEL.GIDER_HAREKETLER_LISTESI_DIZAYNI = GIDER_HAREKETLER_LISTESI_DIZAYN_OKU()
+            ds = ElleFen.SorguDataSet("")
+            ConditionScope.windowList = GIDER_HAREKETLER_LISTESI_DIZAYN_OKU()
         Else
             Dim dt As New DataSet
-            dt = SQL_SORGU("")
+            dt = ElleFen.SorguDataSet("")
             Dim COLUMN_LENGHT As Integer = DGV.Rows.Count - 1
             For T As Integer = 0 To COLUMN_LENGHT
-                ds = SQL_SORGU("" & DGV.Rows(T).Cells(0).Value & "")
+                ds = ElleFen.SorguDataSet("" & DGV.Rows(T).Cells(0).Value & "")
                 If ds.Tables(0).Rows.Count = 0 Then Continue For
-                dt = SQL_SORGU("" & DGV.Rows(T).Cells(1).Value & "" & T + 1 & "" & DGV.Rows(T).Cells(0).Value & "")
+                dt = ElleFen.SorguDataSet("" & DGV.Rows(T).Cells(1).Value & "" & T + 1 & "" & DGV.Rows(T).Cells(0).Value & "")
             Next
-            GENEL.GIDER_HAREKETLER_LISTESI_DIZAYNI = GIDER_HAREKETLER_LISTESI_DIZAYN_OKU()
+            ConditionScope.windowList = GIDER_HAREKETLER_LISTESI_DIZAYN_OKU()
         End If
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim dt As New DataSet
         Dim MAXINDEXSAYISI As Integer = DGV.Columns.Count - 1
         For T As Integer = 0 To MAXINDEXSAYISI
-            ds = SQL_SORGU("" & DGV.Columns(T).Name & "")
+            ds = ElleFen.SorguDataSet("" & DGV.Columns(T).Name & "")
             If ds.Tables(0).Rows.Count = 0 Then Continue For
             Dim DEGERLER00(8) As String
             DEGERLER00(0) = ""
@@ -88,15 +88,15 @@ Partial Public Class Class_DataGrid_Dizayn
             DEGERLER00(6) = ""
             DEGERLER00(7) = DGV.Columns(T).Name
             DEGERLER00(8) = ""
-            dt = SQL_SORGU(String.Concat(DEGERLER00))
+            dt = ElleFen.SorguDataSet(String.Concat(DEGERLER00))
         Next
-        GENEL.GIDER_HAREKETLER_LISTESI_DIZAYNI = GIDER_HAREKETLER_LISTESI_DIZAYN_OKU()
+        ConditionScope.windowList = GIDER_HAREKETLER_LISTESI_DIZAYN_OKU()
     End Sub
 
     Public Function GIDER_HAREKETLER_LISTESI_DIZAYN_OKU() As DataSet
         Dim ds As New DataSet
         Dim dt As New DataSet
-        ds = SQL_SORGU("")
+        ds = ElleFen.SorguDataSet("")
         If ds.Tables(0).Rows.Count = 0 Then
             Dim CRS As Long = 0
             Dim COLUMN_INISIALIZE As New ArrayList
@@ -145,29 +145,29 @@ Partial Public Class Class_DataGrid_Dizayn
             Dim Baslik21_CT As Integer = COLUMN_TITLE.Add("")
             Dim MAXINDEXSAYISI As Integer = COLUMN_INISIALIZE.Count - 1
             For T As Integer = 0 To MAXINDEXSAYISI Step 1
-                dt = SQL_SORGU("" & COLUMN_INISIALIZE(T) & "" & COLUMN_TITLE(T) & "" & T + 1 & "")
+                dt = ElleFen.SorguDataSet("" & COLUMN_INISIALIZE(T) & "" & COLUMN_TITLE(T) & "" & T + 1 & "")
             Next
-            dt = SQL_SORGU("")
+            dt = ElleFen.SorguDataSet("")
         End If
-        ds = SQL_SORGU("")
+        ds = ElleFen.SorguDataSet("")
         Return ds
     End Function
 
     Public Sub RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
         Dim ds As New DataSet
         If SIFIRLA = True Then
-            ds = SQL_SORGU("")
-            GENEL.RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYNI = RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU()
+            ds = ElleFen.SorguDataSet("")
+            ConditionScope.nextLine = RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU()
         Else
             Dim dt As New DataSet
-            dt = SQL_SORGU("")
+            dt = ElleFen.SorguDataSet("")
             Dim COLUMN_LENGHT As Integer = DGV.Rows.Count - 1
             For idx As Integer = 0 To COLUMN_LENGHT
-                ds = SQL_SORGU("" & DGV.Rows(idx).Cells(0).Value & "")
+                ds = ElleFen.SorguDataSet("" & DGV.Rows(idx).Cells(0).Value & "")
                 If ds.Tables(0).Rows.Count = 0 Then Continue For
-                dt = SQL_SORGU("" & DGV.Rows(idx).Cells(1).Value & "" & idx + 1 & "" & DGV.Rows(idx).Cells(0).Value & "")
+                dt = ElleFen.SorguDataSet("" & DGV.Rows(idx).Cells(1).Value & "" & idx + 1 & "" & DGV.Rows(idx).Cells(0).Value & "")
             Next
-            GENEL.RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYNI = RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU()
+            ConditionScope.nextLine = RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU()
         End If
     End Sub
 
@@ -176,7 +176,7 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim dt As New DataSet
         Dim MAXINDEXSAYISI As Integer = DGV.Columns.Count - 1
         For idx As Integer = 0 To MAXINDEXSAYISI
-            ds = SQL_SORGU("" & DGV.Columns(idx).Name & "")
+            ds = ElleFen.SorguDataSet("" & DGV.Columns(idx).Name & "")
             If ds.Tables(0).Rows.Count = 0 Then Continue For
             Dim DEGERLER00(8) As String
             DEGERLER00(0) = ""
@@ -188,9 +188,9 @@ Partial Public Class Class_DataGrid_Dizayn
             DEGERLER00(6) = ""
             DEGERLER00(7) = DGV.Columns(idx).Name
             DEGERLER00(8) = ""
-            dt = SQL_SORGU(String.Concat(DEGERLER00))
+            dt = ElleFen.SorguDataSet(String.Concat(DEGERLER00))
         Next
-        GENEL.RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYNI = RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU()
+        ConditionScope.nextLine = RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU()
     End Sub
 
 End Class

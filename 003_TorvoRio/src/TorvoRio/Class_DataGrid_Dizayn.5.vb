@@ -12,7 +12,7 @@ Partial Public Class Class_DataGrid_Dizayn
 
     Public Function RAPOR_BANKA_BAKIYELER_LISTESI_DIZAYN_OKU() As DataSet
         Dim Db As New DataSet, DS As New DataSet
-        Db = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN)
+        Db = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN)
         If Db.Tables(0).Rows.Count = 0 Then
 
             Dim Sayac As Long = 0
@@ -59,28 +59,28 @@ Partial Public Class Class_DataGrid_Dizayn
             Dim Ad19 As Integer = DovizAdlar.Add("")
 
             For i = 0 To DovizIslemleri.Count - 1
-                DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN & DovizIslemleri.Item(i) & "" & DovizAdlar.Item(i) & "" & (i + 1) & "")
+                DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN & DovizIslemleri.Item(i) & "" & DovizAdlar.Item(i) & "" & (i + 1) & "")
             Next
-            DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN)
+            DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN)
         End If
-        Db = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN)
+        Db = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_BAKIYELER_LISTESI_DIZAYN)
         Return Db
     End Function
 
     Public Sub RAPOR_BANKA_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
         Dim DS As New DataSet
         If SIFIRLA = True Then
-            DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
+            DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
             parentQuery = Me
         Else
             Dim Db As New DataSet
-            Db = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN_SIL)
+            Db = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN_SIL)
             For i = 0 To (DGV.Rows.Count - 1)
-                DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN_SATIR & DGV.Rows(i).Cells(0).Value & "")
+                DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN_SATIR & DGV.Rows(i).Cells(0).Value & "")
                 If DS.Tables(0).Rows.Count = 0 Then
                     Continue For
                 End If
-                Db = TSHRAPORMMYONET.Select("RSTRFORMULLERTSHRAPORMMYONET" & DGV.Rows(i).Cells(1).Value & "RFONKSIYONLARTSHRAPORMMYONET" & (i + 1) _
+                Db = ElleFen.Baglanti.SorguDataSet("RSTRFORMULLERTSHRAPORMMYONET" & DGV.Rows(i).Cells(1).Value & "RFONKSIYONLARTSHRAPORMMYONET" & (i + 1) _
                 & "RSTRFORMULLERTSHRAPORMMYONET" & DGV.Rows(i).Cells(0).Value & "")
             Next
             parentQuery = Me
@@ -90,7 +90,7 @@ Partial Public Class Class_DataGrid_Dizayn
     Public Sub RAPOR_BANKA_HAREKETLER_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
         Dim Db As New DataSet, DS As New DataSet
         For i = 0 To (DGV.Columns.Count - 1)
-            DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN_SATIR & DGV.Columns(i).DataPropertyName & "")
+            DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN_SATIR & DGV.Columns(i).DataPropertyName & "")
             If DS.Tables(0).Rows.Count = 0 Then
                 Continue For
             End If
@@ -104,13 +104,13 @@ Partial Public Class Class_DataGrid_Dizayn
             WLine(6) = "RSTRFORMULLERTSHRAPORMMYONET"
             WLine(7) = DGV.Columns(i).DataPropertyName
             WLine(8) = ""
-            Db = TSHRAPORMMYONET.Select(String.Concat(WLine))
+            Db = ElleFen.Baglanti.SorguDataSet(String.Concat(WLine))
         Next
         parentQuery = Me
     End Sub
     Public Function RAPOR_BANKA_HAREKETLER_LISTESI_DIZAYN_OKU() As DataSet
         Dim Db As New DataSet, DS As New DataSet
-        Db = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
+        Db = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
         If Db.Tables(0).Rows.Count = 0 Then
 
             Dim Sayac As Long = 0
@@ -153,28 +153,28 @@ Partial Public Class Class_DataGrid_Dizayn
             Dim Ad17 As Integer = DovizAdlar.Add("")
 
             For i = 0 To DovizIslemleri.Count - 1
-                DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN & DovizIslemleri.Item(i) & "" & DovizAdlar.Item(i) & "" & (i + 1) & "")
+                DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN & DovizIslemleri.Item(i) & "" & DovizAdlar.Item(i) & "" & (i + 1) & "")
             Next
-            DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
+            DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
         End If
-        Db = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
+        Db = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.BANKA_HAREKETLER_LISTESI_DIZAYN)
         Return Db
     End Function
 
     Public Sub RAPOR_CARI_BAKIYELER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
         Dim DS As New DataSet
         If SIFIRLA = True Then
-            DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN)
+            DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN)
             colorMap = Me
         Else
             Dim Db As New DataSet
-            Db = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN_SIL)
+            Db = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN_SIL)
             For i = 0 To (DGV.Rows.Count - 1)
-                DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN_SATIR & DGV.Rows(i).Cells(0).Value & "")
+                DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN_SATIR & DGV.Rows(i).Cells(0).Value & "")
                 If DS.Tables(0).Rows.Count = 0 Then
                     Continue For
                 End If
-                Db = TSHRAPORMMYONET.Select("RSTRFORMULLERTSHRAPORMMYONET" & DGV.Rows(i).Cells(1).Value & "RFONKSIYONLARTSHRAPORMMYONET" & (i + 1) _
+                Db = ElleFen.Baglanti.SorguDataSet("RSTRFORMULLERTSHRAPORMMYONET" & DGV.Rows(i).Cells(1).Value & "RFONKSIYONLARTSHRAPORMMYONET" & (i + 1) _
                 & "RSTRFORMULLERTSHRAPORMMYONET" & DGV.Rows(i).Cells(0).Value & "")
             Next
             colorMap = Me
@@ -184,7 +184,7 @@ Partial Public Class Class_DataGrid_Dizayn
     Public Sub RAPOR_CARI_BAKIYELER_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
         Dim Db As New DataSet, DS As New DataSet
         For i = 0 To (DGV.Columns.Count - 1)
-            DS = TSHRAPORMMYONET.Select(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN_SATIR & DGV.Columns(i).DataPropertyName & "")
+            DS = ElleFen.Baglanti.SorguDataSet(ERPNetTSHRAPORMMSTR.CARI_BAKIYELER_LISTESI_DIZAYN_SATIR & DGV.Columns(i).DataPropertyName & "")
             If DS.Tables(0).Rows.Count = 0 Then
                 Continue For
             End If
@@ -198,7 +198,7 @@ Partial Public Class Class_DataGrid_Dizayn
             WLine(6) = "RSTRFORMULLERTSHRAPORMMYONET"
             WLine(7) = DGV.Columns(i).DataPropertyName
             WLine(8) = ""
-            Db = TSHRAPORMMYONET.Select(String.Concat(WLine))
+            Db = ElleFen.Baglanti.SorguDataSet(String.Concat(WLine))
         Next
         colorMap = Me
     End Sub

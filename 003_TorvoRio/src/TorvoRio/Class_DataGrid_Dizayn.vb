@@ -12,13 +12,13 @@ Partial Public Class Class_DataGrid_Dizayn
 
             ' After the delete, the read below finds no rows and recreates the default layout,
             ' which is what makes this a reset.
-            SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Delete From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
+            SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Delete From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
             STOK_KARTLAR_DIZAYN = STOK_KARTLAR_LISTESI_DIZAYN_OKU()
 
         Else
 
             Dim SQL_KOLON_OKU As DataSet = New DataSet
-            SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
+            SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
 
             ' The last grid row is never written. With 5 rows the loop covers indices 0 to 3, and
             ' with 1 row it does nothing.
@@ -26,7 +26,7 @@ Partial Public Class Class_DataGrid_Dizayn
 
             For a As Integer = 0 To toplam_satir
 
-                SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
+                SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
                 ' A grid row whose key has no stored record is skipped. Saving never inserts rows.
                 If SQL_DIZAYN_OKU.Tables(0).Rows.Count = 0 Then
                     Continue For
@@ -34,7 +34,7 @@ Partial Public Class Class_DataGrid_Dizayn
 
                 ' Cells(2) holds the F3 key and Cells(3) the caption. The order stored in F5 is
                 ' the row index plus one, so row 0 gets 1.
-                SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(3).Value), "'", "''") & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
+                SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(3).Value), "'", "''") & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
 
             Next
 
@@ -55,7 +55,7 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim toplam_kolon As Integer = DGV.Columns.Count - 1
 
         For a As Integer = 0 To toplam_kolon
-            SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
+            SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
             ' A column with no stored record under this key is skipped, so columns added to the
             ' grid later are not saved here.
             If SQL_DIZAYN_OKU.Tables(0).Rows.Count = 0 Then
@@ -64,7 +64,7 @@ Partial Public Class Class_DataGrid_Dizayn
 
             ' F5 comes from the column's collection index plus one, not its DisplayIndex, so
             ' reordering columns by dragging does not change it.
-            SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(DGV.Columns(a).HeaderText, "'", "''") & "', F6 = '" & DGV.Columns(a).Width & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
+            SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(DGV.Columns(a).HeaderText, "'", "''") & "', F6 = '" & DGV.Columns(a).Width & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_KALAR_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
 
         Next
 
@@ -80,7 +80,7 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim SQL_DIZAYN_OKU As DataSet = New DataSet
         Dim SQL_KOLON_OKU As DataSet = New DataSet
 
-        SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
+        SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
 
         ' Defaults are created only when the key has no rows at all. A partly stored layout is not
         ' topped up.
@@ -157,17 +157,17 @@ Partial Public Class Class_DataGrid_Dizayn
             ' its end.
             For a As Integer = 0 To TUM_KOLONLAR.Count - 1
                 ' Each default column gets width 100, order a + 1 and F2 set to '1'.
-                SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Insert Into LISTE_DIZAYN_BILGILERI (F1, F3, F4, F6, F5, F2) Values ('STOK_KALAR_LISTESI_KONTROL', '" & TUM_KOLONLAR(a) & "', '" & GIZLI_KOLONLAR(a) & "', '100', '" & a + 1 & "', '1')")
+                SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Insert Into LISTE_DIZAYN_BILGILERI (F1, F3, F4, F6, F5, F2) Values ('STOK_KALAR_LISTESI_KONTROL', '" & TUM_KOLONLAR(a) & "', '" & GIZLI_KOLONLAR(a) & "', '100', '" & a + 1 & "', '1')")
             Next
 
             ' This sets F2 to '1' on every row under the key, including any rows that already
             ' existed.
-            SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Update LISTE_DIZAYN_BILGILERI Set F2 = '1' Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
+            SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Update LISTE_DIZAYN_BILGILERI Set F2 = '1' Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
 
         End If
 
         ' The table is read again so the returned set includes any defaults inserted above.
-        SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
+        SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_KALAR_LISTESI_KONTROL')")
 
         Return SQL_DIZAYN_OKU
 
@@ -180,24 +180,24 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim SQL_DIZAYN_OKU As DataSet = New DataSet
         If SIFIRLA = True Then
 
-            SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Delete From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL')")
+            SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Delete From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL')")
             STOK_HAREKETLER_DIZAYN = STOK_HAREKETLER_LISTESI_DIZAYN_OKU()
 
         Else
 
             Dim SQL_KOLON_OKU As DataSet = New DataSet
-            SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL')")
+            SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL')")
 
             Dim toplam_satir As Integer = DGV.Rows.Count - 2
 
             For a As Integer = 0 To toplam_satir
 
-                SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
+                SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
                 If SQL_DIZAYN_OKU.Tables(0).Rows.Count = 0 Then
                     Continue For
                 End If
 
-                SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(3).Value), "'", "''") & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
+                SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(3).Value), "'", "''") & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & Replace(Convert.ToString(DGV.Rows(a).Cells(2).Value), "'", "''") & "')")
 
             Next
 
@@ -214,12 +214,12 @@ Partial Public Class Class_DataGrid_Dizayn
         Dim toplam_kolon As Integer = DGV.Columns.Count - 1
 
         For a As Integer = 0 To toplam_kolon
-            SQL_DIZAYN_OKU = CData.Data_Bilgi_Oku("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
+            SQL_DIZAYN_OKU = ElleFen.Baglanti.SorguDataSet("Select * From LISTE_DIZAYN_BILGILERI Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
             If SQL_DIZAYN_OKU.Tables(0).Rows.Count = 0 Then
                 Continue For
             End If
 
-            SQL_KOLON_OKU = CData.Data_Bilgi_Oku("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(DGV.Columns(a).HeaderText, "'", "''") & "', F6 = '" & DGV.Columns(a).Width & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
+            SQL_KOLON_OKU = ElleFen.Baglanti.SorguDataSet("Update LISTE_DIZAYN_BILGILERI Set F4 = '" & Replace(DGV.Columns(a).HeaderText, "'", "''") & "', F6 = '" & DGV.Columns(a).Width & "', F5 = '" & a + 1 & "' Where (F1 = 'STOK_HAREKETLER_LISTESI_KONTROL') and (F3 = '" & DGV.Columns(a).Name & "')")
 
         Next
 

@@ -21,7 +21,7 @@ Partial Public Class Class_Devir
                 Dim ds, dh As DataSet
                 ds = BosDataSetiGetir()
                 dh = BosDataSetiGetir()
-                dh = SorguCalistir(STOK_YENIYIL_SORGU_1 & YENI_YIL & STOK_YENIYIL_SORGU_2 & YENI_YIL & STOK_YENIYIL_SORGU_3)
+                dh = ElleFen.Baglanti.SorguDataSet(STOK_YENIYIL_SORGU_1 & YENI_YIL & STOK_YENIYIL_SORGU_2 & YENI_YIL & STOK_YENIYIL_SORGU_3)
                 Frm_Devir.DGV_STOK_YENI.DataSource = Nothing
                 Frm_Devir.DGV_STOK_YENI.Columns.Clear()
                 If dh.Tables(0).Rows.Count > 0 Then
@@ -31,9 +31,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_STOK_YENI.DataSource = dh.Tables(0)
                     Frm_Devir.DGV_STOK_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(StokYeniYilListesi, STOK_AYRAC)
-                    ds = SorguCalistir(STOK_DEVIR_HARIC_SORGU & eski_yil)
+                    ds = ElleFen.Baglanti.SorguDataSet(STOK_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds = SorguCalistir(STOK_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds = ElleFen.Baglanti.SorguDataSet(STOK_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_STOK_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_STOK_DEVIR.Columns.Clear()
@@ -56,7 +56,7 @@ Partial Public Class Class_Devir
                 Dim DosyaSayisi As String = String.Empty
                 If STOK___PASIF_OLANLAR_SIL = True Then DosyaSayisi = PASIF_OLAN_STOKLARI_SIL
                 If STOK___MIKTAR_SIFIR_OLAN_SIL = True Then DosyaSayisi = MIKTARI_SIFIR_OLAN_STOKLARI_SIL
-                dh1 = SorguCalistir(STOK_AKTAR_SORGU_1 & YENI_YIL & STOK_AKTAR_SORGU_2 & YENI_YIL & STOK_AKTAR_SORGU_3 & DosyaSayisi)
+                dh1 = ElleFen.Baglanti.SorguDataSet(STOK_AKTAR_SORGU_1 & YENI_YIL & STOK_AKTAR_SORGU_2 & YENI_YIL & STOK_AKTAR_SORGU_3 & DosyaSayisi)
                 Frm_Devir.DGV_STOK_YENI.DataSource = Nothing
                 Frm_Devir.DGV_STOK_YENI.Columns.Clear()
                 If dh1.Tables(0).Rows.Count > 0 Then
@@ -66,9 +66,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_STOK_YENI.DataSource = dh1.Tables(0)
                     Frm_Devir.DGV_STOK_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(StokYeniYilListesi, STOK_AYRAC)
-                    ds1 = SorguCalistir(STOK_AKTAR_HARIC_SORGU & eski_yil)
+                    ds1 = ElleFen.Baglanti.SorguDataSet(STOK_AKTAR_HARIC_SORGU & eski_yil)
                 Else
-                    ds1 = SorguCalistir(STOK_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds1 = ElleFen.Baglanti.SorguDataSet(STOK_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_STOK_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_STOK_DEVIR.Columns.Clear()
@@ -88,7 +88,7 @@ Partial Public Class Class_Devir
                 Dim ds2, dh2 As DataSet
                 ds2 = BosDataSetiGetir()
                 dh2 = BosDataSetiGetir()
-                dh2 = SorguCalistir(CARI_YENIYIL_SORGU_1 & YENI_YIL & CARI_YENIYIL_SORGU_2 & YENI_YIL & CARI_YENIYIL_SORGU_3)
+                dh2 = ElleFen.Baglanti.SorguDataSet(CARI_YENIYIL_SORGU_1 & YENI_YIL & CARI_YENIYIL_SORGU_2 & YENI_YIL & CARI_YENIYIL_SORGU_3)
                 Frm_Devir.DGV_CARI_YENI.DataSource = Nothing
                 Frm_Devir.DGV_CARI_YENI.Columns.Clear()
                 If dh2.Tables(0).Rows.Count > 0 Then
@@ -98,9 +98,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_CARI_YENI.DataSource = dh2.Tables(0)
                     Frm_Devir.DGV_CARI_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(CariYeniYilListesi, CARI_AYRAC)
-                    ds2 = SorguCalistir(CARI_DEVIR_HARIC_SORGU & eski_yil)
+                    ds2 = ElleFen.Baglanti.SorguDataSet(CARI_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds2 = SorguCalistir(CARI_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds2 = ElleFen.Baglanti.SorguDataSet(CARI_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_CARI_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_CARI_DEVIR.Columns.Clear()
@@ -123,7 +123,7 @@ Partial Public Class Class_Devir
                 Dim CariKapatmaSorgula As String = String.Empty
                 If CARI___PASIF_OLANLAR_SIL = True Then CariKapatmaSorgula = PASIF_OLAN_CARI_HESAPLARI_SIL
                 If CARI___BAKIYESI_OLMAYANLARI_SIL = True Then CariKapatmaSorgula = BAKIYESI_OLMAYAN_CARI_HESAPLARI_SIL
-                dh2 = SorguCalistir(CARI_YENIYIL_SORGU_1 & YENI_YIL & CARI_AKTAR_SORGU_2 & YENI_YIL & CARI_AKTAR_SORGU_3 & CariKapatmaSorgula)
+                dh2 = ElleFen.Baglanti.SorguDataSet(CARI_YENIYIL_SORGU_1 & YENI_YIL & CARI_AKTAR_SORGU_2 & YENI_YIL & CARI_AKTAR_SORGU_3 & CariKapatmaSorgula)
                 Frm_Devir.DGV_CARI_YENI.DataSource = Nothing
                 Frm_Devir.DGV_CARI_YENI.Columns.Clear()
                 If dh2.Tables(0).Rows.Count > 0 Then
@@ -131,11 +131,11 @@ Partial Public Class Class_Devir
                         CariYeniYilListesi.Add(dh2.Tables(0).Rows(i).Item(CARI_KOLON))
                     Next
                     eski_yil = ListeyiBirlestir(CariYeniYilListesi, CARI_AKTAR_AYRAC)
-                    ds2 = SorguCalistir(CARI_DEVIR_HARIC_SORGU & eski_yil)
+                    ds2 = ElleFen.Baglanti.SorguDataSet(CARI_DEVIR_HARIC_SORGU & eski_yil)
                     Frm_Devir.DGV_CARI_YENI.DataSource = dh2.Tables(0)
                     Frm_Devir.DGV_CARI_YENI.Columns(0).Visible = False
                 Else
-                    ds2 = SorguCalistir(CARI_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds2 = ElleFen.Baglanti.SorguDataSet(CARI_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_CARI_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_CARI_DEVIR.Columns.Clear()
@@ -155,7 +155,7 @@ Partial Public Class Class_Devir
                 Dim ds3, dh3 As DataSet
                 ds3 = BosDataSetiGetir()
                 dh3 = BosDataSetiGetir()
-                dh3 = SorguCalistir(KASA_YENIYIL_SORGU_1 & YENI_YIL & KASA_YENIYIL_SORGU_2 & YENI_YIL & KASA_YENIYIL_SORGU_3)
+                dh3 = ElleFen.Baglanti.SorguDataSet(KASA_YENIYIL_SORGU_1 & YENI_YIL & KASA_YENIYIL_SORGU_2 & YENI_YIL & KASA_YENIYIL_SORGU_3)
                 Frm_Devir.DGV_KASA_YENI.DataSource = Nothing
                 Frm_Devir.DGV_KASA_YENI.Columns.Clear()
                 If dh3.Tables(0).Rows.Count > 0 Then
@@ -165,9 +165,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_KASA_YENI.DataSource = dh3.Tables(0)
                     Frm_Devir.DGV_KASA_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(KasaYeniYilListesi, KASA_AYRAC)
-                    ds3 = SorguCalistir(KASA_DEVIR_HARIC_SORGU & eski_yil)
+                    ds3 = ElleFen.Baglanti.SorguDataSet(KASA_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds3 = SorguCalistir(KASA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds3 = ElleFen.Baglanti.SorguDataSet(KASA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_KASA_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_KASA_DEVIR.Columns.Clear()
@@ -191,7 +191,7 @@ Partial Public Class Class_Devir
                 Dim KasaKapatmaSorgula As String = String.Empty
                 If KASA___PASIF_OLANLAR_SIL = True Then KasaKapatmaSorgula = PASIF_OLAN_KASALARI_SIL
                 If KASA___TOPLAMI_SIFIR_OLAN_SIL = True Then KasaKapatmaSorgula = TOPLAMI_SIFIR_OLAN_KASALARI_SIL
-                dh3 = SorguCalistir(KASA_YENIYIL_SORGU_1 & YENI_YIL & KASA_AKTAR_SORGU_2 & YENI_YIL & KASA_AKTAR_SORGU_3 & KasaKapatmaSorgula)
+                dh3 = ElleFen.Baglanti.SorguDataSet(KASA_YENIYIL_SORGU_1 & YENI_YIL & KASA_AKTAR_SORGU_2 & YENI_YIL & KASA_AKTAR_SORGU_3 & KasaKapatmaSorgula)
                 Frm_Devir.DGV_KASA_YENI.DataSource = Nothing
                 Frm_Devir.DGV_KASA_YENI.Columns.Clear()
                 If dh3.Tables(0).Rows.Count > 0 Then
@@ -201,9 +201,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_KASA_YENI.DataSource = dh3.Tables(0)
                     Frm_Devir.DGV_KASA_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(KasaYeniYilListesi, KASA_AYRAC)
-                    ds3 = SorguCalistir(KASA_DEVIR_HARIC_SORGU & eski_yil)
+                    ds3 = ElleFen.Baglanti.SorguDataSet(KASA_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds3 = SorguCalistir(KASA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds3 = ElleFen.Baglanti.SorguDataSet(KASA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_KASA_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_KASA_DEVIR.Columns.Clear()
@@ -224,7 +224,7 @@ Partial Public Class Class_Devir
                 Dim ds4, dh4 As DataSet
                 ds4 = BosDataSetiGetir()
                 dh4 = BosDataSetiGetir()
-                dh4 = SorguCalistir(BANKA_YENIYIL_SORGU_1 & YENI_YIL & BANKA_YENIYIL_SORGU_2 & YENI_YIL & BANKA_YENIYIL_SORGU_3)
+                dh4 = ElleFen.Baglanti.SorguDataSet(BANKA_YENIYIL_SORGU_1 & YENI_YIL & BANKA_YENIYIL_SORGU_2 & YENI_YIL & BANKA_YENIYIL_SORGU_3)
                 Frm_Devir.DGV_BANKA_YENI.DataSource = Nothing
                 Frm_Devir.DGV_BANKA_YENI.Columns.Clear()
                 If dh4.Tables(0).Rows.Count > 0 Then
@@ -234,9 +234,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_BANKA_YENI.DataSource = dh4.Tables(0)
                     Frm_Devir.DGV_BANKA_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(BankaYeniYilListesi, BANKA_AYRAC)
-                    ds4 = SorguCalistir(BANKA_DEVIR_HARIC_SORGU & eski_yil)
+                    ds4 = ElleFen.Baglanti.SorguDataSet(BANKA_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds4 = SorguCalistir(BANKA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds4 = ElleFen.Baglanti.SorguDataSet(BANKA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_BANKA_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_BANKA_DEVIR.Columns.Clear()
@@ -260,7 +260,7 @@ Partial Public Class Class_Devir
                 Dim BankaKapatmaSorgula As String = String.Empty
                 If BANKA___PASIF_OLANLAR_SIL = True Then BankaKapatmaSorgula = PASIF_OLAN_BANKALARI_SIL
                 If BANKA___TOPLAMI_SIFIR_OLAN_SIL = True Then BankaKapatmaSorgula = TOPLAMI_SIFIR_OLAN_BANKALARI_SIL
-                dh4 = SorguCalistir(BANKA_YENIYIL_SORGU_1 & YENI_YIL & BANKA_AKTAR_SORGU_2 & YENI_YIL & BANKA_AKTAR_SORGU_3 & BankaKapatmaSorgula)
+                dh4 = ElleFen.Baglanti.SorguDataSet(BANKA_YENIYIL_SORGU_1 & YENI_YIL & BANKA_AKTAR_SORGU_2 & YENI_YIL & BANKA_AKTAR_SORGU_3 & BankaKapatmaSorgula)
                 Frm_Devir.DGV_BANKA_YENI.DataSource = Nothing
                 Frm_Devir.DGV_BANKA_YENI.Columns.Clear()
                 If dh4.Tables(0).Rows.Count > 0 Then
@@ -268,11 +268,11 @@ Partial Public Class Class_Devir
                         BankaYeniYilListesi.Add(dh4.Tables(0).Rows(i).Item(BANKA_KOLON))
                     Next
                     eski_yil = ListeyiBirlestir(BankaYeniYilListesi, BANKA_AKTAR_AYRAC)
-                    ds4 = SorguCalistir(BANKA_DEVIR_HARIC_SORGU & eski_yil)
+                    ds4 = ElleFen.Baglanti.SorguDataSet(BANKA_DEVIR_HARIC_SORGU & eski_yil)
                     Frm_Devir.DGV_BANKA_YENI.DataSource = dh4.Tables(0)
                     Frm_Devir.DGV_BANKA_YENI.Columns(0).Visible = False
                 Else
-                    ds4 = SorguCalistir(BANKA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds4 = ElleFen.Baglanti.SorguDataSet(BANKA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_BANKA_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_BANKA_DEVIR.Columns.Clear()
@@ -293,7 +293,7 @@ Partial Public Class Class_Devir
                 Dim ds5, dh5 As DataSet
                 ds5 = BosDataSetiGetir()
                 dh5 = BosDataSetiGetir()
-                dh5 = SorguCalistir(GIDER_YENIYIL_SORGU_1 & YENI_YIL & GIDER_YENIYIL_SORGU_2 & YENI_YIL & GIDER_YENIYIL_SORGU_3)
+                dh5 = ElleFen.Baglanti.SorguDataSet(GIDER_YENIYIL_SORGU_1 & YENI_YIL & GIDER_YENIYIL_SORGU_2 & YENI_YIL & GIDER_YENIYIL_SORGU_3)
                 Frm_Devir.DGV_GIDER_YENI.DataSource = Nothing
                 Frm_Devir.DGV_GIDER_YENI.Columns.Clear()
                 Frm_Devir.DGV_GIDER_YENI.DataSource = dh5.Tables(0)
@@ -303,9 +303,9 @@ Partial Public Class Class_Devir
                         GiderYeniYilListesi.Add(dh5.Tables(0).Rows(i).Item(GIDER_KOLON))
                     Next
                     eski_yil = ListeyiBirlestir(GiderYeniYilListesi, GIDER_AYRAC)
-                    ds5 = SorguCalistir(GIDER_DEVIR_HARIC_SORGU & eski_yil)
+                    ds5 = ElleFen.Baglanti.SorguDataSet(GIDER_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds5 = SorguCalistir(GIDER_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds5 = ElleFen.Baglanti.SorguDataSet(GIDER_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_GIDER_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_GIDER_DEVIR.Columns.Clear()
@@ -328,7 +328,7 @@ Partial Public Class Class_Devir
                 dh5 = BosDataSetiGetir()
                 Dim GiderKapatmaSorgula As String = String.Empty
                 If GIDER___PASIF_OLANLAR_SIL = True Then GiderKapatmaSorgula = PASIF_OLAN_GIDER_TURLERINI_SIL
-                dh5 = SorguCalistir(GIDER_AKTAR_SORGU_1 & YENI_YIL & GIDER_AKTAR_SORGU_2 & YENI_YIL & GIDER_AKTAR_SORGU_3 & GiderKapatmaSorgula)
+                dh5 = ElleFen.Baglanti.SorguDataSet(GIDER_AKTAR_SORGU_1 & YENI_YIL & GIDER_AKTAR_SORGU_2 & YENI_YIL & GIDER_AKTAR_SORGU_3 & GiderKapatmaSorgula)
                 Frm_Devir.DGV_GIDER_YENI.DataSource = Nothing
                 Frm_Devir.DGV_GIDER_YENI.Columns.Clear()
                 If dh5.Tables(0).Rows.Count > 0 Then
@@ -338,9 +338,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_GIDER_YENI.DataSource = dh5.Tables(0)
                     Frm_Devir.DGV_GIDER_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(GiderYeniYilListesi, GIDER_AYRAC)
-                    ds5 = SorguCalistir(GIDER_DEVIR_HARIC_SORGU & eski_yil)
+                    ds5 = ElleFen.Baglanti.SorguDataSet(GIDER_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds5 = SorguCalistir(GIDER_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds5 = ElleFen.Baglanti.SorguDataSet(GIDER_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_GIDER_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_GIDER_DEVIR.Columns.Clear()
@@ -362,9 +362,9 @@ Partial Public Class Class_Devir
                 ds6 = BosDataSetiGetir()
                 dh6 = BosDataSetiGetir()
                 If CEKSENET___BEKLEMEDE_OLAN_SIL = True Then
-                    dh6 = SorguCalistir(CEKSENET_BEKLEMEDE_SORGU & YENI_YIL & CEKSENET_SORGU_SONU)
+                    dh6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_BEKLEMEDE_SORGU & YENI_YIL & CEKSENET_SORGU_SONU)
                 Else
-                    dh6 = SorguCalistir(CEKSENET_YENIYIL_SORGU_1 & DEVIRYIL & CEKSENET_YENIYIL_SORGU_2 & YENI_YIL & CEKSENET_SORGU_SONU)
+                    dh6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_YENIYIL_SORGU_1 & DEVIRYIL & CEKSENET_YENIYIL_SORGU_2 & YENI_YIL & CEKSENET_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_CEKSENET_YENI.DataSource = Nothing
                 Frm_Devir.DGV_CEKSENET_YENI.Columns.Clear()
@@ -375,9 +375,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_CEKSENET_YENI.DataSource = dh6.Tables(0)
                     Frm_Devir.DGV_CEKSENET_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(CekSenetYeniYilListesi, CEKSENET_AYRAC)
-                    ds6 = SorguCalistir(CEKSENET_DEVIR_HARIC_SORGU & eski_yil)
+                    ds6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds6 = SorguCalistir(CEKSENET_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_CEKSENET_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_CEKSENET_DEVIR.Columns.Clear()
@@ -398,7 +398,7 @@ Partial Public Class Class_Devir
                 Dim ds6, dh6 As DataSet
                 ds6 = BosDataSetiGetir()
                 dh6 = BosDataSetiGetir()
-                dh6 = SorguCalistir(CEKSENET_AKTAR_SORGU & YENI_YIL & CEKSENET_SORGU_SONU)
+                dh6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_AKTAR_SORGU & YENI_YIL & CEKSENET_SORGU_SONU)
                 Frm_Devir.DGV_CEKSENET_YENI.DataSource = Nothing
                 Frm_Devir.DGV_CEKSENET_YENI.Columns.Clear()
                 If dh6.Tables(0).Rows.Count > 0 Then
@@ -408,9 +408,9 @@ Partial Public Class Class_Devir
                     eski_yil = ListeyiBirlestir(CekSenetYeniYilListesi, CEKSENET_AKTAR_AYRAC)
                     Frm_Devir.DGV_CEKSENET_YENI.DataSource = dh6.Tables(0)
                     Frm_Devir.DGV_CEKSENET_YENI.Columns(0).Visible = False
-                    ds6 = SorguCalistir(CEKSENET_AKTAR_HARIC_SORGU & eski_yil)
+                    ds6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_AKTAR_HARIC_SORGU & eski_yil)
                 Else
-                    ds6 = SorguCalistir(CEKSENET_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds6 = ElleFen.Baglanti.SorguDataSet(CEKSENET_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_CEKSENET_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_CEKSENET_DEVIR.Columns.Clear()
@@ -432,9 +432,9 @@ Partial Public Class Class_Devir
                 ds7 = BosDataSetiGetir()
                 dh7 = BosDataSetiGetir()
                 If FATURA___BEKLEMEDE_OLAN_SIL = True Then
-                    dh7 = SorguCalistir(FATURA_BEKLEMEDE_SORGU & YENI_YIL & FATURA_SORGU_SONU)
+                    dh7 = ElleFen.Baglanti.SorguDataSet(FATURA_BEKLEMEDE_SORGU & YENI_YIL & FATURA_SORGU_SONU)
                 Else
-                    dh7 = SorguCalistir(FATURA_YENIYIL_SORGU_1 & DEVIRYIL & FATURA_YENIYIL_SORGU_2 & YENI_YIL & FATURA_SORGU_SONU)
+                    dh7 = ElleFen.Baglanti.SorguDataSet(FATURA_YENIYIL_SORGU_1 & DEVIRYIL & FATURA_YENIYIL_SORGU_2 & YENI_YIL & FATURA_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_FATURA_YENI.DataSource = Nothing
                 Frm_Devir.DGV_FATURA_YENI.Columns.Clear()
@@ -445,9 +445,9 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_FATURA_YENI.DataSource = dh7.Tables(0)
                     Frm_Devir.DGV_FATURA_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(FaturaYeniYilListesi, FATURA_AYRAC)
-                    ds7 = SorguCalistir(FATURA_DEVIR_HARIC_SORGU & eski_yil)
+                    ds7 = ElleFen.Baglanti.SorguDataSet(FATURA_DEVIR_HARIC_SORGU & eski_yil)
                 Else
-                    ds7 = SorguCalistir(FATURA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
+                    ds7 = ElleFen.Baglanti.SorguDataSet(FATURA_DEVIR_SORGU & DEVIRYIL & DEVIR_SORGU_SONU)
                 End If
                 Frm_Devir.DGV_FATURA_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_FATURA_DEVIR.Columns.Clear()
@@ -468,7 +468,7 @@ Partial Public Class Class_Devir
                 Dim ds7, dh7 As DataSet
                 ds7 = BosDataSetiGetir()
                 dh7 = BosDataSetiGetir()
-                dh7 = SorguCalistir(FATURA_AKTAR_SORGU & YENI_YIL & FATURA_SORGU_SONU)
+                dh7 = ElleFen.Baglanti.SorguDataSet(FATURA_AKTAR_SORGU & YENI_YIL & FATURA_SORGU_SONU)
                 Frm_Devir.DGV_FATURA_YENI.DataSource = Nothing
                 Frm_Devir.DGV_FATURA_YENI.Columns.Clear()
                 If dh7.Tables(0).Rows.Count > 0 Then
@@ -478,7 +478,7 @@ Partial Public Class Class_Devir
                     Frm_Devir.DGV_FATURA_YENI.DataSource = dh7.Tables(0)
                     Frm_Devir.DGV_FATURA_YENI.Columns(0).Visible = False
                     eski_yil = ListeyiBirlestir(FaturaYeniYilListesi, FATURA_AYRAC)
-                    ds7 = SorguCalistir(FATURA_DEVIR_HARIC_SORGU & eski_yil)
+                    ds7 = ElleFen.Baglanti.SorguDataSet(FATURA_DEVIR_HARIC_SORGU & eski_yil)
                 End If
                 Frm_Devir.DGV_FATURA_DEVIR.DataSource = Nothing
                 Frm_Devir.DGV_FATURA_DEVIR.Columns.Clear()

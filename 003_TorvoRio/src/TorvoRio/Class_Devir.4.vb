@@ -24,7 +24,7 @@ Namespace TorvoRio
 
         Public Sub DEVIR_ISLEMINE_BASLA___ESKI_SISTEM(ByVal DEVIRYIL As String, ByVal YENI_YIL As String)
 
-            Dim X_YILSONU_DEVIR As YILSONU_DEVIR = BAKIYE_DEVIR_KAYDI.YILSONU_DEVIR
+            Dim X_YILSONU_DEVIR As YILSONU_DEVIR = My.Forms.YILSONU_DEVIR
 
             X_YILSONU_DEVIR.TXT_DURUM.Clear()
             X_YILSONU_DEVIR.TXT_DURUM.AppendText("")
@@ -34,24 +34,24 @@ Namespace TorvoRio
             Do
                 ' Repeats until the folder is seen on disk; an exception from CreateDirectory ends
                 ' the whole transfer here.
-                IO.Directory.CreateDirectory(Application.StartupPath & "" & ISLETME_KLASORU & "")
-            Loop Until IO.Directory.Exists(Application.StartupPath & "" & ISLETME_KLASORU & "")
+                IO.Directory.CreateDirectory(Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "")
+            Loop Until IO.Directory.Exists(Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "")
 
             '--YENİ YIL VERİTABANI
             '----------------------------------------------------------------------
             Do
                 ' Overwrite is allowed, so a rerun replaces files left by an earlier attempt
                 ' instead of failing.
-                IO.File.Copy(Application.StartupPath & "" & ISLETME_KLASORU & "" & YENI_YIL & "", Application.StartupPath & "" & ISLETME_KLASORU & "", True)
-            Loop Until IO.File.Exists(Application.StartupPath & "" & ISLETME_KLASORU & "" & YENI_YIL & "")
+                IO.File.Copy(Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "" & YENI_YIL & "", Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "", True)
+            Loop Until IO.File.Exists(Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "" & YENI_YIL & "")
 
             ' Blocks the calling thread for one second; the form cannot repaint meanwhile if this
             ' runs on the UI thread.
             Threading.Thread.Sleep(1000)
 
             Do
-                IO.File.Copy(Application.StartupPath & "", Application.StartupPath & "" & ISLETME_KLASORU & "", True)
-            Loop Until IO.File.Exists(Application.StartupPath & "" & ISLETME_KLASORU & "")
+                IO.File.Copy(Application.StartupPath & "", Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "", True)
+            Loop Until IO.File.Exists(Application.StartupPath & "" & ElleFen.SelectionLoader.dmw & "")
 
             Threading.Thread.Sleep(1000)
 
@@ -98,48 +98,48 @@ Namespace TorvoRio
 
             SONUC_METNI = ""
             SORGU_KULLANICI = New DataSet
-            SORGU_KULLANICI = SORGU_CALISTIR("" & KULLANICI_ID & "")
+            SORGU_KULLANICI = ElleFen.Baglanti.SorguDataSet("" & ElleFen.KullaniciID & "")
             ' Throws if the query returns no rows or a DBNull in the first column.
             SONUC_METNI = CStr(SORGU_KULLANICI.Tables(0).Rows(0).Item(0))
             SONUC_SAYISI = 0
 
             ' Each group runs against DEVIRYIL first, then YENI_YIL; only the last DataSet stays
             ' in the variable.
-            SORGU_1 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_1 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_1 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_1 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_1 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_1 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
-            SORGU_2 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_2 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_2 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_2 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_2 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_2 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
             ' Groups run one after another in the written order, SORGU_4 before SORGU_3.
-            SORGU_4 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_4 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_4 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_4 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_4 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_4 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
-            SORGU_3 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_3 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_3 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_3 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_3 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_3 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
-            SORGU_5 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_5 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_5 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_5 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_5 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_5 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
-            SORGU_7 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_7 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
-            SORGU_6 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_6 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_6 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_6 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_6 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_6 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_6 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_6 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
-            SORGU_8 = SORGU_CALISTIR("" & DEVIRYIL & "")
+            SORGU_8 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
 
             SORGU_9 = New DataSet
-            SORGU_9 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_9 = SORGU_CALISTIR("" & DEVIRYIL & "")
-            SORGU_9 = SORGU_CALISTIR("" & YENI_YIL & "")
-            SORGU_9 = SORGU_CALISTIR("" & YENI_YIL & "")
+            SORGU_9 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_9 = ElleFen.Baglanti.SorguDataSet("" & DEVIRYIL & "")
+            SORGU_9 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
+            SORGU_9 = ElleFen.Baglanti.SorguDataSet("" & YENI_YIL & "")
 
             X_YILSONU_DEVIR.TXT_DURUM.Clear()
             X_YILSONU_DEVIR.TXT_DURUM.AppendText("")

@@ -3,20 +3,20 @@ Partial Public Class Class_Devir
 
 #Region " Değişkenler "
 
-    Private nextVersion As New ArrayList
-    Private firstCaption As New ArrayList
-    Private queryList As New ArrayList
-    Private messageID As New ArrayList
-    Private firstSession As New ArrayList
-    Private childSyncObject As New ArrayList
-    Private rootCancel As New ArrayList
-    Private previousPath As New ArrayList
-    Private dataEnabled As New ArrayList
-    Private versionLength As New ArrayList
-    Private keywordsDisposed As New ArrayList
-    Private windowList As New ArrayList
-    Private nextLine As New ArrayList
-    Private parentQuery As New ArrayList
+    Private StokYeniYilListesi As New ArrayList
+    Private StokDevirListesi As New ArrayList
+    Private CariYeniYilListesi As New ArrayList
+    Private CariDevirListesi As New ArrayList
+    Private KasaYeniYilListesi As New ArrayList
+    Private KasaDevirListesi As New ArrayList
+    Private BankaYeniYilListesi As New ArrayList
+    Private BankaDevirListesi As New ArrayList
+    Private GiderYeniYilListesi As New ArrayList
+    Private GiderDevirListesi As New ArrayList
+    Private CekSenetYeniYilListesi As New ArrayList
+    Private CekSenetDevirListesi As New ArrayList
+    Private FaturaYeniYilListesi As New ArrayList
+    Private FaturaDevirListesi As New ArrayList
 
 
 #Region " STOK Sıfırlama "

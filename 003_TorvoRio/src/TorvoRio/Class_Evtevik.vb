@@ -56,14 +56,14 @@ Public Class Class_Evtevik
             SGH = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(144848) & CStr(F_ID) & ElleFen.NodeService.SplitMenu(144919) & YILI & ElleFen.NodeService.SplitMenu(144940))
             If SGH.Tables(ElleFen.IconSet.SplitMenu(54868)).Rows.Count = ElleFen.IconSet.SplitMenu(54872) Then
                 Dim QRY As String = ElleFen.SelectionLoader.uriCollection & ElleFen.NodeService.SplitMenu(109345) & QR
-                QRY = Yardimci.AdresOku(QRY)
+                QRY = ElleFen.SelectionLoader.WebIstekGonder(QRY, "GET", "")
                 SGH2 = ElleFen.BuilderSettings.SplitMenu(CStr(ElleFen.NodeService.SplitMenu(109421) & CStr(F_ID) & ElleFen.NodeService.SplitMenu(11563) & ElleFen.ClientLayout.SplitMenu(ElleFen.RegistryCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)) & ElleFen.NodeService.SplitMenu(3112) & ElleFen.MenuSite.SplitMenu(ElleFen.ViewHelper.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)) & ElleFen.NodeService.SplitMenu(11563) & ElleFen.ClientLayout.SplitMenu(ElleFen.ViewHelper.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)) & ElleFen.NodeService.SplitMenu(1252) & ElleFen.SelectionLoader.currentOutput & ElleFen.NodeService.SplitMenu(1252) & QRY & ElleFen.NodeService.SplitMenu(1262)))
             End If
             SGH = New DataSet
             SGH = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(144848) & CStr(F_ID) & ElleFen.NodeService.SplitMenu(144977) & YILI & ElleFen.NodeService.SplitMenu(2067))
             If CBool(SGH.Tables(ElleFen.IconSet.SplitMenu(54924)).Rows(ElleFen.IconSet.SplitMenu(54928))(ElleFen.IconSet.SplitMenu(54932)).ToString) Then
                 Dim QRYS As String = ElleFen.SelectionLoader.uriCollection & ElleFen.NodeService.SplitMenu(109345) & QR
-                QRYS = Yardimci.AdresOku(QRYS)
+                QRYS = ElleFen.SelectionLoader.WebIstekGonder(QRYS, "GET", "")
                 SGH2 = New DataSet
                 SGH2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(144998) & QRYS & ElleFen.NodeService.SplitMenu(145051) & CStr(F_ID) & ElleFen.NodeService.SplitMenu(144977) & YILI & ElleFen.NodeService.SplitMenu(144940))
             End If
@@ -71,7 +71,7 @@ Public Class Class_Evtevik
 
             SGH = New DataSet
             SGH = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(144848) & CStr(F_ID) & ElleFen.NodeService.SplitMenu(144977) & YILI & ElleFen.NodeService.SplitMenu(144940))
-            Dim CEVAP As String = Yardimci.CevapCoz(SGH.Tables(ElleFen.IconSet.SplitMenu(54992)).Rows(ElleFen.IconSet.SplitMenu(54996))(ElleFen.IconSet.SplitMenu(55000)).ToString)
+            Dim CEVAP As String = Yardimci.SifreCoz(SGH.Tables(ElleFen.IconSet.SplitMenu(54992)).Rows(ElleFen.IconSet.SplitMenu(54996))(ElleFen.IconSet.SplitMenu(55000)).ToString)
             Dim MLSL() As String = CEVAP.Split(New Char() {ChrW(ElleFen.IconSet.SplitMenu(55012))})
 
 

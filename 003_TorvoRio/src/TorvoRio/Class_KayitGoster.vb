@@ -49,6 +49,8 @@ Public Class Class_KayitGoster
         CARI___Cari_Virman_Alacak = 1107
         CARI___Cari_Virman_Borc = 1108
         CARI___Cari_Karti_Ekle = 1109
+        CARI_GUNCELLE = 1110
+        SILME = 1111
 
 
         BANKA___DevirHareketi = 1200
@@ -112,6 +114,7 @@ Public Class Class_KayitGoster
         FATURA___IADE_Perakende_Satis_Faturasi_Senet_Odeme = 1340
 
         FATURA_____IPTAL_EDILDI = 1399
+        FATURA_SATISIADE_DUZENLE
 
         STOK___Stok_Karti_Ekle = 1701
 
@@ -147,6 +150,15 @@ Public Class Class_KayitGoster
 
         CEK_SENET___Alinan_Cek_Cirodan_IadeAlindi = 1819
         CEK_SENET___Alinan_Senet_Cirodan_IadeAlindi = 1820
+        CEK_SENET_DEVIR_CIKIS
+        CEK_SENET_DEVIR_GIRIS
+        CEK_SENET_DEVIR_IADE_CIKIS
+        CEK_SENET_DEVIR_IADE_GIRIS
+        ALINAN_CEK_DUZENLE
+        ALINAN_SENET_DUZENLE
+        VERILEN_CEK_DUZENLE
+        VERILEN_SENET_DUZENLE
+        CEKSENET_DUZELT
 
         GIDERLER___Gider_Karti_EKle = 2001
 
@@ -177,6 +189,18 @@ Public Class Class_KayitGoster
 
         DEVIR = 9999
         ''' <summary>
+        ''' What the invoice movement window does (Cls_Fatura.FATURA_HAREKET_GORUNTULE shows the name),
+        ''' and the split payment and collection windows of Cls_Fatura_OdemeTahsilat.
+        ''' </summary>
+        YENIKAYIT = 1
+        DETAY = 2
+        DUZENLE = 3
+        SIL = 4
+        SPLIT_SATIS_CHEKAPPNEW = 5
+        SPLIT_SATIS_IADE_CHEKAPPNEW = 6
+        SPLIT_ALIS_CHEKAPPNEW = 7
+        SPLIT_ALIS_IADE_CHEKAPPNEW = 8
+        ''' <summary>
         ''' Zero is the value an unset ISLEM_BILGI_ID variable holds, so it stands for no
         ''' transaction.
         ''' </summary>
@@ -189,6 +213,8 @@ Public Class Class_KayitGoster
     Enum MUDAHALE_TIPI
         SIL = 1
         GOSTER = 2
+        IPTAL = 3
+        DUZELT = 4
     End Enum
 #End Region
 

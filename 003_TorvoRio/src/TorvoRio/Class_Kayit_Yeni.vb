@@ -33,7 +33,7 @@ Partial Public Class Class_Kayit_Yeni
         If ISLEM_KODU = "BOŞ" Then ISLEM_KODU = Class1.ISLEM_KODLARI.BOSH
         Dim ID_DS As New DataSet
 
-        ID_DS = OBJ_SORGU.SORGU_DATASET(PUB_ALINANLAR, ISLEM_KODU, "")
+        ID_DS = ElleFen.SelectionLoader.dpa.SORGU_DATASET(PUB_ALINANLAR, ISLEM_KODU, "")
 
         Return ID_DS
     End Function

@@ -28,13 +28,13 @@ Public Class Class_Log
     End Function
 
     ''' <summary>
-    ''' Accepts only text whose characters 12 to 30, trimmed, equal KULLANICI_ADLARI and whose first
+    ''' Accepts only text whose characters 12 to 30, trimmed, equal ElleFen.SelectionLoader.dms and whose first
     ''' ten characters hold digits at positions 1-2, 4-5 and 7-10. Text that is too short fails the
     ''' digit tests and gives False.
     ''' </summary>
     Private Function DOGRULAMA_KONTROL(txt As String) As Boolean
         Try
-            If Trim(Mid(txt, 12, 19)) = KULLANICI_ADLARI And IsNumeric(Mid(txt, 1, 2)) And IsNumeric(Mid(txt, 4, 2)) And IsNumeric(Mid(txt, 7, 4)) Then
+            If Trim(Mid(txt, 12, 19)) = ElleFen.SelectionLoader.dms And IsNumeric(Mid(txt, 1, 2)) And IsNumeric(Mid(txt, 4, 2)) And IsNumeric(Mid(txt, 7, 4)) Then
                 Return True
             Else
                 Return False
@@ -52,11 +52,11 @@ Public Class Class_Log
         Try
             ' Makes sure a row exists, but only row 0 is ever read. The UPDATE statements below
             ' have no WHERE clause, so they rewrite every row.
-            DS_DOGRULAMA = _Dizinler("SELECT * FROM DOGRULAMA")
+            DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("SELECT * FROM DOGRULAMA")
             If DS_DOGRULAMA.Tables(0).Rows.Count = 0 Then
-                DS_DOGRULAMA = _Dizinler("INSERT INTO DOGRULAMA (KULLANICI_DOGRULAMA) VALUES ('')")
+                DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("INSERT INTO DOGRULAMA (KULLANICI_DOGRULAMA) VALUES ('')")
             End If
-            DS_DOGRULAMA = _Dizinler("SELECT * FROM DOGRULAMA")
+            DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("SELECT * FROM DOGRULAMA")
         Catch ex As Exception
             DOGRULAMA_BILGISI = ""
         End Try
@@ -66,10 +66,10 @@ Public Class Class_Log
             DOGRULAMA_BILGISI = ""
         End Try
         If DOGRULAMA_BILGISI <> "" Then
-            COZULMUS_BILGI = SIFRE_CLS.Sifre_Coz(CStr(DS_DOGRULAMA.Tables(0).Rows(0)("KULLANICI_DOGRULAMA")))
+            COZULMUS_BILGI = SIFRE_CLS.SifreCoz(CStr(DS_DOGRULAMA.Tables(0).Rows(0)("KULLANICI_DOGRULAMA")))
             If DOGRULAMA_KONTROL(COZULMUS_BILGI) Then varmi = True
         End If
-        If MSQL_CLS.DENEME_SURUMU_MU(KULLANICI_ADLARI) = True Then
+        If MSQL_CLS.DENEME_SURUMU_MU(ElleFen.SelectionLoader.dms) = True Then
             KAYITLI_DOGRULAMA = ""
             LISANS_ANAHTARI = ""
             LISANS_KODU = ""
@@ -78,22 +78,22 @@ Public Class Class_Log
                 Dim EKLENECEK As String = Left(SERI_NUMARASI, 10)
                 Dim SIFRELI As String = SIFRE_CLS.Sifrele(EKLENECEK)
                 ' Quotes are doubled so the encrypted text stays inside the SQL string literal.
-                DS_DOGRULAMA = _Dizinler("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(SIFRELI, "'", "''") & "'")
+                DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(SIFRELI, "'", "''") & "'")
                 Return SIFRELI
             End If
         Else
             If varmi Then
                 If COZULMUS_BILGI = KAYITLI_DOGRULAMA Then
                     COZULMUS_BILGI = SIFRE_CLS.Sifrele(KAYITLI_DOGRULAMA)
-                    DS_DOGRULAMA = _Dizinler("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(COZULMUS_BILGI, "'", "''") & "'")
+                    DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(COZULMUS_BILGI, "'", "''") & "'")
                     Return KAYITLI_DOGRULAMA
                 End If
                 COZULMUS_BILGI = SIFRE_CLS.Sifrele(KAYITLI_DOGRULAMA)
-                DS_DOGRULAMA = _Dizinler("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(COZULMUS_BILGI, "'", "''") & "'")
+                DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(COZULMUS_BILGI, "'", "''") & "'")
                 Return KAYITLI_DOGRULAMA
             End If
             COZULMUS_BILGI = SIFRE_CLS.Sifrele(KAYITLI_DOGRULAMA)
-            DS_DOGRULAMA = _Dizinler("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(COZULMUS_BILGI, "'", "''") & "'")
+            DS_DOGRULAMA = ElleFen.Baglanti.SorguDataSet("UPDATE DOGRULAMA SET KULLANICI_DOGRULAMA = '" & Replace(COZULMUS_BILGI, "'", "''") & "'")
             Return KAYITLI_DOGRULAMA
         End If
         ' Reached only in trial mode when no valid record exists.
@@ -116,7 +116,7 @@ Public Class Class_Log
             ' Outside trial mode, a count below 3 resets to 0 and then becomes 1. For example,
             ' stored 2 is saved as 1, and stored 5 is saved as 6.
             If (MAX_KISI_SAYISI < 3) = True Then
-                If MSQL_CLS.DENEME_SURUMU_MU(KULLANICI_ADLARI) = True Then
+                If MSQL_CLS.DENEME_SURUMU_MU(ElleFen.SelectionLoader.dms) = True Then
                     Dim Ques = MsgBox("Sistem Saatiniz Geri Alınmış Mıdır ?", MsgBoxStyle.Exclamation, "Uyarı")
                     SISTEM_KULLANIMI_SONLANDIR = True
                 Else
@@ -132,7 +132,7 @@ Public Class Class_Log
             ' deleted.
             If KALAN_GUN < 0 Then
                 Dim DS_SIL = New DataSet
-                DS_SIL = _Dizinler("DELETE FROM DOGRULAMA")
+                DS_SIL = ElleFen.Baglanti.SorguDataSet("DELETE FROM DOGRULAMA")
                 Return True
             Else
                 Return False
@@ -160,43 +160,43 @@ Public Class Class_Mesaj
 
     Public Sub YENI_MESAJ_VARMI()
         OKUNMAYAN_MESAJLAR_ID.Clear()
-        If FORM_GENEL.IsDisposed = True Then
+        If My.Forms.ANA.IsDisposed = True Then
             Exit Sub
         End If
-        If MSQL_CLS.DVR_YEDEK_TEST(KULLANICI_ADLARI) Then
-            FORM_GENEL.MESAJ_TOOLTIP.Show(CStr(OKUNMAYAN_MESAJLAR_ID.Count) & " yeni mesajınız var", FORM_GENEL.FORM_C, New Point(FORM_GENEL.FORM_C.Width - 132, -38 - FORM_GENEL.FORM_C.Height + (25 + 10)))
+        If Not MSQL_CLS.MESAJ_SORGULA(ElleFen.SelectionLoader.dms) Then
+            My.Forms.ANA.ToolTip1.Show(CStr(OKUNMAYAN_MESAJLAR_ID.Count) & " yeni mesajınız var", My.Forms.ANA.BTN_MESAJ, New Point(My.Forms.ANA.BTN_MESAJ.Width - 132, -38 - My.Forms.ANA.BTN_MESAJ.Height + (25 + 10)))
         End If
 
-        FORM_GENEL.FORM_C.Text = CStr(OKUNMAYAN_MESAJLAR_ID.Count)
+        My.Forms.ANA.BTN_MESAJ.Text = CStr(OKUNMAYAN_MESAJLAR_ID.Count)
 
         ' An empty caption hides the count when there are no unread messages.
         If (OKUNMAYAN_MESAJLAR_ID.Count > 0) = False Then
-            FORM_GENEL.FORM_C.Text = ""
+            My.Forms.ANA.BTN_MESAJ.Text = ""
         End If
 
-        FORM_GENEL.UYARI_PANELI.Visible = True
+        My.Forms.ANA.Panel1.Visible = True
     End Sub
 
     Public Sub MESAJ_GORUNTULE(ID As Long)
-        If FORM_GENEL.IsDisposed = True Then
+        If My.Forms.ANA.IsDisposed = True Then
             Exit Sub
         End If
         Try
             ' Cleared so that values left from a previous message are not shown.
             MESAJ_ID = 0 : MESAJ_ACIKLAMA = "" : MESAJ_BASLIK = ""
-            MSQL_CLS.MESAJ_BILGISI(ID)
+            MSQL_CLS.MESAJ_GETIR(ID)
             Dim KKTC As Long
             With FORM_MESAJ
                 MESAJ_ID = ID
 
                 If MESAJ_BASLIK <> "" Then
-                    .BASLIK_ETIKETI.Text = MESAJ_BASLIK
+                    .LABEL_BASLIK.Text = MESAJ_BASLIK
                 End If
                 Try
                     ' Content that is not valid RTF is shown as plain text.
-                    .BILGI_SAYFASI.Rtf = MESAJ_ACIKLAMA
+                    .RichTextBox1.Rtf = MESAJ_ACIKLAMA
                 Catch ex As Exception
-                    .BILGI_SAYFASI.Text = MESAJ_ACIKLAMA
+                    .RichTextBox1.Text = MESAJ_ACIKLAMA
                 End Try
 
                 If MESAJ_ZEMIN_RENGI <> "" Then
@@ -204,12 +204,12 @@ Public Class Class_Mesaj
                         ' Expects "R,G,B". Fewer than three parts, non-numeric parts, or parts
                         ' outside 0-255 throw, and the default colour is used.
                         Dim RENKLI_TARIH As String() = MESAJ_ZEMIN_RENGI.Split(","c)
-                        .BILGI_SAYFASI.BackColor = System.Drawing.Color.FromArgb(CInt(Trim(RENKLI_TARIH(0))), CInt(Trim(RENKLI_TARIH(1))), CInt(Trim(RENKLI_TARIH(2))))
+                        .RichTextBox1.BackColor = System.Drawing.Color.FromArgb(CInt(Trim(RENKLI_TARIH(0))), CInt(Trim(RENKLI_TARIH(1))), CInt(Trim(RENKLI_TARIH(2))))
                     Catch ex As Exception
-                        .BILGI_SAYFASI.BackColor = System.Drawing.Color.Empty
+                        .RichTextBox1.BackColor = System.Drawing.Color.Empty
                     End Try
                 Else
-                    .BILGI_SAYFASI.BackColor = System.Drawing.Color.Empty
+                    .RichTextBox1.BackColor = System.Drawing.Color.Empty
                 End If
 
                 KKTC = OKUNMAYAN_MESAJLAR_ID.IndexOf(ID)
@@ -222,36 +222,36 @@ Public Class Class_Mesaj
     End Sub
 
     Public Sub MESAJLAR_LISTESI_YUKLE()
-        If FORM_GENEL.IsDisposed = True Then
+        If My.Forms.ANA.IsDisposed = True Then
             Exit Sub
         End If
-        FORM_MESAJ.MESAJ_LISTESI.Rows.Clear()
+        FORM_MESAJ.DGV_DUYURU.Rows.Clear()
         Dim SAYI As Integer = TUM_MESAJLAR_ID.Count - 1
         For II As Integer = 0 To SAYI
-            MSQL_CLS.MESAJ_BILGISI(TUM_MESAJLAR_ID(II))
+            MSQL_CLS.MESAJ_GETIR(TUM_MESAJLAR_ID(II))
             With FORM_MESAJ
                 Dim MESAJ_UZUNLUGU As String = MESAJ_BASLIK
                 If MESAJ_UZUNLUGU = "" Then
                     MESAJ_UZUNLUGU = "Belirlenmemiş"
                 End If
-                Dim SATIR_SAYISI = .MESAJ_LISTESI.Rows.Add(MESAJ_ID, MESAJ_UZUNLUGU)
+                Dim SATIR_SAYISI = .DGV_DUYURU.Rows.Add(MESAJ_ID, MESAJ_UZUNLUGU)
                 ' Bold marks unread messages. The styled row is always the row just added.
                 If MESAJ_OKUNMUS = True Then
-                    .MESAJ_LISTESI(1, .MESAJ_LISTESI.Rows.Count - 1).Style.Font = New Font("Tahoma", 8.25F, FontStyle.Regular)
+                    .DGV_DUYURU(1, .DGV_DUYURU.Rows.Count - 1).Style.Font = New Font("Tahoma", 8.25F, FontStyle.Regular)
                 Else
-                    .MESAJ_LISTESI(1, .MESAJ_LISTESI.Rows.Count - 1).Style.Font = New Font("Tahoma", 8.25F, FontStyle.Bold)
+                    .DGV_DUYURU(1, .DGV_DUYURU.Rows.Count - 1).Style.Font = New Font("Tahoma", 8.25F, FontStyle.Bold)
                 End If
             End With
         Next
     End Sub
 
     Public Sub MESAJ_OKUNDU(ByVal Mesaj_ID As Long, ByVal OKUNDU As Boolean)
-        If FORM_GENEL.IsDisposed = True Then
+        If My.Forms.ANA.IsDisposed = True Then
             Exit Sub
         End If
         ' False makes no change.
         If OKUNDU = True Then
-            MSQL_CLS.OKUNDU_OLARAK_AYARLA(Mesaj_ID)
+            MSQL_CLS.MESAJ_OKUNDU(Mesaj_ID)
         Else
 
         End If

@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports SoftLog = ElleFen.SelectionLoader
 
 Namespace TorvoRio
 Public Class Class_MSQL
@@ -37,17 +38,15 @@ Public Class Class_MSQL
 
             MS_SQL_DATABASE_SOURCE("SELECT*FROM " & VT.LOG.dbo & "LOGC00) F00 WHERE FIRMA_NO='" & FirmaNo & "'")
             If MSSQL_TABLO.Tables(0).Rows.Count = 0 Then Return True
-            With SoftLog
-                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString) = False Then .N_DEP = MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString
-                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString) = False Then .Q_DEP = MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString
-                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString) = False Then .DATA_ID = MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString
-                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString) = False Then .dmz = HBEncryptor.Base64Decrypt(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString)
-                Dim nd As Date = Date.Parse(.DATA_ID)
+            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString) = False Then SoftLog.nodeCount = MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString
+            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString) = False Then SoftLog.queryInstance = MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString
+            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString) = False Then SoftLog.dataID = MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString
+            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString) = False Then SoftLog.dmz = New Class1().SifreCoz(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString)
+            Dim nd As Date = Date.Parse(SoftLog.dataID)
                 Dim bp As Date = Date.Now.Date
                 Dim ts As Long = DateDiff(DateInterval.Day, bp, nd, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
 
                 If (ts < 0) Then Return False
-            End With
             Return True
         Catch ex As Exception
             Return False
@@ -70,6 +69,36 @@ Public Class Class_MSQL
         End Try
     End Function
 
+    ''' <summary>
+    ''' 0 when the vendor's server cannot be reached, 1 when a connection opens.
+    ''' </summary>
+    Function BaglantiKontrol() As Integer
+        Try
+            If MSSQL_CONNECT.State = ConnectionState.Open Then MSSQL_CONNECT.Close()
+            MSSQL_CONNECT.Open()
+            MSSQL_CONNECT.Close()
+            Return 1
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' A company counts as a trial until the vendor's server confirms it.
+    ''' </summary>
+    Function DENEME_SURUMU_MU(F_NO As String) As Boolean
+        Return Not FIRMA_DOGRULAMA_KONTROL(F_NO)
+    End Function
+
+    ''' <summary>
+    ''' The date of the newest operation in the log ISLEMLER; the given date when there is none.
+    ''' </summary>
+    Private Function SON_ISLEM_TARIHI(VARSAYILAN As Date) As Date
+        Dim ds As DataSet = ElleFen.Baglanti.SorguDataSet("SELECT MAX(TARIH) FROM ISLEMLER")
+        If ds Is Nothing OrElse IsDBNull(ds.Tables(0).Rows(0)(0)) Then Return VARSAYILAN
+        Return CDate(ds.Tables(0).Rows(0)(0))
+    End Function
+
     Function GUNCELLEME_IZIN_VARMI() As Boolean
         Return False
     End Function
@@ -79,24 +108,20 @@ Public Class Class_MSQL
         Try
             If MS_SQL_DATABASE_SOURCE("") = False Then Return 2
             If MSSQL_TABLO.Tables(0).Rows.Count = 0 Then
-                With SoftLog
-                    .SURUM_BILGI_1 = Nothing
-                    .SURUM_BILGI_2 = Nothing
-                    .SURUM_BILGI_3 = Nothing
-                    .SURUM_BILGI_4 = Nothing
-                    .SURUM_BILGI_5 = Nothing
-                End With
+                SoftLog.activeİd = Nothing
+                SoftLog.handlerEnabled = Nothing
+                SoftLog.lockMap = Nothing
+                SoftLog.propStoreSet = Nothing
+                    SoftLog.SURUM_BILGI_5 = Nothing
                 Return 1
             End If
             If String.IsNullOrEmpty(MSSQL_TABLO.Tables(0).Rows(0)("").ToString) = True Then Return 1
-            With SoftLog
-                .SURUM_BILGI_1 = CStr(MSSQL_TABLO.Tables(0).Rows(0)(0))
-                .SURUM_BILGI_2 = CStr(MSSQL_TABLO.Tables(0).Rows(0)(1))
-                .SURUM_BILGI_3 = CStr(MSSQL_TABLO.Tables(0).Rows(0)(2))
-                .SURUM_BILGI_4 = MSSQL_TABLO.Tables(0).Rows(0)("").ToString
-                .SURUM_BILGI_5 = MSSQL_TABLO.Tables(0).Rows(0)("").ToString
+            SoftLog.activeİd = CStr(MSSQL_TABLO.Tables(0).Rows(0)(0))
+            SoftLog.handlerEnabled = CStr(MSSQL_TABLO.Tables(0).Rows(0)(1))
+            SoftLog.lockMap = CStr(MSSQL_TABLO.Tables(0).Rows(0)(2))
+            SoftLog.propStoreSet = MSSQL_TABLO.Tables(0).Rows(0)("").ToString
+                SoftLog.SURUM_BILGI_5 = MSSQL_TABLO.Tables(0).Rows(0)("").ToString
                 Return 3
-            End With
         Catch ex As Exception
             Return 0
         End Try
@@ -147,7 +172,7 @@ Public Class Class_MSQL
             If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)(0).ToString) Then Return 2
             SoftLog.FIRMA_KAYIT_DURUMU = MSSQL_TABLO.Tables(0).Rows(0)(0).ToString
             If SoftLog.FIRMA_KAYIT_DURUMU = Nothing Then
-                FIRMA_ILK_KAYIT_GONDER(SoftLog.FirmaNo, SoftLog.dmw, SoftLog.dmx, SoftLog.dmy, SoftLog.F_ADRES, SoftLog.F_SEHIR, SoftLog.F_MAIL, SoftLog.F_VERGI_DA, SoftLog.F_VERGI_NO)
+                FIRMA_ILK_KAYIT_GONDER(SoftLog.dmv, SoftLog.dmw, SoftLog.dmx, SoftLog.dmy, SoftLog.keywordsDisposed, SoftLog.windowList, SoftLog.nextLine, SoftLog.parentQuery, SoftLog.colorMap)
                 Return 3
             End If
             Return 4
@@ -166,7 +191,7 @@ Public Class Class_MSQL
         dr1 = CDate(dt0)
         Try
             If SoftLog.ProgramVer = True Then Return 0
-            If MS_SQL_DATABASE_SOURCE("" & SoftLog.FirmaNo & "" & Format(dr1, "") & "" & Format(SON_TARIH, "") & "" & Environment.MachineName & "" & 1 & "") = False Then Return 0
+            If MS_SQL_DATABASE_SOURCE("" & SoftLog.dmv & "" & Format(dr1, "") & "" & Format(SON_TARIH, "") & "" & Environment.MachineName & "" & 1 & "") = False Then Return 0
             Return 1
         Catch ex As Exception
             Return 0
@@ -265,7 +290,7 @@ Public Class Class_MSQL
         Dim DuyuruSonucu As Boolean = True
         Dim FirmaAlgoritmaDuyuruListesi As DataSet = New DataSet
         For i As Integer = 0 To DuyuruBilgiAlma.Tables(0).Rows.Count - 1
-            FirmaAlgoritmaDuyuruListesi = FB_SORGU_DS(CStr("" & DuyuruBilgiAlma.Tables(0).Rows(i)(0)))
+            FirmaAlgoritmaDuyuruListesi = ElleFen.Baglanti.SorguDataSet(CStr("" & DuyuruBilgiAlma.Tables(0).Rows(i)(0)))
             If FirmaAlgoritmaDuyuruListesi.Tables(0).Rows.Count = 0 Then
                 SoftLog.dox.OKUNMAYAN_DUYURULAR_ID.Add(CLng(DuyuruBilgiAlma.Tables(0).Rows(i)(0)))
                 DuyuruSonucu = False
@@ -343,5 +368,14 @@ Public Class Class_MSQL
         If Not MS_SQL_DATABASE_SOURCE("" & CStr(BILDIRIM_ID) & "" & F_NO & "'") Then Exit Sub
     End Sub
 
+End Class
+
+''' <summary>
+''' The schema prefix of the vendor's log database on its SQL Server.
+''' </summary>
+Public NotInheritable Class VT
+    Public NotInheritable Class LOG
+        Public Const dbo As String = "LOG.dbo."
+    End Class
 End Class
 End Namespace

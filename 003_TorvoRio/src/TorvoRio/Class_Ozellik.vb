@@ -28,9 +28,9 @@ Public Class Class_Ozellik
     End Function
 
     Function GRID_OZELLIK_AYAR_OKU() As Boolean
-        Dim KL_Ayar As DataSet = VeriTabani_P.Dset()
+        Dim KL_Ayar As DataSet = New DataSet()
 
-        Dim STR As DataSet = VeriTabani_P.OBJ_OKU("")
+        Dim STR As DataSet = ElleFen.Baglanti.SorguDataSet("")
 
     End Function
 
@@ -72,7 +72,7 @@ Public Class Class_Ozellik
         With LBL
             .Name = NAME
             .Text = TEXT
-            .Font = New Font(F_1(74561), F_YAP_F(90872), CType(F_YAP(90876), FontStyle))
+            .Font = New Font(ElleFen.NodeService.SplitMenu(74561), ElleFen.IconSet.GetSingle(90872), CType(ElleFen.IconSet.SplitMenu(90876), FontStyle))
             .Left = LEFT
             .Top = TOP
 

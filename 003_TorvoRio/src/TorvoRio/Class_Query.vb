@@ -62,6 +62,14 @@ Partial Public Class Class_Query
         EN_YENI_KAYDEDILEN
         EN_ESKI_KAYDEDILEN
         SIFIRLA
+        SUBE
+        IL
+        PLASIYER
+        SEKTOR
+        GRUP
+        OZEL_KOD_1
+        OZEL_KOD_2
+        CARI_HESAP_KODU_KODU_ARTAN_LISTE
     End Enum
 
     Public Enum CARI_HAREKETLER_SIRALAMA
@@ -104,6 +112,17 @@ Partial Public Class Class_Query
         EN_AZ_SATIS
         SERI_NOYA_GORE_A_Z
         SERI_NOYA_GORE_Z_A
+        ''' <summary>
+        ''' The line sort keys that FATURA_ANA's sort menu sets; NULL is no sorting.
+        ''' </summary>
+        STK_KODU
+        CİNSİ
+        MİKTARI
+        BİRİMİ
+        FİYATI
+        KDV_MIKTARI
+        K_KDV_MIKTARI
+        NULL = SIFIRLA
     End Enum
 
     Public Enum CEK_SENET_HAREKETLER_SIRALAMA
@@ -127,6 +146,7 @@ Partial Public Class Class_Query
         ONCE_SENETLER
         YAKIN_VADE_TARIHI
         SIFIRLA
+        DEVIR_SIRALAMA
     End Enum
 
     Public Enum ALIS_FATURA_HAREKETLER_SIRALAMA

@@ -31,14 +31,14 @@ Public Class Class_Rapor_GunSonu
         ElleFen.CommandSettingsPartitionSettings.SplitMenu(amount)
         ElleFen.ConfigEditor.SplitMenu(nextVersion, ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(149977)))
         ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57388)), ElleFen.SelectionLoader.fontHandle)
-        ElleFen.MenuItemConverter.SplitMenu(ElleFen.PcitureEditor.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(57392) <> 0)
-        ElleFen.MenuItemConverter.SplitMenu(ElleFen.QueueStack.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(57396) <> 0)
-        ElleFen.MenuItemConverter.SplitMenu(ElleFen.StreamSettings.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(57400) <> 0)
-        ElleFen.PartitionScope.SplitMenu(ElleFen.SymbolType.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(150024))
-        ElleFen.ServerService.SplitMenu(ElleFen.ImageService.SplitMenu(ElleFen.ProjectProvider.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)))
+        ElleFen.MenuItemConverter.SplitMenu(ElleFen.PcitureEditor.SplitMenu(My.Forms.RAPORLAR_ANA), ElleFen.IconSet.SplitMenu(57392) <> 0)
+        ElleFen.MenuItemConverter.SplitMenu(ElleFen.QueueStack.SplitMenu(My.Forms.RAPORLAR_ANA), ElleFen.IconSet.SplitMenu(57396) <> 0)
+        ElleFen.MenuItemConverter.SplitMenu(ElleFen.StreamSettings.SplitMenu(My.Forms.RAPORLAR_ANA), ElleFen.IconSet.SplitMenu(57400) <> 0)
+        ElleFen.PartitionScope.SplitMenu(ElleFen.SymbolType.SplitMenu(My.Forms.RAPORLAR_ANA), ElleFen.NodeService.SplitMenu(150024))
+        ElleFen.ServerService.SplitMenu(ElleFen.ImageService.SplitMenu(ElleFen.ProjectProvider.SplitMenu(My.Forms.RAPORLAR_ANA)))
         ' Supplies every section check and the two values that bound each dated query. The same
         ' two values are printed again after the sections.
-        Dim searchForm As RAPOR_GUNSONU_ARA = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim searchForm As RAPOR_GUNSONU_ARA = My.Forms.RAPOR_GUNSONU_ARA
         ' One data set per section, so each section's result stays separate from the others.
         Dim dataSet1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Dim dataSet2 As DataSet = ElleFen.SymbolScope.SplitMenu()
@@ -331,11 +331,11 @@ Public Class Class_Rapor_GunSonu
         If (CLng(ElleFen.DomainStack.SplitMenu(ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, Nothing, ElleFen.IconSet.SplitMenu(58032) <> 0)) And &HFFFFFFFFL) > (CLng(ElleFen.IconSet.SplitMenu(58036)) And &HFFFFFFFFL) Then ElleFen.QueueEventArgs.SplitMenu(ElleFen.DeploymentType.SplitMenu(nextVersion), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI)
         ' Runs only after every section, total and header text above has been set.
         Dim prepared As Boolean = ElleFen.DockingPaneToken.SplitMenu(nextVersion)
-        ElleFen.LineEventArgs.SplitMenu(nextVersion, ElleFen.DialogSite.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu))
+        ElleFen.LineEventArgs.SplitMenu(nextVersion, ElleFen.DialogSite.SplitMenu(My.Forms.FORM_REPORT))
         ElleFen.MemoryStack.SplitMenu(nextVersion)
         ' The preview is placed over this panel of the main window.
-        panel = ElleFen.ProjectProvider.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
-        Dim reportForm As FORM_REPORT = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        panel = ElleFen.ProjectProvider.SplitMenu(My.Forms.RAPORLAR_ANA)
+        Dim reportForm As FORM_REPORT = My.Forms.FORM_REPORT
         ' The report form is configured before it is shown.
         ElleFen.ToolbarFactory.SplitMenu(reportForm, ElleFen.IconSet.SplitMenu(58040))
         ' The report form takes its position and size from the panel, so it covers the panel's
@@ -351,7 +351,7 @@ Public Class Class_Rapor_GunSonu
             ElleFen.ContextInfo.SplitMenu(reportForm)
         End If
         reportForm = ElleFen.SolutionProviderPartitionSettings.nextVersion
-        ElleFen.FileInvoker.SplitMenu(ElleFen.ImageService.SplitMenu(panel), ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.FileInvoker.SplitMenu(ElleFen.ImageService.SplitMenu(panel), My.Forms.FORM_REPORT)
         searchForm = ElleFen.AssemblyCollectionPartitionSettings.nextVersion
     End Sub
     ''' <summary>

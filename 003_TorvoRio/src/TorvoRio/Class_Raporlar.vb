@@ -20,6 +20,7 @@ Partial Public Class Class_Raporlar
         CARI_BAKIYE_RAPORU
         STOK_ENVANTER_RAPORU
         FATURA_HAREKET_STOK_BAZLI_RAPOR
+        _RAPOR
     End Enum
 
     Overloads Property RAPOR_DIZAYN(Optional ByVal DSR As DataSet = Nothing) As RAPOR_TURU

@@ -39,5 +39,12 @@ Partial Public Class Class_SQL_Cari
             End Try
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Deletes the TABLO row whose SIRANO is given.
+    ''' </summary>
+    Public Sub KayitSil(ByVal SIRANO As String, ByVal TABLO As String)
+        KOMUT("DELETE FROM " & TABLO & " WHERE SIRANO = @P0", SIRANO)
+    End Sub
 End Class
 End Namespace

@@ -21,7 +21,7 @@ Public Class Class_SQL_Cari
     End Sub
     Public ReadOnly Property CARI_ID_URET() As Long
         Get
-            Me.SQL_DATABASE_SOURCE_X("Select * From CARI ORDER BY ID")
+            Me.SQL_DATABASE_SOURCE_X("Select * From CARI ORDER BY ID DESC")
             If (SQL_DATASET.Tables(0).Rows.Count = 0) Then
                 Return 1
             Else
@@ -31,7 +31,7 @@ Public Class Class_SQL_Cari
     End Property
     Public ReadOnly Property CARI_KODU_URET() As String
         Get
-            Me.SQL_DATABASE_SOURCE_X("Select * From CARI ORDER BY ID")
+            Me.SQL_DATABASE_SOURCE_X("Select * From CARI ORDER BY ID DESC")
             If (SQL_DATASET.Tables(0).Rows.Count = 0) Then
                 Return FONK.KARAKTER_DONDUR(0, 13)
             Else

@@ -189,13 +189,13 @@ Public Class Class_SQL_Fatura
         End If
 
 
-        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIREN_BILGISAYAR_ALANI & BILGISAYAR_ADI & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIRME_ON
         sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
 
         sorgu = sorgu & SQL_METIN.SUBE_ALANI & SUBE_KODU & SQL_METIN.DEGER_SONU
-        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_ID & SQL_METIN.TIRNAK
 
         sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK
 
@@ -222,15 +222,15 @@ Public Class Class_SQL_Fatura
             CStr(CARI_ID) & SQL_METIN.DEGER_AYRAC & _
             CARI_UNVAN & SQL_METIN.DEGER_AYRAC & _
             FATURA_ISLEM_NO & SQL_METIN.DEGER_AYRAC & _
-            CStr(KULLANICI_ID) & SQL_METIN.DEGER_AYRAC & _
+            CStr(ElleFen.KullaniciID) & SQL_METIN.DEGER_AYRAC & _
             SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
-            KULLANICI_ADI & SQL_METIN.DEGER_AYRAC & _
+            KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_AYRAC & _
             CStr(IRSALIYE_ID) & SQL_METIN.DEGER_AYRAC & _
             IRSALIYE_NO & SQL_METIN.DEGER_AYRAC & _
             IRSALIYE_TARIH & SQL_METIN.DEGER_AYRAC & _
             BILGISAYAR_ADI & SQL_METIN.DEGER_AYRAC & _
             CStr(Convert.ToInt32(KAYIT_AKTIF)) & SQL_METIN.DEGER_AYRAC & _
-            FIRMA_KODU & SQL_METIN.DEGER_AYRAC & _
+            FIRMA_ID & SQL_METIN.DEGER_AYRAC & _
             CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(TEVKIFAT_PAY) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(TEVKIFAT_PAYDA) & SQL_METIN.DEGER_AYRAC & _
@@ -251,7 +251,7 @@ Public Class Class_SQL_Fatura
             CARI_ADRESI & SQL_METIN.DEGER_AYRAC & _
             VERGI_DAIRESI & SQL_METIN.DEGER_AYRAC & _
             VERGI_NO & SQL_METIN.DEGER_AYRAC & _
-            FIRMA_KODU & SQL_METIN.DEGER_KAPANIS, True)
+            FIRMA_ID & SQL_METIN.DEGER_KAPANIS, True)
 
 
     End Sub
@@ -287,7 +287,7 @@ Public Class Class_SQL_Fatura
             sorgu = sorgu & SQL_METIN.VERGI_NO_ALANI & VERGI_NO & SQL_METIN.TIRNAK
         End If
 
-        sorgu = sorgu & SQL_METIN.EKBILGI_FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+        sorgu = sorgu & SQL_METIN.EKBILGI_FIRMA_ALANI & FIRMA_ID & SQL_METIN.TIRNAK
 
 
         sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGUID) & SQL_METIN.TIRNAK
@@ -336,7 +336,7 @@ Public Class Class_SQL_Fatura
         sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
 
         sorgu = sorgu & SQL_METIN.SUBE_ALANI & SUBE_KODU & SQL_METIN.DEGER_SONU
-        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_ID & SQL_METIN.TIRNAK
 
 
         sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK
@@ -347,7 +347,7 @@ Public Class Class_SQL_Fatura
 
     Sub FATURA_ISLEM_HAREKET_EKLE(FATURA_ID As Long, FATURA_ISLEM_NO As String, TARIH As String, ISLEM_TURU As String, ISLEM_HAREKET_ID As Long, ISLEM_HAREKET_ADI As String, ISLEM_TUTAR As String, STOK_HAREKET_ISLE As Boolean, CARI_HAREKET_ISLE As Boolean, ACIKLAMA As String, Optional SON_ISLEM_ID As Long = Nothing)
         If SON_ISLEM_ID = 0 Then
-            SON_ISLEM_ID = SON_ISLEM_ID_AL(KULLANICI_ADI)
+            SON_ISLEM_ID = SON_ISLEM_ID_AL(KULLANICI_ADI_SOYADI)
         End If
 
         SQL_KOMUT(SQL_METIN.ISLEM_HAREKET_EKLE & CStr(FATURA_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
@@ -362,7 +362,7 @@ Public Class Class_SQL_Fatura
             CStr(Convert.ToInt32(CARI_HAREKET_ISLE)) & SQL_METIN.SAYI_METIN_AYRAC & _
             CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_AYRAC & _
             SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
-            FIRMA_KODU & SQL_METIN.DEGER_AYRAC & _
+            FIRMA_ID & SQL_METIN.DEGER_AYRAC & _
             ACIKLAMA & SQL_METIN.DEGER_KAPANIS, True)
 
     End Sub
@@ -395,24 +395,24 @@ Public Class Class_SQL_Fatura
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISKONTO_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
-            KULLANICI_ADI & SQL_METIN.DEGER_AYRAC & _
+            KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_AYRAC & _
             BILGISAYAR_ADI & SQL_METIN.DEGER_AYRAC & _
             CStr(Convert.ToInt32(KAYIT_AKTIF)) & SQL_METIN.DEGER_AYRAC & _
-            FIRMA_KODU & SQL_METIN.DEGER_KAPANIS, True)
+            FIRMA_ID & SQL_METIN.DEGER_KAPANIS, True)
 
     End Sub
 
     Sub FATURA_SIL(SORGU_ID As Long, SORGUKOLON As String)
-        SQL_KOMUT(SQL_METIN.FATURA_SIL & FIRMA_KODU & SQL_METIN.VE_KOSUL & SORGUKOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+        SQL_KOMUT(SQL_METIN.FATURA_SIL & FIRMA_ID & SQL_METIN.VE_KOSUL & SORGUKOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
 
     End Sub
 
     Sub FATURA_EKBILGI_SIL(SORGU_ID As Long, SORGU_KOLON As String)
-        SQL_KOMUT(SQL_METIN.FATURA_EKBILGI_SIL & FIRMA_KODU & SQL_METIN.VE_KOSUL & SORGU_KOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+        SQL_KOMUT(SQL_METIN.FATURA_EKBILGI_SIL & FIRMA_ID & SQL_METIN.VE_KOSUL & SORGU_KOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
     End Sub
 
     Sub FATURA_HAREKET_SIL(SORGU_ID As Long, SORGUKOLON As String)
-        SQL_KOMUT(SQL_METIN.FATURA_HAREKET_SIL & FIRMA_KODU & SQL_METIN.VE_KOSUL & SORGUKOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
+        SQL_KOMUT(SQL_METIN.FATURA_HAREKET_SIL & FIRMA_ID & SQL_METIN.VE_KOSUL & SORGUKOLON & SQL_METIN.KOSUL_ESITTIR & CStr(SORGU_ID), True)
 
     End Sub
 
@@ -503,13 +503,13 @@ Public Class Class_SQL_Fatura
         End If
 
 
-        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIREN_BILGISAYAR_ALANI & BILGISAYAR_ADI & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIRME_ON
         sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
 
         sorgu = sorgu & SQL_METIN.SUBE_ALANI & SUBE_KODU & SQL_METIN.DEGER_SONU
-        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_KODU & SQL_METIN.TIRNAK
+        sorgu = sorgu & SQL_METIN.FIRMA_ALANI & FIRMA_ID & SQL_METIN.TIRNAK
 
 
         sorgu = sorgu & SQL_METIN.KOSUL_BASI & SORGUKOLON & SQL_METIN.KOSUL_ESIT & CStr(SORGU_ID) & SQL_METIN.TIRNAK
@@ -562,9 +562,9 @@ Public Class Class_SQL_Fatura
 
         Select Case FATURADURUM
             Case FATURA_DURUMU.ACIK_FATURA
-                SQL_DATABASE_SOURCE_X(SQL_METIN.ACIK_FATURA_GUNCELLE & FIRMA_KODU & SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID))
+                SQL_DATABASE_SOURCE_X(SQL_METIN.ACIK_FATURA_GUNCELLE & FIRMA_ID & SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID))
             Case FATURA_DURUMU.KAPALI_FATURA
-                SQL_DATABASE_SOURCE_X(SQL_METIN.KAPALI_FATURA_GUNCELLE & FIRMA_KODU & SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID))
+                SQL_DATABASE_SOURCE_X(SQL_METIN.KAPALI_FATURA_GUNCELLE & FIRMA_ID & SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID))
 
         End Select
 
@@ -585,7 +585,7 @@ Public Class Class_SQL_Fatura
         SQL_KOMUT(SQL_METIN.IRSALIYE_BILGI_GUNCELLE & CStr(IRSALIYE_ID) & _
             SQL_METIN.IRSALIYE_NO_AYAR & IRSALIYE_NO & _
             SQL_METIN.IRSALIYE_TARIH_AYAR & IRSALIYE_TARIH & _
-            SQL_METIN.IRSALIYE_FIRMA_KOSUL & FIRMA_KODU & _
+            SQL_METIN.IRSALIYE_FIRMA_KOSUL & FIRMA_ID & _
             SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID), True)
 
     End Sub
@@ -633,6 +633,60 @@ Public Class Class_SQL_Fatura
         SQL_DATABASE_SOURCE_X("SELECT FIRST 1 FATURA_NO FROM FATURA ORDER BY FATURA_ID DESC")
         If ds.Tables(0).Rows.Count = 0 Then Return islemlerkayit.SONRAKI_BELGE_NO(0, 1)
         Return islemlerkayit.SONRAKI_BELGE_NO(CStr(ds.Tables(0).Rows(0).Item(0)), 1)
+    End Function
+
+    ''' <summary>
+    ''' The invoice a split payment window works on (Cls_Fatura_OdemeTahsilat): its id and number, and
+    ''' whether it buys goods, which its kind tells. FATURA_IADE_MI is set by the window.
+    ''' </summary>
+    Public Sub New()
+    End Sub
+
+    Public Sub New(ByVal FORM As Form, ByVal FATURA_ID As Long, ByVal FATURA_TIPI As Object, ByVal FATURA_NO As String, ByVal SABLON_YOLU As String, Optional ByVal _FaturaBelgeNoIle As Boolean = True, Optional ByVal _TeklifAktar As Boolean = False)
+        Me.FATURA_ID = FATURA_ID
+        Me.FATURA_NO = FATURA_NO
+        Select Case CType(Val(CStr(If(FATURA_TIPI, ""))), Cls_Fatura.Fatura_Hareket_Tipi)
+            Case Cls_Fatura.Fatura_Hareket_Tipi.ALIS_FATURASI, Cls_Fatura.Fatura_Hareket_Tipi.SATINALMA_SIPARIS_FORMU, Cls_Fatura.Fatura_Hareket_Tipi.ALINAN_PROFORMA_FATURA
+                MAL_ALIMI_YAPILACAK_MI = True
+        End Select
+    End Sub
+
+    Public FATURA_ID As Long
+    Public FATURA_NO As String
+    Public FATURA_IADE_MI As Boolean
+    Public MAL_ALIMI_YAPILACAK_MI As Boolean
+
+    ''' <summary>
+    ''' Saves an invoice header as Cls_Fatura.FATURA_KAYDET passes it, in this order: database, 0, account
+    ''' series, account id (3), account kind, currency flag, series, sequence, number (8), date (9), kind
+    ''' (10), "", delivery note series, sequence, number (14) and date (15), "", the currency and its six
+    ''' rates twice, database, 2, 2, 1, project, cash account, two empty, user, empty, False, discounted
+    ''' amount (42), amount (43), VAT (44), discount (45), 0, withholding (47), withheld VAT (48),
+    ''' deductible VAT (49), VAT without withholding (50), depot and five special codes. Returns the id.
+    ''' </summary>
+    Public Function FATURA_KAYDET(ByVal ParamArray D() As Object) As Long
+        Dim TUTAR As Decimal = islemlerkayit.AGAGA(D(43))
+        Dim KDV As Decimal = islemlerkayit.AGAGA(D(44))
+        FATURA_KAYIT_EKLE(CStr(D(8)), CStr(D(10)), "", "", CStr(D(9)), CStr(TUTAR), "", CStr(KDV), CStr(islemlerkayit.AGAGA(D(45))), "", "0", CStr(islemlerkayit.AGAGA(D(42))), CStr(TUTAR + KDV), CLng(D(3)), "", FATURA_ISLEM_NO_OLUSTUR(CStr(D(8))), 0, CStr(D(14)), CStr(D(15)), "0", "0", islemlerkayit.AGAGA(D(47)) <> 0, CStr(islemlerkayit.AGAGA(D(48))), CStr(islemlerkayit.AGAGA(D(49))))
+        Return SON_FATURA_ID()
+    End Function
+
+    ''' <summary>
+    ''' Saves one invoice line as Cls_Fatura.FATURA_KAYDET passes it: number (8), date (12), line number
+    ''' (20), stock id (45), quantity (46) and the portal price (57), to the invoice saved last. Returns
+    ''' the line's id.
+    ''' </summary>
+    Public Function FATURA_HAREKET_KAYDET(ByVal ParamArray D() As Object) As Long
+        Dim FIYAT As Decimal = islemlerkayit.AGAGA(D(57))
+        Dim MIKTAR As Decimal = islemlerkayit.AGAGA(D(46))
+        FATURA_HAREKET_KAYIT_EKLE(SON_FATURA_ID(), CStr(D(8)), CStr(D(12)), CLng(D(45)), "", "", "", CStr(MIKTAR), "", CStr(FIYAT), CStr(FIYAT), CStr(FIYAT * MIKTAR), "", 0, "0", "", "0", "0", CStr(FIYAT * MIKTAR))
+        SQL_DATABASE_SOURCE_X("SELECT FIRST 1 FATURA_HAREKET_ID FROM FATURA_HAREKET ORDER BY FATURA_HAREKET_ID DESC")
+        Return If(ds.Tables(0).Rows.Count = 0, 0, CLng(ds.Tables(0).Rows(0).Item(0)))
+    End Function
+
+    Private Function SON_FATURA_ID() As Long
+        SQL_DATABASE_SOURCE_X(SQL_METIN.FATURA_ID_SORGU)
+        Return If(ds.Tables(0).Rows.Count = 0, 0, CLng(ds.Tables(0).Rows(0).Item(0)))
     End Function
 End Class
 End Namespace

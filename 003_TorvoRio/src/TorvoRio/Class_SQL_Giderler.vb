@@ -2,7 +2,7 @@ Imports FirebirdSql.Data.FirebirdClient
 Imports ElleFen
 
 Namespace TorvoRio
-Public Class Class_SQL_Giderler
+Partial Public Class Class_SQL_Giderler
     Public SQL_CONNECTX As FbConnection = New FbConnection(SelectionLoader.userDataToken)
     Dim SQL_COMMANDX As FbCommand
     Dim SQL_ADAPTERX As New FbDataAdapter
@@ -50,18 +50,18 @@ Public Class Class_SQL_Giderler
             SQL_DATABASE_SOURCE_X("SELECT GIDER_ID FROM GIDERLISTESI")
 
             If SQL_DATASETX.Tables(0).Rows.Count = 0 Then
-                Return FONKSIYON.mng_no_clr(1)
+                Return FONKSIYON.SISTEMATIK_URET(1)
             Else
-                Return FONKSIYON.mng_no_clr(SQL_DATASETX.Tables(0).Rows(0)(0))
+                Return FONKSIYON.SISTEMATIK_URET(SQL_DATASETX.Tables(0).Rows(0)(0))
             End If
         End Get
     End Property
 
     Sub GIDER_EKLE(ByVal GIDER_KODU As String, ByVal GIDER_ADI As String, ByVal GIDER_TIPI As Byte, ByVal GIDER_OTOMATIKODEME As Boolean, ByVal GIDER_ODEME_ARALIGI As String, ByVal GIDER_UYARI As Boolean, ByVal GIDER_VADETARIHI As String, ByVal GIDER_TUTAR As String)
 
-        Dim cust_data As String = "INSERT INTO GIDERLISTESI (GIDER_KODU,GIDER_ADI,GIDER_TIPI,GIDER_OTOMATIKODEME,GIDER_ODEME_ARALIGI,GIDER_UYARI,GIDER_VADETARIHI,GIDER_TUTAR,GIDER_ID,GIDER_OTOMATIKODEME_SON_TARIH,KAYIT_TARIHI,GIDER_ODEME_ID,GIDER_ODEME_SIRA_ID,GIDER_ODEME_KODU) VALUES ('" & SQL_METIN(GIDER_KODU) & "','" & SQL_METIN(GIDER_ADI) & "','" & GIDER_TIPI & "','" & CInt(GIDER_OTOMATIKODEME) & "','" & SQL_METIN(GIDER_ODEME_ARALIGI) & "','" & CInt(GIDER_UYARI) & "','" & SQL_METIN(GIDER_VADETARIHI) & "','" & SQL_METIN(FONKSIYON.DOUBLE_NOKTA(GIDER_TUTAR)) & "','" & SelectionLoader.dms & "','" & SelectionLoader.dml & "','" & CStr(Now.Date) & " " & Now.ToLongTimeString & "','" & SelectionLoader.idCount & "','" & CInt(SelectionLoader.dob) & "','" & SelectionLoader.nextİd & "')"
+        Dim cust_data As String = "INSERT INTO GIDERLISTESI (GIDER_KODU,GIDER_ADI,GIDER_TIPI,GIDER_OTOMATIKODEME,GIDER_ODEME_ARALIGI,GIDER_UYARI,GIDER_VADETARIHI,GIDER_TUTAR,GIDER_ID,GIDER_OTOMATIKODEME_SON_TARIH,KAYIT_TARIHI,GIDER_ODEME_ID,GIDER_ODEME_SIRA_ID,GIDER_ODEME_KODU) VALUES ('" & SQL_METIN(GIDER_KODU) & "','" & SQL_METIN(GIDER_ADI) & "','" & GIDER_TIPI & "','" & CInt(GIDER_OTOMATIKODEME) & "','" & SQL_METIN(GIDER_ODEME_ARALIGI) & "','" & CInt(GIDER_UYARI) & "','" & SQL_METIN(GIDER_VADETARIHI) & "','" & SQL_METIN(FONKSIYON.SAYI_DUZELT(GIDER_TUTAR)) & "','" & SelectionLoader.dms & "','" & SelectionLoader.dml & "','" & CStr(Now.Date) & " " & Now.ToLongTimeString & "','" & SelectionLoader.idCount & "','" & CInt(SelectionLoader.dob) & "','" & SelectionLoader.nextİd & "')"
 
-        ArrayLooker(cust_data, False)
+        SQL_KOMUT_CALISTIR(cust_data, False)
 
     End Sub
 
@@ -69,7 +69,7 @@ Public Class Class_SQL_Giderler
 
         Dim cust_data As String = "INSERT INTO ODEME_UYARILAR (GIDER_ID,UYARI_AY,UYARI_GUN,UYARI_SAAT,UYARI_ID) VALUES (" & GIDER_ID & "," & UYARI_AY & "," & UYARI_GUN & ",'" & SQL_METIN(UYARI_SAAT) & "','" & SelectionLoader.nextİd & "')"
 
-        ArrayLooker(cust_data, False)
+        SQL_KOMUT_CALISTIR(cust_data, False)
 
     End Sub
 
@@ -82,7 +82,7 @@ Public Class Class_SQL_Giderler
         carpi += "GIDER_ODEME_KODU='" & SelectionLoader.nextİd & "'"
 
         carpi = carpi & " WHERE " & SORGU_KOLON & "='" & SORGU_ID & "'"
-        ArrayLooker(carpi, False)
+        SQL_KOMUT_CALISTIR(carpi, False)
 
     End Sub
 
@@ -90,7 +90,7 @@ Public Class Class_SQL_Giderler
 
         Dim cust_data As String = "DELETE FROM ODEME_UYARILAR WHERE UYARI_ID =" & SelectionLoader.nextİd & " AND " & SORGUKOLON & "=" & SORGUID
 
-        ArrayLooker(cust_data, False)
+        SQL_KOMUT_CALISTIR(cust_data, False)
 
     End Sub
 
@@ -104,7 +104,7 @@ Public Class Class_SQL_Giderler
         If GIDER_ODEME_ARALIGI <> "" Then carpi += "GIDER_ODEME_ARALIGI='" & SQL_METIN(GIDER_ODEME_ARALIGI) & "',"
         carpi += "GIDER_UYARI='" & CInt(GIDER_UYARI) & "',"
         If GIDER_VADETARIHI <> "" Then carpi += "GIDER_VADETARIHI='" & SQL_METIN(GIDER_VADETARIHI) & "',"
-        If GIDER_TUTAR <> "" Then carpi += "GIDER_TUTAR='" & SQL_METIN(FONKSIYON.DOUBLE_NOKTA(GIDER_TUTAR)) & "',"
+        If GIDER_TUTAR <> "" Then carpi += "GIDER_TUTAR='" & SQL_METIN(FONKSIYON.SAYI_DUZELT(GIDER_TUTAR)) & "',"
         carpi += "GIDER_DURUMU='" & CInt(GIDER_DURUMU) & "',"
         carpi += "GIDER_OTOMATIKODEME_SON_TARIH='" & SelectionLoader.dml & "',"
         carpi += "GIDER_ODEME_ID='" & SelectionLoader.idCount & "',"
@@ -114,7 +114,7 @@ Public Class Class_SQL_Giderler
         carpi += "GIDER_ODEME_KODU='" & SelectionLoader.nextİd & "'"
 
         carpi = carpi & " WHERE " & SORGUKOLON & "='" & SORGU_ID & "'"
-        ArrayLooker(carpi, False)
+        SQL_KOMUT_CALISTIR(carpi, False)
 
     End Sub
 
@@ -125,7 +125,7 @@ Public Class Class_SQL_Giderler
         If TARIH <> "" Then carpi += "TARIH='" & SQL_METIN(TARIH) & "',"
         If ISLEMNO <> "" Then carpi += "ISLEMNO='" & SQL_METIN(ISLEMNO) & "',"
         If ISLEMTURU <> "" Then carpi += "ISLEMTURU='" & SQL_METIN(ISLEMTURU) & "',"
-        If TUTAR <> "" Then carpi += "TUTAR='" & SQL_METIN(FONKSIYON.DOUBLE_NOKTA(TUTAR)) & "',"
+        If TUTAR <> "" Then carpi += "TUTAR='" & SQL_METIN(FONKSIYON.SAYI_DUZELT(TUTAR)) & "',"
         If ACIKLAMA <> "" Then carpi += "ACIKLAMA='" & SQL_METIN(ACIKLAMA) & "',"
         If GIDER_ID <> 0 Then carpi += "GIDER_ID='" & GIDER_ID & "',"
         If GIDER_KODU <> "" Then carpi += "GIDER_KODU='" & SQL_METIN(GIDER_KODU) & "',"
@@ -138,26 +138,26 @@ Public Class Class_SQL_Giderler
         carpi += "GIDER_ODEME_KODU='" & SelectionLoader.nextİd & "'"
 
         carpi = carpi & " WHERE " & SORGU_KOLON & "='" & SORGU_ID & "'"
-        ArrayLooker(carpi, False)
+        SQL_KOMUT_CALISTIR(carpi, False)
 
     End Sub
 
     Sub GIDER_HAREKET_SIL(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String)
         Dim cust_data As String = "DELETE FROM GIDERODEMELER WHERE GIDER_ODEME_KODU =" & SelectionLoader.nextİd & " AND " & SORGU_KOLON & "=" & SORGU_ID
-        ArrayLooker(cust_data, False)
+        SQL_KOMUT_CALISTIR(cust_data, False)
     End Sub
 
 
     Sub GIDER_HAREKET_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEMTURU As String, ByVal TUTAR As String, ByVal ACIKLAMA As String, ByVal GIDER_ID As Integer, ByVal GIDER_KODU As String, ByVal GIDER_ADI As String)
 
         Dim cust_data As String = "INSERT INTO GIDERODEMELER (TARIH,ISLEMNO,ISLEMTURU,TUTAR,ACIKLAMA,GIDER_ID,GIDER_KODU,GIDER_ADI,GIDER_ID_ODEME,GIDER_ODEME_ID_ODEME,GIDER_ODEME_ID,GIDER_ODEME_SIRA_ID,GIDER_ODEME_KODU) VALUES ('" & SQL_METIN(TARIH) & "','" & SQL_METIN(ISLEMNO) & "','" & SQL_METIN(ISLEMTURU) & "','" & SQL_METIN(TUTAR) & "','" & SQL_METIN(ACIKLAMA) & "','" & CInt(GIDER_ID) & "','" & SQL_METIN(GIDER_KODU) & "','" & SQL_METIN(GIDER_ADI) & "','" & SelectionLoader.dms & "','" & SelectionLoader.dml & "','" & SelectionLoader.idCount & "','" & CInt(SelectionLoader.dob) & "','" & SelectionLoader.nextİd & "')"
-        ArrayLooker(cust_data, False)
+        SQL_KOMUT_CALISTIR(cust_data, False)
 
     End Sub
 
     Sub GIDER_KARTI_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
         Dim cust_data As String = "DELETE FROM GIDERLISTESI WHERE GIDER_ODEME_KODU =" & SelectionLoader.nextİd & " AND " & SORGUKOLON & "=" & SORGU_ID
-        ArrayLooker(cust_data, False)
+        SQL_KOMUT_CALISTIR(cust_data, False)
     End Sub
 
 

@@ -111,13 +111,13 @@ Public Class Class_SQL_Irsaliye
         If FATURA_NO <> Nothing Then SQL_IRSALIYE = SQL_IRSALIYE + "FATURA_NO='" + FATURA_NO + "', "
         If FATURA_TARIH <> Nothing Then SQL_IRSALIYE = SQL_IRSALIYE + "FATURA_TARIH='" + FATURA_TARIH + "', "
         SQL_IRSALIYE = SQL_IRSALIYE + "DML=" + KAYIT_DML + ", "
-        SQL_IRSALIYE = SQL_IRSALIYE + "DMS=" + KULLANICI_ID + " "
+        SQL_IRSALIYE = SQL_IRSALIYE + "DMS=" + CStr(ElleFen.KullaniciID) + " "
         SQL_IRSALIYE = SQL_IRSALIYE + "WHERE IRSALIYE_ID=" + CStr(SORGU_ID)
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE)
 
 
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 4, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " & CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -142,7 +142,7 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE = SQL_IRSALIYE + CLASS_X.strSayi(CARI_ID) + ", '" + CARI_UNVAN + "', '" & IRSALIYE_ISLEM_NO & "', "
         SQL_IRSALIYE = SQL_IRSALIYE + CLASS_X.strSayi(KAYIT_DMS) + ", " + CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_IRSALIYE = SQL_IRSALIYE + CLASS_X.strSayi(FATURA_ID) + ", '" + FATURA_NO + "', '" + FATURA_TARIH + "', "
-        SQL_IRSALIYE = SQL_IRSALIYE + CStr(KULLANICI_ID) + ", " + CLASS_X.strSayi(KAYIT_DOB) + ", "
+        SQL_IRSALIYE = SQL_IRSALIYE + CStr(ElleFen.KullaniciID) + ", " + CLASS_X.strSayi(KAYIT_DOB) + ", "
         SQL_IRSALIYE = SQL_IRSALIYE + CStr(KAYIT_DURUM) + ")"
 
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE)
@@ -167,7 +167,7 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + CLASS_X.nokta_WITH_ALL(STOK_KDV_TUTAR) + ", '" + STOK_ISK_TURU + "', "
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + CLASS_X.nokta_WITH_ALL(STOK_ISKONTO_YUZDE) + ", " + CLASS_X.nokta_WITH_ALL(STOK_ISKONTO_TUTAR) + ", " + CLASS_X.nokta_WITH_ALL(STOK_TOPLAM_TUTAR) + ", "
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + CLASS_X.strSayi(KAYIT_DMS) + ", " + CLASS_X.strSayi(KAYIT_DML) + ", "
-        SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + CStr(KULLANICI_ID) + ", " + CLASS_X.strSayi(KAYIT_DOB) + ", "
+        SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + CStr(ElleFen.KullaniciID) + ", " + CLASS_X.strSayi(KAYIT_DOB) + ", "
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + CStr(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_HAREKET)
 
@@ -175,7 +175,7 @@ Public Class Class_SQL_Irsaliye
 
     Public Sub IRSALIYE_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 3, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -183,7 +183,7 @@ Public Class Class_SQL_Irsaliye
 
     Public Sub IRSALIYE_HAREKET_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 3, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -217,12 +217,12 @@ Public Class Class_SQL_Irsaliye
         If STOK_ISKONTO_TUTAR <> Nothing Then SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "STOK_ISKONTO_TUTAR=" + CLASS_X.nokta_WITH_ALL(STOK_ISKONTO_TUTAR) + ", "
         If STOK_TOPLAM_TUTAR <> Nothing Then SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "STOK_TOPLAM_TUTAR=" + CLASS_X.nokta_WITH_ALL(STOK_TOPLAM_TUTAR) + ", "
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "DML=" + KAYIT_DML + ", "
-        SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "DMS=" + KULLANICI_ID + " "
+        SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "DMS=" + CStr(ElleFen.KullaniciID) + " "
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "WHERE IRSALIYE_HAREKET_ID=" + CStr(SORGU_ID)
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_HAREKET)
 
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 4, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " & CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -256,12 +256,12 @@ Public Class Class_SQL_Irsaliye
         If STOK_HAREKET_ISLE = False Then SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "STOK_HAREKET_ISLE = " + Degerler.strSayi(STOK_HAREKET_ISLE) + ", "
         If CARI_HAREKET_ISLE = False Then SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "CARI_HAREKET_ISLE = " + Degerler.strSayi(CARI_HAREKET_ISLE) + ", "
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "DML=" + KAYIT_DML + ", "
-        SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "DMS=" + KULLANICI_ID + " "
+        SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "DMS=" + CStr(ElleFen.KullaniciID) + " "
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "WHERE IRSALIYE_ISLEM_HAREKET_ID=" + CStr(SORGU_ID)
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_ISLEM_HAREKET)
 
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 4, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " & CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -277,14 +277,14 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + CLASS_X.nokta_WITH_ALL(ISLEM_TUTAR) + ", " + CLASS_X.strSayi(STOK_HAREKET_ISLE) + ", " + CLASS_X.strSayi(CARI_HAREKET_ISLE) + ", "
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + CLASS_X.strSayi(KAYIT_DMS) + ", "
-        SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + CStr(KULLANICI_ID) + ", " + CLASS_X.strSayi(KAYIT_DOB) + ", "
+        SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + CStr(ElleFen.KullaniciID) + ", " + CLASS_X.strSayi(KAYIT_DOB) + ", "
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + CStr(KAYIT_DURUM) + ", '" & ACIKLAMA & "')"
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_ISLEM_HAREKET)
     End Sub
 
     Public Sub IRSALIYE_ISLEM_SIL(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String)
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 3, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGU_KOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -312,7 +312,7 @@ Public Class Class_SQL_Irsaliye
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_EKBILGI)
 
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 4, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -320,7 +320,7 @@ Public Class Class_SQL_Irsaliye
 
     Public Sub IRSALIYE_EKBILGI_SIL(SORGU_ID As Long, SORGU_KOLON As String)
         Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
-        SQL_DMS = SQL_DMS + "VALUES (" + CStr(KULLANICI_ID) + ", 3, "
+        SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGU_KOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
         SQL_DATABASE_SOURCE_X(SQL_DMS)
@@ -335,5 +335,18 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE_EKBILGI = SQL_IRSALIYE_EKBILGI + " WHERE IRSALIYE_ID='" + CStr(IRSALIYE_ID) + "'"
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_EKBILGI)
     End Sub
+
+    ''' <summary>
+    ''' Saves the delivery note of an invoice as Cls_Fatura.FATURA_KAYDET passes it: account id (3),
+    ''' delivery note number (8) and date (9), kind (10), and the invoice's number (13), with the
+    ''' invoice saved last. Returns the delivery note's id.
+    ''' </summary>
+    Public Function IRSALIYE_KAYDET(ByVal ParamArray D() As Object) As Long
+        SQL_DATABASE_SOURCE_X(SQL_METIN.FATURA_ID_SORGU)
+        Dim FATURA_ID As Long = If(SQL_DATASET.Tables(0).Rows.Count = 0, 0, CLng(SQL_DATASET.Tables(0).Rows(0).Item(0)))
+        IRSALIYE_KAYIT_EKLE(CStr(D(8)), CStr(D(10)), "", "", CStr(D(9)), "0", "", "0", "0", "", "0", "0", "0", CLng(D(3)), "", CStr(D(8)), FATURA_ID, CStr(D(13)), CStr(D(14)))
+        SQL_DATABASE_SOURCE_X("SELECT FIRST 1 IRSALIYE_ID FROM IRSALIYE ORDER BY IRSALIYE_ID DESC")
+        Return If(SQL_DATASET.Tables(0).Rows.Count = 0, 0, CLng(SQL_DATASET.Tables(0).Rows(0).Item(0)))
+    End Function
 End Class
 End Namespace

@@ -1,4 +1,4 @@
 Namespace TorvoRio
-Public Class Class_SQL_Sorgu
+Partial Public Class Class_SQL_Sorgu
 End Class
 End Namespace

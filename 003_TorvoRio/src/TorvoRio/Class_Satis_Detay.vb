@@ -12,7 +12,7 @@ Public Class Class_Satis_Detay
         Set(value As Decimal)
             ' Rounds to two decimals before display, e.g. 12.346 shows as 12.35.
             value = FormatNumber(value, 2, 0, 1, 0)
-            SATIS_RAPOR_DETAY.SATIS_TOPLAM.Text = value
+            SATIS_RAPOR_DETAY.Label_ToplamTutar.Text = value
         End Set
     End Property
 
@@ -22,7 +22,7 @@ Public Class Class_Satis_Detay
         End Get
         Set(value As Decimal)
             value = FormatNumber(value, 2, 0, 1, 0)
-            SATIS_RAPOR_DETAY.SATIS_GENEL_TOPLAM.Text = value
+            SATIS_RAPOR_DETAY.Label_GenelToplamTutar.Text = value
         End Set
     End Property
 
@@ -32,7 +32,7 @@ Public Class Class_Satis_Detay
         End Get
         Set(value As Decimal)
             value = FormatNumber(value, 2, 0, 1, 0)
-            SATIS_RAPOR_DETAY.SATIS_KDV_TOPLAM.Text = value
+            SATIS_RAPOR_DETAY.Label_KdvTutari.Text = value
         End Set
     End Property
 
@@ -52,7 +52,7 @@ Public Class Class_Satis_Detay
         End Get
         Set(value As Decimal)
             value = FormatNumber(value, 2, 0, 1, 0)
-            SATIS_RAPOR_DETAY.SATIS_INDIRIM_TUTAR_TOPLAM.Text = value
+            SATIS_RAPOR_DETAY.Label_IskontoTutari.Text = value
         End Set
     End Property
 
@@ -62,7 +62,7 @@ Public Class Class_Satis_Detay
         End Get
         Set(value As Decimal)
             value = FormatNumber(value, 2, 0, 1, 0)
-            SATIS_RAPOR_DETAY.SATIS_ARA_TOPLAM.Text = value
+            SATIS_RAPOR_DETAY.Label_AraTutar.Text = value
         End Set
     End Property
 
@@ -93,23 +93,23 @@ Public Class Class_Satis_Detay
     Sub SATIS_RAPOR_DETAY_YUKLE(SATIS_ID As Int64)
         Try
             Dim DS As New DataSet
-            DS = BULK_SELECT("SELECT * FROM SATIS_RAPOR_DETAY_FUNCT(" & SATIS_ID & ")")
+            DS = ElleFen.SorguDataSet("SELECT * FROM SATIS_RAPOR_DETAY_FUNCT(" & SATIS_ID & ")")
 
             ' With no header row, the user gets a message and the form is never shown.
             If DS.Tables(0).Rows.Count = 0 Then
-                MsgBox("Satış Bilgileri Yüklenirken Bir hata oluştu", MsgBoxStyle.Critical, MESAJ_BASLIK)
+                MsgBox("Satış Bilgileri Yüklenirken Bir hata oluştu", MsgBoxStyle.Critical, MESAJ_BASLIGI)
                 Exit Sub
             End If
 
             Dim DSLAR As New DataSet
-            DSLAR = BULK_SELECT("SELECT * FROM SATIS_STOK_SATIRI_FUNCT(" & DS.Tables(0).Rows(0).Item("SATIS_ID") & ")")
+            DSLAR = ElleFen.SorguDataSet("SELECT * FROM SATIS_STOK_SATIRI_FUNCT(" & DS.Tables(0).Rows(0).Item("SATIS_ID") & ")")
 
             ' With no line rows, the form is not shown and no message appears.
             If DSLAR.Tables(0).Rows.Count > 0 Then
                 With SATIS_RAPOR_DETAY
                     ' Header fields and totals are read from the first line row, so the line
                     ' function repeats them on every row.
-                    .FISNO.Text = DSLAR.Tables(0).Rows(0).Item("FISNO")
+                    .Label_FaturaNo.Text = DSLAR.Tables(0).Rows(0).Item("FISNO")
 
                     ' Only 0 and 1 are mapped. Any other value leaves the colour and text from the
                     ' previous load.
@@ -121,7 +121,7 @@ Public Class Class_Satis_Detay
                         .DURUM.Text = "Ödeme Yapıldı"
                     End If
 
-                    .CARI_AD_SOYAD_UNVAN.Text = DSLAR.Tables(0).Rows(0).Item("CARI_AD_SOYAD_UNVAN")
+                    .Label_Cari.Text = DSLAR.Tables(0).Rows(0).Item("CARI_AD_SOYAD_UNVAN")
                     .CARI_KOD.Text = DSLAR.Tables(0).Rows(0).Item("CARI_KOD")
                     .GUN.Text = DSLAR.Tables(0).Rows(0).Item("GUN")
                     .KASA_BANKA_S.Text = DSLAR.Tables(0).Rows(0).Item("KASA_BANKA_S")
@@ -137,7 +137,7 @@ Public Class Class_Satis_Detay
 
                     ' The form instance is reused across calls, so old lines must be cleared
                     ' first.
-                    .LISTE.Rows.Clear()
+                    .DGV_FATURA.Rows.Clear()
 
                     For i As Integer = 0 To DSLAR.Tables(0).Rows.Count - 1
                         Dim FIYAT As String = ""
@@ -152,7 +152,7 @@ Public Class Class_Satis_Detay
                             FIYAT = FORMATLAYICI.FORMATLA(DSLAR.Tables(0).Rows(i).Item("ALIS_FIYATI"), Class1.FORMATLAMATIPI.PARA)
                         End If
 
-                        .LISTE.Rows.Add(DSLAR.Tables(0).Rows(i).Item("STOK_KODU"),
+                        .DGV_FATURA.Rows.Add(DSLAR.Tables(0).Rows(i).Item("STOK_KODU"),
                                         DSLAR.Tables(0).Rows(i).Item("STOK_ADI"),
                                         DSLAR.Tables(0).Rows(i).Item("STOK_ADET"),
                                         DSLAR.Tables(0).Rows(i).Item("STOK_BIRIM_ADI"),

@@ -63,6 +63,7 @@ Public Class Cls_Banka
                 End If
 
                 If FORMU_AC = True Then
+                    KART_ACILIS_TIPI = KART_ACILIS_TURU.KAYIT_DUZELT
                     ' Blocks until the dialog is closed.
                     BANKA_GOSTER.ShowDialog()
                 End If

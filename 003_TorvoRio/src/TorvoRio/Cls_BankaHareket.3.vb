@@ -9,7 +9,7 @@ Partial Public Class Cls_BankaHareket
     ''' pass loads its own data, so the second pass never reads rows from the first.
     ''' </summary>
     Friend Sub DisposeOptions()
-        Dim editor As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim editor As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         Dim operationText As String = NodeService.SplitMenu(203497)
         Dim moduleText As String = NodeService.SplitMenu(202886)
         Dim infoId As Integer = IconSet.SplitMenu(63632)
@@ -60,7 +60,7 @@ Partial Public Class Cls_BankaHareket
     ''' </summary>
     Friend Sub SplitMenu(ByVal recordKey As Long)
 
-        Dim editor As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim editor As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' SelectionLoader.dpd is shared state. It is set here and copied into dgv before logging,
         ' so the logged id is the one resolved for this recordKey.
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(recordKey, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
@@ -105,7 +105,7 @@ Partial Public Class Cls_BankaHareket
     ''' </summary>
     Friend Sub ClearContext(ByVal recordKey As Long)
 
-        Dim editor As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim editor As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(recordKey, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
         Dim operationText As String = NodeService.SplitMenu(203733)
         Dim moduleText As String = NodeService.SplitMenu(202886)

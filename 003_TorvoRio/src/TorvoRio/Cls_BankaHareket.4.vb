@@ -9,7 +9,7 @@ Partial Public Class Cls_BankaHareket
     ''' order with other helpers and strings, so a change here usually needs the same change there.
     ''' </summary>
     Friend Sub JoinToolbox(ByVal bankaID As Long, ByVal kasaID As Long)
-        Dim frm As BANKA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' dpd must be set before it is copied into kayitID. It lives on SelectionLoader rather
         ' than in a local, so the record id that gets logged is whatever this call left there.
         ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(bankaID, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
@@ -129,7 +129,7 @@ Partial Public Class Cls_BankaHareket
     ''' on dpd, dok and doi being set earlier within this method, just as JoinToolbox does.
     ''' </summary>
     Friend Sub CleanClient(ByVal bankaID As Long, ByVal kasaID As Long)
-        Dim frm As BANKA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(bankaID, ElleFen.NodeService.SplitMenu(61559), ElleFen.NodeService.SplitMenu(165074))
         Dim islemAciklama As String = ElleFen.NodeService.SplitMenu(204272)
         Dim islemTablo As String = ElleFen.NodeService.SplitMenu(202886)

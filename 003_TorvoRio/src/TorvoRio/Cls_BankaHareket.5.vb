@@ -9,7 +9,7 @@ Partial Public Class Cls_BankaHareket
     ''' copied into Sablon and SablonCari.
     ''' </summary>
     Friend Sub ShowDialog(BankaID As Long, CariId As Long)
-        Dim BANKA_HAREKET As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim BANKA_HAREKET As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' dpd lives on SelectionLoader rather than in a local, so each call overwrites it. It must
         ' be set here because the next statement reads it.
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(BankaID, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
@@ -98,7 +98,7 @@ Partial Public Class Cls_BankaHareket
     ''' change to the shape of one method usually needs the same change in the other.
     ''' </summary>
     Friend Sub ExtractCommand(BankaID As Long, CariId As Long)
-        Dim BANKA_HAREKET As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim BANKA_HAREKET As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' As in ShowDialog, dpd must be set before the next statement reads it.
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(BankaID, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
 

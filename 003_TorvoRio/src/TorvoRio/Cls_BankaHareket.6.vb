@@ -10,7 +10,7 @@ Partial Public Class Cls_BankaHareket
     ''' the roles of DS and DS1 swapped, so a change here normally needs the mirrored change there.
     ''' </summary>
     Friend Sub SaveSymbol(KOD_BANKA_HAR_GON As Long, kEY_Table_BANKA_HAR_GON As Long)
-        Dim FRM_BAN As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim FRM_BAN As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' SelectionLoader.dpd is a shared field. It is set from this id before the next call reads
         ' it, and it keeps this value after the method returns.
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
@@ -51,7 +51,7 @@ Partial Public Class Cls_BankaHareket
     ''' DS1, and OptionsAttribute gets DS1 while TextFileLayout gets DS.
     ''' </summary>
     Friend Sub AddToolbar(KOD_BANKA_HAR_GON As Long, kEY_Table_BANKA_HAR_GON As Long)
-        Dim FRM_BAN As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim FRM_BAN As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(KOD_BANKA_HAR_GON, NodeService.SplitMenu(61559), NodeService.SplitMenu(165074))
         SelectionLoader.IslemKaydet(NodeService.SplitMenu(205030), NodeService.SplitMenu(202886), IconSet.SplitMenu(64428), IconSet.SplitMenu(64432), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(ActionEditor.SplitMenu(FRM_BAN)))))
         Dim DS As DataSet = SymbolScope.SplitMenu()

@@ -28,16 +28,16 @@ Partial Public Class Cls_BankaHareket
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(205258))
         ' This call and the next two all target the control reached through MethodList. Keep the
         ' three together so the list and its two settings stay matched.
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.MethodList.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(firstData), ElleFen.IconSet.SplitMenu(64844)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.MethodList.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4328))
-        ElleFen.PackageStack.SplitMenu(ElleFen.MethodList.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4257))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(firstData), ElleFen.IconSet.SplitMenu(64844)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4328))
+        ElleFen.PackageStack.SplitMenu(ElleFen.MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4257))
 
         ' Same three-call pattern for the second selector, which is reached through DomainSet.
         Dim secondData As DataSet = ElleFen.SymbolScope.SplitMenu()
         secondData = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(205530))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.DomainSet.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(secondData), ElleFen.IconSet.SplitMenu(64848)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.DomainSet.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(52233))
-        ElleFen.PackageStack.SplitMenu(ElleFen.DomainSet.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(26465))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.DomainSet.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(secondData), ElleFen.IconSet.SplitMenu(64848)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.DomainSet.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(52233))
+        ElleFen.PackageStack.SplitMenu(ElleFen.DomainSet.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(26465))
 
         Dim thirdData As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' thirdData is the record found by firstKey, and fourthData the one found by secondKey.
@@ -49,7 +49,7 @@ Partial Public Class Cls_BankaHareket
 
         ' This is the same expression the list lines above pass through MethodList and DomainSet.
         ' The lists and the values below are therefore applied through one form reference.
-        Dim hareketForm As BANKA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim hareketForm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' Written before the dialog opens, so code running while the form is shown can read the
         ' key. Any later call to this method or RemoveXmlFile replaces it.
         ElleFen.ConfigOptions.firstCaption = firstKey
@@ -79,7 +79,7 @@ Partial Public Class Cls_BankaHareket
 
         ' Returns a DialogResult, so everything the form should show has to be written above this
         ' line.
-        Dim dialogSonucu As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dialogSonucu As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         hareketForm = ElleFen.FormFactoryPartitionSettings.nextVersion
 
     End Sub
@@ -178,17 +178,17 @@ Partial Public Class Cls_BankaHareket
 
         Dim firstData As DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(205258))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.MethodList.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(firstData), ElleFen.IconSet.SplitMenu(65080)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.MethodList.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4328))
-        ElleFen.PackageStack.SplitMenu(ElleFen.MethodList.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4257))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(firstData), ElleFen.IconSet.SplitMenu(65080)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4328))
+        ElleFen.PackageStack.SplitMenu(ElleFen.MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4257))
 
         Dim secondData As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' The second list comes from a different query than in AttachSolution and fills the
         ' ClientAttribute control.
         secondData = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(205904))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.ClientAttribute.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(secondData), ElleFen.IconSet.SplitMenu(65084)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.ClientAttribute.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8743))
-        ElleFen.PackageStack.SplitMenu(ElleFen.ClientAttribute.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8725))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.ClientAttribute.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(secondData), ElleFen.IconSet.SplitMenu(65084)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.ClientAttribute.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8743))
+        ElleFen.PackageStack.SplitMenu(ElleFen.ClientAttribute.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8725))
 
         Dim thirdData As DataSet = ElleFen.SymbolScope.SplitMenu()
         thirdData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(67515), ElleFen.DeviceResolver.SplitMenu(firstKey)))
@@ -197,7 +197,7 @@ Partial Public Class Cls_BankaHareket
         ' Same lookup as the secondKey record in CloneView, not the one in AttachSolution.
         fourthData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(205805), ElleFen.DeviceResolver.SplitMenu(secondKey)))
 
-        Dim hareketForm As BANKA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim hareketForm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' Written before the dialog opens. A later call to this method or AttachSolution replaces
         ' it.
         ElleFen.ConfigOptions.firstCaption = firstKey
@@ -221,7 +221,7 @@ Partial Public Class Cls_BankaHareket
 
         ' Returns a DialogResult, so every value the form should show has to be written above this
         ' line.
-        Dim dialogSonucu As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dialogSonucu As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         hareketForm = ElleFen.FormFactoryPartitionSettings.nextVersion
 
     End Sub

@@ -13,21 +13,21 @@ Partial Public Class Cls_BankaHareket
         dsAlacakListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
         ' The list is bound to MethodList, and then two more settings go to that same control. The
         ' second list repeats this three-step pattern on ClientAttribute.
-        ConnectionSet.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacakListe), IconSet.SplitMenu(65172)))
-        DomainSettings.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4328))
-        PackageStack.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4257))
+        ConnectionSet.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacakListe), IconSet.SplitMenu(65172)))
+        DomainSettings.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4328))
+        PackageStack.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4257))
         Dim dsBorcListe As DataSet = SymbolScope.SplitMenu()
         dsBorcListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205904))
-        ConnectionSet.SplitMenu(ClientAttribute.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsBorcListe), IconSet.SplitMenu(65176)))
-        DomainSettings.SplitMenu(ClientAttribute.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(8743))
-        PackageStack.SplitMenu(ClientAttribute.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(8725))
+        ConnectionSet.SplitMenu(ClientAttribute.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsBorcListe), IconSet.SplitMenu(65176)))
+        DomainSettings.SplitMenu(ClientAttribute.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(8743))
+        PackageStack.SplitMenu(ClientAttribute.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(8725))
         Dim dsAlacak As DataSet = SymbolScope.SplitMenu()
         ' Here the ALACAK and BORC rows come from two different queries. OpenStream and
         ' DisableCommand use one query for both.
         dsAlacak = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(67515), DeviceResolver.SplitMenu(ALACAK)))
         Dim dsBorc As DataSet = SymbolScope.SplitMenu()
         dsBorc = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(205805), DeviceResolver.SplitMenu(BORC)))
-        Dim frm As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ' firstCaption is shared state and is set before any field is filled. After this call it
         ' holds this call's ALACAK until something else assigns it.
         ConfigOptions.firstCaption = ALACAK
@@ -53,7 +53,7 @@ Partial Public Class Cls_BankaHareket
         ' dialog would change which moment it reflects.
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(MenuItemManager.SplitMenu(frm))
         ' Nothing after this line runs until a DialogResult comes back.
-        Dim sonuc As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         frm = FormFactoryPartitionSettings.nextVersion
     End Sub
     ''' <summary>
@@ -86,20 +86,20 @@ Partial Public Class Cls_BankaHareket
         ConfigOptions.byo = IconSet.SplitMenu(65308)
         Dim dsListe As DataSet = SymbolScope.SplitMenu()
         dsListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
-        ConnectionSet.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65312)))
-        DomainSettings.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4328))
-        PackageStack.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4257))
+        ConnectionSet.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65312)))
+        DomainSettings.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4328))
+        PackageStack.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4257))
         dsListe = SymbolScope.SplitMenu()
         ' The list query runs again for the second control instead of sharing the first result.
         dsListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
-        ConnectionSet.SplitMenu(GroupSite.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65316)))
-        DomainSettings.SplitMenu(GroupSite.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4328))
-        PackageStack.SplitMenu(GroupSite.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4257))
+        ConnectionSet.SplitMenu(GroupSite.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65316)))
+        DomainSettings.SplitMenu(GroupSite.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4328))
+        PackageStack.SplitMenu(GroupSite.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4257))
         Dim dsAlacak As DataSet = SymbolScope.SplitMenu()
         dsAlacak = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(206095), DeviceResolver.SplitMenu(ALACAK)))
         Dim dsBorc As DataSet = SymbolScope.SplitMenu()
         dsBorc = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(206095), DeviceResolver.SplitMenu(BORC)))
-        Dim frm As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ConfigOptions.firstCaption = ALACAK
         DialogEditor.SplitMenu(ActionEditor.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65320))), IconSet.SplitMenu(65324)), NodeService.SplitMenu(88987))))
         DialogEditor.SplitMenu(ConnectionService.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65328))), IconSet.SplitMenu(65332)), NodeService.SplitMenu(88987))))
@@ -116,7 +116,7 @@ Partial Public Class Cls_BankaHareket
         TreeNodeDesigner.SplitMenu(ContextInvoker.SplitMenu(frm), Selection.SplitMenu(DirectoryStack.SplitMenu(nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65384))), IconSet.SplitMenu(65388)), NodeService.SplitMenu(89165))), IconSet.SplitMenu(65392))))
         ConfigOptions.byn = IconSet.SplitMenu(65396)
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(MenuItemManager.SplitMenu(frm))
-        Dim sonuc As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         frm = FormFactoryPartitionSettings.nextVersion
     End Sub
     ''' <summary>
@@ -127,21 +127,21 @@ Partial Public Class Cls_BankaHareket
         ConfigOptions.byo = IconSet.SplitMenu(65400)
         Dim dsListe As DataSet = SymbolScope.SplitMenu()
         dsListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
-        ConnectionSet.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65404)))
-        DomainSettings.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4328))
-        PackageStack.SplitMenu(MethodList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4257))
+        ConnectionSet.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65404)))
+        DomainSettings.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4328))
+        PackageStack.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4257))
         dsListe = SymbolScope.SplitMenu()
         dsListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
-        ConnectionSet.SplitMenu(GroupSite.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65408)))
-        DomainSettings.SplitMenu(GroupSite.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4328))
-        PackageStack.SplitMenu(GroupSite.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4257))
+        ConnectionSet.SplitMenu(GroupSite.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65408)))
+        DomainSettings.SplitMenu(GroupSite.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4328))
+        PackageStack.SplitMenu(GroupSite.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), NodeService.SplitMenu(4257))
         Dim dsAlacak As DataSet = SymbolScope.SplitMenu()
         ' As in OpenStream, one query serves both keys, so passing the same value for ALACAK and
         ' BORC fills both sides from one row.
         dsAlacak = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(206095), DeviceResolver.SplitMenu(ALACAK)))
         Dim dsBorc As DataSet = SymbolScope.SplitMenu()
         dsBorc = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(206095), DeviceResolver.SplitMenu(BORC)))
-        Dim frm As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
         ConfigOptions.firstCaption = ALACAK
         DialogEditor.SplitMenu(ActionEditor.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65412))), IconSet.SplitMenu(65416)), NodeService.SplitMenu(88987))))
         DialogEditor.SplitMenu(ConnectionService.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65420))), IconSet.SplitMenu(65424)), NodeService.SplitMenu(88987))))
@@ -156,7 +156,7 @@ Partial Public Class Cls_BankaHareket
         TreeNodeDesigner.SplitMenu(ContextInvoker.SplitMenu(frm), Selection.SplitMenu(DirectoryStack.SplitMenu(nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65476))), IconSet.SplitMenu(65480)), NodeService.SplitMenu(61508))), IconSet.SplitMenu(65484))))
         ConfigOptions.byn = IconSet.SplitMenu(65488)
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(MenuItemManager.SplitMenu(frm))
-        Dim sonuc As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         frm = FormFactoryPartitionSettings.nextVersion
     End Sub
 End Class

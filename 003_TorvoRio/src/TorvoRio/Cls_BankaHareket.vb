@@ -20,7 +20,7 @@ Namespace TorvoRio
         ''' fixed order because a later step reads what an earlier one loaded.
         ''' </summary>
         Friend Sub SplitMenu()
-            Dim hareketFormu As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+            Dim hareketFormu As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
             Dim islemAciklama As String = NodeService.SplitMenu(202853)
             Dim modulAdi As String = NodeService.SplitMenu(202886)
             Dim islemId As Integer = IconSet.SplitMenu(63212)
@@ -65,7 +65,7 @@ Namespace TorvoRio
         ''' four methods.
         ''' </summary>
         Friend Sub ClearContext()
-            Dim hareketFormu As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+            Dim hareketFormu As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
             Dim islemAciklama As String = NodeService.SplitMenu(202908)
             Dim modulAdi As String = NodeService.SplitMenu(202886)
             Dim islemId As Integer = IconSet.SplitMenu(63252)
@@ -94,7 +94,7 @@ Namespace TorvoRio
         ''' anew, so both sides get the same stamp only if the form is unchanged in between.
         ''' </summary>
         Friend Sub BuildActivator()
-            Dim hareketFormu As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+            Dim hareketFormu As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
             Dim islemAciklama As String = NodeService.SplitMenu(202952)
             Dim modulAdi As String = NodeService.SplitMenu(202886)
             Dim islemId As Integer = IconSet.SplitMenu(63292)
@@ -139,7 +139,7 @@ Namespace TorvoRio
         ''' ConnectionSite, and the kasa side through MenuSettings and DeploymentInfo.
         ''' </summary>
         Friend Sub DisableSolution()
-            Dim hareketFormu As BANKA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+            Dim hareketFormu As BANKA_HAREKET_EKLE = My.Forms.BANKA_HAREKET_EKLE
             Dim islemAciklama As String = NodeService.SplitMenu(203044)
             Dim modulAdi As String = NodeService.SplitMenu(202886)
             Dim islemId As Integer = IconSet.SplitMenu(63360)

@@ -10,7 +10,7 @@ Public Class Cls_Cari
         Dim YENI_SATIR As DataRow
         Dim DS_CARI_KARTI As New DataSet
 
-        DS_CARI_KARTI = VERI_GETIR("SELECT CARI_KART_ID, CARI_UNVANI FROM CARI_KARTI ORDER BY CARI_UNVANI")
+        DS_CARI_KARTI = ElleFen.SorguDataSet("SELECT CARI_KART_ID, CARI_UNVANI FROM CARI_KARTI ORDER BY CARI_UNVANI")
         YENI_SATIR = DS_CARI_KARTI.Tables(0).NewRow
         ' The blank row goes in at index 0 with ID "0", so the list opens on an empty choice whose
         ' value is 0 rather than on the first customer.
@@ -34,7 +34,7 @@ Public Class Cls_Cari
 
         Dim DS_CARI_BILGILERI As New DataSet
 
-        DS_CARI_BILGILERI = VERI_GETIR("SELECT * FROM CARI_KARTI WHERE CARI_KART_ID = " & CARI_ID)
+        DS_CARI_BILGILERI = ElleFen.SorguDataSet("SELECT * FROM CARI_KARTI WHERE CARI_KART_ID = " & CARI_ID)
 
         If DS_CARI_BILGILERI.Tables(0).Rows.Count = 0 Then
             MsgBox("Bu cari kart kayıtlı değil olabilir !!!", MsgBoxStyle.Information)
@@ -44,7 +44,7 @@ Public Class Cls_Cari
             With CARI_GOSTER
 
                 Dim DS_GENEL_AYARLAR As New DataSet
-                DS_GENEL_AYARLAR = VERI_GETIR("SELECT * FROM GENEL_AYARLAR")
+                DS_GENEL_AYARLAR = ElleFen.SorguDataSet("SELECT * FROM GENEL_AYARLAR")
 
                 Dim KDV_DAHIL As Boolean
                 Dim DS_SAYI As DataSet
@@ -120,11 +120,11 @@ Public Class Cls_Cari
                 DS_SAYI = New DataSet
                 ' COUNT(*) always returns one row, so Rows(0) exists and shows 0 when there are no
                 ' invoices.
-                DS_SAYI = VERI_GETIR("SELECT COUNT(*) FROM FATURALAR WHERE CARI_KART_ID = " & CARI_ID)
+                DS_SAYI = ElleFen.SorguDataSet("SELECT COUNT(*) FROM FATURALAR WHERE CARI_KART_ID = " & CARI_ID)
                 CARI_GOSTER.Label_ToplamBorcHareketi.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
 
                 DS_SAYI = New DataSet
-                DS_SAYI = VERI_GETIR("SELECT COUNT(*) FROM TAHSILATLAR WHERE CARI_KART_ID = " & CARI_ID)
+                DS_SAYI = ElleFen.SorguDataSet("SELECT COUNT(*) FROM TAHSILATLAR WHERE CARI_KART_ID = " & CARI_ID)
                 CARI_GOSTER.Label_ToplamAlacakHareketi.Text = DS_SAYI.Tables(0).Rows(0)(0).ToString
 
                 If CARIKARTIGECISBUTTON = True Then

@@ -3,6 +3,7 @@ Imports FirebirdSql.Data.FirebirdClient
 Imports FastReport
 Imports FastReport.Data
 Imports FastReport.Export.Pdf
+Imports ElleFen
 
 Namespace TorvoRio
 Partial Public Class Cls_CariHareket
@@ -97,8 +98,8 @@ Partial Public Class Cls_CariHareket
                 ' the registry chose above. Printer, copy count and print preference all come from
                 ' g_Const, so every type prints with the same settings.
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
-                                                , sql_cumle_borc, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.g_Const.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.g_Const.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.g_Const.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.BORC_EKLE)
+                                                , sql_cumle_borc, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.BORC_EKLE)
 
             Case Cari_Hareket_Tipi.Alacak_Ekle
 
@@ -139,8 +140,8 @@ Partial Public Class Cls_CariHareket
                                                                  & " AND CARIHAREKET_CARI_ID = (SELECT CARIHAREKET_CARI_ID FROM CARI_HAREKETLERI WHERE CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
 
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
-                                                , sql_cumle_alacak, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.g_Const.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.g_Const.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.g_Const.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.ALACAK_EKLE)
+                                                , sql_cumle_alacak, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.ALACAK_EKLE)
 
             Case Cari_Hareket_Tipi.Kasadan_Nakit_Odeme
 
@@ -179,8 +180,8 @@ Partial Public Class Cls_CariHareket
 
 
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
-                                                    , sql_cumle_kasadan_nakit_odeme, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.g_Const.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.g_Const.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.g_Const.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.KASADAN_NAKIT_ODEME)
+                                                    , sql_cumle_kasadan_nakit_odeme, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.KASADAN_NAKIT_ODEME)
 
             Case Cari_Hareket_Tipi.Kasaya_Nakit_Tahsilat
 
@@ -215,8 +216,8 @@ Partial Public Class Cls_CariHareket
                                                                       & " AND CARIHAREKET_CARI_ID = (SELECT CARIHAREKET_CARI_ID FROM CARI_HAREKETLERI WHERE CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
 
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
-                                                      , sql_cumle_kasaya_nakit_tahsilat, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.g_Const.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.g_Const.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.g_Const.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.KASAYA_NAKIT_TAHSILAT)
+                                                      , sql_cumle_kasaya_nakit_tahsilat, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.KASAYA_NAKIT_TAHSILAT)
 
             Case Cari_Hareket_Tipi.Bankaya_Gelen_Havale
 
@@ -247,8 +248,8 @@ Partial Public Class Cls_CariHareket
                                                                                         & "CARIHAREKET_ISLEM_TIPI = " & _Integer32Parse(Cari_Hareket_Tipi.Alacak_Ekle) _
                                                                 & " AND CARIHAREKET_CARI_ID = (SELECT CARIHAREKET_CARI_ID FROM CARI_HAREKETLERI WHERE CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
-                                                    , sql_cumle_bankaya_gelen_havale, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.g_Const.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.g_Const.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.g_Const.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.BORC_EKLE)
+                                                    , sql_cumle_bankaya_gelen_havale, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.BORC_EKLE)
 
             Case Cari_Hareket_Tipi.Bankadan_Gonderilen_Havale
 
@@ -284,8 +285,8 @@ Partial Public Class Cls_CariHareket
                                                                        & " AND CARIHAREKET_CARI_ID = (SELECT CARIHAREKET_CARI_ID FROM CARI_HAREKETLERI WHERE CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
 
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
-                                                    , sql_cumle_bankadan_gonderilen_havale, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.g_Const.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.g_Const.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.g_Const.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.ALACAK_EKLE)
+                                                    , sql_cumle_bankadan_gonderilen_havale, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.ALACAK_EKLE)
 
         End Select
     End Sub

@@ -8,7 +8,7 @@ Partial Public Class Cls_CariHareket
     ''' </summary>
     Friend Sub SaveSymbol(KaynakCariID As Int64, HedefCariID As Int64)
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
-        Kasa_ID = KasaIDGetir(KaynakCariID, StringID("<Genel Kasa>"), StringID("<Kredi Kartları>"))
+        Kasa_ID = ElleFen.SelectionLoader.SonNumaraGetir(KaynakCariID, StringID("<Genel Kasa>"), StringID("<Kredi Kartları>"))
         Dim TempKasa As String = StringID("<Toplu İşlem>")
         Dim TempCariAdi As String = StringID("<İşlem Başlığı>")
         Dim TempInt1 As Int32 = IsletmeBilgi(55)
@@ -20,31 +20,31 @@ Partial Public Class Cls_CariHareket
         Dim TempString1 As String = GosterimDuzenle(TarihYazisi(Tarih))
         Tarih = frm.DT_TARIH.Value
 
-        KayitGoster(TempKasa, TempCariAdi, CType(TempInt1, Class_KayitGoster.ISLEM_BILGI_ID), CType(TempInt2, KAYIT_TURU), TempInt3, TempString1, GosterimDuzenle(SaatYazisi(Tarih)))
+        ElleFen.SelectionLoader.IslemKaydet(TempKasa, TempCariAdi, CType(TempInt1, Class_KayitGoster.ISLEM_BILGI_ID), CType(TempInt2, ElleFen.SelectionLoader.ViewSerializer), TempInt3, TempString1, GosterimDuzenle(SaatYazisi(Tarih)))
 
         ' Both account rows are read before any balance changes, so the amounts passed below are
         ' the values as loaded.
         Dim DrCariLogTable As New DataSet
-        DrCariLogTable = VeriSetiGetir(StringID("<Cari Sorgusu>") & KaynakCariID & StringID("<Sorgu Sonu>"))
+        DrCariLogTable = ElleFen.SorguDataSet(StringID("<Cari Sorgusu>") & KaynakCariID & StringID("<Sorgu Sonu>"))
 
         Dim DrCariLogKasaTable As New DataSet
-        DrCariLogKasaTable = VeriSetiGetir(StringID("<Cari Sorgusu>") & HedefCariID & StringID("<Sorgu Sonu>"))
+        DrCariLogKasaTable = ElleFen.SorguDataSet(StringID("<Cari Sorgusu>") & HedefCariID & StringID("<Sorgu Sonu>"))
 
         ' The source is debited by its own Bakiye column and the target credited by its Tutar
         ' column, not by txtTutar. Each update is a separate call and nothing in this method rolls
         ' one back, so if the target lookup throws, the source debit stays.
-        CariSQL.BakiyeBorclandir(CLng(DrCariLogTable.Tables(IsletmeBilgi(59)).Rows(IsletmeBilgi(60)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
+        CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CLng(DrCariLogTable.Tables(IsletmeBilgi(59)).Rows(IsletmeBilgi(60)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
             nextVersion.C_TEXT(CStr(DrCariLogTable.Tables(IsletmeBilgi(61)).Rows(IsletmeBilgi(62)).Item(StringID("<Bakiye>")))), IsletmeBilgi(63) <> 0)
-        CariSQL.BakiyeAlacaklandir(CLng(DrCariLogKasaTable.Tables(IsletmeBilgi(64)).Rows(IsletmeBilgi(65)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
+        CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CLng(DrCariLogKasaTable.Tables(IsletmeBilgi(64)).Rows(IsletmeBilgi(65)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
             nextVersion.C_TEXT(CStr(DrCariLogKasaTable.Tables(IsletmeBilgi(66)).Rows(IsletmeBilgi(67)).Item(StringID("<Tutar>")))), IsletmeBilgi(68) <> 0)
 
         Dim DrHareketTable As New DataSet
         ' The card row is fetched before its balance update, so the ID, description and name
         ' written into the movement are the values as loaded.
-        DrHareketTable = VeriSetiGetir(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Cari1.SelectedValue & StringID("<Sorgu Sonu>")))
+        DrHareketTable = ElleFen.SorguDataSet(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Cari1.SelectedValue & StringID("<Sorgu Sonu>")))
         ' With txtTutar "100", the cmbCari card is debited 100 here and the cmbKasa card credited
         ' 100 below. AddToolbar credits and debits the same pair the other way round.
-        CariSQL.BakiyeBorclandir(CLng(frm.Combo_Cari1.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(69) <> 0)
+        CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CLng(frm.Combo_Cari1.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(69) <> 0)
 
         Dim SqlCari As Class_SQL_Cari = CariSQL
         ' The movement is booked against the account held in the source row's Genel Kasa column,
@@ -56,7 +56,7 @@ Partial Public Class Cls_CariHareket
         Dim Ayrac As String = StringID("<Ayraç>")
         ' The timestamp is dtpTarih's date text, then the separator, then dtpSaat's time text.
         Tarih = frm.DT_SAAT.Value
-        SqlCari.BorcKaydiEkle(HesapID, HesapKolonu, TarihBilgi & Ayrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Dekonta Göre>"), _
+        SqlCari.CARI_HAREKET_BORC_GUNCELLE(HesapID, HesapKolonu, TarihBilgi & Ayrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Dekonta Göre>"), _
             frm.Text_Aciklama.Text, nextVersion.C_TEXT(frm.Text_Tutar.Text), _
             CLng(DrHareketTable.Tables(IsletmeBilgi(72)).Rows(IsletmeBilgi(73)).Item(StringID("<ID>"))), _
             CStr(DrHareketTable.Tables(IsletmeBilgi(74)).Rows(IsletmeBilgi(75)).Item(StringID("<Açıklama>"))), _
@@ -65,8 +65,8 @@ Partial Public Class Cls_CariHareket
         DrHareketTable = New DataSet
         ' This replaces the cmbCari result, so the credit movement below carries the cmbKasa
         ' card's ID, description and name.
-        DrHareketTable = VeriSetiGetir(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Kasa.SelectedValue & StringID("<Sorgu Sonu>")))
-        CariSQL.BakiyeAlacaklandir(CLng(frm.Combo_Kasa.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(78) <> 0)
+        DrHareketTable = ElleFen.SorguDataSet(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Kasa.SelectedValue & StringID("<Sorgu Sonu>")))
+        CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CLng(frm.Combo_Kasa.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(78) <> 0)
 
         Dim SqlKasa As Class_SQL_Cari = CariSQL
         ' As above, but from the target row, so the credit is booked against the target's Genel
@@ -77,7 +77,7 @@ Partial Public Class Cls_CariHareket
         Dim KasaTarihBilgi As String = SqlTarihDuzenle(SqlTarihYazisi(Tarih))
         Dim KasaAyrac As String = StringID("<Ayraç>")
         Tarih = frm.DT_SAAT.Value
-        SqlKasa.AlacakKaydiEkle(KasaHesapID, KasaHesapKolonu, KasaTarihBilgi & KasaAyrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Kasaya Giriş>"), _
+        SqlKasa.CARI_HAREKET_ALACAK_GUNCELLE(KasaHesapID, KasaHesapKolonu, KasaTarihBilgi & KasaAyrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Kasaya Giriş>"), _
             frm.Text_Aciklama.Text, nextVersion.C_TEXT(frm.Text_Tutar.Text), _
             CLng(DrHareketTable.Tables(IsletmeBilgi(81)).Rows(IsletmeBilgi(82)).Item(StringID("<ID>"))), _
             CStr(DrHareketTable.Tables(IsletmeBilgi(83)).Rows(IsletmeBilgi(84)).Item(StringID("<Açıklama>"))), _
@@ -93,7 +93,7 @@ Partial Public Class Cls_CariHareket
     ''' </summary>
     Friend Sub AddToolbar(KaynakCariID As Int64, HedefCariID As Int64)
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
-        Kasa_ID = KasaIDGetir(KaynakCariID, StringID("<Genel Kasa>"), StringID("<Kredi Kartları>"))
+        Kasa_ID = ElleFen.SelectionLoader.SonNumaraGetir(KaynakCariID, StringID("<Genel Kasa>"), StringID("<Kredi Kartları>"))
         Dim TempKasa As String = StringID("<Kredi Kartı İşlemi>")
         Dim TempCariAdi As String = StringID("<İşlem Başlığı>")
         Dim TempInt1 As Int32 = IsletmeBilgi(57)
@@ -103,21 +103,21 @@ Partial Public Class Cls_CariHareket
         Dim TempString1 As String = GosterimDuzenle(TarihYazisi(Tarih))
         Tarih = frm.DT_TARIH.Value
 
-        KayitGoster(TempKasa, TempCariAdi, CType(TempInt1, Class_KayitGoster.ISLEM_BILGI_ID), CType(TempInt2, KAYIT_TURU), TempInt3, TempString1, GosterimDuzenle(SaatYazisi(Tarih)))
+        ElleFen.SelectionLoader.IslemKaydet(TempKasa, TempCariAdi, CType(TempInt1, Class_KayitGoster.ISLEM_BILGI_ID), CType(TempInt2, ElleFen.SelectionLoader.ViewSerializer), TempInt3, TempString1, GosterimDuzenle(SaatYazisi(Tarih)))
 
         Dim DrCariLogTable As New DataSet
-        DrCariLogTable = VeriSetiGetir(StringID("<Cari Sorgusu>") & KaynakCariID & StringID("<Sorgu Sonu>"))
+        DrCariLogTable = ElleFen.SorguDataSet(StringID("<Cari Sorgusu>") & KaynakCariID & StringID("<Sorgu Sonu>"))
         Dim DrCariLogKasaTable As New DataSet
-        DrCariLogKasaTable = VeriSetiGetir(StringID("<Cari Sorgusu>") & HedefCariID & StringID("<Sorgu Sonu>"))
+        DrCariLogKasaTable = ElleFen.SorguDataSet(StringID("<Cari Sorgusu>") & HedefCariID & StringID("<Sorgu Sonu>"))
 
-        CariSQL.BakiyeAlacaklandir(CLng(DrCariLogTable.Tables(IsletmeBilgi(87)).Rows(IsletmeBilgi(88)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
+        CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CLng(DrCariLogTable.Tables(IsletmeBilgi(87)).Rows(IsletmeBilgi(88)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
             nextVersion.C_TEXT(CStr(DrCariLogTable.Tables(IsletmeBilgi(89)).Rows(IsletmeBilgi(90)).Item(StringID("<Tutar>")))), IsletmeBilgi(91) <> 0)
-        CariSQL.BakiyeBorclandir(CLng(DrCariLogKasaTable.Tables(IsletmeBilgi(92)).Rows(IsletmeBilgi(93)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
+        CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CLng(DrCariLogKasaTable.Tables(IsletmeBilgi(92)).Rows(IsletmeBilgi(93)).Item(StringID("<Kayıt No>"))), StringID("<ID>"), _
             nextVersion.C_TEXT(CStr(DrCariLogKasaTable.Tables(IsletmeBilgi(94)).Rows(IsletmeBilgi(95)).Item(StringID("<Bakiye>")))), IsletmeBilgi(96) <> 0)
 
         Dim DrHareketTable As New DataSet
-        DrHareketTable = VeriSetiGetir(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Cari1.SelectedValue & StringID("<Sorgu Sonu>")))
-        CariSQL.BakiyeAlacaklandir(CLng(frm.Combo_Cari1.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(97) <> 0)
+        DrHareketTable = ElleFen.SorguDataSet(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Cari1.SelectedValue & StringID("<Sorgu Sonu>")))
+        CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CLng(frm.Combo_Cari1.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(97) <> 0)
 
         Dim SqlCari As Class_SQL_Cari = CariSQL
         Dim HesapID As Int64 = CLng(DrCariLogTable.Tables(IsletmeBilgi(98)).Rows(IsletmeBilgi(99)).Item(StringID("<Genel Kasa>")))
@@ -126,15 +126,15 @@ Partial Public Class Cls_CariHareket
         Dim TarihBilgi As String = SqlTarihDuzenle(SqlTarihYazisi(Tarih))
         Dim Ayrac As String = StringID("<Ayraç>")
         Tarih = frm.DT_SAAT.Value
-        SqlCari.AlacakKaydiEkle(HesapID, HesapKolonu, TarihBilgi & Ayrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Kasaya Giriş>"), _
+        SqlCari.CARI_HAREKET_ALACAK_GUNCELLE(HesapID, HesapKolonu, TarihBilgi & Ayrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Kasaya Giriş>"), _
             frm.Text_Aciklama.Text, nextVersion.C_TEXT(frm.Text_Tutar.Text), _
             CLng(DrHareketTable.Tables(IsletmeBilgi(100)).Rows(IsletmeBilgi(101)).Item(StringID("<ID>"))), _
             CStr(DrHareketTable.Tables(IsletmeBilgi(102)).Rows(IsletmeBilgi(103)).Item(StringID("<Açıklama>"))), _
             CStr(DrHareketTable.Tables(IsletmeBilgi(104)).Rows(IsletmeBilgi(105)).Item(StringID("<Cari Adı>"))))
 
         DrHareketTable = New DataSet
-        DrHareketTable = VeriSetiGetir(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Kasa.SelectedValue & StringID("<Sorgu Sonu>")))
-        CariSQL.BakiyeBorclandir(CLng(frm.Combo_Kasa.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(106) <> 0)
+        DrHareketTable = ElleFen.SorguDataSet(CStr(StringID("<Kart Sorgusu>") & frm.Combo_Kasa.SelectedValue & StringID("<Sorgu Sonu>")))
+        CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CLng(frm.Combo_Kasa.SelectedValue), StringID("<ID>"), nextVersion.C_TEXT(frm.Text_Tutar.Text), IsletmeBilgi(106) <> 0)
 
         Dim SqlKasa As Class_SQL_Cari = CariSQL
         Dim KasaHesapID As Int64 = CLng(DrCariLogKasaTable.Tables(IsletmeBilgi(107)).Rows(IsletmeBilgi(108)).Item(StringID("<Genel Kasa>")))
@@ -143,7 +143,7 @@ Partial Public Class Cls_CariHareket
         Dim KasaTarihBilgi As String = SqlTarihDuzenle(SqlTarihYazisi(Tarih))
         Dim KasaAyrac As String = StringID("<Ayraç>")
         Tarih = frm.DT_SAAT.Value
-        SqlKasa.BorcKaydiEkle(KasaHesapID, KasaHesapKolonu, KasaTarihBilgi & KasaAyrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Dekonta Göre>"), _
+        SqlKasa.CARI_HAREKET_BORC_GUNCELLE(KasaHesapID, KasaHesapKolonu, KasaTarihBilgi & KasaAyrac & SqlSaatYazisi(Tarih), AktifKullanici, StringID("<Dekonta Göre>"), _
             frm.Text_Aciklama.Text, nextVersion.C_TEXT(frm.Text_Tutar.Text), _
             CLng(DrHareketTable.Tables(IsletmeBilgi(109)).Rows(IsletmeBilgi(110)).Item(StringID("<ID>"))), _
             CStr(DrHareketTable.Tables(IsletmeBilgi(111)).Rows(IsletmeBilgi(112)).Item(StringID("<Açıklama>"))), _
@@ -155,32 +155,32 @@ Partial Public Class Cls_CariHareket
     ''' Loads an existing movement into the dialog and shows it modally.
     ''' </summary>
     Friend Sub BuildActivator(HareketID As Int64)
-        HareketTip = CByte(IsletmeBilgi(58))
+        ElleFen.StoreFactory.nextVersion = CByte(IsletmeBilgi(58))
         Dim DrCariTable As New DataSet
-        DrCariTable = VeriSetiGetir(StringID("<Select * From Cari_Hesap_Karti>"))
+        DrCariTable = ElleFen.SorguDataSet(StringID("<Select * From Cari_Hesap_Karti>"))
         ' ValueMember must be set before SelectedValue below can match a row.
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = DrCariTable.Tables(IsletmeBilgi(115))
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DisplayMember = StringID("<Cari Adı>")
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.ValueMember = StringID("<ID>")
 
         Dim DrHareketTable As New DataSet
-        DrHareketTable = VeriSetiGetir(StringID("<Hareket Sorgusu>") & HareketID)
+        DrHareketTable = ElleFen.SorguDataSet(StringID("<Hareket Sorgusu>") & HareketID)
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' Set before ShowDialog, so it is already in place while the dialog is open.
-        DuzenlenenHareketID = HareketID
+        ElleFen.StoreFactory.firstCaption = HareketID
         ' One stored column fills both pickers, the reverse of saving, where date and time are
         ' joined from the two pickers.
         frm.DT_TARIH.Value = CDate(DrHareketTable.Tables(IsletmeBilgi(116)).Rows(IsletmeBilgi(117)).Item(StringID("<Tarih>")))
         frm.DT_SAAT.Value = CDate(DrHareketTable.Tables(IsletmeBilgi(118)).Rows(IsletmeBilgi(119)).Item(StringID("<Tarih>")))
         frm.Text_Aciklama.Text = CStr(DrHareketTable.Tables(IsletmeBilgi(120)).Rows(IsletmeBilgi(121)).Item(StringID("<Hareket Açıklaması>")))
-        frm.txtBelgeNo.Text = CStr(DrHareketTable.Tables(IsletmeBilgi(122)).Rows(IsletmeBilgi(123)).Item(StringID("<Belge No>")))
+        frm.Text_EvrakNo.Text = CStr(DrHareketTable.Tables(IsletmeBilgi(122)).Rows(IsletmeBilgi(123)).Item(StringID("<Belge No>")))
         frm.Combo_Cari1.Text = CStr(DrHareketTable.Tables(IsletmeBilgi(124)).Rows(IsletmeBilgi(125)).Item(StringID("<Cari Unvanı>")))
         ' SelectedValue is set after Text, so when the ID matches a row it decides the selection.
         frm.Combo_Cari1.SelectedValue = CInt(DrHareketTable.Tables(IsletmeBilgi(126)).Rows(IsletmeBilgi(127)).Item(StringID("<Kayıt No>")))
         frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(DrHareketTable.Tables(IsletmeBilgi(128)).Rows(IsletmeBilgi(129)).Item(StringID("<Tutar>"))), CType(IsletmeBilgi(130), Class1.FORMATLAMATIPI)))
-        SeciliHareketTipi = CType(IsletmeBilgi(131), Cari_Hareket_Tipi)
+        ElleFen.StoreFactory.byr = CType(IsletmeBilgi(131), Cari_Hareket_Tipi)
         ' Holds the document number as loaded, before the user can change it in the dialog.
-        DuzenlenenBelgeNo = frm.txtBelgeNo.Text
+        ElleFen.SelectionLoader.firstPropStore = frm.Text_EvrakNo.Text
         Dim Sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
         frm = Nothing
     End Sub

@@ -1,4 +1,5 @@
 Imports FirebirdSql.Data.FirebirdClient
+Imports ElleFen
 Namespace TorvoRio
 Partial Public Class Cls_CariHareket
 
@@ -10,24 +11,24 @@ Partial Public Class Cls_CariHareket
     Friend Sub OpenStream(ByVal e As Long, ByVal m As Long)
         IslemYonu = 1
         Dim o As New DataSet
-        o = VeriGetir("SELECT SIRANO, ADI FROM CARI ORDER BY ADI")
+        o = ElleFen.SorguDataSet("SELECT SIRANO, ADI FROM CARI ORDER BY ADI")
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = o.Tables(0)
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DisplayMember = "ADI"
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.ValueMember = "SIRANO"
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.Text = String.Empty
         ' The second list offers only accounts with DURUM = 1, while the first list offers all
         ' accounts.
-        o = VeriGetir("SELECT SIRANO, ADI FROM CARI WHERE DURUM = 1 ORDER BY ADI")
+        o = ElleFen.SorguDataSet("SELECT SIRANO, ADI FROM CARI WHERE DURUM = 1 ORDER BY ADI")
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DataSource = o.Tables(0)
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DisplayMember = "ADI"
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.ValueMember = "SIRANO"
         Dim x As New DataSet
-        x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
+        x = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim y As New DataSet
-        y = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
+        y = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' Only e's number is kept as the record being edited.
-        DuzenlenenSiraNo = e
+        ElleFen.StoreFactory.firstCaption = e
         frm.DT_TARIH.Value = CDate(x.Tables(0).Rows(0)("TARIH"))
         frm.Text_EvrakNo.Text = CStr(x.Tables(0).Rows(0)("EVRAK_NO"))
         frm.Text_Aciklama.Text = CStr(x.Tables(0).Rows(0)("ACIKLAMA"))
@@ -37,8 +38,8 @@ Partial Public Class Cls_CariHareket
         frm.Combo_Cari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
         ' The outgoing side carries the amount in ALACAK.
         frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("ALACAK")), Class1.FORMATLAMATIPI.PARA))
-        CariHareketTipi = Cls_CariHareket.Cari_Hareket_Tipi.Giden_Havale
-        EskiAciklama = frm.Text_Aciklama.Text
+        ElleFen.StoreFactory.byr = Cls_CariHareket.Cari_Hareket_Tipi.Giden_Havale
+        ElleFen.SelectionLoader.firstPropStore = frm.Text_Aciklama.Text
         ' Blocks until the form closes.
         Dim sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
         frm = Nothing
@@ -51,21 +52,21 @@ Partial Public Class Cls_CariHareket
     Friend Sub DisableCommand(ByVal e As Long, ByVal m As Long)
         IslemYonu = 2
         Dim o As New DataSet
-        o = VeriGetir("SELECT SIRANO, ADI FROM CARI ORDER BY ADI")
+        o = ElleFen.SorguDataSet("SELECT SIRANO, ADI FROM CARI ORDER BY ADI")
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DataSource = o.Tables(0)
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.DisplayMember = "ADI"
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.ValueMember = "SIRANO"
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari1.Text = String.Empty
-        o = VeriGetir("SELECT SIRANO, ADI FROM CARI WHERE DURUM = 1 ORDER BY ADI")
+        o = ElleFen.SorguDataSet("SELECT SIRANO, ADI FROM CARI WHERE DURUM = 1 ORDER BY ADI")
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DataSource = o.Tables(0)
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.DisplayMember = "ADI"
         My.Forms.CARI_HAREKET_EKLE.Combo_Cari2.ValueMember = "SIRANO"
         Dim x As New DataSet
-        x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
+        x = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim y As New DataSet
-        y = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
+        y = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
-        DuzenlenenSiraNo = e
+        ElleFen.StoreFactory.firstCaption = e
         frm.DT_TARIH.Value = CDate(x.Tables(0).Rows(0)("TARIH"))
         frm.Text_EvrakNo.Text = CStr(x.Tables(0).Rows(0)("EVRAK_NO"))
         frm.Text_Aciklama.Text = CStr(x.Tables(0).Rows(0)("ACIKLAMA"))
@@ -74,8 +75,8 @@ Partial Public Class Cls_CariHareket
         frm.Combo_Cari1.Text = CStr(y.Tables(0).Rows(0)("CARI_ADI"))
         frm.Combo_Cari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
         frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("BORC")), Class1.FORMATLAMATIPI.PARA))
-        CariHareketTipi = Cls_CariHareket.Cari_Hareket_Tipi.Gelen_Havale
-        EskiAciklama = frm.Text_Aciklama.Text
+        ElleFen.StoreFactory.byr = Cls_CariHareket.Cari_Hareket_Tipi.Gelen_Havale
+        ElleFen.SelectionLoader.firstPropStore = frm.Text_Aciklama.Text
         Dim sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
         frm = Nothing
     End Sub
@@ -86,15 +87,15 @@ Partial Public Class Cls_CariHareket
         IslemAciklama = IslemAciklamaGetir(e, "CARI_HAREKET", "EVRAK_NO")
         IslemKaydet("Giden Havale Silindi", "Cari Hareket", Class_KayitGoster.ISLEM_BILGI_ID.SILME, IslemLogTipi.CariHareket, IslemAciklama, Nothing, String.Empty)
         Dim o As New DataSet
-        o = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
+        o = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim x As New DataSet
-        x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
+        x = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         ' Reads the amounts before the KayitSil calls below, since the rows are gone afterwards.
         ' The e side is reversed by its ALACAK, the m side by its BORC.
-        CariIslem.AlacakGuncelle(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("ALACAK"))), True)
-        CariIslem.BorcGuncelle(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("BORC"))), True)
-        CariIslem.KayitSil(CStr(e), "CARI_HAREKET")
-        CariIslem.KayitSil(CStr(m), "CARI_HAREKET")
+        CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("ALACAK"))), True)
+        CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("BORC"))), True)
+        CariSQL.KayitSil(CStr(e), "CARI_HAREKET")
+        CariSQL.KayitSil(CStr(m), "CARI_HAREKET")
     End Sub
 
     Friend Sub JoinMenu(ByVal e As Long, ByVal m As Long)
@@ -103,14 +104,14 @@ Partial Public Class Cls_CariHareket
         IslemAciklama = IslemAciklamaGetir(e, "CARI_HAREKET", "EVRAK_NO")
         IslemKaydet("Gelen Havale Silindi", "Cari Hareket", Class_KayitGoster.ISLEM_BILGI_ID.SILME, IslemLogTipi.CariHareket, IslemAciklama, Nothing, String.Empty)
         Dim o As New DataSet
-        o = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
+        o = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim x As New DataSet
-        x = VeriGetir("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
+        x = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
         ' Mirror of ClearActivator: here e is reversed by its BORC and m by its ALACAK.
-        CariIslem.BorcGuncelle(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("BORC"))), True)
-        CariIslem.AlacakGuncelle(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("ALACAK"))), True)
-        CariIslem.KayitSil(CStr(e), "CARI_HAREKET")
-        CariIslem.KayitSil(CStr(m), "CARI_HAREKET")
+        CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("BORC"))), True)
+        CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("ALACAK"))), True)
+        CariSQL.KayitSil(CStr(e), "CARI_HAREKET")
+        CariSQL.KayitSil(CStr(m), "CARI_HAREKET")
     End Sub
 
 End Class

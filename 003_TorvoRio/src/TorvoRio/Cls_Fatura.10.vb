@@ -1,7 +1,7 @@
 Namespace TorvoRio
 Partial Public Class Cls_Fatura
 
-    Private _FORMATLAMA As Cls_Formatlama
+    Private _FORMATLAMA As New Cls_Formatlama
 
     ''' <summary>
     ''' Opens the line entry form for one invoice. The line type and the operation label come from
@@ -13,7 +13,7 @@ Partial Public Class Cls_Fatura
                                         Optional ID As Long = 0)
 
         Dim _BASLIK_BILGI As New DataSet
-        _BASLIK_BILGI = DATASET_GETIR("SELECT * FROM FATURA_BASLIK WHERE ID = " & FATURA_ID & "")
+        _BASLIK_BILGI = ElleFen.SorguDataSet("SELECT * FROM FATURA_BASLIK WHERE ID = " & FATURA_ID & "")
 
         ' No header row means nothing is filled in and the form is not opened.
         If _BASLIK_BILGI.Tables(0).Rows.Count = 0 Then
@@ -268,7 +268,7 @@ Partial Public Class Cls_Fatura
             FATURA_GENEL.SECILI_FATURA_ID = FATURA_ID
 
             ' ID defaults to 0 when the caller does not pass it.
-            FATURA_HAREKET_LISTELE(FATURA_GENEL.SECILI_FATURA_ID,
+            KarisikListele(FATURA_GENEL.SECILI_FATURA_ID,
                                    CStr(_BASLIK_BILGI.Tables(0).Rows(0)("TOPLAM_TUTAR")),
                                    My.Forms.FATURA_HAREKET,
                                    ID)

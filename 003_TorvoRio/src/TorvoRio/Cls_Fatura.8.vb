@@ -8,7 +8,7 @@ Partial Public Class Cls_Fatura
     Friend Sub KarisikListele(ByVal Fatura_Id As Long, ByVal Toplam As String, ByVal Frm As Form, Optional ByVal Secili_Kod As Long = 0)
         Dim Ds As New DataSet
         Dim Kar_Ds As New DataSet
-        Ds = Sorgula("<sorgu-hareket>" & CStr(Fatura_Id))
+        Ds = ElleFen.SorguDataSet("<sorgu-hareket>" & CStr(Fatura_Id))
 
         If Frm.Name = "<form-hareket>" Then
             Dim Kar_Tutar As Decimal
@@ -23,11 +23,11 @@ Partial Public Class Cls_Fatura
                        Ds.Tables(0).Rows(E_Say).Item("HRK_STOK_ADI"), _
                        Ds.Tables(0).Rows(E_Say).Item("HRK_MIKTAR"), _
                        Ds.Tables(0).Rows(E_Say).Item("HRK_BIRIM"), _
-                       nextVersion.TutarHesapla(CStr(Ds.Tables(0).Rows(E_Say).Item("HRK_STOK_KODU")), Class1.FORMATLAMATIPI.TutarFormat))
+                       nextVersion.FORMATLA(CStr(Ds.Tables(0).Rows(E_Say).Item("HRK_STOK_KODU")), Class1.FORMATLAMATIPI.TutarFormat))
                 Next
                 Ds = New DataSet
                 ' Ds is reused here only after the grid has been filled from it.
-                Ds = Sorgula("<sorgu-karisik-1>" & CStr(Fatura_Id) & "<sorgu-karisik-2>") 'Carinin Karisik olup olmadigina bakıyoruz
+                Ds = ElleFen.SorguDataSet("<sorgu-karisik-1>" & CStr(Fatura_Id) & "<sorgu-karisik-2>") 'Carinin Karisik olup olmadigina bakıyoruz
 
                 Kar_Tutar = 0
                 Net_Tutar = 0
@@ -38,8 +38,8 @@ Partial Public Class Cls_Fatura
                         Kar_Tutar = Kar_Tutar + CDec(Ds.Tables(0).Rows(Kar).Item("<kolon-tutar>"))
                     End If
                 Next
-                .LblKalanTutar.Text = CStr(nextVersion.TutarHesapla(CStr(CDec(Toplam) - Kar_Tutar), Class1.FORMATLAMATIPI.ToplamFormat))
-                .TxtKalanTutar.Text = CStr(nextVersion.TutarHesapla(CStr(CDec(Toplam) - Kar_Tutar), Class1.FORMATLAMATIPI.ToplamFormat))
+                .LblKalanTutar.Text = CStr(nextVersion.FORMATLA(CStr(CDec(Toplam) - Kar_Tutar), Class1.FORMATLAMATIPI.ToplamFormat))
+                .TxtKalanTutar.Text = CStr(nextVersion.FORMATLA(CStr(CDec(Toplam) - Kar_Tutar), Class1.FORMATLAMATIPI.ToplamFormat))
                 .KAR.ClearSelection()
                 If Secili_Kod > 0 Then
                     For Tus_Tut As Integer = 0 To .KAR.Rows.Count - 1
@@ -65,9 +65,9 @@ Partial Public Class Cls_Fatura
                        Ds.Tables(0).Rows(E_Say).Item("HRK_STOK_ADI"), _
                        Ds.Tables(0).Rows(E_Say).Item("HRK_MIKTAR"), _
                        Ds.Tables(0).Rows(E_Say).Item("HRK_BIRIM"), _
-                       nextVersion.TutarHesapla(CStr(Ds.Tables(0).Rows(E_Say).Item("HRK_STOK_KODU")), Class1.FORMATLAMATIPI.TutarFormat))
+                       nextVersion.FORMATLA(CStr(Ds.Tables(0).Rows(E_Say).Item("HRK_STOK_KODU")), Class1.FORMATLAMATIPI.TutarFormat))
                 Next
-                Kar_Ds = Sorgula("<sorgu-karisik-1>" & CStr(Fatura_Id) & "<sorgu-karisik-2>") 'Carinin Karisik olup olmadigina bakıyoruz
+                Kar_Ds = ElleFen.SorguDataSet("<sorgu-karisik-1>" & CStr(Fatura_Id) & "<sorgu-karisik-2>") 'Carinin Karisik olup olmadigina bakıyoruz
 
                 Kar_Tutar = 0
                 Net_Tutar = 0
@@ -76,9 +76,9 @@ Partial Public Class Cls_Fatura
                         Kar_Tutar = Kar_Tutar + CDec(Kar_Ds.Tables(0).Rows(Kar).Item("<kolon-tutar>"))
                     End If
                 Next
-                .TxtKalanTutar.Text = CStr(nextVersion.TutarHesapla(CStr(CDec(Toplam) - Kar_Tutar), Class1.FORMATLAMATIPI.ToplamFormat))
+                .TxtKalanTutar.Text = CStr(nextVersion.FORMATLA(CStr(CDec(Toplam) - Kar_Tutar), Class1.FORMATLAMATIPI.ToplamFormat))
                 ' The overall total is shown only on this form.
-                .TxtToplamTutar.Text = CStr(nextVersion.TutarHesapla(Toplam, Class1.FORMATLAMATIPI.ToplamFormat))
+                .TxtToplamTutar.Text = CStr(nextVersion.FORMATLA(Toplam, Class1.FORMATLAMATIPI.ToplamFormat))
                 .KAR.ClearSelection()
                 If Secili_Kod > 0 Then
                     For Tus_Tut As Integer = 0 To .KAR.Rows.Count - 1

@@ -29,7 +29,7 @@ Partial Public Class Cls_Fatura
         Dim Ds As DataSet = BosDataSet(SORGU)
         ' S19 returns one row per line item. Header fields are always read from Rows(0), so a
         ' FATURA_ID with no rows throws on that first access instead of showing an empty form.
-        Ds = SorguCalistir(S19(FATURA_ID))
+        Ds = SQL_ExecuteDataset(S19(FATURA_ID))
         ' Purchase delivery notes are turned away here, before any form state or the Fatura_Detay
         ' flag is changed.
         If UCase(GetDevDoubleAllDBCommon(CType(Ds.Tables(0).Rows(0)("FATURA_TIP"), Integer))) = FATURA_TURLERI.ALIS_IRSALIYE Then
@@ -174,7 +174,7 @@ Partial Public Class Cls_Fatura
 #Disable Warning BC42016 ' Örtük dönüştürme 'Long' türünden 'Integer' türüne.
         ' Transport and extra charges come from a separate query keyed by type and id. It must
         ' return at least one row, or Rows(0) throws.
-        DS3 = SorguCalistir(S20(CType(Ds.Tables(0).Rows(0)("FATURA_TIP"), Integer), FATURA_ID))
+        DS3 = SQL_ExecuteDataset(S20(CType(Ds.Tables(0).Rows(0)("FATURA_TIP"), Integer), FATURA_ID))
 
 #Enable Warning BC42016 ' Örtük dönüştürme 'Long' türünden 'Integer' türüne.
         ' The carrier value goes through GetTableNameTurkish before display, while the other
@@ -192,7 +192,7 @@ Partial Public Class Cls_Fatura
 
         '///ETSO FIS
 
-        DS3 = SorguCalistir(S21(CType(Ds.Tables(0).Rows(0)("FATURA_TIP"), Integer), FATURA_ID))
+        DS3 = SQL_ExecuteDataset(S21(CType(Ds.Tables(0).Rows(0)("FATURA_TIP"), Integer), FATURA_ID))
         ' The net total, subtotal and VAT come from the stored receipt totals (S21), not from
         ' summing the grid lines. A mismatch between the two is shown as is.
         OBJhucreParaYaz(TutarTOPLAM(form1), DS3.Tables(0).Rows(0)("NET_TOPLAM"))

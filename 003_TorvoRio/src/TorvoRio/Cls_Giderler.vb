@@ -28,7 +28,7 @@ Public Class Cls_Giderler
         Dim dt2 As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' CByte throws OverflowException when the value falls outside 0 to 255.
         ElleFen.PartitionType.cak = CByte(ElleFen.IconSet.SplitMenu(12656))
-        Dim GT As GIDERLER_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim GT As GIDERLER_HAREKET_EKLE = My.Forms.GIDERLER_HAREKET_EKLE
         Dim dt3 As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' Everything from here to the Select Case reads dt3 and runs for both payment types.
         dt3 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(65245))
@@ -91,7 +91,7 @@ Public Class Cls_Giderler
                 ' from dt2. This must stay after that call.
                 ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.PackageTable.SplitMenu(GT))
                 ElleFen.PartitionType.cal = CType(ElleFen.IconSet.SplitMenu(12784), ElleFen.PartitionType.TemplateConverter)
-                ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.ActivityTable.SplitMenu(My.Forms.GIDERLER_HAREKET_EKLE)
             ' Select Case takes the first Case that matches. This branch runs only when e is not
             ' KASADAN_ODEME and equals the converted value.
             Case CType(ElleFen.IconSet.SplitMenu(12696), ODEME_TIPI)
@@ -116,7 +116,7 @@ Public Class Cls_Giderler
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ViewLayout.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(clGenel, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(12860))), ElleFen.IconSet.SplitMenu(12864)), ElleFen.NodeService.SplitMenu(65991))), CType(ElleFen.IconSet.SplitMenu(12868), Class1.FORMATLAMATIPI))))
                 ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.PackageTable.SplitMenu(GT))
                 ElleFen.PartitionType.cal = CType(ElleFen.IconSet.SplitMenu(12872), ElleFen.PartitionType.TemplateConverter)
-                ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+                ElleFen.ActivityTable.SplitMenu(My.Forms.GIDERLER_HAREKET_EKLE)
         End Select
         GT = ElleFen.SolutionTreePartitionSettings.nextVersion
     End Sub
@@ -159,7 +159,7 @@ Public Class Cls_Giderler
         Dim dt3 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Dim dt4 As DataSet = ElleFen.SymbolScope.SplitMenu()
         ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(m, ElleFen.NodeService.SplitMenu(66475), ElleFen.NodeService.SplitMenu(66508))
-        Dim GT As GIDERLER_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim GT As GIDERLER_HAREKET_EKLE = My.Forms.GIDERLER_HAREKET_EKLE
         Select Case e
             Case ODEME_TIPI.KASADAN_ODEME
                 ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(66966), ElleFen.NodeService.SplitMenu(66610), CType(ElleFen.IconSet.SplitMenu(12940), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(12944), ElleFen.SelectionLoader.ViewSerializer), ElleFen.SelectionLoader.dpd, Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
@@ -226,7 +226,7 @@ Public Class Cls_Giderler
     ''' read from GT, so GT must already hold it.
     ''' </summary>
     Friend Sub ClearContext(e As ODEME_TIPI, m As Long)
-        Dim GT As GIDERLER_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim GT As GIDERLER_HAREKET_EKLE = My.Forms.GIDERLER_HAREKET_EKLE
         ' This local dpd is a DataSet loaded from m. It is separate from SelectionLoader.dpd,
         ' which this overload never sets. The last call in each branch reads three of its columns.
         Dim dpd As DataSet = ElleFen.SymbolScope.SplitMenu()
@@ -270,11 +270,11 @@ Public Class Cls_Giderler
             ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(68425), CType(ElleFen.IconSet.SplitMenu(13420), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
             Exit Sub
         End If
-        Dim GT As GIDER_GOSTER = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim GT As GIDER_GOSTER = My.Forms.GIDER_GOSTER
         ' Stores GIDER_ID in shared state before any control is filled. It stays set after the
         ' method returns.
         ElleFen.PartitionType.nextVersion = GIDER_ID
-        ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ImageLayout.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt), ElleFen.IconSet.SplitMenu(13424))), ElleFen.IconSet.SplitMenu(13428)), ElleFen.NodeService.SplitMenu(67407))))
+        ElleFen.TreeNodeDesigner.SplitMenu(GT.Text_Kodu, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt), ElleFen.IconSet.SplitMenu(13424))), ElleFen.IconSet.SplitMenu(13428)), ElleFen.NodeService.SplitMenu(67407))))
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.Solution.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt), ElleFen.IconSet.SplitMenu(13432))), ElleFen.IconSet.SplitMenu(13436)), ElleFen.NodeService.SplitMenu(65367))))
         ' CType to CheckState does not check the range, so a stored value outside 0 to 2 reaches
         ' the control unchanged.
@@ -311,10 +311,10 @@ Public Class Cls_Giderler
         ' Each of these four controls is first set from its own current value. The Select Case
         ' below then fills only the one that matches LineInfo(GT). The Else branches repeat this
         ' same call, so a control that is not filled from dt2 keeps this value.
-        ElleFen.DialogEditor.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT)))
-        ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT)))
-        ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT)))
-        ElleFen.DialogEditor.SplitMenu(ElleFen.NodeTree.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.NodeTree.SplitMenu(GT)))
+        ElleFen.DialogEditor.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT), ElleFen.BitmapCollection.SplitMenu(GT).Value)
+        ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT), ElleFen.DatabaseTree.SplitMenu(GT).Value)
+        ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT), ElleFen.DatabaseToken.SplitMenu(GT).Value)
+        ElleFen.DialogEditor.SplitMenu(ElleFen.NodeTree.SplitMenu(GT), ElleFen.NodeTree.SplitMenu(GT).Value)
         ' wl and wk take the same dt columns that ImageLayout(GT) and Solution(GT) were filled
         ' from at the start, so they hold the values read then.
         GT.wl = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt), ElleFen.IconSet.SplitMenu(13544))), ElleFen.IconSet.SplitMenu(13548)), ElleFen.NodeService.SplitMenu(67407)))
@@ -332,7 +332,7 @@ Public Class Cls_Giderler
                 If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13572)))) = ElleFen.IconSet.SplitMenu(13576) Then
                     ElleFen.DialogEditor.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT), ElleFen.TextFileSet.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.NodeService.SplitMenu(1259), ElleFen.ContextStack.SplitMenu(ElleFen.TextFileSet.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13580))), ElleFen.IconSet.SplitMenu(13584)), ElleFen.NodeService.SplitMenu(68784)))), CType(ElleFen.IconSet.SplitMenu(13588), DateFormat)))))
                 Else
-                    ElleFen.DialogEditor.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT)))
+                    ElleFen.DialogEditor.SplitMenu(ElleFen.BitmapCollection.SplitMenu(GT), ElleFen.BitmapCollection.SplitMenu(GT).Value)
                 End If
             ' Cases 1 to 3 also fill extra controls, either from dt2 or from a fixed NodeService
             ' text when the check fails. Case 0 has no such control.
@@ -342,7 +342,7 @@ Public Class Cls_Giderler
                     ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT), ElleFen.TextFileSet.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.NodeService.SplitMenu(1259), ElleFen.ContextStack.SplitMenu(ElleFen.TextFileSet.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13600))), ElleFen.IconSet.SplitMenu(13604)), ElleFen.NodeService.SplitMenu(68784)))), CType(ElleFen.IconSet.SplitMenu(13608), DateFormat)))))
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ResourceEventArgs.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13612))), ElleFen.IconSet.SplitMenu(13616)), ElleFen.NodeService.SplitMenu(68805))))
                 Else
-                    ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT)))
+                    ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseTree.SplitMenu(GT), ElleFen.DatabaseTree.SplitMenu(GT).Value)
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ResourceEventArgs.SplitMenu(GT), ElleFen.NodeService.SplitMenu(68824))
                 End If
             Case 2
@@ -351,7 +351,7 @@ Public Class Cls_Giderler
                     ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT), ElleFen.TextFileSet.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(ElleFen.BitmapEditor.SplitMenu())), ElleFen.NodeService.SplitMenu(1259), ElleFen.ContextStack.SplitMenu(ElleFen.TextFileSet.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13628))), ElleFen.IconSet.SplitMenu(13632)), ElleFen.NodeService.SplitMenu(68784)))), CType(ElleFen.IconSet.SplitMenu(13636), DateFormat)))))
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.IconCollection.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13640))), ElleFen.IconSet.SplitMenu(13644)), ElleFen.NodeService.SplitMenu(68805))))
                 Else
-                    ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT)))
+                    ElleFen.DialogEditor.SplitMenu(ElleFen.DatabaseToken.SplitMenu(GT), ElleFen.DatabaseToken.SplitMenu(GT).Value)
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.IconCollection.SplitMenu(GT), ElleFen.NodeService.SplitMenu(68824))
                 End If
             Case 3
@@ -361,7 +361,7 @@ Public Class Cls_Giderler
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AssistantFactory.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13668))), ElleFen.IconSet.SplitMenu(13672)), ElleFen.NodeService.SplitMenu(68805))))
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.DeviceLayout.SplitMenu(GT), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dt2), ElleFen.IconSet.SplitMenu(13676))), ElleFen.IconSet.SplitMenu(13680)), ElleFen.NodeService.SplitMenu(68827))))
                 Else
-                    ElleFen.DialogEditor.SplitMenu(ElleFen.NodeTree.SplitMenu(GT), ElleFen.Directory.SplitMenu(ElleFen.NodeTree.SplitMenu(GT)))
+                    ElleFen.DialogEditor.SplitMenu(ElleFen.NodeTree.SplitMenu(GT), ElleFen.NodeTree.SplitMenu(GT).Value)
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AssistantFactory.SplitMenu(GT), ElleFen.NodeService.SplitMenu(68824))
                     ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.DeviceLayout.SplitMenu(GT), ElleFen.NodeService.SplitMenu(68824))
                 End If
@@ -422,7 +422,7 @@ Public Class Cls_Giderler
 
         ' When FORMUAC is False the form is still filled, but the ActivityTable call is skipped.
         If FORMUAC = True Then
-            ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            ElleFen.ActivityTable.SplitMenu(My.Forms.GIDER_GOSTER)
         End If
         GT = ElleFen.ConditionAttributePartitionSettings.nextVersion
     End Sub

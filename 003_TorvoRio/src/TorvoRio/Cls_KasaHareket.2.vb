@@ -13,7 +13,7 @@ Partial Public Class Cls_KasaHareket
     ''' dates from f.
     ''' </summary>
     Friend Sub ResolveMenu()
-        Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim f As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
         ' The log call runs before any row is loaded. Its record argument is a fixed value here,
         ' while SplitMenu(H_ID) passes an id looked up from H_ID.
         ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(202952), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86796), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86800), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86804)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
@@ -22,7 +22,7 @@ Partial Public Class Cls_KasaHareket
         ElleFen.DockingPaneList.SplitMenu(ElleFen.SelectionLoader.doi, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(26465), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86808) <> 0)
         Dim SqlKasa As Class_SQL_Kasa = ElleFen.SelectionLoader.doi
         Dim Ds2 As DataSet
-        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         ' Str1 is taken from the Form(f) date before the next line overwrites Tarih. Swapping the
         ' two lines would put the PageDictionary(f) date into both parts of the combined value.
         Dim Str1 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
@@ -40,7 +40,7 @@ Partial Public Class Cls_KasaHareket
         ElleFen.Registry.SplitMenu(ElleFen.SelectionLoader.dok, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.EmulatorContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(4257), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86836) <> 0)
         ' Read dok only after the Registry call on the line above, which is what fills it.
         Dim SqlBanka As Class_SQL_Banka = ElleFen.SelectionLoader.dok
-        Tarih = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Tarih = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         Dim Str3 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
         Dim Str4 As String = ElleFen.NodeService.SplitMenu(1259)
         Tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(f))
@@ -57,7 +57,7 @@ Partial Public Class Cls_KasaHareket
     ''' the two together.
     ''' </summary>
     Friend Sub SplitMemory()
-        Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim f As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
         ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(251351), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86864), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86868), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86872)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim Ds1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Ds1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(59482), ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(2067))))
@@ -66,7 +66,7 @@ Partial Public Class Cls_KasaHareket
         ElleFen.MenuSettings.SplitMenu(ElleFen.SelectionLoader.doi, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(26465), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86876) <> 0)
         Dim SqlKasa As Class_SQL_Kasa = ElleFen.SelectionLoader.doi
         Dim Ds2 As DataSet
-        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         Dim Str1 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
         Dim Str2 As String = ElleFen.NodeService.SplitMenu(1259)
         Tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(f))
@@ -81,7 +81,7 @@ Partial Public Class Cls_KasaHareket
         ' Capture SqlKasa2 only after the DockingPaneList load above has run for the PaneLayout(f)
         ' register.
         Dim SqlKasa2 As Class_SQL_Kasa = ElleFen.SelectionLoader.doi
-        Tarih = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Tarih = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         Dim Str3 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
         Dim Str4 As String = ElleFen.NodeService.SplitMenu(1259)
         Tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(f))
@@ -97,14 +97,14 @@ Partial Public Class Cls_KasaHareket
     ''' MenuSettings and written with DeploymentInfo.
     ''' </summary>
     Friend Sub DisposeOptions()
-        Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim f As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
         ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(251398), ElleFen.NodeService.SplitMenu(251198), CType(ElleFen.IconSet.SplitMenu(86932), Class_KayitGoster.ISLEM_BILGI_ID), CType(ElleFen.IconSet.SplitMenu(86936), ElleFen.SelectionLoader.ViewSerializer), CLng(ElleFen.IconSet.SplitMenu(86940)), Nothing, ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim Ds1 As DataSet = ElleFen.SymbolScope.SplitMenu()
         Ds1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(59482), ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(2067))))
         ElleFen.DockingPaneList.SplitMenu(ElleFen.SelectionLoader.doi, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.ActionContext.SplitMenu(f))), ElleFen.NodeService.SplitMenu(26465), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86944) <> 0)
         Dim SqlKasa As Class_SQL_Kasa = ElleFen.SelectionLoader.doi
         Dim Ds2 As DataSet
-        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         Dim Str1 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
         Dim Str2 As String = ElleFen.NodeService.SplitMenu(1259)
         Tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(f))
@@ -116,7 +116,7 @@ Partial Public Class Cls_KasaHareket
         ' This reloads SelectionLoader.doi, so the write above must already have used SqlKasa.
         ElleFen.MenuSettings.SplitMenu(ElleFen.SelectionLoader.doi, ElleFen.NetworkQueue.SplitMenu(ElleFen.MenuSite.SplitMenu(ElleFen.PaneLayout.SplitMenu(f))), ElleFen.NodeService.SplitMenu(26465), ElleFen.RegistryQueue.SplitMenu(nextVersion, ElleFen.AssemblyInfo.SplitMenu(ElleFen.ActivatorList.SplitMenu(f))), ElleFen.IconSet.SplitMenu(86972) <> 0)
         Dim SqlKasa2 As Class_SQL_Kasa = ElleFen.SelectionLoader.doi
-        Tarih = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Tarih = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         Dim Str3 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
         Dim Str4 As String = ElleFen.NodeService.SplitMenu(1259)
         Tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(f))
@@ -130,7 +130,7 @@ Partial Public Class Cls_KasaHareket
     ''' the form.
     ''' </summary>
     Friend Sub SplitMenu(H_ID As Long)
-        Dim f As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim f As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
         ' Set dpd before the log call on the next line, which passes it as the record argument. A
         ' stale dpd from an earlier call would tie the log entry to the wrong record.
         ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(H_ID, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
@@ -156,7 +156,7 @@ Partial Public Class Cls_KasaHareket
         ' Here Str1 is the field name for KayitId, and the date string moves to Str2. Keep this
         ' numbering in mind when editing the PageProvider call.
         Dim Str1 As String = ElleFen.NodeService.SplitMenu(61268)
-        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(f))
+        Dim Tarih As DateTime = ElleFen.PageStack.SplitMenu(f.DT_TARIH)
         Dim Str2 As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(Tarih))
         Dim Str3 As String = ElleFen.NodeService.SplitMenu(1259)
         ' The same ordering rule applies: build Str2 from the Form(f) date before Tarih takes the

@@ -9,7 +9,7 @@ Partial Public Class Cls_KasaHareket
     Friend Sub ShowDialog(e As Long, m As Long)
         ' Every edited value below is read from this one form instance. It stays in use until the
         ' last step, where the variable is reassigned.
-        Dim frm As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
         ' The log context is built from e, not m, so the log entry is tied to the cash record. It
         ' must be set before the next call, which takes dpd as an argument.
         ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
@@ -38,7 +38,7 @@ Partial Public Class Cls_KasaHareket
         Dim kasaAlan As String = ElleFen.NodeService.SplitMenu(61268)
         Dim dsBankaDetay As DataSet
         ' The first form date is only used to build tarihMetni.
-        Dim tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(frm))
+        Dim tarih As DateTime = ElleFen.PageStack.SplitMenu(frm.DT_TARIH)
         Dim tarihMetni As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(tarih))
         Dim ekMetin As String = ElleFen.NodeService.SplitMenu(1259)
         ' tarih is overwritten only after tarihMetni has been built. Moving this line up would
@@ -59,7 +59,7 @@ Partial Public Class Cls_KasaHareket
         Dim bankaAlan As String = ElleFen.NodeService.SplitMenu(61559)
         ' The first date is read again from the form because tarih was overwritten for the cash
         ' side. Reusing tarih here would build the bank text from the second date.
-        tarih = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(frm))
+        tarih = ElleFen.PageStack.SplitMenu(frm.DT_TARIH)
         Dim bankaTarihMetni As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(tarih))
         Dim bankaEkMetin As String = ElleFen.NodeService.SplitMenu(1259)
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(frm))
@@ -76,7 +76,7 @@ Partial Public Class Cls_KasaHareket
     ''' method do not carry over to the other.
     ''' </summary>
     Friend Sub ExtractCommand(e As Long, m As Long)
-        Dim frm As KASA_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
         ' The log context is keyed by e, the same way as in ShowDialog, before the log call that
         ' takes dpd.
         ElleFen.SelectionLoader.dpd = ElleFen.SelectionLoader.SonNumaraGetir(e, ElleFen.NodeService.SplitMenu(61268), ElleFen.NodeService.SplitMenu(167474))
@@ -98,7 +98,7 @@ Partial Public Class Cls_KasaHareket
         Dim kasaDeger As Long = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsKasa), ElleFen.IconSet.SplitMenu(87540))), ElleFen.IconSet.SplitMenu(87544)), ElleFen.NodeService.SplitMenu(61268)))
         Dim kasaAlan As String = ElleFen.NodeService.SplitMenu(61268)
         Dim dsBankaDetay As DataSet
-        Dim tarih As DateTime = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(frm))
+        Dim tarih As DateTime = ElleFen.PageStack.SplitMenu(frm.DT_TARIH)
         Dim tarihMetni As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(tarih))
         Dim ekMetin As String = ElleFen.NodeService.SplitMenu(1259)
         ' tarihMetni is already built from the first date, so overwriting tarih here is safe.
@@ -113,7 +113,7 @@ Partial Public Class Cls_KasaHareket
         Dim bankaDeger As Long = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsBanka), ElleFen.IconSet.SplitMenu(87576))), ElleFen.IconSet.SplitMenu(87580)), ElleFen.NodeService.SplitMenu(61559)))
         Dim bankaAlan As String = ElleFen.NodeService.SplitMenu(61559)
         ' The first form date is read again because tarih now holds the second date.
-        tarih = ElleFen.PageStack.SplitMenu(ElleFen.Form.SplitMenu(frm))
+        tarih = ElleFen.PageStack.SplitMenu(frm.DT_TARIH)
         Dim bankaTarihMetni As String = ElleFen.DriveEditor.SplitMenu(ElleFen.FileManager.SplitMenu(tarih))
         Dim bankaEkMetin As String = ElleFen.NodeService.SplitMenu(1259)
         tarih = ElleFen.PageStack.SplitMenu(ElleFen.PageDictionary.SplitMenu(frm))

@@ -15,16 +15,16 @@ Partial Public Class Cls_KasaHareket
         dsTur = BuilderSettings.SplitMenu(NodeService.SplitMenu(252444))
         ' The four calls on the PackageList list run in this order. The data source comes first,
         ' then the two NodeService-named members, then ProjectTypePartitionSettings.nextVersion.
-        ConnectionSet.SplitMenu(PackageList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTur), IconSet.SplitMenu(88184)))
-        DomainSettings.SplitMenu(PackageList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(8743))
-        PackageStack.SplitMenu(PackageList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(8725))
-        ClientEventArgs.SplitMenu(PackageList.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), ProjectTypePartitionSettings.nextVersion)
+        ConnectionSet.SplitMenu(PackageList.SplitMenu(My.Forms.KASA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTur), IconSet.SplitMenu(88184)))
+        DomainSettings.SplitMenu(PackageList.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(8743))
+        PackageStack.SplitMenu(PackageList.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(8725))
+        ClientEventArgs.SplitMenu(PackageList.SplitMenu(My.Forms.KASA_HAREKET_EKLE), ProjectTypePartitionSettings.nextVersion)
 
         Dim dsTip As DataSet = SymbolScope.SplitMenu()
         dsTip = BuilderSettings.SplitMenu(NodeService.SplitMenu(252168))
-        ConnectionSet.SplitMenu(ActionContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTip), IconSet.SplitMenu(88188)))
-        DomainSettings.SplitMenu(ActionContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(52233))
-        PackageStack.SplitMenu(ActionContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(26465))
+        ConnectionSet.SplitMenu(ActionContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTip), IconSet.SplitMenu(88188)))
+        DomainSettings.SplitMenu(ActionContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(52233))
+        PackageStack.SplitMenu(ActionContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(26465))
 
         Dim dsDevir As DataSet = SymbolScope.SplitMenu()
         ' Every form field below reads from dsDevir, except the PackageList field, which reads
@@ -33,12 +33,12 @@ Partial Public Class Cls_KasaHareket
         Dim dsHesap As DataSet = SymbolScope.SplitMenu()
         dsHesap = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(205805), DeviceResolver.SplitMenu(m)))
 
-        ' frm comes from the same ComponentDictionary.SplitMenu.SplitMenu expression that the
+        ' frm is the same window that the
         ' lists above were filled through.
-        Dim frm As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        ' ElleFen.Form and PageDictionary take dsDevir values through the same ServerInfo
+        Dim frm As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
+        ' DT_TARIH and PageDictionary take dsDevir values through the same ServerInfo
         ' conversion and the same NodeService name. They differ only in the IconSet arguments.
-        DialogEditor.SplitMenu(ElleFen.Form.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88192))), IconSet.SplitMenu(88196)), NodeService.SplitMenu(85993))))
+        DialogEditor.SplitMenu(frm.DT_TARIH, ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88192))), IconSet.SplitMenu(88196)), NodeService.SplitMenu(85993))))
         DialogEditor.SplitMenu(PageDictionary.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88200))), IconSet.SplitMenu(88204)), NodeService.SplitMenu(85993))))
         TreeNodeDesigner.SplitMenu(XmlFileSettings.SplitMenu(frm), Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88208))), IconSet.SplitMenu(88212)), NodeService.SplitMenu(86120))))
         TreeNodeDesigner.SplitMenu(StubScope.SplitMenu(frm), Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88216))), IconSet.SplitMenu(88220)), NodeService.SplitMenu(86030))))
@@ -53,7 +53,7 @@ Partial Public Class Cls_KasaHareket
         ' Read after the StubScope field of frm is filled above and before the dialog opens. The
         ' order of these two steps must be kept.
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(StubScope.SplitMenu(frm))
-        Dim result As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As DialogResult = ActivityTable.SplitMenu(My.Forms.KASA_HAREKET_EKLE)
 
         frm = LineTablePartitionSettings.nextVersion
     End Sub
@@ -124,24 +124,24 @@ Partial Public Class Cls_KasaHareket
         ' The EmulatorContext list takes its data source first, then the two NodeService-named
         ' members, then ProjectTypePartitionSettings.nextVersion, the same order as the other
         ' list.
-        ConnectionSet.SplitMenu(EmulatorContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTur), IconSet.SplitMenu(88364)))
-        DomainSettings.SplitMenu(EmulatorContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4328))
-        PackageStack.SplitMenu(EmulatorContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(4257))
-        ClientEventArgs.SplitMenu(EmulatorContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), ProjectTypePartitionSettings.nextVersion)
+        ConnectionSet.SplitMenu(EmulatorContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTur), IconSet.SplitMenu(88364)))
+        DomainSettings.SplitMenu(EmulatorContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(4328))
+        PackageStack.SplitMenu(EmulatorContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(4257))
+        ClientEventArgs.SplitMenu(EmulatorContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), ProjectTypePartitionSettings.nextVersion)
 
         Dim dsTip As DataSet = SymbolScope.SplitMenu()
         dsTip = BuilderSettings.SplitMenu(NodeService.SplitMenu(252168))
-        ConnectionSet.SplitMenu(ActionContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTip), IconSet.SplitMenu(88368)))
-        DomainSettings.SplitMenu(ActionContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(52233))
-        PackageStack.SplitMenu(ActionContext.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu), NodeService.SplitMenu(26465))
+        ConnectionSet.SplitMenu(ActionContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsTip), IconSet.SplitMenu(88368)))
+        DomainSettings.SplitMenu(ActionContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(52233))
+        PackageStack.SplitMenu(ActionContext.SplitMenu(My.Forms.KASA_HAREKET_EKLE), NodeService.SplitMenu(26465))
 
         Dim dsDevir As DataSet = SymbolScope.SplitMenu()
         dsDevir = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(252345), DeviceResolver.SplitMenu(e)))
         Dim dsKullanici As DataSet = SymbolScope.SplitMenu()
         dsKullanici = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(67515), DeviceResolver.SplitMenu(m)))
 
-        Dim frm As KASA_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
-        DialogEditor.SplitMenu(ElleFen.Form.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88372))), IconSet.SplitMenu(88376)), NodeService.SplitMenu(85993))))
+        Dim frm As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
+        DialogEditor.SplitMenu(frm.DT_TARIH, ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88372))), IconSet.SplitMenu(88376)), NodeService.SplitMenu(85993))))
         DialogEditor.SplitMenu(PageDictionary.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88380))), IconSet.SplitMenu(88384)), NodeService.SplitMenu(85993))))
         TreeNodeDesigner.SplitMenu(XmlFileSettings.SplitMenu(frm), Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88388))), IconSet.SplitMenu(88392)), NodeService.SplitMenu(86120))))
         TreeNodeDesigner.SplitMenu(StubScope.SplitMenu(frm), Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88396))), IconSet.SplitMenu(88400)), NodeService.SplitMenu(86030))))
@@ -156,7 +156,7 @@ Partial Public Class Cls_KasaHareket
         ' Taken after the StubScope field is filled and before the dialog is shown, as in
         ' AddDeployment.
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(StubScope.SplitMenu(frm))
-        Dim result As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As DialogResult = ActivityTable.SplitMenu(My.Forms.KASA_HAREKET_EKLE)
 
         frm = LineTablePartitionSettings.nextVersion
     End Sub

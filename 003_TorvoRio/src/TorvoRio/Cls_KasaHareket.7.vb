@@ -12,7 +12,7 @@ Partial Public Class Cls_KasaHareket
         Dim count As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' e sits between two fixed query parts, so the lookup is keyed by this single id.
         count = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(252769), ElleFen.DeviceResolver.SplitMenu(e), ElleFen.NodeService.SplitMenu(2067)))
-        Dim splitMenu As KASA_KARTI_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim splitMenu As KASA_KARTI_EKLE = My.Forms.KASA_KARTI_EKLE
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.DirectorySerializer.SplitMenu(splitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88824))), ElleFen.IconSet.SplitMenu(88828)), ElleFen.NodeService.SplitMenu(52214))))
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MemoryDictionary.SplitMenu(splitMenu), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88832))), ElleFen.IconSet.SplitMenu(88836)), ElleFen.NodeService.SplitMenu(52233))))
         ' Only one of the two controls is switched here, chosen by whether one stored field equals
@@ -22,15 +22,15 @@ Partial Public Class Cls_KasaHareket
         Else
             ElleFen.ActivityDesigner.SplitMenu(ElleFen.ComponentLoader.SplitMenu(splitMenu), ElleFen.IconSet.SplitMenu(88856) <> 0)
         End If
-        ' aov and aow are read with the same column keys as the two controls filled above.
-        splitMenu.aov = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88860))), ElleFen.IconSet.SplitMenu(88864)), ElleFen.NodeService.SplitMenu(52214)))
-        splitMenu.aow = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88868))), ElleFen.IconSet.SplitMenu(88872)), ElleFen.NodeService.SplitMenu(52233)))
+        ' ilk_Kodu and ilk_KasaAdi are read with the same column keys as the two controls filled above.
+        splitMenu.ilk_Kodu = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88860))), ElleFen.IconSet.SplitMenu(88864)), ElleFen.NodeService.SplitMenu(52214)))
+        splitMenu.ilk_KasaAdi = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88868))), ElleFen.IconSet.SplitMenu(88872)), ElleFen.NodeService.SplitMenu(52233)))
         ' These go to shared state on ToolboxProvider rather than to the form, so they stay set
         ' after this method returns.
         ElleFen.ToolboxProvider.firstCaption = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88876))), ElleFen.IconSet.SplitMenu(88880)), ElleFen.NodeService.SplitMenu(26465)))
         ElleFen.ToolboxProvider.cat = CShort(ElleFen.IconSet.SplitMenu(88884))
         splitMenu = ElleFen.EmulatorSettingsPartitionSettings.nextVersion
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.KASA_KARTI_EKLE)
     End Sub
 
     ''' <summary>

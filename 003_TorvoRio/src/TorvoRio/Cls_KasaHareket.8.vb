@@ -15,7 +15,7 @@ Partial Public Class Cls_KasaHareket
         ' it to the Long id throws.
         If ServerTipi = "SQL" Then
             Dim stk_kayit_arama As New DataSet
-            stk_kayit_arama = ModMetod.DataSetCalistir("SELECT max(KASA_HAREKET_ID) as ID FROM KASA_HAREKETLERI")
+            stk_kayit_arama = ElleFen.Baglanti.SorguDataSet("SELECT max(KASA_HAREKET_ID) as ID FROM KASA_HAREKETLERI")
             KASAHAREKET_ID = stk_kayit_arama.Tables(0).Rows(0)("ID")
         ElseIf ServerTipi = "FIREBIRD" Then
             ' Firebird, and any other ServerTipi value, keeps the id passed in by the caller.
@@ -24,7 +24,7 @@ Partial Public Class Cls_KasaHareket
         Kasalar_DS = New DataSet
         ' Every case below reads Rows(0) only, so an id with no matching row throws before
         ' anything prints. When several rows match, only the first row is printed.
-        Kasalar_DS = DataSetCalistir("SELECT * FROM KASA_HAREKETLERI WHERE KASA_HAREKET_ID='" & KASAHAREKET_ID & "' ")
+        Kasalar_DS = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KASA_HAREKETLERI WHERE KASA_HAREKET_ID='" & KASAHAREKET_ID & "' ")
 
         ' A Kasa_Hareket_Tipi value without a Case here builds and prints nothing, and the method
         ' returns normally.
@@ -52,8 +52,8 @@ Partial Public Class Cls_KasaHareket
                 ' Customer collections, customer payments and both bank movements send
                 ' CariFisKodlari with the customer-account receipt printer option. Only general
                 ' income and expense use KasaFisKodlari with the cash-account option.
-                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZICI, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_KOPYASAYISI, , , , , _
-                    MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZDIRMA_TERCIH, , , ,
+                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, ElleFen.SelectionLoader.dog.MAKBUZ_YAZICI, ElleFen.SelectionLoader.dog.MAKBUZ_KOPYASAYISI, , , , , _
+                    ElleFen.SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, , , ,
                     , False, enumAdditionalOptions.CariHesapMakbuzYazıcı)
             Case Kasa_Hareket_Tipi.Cari_Nakit_Odeme
                 Dim NakitKod As New List(Of String)
@@ -68,8 +68,8 @@ Partial Public Class Cls_KasaHareket
                 End If
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK("KasaAdi", Kasalar_DS.Tables(0).Rows(0)("KASA_ADI")))
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK_TARIH("BugununTarihi", Date.Now, Kod_Tipi.Makbuz_Kod))
-                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZICI, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_KOPYASAYISI, , , , , _
-                    MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZDIRMA_TERCIH, , , ,
+                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, ElleFen.SelectionLoader.dog.MAKBUZ_YAZICI, ElleFen.SelectionLoader.dog.MAKBUZ_KOPYASAYISI, , , , , _
+                    ElleFen.SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, , , ,
                     , False, enumAdditionalOptions.CariHesapMakbuzYazıcı)
             Case Kasa_Hareket_Tipi.Genel_Gelir
                 Dim NakitKod As New List(Of String)
@@ -86,8 +86,8 @@ Partial Public Class Cls_KasaHareket
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK_TARIH("BugununTarihi", Date.Now, Kod_Tipi.Makbuz_Kod))
                 ' General income and expense use the cash-account code set and printer option; the
                 ' field list is otherwise identical to the customer cases.
-                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.KasaFisKodlari, NakitKod, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZICI, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_KOPYASAYISI, , , , , _
-                    MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZDIRMA_TERCIH, , , ,
+                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.KasaFisKodlari, NakitKod, ElleFen.SelectionLoader.dog.MAKBUZ_YAZICI, ElleFen.SelectionLoader.dog.MAKBUZ_KOPYASAYISI, , , , , _
+                    ElleFen.SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, , , ,
                     , False, enumAdditionalOptions.KasaHesabıMakbuzYazıcı)
             Case Kasa_Hareket_Tipi.Genel_Gider
                 Dim NakitKod As New List(Of String)
@@ -102,8 +102,8 @@ Partial Public Class Cls_KasaHareket
                 End If
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK("KasaAdi", Kasalar_DS.Tables(0).Rows(0)("KASA_ADI")))
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK_TARIH("BugununTarihi", Date.Now, Kod_Tipi.Makbuz_Kod))
-                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.KasaFisKodlari, NakitKod, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZICI, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_KOPYASAYISI, , , , , _
-                    MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZDIRMA_TERCIH, , , ,
+                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.KasaFisKodlari, NakitKod, ElleFen.SelectionLoader.dog.MAKBUZ_YAZICI, ElleFen.SelectionLoader.dog.MAKBUZ_KOPYASAYISI, , , , , _
+                    ElleFen.SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, , , ,
                     , False, enumAdditionalOptions.KasaHesabıMakbuzYazıcı)
             Case Kasa_Hareket_Tipi.Bankaya_Yatirilan
                 Dim NakitKod As New List(Of String)
@@ -120,8 +120,8 @@ Partial Public Class Cls_KasaHareket
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK_TARIH("BugununTarihi", Date.Now, Kod_Tipi.Makbuz_Kod))
                 ' Bank deposits and withdrawals reuse the customer-account code set and printer
                 ' option, not the cash-account ones used by general income and expense.
-                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZICI, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_KOPYASAYISI, , , , , _
-                    MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZDIRMA_TERCIH, , , ,
+                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, ElleFen.SelectionLoader.dog.MAKBUZ_YAZICI, ElleFen.SelectionLoader.dog.MAKBUZ_KOPYASAYISI, , , , , _
+                    ElleFen.SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, , , ,
                     , False, enumAdditionalOptions.CariHesapMakbuzYazıcı)
             Case Kasa_Hareket_Tipi.Bankadan_Cekilen
                 Dim NakitKod As New List(Of String)
@@ -136,8 +136,8 @@ Partial Public Class Cls_KasaHareket
                 End If
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK("KasaAdi", Kasalar_DS.Tables(0).Rows(0)("KASA_ADI")))
                 NakitKod.Add(MAKBUZ_YAZDIR_KOD_OZELLIK_TARIH("BugununTarihi", Date.Now, Kod_Tipi.Makbuz_Kod))
-                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZICI, MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_KOPYASAYISI, , , , , _
-                    MAKBUZ_YAZDIRMA_DEGERLERI.MAKBUZ_YAZDIRMA_TERCIH, , , ,
+                MAKBUZ_KOD_GONDER(Nothing, Nothing, MAKBUZYAZDIR.CariFisKodlari, NakitKod, ElleFen.SelectionLoader.dog.MAKBUZ_YAZICI, ElleFen.SelectionLoader.dog.MAKBUZ_KOPYASAYISI, , , , , _
+                    ElleFen.SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, , , ,
                     , False, enumAdditionalOptions.CariHesapMakbuzYazıcı)
         End Select
     End Sub

@@ -16,37 +16,37 @@ Namespace TorvoRio
                 Dim DT_RESIM, DT_ALT, DT_ESITLER As DataSet
 
                 ' The year shown here is also the filter value for the yearly statistics query.
-                .lbl_Yil.Text = CStr(Now.Year)
+                .Label_Yil.Text = CStr(Now.Year)
 
-                .cmb_Grup.Items.Clear()
-                .cmb_AltGrup.Items.Clear()
-                .cmb_AraGrup.Items.Clear()
+                .Combo_Grup.Items.Clear()
+                .Combo_AltGrup.Items.Clear()
+                .Combo_Ara_Grup.Items.Clear()
                 ' The blank first entry makes SelectedIndex = 0 mean "no group" for a null column.
-                .cmb_Grup.Items.Add("")
+                .Combo_Grup.Items.Add("")
                 DT_GRUP = New DataSet
-                DT_GRUP = VeriSetiGetir("SELECT GRUP_ADI FROM STOK_GRUPLARI ORDER BY GRUP_ADI")
+                DT_GRUP = ElleFen.SorguDataSet("SELECT GRUP_ADI FROM STOK_GRUPLARI ORDER BY GRUP_ADI")
                 If DT_GRUP.Tables(0).Rows.Count > 0 Then
-                    FR.ComboDoldur(.cmb_Grup, DT_GRUP, "GRUP_ADI", False, False)
+                    FR.COMBO_DOLDUR(.Combo_Grup, DT_GRUP, "GRUP_ADI", False, False)
                     ' At this point the sub-group combo receives the main group names. The block
                     ' after the middle-group lookup either replaces this list or clears it.
-                    FR.ComboDoldur(.cmb_AltGrup, DT_GRUP, "GRUP_ADI", False, False)
+                    FR.COMBO_DOLDUR(.Combo_AltGrup, DT_GRUP, "GRUP_ADI", False, False)
                 End If
 
-                .cmb_Birim1.Items.Clear()
-                .cmb_Birim2.Items.Clear()
-                .cmb_Birim1.Items.Add("")
-                .cmb_Birim2.Items.Add("")
+                .Combo_Birim.Items.Clear()
+                .Combo_AltBirim.Items.Clear()
+                .Combo_Birim.Items.Add("")
+                .Combo_AltBirim.Items.Add("")
                 DT_BIRIM = New DataSet
-                DT_BIRIM = VeriSetiGetir("SELECT BIRIM_ADI FROM STOK_BIRIMLERI ORDER BY BIRIM_ADI")
+                DT_BIRIM = ElleFen.SorguDataSet("SELECT BIRIM_ADI FROM STOK_BIRIMLERI ORDER BY BIRIM_ADI")
                 If DT_BIRIM.Tables(0).Rows.Count > 0 Then
-                    FR.ComboDoldur(.cmb_Birim1, DT_BIRIM, "BIRIM_ADI", False, False)
-                    FR.ComboDoldur(.cmb_Birim2, DT_BIRIM, "BIRIM_ADI", False, False)
+                    FR.COMBO_DOLDUR(.Combo_Birim, DT_BIRIM, "BIRIM_ADI", False, False)
+                    FR.COMBO_DOLDUR(.Combo_AltBirim, DT_BIRIM, "BIRIM_ADI", False, False)
                 End If
 
                 DT_DEPO = New DataSet
-                DT_DEPO = VeriSetiGetir("SELECT DEPO_ADI FROM DEPOLAR ORDER BY DEPO_ADI")
+                DT_DEPO = ElleFen.SorguDataSet("SELECT DEPO_ADI FROM DEPOLAR ORDER BY DEPO_ADI")
                 If DT_DEPO.Tables(0).Rows.Count > 0 Then
-                    FR.ComboDoldur(.cmb_Depo, DT_DEPO, "DEPO_ADI", False, False)
+                    FR.COMBO_DOLDUR(.cmb_Depo, DT_DEPO, "DEPO_ADI", False, False)
                 End If
 
                 ' SECILI_STOK_ID must be set before the statistics query, which builds its filter
@@ -55,11 +55,11 @@ Namespace TorvoRio
                 DT_STOK = New DataSet
                 ' Every field below is read from Rows(0) with no row check, so STOK_ID must match
                 ' an existing STOKLAR row.
-                DT_STOK = VeriSetiGetir("SELECT * FROM STOKLAR WHERE STOK_ID='" & STOK_ID & "'")
+                DT_STOK = ElleFen.SorguDataSet("SELECT * FROM STOKLAR WHERE STOK_ID='" & STOK_ID & "'")
 
-                .txt_StokKodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
-                .txt_StokAdi.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
-                .txt_Barkod.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
+                .Text_Kodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
+                .Text_StokAdi.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
+                .Text_Barkodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
                 .cmb_Depo.Text = CStr(DT_STOK.Tables(0).Rows(0)("DEPO"))
 
                 ' The group names are kept in locals because the group combos are refilled further
@@ -69,42 +69,42 @@ Namespace TorvoRio
                 ALT_GRUP = String.Empty
 
                 If IsDBNull(DT_STOK.Tables(0).Rows(0)("GRUP")) Then
-                    .cmb_Grup.SelectedIndex = 0
+                    .Combo_Grup.SelectedIndex = 0
                 Else
                     GRUP = CStr(DT_STOK.Tables(0).Rows(0)("GRUP"))
                 End If
                 If IsDBNull(DT_STOK.Tables(0).Rows(0)("ALT_GRUP")) Then
-                    .cmb_AltGrup.SelectedIndex = 0
+                    .Combo_AltGrup.SelectedIndex = 0
                 Else
                     ALT_GRUP = CStr(DT_STOK.Tables(0).Rows(0)("ALT_GRUP"))
                 End If
                 If IsDBNull(DT_STOK.Tables(0).Rows(0)("ARA_GRUP")) Then
-                    .cmb_AraGrup.SelectedIndex = 0
+                    .Combo_Ara_Grup.SelectedIndex = 0
                 Else
                     ARA_GRUP = CStr(DT_STOK.Tables(0).Rows(0)("ARA_GRUP"))
                 End If
 
-                .cmb_Birim1.Text = CStr(DT_STOK.Tables(0).Rows(0)("BIRIM_1"))
-                .cmb_Birim2.Text = CStr(DT_STOK.Tables(0).Rows(0)("BIRIM_2"))
+                .Combo_Birim.Text = CStr(DT_STOK.Tables(0).Rows(0)("BIRIM_1"))
+                .Combo_AltBirim.Text = CStr(DT_STOK.Tables(0).Rows(0)("BIRIM_2"))
                 .txt_OzelKod.Text = CStr(DT_STOK.Tables(0).Rows(0)("OZEL_KOD"))
-                .cmb_AlisKdvDahil.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_KDV_DAHIL"))
-                .cmb_SatisKdvDahil.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_KDV_DAHIL"))
-                .txt_KdvOrani.Text = CStr(DT_STOK.Tables(0).Rows(0)("KDV_ORANI"))
-                .txt_Aciklama.Text = CStr(DT_STOK.Tables(0).Rows(0)("ACIKLAMA"))
+                .Combo_AlisKdv.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_KDV_DAHIL"))
+                .Combo_SatisKdv.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_KDV_DAHIL"))
+                .Text_Kdv.Text = CStr(DT_STOK.Tables(0).Rows(0)("KDV_ORANI"))
+                .Text_Stok_Aciklama.Text = CStr(DT_STOK.Tables(0).Rows(0)("ACIKLAMA"))
                 .cmb_Durum.Text = CStr(DT_STOK.Tables(0).Rows(0)("DURUMU"))
                 .txt_RafNo.Text = CStr(DT_STOK.Tables(0).Rows(0)("RAF_NO"))
-                .txt_AlisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
-                .txt_SatisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
-                .txt_AlisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
-                .txt_SatisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
+                .Text_AlisFiyati.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
+                .Text_SatisFiyati.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+                .Text_AlisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
+                .Text_SatisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
                 ' This rounds to two decimals, with a leading zero, no parentheses for negatives
                 ' and digit grouping. Example: 1234.5 becomes 1,234.50 in a culture that uses a
                 ' comma for grouping.
-                .txt_AlisFiyati1.Text = FormatNumber(.txt_AlisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .txt_SatisFiyati1.Text = FormatNumber(.txt_SatisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .txt_AlisFiyati2.Text = FormatNumber(.txt_AlisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .txt_SatisFiyati2.Text = FormatNumber(.txt_SatisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .txt_KritikMiktar.Text = CStr(DT_STOK.Tables(0).Rows(0)("KRITIK_MIKTAR"))
+                .Text_AlisFiyati.Text = FormatNumber(.Text_AlisFiyati.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Text_SatisFiyati.Text = FormatNumber(.Text_SatisFiyati.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Text_AlisFiyati2.Text = FormatNumber(.Text_AlisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Text_SatisFiyati2.Text = FormatNumber(.Text_SatisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Text_KritikMiktar.Text = CStr(DT_STOK.Tables(0).Rows(0)("KRITIK_MIKTAR"))
                 .lbl_Barkod.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
 
                 ' These keep the name, code and first sale price exactly as they were loaded,
@@ -113,17 +113,17 @@ Namespace TorvoRio
                 .ESKI_STOK_KODU = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
                 .ESKI_SATIS_FIYATI = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
 
-                .txt_StokKodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
-                .txt_StokAdi.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
-                .txt_Barkod.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
+                .Text_Kodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_KODU"))
+                .Text_StokAdi.Text = CStr(DT_STOK.Tables(0).Rows(0)("STOK_ADI"))
+                .Text_Barkodu.Text = CStr(DT_STOK.Tables(0).Rows(0)("BARKOD"))
                 .cmb_Depo.Text = CStr(DT_STOK.Tables(0).Rows(0)("DEPO"))
 
                 ' A TIPI value of 1 selects the first type button, and any other value selects the
                 ' second.
                 If CInt(DT_STOK.Tables(0).Rows(0)("TIPI")) = 1 Then
-                    .rb_Tip1.Checked = True
+                    .RadioButton1.Checked = True
                 Else
-                    .rb_Tip2.Checked = True
+                    .RadioButton2.Checked = True
                 End If
 
                 ' The progress bar shows the share of entries in entries plus exits, as Giris /
@@ -132,79 +132,79 @@ Namespace TorvoRio
                 ' without dividing.
                 If DT_STOK.Tables(0).Rows.Count = 1 Then
                     With DT_STOK.Tables(0).Rows(0)
-                        STOK_GOSTER.lbl_Giris.Text = CStr(.Item("GIRIS_MIKTARI"))
-                        STOK_GOSTER.lbl_Cikis.Text = CStr(.Item("CIKIS_MIKTARI"))
-                        If (Val(STOK_GOSTER.lbl_Giris.Text) = 0) = False And Val(STOK_GOSTER.lbl_Cikis.Text) = 0 Then
-                            STOK_GOSTER.pb_Miktar.Value = 100
-                        ElseIf Val(STOK_GOSTER.lbl_Giris.Text) = 0 And (Val(STOK_GOSTER.lbl_Cikis.Text) = 0) = False Then
-                            STOK_GOSTER.pb_Miktar.Value = 0
-                        ElseIf Val(STOK_GOSTER.lbl_Giris.Text) = 0 And Val(STOK_GOSTER.lbl_Cikis.Text) = 0 Then
-                            STOK_GOSTER.pb_Miktar.Value = 50
+                        STOK_GOSTER.Label_DurumGirenAdet.Text = CStr(.Item("GIRIS_MIKTARI"))
+                        STOK_GOSTER.Label_DurumCikanAdet.Text = CStr(.Item("CIKIS_MIKTARI"))
+                        If (Val(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0) = False And Val(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0 Then
+                            STOK_GOSTER.CircleProgress1.Value = 100
+                        ElseIf Val(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0 And (Val(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0) = False Then
+                            STOK_GOSTER.CircleProgress1.Value = 0
+                        ElseIf Val(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0 And Val(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0 Then
+                            STOK_GOSTER.CircleProgress1.Value = 50
                         Else
-                            STOK_GOSTER.pb_Miktar.Value = CInt(100 / (Val(STOK_GOSTER.lbl_Giris.Text) + Val(STOK_GOSTER.lbl_Cikis.Text)) * Val(STOK_GOSTER.lbl_Giris.Text))
+                            STOK_GOSTER.CircleProgress1.Value = CInt(100 / (Val(STOK_GOSTER.Label_DurumGirenAdet.Text) + Val(STOK_GOSTER.Label_DurumCikanAdet.Text)) * Val(STOK_GOSTER.Label_DurumGirenAdet.Text))
                         End If
                     End With
                 Else
-                    .lbl_Giris.Text = CStr(0)
-                    .lbl_Cikis.Text = CStr(0)
-                    .pb_Miktar.Value = 50
+                    .Label_DurumGirenAdet.Text = CStr(0)
+                    .Label_DurumCikanAdet.Text = CStr(0)
+                    .CircleProgress1.Value = 50
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' The result columns are read by position: 0 is the purchase amount, 1 the sale
                 ' amount, 2 the purchase quantity and 3 the sale quantity. The year filter comes
-                ' from lbl_Yil, which is set at the top of the method.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT SUM(ALIS_TUTARI), SUM(SATIS_TUTARI), SUM(ALIS_MIKTARI), SUM(SATIS_MIKTARI) FROM STOK_HAREKETLERI WHERE STOK_ID=" & SECILI_STOK_ID & " AND YIL='" & .lbl_Yil.Text & "' OR YIL_DEVIR='" & .lbl_Yil.Text & "'")
-                STOK_GOSTER.pb_Miktar.Refresh()
-                STOK_GOSTER.pb_Tutar.Refresh()
-                STOK_GOSTER.pb_Adet.Refresh()
-                STOK_GOSTER.pb_Diger.Refresh()
+                ' from Label_Yil, which is set at the top of the method.
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT SUM(ALIS_TUTARI), SUM(SATIS_TUTARI), SUM(ALIS_MIKTARI), SUM(SATIS_MIKTARI) FROM STOK_HAREKETLERI WHERE STOK_ID=" & SECILI_STOK_ID & " AND YIL='" & .Label_Yil.Text & "' OR YIL_DEVIR='" & .Label_Yil.Text & "'")
+                STOK_GOSTER.CircleProgress1.Refresh()
+                STOK_GOSTER.CircleProgress2.Refresh()
+                STOK_GOSTER.CircleProgress3.Refresh()
+                STOK_GOSTER.CircleProgress4.Refresh()
                 If DT_ISTATISTIK.Tables(0).Rows.Count = 1 Then
                     With DT_ISTATISTIK.Tables(0).Rows(0)
-                        STOK_GOSTER.lbl_AlisTutari.Text = CStr(.Item(0))
-                        STOK_GOSTER.lbl_SatisTutari.Text = CStr(.Item(1))
+                        STOK_GOSTER.Label_DurumAlisTutari.Text = CStr(.Item(0))
+                        STOK_GOSTER.Label_DurumSatisTutari.Text = CStr(.Item(1))
                         ' This uses the same share rule as the quantity bar, applied to the summed
                         ' purchase and sale amounts.
-                        If (Val(STOK_GOSTER.lbl_AlisTutari.Text) = 0) = False And Val(STOK_GOSTER.lbl_SatisTutari.Text) = 0 Then
-                            STOK_GOSTER.pb_Tutar.Value = 100
-                        ElseIf Val(STOK_GOSTER.lbl_AlisTutari.Text) = 0 And (Val(STOK_GOSTER.lbl_SatisTutari.Text) = 0) = False Then
-                            STOK_GOSTER.pb_Tutar.Value = 0
-                        ElseIf Val(STOK_GOSTER.lbl_AlisTutari.Text) = 0 And Val(STOK_GOSTER.lbl_SatisTutari.Text) = 0 Then
-                            STOK_GOSTER.pb_Tutar.Value = 50
+                        If (Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0) = False And Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
+                            STOK_GOSTER.CircleProgress2.Value = 100
+                        ElseIf Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0 And (Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0) = False Then
+                            STOK_GOSTER.CircleProgress2.Value = 0
+                        ElseIf Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0 And Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
+                            STOK_GOSTER.CircleProgress2.Value = 50
                         Else
-                            STOK_GOSTER.pb_Tutar.Value = CInt(100 / (Val(STOK_GOSTER.lbl_AlisTutari.Text) + Val(STOK_GOSTER.lbl_SatisTutari.Text)) * Val(STOK_GOSTER.lbl_AlisTutari.Text))
+                            STOK_GOSTER.CircleProgress2.Value = CInt(100 / (Val(STOK_GOSTER.Label_DurumAlisTutari.Text) + Val(STOK_GOSTER.Label_DurumSatisTutari.Text)) * Val(STOK_GOSTER.Label_DurumAlisTutari.Text))
                         End If
                         STOK_GOSTER.lbl_AlisAdedi.Text = CStr(.Item(2))
                         STOK_GOSTER.lbl_SatisAdedi.Text = CStr(.Item(3))
                         ' This uses the same share rule again, applied to the summed purchase and
                         ' sale quantities.
                         If (Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0) = False And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
-                            STOK_GOSTER.pb_Adet.Value = 100
+                            STOK_GOSTER.CircleProgress3.Value = 100
                         ElseIf Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And (Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0) = False Then
-                            STOK_GOSTER.pb_Adet.Value = 0
+                            STOK_GOSTER.CircleProgress3.Value = 0
                         ElseIf Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
-                            STOK_GOSTER.pb_Adet.Value = 50
+                            STOK_GOSTER.CircleProgress3.Value = 50
                         Else
-                            STOK_GOSTER.pb_Adet.Value = CInt(100 / (Val(STOK_GOSTER.lbl_AlisAdedi.Text) + Val(STOK_GOSTER.lbl_SatisAdedi.Text)) * Val(STOK_GOSTER.lbl_AlisAdedi.Text))
+                            STOK_GOSTER.CircleProgress3.Value = CInt(100 / (Val(STOK_GOSTER.lbl_AlisAdedi.Text) + Val(STOK_GOSTER.lbl_SatisAdedi.Text)) * Val(STOK_GOSTER.lbl_AlisAdedi.Text))
                         End If
                     End With
                 Else
-                    .lbl_AlisTutari.Text = CStr(0)
-                    .lbl_SatisTutari.Text = CStr(0)
+                    .Label_DurumAlisTutari.Text = CStr(0)
+                    .Label_DurumSatisTutari.Text = CStr(0)
                     .lbl_AlisAdedi.Text = CStr(0)
                     .lbl_SatisAdedi.Text = CStr(0)
                 End If
                 ' Formatting runs after both branches, so a fallback zero also shows with two
                 ' decimals.
-                .lbl_AlisTutari.Text = FormatNumber(.lbl_AlisTutari.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisTutari.Text = FormatNumber(.lbl_SatisTutari.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_DurumAlisTutari.Text = FormatNumber(.Label_DurumAlisTutari.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_DurumSatisTutari.Text = FormatNumber(.Label_DurumSatisTutari.Text, 2, TriState.True, TriState.False, TriState.True)
                 .lbl_AlisAdedi.Text = FormatNumber(.lbl_AlisAdedi.Text, 2, TriState.True, TriState.False, TriState.True)
                 .lbl_SatisAdedi.Text = FormatNumber(.lbl_SatisAdedi.Text, 2, TriState.True, TriState.False, TriState.True)
 
-                .lbl_AlisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
-                .lbl_AlisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
-                .lbl_SatisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
-                .lbl_SatisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
+                .Label_Fiyatlar_AlisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
+                .Label_Fiyatlar_AlisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
+                .Label_Fiyatlar_SatisFiyati1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+                .Label_Fiyatlar_SatisFiyati2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
 
                 ' "E" treats the stored purchase prices as VAT-inclusive and "H" as VAT-exclusive.
                 ' Any other value skips both branches, so the purchase VAT labels keep whatever
@@ -216,25 +216,25 @@ Namespace TorvoRio
                     ' net. Example: price 118 and rate 18 give 118 / 1.18 = 100, so the VAT is 18
                     ' and the excluded price is 118 - 18 = 100. Later lines read the label text
                     ' back with Val, so these steps must stay in this order.
-                    .lbl_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .lbl_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.lbl_AlisKdv1.Text))
-                    .lbl_AlisKdvDahil1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
-                    .lbl_AlisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.lbl_AlisKdv1.Text))
-                    .lbl_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .lbl_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.lbl_AlisKdv2.Text))
-                    .lbl_AlisKdvDahil2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
-                    .lbl_AlisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.lbl_AlisKdv2.Text))
+                    .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.Label_Fiyatlar_AlisKdv1.Text))
+                    .Label_Fiyatlar_KdvliAlis1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
+                    .Label_Fiyatlar_KdvsizAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.Label_Fiyatlar_AlisKdv1.Text))
+                    .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.Label_Fiyatlar_AlisKdv2.Text))
+                    .Label_Fiyatlar_KdvliAlis2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
+                    .Label_Fiyatlar_KdvsizAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.Label_Fiyatlar_AlisKdv2.Text))
                 Else
                     If ALIS_KDV_DAHIL = "H" Then
                         ' Here the stored price is net. The VAT is price / 100 * rate, and the
                         ' included price is the net price plus that VAT. Example: 100 at 18 gives
                         ' a VAT of 18, an included price of 118 and an excluded price of 100.
-                        .lbl_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .lbl_AlisKdvDahil1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) + Val(.lbl_AlisKdv1.Text))
-                        .lbl_AlisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")))
-                        .lbl_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .lbl_AlisKdvDahil2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) + Val(.lbl_AlisKdv2.Text))
-                        .lbl_AlisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")))
+                        .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .Label_Fiyatlar_KdvliAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) + Val(.Label_Fiyatlar_AlisKdv1.Text))
+                        .Label_Fiyatlar_KdvsizAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")))
+                        .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .Label_Fiyatlar_KdvliAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) + Val(.Label_Fiyatlar_AlisKdv2.Text))
+                        .Label_Fiyatlar_KdvsizAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")))
                     End If
                 End If
 
@@ -242,92 +242,92 @@ Namespace TorvoRio
                 ' prices.
                 Dim SATIS_KDV_DAHIL As Object = DT_STOK.Tables(0).Rows(0)("SATIS_KDV_DAHIL")
                 If SATIS_KDV_DAHIL = "E" Then
-                    .lbl_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .lbl_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.lbl_SatisKdv1.Text))
-                    .lbl_SatisKdvDahil1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
-                    .lbl_SatisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.lbl_SatisKdv1.Text))
-                    .lbl_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .lbl_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.lbl_SatisKdv2.Text))
-                    .lbl_SatisKdvDahil2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
-                    .lbl_SatisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.lbl_SatisKdv2.Text))
+                    .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.Label_Fiyatlar_SatisKdv1.Text))
+                    .Label_Fiyatlar_KdvliSatis1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
+                    .Label_Fiyatlar_KdvsizSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.Label_Fiyatlar_SatisKdv1.Text))
+                    .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
+                    .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.Label_Fiyatlar_SatisKdv2.Text))
+                    .Label_Fiyatlar_KdvliSatis2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
+                    .Label_Fiyatlar_KdvsizSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.Label_Fiyatlar_SatisKdv2.Text))
                 Else
                     If SATIS_KDV_DAHIL = "H" Then
-                        .lbl_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .lbl_SatisKdvDahil1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) + Val(.lbl_SatisKdv1.Text))
-                        .lbl_SatisKdvHaric1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")))
-                        .lbl_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .lbl_SatisKdvDahil2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) + Val(.lbl_SatisKdv2.Text))
-                        .lbl_SatisKdvHaric2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")))
+                        .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .Label_Fiyatlar_KdvliSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) + Val(.Label_Fiyatlar_SatisKdv1.Text))
+                        .Label_Fiyatlar_KdvsizSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")))
+                        .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
+                        .Label_Fiyatlar_KdvliSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) + Val(.Label_Fiyatlar_SatisKdv2.Text))
+                        .Label_Fiyatlar_KdvsizSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")))
                     End If
                 End If
 
                 ' Rounding happens only after all VAT calculations, so the intermediate steps read
                 ' unrounded text.
-                .lbl_AlisFiyati1.Text = FormatNumber(.lbl_AlisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisKdv1.Text = FormatNumber(.lbl_AlisKdv1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisKdvDahil1.Text = FormatNumber(.lbl_AlisKdvDahil1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisKdvHaric1.Text = FormatNumber(.lbl_AlisKdvHaric1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisFiyati2.Text = FormatNumber(.lbl_AlisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisKdv2.Text = FormatNumber(.lbl_AlisKdv2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisKdvDahil2.Text = FormatNumber(.lbl_AlisKdvDahil2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_AlisKdvHaric2.Text = FormatNumber(.lbl_AlisKdvHaric2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisFiyati1.Text = FormatNumber(.lbl_SatisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisKdv1.Text = FormatNumber(.lbl_SatisKdv1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisKdvDahil1.Text = FormatNumber(.lbl_SatisKdvDahil1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisKdvHaric1.Text = FormatNumber(.lbl_SatisKdvHaric1.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisFiyati2.Text = FormatNumber(.lbl_SatisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisKdv2.Text = FormatNumber(.lbl_SatisKdv2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisKdvDahil2.Text = FormatNumber(.lbl_SatisKdvDahil2.Text, 2, TriState.True, TriState.False, TriState.True)
-                .lbl_SatisKdvHaric2.Text = FormatNumber(.lbl_SatisKdvHaric2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_AlisFiyati1.Text = FormatNumber(.Label_Fiyatlar_AlisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_AlisKdv1.Text = FormatNumber(.Label_Fiyatlar_AlisKdv1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvliAlis1.Text = FormatNumber(.Label_Fiyatlar_KdvliAlis1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvsizAlis1.Text = FormatNumber(.Label_Fiyatlar_KdvsizAlis1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_AlisFiyati2.Text = FormatNumber(.Label_Fiyatlar_AlisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_AlisKdv2.Text = FormatNumber(.Label_Fiyatlar_AlisKdv2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvliAlis2.Text = FormatNumber(.Label_Fiyatlar_KdvliAlis2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvsizAlis2.Text = FormatNumber(.Label_Fiyatlar_KdvsizAlis2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_SatisFiyati1.Text = FormatNumber(.Label_Fiyatlar_SatisFiyati1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_SatisKdv1.Text = FormatNumber(.Label_Fiyatlar_SatisKdv1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvliSatis1.Text = FormatNumber(.Label_Fiyatlar_KdvliSatis1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvsizSatis1.Text = FormatNumber(.Label_Fiyatlar_KdvsizSatis1.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_SatisFiyati2.Text = FormatNumber(.Label_Fiyatlar_SatisFiyati2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_SatisKdv2.Text = FormatNumber(.Label_Fiyatlar_SatisKdv2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvliSatis2.Text = FormatNumber(.Label_Fiyatlar_KdvliSatis2.Text, 2, TriState.True, TriState.False, TriState.True)
+                .Label_Fiyatlar_KdvsizSatis2.Text = FormatNumber(.Label_Fiyatlar_KdvsizSatis2.Text, 2, TriState.True, TriState.False, TriState.True)
 
                 ' These reset the price, date and count labels before the queries. Then a query
                 ' that returns no row, or a null column, shows 0 or "-" instead of the previous
                 ' item's values.
-                .lbl_Fiyat1.Text = CStr(0)
-                .lbl_Tarih1.Text = "-"
-                .lbl_Fiyat2.Text = CStr(0)
-                .lbl_Tarih2.Text = "-"
-                .lbl_Fiyat3.Text = CStr(0)
-                .lbl_Tarih3.Text = "-"
-                .lbl_Adet1.Text = "0"
-                .lbl_Fiyat4.Text = CStr(0)
-                .lbl_Tarih4.Text = "-"
-                .lbl_Fiyat5.Text = CStr(0)
-                .lbl_Tarih5.Text = "-"
-                .lbl_Fiyat6.Text = CStr(0)
-                .lbl_Tarih6.Text = "-"
-                .lbl_Adet2.Text = "0"
+                .Label_Istk_EnSonAlisFiyat.Text = CStr(0)
+                .Label_Istk_EnSonAlisTarih.Text = "-"
+                .Label_Istk_EnSonSatisFiyat.Text = CStr(0)
+                .Label_Istk_EnSonSatisTarih.Text = "-"
+                .Label_Istk_EnYuksekSatisFiyat.Text = CStr(0)
+                .Label_Istk_EnYuksekSatisTarih.Text = "-"
+                .Label_Istk_ToplamAlisSayisi.Text = "0"
+                .Label_Istk_EnYuksekAlisFiyat.Text = CStr(0)
+                .Label_Istk_EnYuksekAlisTarih.Text = "-"
+                .Label_Istk_EnDusukAlisFiyat.Text = CStr(0)
+                .Label_Istk_EnDusukAlisTarih.Text = "-"
+                .Label_Istk_EnDusukSatisFiyat.Text = CStr(0)
+                .Label_Istk_EnDusukSatisTarih.Text = "-"
+                .Label_Istk_ToplamSatisSayisi.Text = "0"
                 ALIS_TOPLAM = 0
                 SATIS_TOPLAM = 0
 
                 DT_ISTATISTIK = New DataSet
                 ' FIRST 1 keeps a single row. Here it is the most recent type 1 movement by TARIH.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY TARIH DESC")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY TARIH DESC")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat1.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih1.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .Label_Istk_EnSonAlisFiyat.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.Para))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .Label_Istk_EnSonAlisTarih.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' This takes the most recent type 2 movement by date.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY TARIH DESC")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY TARIH DESC")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat2.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih2.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .Label_Istk_EnSonSatisFiyat.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.Para))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .Label_Istk_EnSonSatisTarih.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' This takes the type 2 movement with the highest unit price.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY BIRIM_FIYAT DESC")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY BIRIM_FIYAT DESC")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat3.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih3.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .Label_Istk_EnYuksekSatisFiyat.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.Para))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .Label_Istk_EnYuksekSatisTarih.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' Movement type 1 feeds the purchase average: all unit prices are summed, then
                 ' divided by the row count. Example: 10, 20 and 30 give 60 / 3 = 20.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT BIRIM_FIYAT FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT BIRIM_FIYAT FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
                     For i As Integer = 0 To DT_ISTATISTIK.Tables(0).Rows.Count - 1
                         ALIS_TOPLAM = ALIS_TOPLAM + CDbl(DT_ISTATISTIK.Tables(0).Rows(i).Item(0))
@@ -336,60 +336,60 @@ Namespace TorvoRio
                 ' The Catch falls back to a formatted zero when the division or Formatla throws.
                 ' The Try covers only this one assignment.
                 Try
-                    .lbl_OrtFiyat1.Text = CStr(FR.Formatla(CStr(CDbl(ALIS_TOPLAM) / DT_ISTATISTIK.Tables(0).Rows.Count), Class1.FORMATLAMATIPI.FIYAT))
+                    .Label_Istk_OrtalamaAlisFiyat.Text = CStr(FR.Formatla(CStr(CDbl(ALIS_TOPLAM) / DT_ISTATISTIK.Tables(0).Rows.Count), Class1.FORMATLAMATIPI.Para))
                 Catch ex As Exception
-                    .lbl_OrtFiyat1.Text = CStr(FR.Formatla(CStr(0), Class1.FORMATLAMATIPI.FIYAT))
+                    .Label_Istk_OrtalamaAlisFiyat.Text = CStr(FR.Formatla(CStr(0), Class1.FORMATLAMATIPI.Para))
                 End Try
                 ' This is the number of type 1 movement rows, not a summed quantity.
-                .lbl_Adet1.Text = CStr(DT_ISTATISTIK.Tables(0).Rows.Count)
+                .Label_Istk_ToplamAlisSayisi.Text = CStr(DT_ISTATISTIK.Tables(0).Rows.Count)
 
                 DT_ISTATISTIK = New DataSet
                 ' This takes the type 1 movement with the highest unit price.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY BIRIM_FIYAT DESC")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY BIRIM_FIYAT DESC")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat4.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih4.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .Label_Istk_EnYuksekAlisFiyat.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.Para))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .Label_Istk_EnYuksekAlisTarih.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' This takes the type 1 movement with the lowest unit price.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY BIRIM_FIYAT ASC")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=1 ORDER BY BIRIM_FIYAT ASC")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat5.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih5.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .Label_Istk_EnDusukAlisFiyat.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.Para))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .Label_Istk_EnDusukAlisTarih.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' This takes the type 2 movement with the lowest unit price.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY BIRIM_FIYAT ASC")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT FIRST 1 BIRIM_FIYAT, TARIH FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2 ORDER BY BIRIM_FIYAT ASC")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .lbl_Fiyat6.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.FIYAT))
-                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .lbl_Tarih6.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)) = False Then .Label_Istk_EnDusukSatisFiyat.Text = CStr(FR.Formatla(CStr(DT_ISTATISTIK.Tables(0).Rows(0).Item(0)), Class1.FORMATLAMATIPI.Para))
+                    If IsDBNull(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)) = False Then .Label_Istk_EnDusukSatisTarih.Text = FormatDateTime(CDate(DT_ISTATISTIK.Tables(0).Rows(0).Item(1)), DateFormat.ShortDate)
                 End If
 
                 DT_ISTATISTIK = New DataSet
                 ' Movement type 2 feeds the sale average in the same way as type 1 feeds the
                 ' purchase average.
-                DT_ISTATISTIK = VeriSetiGetir("SELECT BIRIM_FIYAT FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT BIRIM_FIYAT FROM STOK_HAREKETLERI WHERE STOK_ID=" & STOK_ID & " AND HAREKET_TURU=2")
                 If DT_ISTATISTIK.Tables(0).Rows.Count > 0 Then
                     For i As Integer = 0 To DT_ISTATISTIK.Tables(0).Rows.Count - 1
                         SATIS_TOPLAM = SATIS_TOPLAM + CDbl(DT_ISTATISTIK.Tables(0).Rows(i).Item(0))
                     Next
                 End If
                 Try
-                    .lbl_OrtFiyat2.Text = CStr(FR.Formatla(CStr(CDbl(SATIS_TOPLAM) / DT_ISTATISTIK.Tables(0).Rows.Count), Class1.FORMATLAMATIPI.FIYAT))
+                    .Label_Istk_OrtalamaSatisFiyat.Text = CStr(FR.Formatla(CStr(CDbl(SATIS_TOPLAM) / DT_ISTATISTIK.Tables(0).Rows.Count), Class1.FORMATLAMATIPI.Para))
                 Catch ex As Exception
-                    .lbl_OrtFiyat2.Text = CStr(FR.Formatla(CStr(0), Class1.FORMATLAMATIPI.FIYAT))
+                    .Label_Istk_OrtalamaSatisFiyat.Text = CStr(FR.Formatla(CStr(0), Class1.FORMATLAMATIPI.Para))
                 End Try
                 ' This is the number of type 2 movement rows, not a summed quantity.
-                .lbl_Adet2.Text = CStr(DT_ISTATISTIK.Tables(0).Rows.Count)
+                .Label_Istk_ToplamSatisSayisi.Text = CStr(DT_ISTATISTIK.Tables(0).Rows.Count)
 
                 DT_RESIM = New DataSet
-                DT_RESIM = VeriSetiGetir("SELECT * FROM STOK_RESIMLERI WHERE STOK_ID=" & STOK_ID)
+                DT_RESIM = ElleFen.SorguDataSet("SELECT * FROM STOK_RESIMLERI WHERE STOK_ID=" & STOK_ID)
                 .txt_ResimAdi.Text = String.Empty
                 .txt_ResimAciklama.Text = String.Empty
-                .pic_Resim.Image = Nothing
-                ' The flag starts True and becomes False only after RESIM_OKU returns an image.
+                .Picture_StokResim.Image = Nothing
+                ' The flag starts True and becomes False only after STOK_RESIM_AC returns an image.
                 RESIM_KALDIRILDI = True
                 ' The picture fields are filled only when exactly one picture row exists. With
                 ' none or several, the fields stay cleared.
@@ -398,17 +398,17 @@ Namespace TorvoRio
                     If IsDBNull(DT_RESIM.Tables(0).Rows(0)("RESIM_ACIKLAMA")) = False Then .txt_ResimAciklama.Text = CStr(DT_RESIM.Tables(0).Rows(0)("RESIM_ACIKLAMA"))
                     If IsDBNull(DT_RESIM.Tables(0).Rows(0)("RESIM_YOLU")) = False Then
                         If Len(Trim(CStr(DT_RESIM.Tables(0).Rows(0)("RESIM_YOLU")))) > 0 Then
-                            ' The file is located through RESIM_YOLU(STOK_ID). The RESIM_YOLU
+                            ' The file is located through STOK_RESIM_GORUNTULE(STOK_ID). The RESIM_YOLU
                             ' column is only checked for being non-blank.
-                            Dim RESIM_DOSYASI As String = RESIM_YOLU(STOK_ID)
+                            Dim RESIM_DOSYASI As String = STOK_RESIM_GORUNTULE(STOK_ID)
                             If RESIM_DOSYASI <> "" Then
                                 Try
-                                    .pic_Resim.Image = RESIM_OKU(RESIM_DOSYASI)
+                                    .Picture_StokResim.Image = STOK_RESIM_AC(RESIM_DOSYASI)
                                     RESIM_KALDIRILDI = False
                                 Catch ex As Exception
                                     ' When the read fails, the placeholder image is shown and the
                                     ' flag stays True.
-                                    .pic_Resim.Image = My.Resources.bos_resim
+                                    .Picture_StokResim.Image = My.Resources.bos_resim
                                     RESIM_KALDIRILDI = True
                                 End Try
                             End If
@@ -416,78 +416,78 @@ Namespace TorvoRio
                     End If
                 End If
 
-                Combo_Kontrol(.cmb_Grup.Text)
-                Combo_Kontrol(.cmb_AraGrup.Text)
-                Combo_Kontrol(.cmb_AltGrup.Text)
+                Combo_Kontrol(.Combo_Grup.Text)
+                Combo_Kontrol(.Combo_Ara_Grup.Text)
+                Combo_Kontrol(.Combo_AltGrup.Text)
                 ' The saved group texts are applied only after Combo_Kontrol has run on the
                 ' current texts.
-                .cmb_Grup.Text = GRUP
-                .cmb_AltGrup.Text = ALT_GRUP
-                .cmb_AraGrup.Text = ARA_GRUP
+                .Combo_Grup.Text = GRUP
+                .Combo_AltGrup.Text = ALT_GRUP
+                .Combo_Ara_Grup.Text = ARA_GRUP
 
                 DT_ALT = New DataSet
                 DT_ESITLER = New DataSet
                 ' The middle-group list depends on the chosen group. With no group, or no middle
                 ' groups defined for it, the combo shows the placeholder on a grey background and
                 ' is left empty.
-                If .cmb_Grup.Text = "" Then
-                    .cmb_AraGrup.Text = "(Grup seçiniz)"
-                    .cmb_AraGrup.BackColor = Color.WhiteSmoke
-                    .cmb_AraGrup.SelectedIndex = -1
-                    .cmb_AraGrup.Items.Clear()
+                If .Combo_Grup.Text = "" Then
+                    .Combo_Ara_Grup.Text = "(Grup seçiniz)"
+                    .Combo_Ara_Grup.BackColor = Color.WhiteSmoke
+                    .Combo_Ara_Grup.SelectedIndex = -1
+                    .Combo_Ara_Grup.Items.Clear()
                 Else
                     ' Doubling single quotes keeps a group name that contains an apostrophe inside
                     ' the SQL literal.
-                    DT_ALT = VeriSetiGetir("SELECT ARA_GRUP_ADI FROM STOK_ARA_GRUPLARI WHERE GRUP_ADI='" & Replace(.cmb_Grup.Text, "'", "''") & "'")
+                    DT_ALT = ElleFen.SorguDataSet("SELECT ARA_GRUP_ADI FROM STOK_ARA_GRUPLARI WHERE GRUP_ADI='" & Replace(.Combo_Grup.Text, "'", "''") & "'")
                     If DT_ALT.Tables(0).Rows.Count > 0 Then
-                        .cmb_AraGrup.Items.Clear()
-                        FR.ComboDoldur(.cmb_AraGrup, DT_ALT, "ARA_GRUP_ADI", False, False)
+                        .Combo_Ara_Grup.Items.Clear()
+                        FR.COMBO_DOLDUR(.Combo_Ara_Grup, DT_ALT, "ARA_GRUP_ADI", False, False)
                         ' The selection is cleared after the refill, then the saved name is
                         ' written back as text.
-                        .cmb_AraGrup.SelectedIndex = -1
-                        .cmb_AraGrup.Text = ARA_GRUP
-                        .cmb_AraGrup.BackColor = Color.FromArgb(255, 255, 255)
+                        .Combo_Ara_Grup.SelectedIndex = -1
+                        .Combo_Ara_Grup.Text = ARA_GRUP
+                        .Combo_Ara_Grup.BackColor = Color.FromArgb(255, 255, 255)
                     Else
-                        .cmb_AraGrup.Text = "(Grup seçiniz)"
-                        .cmb_AraGrup.BackColor = Color.WhiteSmoke
-                        .cmb_AraGrup.SelectedIndex = -1
-                        .cmb_AraGrup.Items.Clear()
+                        .Combo_Ara_Grup.Text = "(Grup seçiniz)"
+                        .Combo_Ara_Grup.BackColor = Color.WhiteSmoke
+                        .Combo_Ara_Grup.SelectedIndex = -1
+                        .Combo_Ara_Grup.Items.Clear()
                     End If
                 End If
 
                 ' The placeholder text counts as no middle group, so the sub-group combo is then
                 ' emptied the same way.
-                If .cmb_AraGrup.Text = "(Grup seçiniz)" Or .cmb_AraGrup.Text = "" Then
-                    .cmb_AltGrup.Text = String.Empty
-                    .cmb_AltGrup.Text = "(Ara grup seçiniz)"
-                    .cmb_AltGrup.BackColor = Color.WhiteSmoke
-                    .cmb_AltGrup.SelectedIndex = -1
-                    .cmb_AltGrup.Items.Clear()
+                If .Combo_Ara_Grup.Text = "(Grup seçiniz)" Or .Combo_Ara_Grup.Text = "" Then
+                    .Combo_AltGrup.Text = String.Empty
+                    .Combo_AltGrup.Text = "(Ara grup seçiniz)"
+                    .Combo_AltGrup.BackColor = Color.WhiteSmoke
+                    .Combo_AltGrup.SelectedIndex = -1
+                    .Combo_AltGrup.Items.Clear()
                 Else
                     ' The sub-group list is filtered by the middle-group name, with quotes doubled
                     ' as above.
-                    DT_ALT = VeriSetiGetir("SELECT ALT_GRUP_ADI FROM STOK_ALT_GRUPLARI WHERE ARA_GRUP_ADI='" & Replace(.cmb_AraGrup.Text, "'", "''") & "'")
+                    DT_ALT = ElleFen.SorguDataSet("SELECT ALT_GRUP_ADI FROM STOK_ALT_GRUPLARI WHERE ARA_GRUP_ADI='" & Replace(.Combo_Ara_Grup.Text, "'", "''") & "'")
                     If DT_ALT.Tables(0).Rows.Count > 0 Then
-                        .cmb_AltGrup.Items.Clear()
-                        FR.ComboDoldur(.cmb_AltGrup, DT_ALT, "ALT_GRUP_ADI", False, False)
-                        .cmb_AltGrup.SelectedIndex = -1
-                        .cmb_AltGrup.Text = ALT_GRUP
-                        .cmb_AltGrup.BackColor = Color.FromArgb(255, 255, 255)
+                        .Combo_AltGrup.Items.Clear()
+                        FR.COMBO_DOLDUR(.Combo_AltGrup, DT_ALT, "ALT_GRUP_ADI", False, False)
+                        .Combo_AltGrup.SelectedIndex = -1
+                        .Combo_AltGrup.Text = ALT_GRUP
+                        .Combo_AltGrup.BackColor = Color.FromArgb(255, 255, 255)
                     Else
-                        .cmb_AltGrup.Text = "(Ara grup seçiniz)"
-                        .cmb_AltGrup.BackColor = Color.WhiteSmoke
-                        .cmb_AltGrup.SelectedIndex = -1
-                        .cmb_AltGrup.Items.Clear()
+                        .Combo_AltGrup.Text = "(Ara grup seçiniz)"
+                        .Combo_AltGrup.BackColor = Color.WhiteSmoke
+                        .Combo_AltGrup.SelectedIndex = -1
+                        .Combo_AltGrup.Items.Clear()
                     End If
                 End If
 
                 ' The previous and next buttons are shown only when the caller asks for them.
                 If STOKKARTIGECISBUTTON Then
-                    .btn_Onceki.Visible = True
-                    .btn_Sonraki.Visible = True
+                    .Button_Onceki.Visible = True
+                    .Button_Sonraki.Visible = True
                 Else
-                    .btn_Onceki.Visible = False
-                    .btn_Sonraki.Visible = False
+                    .Button_Onceki.Visible = False
+                    .Button_Sonraki.Visible = False
                 End If
 
                 ' The form is filled completely before ShowDialog, which blocks until the card is

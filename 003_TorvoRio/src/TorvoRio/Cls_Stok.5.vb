@@ -44,7 +44,7 @@ Partial Public Class Cls_Stok
         Dim DT As DataSet = Bilgi_DataSet()
 
         Dim SQL As String = "SELECT STOK_RESMI FROM STOKLAR WHERE STOK_ID = " & STOK_ID
-        DT = DataSet_Olustur(SQL)
+        DT = ElleFen.SorguDataSet(SQL)
 
         Dim OLUSTURULMUS_RESIM As String = ""
 
@@ -113,7 +113,7 @@ Partial Public Class Cls_Stok
         Dim DT As DataSet = Bilgi_DataSet()
 
         Dim SQL As String = "SELECT STOK_RESMI FROM STOKLAR WHERE STOK_ID = " & STOK_ID
-        DT = DataSet_Olustur(SQL)
+        DT = ElleFen.SorguDataSet(SQL)
 
         Dim RESIM_ADI As String = ""
         If DT.Tables(0).Rows.Count > 0 Then
@@ -157,14 +157,14 @@ Partial Public Class Cls_Stok
 
         Dim MODUL_STOK_TANIMLAR As STOK_TANIMLAR = My.Forms.STOK_TANIMLAR
 
-        If MODUL_STOK_TANIMLAR.TXT_GRUP_ARA.Text = "" Then
+        If MODUL_STOK_TANIMLAR.Text_Grup.Text = "" Then
 
             SQL = "SELECT * FROM STOK_GRUPLARI ORDER BY GRUP_ADI"
 
         Else
 
             ' Single quotes are doubled so the search text stays inside the SQL literal.
-            SQL = "SELECT * FROM STOK_GRUPLARI WHERE GRUP_ADI LIKE '%" & MODUL_STOK_TANIMLAR.TXT_GRUP_ARA.Text.Replace("'", "''") & "%'"
+            SQL = "SELECT * FROM STOK_GRUPLARI WHERE GRUP_ADI LIKE '%" & MODUL_STOK_TANIMLAR.Text_Grup.Text.Replace("'", "''") & "%'"
 
         End If
 
@@ -172,9 +172,9 @@ Partial Public Class Cls_Stok
 
         DT = Bilgi_DataSet()
 
-        DT = DataSet_Olustur(SQL)
+        DT = ElleFen.SorguDataSet(SQL)
 
-        MODUL_STOK_TANIMLAR.DGV_GRUPLAR.Rows.Clear()
+        MODUL_STOK_TANIMLAR.DGV_GRUP.Rows.Clear()
 
         ' Subgroups are reloaded only when at least one group matched. Otherwise that grid keeps
         ' its old rows.
@@ -193,28 +193,28 @@ Partial Public Class Cls_Stok
                         TUM_KAYITLAR
                     }
 
-                MODUL_STOK_TANIMLAR.DGV_GRUPLAR.Rows.Add(EKLENECEK_SATIR)
+                MODUL_STOK_TANIMLAR.DGV_GRUP.Rows.Add(EKLENECEK_SATIR)
 
             Next
-            MODUL_STOK_TANIMLAR.TXT_GRUP.Text = ""
+            MODUL_STOK_TANIMLAR.Text_Grup.Text = ""
 
-            If MODUL_STOK_TANIMLAR.TXT_ALT_GRUP_ARA.Text = "" Then
+            If MODUL_STOK_TANIMLAR.Text_Alt_Grup.Text = "" Then
 
                 SQL = "SELECT * FROM STOK_ALT_GRUPLARI ORDER BY ALT_GRUP_ADI"
 
             Else
 
-                SQL = "SELECT * FROM STOK_ALT_GRUPLARI WHERE ALT_GRUP_ADI LIKE '%" & MODUL_STOK_TANIMLAR.TXT_ALT_GRUP_ARA.Text.Replace("'", "''") & "%'"
+                SQL = "SELECT * FROM STOK_ALT_GRUPLARI WHERE ALT_GRUP_ADI LIKE '%" & MODUL_STOK_TANIMLAR.Text_Alt_Grup.Text.Replace("'", "''") & "%'"
 
             End If
 
             ALT_DT = Bilgi_DataSet()
 
-            ALT_DT = DataSet_Olustur(SQL)
+            ALT_DT = ElleFen.SorguDataSet(SQL)
 
-            MODUL_STOK_TANIMLAR.DGV_ALT_GRUPLAR.Rows.Clear()
+            MODUL_STOK_TANIMLAR.DGV_ALT_GRUP.Rows.Clear()
 
-            ' With no subgroups, TXT_ALT_GRUP keeps its text.
+            ' With no subgroups, Text_Alt_Grup keeps its text.
             If ALT_DT.Tables(0).Rows.Count = 0 Then Exit Sub
 
             Dim ALT_SON_SATIR As Integer = ALT_DT.Tables(0).Rows.Count - 1
@@ -227,11 +227,11 @@ Partial Public Class Cls_Stok
                         TUM_KAYITLAR
                     }
 
-                MODUL_STOK_TANIMLAR.DGV_ALT_GRUPLAR.Rows.Add(ALT_EKLENECEK_SATIR)
+                MODUL_STOK_TANIMLAR.DGV_ALT_GRUP.Rows.Add(ALT_EKLENECEK_SATIR)
 
             Next
 
-            MODUL_STOK_TANIMLAR.TXT_ALT_GRUP.Text = ""
+            MODUL_STOK_TANIMLAR.Text_Alt_Grup.Text = ""
 
             MODUL_STOK_TANIMLAR = Nothing
 
@@ -244,11 +244,11 @@ Partial Public Class Cls_Stok
 
         DT = Bilgi_DataSet()
 
-        DT = DataSet_Olustur("SELECT * FROM STOK_TURLERI ORDER BY TUR_ADI")
+        DT = ElleFen.SorguDataSet("SELECT * FROM STOK_TURLERI ORDER BY TUR_ADI")
 
-        My.Forms.STOK_TANIMLAR.DGV_TURLER.Rows.Clear()
+        My.Forms.STOK_TANIMLAR.DGV_TUR.Rows.Clear()
 
-        ' TXT_TUR is cleared only when there is at least one type.
+        ' Text_Tur is cleared only when there is at least one type.
         If DT.Tables(0).Rows.Count <> 0 Then
 
             Dim SON_SATIR As Integer = DT.Tables(0).Rows.Count - 1
@@ -261,11 +261,11 @@ Partial Public Class Cls_Stok
                         TUM_KAYITLAR
                     }
 
-                My.Forms.STOK_TANIMLAR.DGV_TURLER.Rows.Add(EKLENECEK_SATIR)
+                My.Forms.STOK_TANIMLAR.DGV_TUR.Rows.Add(EKLENECEK_SATIR)
 
             Next
 
-            My.Forms.STOK_TANIMLAR.TXT_TUR.Text = ""
+            My.Forms.STOK_TANIMLAR.Text_Tur.Text = ""
 
         End If
 
@@ -277,9 +277,9 @@ Partial Public Class Cls_Stok
 
         DT = Bilgi_DataSet()
 
-        DT = DataSet_Olustur("SELECT * FROM STOK_BIRIMLERI ORDER BY BIRIM_ADI")
+        DT = ElleFen.SorguDataSet("SELECT * FROM STOK_BIRIMLERI ORDER BY BIRIM_ADI")
 
-        My.Forms.STOK_TANIMLAR.DGV_BIRIMLER.Rows.Clear()
+        My.Forms.STOK_TANIMLAR.DGV_BIRIM.Rows.Clear()
 
         If DT.Tables(0).Rows.Count <> 0 Then
 
@@ -293,11 +293,11 @@ Partial Public Class Cls_Stok
                         TUM_KAYITLAR
                     }
 
-                My.Forms.STOK_TANIMLAR.DGV_BIRIMLER.Rows.Add(EKLENECEK_SATIR)
+                My.Forms.STOK_TANIMLAR.DGV_BIRIM.Rows.Add(EKLENECEK_SATIR)
 
             Next
 
-            My.Forms.STOK_TANIMLAR.TXT_BIRIM.Text = ""
+            My.Forms.STOK_TANIMLAR.Text_Birim.Text = ""
 
         End If
 

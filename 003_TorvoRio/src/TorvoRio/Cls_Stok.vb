@@ -8,7 +8,7 @@ Namespace TorvoRio
 Partial Public Class Cls_Stok
     Dim nextVersion As New Class1
     ''' KALDIRILDI
-    Public RESIM_KALDIRILDI As Boolean = Ayarlar.RESIM_KALDIRILDI
+    Public RESIM_KALDIRILDI As Boolean = ElleFen.SelectionLoader.dog.RESIM_KALDIRILDI
     Dim cp As Bitmap
     ''' <summary>
     ''' Form kontrolslerine Stok Kartına ait temel bilgileri getirmek için kullanılır

@@ -12,10 +12,10 @@ Partial Public Class DCF_TEXT
     Private CLS_PARA As New Class1
     Private WithEvents TMR As New System.Windows.Forms.Timer
     Dim FORMAT_TURU As TIP
-    Dim FORMATLAMA As Boolean = F_YAP(90440) <> 0
-    Dim FIRST_AKTIF As Boolean = F_YAP(90444) <> 0
-    Dim KONTROLFOCUSED_ As Boolean = F_YAP(90448) <> 0
-    Dim MESAJ_AKTIF As Boolean = F_YAP(90452) <> 0
+    Dim FORMATLAMA As Boolean = ElleFen.IconSet.SplitMenu(90440) <> 0
+    Dim FIRST_AKTIF As Boolean = ElleFen.IconSet.SplitMenu(90444) <> 0
+    Dim KONTROLFOCUSED_ As Boolean = ElleFen.IconSet.SplitMenu(90448) <> 0
+    Dim MESAJ_AKTIF As Boolean = ElleFen.IconSet.SplitMenu(90452) <> 0
 
     ''' <summary>
     ''' In F_YAP_SUB, PARA and TAMSAYI rewrite Text, while TELEFON and NUMERIC only change
@@ -33,7 +33,7 @@ Partial Public Class DCF_TEXT
         MyBase.New()
         Me.Text = ""
 
-        F_KONTROL_AYAR(Me, F_YAP(90456) <> 0)
+        F_KONTROL_AYAR(Me, ElleFen.IconSet.SplitMenu(90456) <> 0)
     End Sub
 
 
@@ -50,12 +50,12 @@ Partial Public Class DCF_TEXT
             ' passes Text through both VERITABANI calls in order.
             If value = True Then
 
-                F_INTERFACE_RENK(RENK_AL(Me), F_YAP(89456) <> 0)
+                F_INTERFACE_RENK(RENK_AL(Me), ElleFen.IconSet.SplitMenu(89456) <> 0)
                 F_CONTROL_BACK_COLOR(Me, ThemeAl_Listele())
 
 
-            ElseIf If(value, 1, 0) = F_YAP(89460) Then
-                F_CONTROL_BACK_COLOR(Me, F_FELAN_RENK_TEMAAL(F_YAP(89464), F_YAP(89468), F_YAP(89472)))
+            ElseIf If(value, 1, 0) = ElleFen.IconSet.SplitMenu(89460) Then
+                F_CONTROL_BACK_COLOR(Me, F_FELAN_RENK_TEMAAL(ElleFen.IconSet.SplitMenu(89464), ElleFen.IconSet.SplitMenu(89468), ElleFen.IconSet.SplitMenu(89472)))
                 Me.Text = VERITABANI_TUSU_PANEL_GONDER(Me.Text)
                 Me.Text = VERITABANI_TUSU_PANEL_RENK_GONDER(Me.Text)
             End If
@@ -75,7 +75,7 @@ Partial Public Class DCF_TEXT
 
             ' Store the type first, because F_YAP_SUB reads FORMAT_TIP back to choose the branch.
             FORMAT_TURU = value
-            If If(FORMATLAMA, 1, 0) = F_YAP(89476) Then F_YAP_SUB()
+            If If(FORMATLAMA, 1, 0) = ElleFen.IconSet.SplitMenu(89476) Then F_YAP_SUB()
 
 
         End Set
@@ -89,20 +89,20 @@ Partial Public Class DCF_TEXT
         Select Case Me.FORMAT_TIP
 
             Case TIP.PARA
-                Me.TextAlign = CType(F_YAP(89608), HorizontalAlignment)
+                Me.TextAlign = CType(ElleFen.IconSet.SplitMenu(89608), HorizontalAlignment)
 
-                Me.Text = FF_FORMATLAMA_OKU(F_DOSYA_ARA_DCF(CLS_PARA, Me.Text, CType(F_YAP(89612), Class1.FORMATLAMATIPI)))
+                Me.Text = FF_FORMATLAMA_OKU(F_DOSYA_ARA_DCF(CLS_PARA, Me.Text, CType(ElleFen.IconSet.SplitMenu(89612), Class1.FORMATLAMATIPI)))
 
             Case TIP.TAMSAYI
-                Me.TextAlign = CType(F_YAP(89616), HorizontalAlignment)
+                Me.TextAlign = CType(ElleFen.IconSet.SplitMenu(89616), HorizontalAlignment)
 
-                Me.Text = FF_FORMATLAMA_OKU(F_DOSYA_ARA_DCF(CLS_PARA, Me.Text, CType(F_YAP(89620), Class1.FORMATLAMATIPI)))
+                Me.Text = FF_FORMATLAMA_OKU(F_DOSYA_ARA_DCF(CLS_PARA, Me.Text, CType(ElleFen.IconSet.SplitMenu(89620), Class1.FORMATLAMATIPI)))
 
 
             Case TIP.TELEFON
-                Me.TextAlign = CType(F_YAP(89624), HorizontalAlignment)
+                Me.TextAlign = CType(ElleFen.IconSet.SplitMenu(89624), HorizontalAlignment)
             Case TIP.NUMERIC
-                Me.TextAlign = CType(F_YAP(89628), HorizontalAlignment)
+                Me.TextAlign = CType(ElleFen.IconSet.SplitMenu(89628), HorizontalAlignment)
 
 
         End Select
@@ -112,8 +112,8 @@ Partial Public Class DCF_TEXT
     Private Sub KONTROL_FOCUSLOST(ByVal e As Object, ByVal m As System.EventArgs) Handles Me.LostFocus
         ' FORMATLAMA is reassigned only while True. Once it is cleared, later focus losses leave
         ' it unchanged.
-        If FORMATLAMA = True Then FORMATLAMA = F_YAP(90432) <> 0
-        If CInt(Me.FORMAT_TIP) = F_YAP(90436) Then FF_PARA_YAZDIR(CLS_PARA, Me, F_1(254248))
+        If FORMATLAMA = True Then FORMATLAMA = ElleFen.IconSet.SplitMenu(90432) <> 0
+        If CInt(Me.FORMAT_TIP) = ElleFen.IconSet.SplitMenu(90436) Then FF_PARA_YAZDIR(CLS_PARA, Me, ElleFen.NodeService.SplitMenu(254248))
 
     End Sub
 

@@ -6,18 +6,18 @@ Partial Public Class DC_COMBO
 
     Public Sub New()
         Me.Text = ""
-        F_COMBO_SEL_GET(Me, F_YAP(90632) <> 0)
-        F_COMBO_SHOW_PHONE(Me, F_YAP(90636) <> 0)
-        Me.FlatStyle = CType(F_YAP(90640), FlatStyle)
-        F_OPTION(Me, F_FELAN_RENK_TEMAAL(F_YAP(90644), F_YAP(90648), F_YAP(90652)))
+        F_COMBO_SEL_GET(Me, ElleFen.IconSet.SplitMenu(90632) <> 0)
+        F_COMBO_SHOW_PHONE(Me, ElleFen.IconSet.SplitMenu(90636) <> 0)
+        Me.FlatStyle = CType(ElleFen.IconSet.SplitMenu(90640), FlatStyle)
+        F_OPTION(Me, F_FELAN_RENK_TEMAAL(ElleFen.IconSet.SplitMenu(90644), ElleFen.IconSet.SplitMenu(90648), ElleFen.IconSet.SplitMenu(90652)))
         ' Text goes through both calls in this order, the same as on focus loss in KONTROLFOCUSED.
         Me.Text = VERITABANI_TUSU_PANEL_GONDER(Me.Text)
         Me.Text = VERITABANI_TUSU_PANEL_RENK_GONDER(Me.Text)
 
     End Sub
-    Dim FORMATLAMA_ As Boolean = F_YAP(90620) <> 0
-    Dim FIRST_AKTIF_ As Boolean = F_YAP(90624) <> 0
-    Dim KONTROLFOCUSED_ As Boolean = F_YAP(90628) <> 0
+    Dim FORMATLAMA_ As Boolean = ElleFen.IconSet.SplitMenu(90620) <> 0
+    Dim FIRST_AKTIF_ As Boolean = ElleFen.IconSet.SplitMenu(90624) <> 0
+    Dim KONTROLFOCUSED_ As Boolean = ElleFen.IconSet.SplitMenu(90628) <> 0
 
 
     ''' <summary>
@@ -35,8 +35,8 @@ Partial Public Class DC_COMBO
                 GORSEL_RENK_SIFIRLA_COMBO(Me)
                 F_OPTION(Me, ThemeAl_Listele())
 
-            ElseIf If(value, 1, 0) = F_YAP(90460) Then
-                F_OPTION(Me, F_FELAN_RENK_TEMAAL(F_YAP(90464), F_YAP(90468), F_YAP(90472)))
+            ElseIf If(value, 1, 0) = ElleFen.IconSet.SplitMenu(90460) Then
+                F_OPTION(Me, F_FELAN_RENK_TEMAAL(ElleFen.IconSet.SplitMenu(90464), ElleFen.IconSet.SplitMenu(90468), ElleFen.IconSet.SplitMenu(90472)))
                 Me.Text = VERITABANI_TUSU_PANEL_GONDER(Me.Text)
                 Me.Text = VERITABANI_TUSU_PANEL_RENK_GONDER(Me.Text)
             End If
@@ -63,16 +63,16 @@ Partial Public Class DC_COMBO
     ''' This runs on KeyDown. Only the key matching the F_YAP code is forwarded.
     ''' </summary>
     Private Sub KONTROL_KeyRelease(ByVal e As Object, ByVal m As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If CInt(F_KONTROL_KEYDOWN_KEY(m)) = F_YAP(90556) Then F_PARA_KONTROL_ENTER_GIDEN(m, F_YAP(90560) <> 0)
+        If CInt(F_KONTROL_KEYDOWN_KEY(m)) = ElleFen.IconSet.SplitMenu(90556) Then F_PARA_KONTROL_ENTER_GIDEN(m, ElleFen.IconSet.SplitMenu(90560) <> 0)
     End Sub
 
 
     Private Sub KONTROL_PRESS(ByVal e As Object, ByVal m As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Every key press has Handled set to one of two values, chosen by F_PAKET.
         If F_PAKET(Me) = True Then
-            m.Handled = F_YAP(90564) <> 0
+            m.Handled = ElleFen.IconSet.SplitMenu(90564) <> 0
         Else
-            m.Handled = F_YAP(90568) <> 0
+            m.Handled = ElleFen.IconSet.SplitMenu(90568) <> 0
         End If
 
     End Sub

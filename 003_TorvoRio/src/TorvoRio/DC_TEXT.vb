@@ -9,15 +9,15 @@ Partial Public Class DC_TEXT
     ''' </summary>
     Public Sub New()
         Me.Text = ""
-        F_TEXT_GET_CLEAR(Me, F_YAP(90820) <> 0)
-        F_CONTROL_BACK_COLOR(Me, F_FELAN_RENK_TEMAAL(F_YAP(90824), F_YAP(90828), F_YAP(90832)))
-        F_OPTION_FOCUS(Me, F_FELAN_RENK_TEMAAL(F_YAP(90836), F_YAP(90840), F_YAP(90844)))
+        F_TEXT_GET_CLEAR(Me, ElleFen.IconSet.SplitMenu(90820) <> 0)
+        F_CONTROL_BACK_COLOR(Me, F_FELAN_RENK_TEMAAL(ElleFen.IconSet.SplitMenu(90824), ElleFen.IconSet.SplitMenu(90828), ElleFen.IconSet.SplitMenu(90832)))
+        F_OPTION_FOCUS(Me, F_FELAN_RENK_TEMAAL(ElleFen.IconSet.SplitMenu(90836), ElleFen.IconSet.SplitMenu(90840), ElleFen.IconSet.SplitMenu(90844)))
 
     End Sub
 
 
-    Dim FORMATLAMA As Boolean = F_YAP(90812) <> 0
-    Dim FIRST_AKTIF As Boolean = F_YAP(90816) <> 0
+    Dim FORMATLAMA As Boolean = ElleFen.IconSet.SplitMenu(90812) <> 0
+    Dim FIRST_AKTIF As Boolean = ElleFen.IconSet.SplitMenu(90816) <> 0
 
     Property KONTROLFOCUSED As Boolean
 
@@ -35,8 +35,8 @@ Partial Public Class DC_TEXT
                 F_CONTROL_BACK_COLOR(Me, ThemeAl_Listele())
 
 
-            ElseIf If(value, 1, 0) = F_YAP(90656) Then
-                F_CONTROL_BACK_COLOR(Me, F_FELAN_RENK_TEMAAL(F_YAP(90660), F_YAP(90664), F_YAP(90668)))
+            ElseIf If(value, 1, 0) = ElleFen.IconSet.SplitMenu(90656) Then
+                F_CONTROL_BACK_COLOR(Me, F_FELAN_RENK_TEMAAL(ElleFen.IconSet.SplitMenu(90660), ElleFen.IconSet.SplitMenu(90664), ElleFen.IconSet.SplitMenu(90668)))
 
                 Me.Text = VERITABANI_TUSU_PANEL_GONDER(Me.Text)
                 Me.Text = VERITABANI_TUSU_PANEL_RENK_GONDER(Me.Text)
@@ -59,7 +59,7 @@ Partial Public Class DC_TEXT
     Private Sub KONTROL_PRESS(ByVal e As Object, ByVal m As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         ' Handled is set only when the key code matches. Other keys keep default handling.
-        If F_KONTROL_KEY_PRESS(m) = F_YAP(90752) Then m.Handled = F_YAP(90756) <> 0
+        If F_KONTROL_KEY_PRESS(m) = ElleFen.IconSet.SplitMenu(90752) Then m.Handled = ElleFen.IconSet.SplitMenu(90756) <> 0
 
 
     End Sub

@@ -24,21 +24,21 @@ Public Class DESTEK_TALEP
 
 
 
-        Dim ACIKLAMA As String = TRG_Str(Text_Aciklama.Text)
+        Dim ACIKLAMA As String = Trim(Text_Aciklama.Text)
 
         ' VB treats an empty string as equal to Nothing, so blank text stops here, but
         ' whitespace-only text passes.
         If Text_Aciklama.Text = Nothing Then
 
-        If MsgBox("Lütfen Destek Verin!", MsgBoxStyle.OkOnly, MesajTitle) = vbOK Then Exit Sub
+        If MsgBox("Lütfen Destek Verin!", MsgBoxStyle.OkOnly, DEFAULT_BASLIK) = vbOK Then Exit Sub
         End If
 
 
         ' A return of 1 means stored, and any other value is shown as a duplicate.
-        If MSQLCRUD.DESTEK_TALEBI_EKLE(KULLANICI_ID, CByte(COMBO_BILDIRIM.SelectedIndex), CByte(CInt(CheckBox_Destek.CheckState)), Text_Aciklama.Text) = 1 Then
-            Dim Sonuc As MsgBoxResult = MsgBox("Destek Talebiniz Örnek Firma temsilcisine bildirilmiştir en kısa sürede size dönüş yapılacaktır!", MsgBoxStyle.OkOnly, MesajTitle)
+        If MSQLCRUD.BILDIRIM_GONDER(ElleFen.KullaniciID, CByte(COMBO_BILDIRIM.SelectedIndex), CByte(CInt(CheckBox_Destek.CheckState)), Text_Aciklama.Text) = 1 Then
+            Dim Sonuc As MsgBoxResult = MsgBox("Destek Talebiniz Örnek Firma temsilcisine bildirilmiştir en kısa sürede size dönüş yapılacaktır!", MsgBoxStyle.OkOnly, DEFAULT_BASLIK)
         Else
-            Dim Sonuc As MsgBoxResult = MsgBox("Destek talebi yinelenen verinize yapıldığından dolayı tekrar yapılamamıştır!", MsgBoxStyle.OkOnly, MesajTitle)
+            Dim Sonuc As MsgBoxResult = MsgBox("Destek talebi yinelenen verinize yapıldığından dolayı tekrar yapılamamıştır!", MsgBoxStyle.OkOnly, DEFAULT_BASLIK)
             Exit Sub
 
         End If

@@ -8,9 +8,9 @@ Public Class DOGRULA
         Dim ICERIK As String = ""
         ' Only database types 1 and 2 get a body; any other value sends an empty message.
         If VERI_TABANI_TURU = 1 Then
-            ICERIK = FIRMA_ADI & " - " & My.Forms.ANA_MENU.LABEL_KULLANICI.Text & " Doğrulama Kodunuz : " & KOD
+            ICERIK = FIRMA_ADI & " - " & My.Forms.ANA.LABEL_KULLANICI.Text & " Doğrulama Kodunuz : " & KOD
         ElseIf VERI_TABANI_TURU = 2 Then
-            ICERIK = FIRMA_ADI & " - " & KULLANICI_ADI & " Doğrulama Kodunuz : " & KOD
+            ICERIK = FIRMA_ADI & " - " & KULLANICI_ADI_SOYADI & " Doğrulama Kodunuz : " & KOD
         End If
 
         Dim Mail As New System.Net.Mail.MailMessage
@@ -46,23 +46,23 @@ Public Class DOGRULA
         Else
             ' GONDERILEN_KOD is cleared first so it holds a code only after a send succeeds.
             GONDERILEN_KOD = ""
-            Dim KOD As String = MSQL.KOD_URET()
+            Dim KOD As String = MSQL.FIRMA_MAIL_DOGRULAMA_RANDOM_AL()
             Dim BAGLANTI As String = ""
             ' Any other database type leaves BAGLANTI empty.
             If VERI_TABANI_TURU = 1 Then
-                BAGLANTI = FB_BAGLANTI
+                BAGLANTI = ElleFen.SelectionLoader.userDataToken
             ElseIf VERI_TABANI_TURU = 2 Then
                 BAGLANTI = MS_BAGLANTI
             End If
 
             ' An address that is already registered stops here, before anything is stored or
             ' mailed.
-            If MSQL.MAIL_KAYITLI_MI(TEXT_MAIL.Text) Then
+            If MSQL.FIRMA_MAIL_DOGRULAMA_ONCEDEN_KULLANILMIS(TEXT_MAIL.Text) Then
                 MsgBox("Bu e-posta adresi zaten kayıtlı!", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Else
                 ' The code is stored before the mail is sent, so any mailed code already has a
                 ' stored record; a failed send leaves that record in place.
-                If MSQL.DOGRULAMA_KODU_KAYDET(BAGLANTI, TEXT_MAIL.Text, KOD) = False Then
+                If MSQL.FIRMA_MAIL_DOGRULAMA_KODU_OLUSTUR_GONDER(ElleFen.SelectionLoader.dmv, TEXT_MAIL.Text, KOD) = False Then
                     MsgBox("Doğrulama kodu kaydedilemedi!", MsgBoxStyle.Critical, MESAJ_BASLIGI)
                 Else
                     If MAIL_GONDER(TEXT_MAIL.Text, KOD) = False Then
@@ -84,21 +84,21 @@ Public Class DOGRULA
         Else
             Dim BAGLANTI As String = ""
             If VERI_TABANI_TURU = 1 Then
-                BAGLANTI = FB_BAGLANTI
+                BAGLANTI = ElleFen.SelectionLoader.userDataToken
             ElseIf VERI_TABANI_TURU = 2 Then
                 BAGLANTI = MS_BAGLANTI
             End If
 
-            If MSQL.DOGRULAMA_KODU_KONTROL(BAGLANTI, TEXT_DOGRULA.Text) Then
+            If MSQL.FIRMA_DOGRULAMA_KODU_ONAYLA_KAYDET(ElleFen.SelectionLoader.dmv, TEXT_DOGRULA.Text) Then
                 MsgBox("Doğrulama işlemi tamamlandı.", MsgBoxStyle.Information, MESAJ_BASLIGI)
                 ' Type 1 only hides the main menu panel; type 2 copies the address, locks that
                 ' field and sets MAIL_DOGRULANDI.
                 If VERI_TABANI_TURU = 1 Then
-                    My.Forms.ANA_MENU.PANEL_DOGRULAMA.Visible = False
+                    My.Forms.ANA.PANEL_DOGRULAMA.Visible = False
                 ElseIf VERI_TABANI_TURU = 2 Then
-                    My.Forms.ANA_MENU.TEXT_MAIL_ADRESI.Text = TEXT_MAIL.Text
-                    My.Forms.ANA_MENU.TEXT_MAIL_ADRESI.ReadOnly = True
-                    My.Forms.ANA_MENU.Button_Dogrula.Visible = False
+                    My.Forms.ANA.TEXT_MAIL_ADRESI.Text = TEXT_MAIL.Text
+                    My.Forms.ANA.TEXT_MAIL_ADRESI.ReadOnly = True
+                    My.Forms.ANA.Button_Dogrula.Visible = False
                     MAIL_DOGRULANDI = True
                 End If
                 Me.Visible = False

@@ -876,18 +876,18 @@ Partial Public Class FATURA_ANA
         ' BuilderDictionary, ConnectionManager and DriveDictionary follow the same fifteen-call
         ' sequence and should be changed together.
         Global.ElleFen.TreeNodeSettingsConditionTable.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.DatabaseQueue.SplitMenu())
-        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.ViewProviderPartitionSettings.SplitMenu(Global.ElleFen.IconSet.SplitMenu(304912))
-        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).AddPage = ""
+        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).Colors = Global.ElleFen.ViewProviderPartitionSettings.SplitMenu(Global.ElleFen.IconSet.SplitMenu(304912))
+        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).Caption = ""
         Global.ElleFen.ConnectionToken.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), CType(Global.ElleFen.IconSet.SplitMenu(304916), DockStyle))
         Global.ElleFen.AssemblyQueueConditionTable.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.Deployment.SplitMenu(Global.ElleFen.NodeService.SplitMenu(317637), Global.ElleFen.IconSet.ebf(304920)))
-        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.DiskInvokerPartitionSettings.nextVersion
+        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).Image = Global.ElleFen.DiskInvokerPartitionSettings.nextVersion
         Global.ElleFen.MenuItemCollection.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), New Point(Global.ElleFen.IconSet.SplitMenu(304924), Global.ElleFen.IconSet.SplitMenu(304928)))
         Global.ElleFen.BuilderSerializer.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(318574))
         ' This CType throws InvalidCastException if the object is not an AspectConverter. The same
         ' cast appears for the other two objects in this group.
         CType(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.AspectConverter).AddPage = Global.ElleFen.IconSet.SplitMenu(304932) <> 0
         Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).AddPage = CType(Global.ElleFen.IconSet.SplitMenu(304936), Orientation)
-        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.EditorTable.SplitMenu()
+        Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).LineColor = Global.ElleFen.EditorTable.SplitMenu()
         Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), New Size(Global.ElleFen.IconSet.SplitMenu(304940), Global.ElleFen.IconSet.SplitMenu(304944)))
         Global.ElleFen.DeviceService.SplitMenu(Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(304948))
         ' Uses the same NodeService value as this object's BuilderSerializer call a few lines
@@ -896,31 +896,31 @@ Partial Public Class FATURA_ANA
         ' A Boolean from the usual nonzero test.
         Global.ElleFen.BuilderDictionaryToolboxLayout.SplitMenu(Me).ResolveMenu = Global.ElleFen.IconSet.SplitMenu(304952) <> 0
         Global.ElleFen.TreeNodeSettingsConditionTable.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), Global.ElleFen.DatabaseQueue.SplitMenu())
-        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.ViewProviderPartitionSettings.SplitMenu(Global.ElleFen.IconSet.SplitMenu(304956))
-        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).AddPage = ""
+        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).Colors = Global.ElleFen.ViewProviderPartitionSettings.SplitMenu(Global.ElleFen.IconSet.SplitMenu(304956))
+        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).Caption = ""
         Global.ElleFen.ConnectionToken.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), CType(Global.ElleFen.IconSet.SplitMenu(304960), DockStyle))
         Global.ElleFen.AssemblyQueueConditionTable.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), Global.ElleFen.Deployment.SplitMenu(Global.ElleFen.NodeService.SplitMenu(317637), Global.ElleFen.IconSet.ebf(304964)))
-        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.DiskInvokerPartitionSettings.nextVersion
+        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).Image = Global.ElleFen.DiskInvokerPartitionSettings.nextVersion
         Global.ElleFen.MenuItemCollection.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), New Point(Global.ElleFen.IconSet.SplitMenu(304968), Global.ElleFen.IconSet.SplitMenu(304972)))
         Global.ElleFen.BuilderSerializer.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(318344))
         CType(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), Global.ElleFen.AspectConverter).AddPage = Global.ElleFen.IconSet.SplitMenu(304976) <> 0
         Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).AddPage = CType(Global.ElleFen.IconSet.SplitMenu(304980), Orientation)
-        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.EditorTable.SplitMenu()
+        Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).LineColor = Global.ElleFen.EditorTable.SplitMenu()
         Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), New Size(Global.ElleFen.IconSet.SplitMenu(304984), Global.ElleFen.IconSet.SplitMenu(304988)))
         Global.ElleFen.DeviceService.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(304992))
         Global.ElleFen.ResourceStreamConditionTable.SplitMenu(Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(318344))
         Global.ElleFen.ConnectionManagerToolboxLayout.SplitMenu(Me).ResolveMenu = Global.ElleFen.IconSet.SplitMenu(304996) <> 0
         Global.ElleFen.TreeNodeSettingsConditionTable.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.DatabaseQueue.SplitMenu())
-        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.ViewProviderPartitionSettings.SplitMenu(Global.ElleFen.IconSet.SplitMenu(305000))
-        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).AddPage = ""
+        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).Colors = Global.ElleFen.ViewProviderPartitionSettings.SplitMenu(Global.ElleFen.IconSet.SplitMenu(305000))
+        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).Caption = ""
         Global.ElleFen.ConnectionToken.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), CType(Global.ElleFen.IconSet.SplitMenu(305004), DockStyle))
         Global.ElleFen.AssemblyQueueConditionTable.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.Deployment.SplitMenu(Global.ElleFen.NodeService.SplitMenu(317637), Global.ElleFen.IconSet.ebf(305008)))
-        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.DiskInvokerPartitionSettings.nextVersion
+        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).Image = Global.ElleFen.DiskInvokerPartitionSettings.nextVersion
         Global.ElleFen.MenuItemCollection.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), New Point(Global.ElleFen.IconSet.SplitMenu(305012), Global.ElleFen.IconSet.SplitMenu(305016)))
         Global.ElleFen.BuilderSerializer.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(318764))
         CType(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.AspectConverter).AddPage = Global.ElleFen.IconSet.SplitMenu(305020) <> 0
         Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).AddPage = CType(Global.ElleFen.IconSet.SplitMenu(305024), Orientation)
-        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).AddPage = Global.ElleFen.EditorTable.SplitMenu()
+        Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me).LineColor = Global.ElleFen.EditorTable.SplitMenu()
         Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), New Size(Global.ElleFen.IconSet.SplitMenu(305028), Global.ElleFen.IconSet.SplitMenu(305032)))
         Global.ElleFen.DeviceService.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(305036))
         Global.ElleFen.ResourceStreamConditionTable.SplitMenu(Global.ElleFen.DriveDictionaryToolboxLayout.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(318764))

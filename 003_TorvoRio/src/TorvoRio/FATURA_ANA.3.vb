@@ -2,7 +2,7 @@ Namespace TorvoRio
 Partial Public Class FATURA_ANA
     Inherits System.Windows.Forms.Form
 
-    Dim TL As Class1
+    Dim TL As New Class1
     Dim FATURA_ANA_DS As DataSet
     Dim TARIH_ALT As String
     Dim TARIH_UST As String
@@ -33,43 +33,43 @@ Partial Public Class FATURA_ANA
                     ' columns that match a formatting rule.
                     .Rows(SATIR).Cells(K).Value = DEGER
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.PARA)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.PARA)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.MIKTAR)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.MIKTAR)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.YILAYGUN)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.YILAYGUN)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.YUZDE)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.YUZDE)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.SAYI)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.SAYI)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.PARA)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.PARA)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.MIKTAR)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.MIKTAR)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.YILAYGUN)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.YILAYGUN)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.YUZDE)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.YUZDE)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                     If Grid_FATURA_ANA.Columns(K).Name = "" Then
-                        .Rows(SATIR).Cells(K).Value = TL.DegerFormatla(DEGER, Class1.FORMATLAMATIPI.SAYI)
+                        .Rows(SATIR).Cells(K).Value = TL.FORMATLA(DEGER, Class1.FORMATLAMATIPI.SAYI)
                         .Columns(K).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
                 Next
@@ -84,7 +84,7 @@ Partial Public Class FATURA_ANA
         Dim DOVIZ_TURU As String = DOVIZ_SIMBOL(Me.ToolStripMenu_DOVIZ_ISLEMLERI.Text)
         SifirlaRapor(Me, False)
         Dim DS As DataSet = FATURA_ARAMA_SORGU()
-        DS = FATURA_LISTELE(dPB, _
+        DS = dPB.FATURA_LISTESI_QUERY( _
                             TARIH_ALT, _
                             TARIH_UST, _
                             Me.ToolStripMenu_DOVIZ_ISLEMLERI.Text, _
@@ -101,8 +101,8 @@ Partial Public Class FATURA_ANA
     ''' the next list opens with no search values, selected ID 0 and no sorting.
     ''' </summary>
     Private Sub FATURA_ANA_FormClosing(sender As Object, e As FormClosingEventArgs)
-        FORM_AYAR.GRID_KAYDET(Me, Grid_FATURA_ANA)
-        FORM_AYAR.FORM_KAYDET(Me)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, Grid_FATURA_ANA)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
         FATURA_AYAR.FATURA_LISTESI_ARAMA___DEGER.Clear()
         FATURA_AYAR.FATURA_SECILEN_FATURA_ID = 0
         FATURA_AYAR.FATURA_LISTESI_ARAMA___SORGU.Clear()
@@ -135,9 +135,9 @@ Partial Public Class FATURA_ANA
     End Sub
 
     Private Sub FATURA_ANA_Load(sender As Object, e As EventArgs)
-        FORM_AYAR.FORM_YUKLE(Me)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
         IZIN_VER_CARI_FATURA_SILME(Me, False)
-        FORM_AYAR.GRID_YUKLE(Grid_FATURA_ANA)
+        ElleFen.SelectionLoader.dor.GRID_AYARLA(Grid_FATURA_ANA)
         ' The flag is cleared after use so that a later Load does not open the update content
         ' again.
         If FATURA_ANA_GUNCELLE_IZIN = True Then
@@ -153,10 +153,10 @@ Partial Public Class FATURA_ANA
         ' receives them in that form.
         TARIH_UST = CStr(Today)
 
-        TL.MenuDoldur(Me.ToolStripMenu_FATURA_HAREKETLERI, "")
+        TL.KONTROL_DOLDUR(Me.ToolStripMenu_FATURA_HAREKETLERI, "")
         ' The sort order is reset on every load.
         dPB.FATURA___FATURA_HAREKET_SECILEN_SIRALAMA = Class_Query.FATURA_HAREKETLER_SIRALAMA.NULL
-        TL.MenuDoldur(Me.ToolStripMenu_FATURA_GUNCELLE_ODEME_SEKILLERI, "")
+        TL.KONTROL_DOLDUR(Me.ToolStripMenu_FATURA_GUNCELLE_ODEME_SEKILLERI, "")
         KUR_KULLANIM_ZORUNLU()
     End Sub
 

@@ -5,8 +5,15 @@ Partial Public Class FATURA_ANA
     Inherits Form
 
     Private nextVersion As System.ComponentModel.IContainer
-    Private cpp As Class1
-    Private cpq As System.Data.DataSet
+    Private cpp As New Class1
+    ''' <summary>
+    ''' The invoice list as last loaded, which the list print reads.
+    ''' </summary>
+    Private ReadOnly Property cpq As System.Data.DataSet
+        Get
+            Return FATURA_ANA_DS
+        End Get
+    End Property
 
 #Region "Toolbar"
 
@@ -96,7 +103,7 @@ Partial Public Class FATURA_ANA
     End Sub
 
     Private Sub FATURA_YAZDIR_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Yazdirma_Izni(Kullanici_Yetkisi) = False Then
+        If Yazdirma_Izni(SelectionLoader.dof) = False Then
             MsgBox("", MsgBoxStyle.Exclamation)
         Else
             ' With no row selected nothing is printed and no message is shown.
@@ -112,7 +119,7 @@ Partial Public Class FATURA_ANA
             satirlar.Add(CStr(cpp.Formatla(CDec(tutar), Class1.FORMATLAMATIPI.PARA)))
             tutar = CDbl(cpq.Tables(0).Compute("", ""))
             satirlar.Add(CStr(cpp.Formatla(CDec(tutar), Class1.FORMATLAMATIPI.PARA)))
-            Rapor_Yazdirici.Yazdir(cpq, "", Application.StartupPath & "", satirlar, "", Islem_Ayarlari.ISLEMLER_YAZICI, CInt(Islem_Ayarlari.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, Islem_Ayarlari.ISLEMLER_YAZDIRMA_TERCIH, Nothing, Nothing)
+            SelectionLoader.doq.SplitMenu(cpq, "", Application.StartupPath & "", satirlar, "", SelectionLoader.dog.ISLEMLER_YAZICI, CInt(SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, Nothing, Nothing)
         End If
     End Sub
 

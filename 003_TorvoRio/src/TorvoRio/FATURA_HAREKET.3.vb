@@ -2,8 +2,7 @@ Namespace TorvoRio
 Partial Public Class FATURA_HAREKET
     Inherits System.Windows.Forms.Form
 
-    Dim BS As Class1
-    Dim Fatura_OdemeTahsilat As Cls_Fatura_OdemeTahsilat
+    Dim BS As New Class1
 
     ''' <summary>
     ''' While this is True, SplitMenu returns at once. SplitMenu assigns it at the end of its own
@@ -100,7 +99,7 @@ Partial Public Class FATURA_HAREKET
             ' The case name has a prefix (Kasa_, Banka_, Cek_, Senet_) and an invoice kind. The
             ' prefix only decides whether a check runs first. The invoice kind picks the recording
             ' call, and that pairing is the same under every prefix: Mal_Alis payment goes to
-            ' Fatura_OdemeTahsilat.SplitMenu, Toptan_Satis to Fatura.SplitMemory, Perakende_Satis
+            ' OdemeTahsilat.SplitMenu, Toptan_Satis to Fatura.SplitMemory, Perakende_Satis
             ' to DisposeOptions, Mal_Alis_Iade to JoinToolbox, Toptan_Satis_Iade to CleanClient
             ' and Perakende_Satis_Iade to ShowDialog.
             Select Case ElleFen.ToolboxToken.Hareket_Tipi
@@ -120,7 +119,7 @@ Partial Public Class FATURA_HAREKET
                         ' Every recording path sets this immediately before the recording call on
                         ' the next line. Keep that order when adding or changing a case.
                         ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandService.SplitMenu(Me))
-                        Fatura_OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
+                        OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
                     End If
                 Case Cls_Fatura.Fatura_Hareket_Tipi.Kasa_Toptan_Satis_Faturasi_Tahsilat
                     If ElleFen.DomainStack.SplitMenu(ElleFen.ClientLayout.SplitMenu(ElleFen.ProjectDesigner.SplitMenu(Me)), Nothing, ElleFen.IconSet.SplitMenu(320396) <> 0) = ElleFen.IconSet.SplitMenu(320400) Then
@@ -189,7 +188,7 @@ Partial Public Class FATURA_HAREKET
                         Exit Sub
                     Else
                         ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandService.SplitMenu(Me))
-                        Fatura_OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
+                        OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
                     End If
                 Case Cls_Fatura.Fatura_Hareket_Tipi.Banka_Toptan_Satis_Faturasi_Tahsilat
                     If ElleFen.DomainStack.SplitMenu(ElleFen.ClientLayout.SplitMenu(ElleFen.BookmarkLayout.SplitMenu(Me)), Nothing, ElleFen.IconSet.SplitMenu(320468) <> 0) = ElleFen.IconSet.SplitMenu(320472) Then
@@ -250,7 +249,7 @@ Partial Public Class FATURA_HAREKET
                 ' away.
                 Case Cls_Fatura.Fatura_Hareket_Tipi.Cek_Mal_Alis_Faturası_Odeme
                     ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandService.SplitMenu(Me))
-                    Fatura_OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
+                    OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
                 Case Cls_Fatura.Fatura_Hareket_Tipi.Cek_Toptan_Satis_Faturasi_Tahsilat
                     ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandService.SplitMenu(Me))
                     Fatura.SplitMemory(ElleFen.ToolboxToken.Fatura_ID)
@@ -268,7 +267,7 @@ Partial Public Class FATURA_HAREKET
                     Fatura.ShowDialog(ElleFen.ToolboxToken.Fatura_ID)
                 Case Cls_Fatura.Fatura_Hareket_Tipi.Senet_Mal_Alis_Faturası_Odeme
                     ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandService.SplitMenu(Me))
-                    Fatura_OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
+                    OdemeTahsilat.SplitMenu(ElleFen.ToolboxToken.Fatura_ID)
                 Case Cls_Fatura.Fatura_Hareket_Tipi.Senet_Toptan_Satis_Faturasi_Tahsilat
                     ElleFen.SelectionLoader.syncObjectDisposed = ElleFen.AssemblyInfo.SplitMenu(ElleFen.CommandService.SplitMenu(Me))
                     Fatura.SplitMemory(ElleFen.ToolboxToken.Fatura_ID)

@@ -8,5 +8,16 @@ Partial Class FORM_CALISMA_YILI
 
     Friend WithEvents PANEL_TANIMLAR_BAR As System.Windows.Forms.Panel
     Friend WithEvents LABEL_ISLEMBILGI As System.Windows.Forms.Label
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        Me.Text = "ÇALIŞMA YILI"
+        Me.ClientSize = New Size(360, 120)
+        Me.StartPosition = FormStartPosition.CenterParent
+        Me.PANEL_TANIMLAR_BAR = New Panel : Me.LABEL_ISLEMBILGI = New Label
+        Cubuk(Me, Me.PANEL_TANIMLAR_BAR, Me.LABEL_ISLEMBILGI)
+        Me.ResumeLayout(False)
+    End Sub
 End Class
 End Namespace

@@ -9,13 +9,13 @@ Public Class FORM_DUYURU
 
     End Sub
     Private Sub FORM_DUYURU_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        GENEL.DUYURU.LISTELE()
+        ElleFen.SelectionLoader.dox.DUYURULAR_LISTESI_YUKLE()
         ' Clearing first leaves at most the first row selected, and none when the list is empty.
         DGV_DUYURU.ClearSelection()
         If DGV_DUYURU.Rows.Count > 0 Then
             DGV_DUYURU.Rows(0).Selected = True
             ' Column 0 is the hidden ID column, so its value picks the announcement to show.
-            GENEL.DUYURU.GOSTER(CStr(DGV_DUYURU.CurrentRow.Cells(0).Value))
+            ElleFen.SelectionLoader.dox.DUYURU_GORUNTULE(CStr(DGV_DUYURU.CurrentRow.Cells(0).Value))
         End If
 
     End Sub
@@ -52,7 +52,7 @@ Public Class FORM_DUYURU
     Private Sub DGV_DUYURU_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_DUYURU.CellClick
         Try
             If Not DGV_DUYURU.CurrentRow.Cells(0).Value = Nothing Then
-                GENEL.DUYURU.GOSTER(CStr(DGV_DUYURU.CurrentRow.Cells(0).Value))
+                ElleFen.SelectionLoader.dox.DUYURU_GORUNTULE(CStr(DGV_DUYURU.CurrentRow.Cells(0).Value))
                 ' Plain type on the title cell marks this announcement as read; only this one
                 ' cell's style changes.
                 DGV_DUYURU.Item(1, e.RowIndex).Style.Font = New Font("Tahoma", 9.0!, FontStyle.Regular)
@@ -62,12 +62,7 @@ Public Class FORM_DUYURU
     End Sub
     Private Sub Button_Kontrol_Click(sender As Object, e As EventArgs) Handles Button_Kontrol.Click
         Try
-            If GENEL.DUYURU.YENI_DUYURU_VAR(GENEL.DUYURU.SON_DUYURU_ID(GENEL.KULLANICI_ID())) Then
-                GENEL.DUYURU.BILDIR(GENEL.KULLANICI_ADI())
-                ' This save runs only when an announcement newer than the user's last seen ID
-                ' exists.
-                GENEL.DUYURU.KAYDET(GENEL.DUYURU.DURUM(GENEL.BAGLANTI(), 3), GENEL.VARSAYILAN_DURUM)
-            End If
+            ElleFen.SelectionLoader.dox.YENI_BILDIRIM_VARMI()
         Catch ex As Exception
         End Try
     End Sub

@@ -19,5 +19,18 @@ Partial Class FORM_GERIBILDIRIM
     Friend WithEvents LABEL_ISLEMBILGI As System.Windows.Forms.Label
     Friend WithEvents BTN_OK As System.Windows.Forms.Button
     Friend WithEvents Button_Vazgec As System.Windows.Forms.Button
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        Me.Text = "GERİ BİLDİRİM"
+        Me.ClientSize = New Size(420, 240)
+        Me.StartPosition = FormStartPosition.CenterParent
+        Me.PANEL_TANIMLAR_BAR = New Panel : Me.LABEL_ISLEMBILGI = New Label
+        Me.BTN_OK = New Button With {.Text = "Tamam"} : Me.Button_Vazgec = New Button With {.Text = "Vazgeç"}
+        Cubuk(Me, Me.PANEL_TANIMLAR_BAR, Me.LABEL_ISLEMBILGI)
+        Dugmeler(Me, Me.BTN_OK, Me.Button_Vazgec)
+        Me.ResumeLayout(False)
+    End Sub
 End Class
 End Namespace

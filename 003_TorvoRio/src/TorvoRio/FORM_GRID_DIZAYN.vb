@@ -12,7 +12,7 @@ Partial Class FORM_GRID_DIZAYN
     ''' rather than into it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         components = ControlSet.SplitMenu
         ' Built once and reused by the six matching controls at 73, 90, 107, 124, 141 and 158.
         ' Each of them picks its own entry with a different NodeService key.

@@ -3,7 +3,7 @@ Public Class FORM_MESAJ
 
     Private Sub FORM_MESAJ_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        CONN_DYR.Close()
+        ElleFen.Baglanti.SqlCon.Close()
         Dispose(True)
 
     End Sub
@@ -11,12 +11,12 @@ Public Class FORM_MESAJ
     Private Sub FORM_MESAJ_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' The connection stays open while the form is shown; FormClosing closes it.
-        CONN_DYR.Open()
-        DUYURU_DOLDUR(DGV_DUYURU)
+        ElleFen.Baglanti.SqlCon.Open()
+        ElleFen.SelectionLoader.doy.MESAJLAR_LISTESI_YUKLE()
 
         If DGV_DUYURU.Rows.Count > 0 Then
             DGV_DUYURU.Rows(0).Selected = True
-            DUYURU_OKU(CONN_DYR, CStr(DGV_DUYURU.SelectedCells(0).Value))
+            ElleFen.SelectionLoader.doy.MESAJ_GORUNTULE(CStr(DGV_DUYURU.SelectedCells(0).Value))
         End If
 
     End Sub
@@ -24,7 +24,7 @@ Public Class FORM_MESAJ
     Private Sub DGV_DUYURU_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_DUYURU.CellClick
         ' Header clicks report RowIndex -1 and are skipped.
         If e.RowIndex >= 0 AndAlso Not DGV_DUYURU.SelectedCells(0).Value = Nothing Then
-            DUYURU_OKU(CONN_DYR, CStr(DGV_DUYURU.SelectedCells(0).Value))
+            ElleFen.SelectionLoader.doy.MESAJ_GORUNTULE(CStr(DGV_DUYURU.SelectedCells(0).Value))
             ' Regular weight marks the row as read.
             DGV_DUYURU(1, e.RowIndex).Style.Font = New Font("Microsoft Sans Serif", 9.0!, FontStyle.Regular)
         End If

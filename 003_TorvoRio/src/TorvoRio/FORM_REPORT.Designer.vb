@@ -91,10 +91,10 @@ Partial Class FORM_REPORT
         '
         Me.VSeperator1.Anchor = CType(ElleFen.IconSet.SplitMenu(257152), System.Windows.Forms.AnchorStyles)
         Me.VSeperator1.BackColor = ElleFen.DatabaseQueue.SplitMenu()
-        Me.VSeperator1.BorderColor = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(257156))
+        Me.VSeperator1.Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(257156))
         Me.VSeperator1.Caption = ""
         Me.VSeperator1.Font = New System.Drawing.Font(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.GetSingle(257160))
-        Me.VSeperator1.ForeColor = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        Me.VSeperator1.Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
         Me.VSeperator1.Location = New System.Drawing.Point(ElleFen.IconSet.SplitMenu(257164), ElleFen.IconSet.SplitMenu(257168))
         Me.VSeperator1.Name = ElleFen.NodeService.SplitMenu(318574)
         Me.VSeperator1.Opaque = ElleFen.IconSet.SplitMenu(257172) <> 0
@@ -109,10 +109,10 @@ Partial Class FORM_REPORT
         '
         Me.VSeperator2.Anchor = CType(ElleFen.IconSet.SplitMenu(257196), System.Windows.Forms.AnchorStyles)
         Me.VSeperator2.BackColor = ElleFen.DatabaseQueue.SplitMenu()
-        Me.VSeperator2.BorderColor = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(257200))
+        Me.VSeperator2.Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(257200))
         Me.VSeperator2.Caption = ""
         Me.VSeperator2.Font = New System.Drawing.Font(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.GetSingle(257204))
-        Me.VSeperator2.ForeColor = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        Me.VSeperator2.Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
         Me.VSeperator2.Location = New System.Drawing.Point(ElleFen.IconSet.SplitMenu(257208), ElleFen.IconSet.SplitMenu(257212))
         Me.VSeperator2.Name = ElleFen.NodeService.SplitMenu(318764)
         Me.VSeperator2.Opaque = ElleFen.IconSet.SplitMenu(257216) <> 0

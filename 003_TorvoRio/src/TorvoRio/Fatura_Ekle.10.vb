@@ -89,7 +89,7 @@ Partial Public Class Fatura_Ekle
         If PERSONELKARTI() = True Then
             PER_KODU.Focus()
         ElseIf CARI_BUL() = True Then
-            Cari_Kodu.Focus()
+            COMBO_CARIKARTI.Focus()
         End If
         SendKeys.Send("{HOME}")
         SendKeys.Send("+{End}")
@@ -103,7 +103,7 @@ Partial Public Class Fatura_Ekle
             ' The selected ID must match a row, since Rows(0) is read directly.
             vvkn = MusteriIslemleri("select * from CARI where ID=" & Cari_Secim.SelectedValue)
             sta = CLng(vvkn.Tables(0).Rows(0)("ID"))
-            Cari_Kodu.Text = CStr(vvkn.Tables(0).Rows(0)("CARIKODU"))
+            COMBO_CARIKARTI.Text = CStr(vvkn.Tables(0).Rows(0)("CARIKODU"))
             Cari_Acklm.Text = CStr(vvkn.Tables(0).Rows(0)("CARIADI"))
             Cari_Vergi.Text = CStr(vvkn.Tables(0).Rows(0)("VERGIADI"))
             Cari_Adres.Text = CStr(vvkn.Tables(0).Rows(0)("ADRES"))
@@ -160,7 +160,7 @@ Partial Public Class Fatura_Ekle
         If PERSONELKARTI() = True Then
             PER_KODU.Focus()
         ElseIf CARI_BUL() = True Then
-            Cari_Kodu.Focus()
+            COMBO_CARIKARTI.Focus()
         End If
         SendKeys.Send("{HOME}")
         SendKeys.Send("+{End}")

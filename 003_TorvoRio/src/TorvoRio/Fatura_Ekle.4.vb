@@ -14,7 +14,7 @@ Partial Public Class Fatura_Ekle
         ' possibly none.
         Try
             Dim Dt = New DataSet
-            Dt = ModuleSql.Query(Sorgular.SerilenKasalar)
+            Dt = ElleFen.SorguDataSet(Sorgular.SerilenKasalar)
             For TableCount = 0 To Dt.Tables(0).Rows.Count - 1
                 Dim i As Integer = List.Add(Dt.Tables(0).Rows(TableCount).Item(0))
             Next
@@ -26,7 +26,7 @@ Partial Public Class Fatura_Ekle
         Dim List As New AutoCompleteStringCollection
         Try
             Dim Dt = New DataSet
-            Dt = ModuleSql.Query(Sorgular.SerilenKasalar)
+            Dt = ElleFen.SorguDataSet(Sorgular.SerilenKasalar)
             For TableCount = 0 To Dt.Tables(0).Rows.Count - 1
                 Dim i As Integer = List.Add(Dt.Tables(0).Rows(TableCount).Item("MAKINA_ADI"))
             Next

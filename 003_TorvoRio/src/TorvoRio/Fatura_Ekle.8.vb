@@ -52,12 +52,12 @@ Partial Public Class Fatura_Ekle
             If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.GroupInfo.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(315004) Then
                 Exit Sub
             End If
-            ' Each guard leaves the handler before ctm or cth is used, so the last two calls run
+            ' Each guard leaves the handler before ctm or FTR is used, so the last two calls run
             ' only when every check passes.
             If ElleFen.MenuTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.GroupInfo.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(315008) Then Exit Sub
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.GroupInfo.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(315012))), Nothing, ElleFen.IconSet.SplitMenu(315016) <> 0) Then Exit Sub
             ElleFen.AspectToolboxLayout.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.GroupInfo.SplitMenu(Me)), ctm)
-            ElleFen.GroupInvokerPartitionSettings.SplitMenu(cth, ElleFen.IconSet.SplitMenu(315020))
+            ElleFen.GroupInvokerPartitionSettings.SplitMenu(FTR, ElleFen.IconSet.SplitMenu(315020))
         Catch ex As Exception
         End Try
     End Sub

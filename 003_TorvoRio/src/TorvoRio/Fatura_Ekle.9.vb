@@ -105,7 +105,7 @@ Partial Public Class Fatura_Ekle
                     End If
                     ' Each case below sets Aktif_Fatura_No to txtfatno.Text again before
                     ' Fatura_Kaydet, so the number saved is the typed text.
-                    Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                    Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                     Select Case Fatura_Turu
                         Case Cls_Fatura.Fatura_Tipi.Mal_Alis_Faturasi
                             ' Every Exit Sub at a confirmation comes before Fatura_Kaydet, so
@@ -124,7 +124,7 @@ Partial Public Class Fatura_Ekle
                                 ' rows are skipped rather than throwing.
                                 If Me.dtg.Rows(i2).Cells("durum").Value = "Yeni" Then
                                     Fatura_Hareket_Tipi = CType(Me.dtg.Rows(i2).Cells("fat_hareket_tipi").Value, Cls_Fatura.Fatura_Hareket_Tipi)
-                                    fatura_id = Fatura_Id_Getir(Baglanti)
+                                    fatura_id = Fatura_Id_Getir(ElleFen.Baglanti.SqlCon)
                                     ' kar_no goes through CInt and tutar through CStr. A
                                     ' non-numeric kar_no cell throws partway through the loop,
                                     ' after the invoice and any earlier movements are already
@@ -142,7 +142,7 @@ Partial Public Class Fatura_Ekle
                             For i2 = 0 To kysayisi
                                 If Me.dtg.Rows(i2).Cells("durum").Value = "Yeni" Then
                                     Fatura_Hareket_Tipi = CType(Me.dtg.Rows(i2).Cells("fat_hareket_tipi").Value, Cls_Fatura.Fatura_Hareket_Tipi)
-                                    fatura_id = Fatura_Id_Getir(Baglanti)
+                                    fatura_id = Fatura_Id_Getir(ElleFen.Baglanti.SqlCon)
                                     Stok_Hareket.Hareket_Ekle(Fatura_Hareket_Tipi, fatura_id, CInt(Me.dtg.Rows(i2).Cells("kar_no").Value), CStr(Me.dtg.Rows(i2).Cells("stk_kodu").Value), CStr(Me.dtg.Rows(i2).Cells("stk_adi").Value), CStr(Me.dtg.Rows(i2).Cells("stk_birim").Value), CStr(Me.dtg.Rows(i2).Cells("tutar").Value))
                                 End If
                             Next
@@ -156,7 +156,7 @@ Partial Public Class Fatura_Ekle
                             For i2 = 0 To kysayisi
                                 If Me.dtg.Rows(i2).Cells("durum").Value = "Yeni" Then
                                     Fatura_Hareket_Tipi = CType(Me.dtg.Rows(i2).Cells("fat_hareket_tipi").Value, Cls_Fatura.Fatura_Hareket_Tipi)
-                                    fatura_id = Fatura_Id_Getir(Baglanti)
+                                    fatura_id = Fatura_Id_Getir(ElleFen.Baglanti.SqlCon)
                                     Stok_Hareket.Hareket_Ekle(Fatura_Hareket_Tipi, fatura_id, CInt(Me.dtg.Rows(i2).Cells("kar_no").Value), CStr(Me.dtg.Rows(i2).Cells("stk_kodu").Value), CStr(Me.dtg.Rows(i2).Cells("stk_adi").Value), CStr(Me.dtg.Rows(i2).Cells("stk_birim").Value), CStr(Me.dtg.Rows(i2).Cells("tutar").Value))
                                 End If
                             Next
@@ -170,7 +170,7 @@ Partial Public Class Fatura_Ekle
                             For i2 = 0 To kysayisi
                                 If Me.dtg.Rows(i2).Cells("durum").Value = "Yeni" Then
                                     Fatura_Hareket_Tipi = CType(Me.dtg.Rows(i2).Cells("fat_hareket_tipi").Value, Cls_Fatura.Fatura_Hareket_Tipi)
-                                    fatura_id = Fatura_Id_Getir(Baglanti)
+                                    fatura_id = Fatura_Id_Getir(ElleFen.Baglanti.SqlCon)
                                     Stok_Hareket.Hareket_Ekle(Fatura_Hareket_Tipi, fatura_id, CInt(Me.dtg.Rows(i2).Cells("kar_no").Value), CStr(Me.dtg.Rows(i2).Cells("stk_kodu").Value), CStr(Me.dtg.Rows(i2).Cells("stk_adi").Value), CStr(Me.dtg.Rows(i2).Cells("stk_birim").Value), CStr(Me.dtg.Rows(i2).Cells("tutar").Value))
                                 End If
                             Next
@@ -184,7 +184,7 @@ Partial Public Class Fatura_Ekle
                             For i2 = 0 To kysayisi
                                 If Me.dtg.Rows(i2).Cells("durum").Value = "Yeni" Then
                                     Fatura_Hareket_Tipi = CType(Me.dtg.Rows(i2).Cells("fat_hareket_tipi").Value, Cls_Fatura.Fatura_Hareket_Tipi)
-                                    fatura_id = Fatura_Id_Getir(Baglanti)
+                                    fatura_id = Fatura_Id_Getir(ElleFen.Baglanti.SqlCon)
                                     Stok_Hareket.Hareket_Ekle(Fatura_Hareket_Tipi, fatura_id, CInt(Me.dtg.Rows(i2).Cells("kar_no").Value), CStr(Me.dtg.Rows(i2).Cells("stk_kodu").Value), CStr(Me.dtg.Rows(i2).Cells("stk_adi").Value), CStr(Me.dtg.Rows(i2).Cells("stk_birim").Value), CStr(Me.dtg.Rows(i2).Cells("tutar").Value))
                                 End If
                             Next
@@ -198,7 +198,7 @@ Partial Public Class Fatura_Ekle
                             For i2 = 0 To kysayisi
                                 If Me.dtg.Rows(i2).Cells("durum").Value = "Yeni" Then
                                     Fatura_Hareket_Tipi = CType(Me.dtg.Rows(i2).Cells("fat_hareket_tipi").Value, Cls_Fatura.Fatura_Hareket_Tipi)
-                                    fatura_id = Fatura_Id_Getir(Baglanti)
+                                    fatura_id = Fatura_Id_Getir(ElleFen.Baglanti.SqlCon)
                                     Stok_Hareket.Hareket_Ekle(Fatura_Hareket_Tipi, fatura_id, CInt(Me.dtg.Rows(i2).Cells("kar_no").Value), CStr(Me.dtg.Rows(i2).Cells("stk_kodu").Value), CStr(Me.dtg.Rows(i2).Cells("stk_adi").Value), CStr(Me.dtg.Rows(i2).Cells("stk_birim").Value), CStr(Me.dtg.Rows(i2).Cells("tutar").Value))
                                 End If
                             Next
@@ -275,9 +275,9 @@ Partial Public Class Fatura_Ekle
                                 Next
                                 ' Siparis_Kapat runs only when at least one order line was moved
                                 ' to the invoice.
-                                Siparis_Kapat(Baglanti, Siparis_No)
+                                Siparis_Kapat(ElleFen.Baglanti.SqlCon, Siparis_No)
                             End If
-                            Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                            Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                             Aktif_Fatura_No = Me.txtfatno.Text
                             Fatura.Siparis_Faturaya_Aktar(Cls_Fatura.Fatura_Tipi.Mal_Alis_Faturasi, Siparis_No, False)
                         Case Cls_Fatura.Fatura_Tipi.Toptan_Satis_Faturasi
@@ -291,9 +291,9 @@ Partial Public Class Fatura_Ekle
                                         Fatura.Siparis_Satir_Guncelle(Siparis_No, CInt(Me.dtg.Rows(i2).Cells("siparis_id").Value))
                                     End If
                                 Next
-                                Siparis_Kapat(Baglanti, Siparis_No)
+                                Siparis_Kapat(ElleFen.Baglanti.SqlCon, Siparis_No)
                             End If
-                            Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                            Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                             Aktif_Fatura_No = Me.txtfatno.Text
                             Fatura.Siparis_Faturaya_Aktar(Cls_Fatura.Fatura_Tipi.Toptan_Satis_Faturasi, Siparis_No, False)
                             ' For the other invoice types, the "Yeni" movements are written after
@@ -319,9 +319,9 @@ Partial Public Class Fatura_Ekle
                                         Fatura.Siparis_Satir_Guncelle(Siparis_No, CInt(Me.dtg.Rows(i2).Cells("siparis_id").Value))
                                     End If
                                 Next
-                                Siparis_Kapat(Baglanti, Siparis_No)
+                                Siparis_Kapat(ElleFen.Baglanti.SqlCon, Siparis_No)
                             End If
-                            Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                            Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                             Aktif_Fatura_No = Me.txtfatno.Text
                             Fatura.Siparis_Faturaya_Aktar(Cls_Fatura.Fatura_Tipi.Perakende_satis_Faturasi, Siparis_No, False)
                             kysayisi = Me.dtg.Rows.Count - 1
@@ -343,9 +343,9 @@ Partial Public Class Fatura_Ekle
                                         Fatura.Siparis_Satir_Guncelle(Siparis_No, CInt(Me.dtg.Rows(i2).Cells("siparis_id").Value))
                                     End If
                                 Next
-                                Siparis_Kapat(Baglanti, Siparis_No)
+                                Siparis_Kapat(ElleFen.Baglanti.SqlCon, Siparis_No)
                             End If
-                            Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                            Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                             Aktif_Fatura_No = Me.txtfatno.Text
                             Fatura.Siparis_Faturaya_Aktar(Cls_Fatura.Fatura_Tipi.Mal_Alis_Iade_Faturasi, Siparis_No, False)
                             kysayisi = Me.dtg.Rows.Count - 1
@@ -367,9 +367,9 @@ Partial Public Class Fatura_Ekle
                                         Fatura.Siparis_Satir_Guncelle(Siparis_No, CInt(Me.dtg.Rows(i2).Cells("siparis_id").Value))
                                     End If
                                 Next
-                                Siparis_Kapat(Baglanti, Siparis_No)
+                                Siparis_Kapat(ElleFen.Baglanti.SqlCon, Siparis_No)
                             End If
-                            Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                            Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                             Aktif_Fatura_No = Me.txtfatno.Text
                             Fatura.Siparis_Faturaya_Aktar(Cls_Fatura.Fatura_Tipi.Toptan_Satis_Iade_Faturasi, Siparis_No, False)
                             kysayisi = Me.dtg.Rows.Count - 1
@@ -391,9 +391,9 @@ Partial Public Class Fatura_Ekle
                                         Fatura.Siparis_Satir_Guncelle(Siparis_No, CInt(Me.dtg.Rows(i2).Cells("siparis_id").Value))
                                     End If
                                 Next
-                                Siparis_Kapat(Baglanti, Siparis_No)
+                                Siparis_Kapat(ElleFen.Baglanti.SqlCon, Siparis_No)
                             End If
-                            Aktif_Fatura_No = Fatura_No_Kontrol(Baglanti, Me.txtfatno.Text)
+                            Aktif_Fatura_No = Fatura_No_Kontrol(ElleFen.Baglanti.SqlCon, Me.txtfatno.Text)
                             Aktif_Fatura_No = Me.txtfatno.Text
                             Fatura.Siparis_Faturaya_Aktar(Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi, Siparis_No, False)
                             kysayisi = Me.dtg.Rows.Count - 1
@@ -413,7 +413,7 @@ Partial Public Class Fatura_Ekle
                 ' Baglanti_Kapat runs first, so anything called after it that needs Baglanti must
                 ' open it again.
                 secili_fatura_ayarla(Me, True)
-                My.Forms.Fatura_Listesi.dtg.Refresh()
+                My.Forms.FATURA_ANA.dtg.Refresh()
             End If
         End If
     End Sub

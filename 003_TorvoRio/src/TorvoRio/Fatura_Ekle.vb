@@ -69,11 +69,11 @@ Partial Public Class Fatura_Ekle
     Friend WithEvents Label17 As Label
 
     ''' <summary>
-    ''' These three object fields stay Nothing until assigned, so members called on them before that
-    ''' throw NullReferenceException.
+    ''' CARI and ODEME_TAHSILAT stay Nothing until assigned, so members called on them before that
+    ''' throw NullReferenceException; FATURA is the invoice class the save (Fatura_Ekle.9) calls.
     ''' </summary>
     Private CARI As Class1
-    Private FATURA As Cls_Fatura
+    Private FATURA As New Cls_Fatura
     Private ODEME_TAHSILAT As Cls_Fatura_OdemeTahsilat
     ''' <summary>
     ''' These Friend strings start as Nothing rather than an empty string, so a comparison that

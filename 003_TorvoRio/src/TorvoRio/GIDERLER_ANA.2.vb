@@ -16,10 +16,10 @@ Partial Public Class GIDERLER_ANA
     ''' debugger step over this method rather than into it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         ' Computed once and passed into the creation calls for ActivatorFactory, ConditionEditor,
         ' IconHelper and WindowTable. All four are built from this one value.
-        Dim str As String = ControlSet.SplitMenu()
+        Dim str As System.ComponentModel.IContainer = ControlSet.SplitMenu()
         ' Every PathCollection lookup below reads from this resource manager with a string key.
         ' All resource-backed images in the window therefore come through this single manager.
         Dim manager As System.ComponentModel.ComponentResourceManager = TextFileCollection.SplitMenu(StoreInfo.SplitMenu(XmlFileStreamPartitionSettings.SplitMenu()))
@@ -254,7 +254,7 @@ DialogEditorConditionTable.SplitMenu(Me),
         ' ActivatorCollection block. ActivatorCollection, OutlineLoader and GroupLayout share one
         ' setter sequence, from TreeNodeSettings through ResolveMenu.
         TreeNodeSettingsConditionTable.SplitMenu(ActivatorCollectionConditionTable.SplitMenu(Me), DatabaseQueue.SplitMenu)
-        ActivatorCollectionConditionTable.SplitMenu(Me).AddPage = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(130820))
+        ActivatorCollectionConditionTable.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(130820))
         ActivatorCollectionConditionTable.SplitMenu(Me).AddPage = "ScriptQueue"
         ConnectionToken.SplitMenu(
 ActivatorCollectionConditionTable.SplitMenu(Me),
@@ -264,7 +264,7 @@ ActivatorCollectionConditionTable.SplitMenu(Me),
         AssemblyQueueConditionTable.SplitMenu(
 ActivatorCollectionConditionTable.SplitMenu(Me),
             Deployment.SplitMenu(NodeService.SplitMenu(317637), IconSet.ebf(130828)))
-        ActivatorCollectionConditionTable.SplitMenu(Me).AddPage = DiskInvokerPartitionSettings.nextVersion
+        ActivatorCollectionConditionTable.SplitMenu(Me).Image = DiskInvokerPartitionSettings.nextVersion
         MenuItemCollection.SplitMenu(
 ActivatorCollectionConditionTable.SplitMenu(Me),
             New Point(IconSet.SplitMenu(130832), IconSet.SplitMenu(130836)))
@@ -275,7 +275,7 @@ ActivatorCollectionConditionTable.SplitMenu(Me),
         CType(ActivatorCollectionConditionTable.SplitMenu(Me), AspectConverter).AddPage =
             (IconSet.SplitMenu(130840) <> 0)
         ActivatorCollectionConditionTable.SplitMenu(Me).AddPage = CType(IconSet.SplitMenu(130844), Orientation)
-        ActivatorCollectionConditionTable.SplitMenu(Me).AddPage = EditorTable.SplitMenu
+        ActivatorCollectionConditionTable.SplitMenu(Me).SeperatorColor = EditorTable.SplitMenu
         FileConverter.SplitMenu(
 ActivatorCollectionConditionTable.SplitMenu(Me),
             New Size(IconSet.SplitMenu(130848), IconSet.SplitMenu(130852)))
@@ -322,20 +322,20 @@ DockingPaneStackConditionTable.SplitMenu(Me),
         LineInvokerConditionTable.SplitMenu(DockingPaneStackConditionTable.SplitMenu(Me), (IconSet.SplitMenu(130924) <> 0))
         FunctionManager.SplitMenu(DockingPaneStackConditionTable.SplitMenu(Me), (IconSet.SplitMenu(130928) <> 0))
         TreeNodeSettingsConditionTable.SplitMenu(OutlineLoaderConditionTable.SplitMenu(Me), DatabaseQueue.SplitMenu)
-        OutlineLoaderConditionTable.SplitMenu(Me).AddPage = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(130932))
+        OutlineLoaderConditionTable.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(130932))
         OutlineLoaderConditionTable.SplitMenu(Me).AddPage = "ScriptQueue"
         ConnectionToken.SplitMenu(OutlineLoaderConditionTable.SplitMenu(Me), CType(IconSet.SplitMenu(130936), DockStyle))
         AssemblyQueueConditionTable.SplitMenu(
 OutlineLoaderConditionTable.SplitMenu(Me),
             Deployment.SplitMenu(NodeService.SplitMenu(317637), IconSet.ebf(130940)))
-        OutlineLoaderConditionTable.SplitMenu(Me).AddPage = DiskInvokerPartitionSettings.nextVersion
+        OutlineLoaderConditionTable.SplitMenu(Me).Image = DiskInvokerPartitionSettings.nextVersion
         MenuItemCollection.SplitMenu(
 OutlineLoaderConditionTable.SplitMenu(Me),
             New Point(IconSet.SplitMenu(130944), IconSet.SplitMenu(130948)))
         BuilderSerializer.SplitMenu(OutlineLoaderConditionTable.SplitMenu(Me), NodeService.SplitMenu(318344))
         CType(OutlineLoaderConditionTable.SplitMenu(Me), AspectConverter).AddPage = (IconSet.SplitMenu(130952) <> 0)
         OutlineLoaderConditionTable.SplitMenu(Me).AddPage = CType(IconSet.SplitMenu(130956), Orientation)
-        OutlineLoaderConditionTable.SplitMenu(Me).AddPage = EditorTable.SplitMenu
+        OutlineLoaderConditionTable.SplitMenu(Me).SeperatorColor = EditorTable.SplitMenu
         FileConverter.SplitMenu(
 OutlineLoaderConditionTable.SplitMenu(Me),
             New Size(IconSet.SplitMenu(130960), IconSet.SplitMenu(130964)))
@@ -412,20 +412,20 @@ StreamSerializerConditionTable.SplitMenu(Me),
         LineInvokerConditionTable.SplitMenu(StreamSerializerConditionTable.SplitMenu(Me), (IconSet.SplitMenu(131092) <> 0))
         FunctionManager.SplitMenu(StreamSerializerConditionTable.SplitMenu(Me), (IconSet.SplitMenu(131096) <> 0))
         TreeNodeSettingsConditionTable.SplitMenu(GroupLayoutConditionTable.SplitMenu(Me), DatabaseQueue.SplitMenu)
-        GroupLayoutConditionTable.SplitMenu(Me).AddPage = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(131100))
+        GroupLayoutConditionTable.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(131100))
         GroupLayoutConditionTable.SplitMenu(Me).AddPage = "ScriptQueue"
         ConnectionToken.SplitMenu(GroupLayoutConditionTable.SplitMenu(Me), CType(IconSet.SplitMenu(131104), DockStyle))
         AssemblyQueueConditionTable.SplitMenu(
 GroupLayoutConditionTable.SplitMenu(Me),
             Deployment.SplitMenu(NodeService.SplitMenu(317637), IconSet.ebf(131108)))
-        GroupLayoutConditionTable.SplitMenu(Me).AddPage = DiskInvokerPartitionSettings.nextVersion
+        GroupLayoutConditionTable.SplitMenu(Me).Image = DiskInvokerPartitionSettings.nextVersion
         MenuItemCollection.SplitMenu(
 GroupLayoutConditionTable.SplitMenu(Me),
             New Point(IconSet.SplitMenu(131112), IconSet.SplitMenu(131116)))
         BuilderSerializer.SplitMenu(GroupLayoutConditionTable.SplitMenu(Me), NodeService.SplitMenu(318764))
         CType(GroupLayoutConditionTable.SplitMenu(Me), AspectConverter).AddPage = (IconSet.SplitMenu(131120) <> 0)
         GroupLayoutConditionTable.SplitMenu(Me).AddPage = CType(IconSet.SplitMenu(131124), Orientation)
-        GroupLayoutConditionTable.SplitMenu(Me).AddPage = EditorTable.SplitMenu
+        GroupLayoutConditionTable.SplitMenu(Me).SeperatorColor = EditorTable.SplitMenu
         FileConverter.SplitMenu(
 GroupLayoutConditionTable.SplitMenu(Me),
             New Size(IconSet.SplitMenu(131128), IconSet.SplitMenu(131132)))

@@ -8,30 +8,30 @@ Partial Public Class GIDERLER_ANA
     Dim sk As Class1
     Dim sm, sn As String
 
-    Private Sub GIDERLER_ANA_Activated(sender As Object, e As EventArgs)
+    Private Sub GIDERLER_ANA_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Runs on every activation, not only the first, so the lists, menu, permissions and totals
         ' are rebuilt each time the form regains focus.
-        Call DEFAULT_GIDER_LISTESI_ORGANIZE(Me, True)
-        Call MENU_YUKLE(KULLANICI_BILGI, Me)
-        Call YETKI_UYGULA(KULLANICI_BILGI, GIDERLER_HAREKET_LISTESI)
+        Call ElleFen.SelectionLoader.doz.GIDER_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(DGV_GIDER, True)
+        Call MENU_YUKLE(ElleFen.SelectionLoader.dof, Me)
+        Call YETKI_UYGULA(ElleFen.SelectionLoader.dof, DGV_GIDER)
         ' YETKI_UYGULA runs before this one-time step on every activation.
         If GIDER_HAREKET_GUNCELLE_IZIN = False Then
-            Call GUNCELLEME_YETKISI(GIDERLER_HAREKET_LISTESI, GUNCELLEME_KOLONLARI)
+            Call ElleFen.SelectionLoader.doz.GIDER_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(DGV_GIDER, False)
             GIDER_HAREKET_GUNCELLE_IZIN = True
         End If
 
         Dim x As Date = Now
         ' The default range starts one month back, e.g. activated on 15 March, sm is 15 February
         ' and sn is 15 March.
-        sm = Tarih_Duzelt(x.AddMonths(-1))
-        sn = Tarih_Duzelt(Now)
+        TMPM = CStr(x.AddMonths(-1))
+        TMPB = CStr(Now)
 
-        Call sk.LISTE_DOLDUR(GIDER_LISTESI, "GIDER_LISTESI")
+        Call GIDERLER_ARA()
         ' The sort is forced back to newest date first on each activation, so a sort the user
         ' picked does not survive leaving and returning to the form. It must be set before the
         ' movement list below is filled.
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.TARIH_AZALAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, "GIDER_HAREKETLERI")
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_YENI_KAYDEDILEN
+        Call GIDERLER_ARA()
         ' Totals are computed after both lists are refilled so they match the rows now shown.
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
@@ -39,120 +39,120 @@ Partial Public Class GIDERLER_ANA
     Private Sub ck_gider_hareket_duzenleme_CheckedChanged(sender As Object, e As EventArgs)
         ' Sort and selected expense are reset before refilling, so the list opens unfiltered (ID
         ' 0) in the default order.
-        LISTE_AYARLARI.GIDER_HAREKET_LISTESI_SIRALAMA = VARSAYILAN_GIDER_SIRALAMASI
-        LISTE_AYARLARI.GIDER_HAREKET_SECILEN_GIDER_ID = 0
+        ElleFen.SelectionLoader.dpi.GIDER_HAREKET_LISTESI_SIRALAMA = ""
+        ElleFen.SelectionLoader.dpi.GIDER_HAREKET_SECILEN_GIDER_ID = 0
 
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub ARAMA_KUTUSUNA_GIT_Click(sender As Object, e As EventArgs)
-        Dim x As Boolean = TXT_ARA.Focus()
+    Private Sub ARAMA_KUTUSUNA_GIT_Click(sender As Object, e As EventArgs) Handles MenuButton_HizliAra.Click
+        Dim x As Boolean = TEXT1.Focus()
         ' Selecting the text lets the next keystroke replace the old search term.
-        TXT_ARA.SelectAll()
+        TEXT1.SelectAll()
     End Sub
 
-    Private Sub GIDER_EKLE_MENU_Click(sender As Object, e As EventArgs)
+    Private Sub GIDER_EKLE_MENU_Click(sender As Object, e As EventArgs) Handles ÖdemeYapToolStripMenuItem.Click
         ' Menu items forward to the button, so the action is handled in one place. PerformClick
         ' does nothing while the button cannot be selected, e.g. when disabled.
-        BT_GIDER_EKLE.PerformClick()
+        BTN_EKLE.PerformClick()
     End Sub
 
-    Private Sub GIDER_DUZENLE_MENU_Click(sender As Object, e As EventArgs)
-        BT_GIDER_DUZENLE.PerformClick()
+    Private Sub GIDER_DUZENLE_MENU_Click(sender As Object, e As EventArgs) Handles MenuButton_Goruntule.Click
+        BTN_GOSTER.PerformClick()
     End Sub
 
-    Private Sub GIDER_SIL_MENU_Click(sender As Object, e As EventArgs)
-        BT_GIDER_SIL.PerformClick()
+    Private Sub GIDER_SIL_MENU_Click(sender As Object, e As EventArgs) Handles MenuButton_Sil.Click
+        BTN_SIL.PerformClick()
     End Sub
 
-    Private Sub GIDER_YAZDIR_MENU_Click(sender As Object, e As EventArgs)
-        BT_GIDER_YAZDIR.PerformClick()
+    Private Sub GIDER_YAZDIR_MENU_Click(sender As Object, e As EventArgs) Handles MenuButton_Yazdir.Click
+        BTN_YAZDIR.PerformClick()
     End Sub
 
-    Private Sub SIRALA_TARIH_ARTAN_Click(sender As Object, e As EventArgs)
+    Private Sub SIRALA_TARIH_ARTAN_Click(sender As Object, e As EventArgs) Handles ÖnceEskiKaydedilenlerToolStripMenuItem.Click
         ' Each sort handler sets the order first, then refills and recomputes totals; refilling
         ' first would show the old order.
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.TARIH_ARTAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_ESKI_KAYDEDILEN
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub SIRALA_TARIH_AZALAN_Click(sender As Object, e As EventArgs)
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.TARIH_AZALAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+    Private Sub SIRALA_TARIH_AZALAN_Click(sender As Object, e As EventArgs) Handles ÖnceYeniKaydedilenlerToolStripMenuItem.Click
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_YENI_KAYDEDILEN
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub SIRALA_HESAP_ADI_ARTAN_Click(sender As Object, e As EventArgs)
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.HESAP_ADI_ARTAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+    Private Sub SIRALA_HESAP_ADI_ARTAN_Click(sender As Object, e As EventArgs) Handles AlfabetikAZToolStripMenuItem.Click
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.ALFABETIK_A_Z
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub SIRALA_HESAP_ADI_AZALAN_Click(sender As Object, e As EventArgs)
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.HESAP_ADI_AZALAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+    Private Sub SIRALA_HESAP_ADI_AZALAN_Click(sender As Object, e As EventArgs) Handles AlfabetikZAToolStripMenuItem.Click
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.ALFABETIK_Z_A
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub SIRALA_TUTAR_ARTAN_Click(sender As Object, e As EventArgs)
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.TUTAR_ARTAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+    Private Sub SIRALA_TUTAR_ARTAN_Click(sender As Object, e As EventArgs) Handles EnDusukTutarToolStripMenuItem.Click
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_DUSUK_TUTAR
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub SIRALA_TUTAR_AZALAN_Click(sender As Object, e As EventArgs)
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.TUTAR_AZALAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+    Private Sub SIRALA_TUTAR_AZALAN_Click(sender As Object, e As EventArgs) Handles EnYuksekTutarToolStripMenuItem.Click
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_YUKSEK_TUTAR
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub SIRALA_ACIKLAMA_Click(sender As Object, e As EventArgs)
-        SIRALAMA_AYARLARI.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.ACIKLAMA_ARTAN
-        Call sk.LISTE_DOLDUR(GIDER_HAREKET_DETAY_LISTESI, CStr(sender.Tag))
+    Private Sub SIRALA_ACIKLAMA_Click(sender As Object, e As EventArgs) Handles SıfırlaToolStripMenuItem.Click
+        ElleFen.SelectionLoader.dpb.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = Class_Query.GIDER_HAREKETLER_SIRALAMA.SIFIRLA
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 
-    Private Sub BT_MENU_Click(sender As Object, e As EventArgs)
+    Private Sub BT_MENU_Click(sender As Object, e As EventArgs) Handles BTN_MENU.Click
         ' The X offset right-aligns the menu under the button, e.g. button 100 wide and menu 160
         ' wide gives X = -60, so both right edges meet.
-        GIDER_MENU.Show(BT_MENU, New Point(BT_MENU.Width - GIDER_MENU.Width, BT_MENU.Height))
+        ContextMenuStrip1.Show(BTN_MENU, New Point(BTN_MENU.Width - ContextMenuStrip1.Width, BTN_MENU.Height))
     End Sub
 
-    Private Sub GRID_AYARLARI_Click(sender As Object, e As EventArgs)
-        Call GRID_AYARLARI_AC(Me, BT_YENILE)
+    Private Sub GRID_AYARLARI_Click(sender As Object, e As EventArgs) Handles ListeDizaynToolStripMenuItem.Click
+        Call GRID_AYARLARI_AC(Me, MenuButton_Yenile)
     End Sub
 
     Private Sub GIDER_HAREKET_IPTAL_Click(sender As Object, e As EventArgs)
-        If GIDERLER_HAREKET_LISTESI.Rows.Count = 0 Then
+        If DGV_GIDER.Rows.Count = 0 Then
         Else
-            If GIDERLER_HAREKET_LISTESI.CurrentRow.Index = -1 Then Exit Sub
+            If DGV_GIDER.CurrentRow.Index = -1 Then Exit Sub
             ' Column 0 holds the movement ID used in every query below.
-            If GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
-            If KULLANICI_YETKILERI.GIDER_IPTAL_YETKISI = False Then
+            If DGV_GIDER.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
+            If ElleFen.SelectionLoader.dof.GIDERLER_SILME = False Then
                 Dim sonuc As MsgBoxResult = MsgBox("Bu işlem için yetkiniz bulunmamaktadır.", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Else
                 Dim ds As DataSet = New DataSet
                 ' A movement found in the live table is logged with its description. Otherwise the
                 ' archive table is searched and logged with an empty description.
-                If KAYIT_VAR_MI("GIDER_HAREKETLERI", CStr(GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value), "ID") Then
-                    ds = SORGU_CALISTIR(CStr("SELECT * FROM GIDER_HAREKETLERI WHERE ID = " & GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value & ""))
+                If ElleFen.SelectionLoader.KayitVarMi("GIDER_HAREKETLERI", CStr(DGV_GIDER.CurrentRow.Cells(0).Value), "ID") Then
+                    ds = ElleFen.SorguDataSet(CStr("SELECT * FROM GIDER_HAREKETLERI WHERE ID = " & DGV_GIDER.CurrentRow.Cells(0).Value & ""))
                     If ds.Tables(0).Rows.Count = 0 Then
                         Dim sonuc As MsgBoxResult = MsgBox("Kayıt bulunamadı.", MsgBoxStyle.Information, MESAJ_BASLIGI)
                     Else
-                        KAYIT_GOSTER.MUDAHALE_KAYDET(CStr(ds.Tables(0).Rows(0)("ACIKLAMA")), Class_KayitGoster.MUDAHALE_TIPI.IPTAL, CInt(ds.Tables(0).Rows(0)("ID")))
+                        MUDAHALE_KAYDET(CStr(ds.Tables(0).Rows(0)("ACIKLAMA")), Class_KayitGoster.MUDAHALE_TIPI.IPTAL, CInt(ds.Tables(0).Rows(0)("ID")))
                         ' Refreshing through the button reloads the list after the change is
                         ' logged.
-                        BT_YENILE.PerformClick()
+                        MenuButton_Yenile.PerformClick()
                     End If
                 Else
-                    ds = SORGU_CALISTIR(CStr("SELECT * FROM GIDER_HAREKETLERI_ARSIV WHERE ID = " & GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value & ""))
+                    ds = ElleFen.SorguDataSet(CStr("SELECT * FROM GIDER_HAREKETLERI_ARSIV WHERE ID = " & DGV_GIDER.CurrentRow.Cells(0).Value & ""))
                     If ds.Tables(0).Rows.Count = 0 Then
                         Dim sonuc As MsgBoxResult = MsgBox("Kayıt bulunamadı.", MsgBoxStyle.Information, MESAJ_BASLIGI)
                     Else
-                        KAYIT_GOSTER.MUDAHALE_KAYDET("", Class_KayitGoster.MUDAHALE_TIPI.IPTAL, CInt(ds.Tables(0).Rows(0)("ID")))
-                        BT_YENILE.PerformClick()
+                        MUDAHALE_KAYDET("", Class_KayitGoster.MUDAHALE_TIPI.IPTAL, CInt(ds.Tables(0).Rows(0)("ID")))
+                        MenuButton_Yenile.PerformClick()
                     End If
                 End If
             End If
@@ -163,18 +163,18 @@ Partial Public Class GIDERLER_ANA
 
     End Sub
 
-    Private Sub GIDER_HAREKET_SIL_Click(sender As Object, e As EventArgs)
-        If GIDERLER_HAREKET_LISTESI.Rows.Count = 0 Then
+    Private Sub GIDER_HAREKET_SIL_Click(sender As Object, e As EventArgs) Handles BTN_SIL.Click
+        If DGV_GIDER.Rows.Count = 0 Then
         Else
-            If GIDERLER_HAREKET_LISTESI.CurrentRow.Index = -1 Then Exit Sub
-            If GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
-            If KULLANICI_YETKILERI.GIDER_SILME_YETKISI = False Then
+            If DGV_GIDER.CurrentRow.Index = -1 Then Exit Sub
+            If DGV_GIDER.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
+            If ElleFen.SelectionLoader.dof.GIDERLER_SILME = False Then
                 Dim sonuc As MsgBoxResult = MsgBox("Bu işlem için yetkiniz bulunmamaktadır.", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
             Else
                 Try
-                    If KAYIT_VAR_MI("GIDER_HAREKETLERI", CStr(GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value), "ID") Then
+                    If ElleFen.SelectionLoader.KayitVarMi("GIDER_HAREKETLERI", CStr(DGV_GIDER.CurrentRow.Cells(0).Value), "ID") Then
                         Dim ds As DataSet = New DataSet
-                        ds = SORGU_CALISTIR(CStr("SELECT * FROM GIDER_HAREKETLERI WHERE ID = " & GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value & ""))
+                        ds = ElleFen.SorguDataSet(CStr("SELECT * FROM GIDER_HAREKETLERI WHERE ID = " & DGV_GIDER.CurrentRow.Cells(0).Value & ""))
                         If ds.Tables(0).Rows.Count = 0 Then
                             Dim sonuc As MsgBoxResult = MsgBox("Kayıt bulunamadı.", MsgBoxStyle.Information, MESAJ_BASLIGI)
                             Exit Sub
@@ -182,11 +182,11 @@ Partial Public Class GIDERLER_ANA
                         ' Confirmation comes after the record is found, so the user is never asked
                         ' about a missing row.
                         If MsgBox("Seçili kayıt silinecek. Emin misiniz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Silme Onayı") = MsgBoxResult.No Then Exit Sub
-                        KAYIT_GOSTER.MUDAHALE_KAYDET(CStr(ds.Tables(0).Rows(0)("ACIKLAMA")), Class_KayitGoster.MUDAHALE_TIPI.SILME, CInt(ds.Tables(0).Rows(0)("ID")))
-                        BT_YENILE.PerformClick()
+                        MUDAHALE_KAYDET(CStr(ds.Tables(0).Rows(0)("ACIKLAMA")), Class_KayitGoster.MUDAHALE_TIPI.SIL, CInt(ds.Tables(0).Rows(0)("ID")))
+                        MenuButton_Yenile.PerformClick()
                     Else
                         Dim ds As DataSet = New DataSet
-                        ds = SORGU_CALISTIR(CStr("SELECT * FROM GIDER_HAREKETLERI_ARSIV WHERE ID = " & GIDERLER_HAREKET_LISTESI.CurrentRow.Cells(0).Value & ""))
+                        ds = ElleFen.SorguDataSet(CStr("SELECT * FROM GIDER_HAREKETLERI_ARSIV WHERE ID = " & DGV_GIDER.CurrentRow.Cells(0).Value & ""))
                         If ds.Tables(0).Rows.Count = 0 Then
                             Dim sonuc As MsgBoxResult = MsgBox("Kayıt bulunamadı.", MsgBoxStyle.Information, MESAJ_BASLIGI)
                             Exit Sub
@@ -198,8 +198,8 @@ Partial Public Class GIDERLER_ANA
                             Exit Sub
                         End If
                         If MsgBox("Seçili kayıt silinecek. Emin misiniz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Silme Onayı") = MsgBoxResult.No Then Exit Sub
-                        KAYIT_GOSTER.MUDAHALE_KAYDET("", Class_KayitGoster.MUDAHALE_TIPI.SILME, CInt(ds.Tables(0).Rows(0)("ID")))
-                        BT_YENILE.PerformClick()
+                        MUDAHALE_KAYDET("", Class_KayitGoster.MUDAHALE_TIPI.SIL, CInt(ds.Tables(0).Rows(0)("ID")))
+                        MenuButton_Yenile.PerformClick()
                     End If
                 Catch ex As Exception
                 End Try
@@ -207,33 +207,33 @@ Partial Public Class GIDERLER_ANA
         End If
     End Sub
 
-    Private Sub GIDER_EKLE_Click(sender As Object, e As EventArgs)
-        If KULLANICI_YETKILERI.GIDER_EKLEME_YETKISI = False Then
+    Private Sub GIDER_EKLE_Click(sender As Object, e As EventArgs) Handles MenuButton_Kasa_Tahsilat_Odeme.Click
+        If ElleFen.SelectionLoader.dof.GIDERLER_ISLEM = False Then
             Dim sonuc As MsgBoxResult = MsgBox("Gider ekleme yetkiniz bulunmamaktadır.", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
         Else
             ' x is the same default form instance that ShowDialog opens below, so the label text
             ' set here appears in the dialog. Clearing x drops only the local reference.
             Dim x As GIDERLER_HAREKET_EKLE = GIDERLER_HAREKET_EKLE
-            x.LBL_ISLEM_BILGI.Text = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.GIDER_EKLE)
+            x.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.GIDERLER___Gider_Odemesi_Kasadan)
             ' The shared add state is set before the dialog opens, so the dialog starts as a new
             ' record with normal status and no selection.
-            GIDER_EKLE_DURUMU.ISLEM_TURU = GIDER_EKLE_DURUMU.ISLEM_TURLERI.YENI_KAYIT
-            GIDER_EKLE_DURUMU.KAYIT_DURUMU = GIDER_EKLE_DURUMU.KAYIT_DURUMLARI.NORMAL
-            GIDER_EKLE_DURUMU.SECIM = 0
+            ElleFen.PartitionType.cal = ElleFen.PartitionType.TemplateConverter.nextVersion
+            ElleFen.PartitionType.cap = 0
+            ElleFen.PartitionType.nextVersion = 0
             x = Nothing
             Dim sonuc2 As DialogResult = GIDERLER_HAREKET_EKLE.ShowDialog()
         End If
     End Sub
 
-    Private Sub GIDER_EKLE_MENU_ItemClick(sender As Object, e As EventArgs)
-        If KULLANICI_YETKILERI.GIDER_EKLEME_YETKISI = False Then
+    Private Sub GIDER_EKLE_MENU_ItemClick(sender As Object, e As EventArgs) Handles MenuButton_Banka_Tahsilat_Odeme.Click
+        If ElleFen.SelectionLoader.dof.GIDERLER_ISLEM = False Then
             Dim sonuc As MsgBoxResult = MsgBox("Gider ekleme yetkiniz bulunmamaktadır.", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
         Else
             Dim x As GIDERLER_HAREKET_EKLE = GIDERLER_HAREKET_EKLE
-            x.LBL_ISLEM_BILGI.Text = ISLEM_BILGI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.GIDER_EKLE)
-            GIDER_EKLE_DURUMU.ISLEM_TURU = GIDER_EKLE_DURUMU.ISLEM_TURLERI.YENI_KAYIT
-            GIDER_EKLE_DURUMU.KAYIT_DURUMU = GIDER_EKLE_DURUMU.KAYIT_DURUMLARI.NORMAL
-            GIDER_EKLE_DURUMU.SECIM = 0
+            x.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.GIDERLER___Gider_Odemesi_Bankadan)
+            ElleFen.PartitionType.cal = ElleFen.PartitionType.TemplateConverter.nextVersion
+            ElleFen.PartitionType.cap = 0
+            ElleFen.PartitionType.nextVersion = 0
             x = Nothing
             Dim sonuc2 As DialogResult = GIDERLER_HAREKET_EKLE.ShowDialog()
         End If
@@ -246,18 +246,18 @@ Partial Public Class GIDERLER_ANA
         sonuc = GIDERLER_HAREKET_EKLE.ShowDialog()
     End Sub
 
-    Private Sub BT_GIDERLERI_GOSTER_Click(sender As Object, e As EventArgs)
+    Private Sub BT_GIDERLERI_GOSTER_Click(sender As Object, e As EventArgs) Handles BTN_GOSTER.Click
         Dim sonuc As DialogResult
         sonuc = GIDERLER_HAREKET_EKLE.ShowDialog()
     End Sub
 
-    Private Sub LISTE_YENILE_Click(sender As Object, e As EventArgs)
+    Private Sub LISTE_YENILE_Click(sender As Object, e As EventArgs) Handles MenuButton_Yenile.Click, BuGunkuHareketlerToolStripMenuItem.Click
         ' Unlike activation, refresh narrows both range ends to today.
-        sm = Tarih_Duzelt(Now)
-        sn = Tarih_Duzelt(Now)
+        TMPM = CStr(Now)
+        TMPB = CStr(Now)
         ' The sender's Tag names which list LISTE_DOLDUR fills, so the control's Tag must be set
         ' to a valid list name.
-        Call sk.LISTE_DOLDUR(GIDER_LISTESI, CStr(sender.Tag))
+        Call GIDERLER_ARA()
         Call TOPLAMLARI_HESAPLA(Me)
     End Sub
 End Class

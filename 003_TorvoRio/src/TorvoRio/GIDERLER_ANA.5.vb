@@ -3,7 +3,7 @@ Namespace TorvoRio
 Partial Public Class GIDERLER_ANA
     Inherits System.Windows.Forms.Form
 
-    Private GDI As Class1
+    Private GDI As New Class1
     Private IHR_DT As DataSet
     ''' <summary>
     ''' TMPM and TMPB are the start and end bounds of the date filter. Every filter handler assigns
@@ -11,7 +11,7 @@ Partial Public Class GIDERLER_ANA
     ''' </summary>
     Private TMPM, TMPB As String
 
-    Private Sub TARIH_FILTRE_1_Click(sender As Object, e As EventArgs)
+    Private Sub TARIH_FILTRE_1_Click(sender As Object, e As EventArgs) Handles SonBirHaftakiHareketlerToolStripMenuItem.Click
         Dim TARIH As Date = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         ' Filters 1 and 2 derive the start bound through one helper, 3 to 5 through a second and 6
         ' through a third. Each passes its own constant, so check which helper a new preset needs.
@@ -25,7 +25,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub TARIH_FILTRE_2_Click(sender As Object, e As EventArgs)
+    Private Sub TARIH_FILTRE_2_Click(sender As Object, e As EventArgs) Handles SonİkiHaftakiHareketlerToolStripMenuItem.Click
         Dim TARIH As Date = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         TMPM = ElleFen.DriveEditor.SplitMenu(ElleFen.BookmarkResolver.SplitMenu(TARIH, ElleFen.IconSet.ebg(133772)))
         TMPB = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
@@ -33,7 +33,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub TARIH_FILTRE_3_Click(sender As Object, e As EventArgs)
+    Private Sub TARIH_FILTRE_3_Click(sender As Object, e As EventArgs) Handles SonBirAykiHareketlerToolStripMenuItem.Click
         Dim TARIH As Date = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         TMPM = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(TARIH, ElleFen.IconSet.SplitMenu(133784)))
         TMPB = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
@@ -41,7 +41,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub TARIH_FILTRE_4_Click(sender As Object, e As EventArgs)
+    Private Sub TARIH_FILTRE_4_Click(sender As Object, e As EventArgs) Handles SonUcAykiHareketlerToolStripMenuItem.Click
         Dim TARIH As Date = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         TMPM = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(TARIH, ElleFen.IconSet.SplitMenu(133792)))
         TMPB = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
@@ -49,7 +49,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub TARIH_FILTRE_5_Click(sender As Object, e As EventArgs)
+    Private Sub TARIH_FILTRE_5_Click(sender As Object, e As EventArgs) Handles SonAltıAydakiHareketlerToolStripMenuItem.Click
         Dim TARIH As Date = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         TMPM = ElleFen.DriveEditor.SplitMenu(ElleFen.PageDesignerConditionTable.SplitMenu(TARIH, ElleFen.IconSet.SplitMenu(133800)))
         TMPB = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
@@ -57,7 +57,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub TARIH_FILTRE_6_Click(sender As Object, e As EventArgs)
+    Private Sub TARIH_FILTRE_6_Click(sender As Object, e As EventArgs) Handles SonBirYıldakiHareketlerToolStripMenuItem.Click
         Dim TARIH As Date = ElleFen.TemplateDesignerConditionTable.SplitMenu()
         TMPM = ElleFen.DriveEditor.SplitMenu(ElleFen.ActivityManagerConditionTable.SplitMenu(TARIH, ElleFen.IconSet.SplitMenu(133808)))
         TMPB = ElleFen.DriveEditor.SplitMenu(ElleFen.TemplateDesignerConditionTable.SplitMenu())
@@ -65,7 +65,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub TUM_TARIHLER_Click(sender As Object, e As EventArgs)
+    Private Sub TUM_TARIHLER_Click(sender As Object, e As EventArgs) Handles TümHareketlerToolStripMenuItem.Click
         ' Both bounds come from fixed strings rather than today's date, so this choice does not
         ' depend on when it is clicked.
         TMPM = ElleFen.NodeService.SplitMenu(325109)
@@ -74,15 +74,15 @@ Partial Public Class GIDERLER_ANA
         ElleFen.VectorManagerConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub DGB_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DGB_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_GIDER.CellValueChanged
     End Sub
 
-    Private Sub DGB_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub DGB_MouseClick(sender As Object, e As MouseEventArgs) Handles DGV_GIDER.MouseClick
         ' The menu opens only for one mouse-button value, at the point where the click happened.
         If CInt(ElleFen.AspectConditionTable.SplitMenu(e)) = ElleFen.IconSet.SplitMenu(133820) Then ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.ImageConverterConditionTable.SplitMenu(Me), ElleFen.PackageAttributeConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.OutlineServiceConditionTable.SplitMenu(e), ElleFen.IconEditorConditionTable.SplitMenu(e)))
     End Sub
 
-    Private Sub YAZDIR_Click(sender As Object, e As EventArgs)
+    Private Sub YAZDIR_Click(sender As Object, e As EventArgs) Handles BTN_YAZDIR.Click
         ' There are three outcomes. The first condition does nothing, the second shows a message
         ' and nothing is printed, and only the third builds and prints the report.
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.PackageAttributeConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(133824) Then
@@ -100,7 +100,7 @@ Partial Public Class GIDERLER_ANA
         End If
     End Sub
 
-    Private Sub DGB_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub DGB_MouseUp(sender As Object, e As MouseEventArgs) Handles DGV_GIDER.MouseUp
         Select Case ElleFen.VectorStackConditionTable.SplitMenu(e)
             Case ElleFen.IconSet.SplitMenu(133844)
                 ElleFen.ServerStackConditionTable.SplitMenu(ElleFen.NodeService.SplitMenu(327116))
@@ -111,7 +111,7 @@ Partial Public Class GIDERLER_ANA
         ElleFen.Dialog.SplitMenu(ElleFen.DiskStack.SplitMenu(ElleFen.ImageService.SplitMenu(ElleFen.PackageAttributeConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(133852)), ElleFen.IconSet.SplitMenu(133856) <> 0)
     End Sub
 
-    Private Sub DGB_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
+    Private Sub DGB_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs) Handles DGV_GIDER.ColumnWidthChanged
         ' Layout changes are saved only while this flag is True. A Boolean field starts as False,
         ' so column resizes made while the form is being built and filled are not saved until
         ' something sets the flag.

@@ -40,7 +40,7 @@ Partial Class GIDERLER_ANA
     Friend WithEvents ÖdemeYapToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
     Friend WithEvents Timer1 As Timer
-    Private WithEvents ContextMenuStrip3 As ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As ContextMenuStrip
     Friend WithEvents MenuButton_Kasa_Tahsilat_Odeme As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
     Friend WithEvents MenuButton_Banka_Tahsilat_Odeme As ToolStripMenuItem
@@ -54,5 +54,11 @@ Partial Class GIDERLER_ANA
     Friend WithEvents SonİkiHaftakiHareketlerToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
     Friend WithEvents SonBirAykiHareketlerToolStripMenuItem As ToolStripMenuItem
+    ''' <summary>
+    ''' Objects that InitializeComponent creates and stores but never configures, adds or reads.
+    ''' </summary>
+    Friend Component1, Component2, Component3, Component4, Component5, Component6, Component7, Component8 As System.ComponentModel.Component
+    Friend Component9, Component10, Component11, Component12, Component13, Component14, Component15 As System.ComponentModel.Component
+    Friend DirectoryEditor1, DirectoryEditor2, DirectoryEditor3 As ElleFen.DirectoryEditor
 End Class
 End Namespace

@@ -5,7 +5,7 @@ Public Class GIDERLER_HAREKET_EKLE
     Dim f1 As New Cls_Giderler
 
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AutoUpdateToken(Me)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
     End Sub
 
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
@@ -13,12 +13,12 @@ Public Class GIDERLER_HAREKET_EKLE
     End Sub
 
     Private Sub Form_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F1 Then KISAYOLLAR(Button_GiderSec)
-        If e.KeyCode = Keys.F3 Then KISAYOLLAR(Button_KasaSec)
-        If e.KeyCode = Keys.F2 Then KISAYOLLAR(Button_BankaSec)
+        If e.KeyCode = Keys.F1 Then Button_GiderSec.PerformClick()
+        If e.KeyCode = Keys.F3 Then Button_KasaSec.PerformClick()
+        If e.KeyCode = Keys.F2 Then Button_BankaSec.PerformClick()
         If e.KeyCode = Keys.Escape Then Me.Visible = False
         ' And binds tighter than Or, so Enter alone saves, while S saves only with Alt held.
-        If e.Alt And e.KeyCode = Keys.S Or e.KeyCode = Keys.Enter Then KISAYOLLAR(Button_Kaydet)
+        If e.Alt And e.KeyCode = Keys.S Or e.KeyCode = Keys.Enter Then Button_Kaydet.PerformClick()
     End Sub
 
     Private Sub Button_Vazgec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vazgec.Click
@@ -34,16 +34,16 @@ Public Class GIDERLER_HAREKET_EKLE
         End If
         Try
             'Ayın son değerinine göre son gün hesaplatıyor ödeme günü için
-            If ODEME_SEKLI = 0 Then
+            If ElleFen.PartitionType.cap = 0 Then
                 Dim SonGun As Date
                 ' Day 0 of the next month is the last day of the current month; a date in February
                 ' of a leap year gives the 29th.
-                SonGun = DateSerial(Year(DateValue(Tarih)), Month(DateValue(Tarih)) + 1, 0)
+                SonGun = DateSerial(Year(DT_TARIH.Value), Month(DT_TARIH.Value) + 1, 0)
                 Dim sonTarih As String
                 sonTarih = SonGun
 
                 Dim SqlDT As Data.DataSet
-                SqlDT = CreateDataset("Select ODEME_GUNU,ODEME_AY from ODEME_PLANI_TANIMLAMA Where ID=" & Val(Combo_Gider.SelectedValue) & "")
+                SqlDT = ElleFen.Baglanti.SorguDataSet("Select ODEME_GUNU,ODEME_AY from ODEME_PLANI_TANIMLAMA Where ID=" & Val(Combo_Gider.SelectedValue) & "")
                 If SqlDT.Tables(0).Rows(0).Item(0) = 1 Then
                     If SonGun > SqlDT.Tables(0).Rows(0).Item(0) Then
                         ODEME_GUNU = SonGun
@@ -52,23 +52,23 @@ Public Class GIDERLER_HAREKET_EKLE
                     End If
                     ' The string is built day/month/year, so DateValue reads it correctly only
                     ' under a day-first date culture.
-                    VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DateValue(Tarih)) + 1 & "/" & Year(DateValue(Tarih)) & "")
+                    VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) + 1 & "/" & Year(DT_TARIH.Value) & "")
 
-                    If FORMATLAMATIPI = 0 Then VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DateValue(Tarih)) & "/" & Year(DateValue(Tarih)) & "")
+                    If FORMATLAMATIPI = 0 Then VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) & "/" & Year(DT_TARIH.Value) & "")
 
                 Else
                     If SonGun > SqlDT.Tables(0).Rows(0).Item(0) Then
-                        ODEME_GUNU = Day(Tarih)
+                        ODEME_GUNU = DT_TARIH.Value.Day
                     Else
                         ODEME_GUNU = SqlDT.Tables(0).Rows(0).Item(0)
                     End If
                     ' AddMonths keeps the day but clamps it to the target month's length: the 31st
                     ' plus one month gives the 30th in a 30-day month.
-                    VADE_TARIHI = DateValue(Tarih).AddMonths(SqlDT.Tables(0).Rows(0).Item(1))
+                    VADE_TARIHI = DT_TARIH.Value.AddMonths(SqlDT.Tables(0).Rows(0).Item(1))
                 End If
             Else
                 ' For any payment mode other than 0, the due date is the movement date itself.
-                VADE_TARIHI = Tarih
+                VADE_TARIHI = DT_TARIH.Value
             End If
 
         Catch
@@ -77,32 +77,32 @@ Public Class GIDERLER_HAREKET_EKLE
             Exit Sub
         End Try
 
-        If TYPE = 0 Then
-            If GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_OdemeYeri.Text <> "" Then
-                Selection.TryAddGiderler(GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_OdemeYeri.Text)
+        If ElleFen.PartitionType.cak = Cls_Giderler.ODEME_TIPI.KASADAN_ODEME Then
+            If Combo_Kasa.Text <> "" Then
+                TryAddGiderler(Combo_Kasa.Text)
             End If
 
-            If GIDERLER.NAKIT_ODEME_ISLEMLERI.ComboForBanka.Text <> "" Then
-                Selection.TryAddGiderler(GIDERLER.NAKIT_ODEME_ISLEMLERI.ComboForBanka.Text)
+            If Combo_Banka.Text <> "" Then
+                TryAddGiderler(Combo_Banka.Text)
             End If
 
-            If GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_Yer.Text <> "" Then
-                Selection.TryAddGiderler(GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_Yer.Text)
+            If Combo_Gider.Text <> "" Then
+                TryAddGiderler(Combo_Gider.Text)
             End If
         Else
             If Combo_Banka.Text <> "" Then
-                Selection.TryAddGiderler(Combo_Banka.Text)
+                TryAddGiderler(Combo_Banka.Text)
             End If
             If Combo_Kasa.Text <> "" Then
-                Selection.TryAddGiderler(Combo_Kasa.Text)
+                TryAddGiderler(Combo_Kasa.Text)
             End If
             If Combo_Gider.Text <> "" Then
-                Selection.TryAddGiderler(Combo_Gider.Text)
+                TryAddGiderler(Combo_Gider.Text)
             End If
         End If
 
         'Gider hareketi girişine göre yazılan fonksiyon kullanılıyor
-        f1.TryAddGiderHareketi(ODEME_GUNU, IIf(TYPE = 0, GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_OdemeYeri.SelectedValue, ""), GIDERLER.NAKIT_ODEME_ISLEMLERI.TextForBedel.Text, IIf(TYPE = 0, GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_Yer.SelectedValue, GIDERLER.KREDI_KARTI_ODEME_ISLEMLERI.Combo_KrediKartininOdendigiYer.SelectedValue), 0, GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_OdemeTipi.Text, GIDERLER.NAKIT_ODEME_ISLEMLERI.Combo_OdemeYeri.Text)
+        f1.ClearContext(CType(ElleFen.PartitionType.cak, Cls_Giderler.ODEME_TIPI), ElleFen.PartitionType.nextVersion)
 
         Me.Visible = False
     End Sub

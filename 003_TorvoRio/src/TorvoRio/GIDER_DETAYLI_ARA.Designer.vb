@@ -98,8 +98,8 @@ Partial Class GIDER_DETAYLI_ARA
         Me.Combo_OdemeAraligi.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
         Me.Combo_OdemeAraligi.FormattingEnabled = True
         Me.Combo_OdemeAraligi.Items.AddRange(New Object() {"", "", "", "", ""})
-        Me.Combo_OdemeAraligi.KeyEnter = True
-        Me.Combo_OdemeAraligi.KeyTab = True
+        Me.Combo_OdemeAraligi.KeyEnterTab = True
+        Me.Combo_OdemeAraligi.KeyEnterTab = True
         Me.Combo_OdemeAraligi.Location = New System.Drawing.Point(130, 115)
         Me.Combo_OdemeAraligi.Name = "Combo_OdemeAraligi"
         Me.Combo_OdemeAraligi.Size = New System.Drawing.Size(268, 23)
@@ -146,8 +146,8 @@ Partial Class GIDER_DETAYLI_ARA
         Me.Combo_OtomatikOdeme.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
         Me.Combo_OtomatikOdeme.FormattingEnabled = True
         Me.Combo_OtomatikOdeme.Items.AddRange(New Object() {"", "", ""})
-        Me.Combo_OtomatikOdeme.KeyEnter = True
-        Me.Combo_OtomatikOdeme.KeyTab = True
+        Me.Combo_OtomatikOdeme.KeyEnterTab = True
+        Me.Combo_OtomatikOdeme.KeyEnterTab = True
         Me.Combo_OtomatikOdeme.Location = New System.Drawing.Point(130, 145)
         Me.Combo_OtomatikOdeme.Name = "Combo_OtomatikOdeme"
         Me.Combo_OtomatikOdeme.Size = New System.Drawing.Size(268, 23)

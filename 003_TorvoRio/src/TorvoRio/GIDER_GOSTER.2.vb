@@ -3,7 +3,7 @@ Namespace TorvoRio
 Partial Public Class GIDER_GOSTER
     Inherits Form
 
-    Private Sub OnFormChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Combo_GiderTipi.SelectedIndexChanged
         ' Only the first matching branch runs. The ElseIf calls ActivatorContext.SplitMenu again
         ' instead of reusing this result.
         If ActivatorContext.SplitMenu(StoreManager.SplitMenu(Me)) = IconSet.SplitMenu(144420) Then
@@ -14,7 +14,7 @@ Partial Public Class GIDER_GOSTER
         End If
     End Sub
 
-    Private Sub OnFormKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub OnFormKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         ' And does not short-circuit, so EditorLoader.SplitMenu(e) runs even when the first test
         ' is False. These four Ifs are independent, so one key event can trigger more than one
         ' action.
@@ -24,7 +24,7 @@ Partial Public Class GIDER_GOSTER
         If EditorLoader.SplitMenu(e) = IconSet.SplitMenu(144456) Then AssemblySettings.SplitMenu(EditorAttribute.SplitMenu(Me))
     End Sub
 
-    Private Sub OnFormAction(sender As Object, e As EventArgs)
+    Private Sub OnFormAction(sender As Object, e As EventArgs) Handles Me.Load
         SelectionLoader.FormEfekt(Me, IconSet.SplitMenu(144460))
 
     End Sub

@@ -32,6 +32,10 @@ Partial Public Class GIDER_GOSTER
     ''' </summary>
     Friend ROTA As String
     Friend AKTARMA_FORMU As String
+    ''' <summary>
+    ''' The code and the name the shown expense was read with (Cls_Giderler.GIDER_GORUNTULE).
+    ''' </summary>
+    Friend wl, wk As String
 
     ''' <summary>
     ''' Field initializers run when the instance is built, before InitializeComponent in the

@@ -27,18 +27,18 @@ Public Class GIDER_HAREKET_DETAYLI_ARA
         If Combo_Kasa.SelectedValue <> 0 Then KASA_KODU = CStr(Combo_Kasa.SelectedValue)
         If Combo_Banka.SelectedValue <> 0 Then BANKA_KODU = CStr(Combo_Banka.SelectedValue)
 
-        BEKLEME_MODU(Me, True)
+        ElleFen.SelectionLoader.FormKilitle(Me, True)
         SONUC = New DataSet
         ' The amount bounds are passed as the raw text of the two boxes, with no check that either
         ' holds a number.
-        SONUC = GIDER_HAREKET_DETAYLI_LISTE(BAGLANTI, GIDER_KODU, TARIH1, TARIH2, Text_IslemNo.Text, KASA_KODU, BANKA_KODU, Text_Aciklama.Text, TextTutar1.Text, Text_Tutar2.Text)
-        BEKLEME_MODU(My.Forms.GIDER_HAREKET_LISTESI, False)
+        SONUC = ElleFen.SelectionLoader.dpb.GIDER_HAREKETLER_DETAYLI_QUERY(GIDER_KODU, TARIH1, TARIH2, Text_IslemNo.Text, KASA_KODU, BANKA_KODU, Text_Aciklama.Text, TextTutar1.Text, Text_Tutar2.Text)
+        ElleFen.SelectionLoader.FormKilitle(My.Forms.GIDERLER_ANA, False)
 
         ' Results are delivered only when ARAMA_YERI is GIDER_HAREKET_LISTESI; for any other value
         ' SONUC is discarded.
-        Select Case GIDER_SECIMI.ARAMA_YERI
-            Case GIDER_SECIMI.ARAMA_YERLERI.GIDER_HAREKET_LISTESI
-                My.Forms.GIDER_HAREKET_LISTESI.LISTEYI_DOLDUR(SONUC)
+        Select Case My.Forms.GIDER_SEC.ARAMA_YERI
+            Case GIDER_SEC.ARAMA_YERLERI.GIDER_HAREKET_LISTESI
+                My.Forms.GIDERLER_ANA.GIDER_SORGU_LISTESI_YUKLE(SONUC)
         End Select
 
         ' The form is hidden rather than closed, so the entered criteria remain for the next
@@ -60,12 +60,12 @@ Public Class GIDER_HAREKET_DETAYLI_ARA
     ''' Fills the bank, cash box and expense combos, each with an extra row inserted at index 0.
     ''' </summary>
     Private Sub GIDER_HAREKET_DETAYLI_ARA_Load(sender As Object, e As EventArgs) Handles Me.Load
-        FORM_AYARLA(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
         Dim SATIR As DataRow
 
         '-----------------------------------------------BANKA ---------------------------------------------------------------------------
         Dim DS_BANKA As New DataSet
-        DS_BANKA = VERI_GETIR("")
+        DS_BANKA = ElleFen.SorguDataSet("")
         SATIR = Nothing
         ' An empty result leaves the combo unbound; only a non-empty table gets the extra row and
         ' the binding.
@@ -81,7 +81,7 @@ Public Class GIDER_HAREKET_DETAYLI_ARA
 
         '-----------------------------------------------KASA ---------------------------------------------------------------------------
         Dim DS_KASA As New DataSet
-        DS_KASA = VERI_GETIR("")
+        DS_KASA = ElleFen.SorguDataSet("")
         SATIR = Nothing
         If DS_KASA.Tables(0).Rows.Count <> 0 Then
             SATIR = DS_KASA.Tables(0).NewRow
@@ -95,7 +95,7 @@ Public Class GIDER_HAREKET_DETAYLI_ARA
 
         '-----------------------------------------------GIDER ---------------------------------------------------------------------------
         Dim DS_GIDER As New DataSet
-        DS_GIDER = VERI_GETIR("")
+        DS_GIDER = ElleFen.SorguDataSet("")
         SATIR = Nothing
         If DS_GIDER.Tables(0).Rows.Count <> 0 Then
             SATIR = DS_GIDER.Tables(0).NewRow
@@ -116,18 +116,18 @@ Public Class GIDER_HAREKET_DETAYLI_ARA
     Private Sub Button_GiderSec_Click(sender As Object, e As EventArgs) Handles Button_GiderSec.Click
         ' SECIM_YERI is assigned before ShowDialog so it holds this form's value while the picker
         ' is open.
-        GIDER_SECIMI.SECIM_YERI = GIDER_SECIMI.SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
-        Dim SONUC As DialogResult = My.Forms.GIDER_SECIMI.ShowDialog()
+        My.Forms.GIDER_SEC.SECIM_YERI = GIDER_SEC.SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
+        Dim SONUC As DialogResult = My.Forms.GIDER_SEC.ShowDialog()
     End Sub
 
     Private Sub Button_BankaSec_Click(sender As Object, e As EventArgs) Handles Button_BankaSec.Click
-        BANKA_SECIMI.SECIM_YERI = BANKA_SECIMI.SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
-        Dim SONUC As DialogResult = My.Forms.BANKA_SECIMI.ShowDialog()
+        My.Forms.BANKA_SEC.SECIM_YERI = BANKA_SEC.SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
+        Dim SONUC As DialogResult = My.Forms.BANKA_SEC.ShowDialog()
     End Sub
 
     Private Sub Button_KasaSec_Click(sender As Object, e As EventArgs) Handles Button_KasaSec.Click
-        KASA_SECIMI.SECIM_YERI = KASA_SECIMI.SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
-        Dim SONUC As DialogResult = My.Forms.KASA_SECIMI.ShowDialog()
+        My.Forms.KASAKARTI_SEC.SECIM_YERI = KASAKARTI_SEC.SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
+        Dim SONUC As DialogResult = My.Forms.KASAKARTI_SEC.ShowDialog()
     End Sub
 
 End Class

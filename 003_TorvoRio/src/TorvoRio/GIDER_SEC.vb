@@ -27,14 +27,14 @@ DS.Tables(0).Rows(I)("TUTAR"))
         If (Me.DGV_GIDERLER.SelectedCells.Count = 0) Then
         ElseIf Me.DGV_GIDERLER.SelectedCells(0).Value = Nothing Then
         Else
-            Select Case IslemTipi
-                Case IslemTipleri.Yok
+            Select Case SECIM_YERI
+                Case SECIM_YERLERI.Yok
 
-                Case IslemTipleri.Birinci
-                    GIDER_GIRIS.TEXT_GIDER1.Text = Me.DGV_GIDERLER.SelectedCells(0).Value
+                Case SECIM_YERLERI.GIDER_HAREKET_DETAYLI_ARA
+                    GIDER_HAREKET_DETAYLI_ARA.Combo_Gider.SelectedValue = Me.DGV_GIDERLER.SelectedCells(0).Value
 
-                Case IslemTipleri.Ikinci
-                    GIDER_GIRIS.TEXT_GIDER2.Text = Me.DGV_GIDERLER.SelectedCells(0).Value
+                Case SECIM_YERLERI.GIDERLER_HAREKET_EKLE
+                    GIDERLER_HAREKET_EKLE.Combo_Gider.SelectedValue = Me.DGV_GIDERLER.SelectedCells(0).Value
 
             End Select
             Me.Visible = False
@@ -62,8 +62,8 @@ DS.Tables(0).Rows(I)("TUTAR"))
     End Sub
 
     Private Sub GIDER_SEC_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Call AYARLAR.TABLOYU_KAPAT(Me, Me.DGV_GIDERLER)
-        AYARLAR.FORMU_KAPAT(Me)
+        Call ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, Me.DGV_GIDERLER)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
         Me.Visible = False
     End Sub
 
@@ -86,10 +86,10 @@ DS.Tables(0).Rows(I)("TUTAR"))
     End Sub
 
     Private Sub GIDER_SEC_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        Call ENTERKULLANDIR(Me, True)
-        AYARLAR.TABLOYU_AC(Me, Me.DGV_GIDERLER)
-        AYARLAR.FORMU_AC(Me)
-        AYARLAR.TABLOYU_BICIMLE(Me.DGV_GIDERLER)
+        Me.KeyPreview = True
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN(Me, Me.DGV_GIDERLER)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
+        ElleFen.SelectionLoader.dor.GRID_AYARLA(Me.DGV_GIDERLER)
 
         BTN_SORGULA.PerformClick()
 
@@ -97,7 +97,7 @@ DS.Tables(0).Rows(I)("TUTAR"))
 
     Private Sub BTN_SORGULA_Click(sender As Object, e As EventArgs) Handles BTN_SORGULA.Click
         Dim DS As DataSet = New DataSet
-        DS = DATASET_GETIR("" & UCase(TEXT1.Text).Replace("'", "''") & "" & UCase(TEXT1.Text).Replace("'", "''") & "" & UCase(TEXT1.Text).Replace("'", "''") & "")
+        DS = ElleFen.SorguDataSet("" & UCase(TEXT1.Text).Replace("'", "''") & "" & UCase(TEXT1.Text).Replace("'", "''") & "" & UCase(TEXT1.Text).Replace("'", "''") & "")
         TEXT1.Focus()
         Call GIDERLER_LISTESI_YUKLE(DS)
     End Sub

@@ -12,8 +12,8 @@ Public Class GIDER_TANIMLAR
     Dim VtYapisiDegisken As New Class1
     Dim FRK As New Cls_Giderler
     Private Sub GIDER_TANIMLAR_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        FORM_AYARLARI.GRID_AYARLARINI_KAYDET(Me, DGV_GIDER)
-        FORM_AYARLARI.FORM_AYARLARINI_KAYDET(Me)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, DGV_GIDER)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
         Me.Dispose(True)
     End Sub
 
@@ -55,7 +55,7 @@ Public Class GIDER_TANIMLAR
               Row.Item(ElleFen.NodeService.SplitMenu(68512)),
               SON_ODENEN_TARIHI,
               SON_TAHSIL_TARIHI,
-              VtYapisiDegisken.DEGER_FORMATLA(CStr(Row.Item(ElleFen.NodeService.SplitMenu(68644))), Class1.FORMATLAMATIPI.Para))
+              VtYapisiDegisken.FORMATLA(CStr(Row.Item(ElleFen.NodeService.SplitMenu(68644))), Class1.FORMATLAMATIPI.Para))
             End With
             Row = Nothing
         Next
@@ -68,7 +68,7 @@ Public Class GIDER_TANIMLAR
     Sub GIDER_TANIMLAR_ARA()
         Dim DS As New DataSet
 
-        DS = VtYapisiDegisken.NULL_DegerleriVeritabanindanTemizle(ElleFen.NodeService.SplitMenu(354730))
+        DS = VtYapisiDegisken.DATASET_DOLDUR(ElleFen.NodeService.SplitMenu(354730))
 
         GIDER_TANIMLAR_LISTESI_YUKLE(DS)
     End Sub
@@ -106,21 +106,21 @@ Public Class GIDER_TANIMLAR
     ''' </summary>
     Private Sub GIDER_TANIMLAR_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        FORM_TASARIMINI_UYGULA(Me, ElleFen.IconSet.SplitMenu(148276) <> 0)
-        FORM_AYARLARI.GRID_AYARLARINI_YUKLE(Me, DGV_GIDER)
-        FORM_AYARLARI.FORM_AYARLARINI_YUKLE(Me)
-        FORM_AYARLARI.GRID_BICIMLENDIR(DGV_GIDER)
+        FORM_TEMA_UYGULA(Me, ElleFen.IconSet.SplitMenu(148276) <> 0)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN(Me, DGV_GIDER)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
+        ElleFen.SelectionLoader.dor.GRID_AYARLA(DGV_GIDER)
         GIDER_TANIMLAR_ARA()
 
     End Sub
 
     Private Sub BTN_EKLE_Click(sender As Object, e As EventArgs) Handles BTN_EKLE.Click
-        If KULLANICI_YETKI.GIDER_TANIM_EKLE = False Then
+        If ElleFen.SelectionLoader.dof.GIDERLER_EKLEME = False Then
             Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(354813), CType(ElleFen.IconSet.SplitMenu(148284), MsgBoxStyle))
             Exit Sub
         End If
 
-        GIDER_TANIMLAMA.ShowDialog()
+        GIDER_GOSTER.ShowDialog()
 
     End Sub
 
@@ -132,12 +132,12 @@ Public Class GIDER_TANIMLAR
         If DGV_GIDER.SelectedCells.Count = 0 Then Exit Sub
         If DGV_GIDER.SelectedCells(0).Value = Nothing Then Exit Sub
 
-        If KULLANICI_YETKI.GIDER_TANIM_GOSTER = False Then
+        If ElleFen.SelectionLoader.dof.GIDERLER_GORME = False Then
             Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(354876), CType(ElleFen.IconSet.SplitMenu(148308), MsgBoxStyle))
             Exit Sub
         End If
 
-        FRK.GIDER_SIL_GIDER_ID(CLng(DGV_GIDER.SelectedCells(0).Value), False, True)
+        FRK.GIDER_GORUNTULE(CLng(DGV_GIDER.SelectedCells(0).Value), True, False)
 
     End Sub
 
@@ -146,7 +146,7 @@ Public Class GIDER_TANIMLAR
         If DGV_GIDER.SelectedCells.Count = 0 Then Exit Sub
         If DGV_GIDER.SelectedCells(0).Value = Nothing Then Exit Sub
 
-        If KULLANICI_YETKI.GIDER_TANIM_SIL = False Then
+        If ElleFen.SelectionLoader.dof.GIDERLER_SILME = False Then
             Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(354941), CType(ElleFen.IconSet.SplitMenu(148344), MsgBoxStyle))
             Exit Sub
         End If
@@ -154,10 +154,10 @@ Public Class GIDER_TANIMLAR
         Dim DS As New DataSet
 
         ' Rows from this query for the selected ID in AKTIF_DONEM block the deletion outright.
-        DS = VtYapisiDegisken.NULL_DegerleriVeritabanindanTemizle(ElleFen.NodeService.SplitMenu(355012) & CLng(DGV_GIDER.SelectedCells(0).Value) & ElleFen.NodeService.SplitMenu(355276) & AKTIF_DONEM & ElleFen.NodeService.SplitMenu(2067))
+        DS = VtYapisiDegisken.DATASET_DOLDUR(ElleFen.NodeService.SplitMenu(355012) & CLng(DGV_GIDER.SelectedCells(0).Value) & ElleFen.NodeService.SplitMenu(355276) & CALISMA_YILI & ElleFen.NodeService.SplitMenu(2067))
 
         If DS.Tables(0).Rows.Count = 0 Then
-            DS = VtYapisiDegisken.NULL_DegerleriVeritabanindanTemizle(ElleFen.NodeService.SplitMenu(355311) & CLng(DGV_GIDER.SelectedCells(0).Value) & ElleFen.NodeService.SplitMenu(355276) & AKTIF_DONEM & ElleFen.NodeService.SplitMenu(2067))
+            DS = VtYapisiDegisken.DATASET_DOLDUR(ElleFen.NodeService.SplitMenu(355311) & CLng(DGV_GIDER.SelectedCells(0).Value) & ElleFen.NodeService.SplitMenu(355276) & CALISMA_YILI & ElleFen.NodeService.SplitMenu(2067))
             If DS.Tables(0).Rows.Count <> 0 Then
                 ' Rows from the second query only warn; the user may still go on to the final
                 ' confirmation.
@@ -172,16 +172,16 @@ Public Class GIDER_TANIMLAR
             Try
                 ' The record details are read for the audit entry before TANIM_SIL runs, so the
                 ' definition still exists when it is read.
-                SILINEN_KAYIT = KAYIT_BILGISI_GETIR(CLng(DGV_GIDER.SelectedCells(0).Value), ElleFen.NodeService.SplitMenu(4257), ElleFen.NodeService.SplitMenu(165206))
-                ISLEM_KAYDET(ElleFen.NodeService.SplitMenu(355854), ElleFen.NodeService.SplitMenu(66610), Class_KayitGoster.ISLEM_BILGI_ID.Gider_Tanimi, KAYIT_TURU.Silme, SILINEN_KAYIT, Nothing, "")
-                VERI_ISLEM.TANIM_SIL(CLng(DGV_GIDER.SelectedCells(0).Value), ElleFen.NodeService.SplitMenu(35295))
-                VERI_ISLEM.DETAY_SIL(CLng(DGV_GIDER.SelectedCells(0).Value), ElleFen.NodeService.SplitMenu(35295))
+                SILINEN_KAYIT = ElleFen.SelectionLoader.SonNumaraGetir(CLng(DGV_GIDER.SelectedCells(0).Value), ElleFen.NodeService.SplitMenu(4257), ElleFen.NodeService.SplitMenu(165206))
+                ElleFen.SelectionLoader.IslemKaydet(ElleFen.NodeService.SplitMenu(355854), ElleFen.NodeService.SplitMenu(66610), Class_KayitGoster.ISLEM_BILGI_ID.GIDERLER___Gider_Karti_EKle, IslemTuru.Silme, SILINEN_KAYIT, Nothing, "")
+                ElleFen.SelectionLoader.dop.GIDER_KARTI_SIL(CLng(DGV_GIDER.SelectedCells(0).Value), ElleFen.NodeService.SplitMenu(35295))
+                ElleFen.SelectionLoader.dop.GIDER_UYARI_SIL(CLng(DGV_GIDER.SelectedCells(0).Value), ElleFen.NodeService.SplitMenu(35295))
                 ' This repeats the query from the pre-check after deletion to find the linked
                 ' movement; only the movement in the first returned row is deleted.
-                DS = VtYapisiDegisken.NULL_DegerleriVeritabanindanTemizle(ElleFen.NodeService.SplitMenu(355311) & CLng(DGV_GIDER.SelectedCells(0).Value) & ElleFen.NodeService.SplitMenu(355276) & AKTIF_DONEM & ElleFen.NodeService.SplitMenu(2067))
+                DS = VtYapisiDegisken.DATASET_DOLDUR(ElleFen.NodeService.SplitMenu(355311) & CLng(DGV_GIDER.SelectedCells(0).Value) & ElleFen.NodeService.SplitMenu(355276) & CALISMA_YILI & ElleFen.NodeService.SplitMenu(2067))
                 If DS.Tables(0).Rows.Count <> 0 Then
                     Dim HAREKET_ID As Long = CLng(DS.Tables(0).Rows(0).Item(ElleFen.NodeService.SplitMenu(66475)))
-                    VERI_ISLEM.HAREKET_SIL(HAREKET_ID, ElleFen.NodeService.SplitMenu(66475))
+                    ElleFen.SelectionLoader.dop.GIDER_HAREKET_SIL(HAREKET_ID, ElleFen.NodeService.SplitMenu(66475))
                 End If
                 GIDER_TANIMLAR_ARA()
                 Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(134569), CType(ElleFen.IconSet.SplitMenu(148432), MsgBoxStyle))
@@ -206,7 +206,7 @@ Public Class GIDER_TANIMLAR
     ''' opens.
     ''' </summary>
     Private Sub MenuButton_Kasa_Tahsilat_Odeme_Click(sender As Object, e As EventArgs) Handles MenuButton_Kasa_Tahsilat_Odeme.Click
-        If KULLANICI_YETKI.GIDER_ODEME = False Then
+        If ElleFen.SelectionLoader.dof.GIDERLER_ISLEM = False Then
             Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(347133), CType(ElleFen.IconSet.SplitMenu(148444), MsgBoxStyle))
             Exit Sub
         End If
@@ -214,25 +214,25 @@ Public Class GIDER_TANIMLAR
         ' KasaForm and GIDERLER_HAREKET_EKLE are the same default form instance, so the label set
         ' here is the one shown; clearing KasaForm only drops the local reference.
         Dim KasaForm As GIDERLER_HAREKET_EKLE = GIDERLER_HAREKET_EKLE
-        KasaForm.LABEL_FORMBILGI.Text = ISLEM_ADI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.Gider_Tahsilat_Odeme)
+        KasaForm.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.GIDERLER___Gider_Odemesi_Kasadan)
 
-        ODEME_AYARLARI.ISLEM_TURU = ODEME_AYARLARI.ISLEM_TURLERI.Gider
-        ODEME_AYARLARI.ODEME_YERI = CByte(ElleFen.IconSet.SplitMenu(148456))
+        ElleFen.PartitionType.cal = ElleFen.PartitionType.TemplateConverter.nextVersion
+        ElleFen.PartitionType.cak = CByte(ElleFen.IconSet.SplitMenu(148456))
         KasaForm = Nothing
         GIDERLER_HAREKET_EKLE.ShowDialog()
     End Sub
 
     Private Sub MenuButton_Banka_Tahsilat_Odeme_Click(sender As Object, e As EventArgs) Handles MenuButton_Banka_Tahsilat_Odeme.Click
-        If KULLANICI_YETKI.GIDER_ODEME = False Then
+        If ElleFen.SelectionLoader.dof.GIDERLER_ISLEM = False Then
             Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(347133), CType(ElleFen.IconSet.SplitMenu(148464), MsgBoxStyle))
             Exit Sub
         End If
 
         Dim KasaForm As GIDERLER_HAREKET_EKLE = GIDERLER_HAREKET_EKLE
-        KasaForm.LABEL_FORMBILGI.Text = ISLEM_ADI_GETIR(Class_KayitGoster.ISLEM_BILGI_ID.Gider_Tahsilat_Odeme)
+        KasaForm.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.GIDERLER___Gider_Odemesi_Bankadan)
 
-        ODEME_AYARLARI.ISLEM_TURU = ODEME_AYARLARI.ISLEM_TURLERI.Gider
-        ODEME_AYARLARI.ODEME_YERI = CByte(ElleFen.IconSet.SplitMenu(148476))
+        ElleFen.PartitionType.cal = ElleFen.PartitionType.TemplateConverter.nextVersion
+        ElleFen.PartitionType.cak = CByte(ElleFen.IconSet.SplitMenu(148476))
         KasaForm = Nothing
         GIDERLER_HAREKET_EKLE.ShowDialog()
     End Sub
@@ -244,10 +244,10 @@ Public Class GIDER_TANIMLAR
     Private Sub DGV_GIDER_MouseClick(sender As Object, e As MouseEventArgs) Handles DGV_GIDER.MouseClick
         Select Case e.Button
             Case MouseButtons.Right
-                DURUM_BILGISI_YAZ(ElleFen.NodeService.SplitMenu(327116))
+                ElleFen.ServerStackConditionTable.SplitMenu(ElleFen.NodeService.SplitMenu(327116))
 
             Case MouseButtons.Left
-                DURUM_BILGISI_YAZ(ElleFen.NodeService.SplitMenu(327107))
+                ElleFen.ServerStackConditionTable.SplitMenu(ElleFen.NodeService.SplitMenu(327107))
         End Select
 
         DGV_GIDER.Controls(ElleFen.IconSet.SplitMenu(148488)).Enabled = ElleFen.IconSet.SplitMenu(148492) <> 0

@@ -69,7 +69,7 @@ Public Class GIRIS
         Dim _dataset As DataSet = New DataSet
         _dataset = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KULLANICILAR WHERE KULLANICI_ADI = '" & Replace(COMBO_KULLANICI.Text, "'", "''") & "'")
 
-        KULLANICI_ID = CInt(_dataset.Tables(0).Rows(0).Item(0))
+        ElleFen.KullaniciID = CInt(_dataset.Tables(0).Rows(0).Item(0))
         KULLANICI_ADI_SOYADI = CStr(_dataset.Tables(0).Rows(0).Item(2))
         KULLANICI_SIFRE = CStr(_dataset.Tables(0).Rows(0).Item(3))
 
@@ -100,10 +100,10 @@ Public Class GIRIS
                         If INI_SQL_SERVERKULLAN = False Then Call VERILERI_YUKLE()
                     End If
                 Catch ex As Exception
-                    SQL_CALISTIR("SELECT * FROM FIRMALAR ORDER BY ID")
+                    ElleFen.BuilderSettings.SplitMenu("SELECT * FROM FIRMALAR ORDER BY ID")
                     COMBO_FIRMA.DisplayMember = "FIRMA_ADI"
                     COMBO_FIRMA.ValueMember = "ID"
-                    COMBO_FIRMA.DataSource = SQL_DATASET.Tables(0)
+                    COMBO_FIRMA.DataSource = ElleFen.BuilderSettings.bzs.Tables(0)
                     COMBO_FIRMA.SelectedIndex = 0
                     Continue Do
                 End Try
@@ -120,23 +120,23 @@ Public Class GIRIS
         Dim LOG_SINIFI As Class_Log
         Dim SQL_DATASET_AYAR As DataSet
 
-        SQL_CALISTIR("SELECT * FROM FIRMALAR ORDER BY ID")
-        SQL_DATASET_FIRMA = SQL_DATASET
+        ElleFen.BuilderSettings.SplitMenu("SELECT * FROM FIRMALAR ORDER BY ID")
+        SQL_DATASET_FIRMA = ElleFen.BuilderSettings.bzs
         COMBO_FIRMA.DataSource = SQL_DATASET_FIRMA.Tables(0)
         COMBO_FIRMA.DisplayMember = "FIRMA_ADI"
         COMBO_FIRMA.ValueMember = "ID"
         COMBO_FIRMA.SelectedIndex = 0
 
         If INI_SQL_SERVERKULLAN Then
-            SQL_CALISTIR("SELECT * FROM CALISMA_YILLARI WHERE FIRMA_ID = '" & COMBO_FIRMA.SelectedValue & "'")
-            COMBO_CALISMAYILI.DataSource = SQL_DATASET.Tables(0)
+            ElleFen.BuilderSettings.SplitMenu("SELECT * FROM CALISMA_YILLARI WHERE FIRMA_ID = '" & COMBO_FIRMA.SelectedValue & "'")
+            COMBO_CALISMAYILI.DataSource = ElleFen.BuilderSettings.bzs.Tables(0)
             COMBO_CALISMAYILI.DisplayMember = "YIL"
             COMBO_CALISMAYILI.ValueMember = "ID"
             COMBO_CALISMAYILI.SelectedIndex = 0
         End If
 
-        SQL_CALISTIR("SELECT * FROM KULLANICILAR WHERE FIRMA_ID = '" & COMBO_FIRMA.SelectedValue & "' AND CALISMA_YILI = '" & Replace(COMBO_CALISMAYILI.Text, "'", "''") & "'")
-        SQL_DATASET_KULLANICI = SQL_DATASET
+        ElleFen.BuilderSettings.SplitMenu("SELECT * FROM KULLANICILAR WHERE FIRMA_ID = '" & COMBO_FIRMA.SelectedValue & "' AND CALISMA_YILI = '" & Replace(COMBO_CALISMAYILI.Text, "'", "''") & "'")
+        SQL_DATASET_KULLANICI = ElleFen.BuilderSettings.bzs
 
         If SQL_DATASET_KULLANICI.Tables(0).Rows.Count = 0 Then
             If MsgBox("SEÇİLİ FİRMA VE ÇALIŞMA YILINA AİT KULLANICI BULUNAMADI. DEVAM ETMEK İSTİYOR MUSUNUZ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
@@ -210,9 +210,9 @@ Public Class GIRIS
 
         If INI_ELLEFEN_KILIT = False Then
             Dim SORGU As String = "SELECT * FROM LISANS_KILIT WHERE YIL = '" & DateTime.Now.Year & "'"
-            SQL_CALISTIR(SORGU)
+            ElleFen.BuilderSettings.SplitMenu(SORGU)
 
-            If SQL_DATASET.Tables(0).Rows.Count = 0 Then
+            If ElleFen.BuilderSettings.bzs.Tables(0).Rows.Count = 0 Then
                 Dim result As Byte = firma.GetQueueConfig()
             End If
 

@@ -18,17 +18,17 @@ Public Class Guncelleme
     ''' </summary>
     Private Function GUNCELLEME_TKT_BAGLANTISI_KONTROL() As Boolean
         Try
-            If MSSQL.INTERNET_VARMI = 0 Then GUNCELLEME_TKT_BAGLANTISI_KONTROL = False : Exit Function
+            If MSSQL.BaglantiKontrol = 0 Then GUNCELLEME_TKT_BAGLANTISI_KONTROL = False : Exit Function
 
             Dim dosyaY As FileVersionInfo = FileVersionInfo.GetVersionInfo(Form_Ayarlar.GetAppPath + "TorvoRio_Update.exe")
             Dim GuncellemeVarmi As FileVersionInfo = FileVersionInfo.GetVersionInfo(Form_Ayarlar.GetAppPath + "TorvoRio_Versiyon.exe")
             Dim GuncellemeVarmi_3 As FileVersionInfo = FileVersionInfo.GetVersionInfo(Form_Ayarlar.GetAppPath + "TorvoRio_Versiyon_Normal.exe")
             Dim GuncellemeVarmi_4 As FileVersionInfo = FileVersionInfo.GetVersionInfo(Form_Ayarlar.GetAppPath + "TorvoRio_Versiyon.xml")
 
-            If dosyaY.ProductMajorPart > activeİd OrElse _
-            GuncellemeVarmi.ProductMajorPart > handlerEnabled OrElse _
-            GuncellemeVarmi_3.ProductMajorPart > lockMap OrElse _
-            GuncellemeVarmi_4.ProductMajorPart > propStoreSet Then
+            If dosyaY.ProductMajorPart > ElleFen.SelectionLoader.activeİd OrElse _
+            GuncellemeVarmi.ProductMajorPart > ElleFen.SelectionLoader.handlerEnabled OrElse _
+            GuncellemeVarmi_3.ProductMajorPart > ElleFen.SelectionLoader.lockMap OrElse _
+            GuncellemeVarmi_4.ProductMajorPart > ElleFen.SelectionLoader.propStoreSet Then
                 GUNCELLEME_TKT_BAGLANTISI_KONTROL = True
             Else
                 GUNCELLEME_TKT_BAGLANTISI_KONTROL = False
@@ -69,12 +69,6 @@ Public Class Guncelleme
 
     End Function
     Public Function GUNCELLEME_DENETLE() As Boolean
-        ' Calls the check repeatedly without pause until it returns True. Nothing below runs while
-        ' it keeps returning False.
-        Do Until GUNCELLEME_TKT_BAGLANTISI_KONTROL() = Not False
-        Loop
-
-        ' This checks a second time, so the result can differ from the one that ended the loop.
         If GUNCELLEME_TKT_BAGLANTISI_KONTROL() = True Then
 
             If GUNCELLEME_DOSYALAR_VARMI() = True Then

@@ -37,17 +37,17 @@ Public Class HAKKINDA
     Private Sub LBL_SOZLESME_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBL_SOZLESME.DoubleClick
 
         Dim sonuc As DialogResult
-        ' Opens a new instance of this same form modally.
-        sonuc = (New HAKKINDA()).ShowDialog()
+        ' Opens the licence agreement modally.
+        sonuc = (New LISANS_SOZLESMESI()).ShowDialog()
     End Sub
 
     Private Sub Button_Yenile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Yenile.Click
-        If MslVt.KullaniciKayitliMi(KULLANICI_ADI) = True Then
-            HesaplaFirma(KULLANICI_ADI)
+        If MslVt.FIRMA_DOGRULAMA_KONTROL(KULLANICI_ADI_SOYADI) = True Then
+            MslVt.FIRMA_BILGILERI_AL(KULLANICI_ADI_SOYADI)
             Me.LBL_FIRMANO.Text = FIRMA_ADI
-            Me.LBL_FIRMAMESAJ.Text = FIRMA_MESAJ
+            Me.LBL_FIRMAMESAJ.Text = ElleFen.SelectionLoader.FIRMA_KAYIT_DURUMU
             ' Panel2 is hidden only when this check returns True.
-            If FirmaSınırEşitlikKontrolü(KULLANICI_ADI) = True Then
+            If MslVt.FIRMA_LOG_KONTROL(KULLANICI_ADI_SOYADI) = True Then
                 Me.Panel2.Visible = False
             Else
                 Me.Panel2.Visible = True

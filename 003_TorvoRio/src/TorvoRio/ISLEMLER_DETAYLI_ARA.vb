@@ -15,11 +15,11 @@ Public Class ISLEMLER_DETAYLI_ARA
 
     Private Sub ISLEMLER_DETAYLI_ARA_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
-        Dim TabloKon As DataSet = BAGLANTI_CLASS.BAGLANTI_TABLO_OLUSTUR
-        TabloKon = FONKSIYONLAR.BAGLANTI_NESNE_OLUSTUR("")
+        Dim TabloKon As DataSet = New DataSet
+        TabloKon = ElleFen.Baglanti.SorguDataSet("")
 
         '----------------------------------------
-        Dim Tablo As DataSet = BAGLANTI_CLASS.BAGLANTI_TABLO_OLUSTUR
+        Dim Tablo As DataSet = New DataSet
         ' Tablo and TabloKon refer to the same DataSet, so the row inserted through Tablo also
         ' appears in the list bound from TabloKon.
         Tablo = TabloKon
@@ -92,7 +92,7 @@ Public Class ISLEMLER_DETAYLI_ARA
         'Tarih Ölçütleri
         If Check_TarihEkle.Checked Then
             ' .Date drops the time of day, so both ends of the range are compared as whole days.
-            ANA_FORM._TARIH_ = ANA_FORM._TARIH_ & "" & OZELGUNLER.Format_Tarih(DT_TARIH1.Value.Date) & "" & OZELGUNLER.Format_Tarih(DT_TARIH2.Value.Date) & ""
+            ANA_FORM._TARIH_ = ANA_FORM._TARIH_ & "" & Format(DT_TARIH1.Value.Date, "yyyy-MM-dd") & "" & Format(DT_TARIH2.Value.Date, "yyyy-MM-dd") & ""
         End If
         '----------------------------------------------
 

@@ -35,7 +35,7 @@ Public Class KASAKARTI_SEC
     ''' Saved grid and window layout are restored and the grid formatted before the rows are filled.
     ''' </summary>
     Private Sub KASAKARTI_SEC_Load(sender As Object, e As EventArgs) Handles Me.Load
-        FORMISLEMLERI.FormAyarla(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
         GRID_AYAR_YUKLE(AYAR_DOSYASI, Me, DGV_KASA)
         FORM_AYAR_YUKLE(AYAR_DOSYASI, Me)
         FORM_TEMA_UYGULA(DGV_KASA, True)
@@ -98,9 +98,9 @@ Public Class KASAKARTI_SEC
             dsT = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KASA_TANIMLARI")
             If ds.Tables(0).Rows.Count() = 0 Then Exit Sub
 
-            ' KASA_SECIM decides which box on the cash-transaction screen receives the chosen
+            ' ToolboxProvider.cav decides which box on the cash-transaction screen receives the chosen
             ' register.
-            Select Case MODULEKASA.KASA_SECIM
+            Select Case ElleFen.ToolboxProvider.cav
                 Case MODULEKASA.KASA_SECIM_TURU.VIRMAN
                     KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = Nothing
                     KASA_HAREKET_EKLE.Combo_Kasa1.DataSource = ds.Tables(0)

@@ -242,13 +242,13 @@ Partial Public Class KASA_ANA
         ' several AddPage assignments, docking, AssemblyQueue, position, DirectCast to
         ' AspectConverter, Orientation, size and ResolveMenu. The three blocks are kept parallel.
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
-        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(148688))
-        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(148688))
+        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).Caption = ""
         ElleFen.ConnectionToken.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), CType(ElleFen.IconSet.SplitMenu(148692), System.Windows.Forms.DockStyle))
         ' All three blocks that use AssemblyQueue pass the same NodeService value to Deployment.
         ' Only the LoadImages number differs between them.
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.LoadImages(148696)))
-        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
 
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(148700), ElleFen.IconSet.SplitMenu(148704)))
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318344))
@@ -259,7 +259,7 @@ Partial Public Class KASA_ANA
         ' The number is converted to Orientation, whose defined members are Horizontal and
         ' Vertical. Any other value passes through unchecked.
         ElleFen.DeviceHelperConditionTable.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(148712), System.Windows.Forms.Orientation)
-        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.DeviceHelperConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
         ElleFen.FileConverter.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(148716), ElleFen.IconSet.SplitMenu(148720)))
         ElleFen.DeviceService.SplitMenu(ElleFen.DeviceHelperConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(148724))
         ' ResourceStream receives the same NodeService value that BuilderSerializer got a few
@@ -284,18 +284,18 @@ Partial Public Class KASA_ANA
         ElleFen.FunctionManager.SplitMenu(ElleFen.ConfigTypeConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(148796) <> 0)
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
 
-        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(148800))
-        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(148800))
+        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).Caption = ""
         ElleFen.ConnectionToken.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), CType(ElleFen.IconSet.SplitMenu(148804), System.Windows.Forms.DockStyle))
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.LoadImages(148808)))
 
-        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
 
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(148812), ElleFen.IconSet.SplitMenu(148816)))
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318574))
         DirectCast(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(148820) <> 0
         ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(148824), System.Windows.Forms.Orientation)
-        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.DeploymentTypeConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
         ElleFen.FileConverter.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(148828), ElleFen.IconSet.SplitMenu(148832)))
         ElleFen.DeviceService.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(148836))
         ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.DeploymentTypeConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318574))
@@ -342,17 +342,17 @@ Partial Public Class KASA_ANA
         ElleFen.ControlScope.SplitMenu(ElleFen.AssemblyStackConditionTable.SplitMenu(Me), ElleFen.DialogSiteConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(356296))
         ElleFen.FunctionManager.SplitMenu(ElleFen.DialogSiteConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(149000) <> 0)
         ElleFen.TreeNodeSettingsConditionTable.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), ElleFen.DatabaseQueue.SplitMenu())
-        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(149004))
-        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).AddPage = ""
+        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(149004))
+        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).Caption = ""
         ElleFen.ConnectionToken.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), CType(ElleFen.IconSet.SplitMenu(149008), System.Windows.Forms.DockStyle))
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.LoadImages(149012)))
-        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
 
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(149016), ElleFen.IconSet.SplitMenu(149020)))
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))
         DirectCast(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(149024) <> 0
         ElleFen.LineEventArgsConditionTable.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(149028), System.Windows.Forms.Orientation)
-        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.LineEventArgsConditionTable.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
         ElleFen.FileConverter.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(149032), ElleFen.IconSet.SplitMenu(149036)))
         ElleFen.DeviceService.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), ElleFen.IconSet.SplitMenu(149040))
         ElleFen.ResourceStreamConditionTable.SplitMenu(ElleFen.LineEventArgsConditionTable.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))

@@ -19,10 +19,10 @@ Partial Public Class KASA_ANA
             ' Any failure here is logged and swallowed. That includes an empty grid at Rows(0) or
             ' no matching USERID row at (0). The selected cash ID then keeps its previous value.
             Try
-                Ds = KasaSQL.LoadFiscalSheets(KasaWsPartySQL.LoadParty(DGV.Rows(0).Cells(dgvKasaModuleID).Value))
+                Ds = KasaSQL.LoadFiscalSheets(KasaWsPartySQL.LoadParty(DGV_KASA.Rows(0).Cells(dgvKasaModuleID).Value))
                 FisTable = KasaWsSheetSQL.GetSheetTable(LookUpSQL.LoadLookUpTable)
 
-                dpi.KASA_HAREKET_SECILEN_KASA_ID = KasaWsSheetSQL.GetSheetRowCashID(FisTable.Select("USERID='" & DGV.Rows(0).Cells(dgvKasaModuleID).Value & "'")(0))
+                ElleFen.SelectionLoader.dpi.KASA_HAREKET_SECILEN_KASA_ID = KasaWsSheetSQL.GetSheetRowCashID(FisTable.Select("USERID='" & DGV_KASA.Rows(0).Cells(dgvKasaModuleID).Value & "'")(0))
             Catch ex As Exception
                 ExceptionTable.ExceptionLogging(ex)
                 Dim hata = ex
@@ -45,7 +45,7 @@ Partial Public Class KASA_ANA
             FisTable = KasaWsSheetSQL.GetSheetTable(LookUpSQL.LoadLookUpTable)
 
             ' The cash ID always comes from row 0 of the sheet table.
-            dpi.KASA_HAREKET_SECILEN_KASA_ID = KasaWsSheetSQL.GetSheetTableCashID(FisTable, 0)
+            ElleFen.SelectionLoader.dpi.KASA_HAREKET_SECILEN_KASA_ID = KasaWsSheetSQL.GetSheetTableCashID(FisTable, 0)
         End If
 
         ' The loop starts at 1, so row 0 never becomes a menu item. With a count of 1 or less, no
@@ -75,13 +75,13 @@ Partial Public Class KASA_ANA
     ''' </summary>
     Public Sub KASA_HAREKET_ARA()
         SQLTEXT = QueryBuilder.BuildSelectQuery(Me, LoadKasaHareketFieldCount, GetKasaHareketView)
-        WindowManager.GetWorkingStreamScreen(Me, True)
+        ElleFen.SelectionLoader.FormKilitle(Me, True)
 
         ODS = QueryBuilder.GetQueryDataSet(SQLTEXT, LoadKasaHareketFieldCount, C_ISLEM_TURU, KasaFromToDate, Me)
 
         LoadDataGridView(ODS, Me)
 
-        WindowManager.GetWorkingStreamScreen(Me, False)
+        ElleFen.SelectionLoader.FormKilitle(Me, False)
     End Sub
 
 #End Region

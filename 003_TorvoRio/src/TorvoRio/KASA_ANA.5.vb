@@ -9,7 +9,7 @@ Partial Public Class KASA_ANA
     ''' Deletion handler. Every Exit Sub below leaves the handler before the action call, so a
     ''' declined prompt or a failed check changes nothing.
     ''' </summary>
-    Private Sub JoinMenu(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub JoinMenu(ByVal e As System.Object, ByVal m As System.EventArgs) Handles BTN_SIL.Click
         If ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.PartitionTreeConditionTable.SplitMenu(Me))) <> ElleFen.IconSet.SplitMenu(152132) Then
             If ElleFen.MenuTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.PartitionTreeConditionTable.SplitMenu(Me))) = ElleFen.IconSet.SplitMenu(152136) Then Exit Sub
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.PartitionTreeConditionTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(152140))), Nothing, ElleFen.IconSet.SplitMenu(152144) <> 0) Then Exit Sub
@@ -104,17 +104,17 @@ Partial Public Class KASA_ANA
     ''' <summary>
     ''' Opens the dialog returned by ComponentDictionary and makes no other change.
     ''' </summary>
-    Private Sub ListRegistry(ByVal e As System.Object, ByVal m As System.EventArgs)
-        Dim cevap As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+    Private Sub ListRegistry(ByVal e As System.Object, ByVal m As System.EventArgs) Handles Button_ParaSayma.Click
+        Dim cevap As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.PARA_SAYMA)
     End Sub
 
     ''' <summary>
     ''' This differs from ListRegistry only by setting ToolboxProvider.caw before the same dialog
     ''' call.
     ''' </summary>
-    Private Sub BuildWindow(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub BuildWindow(ByVal e As System.Object, ByVal m As System.EventArgs) Handles BTN_KASALAR.Click, MenuButton_Kasa_Kartlari.Click
         ElleFen.ToolboxProvider.caw = ElleFen.IconSet.SplitMenu(152332)
-        Dim cevap As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim cevap As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.KASA_KARTLARI)
     End Sub
     ''' <summary>
     ''' Sort-order handler. The ten handlers from here to ConnectGroup follow one pattern and differ
@@ -122,7 +122,7 @@ Partial Public Class KASA_ANA
     ''' the sender e is passed on, and the closing call runs last. Because ReferenceLoader receives
     ''' e, the result depends on which control raised the event.
     ''' </summary>
-    Private Sub ViewIcon(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub ViewIcon(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ÖnceEnEskiKaydedilenToolStripMenuItem.Click
         ' This is stored before the PageService call so that the call runs with the new order
         ' already in place.
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152336)
@@ -130,54 +130,54 @@ Partial Public Class KASA_ANA
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub InsertMenu(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub InsertMenu(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ÖnceEnYeniKaydedilenlerToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152344)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152348)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
 
     End Sub
-    Private Sub RegisterTextFile(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub RegisterTextFile(ByVal e As System.Object, ByVal m As System.EventArgs) Handles İşlemTürüAlfabetikAZToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152352)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152356)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub EnableProcess(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub EnableProcess(ByVal e As System.Object, ByVal m As System.EventArgs) Handles İşlemTürüAlfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152360)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152364)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
 
-    Private Sub DeletePane(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub DeletePane(ByVal e As System.Object, ByVal m As System.EventArgs) Handles AçıklamaAlfabetikAZToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152368)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152372)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub ReducePciture(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub ReducePciture(ByVal e As System.Object, ByVal m As System.EventArgs) Handles AçıklamaAkfabetikZAToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152376)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152380)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub OrderBuilder(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub OrderBuilder(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ÖnceEnYüksekGirenTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152384)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152388)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub DisposeConnection(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub DisposeConnection(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ÖnceEnDüşükGirenTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152392)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152396)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub EnableToolbar(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub EnableToolbar(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ÖnceEnYüksekÇıkanTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152400)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152404)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub UnregisterMethod(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub UnregisterMethod(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ÖnceEnDüşükÇıkanTutarToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152408)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152412)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
     End Sub
-    Private Sub ConnectGroup(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub ConnectGroup(ByVal e As System.Object, ByVal m As System.EventArgs) Handles SıfırlaToolStripMenuItem.Click
         ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA = ElleFen.IconSet.SplitMenu(152416)
         ElleFen.PageServiceConditionTable.SplitMenu(aah, ElleFen.ViewHelperConditionTable.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ReferenceLoader.SplitMenu(e, Nothing, ElleFen.NodeService.SplitMenu(325100), ElleFen.AssistantSitePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(152420)), Nothing, Nothing, ElleFen.BuilderTokenPartitionSettings.nextVersion)))
         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
@@ -186,8 +186,7 @@ Partial Public Class KASA_ANA
     ''' Reload handler. The search fields and the list sort setting are reset before the two lists
     ''' are reloaded, so neither reload uses the earlier search.
     ''' </summary>
-    Private Sub RebuildMethod(ByVal e As System.Object, ByVal m As System.EventArgs)
-
+    Private Sub RebuildMethod(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_Yenile.Click
         ' This call is made again with the same arguments at 144, so it brackets the reload.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueEventArgsConditionTable.SplitMenu(Me), ElleFen.ProjectTypePartitionSettings.nextVersion)
         ' The search query and the search value are passed to ProcessFactory one at a time, before
@@ -208,7 +207,7 @@ Partial Public Class KASA_ANA
     End Sub
 
 
-    Private Sub ListPackage(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub ListPackage(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_DetayliAra.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.ConfigTypeConditionTable.SplitMenu(Me))
     End Sub
 
@@ -216,22 +215,22 @@ Partial Public Class KASA_ANA
     ''' The ActivitySerializer call is made before ClearContext on the same object, so it sees the
     ''' state from before the clear.
     ''' </summary>
-    Private Sub AllocateView(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub AllocateView(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_HizliAra.Click
         Dim AEkranSec As Boolean
         AEkranSec = ElleFen.ActivitySerializer.SplitMenu(ElleFen.QueueEventArgsConditionTable.SplitMenu(Me))
         ElleFen.ImageOptions.ClearContext(ElleFen.QueueEventArgsConditionTable.SplitMenu(Me))
 
     End Sub
-    Private Sub IncreaseSelection(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub IncreaseSelection(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_Yazdir.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.DialogSiteConditionTable.SplitMenu(Me))
     End Sub
-    Private Sub UncheckMenuItem(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub UncheckMenuItem(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_FaturaEkle.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.EmulatorQueueConditionTable.SplitMenu(Me))
     End Sub
-    Private Sub SaveWindow(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub SaveWindow(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_Goruntule.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.PaneQueueConditionTable.SplitMenu(Me))
     End Sub
-    Private Sub UpdateEmulator(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub UpdateEmulator(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_IptalSil.Click
         ElleFen.AssemblySettings.SplitMenu(ElleFen.SolutionDictionaryConditionTable.SplitMenu(Me))
     End Sub
     Private Sub ReplaceDeployment(ByVal e As System.Object, ByVal m As System.EventArgs)
@@ -246,13 +245,13 @@ Partial Public Class KASA_ANA
     ''' Mouse handler for the grid. The menu is shown only when the value read from the event equals
     ''' the constant. It opens at a point made from two values taken from the same event.
     ''' </summary>
-    Private Sub SplitMenu(ByVal e As System.Object, ByVal m As System.Windows.Forms.MouseEventArgs)
+    Private Sub SplitMenu(ByVal e As System.Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles DGV_KASA.MouseUp
         If ElleFen.AspectConditionTable.SplitMenu(m) = ElleFen.IconSet.SplitMenu(152424) Then
             ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.IconListConditionTable.SplitMenu(Me), ElleFen.PartitionTreeConditionTable.SplitMenu(Me), New Point(ElleFen.OutlineServiceConditionTable.SplitMenu(m), ElleFen.IconEditorConditionTable.SplitMenu(m)))
         End If
     End Sub
 
-    Private Sub CopySolution(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub CopySolution(ByVal e As System.Object, ByVal m As System.EventArgs) Handles TEXT1.Enter
         ElleFen.ActivitySet.ClearContext(Me, ElleFen.PartitionContextConditionTable.SplitMenu(Me))
     End Sub
 
@@ -274,16 +273,15 @@ Partial Public Class KASA_ANA
     ''' ConditionScope.nextVersion is assigned before the dialog call, the same way as BuildWindow
     ''' sets its value first.
     ''' </summary>
-    Private Sub ExtractStore(ByVal e As System.Object, ByVal m As System.EventArgs)
+    Private Sub ExtractStore(ByVal e As System.Object, ByVal m As System.EventArgs) Handles ListeDizaynToolStripMenuItem.Click
         ElleFen.ConditionScope.nextVersion = ElleFen.IconSet.SplitMenu(152444)
-        Dim cevap As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim cevap As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     ''' <summary>
     ''' Column event handler. It does nothing unless KASA_ANA_GUNCELLE_IZIN is True.
     ''' </summary>
-    Private Sub SplitMenu(ByVal e As System.Object, ByVal m As System.Windows.Forms.DataGridViewColumnEventArgs)
-
+    Private Sub SplitMenu(ByVal e As System.Object, ByVal m As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DGV_KASA.ColumnWidthChanged
         ' A Boolean field starts as False. So this handler has no effect until some code sets the
         ' public flag.
         If KASA_ANA_GUNCELLE_IZIN = True Then

@@ -18,12 +18,12 @@ Public Class KASA_HAREKET_DETAYLI_ARA
         If e.KeyCode = Keys.F2 Then Button_KasaSec.PerformClick()
     End Sub
     Private Sub KASA_HAREKET_DETAYLI_ARA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        OPEN_FORM_MIN_MAX(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
 
         Dim dt As DataSet = New DataSet
-        Dim SQLQUERY As String = "SELECT ISLEM_ADI FROM GNL_ISLEM_TURLERI WHERE KASA_ID=" & KASA_TANIMLARI.AKTIF_KASA_ID
+        Dim SQLQUERY As String = "SELECT ISLEM_ADI FROM GNL_ISLEM_TURLERI WHERE KASA_ID=" & ElleFen.SelectionLoader.dpi.KASA_HAREKET_SECILEN_KASA_ID
         If SQLQUERY Is Nothing Then SQLQUERY = ""
-        dt = SQL_CALISTIR(SQLQUERY)
+        dt = ElleFen.BuilderSettings.SplitMenu(SQLQUERY)
         Combo_IslemTuru.Items.Clear()
         ' The blank first item lets index 0 stand for any transaction type, and its empty text is
         ' what gets passed to the search.
@@ -34,7 +34,7 @@ Public Class KASA_HAREKET_DETAYLI_ARA
         Combo_IslemTuru.SelectedIndex = 0
 
         Dim dtCari As DataSet = New DataSet
-        dtCari = SQL_CALISTIR("SELECT CARI_ID, CARI_ADI FROM CAR_CARI_KUNYE ORDER BY CARI_ADI")
+        dtCari = ElleFen.BuilderSettings.SplitMenu("SELECT CARI_ID, CARI_ADI FROM CAR_CARI_KUNYE ORDER BY CARI_ADI")
         Dim DR As DataRow = BOS_SATIR
         If dtCari.Tables(0).Rows.Count > 0 Then
             ' The blank row goes in at index 0 with id "0" so the combo can show "no selection".
@@ -49,7 +49,7 @@ Public Class KASA_HAREKET_DETAYLI_ARA
         End If
 
         Dim dtKasa As DataSet = New DataSet
-        dtKasa = SQL_CALISTIR("SELECT KASA_ID, KASA_ADI FROM PAR_KASA ORDER BY KASA_ADI")
+        dtKasa = ElleFen.BuilderSettings.SplitMenu("SELECT KASA_ID, KASA_ADI FROM PAR_KASA ORDER BY KASA_ADI")
         DR = BOS_SATIR
         If dtKasa.Tables(0).Rows.Count > 0 Then
             DR = dtKasa.Tables(0).NewRow()
@@ -62,7 +62,7 @@ Public Class KASA_HAREKET_DETAYLI_ARA
         End If
 
         Dim dtBanka As DataSet = New DataSet
-        dtBanka = SQL_CALISTIR("SELECT BANKA_ID, BANKA_ADI FROM PAR_BANKA ORDER BY BANKA_ADI")
+        dtBanka = ElleFen.BuilderSettings.SplitMenu("SELECT BANKA_ID, BANKA_ADI FROM PAR_BANKA ORDER BY BANKA_ADI")
         DR = BOS_SATIR
         If dtBanka.Tables(0).Rows.Count > 0 Then
             DR = dtBanka.Tables(0).NewRow()
@@ -75,7 +75,7 @@ Public Class KASA_HAREKET_DETAYLI_ARA
         End If
 
         ' This must run after Combo_Kasa is bound, or there is no value to select.
-        If KASA_TANIMLARI.AKTIF_KASA_ID > 0 Then Combo_Kasa.SelectedValue = KASA_TANIMLARI.AKTIF_KASA_ID
+        If ElleFen.SelectionLoader.dpi.KASA_HAREKET_SECILEN_KASA_ID > 0 Then Combo_Kasa.SelectedValue = ElleFen.SelectionLoader.dpi.KASA_HAREKET_SECILEN_KASA_ID
         Combo_Filtre.SelectedIndex = 0
     End Sub
     Private Sub Text_IslemNo_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Text_IslemNo.KeyPress
@@ -113,24 +113,24 @@ Public Class KASA_HAREKET_DETAYLI_ARA
         If Not (Combo_Banka.SelectedValue = 0) Then BANKA = CStr(Combo_Banka.SelectedValue)
         ' Wait mode is switched on here but switched off on the movement list form, because this
         ' form is disposed right after.
-        BEKLEME_MODU(Me, True)
+        ElleFen.SelectionLoader.FormKilitle(Me, True)
         Dim DS As DataSet = New DataSet
-        DS = KASA_HAREKET_ARA(VERITABANI_BAGLANTISI, KASA, TARIH1, TARIH2, Text_IslemNo.Text, Combo_IslemTuru.Text, FILTRE, CARI, BANKA, Text_Aciklama.Text)
-        My.Forms.KASA_HAREKETLERI.HAREKETLERI_GOSTER(DS)
-        BEKLEME_MODU(My.Forms.KASA_HAREKETLERI, False)
+        DS = KASA_HAREKET_ARA(ElleFen.Baglanti.SqlCon, KASA, TARIH1, TARIH2, Text_IslemNo.Text, Combo_IslemTuru.Text, FILTRE, CARI, BANKA, Text_Aciklama.Text)
+        My.Forms.KASA_ANA.HAREKETLERI_GOSTER(DS)
+        ElleFen.SelectionLoader.FormKilitle(My.Forms.KASA_ANA, False)
         Me.Dispose(True)
     End Sub
     Private Sub Button_KasaSec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_KasaSec.Click
-        KASA_TANIMLARI.FORM_MODU = KASA_TANIMLARI.FORM_MODLARI.SECIM
-        Dim DR As DialogResult = My.Forms.KASA_TANIMLARI.ShowDialog()
+        KASAKARTI_SEC.FORM_MODU = KASAKARTI_SEC.FORM_MODLARI.SECIM
+        Dim DR As DialogResult = My.Forms.KASAKARTI_SEC.ShowDialog()
     End Sub
     Private Sub Button_BankaSec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_BankaSec.Click
-        BANKA_TANIMLARI.FORM_MODU = BANKA_TANIMLARI.FORM_MODLARI.SECIM
-        Dim DR As DialogResult = My.Forms.BANKA_TANIMLARI.ShowDialog()
+        BANKA_SEC.FORM_MODU = BANKA_SEC.FORM_MODLARI.SECIM
+        Dim DR As DialogResult = My.Forms.BANKA_SEC.ShowDialog()
     End Sub
     Private Sub Button_CariSec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_CariSec.Click
-        CARI_TANIMLARI.FORM_MODU = CARI_TANIMLARI.FORM_MODLARI.SECIM
-        Dim DR As DialogResult = My.Forms.CARI_TANIMLARI.ShowDialog()
+        CARI_SEC.FORM_MODU = CARI_SEC.FORM_MODLARI.SECIM
+        Dim DR As DialogResult = My.Forms.CARI_SEC.ShowDialog()
     End Sub
 End Class
 End Namespace

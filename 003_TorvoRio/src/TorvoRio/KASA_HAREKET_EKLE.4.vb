@@ -37,23 +37,23 @@ Partial Public Class KASA_HAREKET_EKLE
         ' assigned and no selection window is created.
         If ControlsSystemImages("Kaba kasa işlemi için kaynak kasalar yetkiniz çerçevesinde geçerli olacaktır.", vbInformation) = True Then
             aoj = IconSet.SplitMenu(186208)
-            MODULEKASA.KASA_SECIM = IconSet.SplitMenu(186212)
+            ToolboxProvider.cav = IconSet.SplitMenu(186212)
             Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.KASAKARTI_SEC)
         End If
     End Sub
 
     Private Sub DisposeOptions(ByVal e As Object, ByVal m As EventArgs) Handles Button_KasaSec2.Click
         ' Same prompt and flow as the previous handler; only the values assigned to aoj and
-        ' KASA_SECIM differ.
+        ' ToolboxProvider.cav differ.
         If ControlsSystemImages("Kaba kasa işlemi için kaynak kasalar yetkiniz çerçevesinde geçerli olacaktır.", vbInformation) = True Then
             aoj = IconSet.SplitMenu(186216)
-            MODULEKASA.KASA_SECIM = IconSet.SplitMenu(186220)
+            ToolboxProvider.cav = IconSet.SplitMenu(186220)
             Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.KASAKARTI_SEC)
         End If
     End Sub
 
     Private Sub JoinToolbox(ByVal e As Object, ByVal m As EventArgs) Handles Button_BankaSec.Click
-        BANKA_SECIM_TIPI = IconSet.SplitMenu(186224)
+        ConfigOptions.byk = IconSet.SplitMenu(186224)
         Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
     End Sub
 

@@ -9,6 +9,12 @@ Partial Class KASA_HAREKET_EKLE
     Friend WithEvents cmbKaynak As DC_COMBO
 
     ''' <summary>
+    ''' The kind of pick the account button asks for; the account picker itself works out who opened
+    ''' it from the open windows (SECIM_DEGISKENLERI.CARI_SEC_ACAN).
+    ''' </summary>
+    Private otherHelper As Integer
+
+    ''' <summary>
     ''' The entry window of a cash movement: date and time, the cash account (and the second one of
     ''' a transfer), the account or bank on the other side, the document boxes, then amount,
     ''' description and the save and cancel buttons.

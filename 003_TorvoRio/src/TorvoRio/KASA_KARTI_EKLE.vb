@@ -52,7 +52,7 @@ Public Class KASA_KARTI_EKLE
     End Sub
 
     Private Sub KASA_KARTI_EKLE_LOAD(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Form_Ozellikleri(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
         ' Only mode 0 pre-fills a generated code; other modes keep the fields as the caller set
         ' them.
         If Kasa_Karti_Modu = 0 Then
@@ -136,7 +136,7 @@ Public Class KASA_KARTI_EKLE
 
                 ' Doubling single quotes keeps the value inside a quoted SQL literal. Any returned
                 ' row means the code is already in use.
-                Ds = Sorgu_Calistir("" & Replace(Text_Kodu.Text, "'", "''") & "")
+                Ds = ElleFen.SorguDataSet("" & Replace(Text_Kodu.Text, "'", "''") & "")
                 If Ds.Tables(0).Rows.Count > 0 Then
                     MsgBox("", MsgBoxStyle.Exclamation, "")
                     Text_Kodu.Focus()
@@ -145,7 +145,7 @@ Public Class KASA_KARTI_EKLE
                 End If
 
                 Ds = New DataSet
-                Ds = Sorgu_Calistir("" & Replace(Text_KasaAdi.Text, "'", "''") & "")
+                Ds = ElleFen.SorguDataSet("" & Replace(Text_KasaAdi.Text, "'", "''") & "")
                 If Ds.Tables(0).Rows.Count > 0 Then
                     MsgBox("", MsgBoxStyle.Exclamation, "")
                     Text_KasaAdi.Focus()
@@ -161,7 +161,7 @@ Public Class KASA_KARTI_EKLE
                 ' Only a changed code is checked, because the unchanged one would match the record
                 ' being edited and block every save.
                 If Yeni_Kodu Then
-                    Ds = Sorgu_Calistir("" & Replace(Text_Kodu.Text, "'", "''") & "")
+                    Ds = ElleFen.SorguDataSet("" & Replace(Text_Kodu.Text, "'", "''") & "")
                     If Ds.Tables(0).Rows.Count > 0 Then
                         MsgBox("", MsgBoxStyle.Exclamation, "")
                         Text_Kodu.Focus()
@@ -172,7 +172,7 @@ Public Class KASA_KARTI_EKLE
 
                 If Yeni_KasaAdi Then
                     Ds = New DataSet
-                    Ds = Sorgu_Calistir("" & Replace(Text_KasaAdi.Text, "'", "''") & "")
+                    Ds = ElleFen.SorguDataSet("" & Replace(Text_KasaAdi.Text, "'", "''") & "")
                     If Ds.Tables(0).Rows.Count > 0 Then
                         MsgBox("", MsgBoxStyle.Exclamation, "")
                         Text_KasaAdi.Focus()

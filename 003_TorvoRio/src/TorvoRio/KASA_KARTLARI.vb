@@ -8,7 +8,7 @@ Partial Public Class KASA_KARTLARI
 
     Public Sub KASA_KARTILARI_LISTESI_YUKLE()
         Dim TESTTABLE As DataSet = BOS_DATASET()
-        TESTTABLE = DATASET_GETIR("SELECT * FROM KASA_KARTLARI ORDER BY KODU")
+        TESTTABLE = ElleFen.SorguDataSet("SELECT * FROM KASA_KARTLARI ORDER BY KODU")
         ' Cleared before the empty check so a stale list never stays on screen. With no rows the
         ' method exits early and the count label keeps its previous text.
         DGV_KASA.Rows.Clear()
@@ -54,7 +54,7 @@ Partial Public Class KASA_KARTLARI
     ''' changes.
     ''' </summary>
     Private Sub KASA_KARTLARI_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        AKTIF_FORM_AYARLA(Me, True)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
         GRID_AYAR_YUKLE(AYAR_DOSYASI, Me, DGV_KASA)
         FORM_AYAR_YUKLE(AYAR_DOSYASI, Me)
         FORM_TEMA_UYGULA(DGV_KASA, True)
@@ -76,7 +76,7 @@ Partial Public Class KASA_KARTLARI
         If DGV_KASA.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
 
         Dim TESTTABLE As DataSet = BOS_DATASET()
-        TESTTABLE = DATASET_GETIR(CStr("SELECT * FROM KASA_KARTLARI WHERE ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
+        TESTTABLE = ElleFen.SorguDataSet(CStr("SELECT * FROM KASA_KARTLARI WHERE ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
 
         If TESTTABLE.Tables(0).Rows(0).Item("ID") = VARSAYILAN_KASA_ID Then
             Dim TURMESS As MsgBoxResult = MsgBox("Seçili kasa zaten varsayılan kasadır.", MsgBoxStyle.Information, "Bilgi")
@@ -96,7 +96,7 @@ Partial Public Class KASA_KARTLARI
         If DGV_KASA.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
 
         Dim TESTTABLE As DataSet = BOS_DATASET()
-        TESTTABLE = DATASET_GETIR(CStr("SELECT * FROM KASA_KARTLARI WHERE ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
+        TESTTABLE = ElleFen.SorguDataSet(CStr("SELECT * FROM KASA_KARTLARI WHERE ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
 
         If TESTTABLE.Tables(0).Rows(0).Item("ID") = VARSAYILAN_KASA_ID Then
             Dim TUR As MsgBoxResult = MsgBox("Varsayılan kasa silinemez.", MsgBoxStyle.Exclamation)
@@ -104,9 +104,9 @@ Partial Public Class KASA_KARTLARI
             Dim TESTTABLE2 As DataSet = BOS_DATASET()
             ' Only movements in the active period block deletion. A carry-over record alone asks
             ' for confirmation instead.
-            TESTTABLE2 = DATASET_GETIR(CStr("SELECT ID FROM KASA_HAREKETLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & AKTIF_DONEM & "'"))
+            TESTTABLE2 = ElleFen.SorguDataSet(CStr("SELECT ID FROM KASA_HAREKETLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & CALISMA_YILI & "'"))
             If TESTTABLE2.Tables(0).Rows.Count = 0 Then
-                TESTTABLE2 = DATASET_GETIR(CStr("SELECT * FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & AKTIF_DONEM & "'"))
+                TESTTABLE2 = ElleFen.SorguDataSet(CStr("SELECT * FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & CALISMA_YILI & "'"))
                 If TESTTABLE2.Tables(0).Rows.Count <> 0 Then
                     If MsgBox("Kasanın devir kaydı var. Yine de silinsin mi?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.No Then Exit Sub
                 End If
@@ -124,14 +124,14 @@ Partial Public Class KASA_KARTLARI
                 SILINEN_KAYIT = ElleFen.SelectionLoader.SonNumaraGetir(CLng(DGV_KASA.CurrentRow.Cells(0).Value), "ID", "KASA_KARTLARI")
                 ElleFen.SelectionLoader.IslemKaydet("KASA KARTI", "SİLME", Class_KayitGoster.ISLEM_BILGI_ID.KASA___Kasa_Karti_Ekle, IslemTuru.Silme, SILINEN_KAYIT, Nothing, Nothing)
                 ElleFen.SelectionLoader.doi.KASA_KARTI_SIL(CLng(DGV_KASA.CurrentRow.Cells(0).Value), "ID")
-                TESTTABLE2 = DATASET_GETIR(CStr("SELECT * FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & AKTIF_DONEM & "'"))
+                TESTTABLE2 = ElleFen.SorguDataSet(CStr("SELECT * FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "' AND DONEM='" & CALISMA_YILI & "'"))
                 If TESTTABLE2.Tables(0).Rows.Count <> 0 Then
                     Dim HAREKET_ID As Long = CLng(TESTTABLE2.Tables(0).Rows(0).Item("HAREKET_ID"))
                     ElleFen.SelectionLoader.doi.KASA_HAREKET_SIL(CStr(HAREKET_ID), "HAREKET_ID")
                 End If
                 ' This delete has no DONEM filter, so carry-over rows of every period go. The
                 ' movement above is removed only for the active period.
-                TESTTABLE2 = DATASET_GETIR(CStr("DELETE FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
+                TESTTABLE2 = ElleFen.SorguDataSet(CStr("DELETE FROM KASA_DEVIRLERI WHERE KASA_ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
                 KASA_KARTILARI_LISTESI_YUKLE()
                 Dim TURSILME As MsgBoxResult = MsgBox("Kayıt silindi.", MsgBoxStyle.Information)
                 My.Forms.ANA.ANA_FORM_LOAD()
@@ -145,7 +145,7 @@ Partial Public Class KASA_KARTLARI
         If DGV_KASA.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
 
         Dim TESTTABLE As DataSet = BOS_DATASET()
-        TESTTABLE = DATASET_GETIR(CStr("SELECT * FROM KASA_KARTLARI WHERE ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
+        TESTTABLE = ElleFen.SorguDataSet(CStr("SELECT * FROM KASA_KARTLARI WHERE ID='" & DGV_KASA.CurrentRow.Cells(0).Value & "'"))
         If TESTTABLE.Tables(0).Rows.Count = 0 Then
             Dim TUR As MsgBoxResult = MsgBox("Kasa kartı bulunamadı.", MsgBoxStyle.Exclamation)
         Else

@@ -23,7 +23,7 @@ Public Class KILIT_AC
                 MsgBox(ElleFen.NodeService.SplitMenu(550718), ElleFen.IconSet.SplitMenu(371132), ElleFen.FormCollectionPartitionSettings.nextVersion)
                 ElleFen.ImageOptions.ClearContext(TEXT_SIFRE)
             Else
-                ElleFen.ComponentDictionary.SplitMenu.SplitMenu.SplitMenu = ElleFen.IconSet.SplitMenu(371136)
+                My.Forms.ANA.Visible = ElleFen.IconSet.SplitMenu(371136)
                 ElleFen.DeviceTreePartitionSettings.SplitMenu(Me, ElleFen.IconSet.SplitMenu(371140))
             End If
         Else
@@ -32,7 +32,7 @@ Public Class KILIT_AC
                 MsgBox(ElleFen.NodeService.SplitMenu(550718), ElleFen.IconSet.SplitMenu(371160), ElleFen.FormCollectionPartitionSettings.nextVersion)
                 ElleFen.ImageOptions.ClearContext(TEXT_SIFRE)
             Else
-                ElleFen.ComponentDictionary.SplitMenu.SplitMenu.SplitMenu = ElleFen.IconSet.SplitMenu(371164)
+                My.Forms.ANA.Visible = ElleFen.IconSet.SplitMenu(371164)
                 ElleFen.DeviceTreePartitionSettings.SplitMenu(Me, ElleFen.IconSet.SplitMenu(371168))
             End If
         End If

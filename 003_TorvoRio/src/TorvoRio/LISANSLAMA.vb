@@ -7,7 +7,7 @@ Public Class LISANSLAMA
     End Sub
 
     Private Sub LISANSLAMA_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = 13 Then ACILAR(Me, False)
+        If e.KeyCode = 13 Then ElleFen.SelectionLoader.FormEfekt(Me, False)
     End Sub
 
     Private Sub LISANSLAMA_Load(sender As Object, e As EventArgs) Handles MyBase.Load

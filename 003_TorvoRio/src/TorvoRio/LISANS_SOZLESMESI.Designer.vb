@@ -36,10 +36,17 @@ Partial Class LISANS_SOZLESMESI
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Lisans Sözleşmesi"
+        Me.BUTTON1 = New Button With {.Text = "Kabul Ediyorum", .AutoSize = True}
+        Me.BUTTON2 = New Button With {.Text = "Kabul Etmiyorum", .AutoSize = True}
+        Dugmeler(Me, Me.BUTTON1, Me.BUTTON2)
+        AddHandler Me.BUTTON1.Click, AddressOf BUTTON1_Click
+        AddHandler Me.BUTTON2.Click, AddressOf BUTTON2_Click
         Me.ResumeLayout(False)
 
     End Sub
 
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents BUTTON1 As System.Windows.Forms.Button
+    Friend WithEvents BUTTON2 As System.Windows.Forms.Button
 End Class
 End Namespace

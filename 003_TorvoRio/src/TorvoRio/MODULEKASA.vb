@@ -5,7 +5,6 @@ Namespace TorvoRio
 ''' </summary>
 Public Module MODULEKASA
 
-    Public KASA_SECIM As KASA_SECIM_TURU
     Public KASA_GELIR_GIDER As KASA_GELIR_GIDER_TURU
     Public KASA_GELIR_GIDER_GIRIS_CIKIS As KASA_GIRIS_CIKIS_TURU
 
@@ -18,7 +17,25 @@ Public Module MODULEKASA
     Public Secili_Kayit As Long
     Public Kayit_ID As Long
     Public Islem_Bilgisi As String
-    Public VARSAYILAN_KASA_ID As Long
+    Public VARSAYILAN_KASA_ID As Long = CLng(Val(AYAR_AL(AYAR_DOSYASI, "VARSAYILAN_KASA_ID")))
+
+    ''' <summary>
+    ''' What the user's rights allow in the cash list: changing the grid, printing slips, and the
+    ''' period bounds of the settings.
+    ''' </summary>
+    Public ReadOnly Property GRID_SATIR_SIL_IZIN As Boolean
+        Get
+            Return ElleFen.SelectionLoader.dof.KASA_EKRANI
+        End Get
+    End Property
+
+    Public ReadOnly Property KASA_YENILE_IZIN As Boolean
+        Get
+            Return ElleFen.SelectionLoader.dof.KASA_EKRANI
+        End Get
+    End Property
+
+    Public AYARLAR_IZIN As String = ""
 
     Public Enum KASA_SECIM_TURU
         VIRMAN
@@ -64,6 +81,54 @@ Public Module MODULEKASA
     ''' How the next cash selection shows the balance; set by the menu button of the movement window.
     ''' </summary>
     Public YeniBakiyeGosterimiGirisi As Integer
+
+    ''' <summary>
+    ''' Cash movements matching the detailed search: cash account, date range (TARIH1..TARIH2), number,
+    ''' kind, direction (GIRIS = money in, CIKIS = money out), account, bank and a word of the
+    ''' description. An empty value sets no condition.
+    ''' </summary>
+    Public Function KASA_HAREKET_ARA(ByVal BAGLANTI As FirebirdSql.Data.FirebirdClient.FbConnection, ByVal KASA As String, ByVal TARIH1 As String, ByVal TARIH2 As String,
+                                     ByVal ISLEM_NO As String, ByVal ISLEM_TURU As String, ByVal FILTRE As String, ByVal CARI As String,
+                                     ByVal BANKA As String, ByVal ACIKLAMA As String) As DataSet
+        Dim Komut As New FirebirdSql.Data.FirebirdClient.FbCommand With {.Connection = BAGLANTI}
+        Dim Kosullar As New List(Of String)
+        For Each Alan In {("KASA_ID", KASA), ("ISLEM_NO", ISLEM_NO), ("ISLEM_TURU", ISLEM_TURU), ("CARI_ID", CARI), ("BANKA_ID", BANKA)}
+            If String.IsNullOrEmpty(Alan.Item2) Then Continue For
+            Kosullar.Add(Alan.Item1 & " = @" & Alan.Item1)
+            Komut.Parameters.AddWithValue("@" & Alan.Item1, Alan.Item2)
+        Next
+        If Not String.IsNullOrEmpty(TARIH1) Then
+            Kosullar.Add("TARIH BETWEEN @TARIH1 AND @TARIH2")
+            Komut.Parameters.AddWithValue("@TARIH1", TARIH1)
+            Komut.Parameters.AddWithValue("@TARIH2", TARIH2)
+        End If
+        If FILTRE = "GIRIS" Then Kosullar.Add("GIREN > 0")
+        If FILTRE = "CIKIS" Then Kosullar.Add("CIKAN > 0")
+        If Not String.IsNullOrEmpty(ACIKLAMA) Then
+            Kosullar.Add("UPPER(ACIKLAMA) LIKE @ACIKLAMA")
+            Komut.Parameters.AddWithValue("@ACIKLAMA", "%" & UCase(ACIKLAMA) & "%")
+        End If
+        Komut.CommandText = "SELECT * FROM KASA_HAREKETLERI" & If(Kosullar.Count = 0, "", " WHERE " & String.Join(" AND ", Kosullar)) & " ORDER BY TARIH, ID"
+        Dim Sonuc As New DataSet
+        Using Adaptor As New FirebirdSql.Data.FirebirdClient.FbDataAdapter(Komut)
+            Adaptor.Fill(Sonuc)
+        End Using
+        Return Sonuc
+    End Function
+
+    ''' <summary>
+    ''' A date as the database reads it (year-month-day).
+    ''' </summary>
+    Public Function TARIH_CEVIR(ByVal TARIH As String) As String
+        Return CDate(TARIH).ToString("yyyy-MM-dd")
+    End Function
+
+    ''' <summary>
+    ''' The row a list holds before one is read.
+    ''' </summary>
+    Public Function BOS_SATIR() As DataRow
+        Return Nothing
+    End Function
 
     Public Function BOS_DATASET() As DataSet
         Return New DataSet
@@ -153,6 +218,13 @@ Public Module MODULEKASA
         If Satir Is Nothing Then Return Nothing
         Return CStr(Satir("DEGER"))
     End Function
+
+    ''' <summary>
+    ''' Saves the default cash account with the layouts, where VARSAYILAN_KASA_ID reads it at start.
+    ''' </summary>
+    Public Sub AYARLARI_KAYDET()
+        AYAR_YAZ(AYAR_DOSYASI, New Dictionary(Of String, String) From {{"VARSAYILAN_KASA_ID", CStr(VARSAYILAN_KASA_ID)}})
+    End Sub
 
     Public Sub FORM_AYAR_KAYDET(ByVal DOSYA As String, ByVal FRM As Form)
         If FRM.WindowState <> FormWindowState.Normal Then Exit Sub

@@ -102,7 +102,7 @@ Module Oturum
     ''' Loads the signed-in user's rights and the program settings (SelectionLoader.ayarlari_yukle).
     ''' </summary>
     Public Sub OTURUM_BILGILERINI_AL()
-        ElleFen.SelectionLoader.dmr = KULLANICI_ID
+        ElleFen.SelectionLoader.dmr = ElleFen.KullaniciID
         ElleFen.SelectionLoader.ayarlari_yukle()
     End Sub
 

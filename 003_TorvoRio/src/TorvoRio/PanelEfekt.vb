@@ -11,7 +11,7 @@ Public Class PanelEfekt
             Return nextVersion
         End Get
         Set(ByVal Setting As PANEL_AYAR)
-            Dim Panel = ElleFen.ConditionCollection.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+            Dim Panel = ElleFen.ConditionCollection.SplitMenu(My.Forms.ANA)
             Select Case Setting
                 Case PANEL_AYAR.AC
                     ' When the position already passes this bound, it is set in one step and the
@@ -23,7 +23,7 @@ Public Class PanelEfekt
                         ' return until the end test holds, so each call blocks for the whole
                         ' slide.
                         Do
-                            ElleFen.MenuItemConverter.SplitMenu(ElleFen.ProjectProvider.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(13892) <> 0)
+                            ElleFen.MenuItemConverter.SplitMenu(ElleFen.ProjectProvider.SplitMenu(My.Forms.ANA), ElleFen.IconSet.SplitMenu(13892) <> 0)
                             ElleFen.BitmapService.SplitMenu(ElleFen.IconSet.SplitMenu(13896))
                             Dim deger = Panel
                             ElleFen.AspectCollection.SplitMenu(Panel, ElleFen.ActionConverter.SplitMenu(deger) + ElleFen.IconSet.SplitMenu(13900))
@@ -34,7 +34,7 @@ Public Class PanelEfekt
                         ElleFen.AspectCollection.SplitMenu(Panel, ElleFen.IconSet.SplitMenu(13920))
                     Else
                         Do
-                            ElleFen.MenuItemConverter.SplitMenu(ElleFen.ProjectProvider.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(13924) <> 0)
+                            ElleFen.MenuItemConverter.SplitMenu(ElleFen.ProjectProvider.SplitMenu(My.Forms.ANA), ElleFen.IconSet.SplitMenu(13924) <> 0)
                             ElleFen.BitmapService.SplitMenu(ElleFen.IconSet.SplitMenu(13928))
                             Dim deger = Panel
                             ' Closing subtracts the step where opening adds it.
@@ -43,7 +43,7 @@ Public Class PanelEfekt
                     End If
             End Select
             ' Runs after either branch, and also when Setting matches no case.
-            ElleFen.MenuItemConverter.SplitMenu(ElleFen.ProjectProvider.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.IconSet.SplitMenu(13944) <> 0)
+            ElleFen.MenuItemConverter.SplitMenu(ElleFen.ProjectProvider.SplitMenu(My.Forms.ANA), ElleFen.IconSet.SplitMenu(13944) <> 0)
             ' Stored only after the movement ends, so the getter reports the last requested state,
             ' not the live position.
             Me.nextVersion = [Setting]

@@ -52,16 +52,16 @@ Public Class RAPORLAR_ANA
     ''' kept in step, or buttons stay disabled after this screen closes.
     ''' </summary>
     Private Sub Form_Closing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        With FormDizayn
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Yeni)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Kaydet)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Duzenle)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Sil)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Ara)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Yazdir)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Onceki)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Sonraki)
-            .Buton_Aktif(MDIForm1, MDIForm1.Btn_Yenile)
+        With ElleFen.SelectionLoader.dor
+            .Buton_Aktif(ANA, ANA.Btn_Yeni)
+            .Buton_Aktif(ANA, ANA.Btn_Kaydet)
+            .Buton_Aktif(ANA, ANA.Btn_Duzenle)
+            .Buton_Aktif(ANA, ANA.Btn_Sil)
+            .Buton_Aktif(ANA, ANA.Btn_Ara)
+            .Buton_Aktif(ANA, ANA.Btn_Yazdir)
+            .Buton_Aktif(ANA, ANA.Btn_Onceki)
+            .Buton_Aktif(ANA, ANA.Btn_Sonraki)
+            .Buton_Aktif(ANA, ANA.Btn_Yenile)
         End With
         ' Closes every form hosted in Panel_Mdi together with this screen.
         For Each frm As Form In Panel_Mdi.Controls
@@ -76,18 +76,18 @@ Public Class RAPORLAR_ANA
     ''' </summary>
     Private Sub RAPORLAR_ANA_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim SERVER As New DataSet 'yeni DataSet tanımlayalım
-        Form_Ayarla(Me, False)
-        raporclas.Genel_Rapor_Sayfa_Doldur(SERVER, Class_Raporlar.RAPOR_TURU._RAPOR) 'Kart rapor yüklendi
-        With FormDizayn
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Yeni)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Kaydet)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Duzenle)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Sil)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Ara)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Yazdir)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Onceki)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Sonraki)
-            .Buton_Pasif(MDIForm1, MDIForm1.Btn_Yenile)
+        ElleFen.SelectionLoader.FormEfekt(Me, False)
+        raporclas.RAPOR_DIZAYN(SERVER) = Class_Raporlar.RAPOR_TURU._RAPOR 'Kart rapor yüklendi
+        With ElleFen.SelectionLoader.dor
+            .Buton_Pasif(ANA, ANA.Btn_Yeni)
+            .Buton_Pasif(ANA, ANA.Btn_Kaydet)
+            .Buton_Pasif(ANA, ANA.Btn_Duzenle)
+            .Buton_Pasif(ANA, ANA.Btn_Sil)
+            .Buton_Pasif(ANA, ANA.Btn_Ara)
+            .Buton_Pasif(ANA, ANA.Btn_Yazdir)
+            .Buton_Pasif(ANA, ANA.Btn_Onceki)
+            .Buton_Pasif(ANA, ANA.Btn_Sonraki)
+            .Buton_Pasif(ANA, ANA.Btn_Yenile)
         End With
         ' Ends in Yok so the tree panel opens at full width.
         ModalFormOptions = DialogOptions.Yok
@@ -99,37 +99,37 @@ Public Class RAPORLAR_ANA
     ''' dialog, and kinds not listed here, including _RAPOR, do nothing.
     ''' </summary>
     Private Sub Button_Goruntule_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_DetayliAra.Click
-        Select Case raporclas.Sayfa_Yukle(Nothing) 'sayfa türüne göre yükleyelim datayı
-            Case Class_Raporlar.RAPOR_TURU.Cari_Kart_Raporu
-                Form_CariRapor.RaporSecimi = Form_CariRapor.Secim.Rapor
-                Dim ac As DialogResult = Form_CariRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Kasa_Hareketler_Raporu
-                Dim ac As DialogResult = Form_KasaRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Gun_Sonu_Raporu
-            Case Class_Raporlar.RAPOR_TURU.Banka_Hareket_Raporu
+        Select Case raporclas.RAPOR_DIZAYN(Nothing) 'sayfa türüne göre yükleyelim datayı
+            Case Class_Raporlar.RAPOR_TURU.CARI_KARTLAR_RAPORU
+                My.Forms.RAPOR_CARI_BAKIYELER.RaporSecimi = RAPOR_CARI_BAKIYELER.Secim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_CARI_BAKIYELER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.KASA_HAREKET_RAPORU
+                Dim ac As DialogResult = My.Forms.RAPOR_KASA_HAREKETLER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.GUNSONU_RAPORU
+            Case Class_Raporlar.RAPOR_TURU.BANKA_HAREKETLER_RAPORU
                 ' Form_BankaRapor serves both bank reports. The movement report sets HareketSecimi
                 ' and the card report sets KartSecimi.
-                Form_BankaRapor.HareketSecimi = Form_BankaRapor.HareketSecim.Rapor
-                Dim ac As DialogResult = Form_BankaRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Banka_Kart_Raporu
-                Form_BankaRapor.KartSecimi = Form_BankaRapor.KartSecim.Rapor
-                Dim ac As DialogResult = Form_BankaRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Cek_Senet_Raporu
-                Dim ac As DialogResult = Form_CekSenetRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Fatura_Hareketler_Raporu
-                Form_FaturaRapor.RaporSecimi = Form_FaturaRapor.Secim.Rapor
-                Dim ac As DialogResult = Form_FaturaRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Irsaliye_Hareketler_Raporu
-                Form_IrsaliyeRapor.RaporSecimi = Form_IrsaliyeRapor.Secim.Rapor
-                Dim ac As DialogResult = Form_IrsaliyeRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Stok_Kart_Raporu
+                My.Forms.RAPOR_BANKA_BAKIYELER.HareketSecimi = RAPOR_BANKA_BAKIYELER.HareketSecim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_BANKA_BAKIYELER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.BANKA_BAKIYELER_RAPORU
+                My.Forms.RAPOR_BANKA_BAKIYELER.KartSecimi = RAPOR_BANKA_BAKIYELER.KartSecim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_BANKA_BAKIYELER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.CEK_SENET_ISLEM_RAPORU
+                Dim ac As DialogResult = My.Forms.CEKSENET_ISLEM_RAPOR.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.FATURA_HAREKET_RAPORU
+                My.Forms.RAPOR_FATURA_HAREKETLER.RaporSecimi = RAPOR_FATURA_HAREKETLER.Secim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_FATURA_HAREKETLER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.FATURA_HAREKET_STOK_BAZLI_RAPOR
+                My.Forms.RAPOR_STOKBAZLI_FATURA_HAREKETLER.RaporSecimi = RAPOR_STOKBAZLI_FATURA_HAREKETLER.Secim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_STOKBAZLI_FATURA_HAREKETLER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.STOK_ENVANTER_RAPORU
                 ' Form_StokRapor likewise serves both stock reports, through KartSecimi and
                 ' HareketSecimi.
-                Form_StokRapor.KartSecimi = Form_StokRapor.KartSecim.Rapor
-                Dim ac As DialogResult = Form_StokRapor.ShowDialog()
-            Case Class_Raporlar.RAPOR_TURU.Stok_Hareketler_Raporu
-                Form_StokRapor.HareketSecimi = Form_StokRapor.HareketSecim.Rapor
-                Dim ac As DialogResult = Form_StokRapor.ShowDialog()
+                My.Forms.RAPOR_STOK_ENVANTER.KartSecimi = RAPOR_STOK_ENVANTER.KartSecim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_STOK_ENVANTER.ShowDialog()
+            Case Class_Raporlar.RAPOR_TURU.STOK_HAREKET_RAPORU
+                My.Forms.RAPOR_STOK_ENVANTER.HareketSecimi = RAPOR_STOK_ENVANTER.HareketSecim.Rapor
+                Dim ac As DialogResult = My.Forms.RAPOR_STOK_ENVANTER.ShowDialog()
         End Select
     End Sub
 
@@ -141,12 +141,12 @@ Public Class RAPORLAR_ANA
     ''' is shown and printing is skipped.
     ''' </summary>
     Private Sub ButtonYazdir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_YAZDIR.Click
-        Dim tur As Class_Raporlar.RAPOR_TURU = raporclas.Sayfa_Yukle(Nothing)
+        Dim tur As Class_Raporlar.RAPOR_TURU = raporclas.RAPOR_DIZAYN(Nothing)
         If tur = Class_Raporlar.RAPOR_TURU._RAPOR Then
             Uyari.RaporSecilmedi.Goster()
             Exit Sub
         End If
-        RaporYazici.Yazdir()
+        ElleFen.SelectionLoader.doq.Yazdır()
     End Sub
 
     ''' <summary>
@@ -160,77 +160,77 @@ Public Class RAPORLAR_ANA
             If VeriDurumu.CariKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Cari_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.CARI_BAKIYE_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.CariKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Cari_Hareketler_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.CARI_HAREKET_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.CariKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Cari_Kart_Raporu)
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.CARI_KARTLAR_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.KasaKayitVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Kasa_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.KASA_KARTLAR_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.KasaKayitVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Kasa_Hareketler_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.KASA_HAREKET_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.BankaKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Banka_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.BANKA_BAKIYELER_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.BankaKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Banka_Hareket_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.BANKA_HAREKETLER_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.BankaKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Banka_Kart_Raporu)
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.BANKA_BAKIYELER_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.FaturaVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Fatura_Hareketler_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.FATURA_HAREKET_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.FaturaVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Irsaliye_Hareketler_Raporu)
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.FATURA_HAREKET_STOK_BAZLI_RAPOR
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
@@ -240,16 +240,16 @@ Public Class RAPORLAR_ANA
             If VeriDurumu.CekSenetVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Cek_Senet_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.CEK_SENET_ISLEM_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.StokKartVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Stok_Kart_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.STOK_ENVANTER_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
@@ -259,29 +259,29 @@ Public Class RAPORLAR_ANA
                 ' The state is reset to Yok first, so the tree panel goes back to 250 pixels
                 ' before this report loads and is then collapsed again.
                 ModalFormOptions = DialogOptions.Yok
-                SERVER = VeriTabani.Tablo_Sec("")
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Stok_Hareketler_Raporu)
+                SERVER = ElleFen.SorguDataSet("")
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.STOK_HAREKET_RAPORU
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             ' The end-of-day report loads without any data check.
-            raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Gun_Sonu_Raporu)
+            raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.GUNSONU_RAPORU
             ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
         ElseIf TreeView1.SelectedNode.Text = "" Then
             If VeriDurumu.HizliRaporVar = False Then
                 Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation)
             Else
-                raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Hizli_Rapor)
+                raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.HIZLIRAPOR
                 ' ShowDialog on a form that is already visible throws InvalidOperationException,
                 ' so the dialog only opens when Form_HizliRapor is not already shown.
-                If Form_HizliRapor.Visible = False Then
-                    Dim ac As DialogResult = Form_HizliRapor.ShowDialog()
+                If My.Forms.FORM_REPORT.Visible = False Then
+                    Dim ac As DialogResult = My.Forms.FORM_REPORT.ShowDialog()
                 End If
                 ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
             End If
         ElseIf TreeView1.SelectedNode.Text = "" Then
             ' The profit analysis also loads without a data check.
-            raporclas.Genel_Rapor_Sayfa_Doldur(Nothing, Class_Raporlar.RAPOR_TURU.Kar_Zarar_Analizi)
+            raporclas.RAPOR_DIZAYN(Nothing) = Class_Raporlar.RAPOR_TURU.KAR_ZARAR_ANALIZI
             ModalFormOptions = DialogOptions.Firma_Rapor_Formu_Olustur
         End If
     End Sub

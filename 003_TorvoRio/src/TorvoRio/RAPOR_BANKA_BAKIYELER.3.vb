@@ -47,7 +47,7 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
     Private Sub Settings_Click(sender As Object, e As EventArgs)
         ' ConditionScope.nextVersion has to be set before the call below, which runs after it.
         ElleFen.ConditionScope.nextVersion = CType(ElleFen.IconSet.SplitMenu(155984), ElleFen.ConditionScope.DiskTable)
-        ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     Private Sub Delete_Click(sender As Object, e As EventArgs)

@@ -22,7 +22,7 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
     ''' InitializeComponent. A permission change after the form opens is not seen unless this Public
     ''' field is reassigned.
     ''' </summary>
-    Public RAPOR_BANKA_BAKIYELER_GUNCELLE_IZIN As Boolean = YTNC.SatirIcinIzinKontrolEt(GUNCELLEME_IZ_KODU)
+    Public RAPOR_BANKA_BAKIYELER_GUNCELLE_IZIN As Boolean = YetkiVarmi(GUNCELLEME_IZ_KODU)
     ''' <summary>
     ''' These condition fragments start as empty strings rather than Nothing, so each one always
     ''' holds a string even when its filter has not been set.

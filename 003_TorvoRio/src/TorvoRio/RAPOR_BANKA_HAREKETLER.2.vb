@@ -7,7 +7,7 @@ Partial Public Class RAPOR_BANKA_HAREKETLER
     ''' Stepping into this method from a caller passes over its body in the debugger.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub SplitMenu()
+    Private Sub InitializeComponent()
         ' Eight separate cell-style objects. Each one is filled in by the calls that name it and
         ' is then handed to the grid or to one column. Because no two targets share an object, a
         ' setting made for one target's style is not made on another's.

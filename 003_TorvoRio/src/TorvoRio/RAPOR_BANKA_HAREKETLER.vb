@@ -11,7 +11,7 @@ Partial Public Class RAPOR_BANKA_HAREKETLER
     ''' Read once, when the form instance is created. A later change to this setting only takes
     ''' effect on a newly opened form.
     ''' </summary>
-    Public RAPOR_BANKA_HAREKETLER_GUNCELLE_IZIN As Boolean = VERITABANI_ERISIM_AYAR_OKU(159908)     ' izin verildiyse true gelir
+    Public RAPOR_BANKA_HAREKETLER_GUNCELLE_IZIN As Boolean = YetkiVarmi(159908)     ' izin verildiyse true gelir
 
     ''' <summary>
     ''' Each of these four fields calls GET_MAX_DATE on its own when the form is created. They keep

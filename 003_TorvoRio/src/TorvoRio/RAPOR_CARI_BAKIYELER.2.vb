@@ -20,13 +20,13 @@ Partial Public Class RAPOR_CARI_BAKIYELER
     ''' </summary>
     Public Sub CARI_BAKIYELER_LISTESI_YUKLE(ByVal DS As DataSet)
         DS_RAPOR = DS
-        GRD_BASLIK.Rows.Clear()
-        LBL_SATISTOPLAM.Text = CStr(0)
-        LBL_SATISALACAK.Text = CStr(0)
-        LBL_SATISAPLANAN.Text = CStr(0)
-        LBL_CARIALACAK.Text = CStr(SINIF1.FORMATLA(CStr(0), Class1.FORMATLAMATIPI.PARABIRIMI))
-        LBL_CARIAPLANAN.Text = CStr(SINIF1.FORMATLA(CStr(0), Class1.FORMATLAMATIPI.PARABIRIMI))
-        LBL_TOPLAMALACAK.Text = CStr(SINIF1.FORMATLA(CStr(0), Class1.FORMATLAMATIPI.PARABIRIMI))
+        DGV_CARI.Rows.Clear()
+        LBL_ALACAKLICARISAYISI.Text = CStr(0)
+        LBL_BORCLUCARISAYISI.Text = CStr(0)
+        LBL_BAKIYESIZCARISAYISI.Text = CStr(0)
+        LBL_CARIBAKIYE.Text = CStr(CLS.FORMATLA(CStr(0), Class1.FORMATLAMATIPI.Para))
+        LBL_TOPLAMBORC.Text = CStr(CLS.FORMATLA(CStr(0), Class1.FORMATLAMATIPI.Para))
+        LBL_TOPLAMALACAK.Text = CStr(CLS.FORMATLA(CStr(0), Class1.FORMATLAMATIPI.Para))
         LBL_LISTELENENKAYIT.Text = CStr(0)
         PB_CariAplanan = CStr(0)
         PB_CariAlacak = CStr(0)
@@ -37,43 +37,43 @@ Partial Public Class RAPOR_CARI_BAKIYELER
         If DS_RAPOR.Tables(0).Rows.Count = 0 Then
         Else
             For I As Integer = 0 To DS_RAPOR.Tables(0).Rows.Count - 1
-                Dim GRID As DataGridView = GRD_BASLIK
+                Dim GRID As DataGridView = DGV_CARI
                 Dim SATIR As Integer = GRID.Rows.Add()
-                For J As Integer = 0 To GRD_BASLIK.Columns.Count - 1
+                For J As Integer = 0 To DGV_CARI.Columns.Count - 1
                     Dim VERI1 As String = ""
                     ' DBNull.ToString gives an empty string, which VB's string = treats as equal
                     ' to Nothing. This branch keeps null cells blank, where CStr on DBNull would
                     ' throw.
-                    If DS_RAPOR.Tables(0).Rows(I).Item(GRD_BASLIK.Columns(J).Name).ToString = Nothing Then
+                    If DS_RAPOR.Tables(0).Rows(I).Item(DGV_CARI.Columns(J).Name).ToString = Nothing Then
                         VERI1 = ""
                     Else
-                        VERI1 = CStr(DS_RAPOR.Tables(0).Rows(I).Item(GRD_BASLIK.Columns(J).Name))
+                        VERI1 = CStr(DS_RAPOR.Tables(0).Rows(I).Item(DGV_CARI.Columns(J).Name))
                     End If
                     GRID.Rows(SATIR).Cells(J).Value = VERI1
-                    If GRD_BASLIK.Columns(J).Name = "" Then
-                        GRID.Rows(SATIR).Cells(J).Value = SINIF1.FORMATLA(VERI1, Class1.FORMATLAMATIPI.PARABIRIMI)
+                    If DGV_CARI.Columns(J).Name = "" Then
+                        GRID.Rows(SATIR).Cells(J).Value = CLS.FORMATLA(VERI1, Class1.FORMATLAMATIPI.Para)
                         GRID.Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
-                    If GRD_BASLIK.Columns(J).Name = "" Then
-                        GRID.Rows(SATIR).Cells(J).Value = SINIF1.FORMATLA(VERI1, Class1.FORMATLAMATIPI.PARABIRIMI)
+                    If DGV_CARI.Columns(J).Name = "" Then
+                        GRID.Rows(SATIR).Cells(J).Value = CLS.FORMATLA(VERI1, Class1.FORMATLAMATIPI.Para)
                         GRID.Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
-                    If GRD_BASLIK.Columns(J).Name = "" Then
-                        GRID.Rows(SATIR).Cells(J).Value = SINIF1.FORMATLA(VERI1, Class1.FORMATLAMATIPI.PARABIRIMI)
+                    If DGV_CARI.Columns(J).Name = "" Then
+                        GRID.Rows(SATIR).Cells(J).Value = CLS.FORMATLA(VERI1, Class1.FORMATLAMATIPI.Para)
                         GRID.Columns(J).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
-                    If GRD_BASLIK.Columns(J).Name = "" Then
+                    If DGV_CARI.Columns(J).Name = "" Then
                         If Val(Trim(VERI1)) = 1 Then GRID.Rows(SATIR).Cells(J).Value = ""
                         If Val(Trim(VERI1)) = 2 Then GRID.Rows(SATIR).Cells(J).Value = ""
                     End If
                     ' Rows(I) is the row just added only because the grid was cleared at the
                     ' start, so grid row indexes match table row indexes.
-                    If Val(DS_RAPOR.Tables(0).Rows(I).Item("").ToString) = 1 Then GRD_BASLIK.Rows(I).DefaultCellStyle.BackColor = Color.MistyRose
+                    If Val(DS_RAPOR.Tables(0).Rows(I).Item("").ToString) = 1 Then DGV_CARI.Rows(I).DefaultCellStyle.BackColor = Color.MistyRose
                 Next
                 GRID = Nothing
             Next
             If DS_RAPOR.Tables(0).Rows.Count <> 0 Then
-                LBL_LISTELENENKAYIT.Text = CStr(GRD_BASLIK.Rows.Count)
+                LBL_LISTELENENKAYIT.Text = CStr(DGV_CARI.Rows.Count)
                 PB_SatisAlacak = KOLON_TOPLAMI(DS_RAPOR, "", "")
                 PB_SatisToplam = KOLON_TOPLAMI(DS_RAPOR, "", "")
                 PB_CariAplanan = KOLON_TOPLAMI(DS_RAPOR, "", "")
@@ -91,14 +91,14 @@ Partial Public Class RAPOR_CARI_BAKIYELER
                 Catch ex As Exception
                 End Try
             End If
-            LBL_SATISTOPLAM.Text = PB_SatisToplam
-            LBL_SATISALACAK.Text = PB_SatisAlacak
-            LBL_SATISAPLANAN.Text = PB_SatisAplanan
-            LBL_CARIALACAK.Text = CStr(SINIF1.FORMATLA(PB_CariAlacak, Class1.FORMATLAMATIPI.PARABIRIMI))
-            LBL_CARIAPLANAN.Text = CStr(SINIF1.FORMATLA(PB_CariAplanan, Class1.FORMATLAMATIPI.PARABIRIMI))
-            LBL_TOPLAMALACAK.Text = CStr(SINIF1.FORMATLA(PB_ToplamAlacak, Class1.FORMATLAMATIPI.PARABIRIMI))
+            LBL_ALACAKLICARISAYISI.Text = PB_SatisToplam
+            LBL_BORCLUCARISAYISI.Text = PB_SatisAlacak
+            LBL_BAKIYESIZCARISAYISI.Text = PB_SatisAplanan
+            LBL_CARIBAKIYE.Text = CStr(CLS.FORMATLA(PB_CariAlacak, Class1.FORMATLAMATIPI.Para))
+            LBL_TOPLAMBORC.Text = CStr(CLS.FORMATLA(PB_CariAplanan, Class1.FORMATLAMATIPI.Para))
+            LBL_TOPLAMALACAK.Text = CStr(CLS.FORMATLA(PB_ToplamAlacak, Class1.FORMATLAMATIPI.Para))
             ' With no cell preselected, a double-click exits until the user picks a row.
-            GRD_BASLIK.ClearSelection()
+            DGV_CARI.ClearSelection()
         End If
     End Sub
 
@@ -107,98 +107,98 @@ Partial Public Class RAPOR_CARI_BAKIYELER
     ''' next open.
     ''' </summary>
     Private Sub RAPOR_CARI_BAKIYELER_FormClosing(sender As Object, e As FormClosingEventArgs)
-        FORM_AYAR.FORM_KAPANIRKEN(Me, GRD_BASLIK)
-        FORM_AYAR.FORM_KAPANIRKEN_AYARLAR(Me)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, DGV_CARI)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
     End Sub
 
     Private Sub RAPOR_CARI_BAKIYELER_Load(sender As Object, e As EventArgs)
-        FORM_YUKLENIRKEN(Me, True)
-        FORM_AYAR.FORM_ACILIRKEN(Me, GRD_BASLIK)
-        FORM_AYAR.FORM_ACILIRKEN_AYARLAR(Me)
-        FORM_AYAR.GRID_AYARLA(GRD_BASLIK)
+        ElleFen.SelectionLoader.FormEfekt(Me, True)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN(Me, DGV_CARI)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
+        ElleFen.SelectionLoader.dor.GRID_AYARLA(DGV_CARI)
         ' One-shot flag: it is reset after use, so the DataSource is cleared only on the first
         ' load after it is set.
         If RAPOR_CARI_BAKIYELER_GUNCELLE_IZIN = True Then
-            GRD_BASLIK.DataSource = Nothing
+            DGV_CARI.DataSource = Nothing
             RAPOR_CARI_BAKIYELER_GUNCELLE_IZIN = False
         End If
         Dim DS_FILTRE As DataSet = New DataSet
-        DS_FILTRE = VERI_OKU("")
-        CBO_CARIGRUBU_FILTRESI.Items.Clear()
+        DS_FILTRE = ElleFen.SorguDataSet("")
+        Combo_Grup.Items.Clear()
         ' The placeholder at index 0 makes SelectedIndex = 0 valid even when the filter query
         ' returns no rows.
-        CBO_CARIGRUBU_FILTRESI.Items.Add("")
+        Combo_Grup.Items.Add("")
         If DS_FILTRE.Tables(0).Rows.Count <> 0 Then
-            SINIF1.COMBO_DOLDUR(CBO_CARIGRUBU_FILTRESI, DS_FILTRE, "", True, False)
+            CLS.COMBO_DOLDUR(Combo_Grup, DS_FILTRE, "", True, False)
         End If
-        CBO_CARIGRUBU_FILTRESI.SelectedIndex = 0
-        CBO_BAKIYEDURUMU_FILTRESI.Items.Clear()
-        CBO_BAKIYEDURUMU_FILTRESI.Items.Add("")
+        Combo_Grup.SelectedIndex = 0
+        Combo_Durum.Items.Clear()
+        Combo_Durum.Items.Add("")
         If DS_FILTRE.Tables(0).Rows.Count <> 0 Then
-            SINIF1.COMBO_DOLDUR(CBO_BAKIYEDURUMU_FILTRESI, DS_FILTRE, "", True, False)
+            CLS.COMBO_DOLDUR(Combo_Durum, DS_FILTRE, "", True, False)
         End If
-        CBO_BAKIYEDURUMU_FILTRESI.SelectedIndex = 0
-        CBO_SIRALAMA.SelectedIndex = 0
+        Combo_Durum.SelectedIndex = 0
+        Combo_Filtre.SelectedIndex = 0
     End Sub
 
     Private Sub BTN_LISTELE_Click(sender As Object, e As EventArgs)
         Dim DS As DataSet = New DataSet
         Dim BAKIYE_SARTI As String = ""
         ' Any other balance-state text leaves the condition at its initial value.
-        If CBO_BAKIYEDURUMU_FILTRESI.Text = "" Then BAKIYE_SARTI = ""
-        If CBO_BAKIYEDURUMU_FILTRESI.Text = "" Then BAKIYE_SARTI = ""
+        If Combo_Durum.Text = "" Then BAKIYE_SARTI = ""
+        If Combo_Durum.Text = "" Then BAKIYE_SARTI = ""
         Dim SIRALAMA As String = ""
         ' A typed sort text (SelectedIndex -1) keeps the initial sort value.
-        If CBO_SIRALAMA.SelectedIndex = 0 Then
+        If Combo_Filtre.SelectedIndex = 0 Then
             SIRALAMA = ""
-        ElseIf CBO_SIRALAMA.SelectedIndex = 1 Then
+        ElseIf Combo_Filtre.SelectedIndex = 1 Then
             SIRALAMA = ""
-        ElseIf CBO_SIRALAMA.SelectedIndex = 2 Then
+        ElseIf Combo_Filtre.SelectedIndex = 2 Then
             SIRALAMA = ""
         End If
-        BEKLEME_MODU(Me, True)
-        DS = CARI_RAPOR.CARI_BAKIYELERI_GETIR(TXT_CARIKODU_FILTRESI.Text, TXT_CARIUNVANI_FILTRESI.Text, TXT_YETKILI_FILTRESI.Text, TXT_TELEFON_FILTRESI.Text, TXT_ADRES_FILTRESI.Text, CBO_CARIGRUBU_FILTRESI.Text, BAKIYE_SARTI, SIRALAMA)
+        ElleFen.SelectionLoader.FormKilitle(Me, True)
+        DS = ElleFen.SelectionLoader.dpb.RAPOR___CARI_BAKIYELER_LISTESI_QUERY(CARI_KODU:=Text_Kodu.Text, CARI_UNVANI:=Text_Unvani.Text, CARI_YETKILI:=Text_Yetkili.Text, CARI_IL:=Text_Il.Text, CARI_ILCE:=Text_Ilce.Text, CARI_GRUP:=Combo_Grup.Text, CARI_DURUMU:=BAKIYE_SARTI, FILTRE:=SIRALAMA)
         CARI_BAKIYELER_LISTESI_YUKLE(DS)
-        BEKLEME_MODU(Me, False)
+        ElleFen.SelectionLoader.FormKilitle(Me, False)
     End Sub
 
     Private Sub GRD_BASLIK_DoubleClick(sender As Object, e As EventArgs)
-        If GRD_BASLIK.Rows.Count = 0 Then
+        If DGV_CARI.Rows.Count = 0 Then
         Else
-            If GRD_BASLIK.SelectedCells.Count = 0 Then Exit Sub
+            If DGV_CARI.SelectedCells.Count = 0 Then Exit Sub
             ' VB treats a blank string as equal to Nothing here, so an empty cell exits too.
-            If GRD_BASLIK.SelectedCells(0).Value = Nothing Then Exit Sub
+            If DGV_CARI.SelectedCells(0).Value = Nothing Then Exit Sub
             ' Permission is checked before any lookup, so unauthorised users never query the
             ' account.
-            If AKTIF_KULLANICI.CARI_KART_YETKISI = False Then
+            If ElleFen.SelectionLoader.dof.CARI_GORME = False Then
                 MsgBox("", MsgBoxStyle.Exclamation)
             Else
                 Dim DS_CARI As DataSet = New DataSet
                 ' Single quotes are doubled because the cell text is embedded in the query string.
-                DS_CARI = VERI_OKU("" & GRD_BASLIK.SelectedCells(0).Value.ToString.Replace("'", "''") & "")
+                DS_CARI = ElleFen.SorguDataSet("" & DGV_CARI.SelectedCells(0).Value.ToString.Replace("'", "''") & "")
                 If DS_CARI.Tables(0).Rows.Count = 0 Then
                     MsgBox("", MsgBoxStyle.Information)
                 Else
                     ' CInt requires the first selected cell to hold whole-number text. Anything
                     ' else throws.
-                    _Cls_Cari.CARI_KART_AC(CInt(GRD_BASLIK.SelectedCells(0).Value), True, False)
+                    CLS_CARI.CARI_KART_BILGILERI_GOSTER(CInt(DGV_CARI.SelectedCells(0).Value), True, False)
                 End If
             End If
         End If
     End Sub
 
     Private Sub BTN_TEMIZLE_Click(sender As Object, e As EventArgs)
-        TXT_CARIKODU_FILTRESI.Text = ""
-        CBO_CARIGRUBU_FILTRESI.SelectedIndex = 0
-        CBO_CARIGRUBU_FILTRESI.Text = ""
-        CBO_SIRALAMA.SelectedIndex = 0
-        CBO_SIRALAMA.Text = ""
-        TXT_YETKILI_FILTRESI.Text = ""
-        TXT_TELEFON_FILTRESI.Text = ""
-        TXT_ADRES_FILTRESI.Text = ""
-        CBO_BAKIYEDURUMU_FILTRESI.SelectedIndex = 0
-        CBO_BAKIYEDURUMU_FILTRESI.Text = ""
-        TXT_CARIUNVANI_FILTRESI.Text = ""
+        Text_Kodu.Text = ""
+        Combo_Grup.SelectedIndex = 0
+        Combo_Grup.Text = ""
+        Combo_Filtre.SelectedIndex = 0
+        Combo_Filtre.Text = ""
+        Text_Yetkili.Text = ""
+        Text_Il.Text = ""
+        Text_Ilce.Text = ""
+        Combo_Durum.SelectedIndex = 0
+        Combo_Durum.Text = ""
+        Text_Unvani.Text = ""
     End Sub
 End Class
 End Namespace

@@ -7,27 +7,27 @@ Partial Public Class RAPOR_CARI_BAKIYELER
     Dim afm As Class1
 
     Private Sub PrintReport(e As Object, m As EventArgs)
-        ' Printing stops before building any parameters when afl is the same object as this shared
+        ' Printing stops before building any parameters when DS_RAPOR is the same object as this shared
         ' value.
-        If afl Is ElleFen.LineAttributePartitionSettings.nextVersion Then Exit Sub
-        If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(afl), ElleFen.IconSet.SplitMenu(163260)))) = ElleFen.IconSet.SplitMenu(163264) Then Exit Sub
+        If DS_RAPOR Is ElleFen.LineAttributePartitionSettings.nextVersion Then Exit Sub
+        If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(DS_RAPOR), ElleFen.IconSet.SplitMenu(163260)))) = ElleFen.IconSet.SplitMenu(163264) Then Exit Sub
         ' The order of the calls below fixes the order of the entries in O that the report
         ' receives. Reordering them changes which value lands in which report slot.
         Dim O As List(Of String) = ElleFen.LineResolver.SplitMenu()
         ElleFen.StreamDictionary.SplitMenu(O, ElleFen.FunctionInvoker.SplitMenu(ElleFen.ImageSettings.SplitMenu(ElleFen.DockingPaneInvoker.SplitMenu(ElleFen.StubDictionaryConditionTable.SplitMenu(Me)))))
         ElleFen.StreamDictionary.SplitMenu(O, ElleFen.OptionsTable.SplitMenu(ElleFen.BuilderCollectionConditionTable.SplitMenu(Me)))
         ElleFen.StreamDictionary.SplitMenu(O, ElleFen.OptionsTable.SplitMenu(ElleFen.ViewFactoryConditionTable.SplitMenu(Me)))
-        ' This entry and two others pass through DirectoryStack with afm and a
+        ' This entry and two others pass through DirectoryStack with CLS and a
         ' Class1.FORMATLAMATIPI value. The rest are added as read.
-        ElleFen.StreamDictionary.SplitMenu(O, ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(afm, ElleFen.OptionsTable.SplitMenu(ElleFen.AssistantTokenConditionTable.SplitMenu(Me)), CType(ElleFen.IconSet.SplitMenu(163268), Class1.FORMATLAMATIPI))))
-        ElleFen.StreamDictionary.SplitMenu(O, ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(afm, ElleFen.OptionsTable.SplitMenu(ElleFen.AssemblyDesignerConditionTable.SplitMenu(Me)), CType(ElleFen.IconSet.SplitMenu(163272), Class1.FORMATLAMATIPI))))
+        ElleFen.StreamDictionary.SplitMenu(O, ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(CLS, ElleFen.OptionsTable.SplitMenu(ElleFen.AssistantTokenConditionTable.SplitMenu(Me)), CType(ElleFen.IconSet.SplitMenu(163268), Class1.FORMATLAMATIPI))))
+        ElleFen.StreamDictionary.SplitMenu(O, ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(CLS, ElleFen.OptionsTable.SplitMenu(ElleFen.AssemblyDesignerConditionTable.SplitMenu(Me)), CType(ElleFen.IconSet.SplitMenu(163272), Class1.FORMATLAMATIPI))))
         ElleFen.StreamDictionary.SplitMenu(O, ElleFen.OptionsTable.SplitMenu(ElleFen.ReferenceTokenConditionTable.SplitMenu(Me)))
-        ElleFen.StreamDictionary.SplitMenu(O, ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(afm, ElleFen.OptionsTable.SplitMenu(ElleFen.LineStackConditionTable.SplitMenu(Me)), CType(ElleFen.IconSet.SplitMenu(163276), Class1.FORMATLAMATIPI))))
+        ElleFen.StreamDictionary.SplitMenu(O, ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(CLS, ElleFen.OptionsTable.SplitMenu(ElleFen.LineStackConditionTable.SplitMenu(Me)), CType(ElleFen.IconSet.SplitMenu(163276), Class1.FORMATLAMATIPI))))
 
         ' The printer, copy count and print preference all come from SelectionLoader.dog, not from
         ' this form. CInt rounds a fractional copy count half to even, and throws
         ' OverflowException outside the Integer range.
-        ElleFen.SelectionLoader.doq.SplitMenu(afl, ElleFen.NodeService.SplitMenu(148705), ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(366114)), O, ElleFen.NodeService.SplitMenu(366183), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, CInt(ElleFen.SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, ElleFen.SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, Nothing, ElleFen.WindowSetPartitionSettings.nextVersion)
+        ElleFen.SelectionLoader.doq.SplitMenu(DS_RAPOR, ElleFen.NodeService.SplitMenu(148705), ElleFen.PageInvoker.SplitMenu(ElleFen.QueueContext.SplitMenu(), ElleFen.NodeService.SplitMenu(366114)), O, ElleFen.NodeService.SplitMenu(366183), ElleFen.SelectionLoader.dog.ISLEMLER_YAZICI, CInt(ElleFen.SelectionLoader.dog.ISLEMLER_KOPYASAYISI), Nothing, Nothing, Nothing, ElleFen.SelectionLoader.dog.ISLEMLER_YAZDIRMA_TERCIH, Nothing, ElleFen.WindowSetPartitionSettings.nextVersion)
     End Sub
 
     ''' <summary>
@@ -68,7 +68,7 @@ Partial Public Class RAPOR_CARI_BAKIYELER
     Private Sub OpenDialog(e As Object, m As EventArgs)
         ' This shared value is assigned before the dialog is opened.
         ElleFen.ConditionScope.nextVersion = CType(ElleFen.IconSet.SplitMenu(163328), ElleFen.ConditionScope.DiskTable)
-        Dim o As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim o As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     Private Sub UpdateBalances(e As Object, m As EventArgs)

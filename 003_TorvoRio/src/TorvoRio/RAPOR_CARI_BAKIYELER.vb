@@ -26,15 +26,15 @@ Partial Public Class RAPOR_CARI_BAKIYELER
     Public RAPOR_CARI_BAKIYELER_GUNCELLE_IZIN As Boolean = YetkiVarmi(163432)
 
     ''' <summary>
-    ''' All six fields take the value of BaslangicYili when the form is created. Later changes to
-    ''' BaslangicYili do not reach an open form.
+    ''' All six fields take the value of CALISMA_YILI (the working year) when the form is created. Later changes to
+    ''' CALISMA_YILI do not reach an open form.
     ''' </summary>
-    Dim FISNO As String = BaslangicYili
-    Dim _BasYili As String = BaslangicYili
-    Dim _UruncekiYil As String = BaslangicYili
-    Dim _GuncelYil As String = BaslangicYili
-    Dim _YeniYi As String = BaslangicYili
-    Dim _BasTarihi As String = BaslangicYili
+    Dim FISNO As String = CALISMA_YILI
+    Dim _BasYili As String = CALISMA_YILI
+    Dim _UruncekiYil As String = CALISMA_YILI
+    Dim _GuncelYil As String = CALISMA_YILI
+    Dim _YeniYi As String = CALISMA_YILI
+    Dim _BasTarihi As String = CALISMA_YILI
 
     ''' <summary>
     ''' Field initializers have already run when this executes, so none of them can use controls.

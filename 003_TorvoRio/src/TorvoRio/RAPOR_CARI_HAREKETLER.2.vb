@@ -8,7 +8,7 @@ Namespace TorvoRio
         ''' debugger step over this method; a breakpoint set inside it still stops.
         ''' </summary>
         <System.Diagnostics.DebuggerStepThrough()>
-        Private Sub SplitMenu()
+        Private Sub InitializeComponent()
             ' All ten cell styles are fetched here, before any member is touched. Each is filled
             ' in by later calls and then passed on once. The first five go with
             ' WindowLoaderConditionTable's member, and the last five go one each to a column.

@@ -8,10 +8,8 @@ Partial Class RAPOR_CARI_HAREKETLER
     ''' have already been saved.
     ''' </summary>
     Private Sub RAPOR_CARI_HAREKETLER_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
-        Ayarlar.GridAyarlariniKaydet(Me)
-        ' Me.Name is the form's Name property, so renaming the form in the designer changes the
-        ' value passed here.
-        Ayarlar.FormAyarlariniKaydet(Me, Me.Name)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, DGV_CARI)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
     End Sub
 End Class
 End Namespace

@@ -119,17 +119,17 @@ Partial Public Class RAPOR_CARI_HAREKETLER
     ''' </summary>
     Private Sub ClearContext(ByVal e As Object, ByVal m As System.EventArgs)
         ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(166976)
-        Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 
     Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs)
         ElleFen.ConfigOptions.byk = ElleFen.IconSet.SplitMenu(166980)
-        Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
     End Sub
 
     Private Sub DisableSolution(ByVal e As Object, ByVal m As System.EventArgs)
         ElleFen.ToolboxProvider.cav = ElleFen.IconSet.SplitMenu(166984)
-        Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.KASAKARTI_SEC)
     End Sub
 
     ''' <summary>

@@ -150,7 +150,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
         ' call runs.
         ElleFen.ConditionScope.nextVersion = CType(ElleFen.IconSet.SplitMenu(167396), ElleFen.ConditionScope.DiskTable)
         Dim iMsg As DialogResult
-        iMsg = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        iMsg = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     Private Sub SecilenKaydiIsle(ByVal e As Object, ByVal m As System.EventArgs)

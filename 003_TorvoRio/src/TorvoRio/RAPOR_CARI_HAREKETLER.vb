@@ -87,7 +87,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
     ''' Permission values are therefore read once per form and are not refreshed while the form
     ''' stays open.
     ''' </summary>
-    Public RAPOR_CARI_HAREKETLER_GUNCELLE_IZIN As Boolean = MyConnect.Okunan_Yetki_Bilgileri(167508)
+    Public RAPOR_CARI_HAREKETLER_GUNCELLE_IZIN As Boolean = YetkiVarmi(167508)
     ''' <summary>
     ''' Starts at 0 until code assigns it.
     ''' </summary>
@@ -96,17 +96,17 @@ Partial Public Class RAPOR_CARI_HAREKETLER
     ''' This and the other String settings below are passed through ConvertLetter before they are
     ''' stored. The numeric settings are stored as read.
     ''' </summary>
-    Dim RAPOR_CARI_HAREKETLER_VARSAYILAN As String = MyNewFunctions.ConvertLetter(MyConnect.Okunan_Yetki_Bilgileri(167512))
-    Dim RAPOR_CARI_HAREKETLER_FILTRE_KULLANICI_ADI As Integer = MyConnect.Okunan_Yetki_Bilgileri(167516)
-    Dim RAPOR_CARI_HAREKETLER_GUNLUK_AC As Integer = MyConnect.Okunan_Yetki_Bilgileri(167520)
-    Dim RAPOR_CARI_HAREKETLER_ISLEM_TURLERI As String = MyNewFunctions.ConvertLetter(MyConnect.Okunan_Yetki_Bilgileri(167524))
-    Dim RAPOR_CARI_HAREKETLER_TARIHLER As String = MyNewFunctions.ConvertLetter(MyConnect.Okunan_Yetki_Bilgileri(167528))
+    Dim RAPOR_CARI_HAREKETLER_VARSAYILAN As String = MyNewFunctions.ConvertLetter(YetkiVarmi(167512))
+    Dim RAPOR_CARI_HAREKETLER_FILTRE_KULLANICI_ADI As Integer = YetkiVarmi(167516)
+    Dim RAPOR_CARI_HAREKETLER_GUNLUK_AC As Integer = YetkiVarmi(167520)
+    Dim RAPOR_CARI_HAREKETLER_ISLEM_TURLERI As String = MyNewFunctions.ConvertLetter(YetkiVarmi(167524))
+    Dim RAPOR_CARI_HAREKETLER_TARIHLER As String = MyNewFunctions.ConvertLetter(YetkiVarmi(167528))
     ''' <summary>
     ''' Stored as Long, so the value read here is widened or converted to Long when the form is
     ''' constructed.
     ''' </summary>
-    Dim RAPOR_CARI_HAREKETLER_LISTELENECEK_MAXLIMIT As Long = MyConnect.Okunan_Yetki_Bilgileri(167532)
-    Dim RAPOR_CARI_HAREKETLER_DILIMLER_HALINDE_GETIR As Boolean = MyConnect.Okunan_Yetki_Bilgileri(167536)
+    Dim RAPOR_CARI_HAREKETLER_LISTELENECEK_MAXLIMIT As Long = YetkiVarmi(167532)
+    Dim RAPOR_CARI_HAREKETLER_DILIMLER_HALINDE_GETIR As Boolean = YetkiVarmi(167536)
 
     ''' <summary>
     ''' If any permission read above throws, construction fails before InitializeComponent runs and
@@ -118,6 +118,19 @@ Partial Public Class RAPOR_CARI_HAREKETLER
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        AddHandler Me.Load, AddressOf SplitMenu
+        AddHandler Me.FormClosing, AddressOf RAPOR_CARI_HAREKETLER_FormClosing
+        AddHandler Button_CariSec.Click, AddressOf ClearContext
+        AddHandler Button_BankaSec.Click, AddressOf BuildActivator
+        AddHandler Button_KasaSec.Click, AddressOf DisableSolution
+        AddHandler Button_Ara.Click, AddressOf AddPage
+        AddHandler Button_KaydiAc.Click, AddressOf SecilenKaydiGoster
+        AddHandler Button_Temizle.Click, AddressOf Temizle
+        AddHandler Button_Yazdir.Click, AddressOf Yazdir
+        AddHandler Btn_Dizayn.Click, AddressOf YeniKayit
+        AddHandler BTN_SIL.Click, AddressOf SecilenKaydiIsle
+        AddHandler DGV_CARI.ColumnWidthChanged, AddressOf Grid_SutunOlayi
+        AddHandler DGV_CARI.MouseClick, AddressOf Grid_MouseClick
     End Sub
 
 End Class

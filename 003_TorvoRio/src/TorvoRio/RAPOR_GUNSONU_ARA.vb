@@ -16,7 +16,7 @@ Public Class RAPOR_GUNSONU_ARA
     ''' The query runs before Dispose, so this form and its controls still exist while it runs.
     ''' </summary>
     Private Sub Button_Ara_Click(sender As Object, e As EventArgs) Handles Button_Ara.Click
-        RAPOR_GUNSONLARI_DETAYLI.RAPOR_SORGULA()
+        ElleFen.clsRprGunSonu.SplitMenu()
         Me.Dispose(True)
     End Sub
 

@@ -163,7 +163,7 @@ Partial Public Class RAPOR_KASA_HAREKETLER
         ' The shared value is set before the dialog opens, so it is already in place when the
         ' dialog starts.
         ElleFen.ConditionScope.nextVersion = CType(ElleFen.IconSet.SplitMenu(207696), ElleFen.ConditionScope.DiskTable)
-        Dim dr5x As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dr5x As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
     ''' <summary>

@@ -23,7 +23,7 @@ Partial Public Class RAPOR_KASA_HAREKETLER
     ''' per form instance, before any controls exist. A permission changed while the form is open is
     ''' not picked up until a new instance is created.
     ''' </summary>
-    Public RAPOR_KASA_HAREKETLER_GUNCELLE_IZIN As Boolean = YETKI_VAR_MI(207900)
+    Public RAPOR_KASA_HAREKETLER_GUNCELLE_IZIN As Boolean = YetkiVarmi(207900)
 
     ''' <summary>
     ''' InitializeComponent must run before any control is touched, because every WithEvents control

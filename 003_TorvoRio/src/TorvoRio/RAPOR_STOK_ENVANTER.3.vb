@@ -314,7 +314,7 @@ Partial Public Class RAPOR_STOK_ENVANTER
     Private Sub Ayarlar_Click(e As Object, m As EventArgs)
         ' This shared value is assigned before the call on the next line. Keep that order.
         ElleFen.ConditionScope.nextVersion = CType(ElleFen.IconSet.SplitMenu(228492), ElleFen.ConditionScope.DiskTable)
-        ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.ActivityTable.SplitMenu(My.Forms.FORM_GRID_DIZAYN)
     End Sub
 
 End Class

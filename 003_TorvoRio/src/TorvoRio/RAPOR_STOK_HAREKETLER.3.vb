@@ -138,22 +138,22 @@ Partial Public Class RAPOR_STOK_HAREKETLER
         ' control, so swapping two of them still compiles but sends a filter to the wrong
         ' parameter.
         v17 = NetworkListProjectScope.SplitMenu(SelectionLoader.dpb, v12, v13, v14, AssemblyInfo.SplitMenu(BitmapContextProjectScope.SplitMenu(Me)), ClientLayout.SplitMenu(ProcessEventArgsProjectScope.SplitMenu(Me)), ClientLayout.SplitMenu(DatabaseAttributeProjectScope.SplitMenu(Me)), ClientLayout.SplitMenu(DeviceTreeProjectScope.SplitMenu(Me)), v15, ClientLayout.SplitMenu(FunctionStackProjectScope.SplitMenu(Me)), v16, AssemblyInfo.SplitMenu(ClientServiceProjectScope.SplitMenu(Me)), AssemblyInfo.SplitMenu(NodeListProjectScope.SplitMenu(Me)))
-        ' The query result goes to the SplitMenu overload that takes a DataSet, not back into this
+        ' The query result goes to Listele, which takes the DataSet, not back into this
         ' handler.
-        SplitMenu(v17)
+        Listele(v17)
         SelectionLoader.FormKilitle(Me, IconSet.SplitMenu(233200) <> 0)
     End Sub
     Private Sub BuildActivator(e As Object, m As EventArgs)
         ' The shared field is set before the dialog call so that it is already in place when the
         ' dialog runs.
         StubFactory.cbc = CType(IconSet.SplitMenu(233204), StubFactory.OptionsEditor)
-        Dim set0 As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim set0 As DialogResult = ActivityTable.SplitMenu(My.Forms.STOK_SEC)
     End Sub
     Private Sub DisableSolution(e As Object, m As EventArgs)
         ' As in BuildActivator, the shared field is assigned first and the dialog is shown after
         ' it.
         StoreFactory.byt = CType(IconSet.SplitMenu(233208), StoreFactory.DockingPaneSettings)
-        Dim set0 As DialogResult = ActivityTable.SplitMenu(ComponentDictionary.SplitMenu.SplitMenu)
+        Dim set0 As DialogResult = ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 #End Region
 

@@ -3,28 +3,28 @@ Namespace TorvoRio
         Inherits System.Windows.Forms.Form
 
         Private Sub RAPOR_STOK_HAREKETLER_Load(sender As Object, e As EventArgs)
-            BASLANGIC_TARIHI.Value = Now.Date
-            BITIS_TARIHI.Value = Now.Date
+            DT_TARIH1.Value = Now.Date
+            DT_TARIH2.Value = Now.Date
             STOK_KODU.Checked = True
-            STOK_ADI.Text = String.Empty
-            GRUBU.SelectedIndex = -1
+            Combo_StokAdi.Text = String.Empty
+            Combo_Grup.SelectedIndex = -1
             ' The text is cleared too, so a typed value does not remain once the selection is
             ' removed.
-            GRUBU.Text = String.Empty
-            EVRAK_NO.Text = String.Empty
-            ANA_GRUBU.SelectedIndex = -1
-            ANA_GRUBU.Text = String.Empty
-            ALT_GRUBU.SelectedIndex = -1
-            ALT_GRUBU.Text = String.Empty
+            Combo_Grup.Text = String.Empty
+            Text_IslemNo.Text = String.Empty
+            Combo_AraGrup.SelectedIndex = -1
+            Combo_AraGrup.Text = String.Empty
+            Combo_AltGrup.SelectedIndex = -1
+            Combo_AltGrup.Text = String.Empty
             DEPO.SelectedIndex = -1
             DEPO.Text = String.Empty
-            HAREKET_TURU.SelectedIndex = -1
-            HAREKET_TURU.Text = String.Empty
+            Combo_IslemTuru.SelectedIndex = -1
+            Combo_IslemTuru.Text = String.Empty
             BIRIM.SelectedIndex = -1
             BIRIM.Text = String.Empty
             MARKA.SelectedIndex = -1
             MARKA.Text = String.Empty
-            ACIKLAMA.Text = String.Empty
+            Text_Aciklama.Text = String.Empty
         End Sub
 
         Private Sub RAPOR_STOK_HAREKETLER_Paint(sender As Object, e As PaintEventArgs)
@@ -32,8 +32,8 @@ Namespace TorvoRio
         End Sub
 
         Private Sub RAPOR_STOK_HAREKETLER_FormClosing(sender As Object, e As FormClosingEventArgs)
-            GRID_AYARLARI_KAYDET(SabitIsimler.DB, Me, DataGridView1)
-            FORM_AYARLARI_KAYDET(SabitIsimler.DB, Me)
+            ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, DGV_STOK)
+            ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
         End Sub
 
         Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
@@ -48,7 +48,7 @@ Namespace TorvoRio
                     DURUM_GOSTER("")
             End Select
             ' Column 0 is hidden again on every mouse press in the grid.
-            DataGridView1.Columns(0).Visible = False
+            DGV_STOK.Columns(0).Visible = False
         End Sub
 
         Private Sub DataGridView1_DataSourceChanged(sender As Object, e As EventArgs)
@@ -60,55 +60,55 @@ Namespace TorvoRio
         Private Sub DataGridView1_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
             ' Widths are saved only while RAPOR_STOK_HAREKETLER_GUNCELLE_IZIN is True; a Boolean
             ' field starts False, so nothing is saved until it is set.
-            If RAPOR_STOK_HAREKETLER_GUNCELLE_IZIN Then KOLON_AYARLARI_KAYDET(SabitIsimler.KOLONLAR, DataGridView1)
+            If RAPOR_STOK_HAREKETLER_GUNCELLE_IZIN Then ElleFen.SelectionLoader.doz.RAPOR_STOK_HAREKETLER_LISTESI_DIZAYN_GUNCELLE(DGV_STOK)
         End Sub
 
         Private Sub YENI_Click(sender As Object, e As EventArgs)
             ' The mode is set before ShowDialog so the entry form opens as a new movement.
-            STOK_HAREKET_FISI.ISLEM = STOK_HAREKET_FISI.ISLEM_TURU.YENI
-            Dim sonuc As DialogResult = STOK_HAREKET_FISI.ShowDialog()
+            STOK_ISLEMYAP.ISLEM_MODU = 1
+            Dim sonuc As DialogResult = STOK_ISLEMYAP.ShowDialog()
         End Sub
 
         Private Sub DUZELT_Click(sender As Object, e As EventArgs)
-            If DataGridView1.Rows.Count = 0 Then
+            If DGV_STOK.Rows.Count = 0 Then
             Else
-                If DataGridView1.SelectedRows.Count = 0 Then Exit Sub
+                If DGV_STOK.SelectedRows.Count = 0 Then Exit Sub
                 ' Rows without a key in column 0 cannot be opened.
-                If DataGridView1.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
+                If DGV_STOK.CurrentRow.Cells(0).Value = Nothing Then Exit Sub
                 ' Permission is checked before any database lookup.
-                If KULLANICI_YETKISI(SabitIsimler.STOK_HAREKETLERI) = False Then
-                    Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, PROGRAM_BASLIGI)
+                If ElleFen.SelectionLoader.dof.RAPOR_KAYIT_ACMA = False Then
+                    Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
                 Else
                     Dim ds As New DataSet
                     ' An exception here ends the edit silently, with no list refresh.
                     Try
                         ' Both branches reload the movement and stop with a message when the query
                         ' returns no rows.
-                        If SabitIsimler.KAYIT_VARMI("", DataGridView1.CurrentRow.Cells(0).Value, "") Then
-                            ds = DATASET_GETIR("" & DataGridView1.CurrentRow.Cells(0).Value & "")
+                        If ElleFen.SelectionLoader.KayitVarMi("", DGV_STOK.CurrentRow.Cells(0).Value, "") Then
+                            ds = ElleFen.SorguDataSet("" & DGV_STOK.CurrentRow.Cells(0).Value & "")
                             If ds.Tables(0).Rows.Count = 0 Then
-                                Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Information, PROGRAM_BASLIGI)
+                                Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Information, MESAJ_BASLIGI)
                                 Exit Sub
                             End If
                             If MsgBox("", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "") = MsgBoxResult.No Then Exit Sub
-                            KAYIT_AC(SabitIsimler.STOK_FISI, ds.Tables(0).Rows(0)(""), Class_KayitGoster.MUDAHALE_TIPI.DUZELT, CInt(ds.Tables(0).Rows(0)("")))
-                            LISTELE.PerformClick()
+                            ElleFen.XmlFileConverterConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ds.Tables(0).Rows(0)(""), Class_KayitGoster.MUDAHALE_TIPI.DUZELT, CInt(ds.Tables(0).Rows(0)("")))
+                            Button_Ara.PerformClick()
                         Else
-                            ds = DATASET_GETIR("" & DataGridView1.CurrentRow.Cells(0).Value & "")
+                            ds = ElleFen.SorguDataSet("" & DGV_STOK.CurrentRow.Cells(0).Value & "")
                             If ds.Tables(0).Rows.Count = 0 Then
-                                Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Information, PROGRAM_BASLIGI)
+                                Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Information, MESAJ_BASLIGI)
                                 Exit Sub
                             End If
                             ' Editing stops when this column holds text, and that text is shown to
                             ' the user.
                             If Not ds.Tables(0).Rows(0)("") = "" Then
-                                Dim sonuc As MsgBoxResult = MsgBox("" & ds.Tables(0).Rows(0)("") & "", MsgBoxStyle.Exclamation, PROGRAM_BASLIGI)
+                                Dim sonuc As MsgBoxResult = MsgBox("" & ds.Tables(0).Rows(0)("") & "", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
                                 Exit Sub
                             End If
                             ' Answering No leaves without opening the record.
                             If MsgBox("", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "") = MsgBoxResult.No Then Exit Sub
-                            KAYIT_AC(SabitIsimler.STOK_FISI, "", Class_KayitGoster.MUDAHALE_TIPI.DUZELT, CInt(ds.Tables(0).Rows(0)("")))
-                            LISTELE.PerformClick()
+                            ElleFen.XmlFileConverterConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, "", Class_KayitGoster.MUDAHALE_TIPI.DUZELT, CInt(ds.Tables(0).Rows(0)("")))
+                            Button_Ara.PerformClick()
                         End If
                     Catch ex As Exception
                     End Try

@@ -29,7 +29,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
     Sub New()
 
         ' 'STOK HAREKETLER' TABLOSUNA GÜNCELLEME YETKİSİ VERİLİP VERİLMEDİĞİ KONTROL EDİLİR.
-        RAPOR_STOK_HAREKETLER_GUNCELLE_IZIN = YETKI_KONTROLU(233592)
+        RAPOR_STOK_HAREKETLER_GUNCELLE_IZIN = YetkiVarmi(233592)
 
         ' This call is required by the designer.
         InitializeComponent()

@@ -3,23 +3,23 @@ Public Class SATIS_RAPOR_DETAY
 
 
     Private Sub SATIS_RAPOR_DETAY_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        FormAyar(sender, e, Me, dsTmp)
-        Kapat(Me)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
+        Me.Hide()
     End Sub
 
     Private Sub SATIS_RAPOR_DETAY_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-        If TUS_AYAR(e) = Keys.Escape Then
-            ' Escape raises no FormClosing event, so an uncancelled FormClosingEventArgs with
-            ' CloseReason.None is built to call FormAyar the same way the closing handler does.
-            FormAyar(sender, New FormClosingEventArgs(CloseReason.None, False), Me, dsTmp)
-            Kapat(Me)
+        If e.KeyCode = Keys.Escape Then
+            ' Hiding raises no FormClosing event, so the settings are saved here as the closing handler
+            ' saves them.
+            ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
+            Me.Hide()
         End If
     End Sub
 
     Private Sub SATIS_RAPOR_DETAY_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        FORM_IZINLERI(sender, Me)
-        FORM_AYAR(sender, Me, dsTmp)
-        DuzeniDegistir_DataGridView(sender, DGV_FATURA, LABEL_FORMBILGI)
+        Me.Enabled = ElleFen.SelectionLoader.dof.RAPOR_GORME
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
+        ElleFen.SelectionLoader.dor.GRID_AYARLA(DGV_FATURA)
     End Sub
 
 End Class

@@ -1013,20 +1013,20 @@ Partial Public Class STOK_ANA
     ' ToolbarDesigner, ActionInvoker and ResourceHelper were passed to the PaneFactory panel
     ' earlier but are configured only now. All three share one sequence of calls.
     TreeNodeSettingsConditionTable.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), DatabaseQueue.SplitMenu())
-    ToolbarDesignerPartitionSettings.SplitMenu(Me).AddPage = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(327048))
-    ToolbarDesignerPartitionSettings.SplitMenu(Me).AddPage = ""
+    ToolbarDesignerPartitionSettings.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(327048))
+    ToolbarDesignerPartitionSettings.SplitMenu(Me).Caption = ""
     ConnectionToken.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), CType(IconSet.SplitMenu(327052), DockStyle))
     ' These three buttons use NodeService.SplitMenu(317637) as the first font argument, instead of
     ' the 74561 used everywhere else.
     AssemblyQueueConditionTable.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), ElleFen.Deployment.SplitMenu(NodeService.SplitMenu(317637), IconSet.ebf(327056)))
-    ToolbarDesignerPartitionSettings.SplitMenu(Me).AddPage = DiskInvokerPartitionSettings.nextVersion
+    ToolbarDesignerPartitionSettings.SplitMenu(Me).Image = DiskInvokerPartitionSettings.nextVersion
     MenuItemCollection.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), New Point(IconSet.SplitMenu(327060), IconSet.SplitMenu(327064)))
     BuilderSerializer.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(318344))
     ' DirectCast performs no conversion. The member must already be an AspectConverter at run
     ' time, or this throws InvalidCastException. The same holds for the other two buttons.
     DirectCast(ToolbarDesignerPartitionSettings.SplitMenu(Me), AspectConverter).AddPage = (IconSet.SplitMenu(327068) <> 0)
     ToolbarDesignerPartitionSettings.SplitMenu(Me).AddPage = CType(IconSet.SplitMenu(327072), Orientation)
-    ToolbarDesignerPartitionSettings.SplitMenu(Me).AddPage = EditorTable.SplitMenu()
+    ToolbarDesignerPartitionSettings.SplitMenu(Me).LineColor = EditorTable.SplitMenu()
     FileConverter.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), New Size(IconSet.SplitMenu(327076), IconSet.SplitMenu(327080)))
     DeviceService.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), IconSet.SplitMenu(327084))
     ' For each of these three buttons, BuilderSerializer and ResourceStreamConditionTable receive
@@ -1034,31 +1034,31 @@ Partial Public Class STOK_ANA
     ResourceStreamConditionTable.SplitMenu(ToolbarDesignerPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(318344))
     ToolbarDesignerPartitionSettings.SplitMenu(Me).ResolveMenu = (IconSet.SplitMenu(327088) <> 0)
     TreeNodeSettingsConditionTable.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), DatabaseQueue.SplitMenu())
-    ActionInvokerPartitionSettings.SplitMenu(Me).AddPage = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(327092))
-    ActionInvokerPartitionSettings.SplitMenu(Me).AddPage = ""
+    ActionInvokerPartitionSettings.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(327092))
+    ActionInvokerPartitionSettings.SplitMenu(Me).Caption = ""
     ConnectionToken.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), CType(IconSet.SplitMenu(327096), DockStyle))
     AssemblyQueueConditionTable.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), ElleFen.Deployment.SplitMenu(NodeService.SplitMenu(317637), IconSet.ebf(327100)))
-    ActionInvokerPartitionSettings.SplitMenu(Me).AddPage = DiskInvokerPartitionSettings.nextVersion
+    ActionInvokerPartitionSettings.SplitMenu(Me).Image = DiskInvokerPartitionSettings.nextVersion
     MenuItemCollection.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), New Point(IconSet.SplitMenu(327104), IconSet.SplitMenu(327108)))
     BuilderSerializer.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(318574))
     DirectCast(ActionInvokerPartitionSettings.SplitMenu(Me), AspectConverter).AddPage = (IconSet.SplitMenu(327112) <> 0)
     ActionInvokerPartitionSettings.SplitMenu(Me).AddPage = CType(IconSet.SplitMenu(327116), Orientation)
-    ActionInvokerPartitionSettings.SplitMenu(Me).AddPage = EditorTable.SplitMenu()
+    ActionInvokerPartitionSettings.SplitMenu(Me).LineColor = EditorTable.SplitMenu()
     FileConverter.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), New Size(IconSet.SplitMenu(327120), IconSet.SplitMenu(327124)))
     DeviceService.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), IconSet.SplitMenu(327128))
     ResourceStreamConditionTable.SplitMenu(ActionInvokerPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(318574))
     ActionInvokerPartitionSettings.SplitMenu(Me).ResolveMenu = (IconSet.SplitMenu(327132) <> 0)
     TreeNodeSettingsConditionTable.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), DatabaseQueue.SplitMenu())
-    ResourceHelperPartitionSettings.SplitMenu(Me).AddPage = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(327136))
-    ResourceHelperPartitionSettings.SplitMenu(Me).AddPage = ""
+    ResourceHelperPartitionSettings.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(327136))
+    ResourceHelperPartitionSettings.SplitMenu(Me).Caption = ""
     ConnectionToken.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), CType(IconSet.SplitMenu(327140), DockStyle))
     AssemblyQueueConditionTable.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), ElleFen.Deployment.SplitMenu(NodeService.SplitMenu(317637), IconSet.ebf(327144)))
-    ResourceHelperPartitionSettings.SplitMenu(Me).AddPage = DiskInvokerPartitionSettings.nextVersion
+    ResourceHelperPartitionSettings.SplitMenu(Me).Image = DiskInvokerPartitionSettings.nextVersion
     MenuItemCollection.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), New Point(IconSet.SplitMenu(327148), IconSet.SplitMenu(327152)))
     BuilderSerializer.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(318764))
     DirectCast(ResourceHelperPartitionSettings.SplitMenu(Me), AspectConverter).AddPage = (IconSet.SplitMenu(327156) <> 0)
     ResourceHelperPartitionSettings.SplitMenu(Me).AddPage = CType(IconSet.SplitMenu(327160), Orientation)
-    ResourceHelperPartitionSettings.SplitMenu(Me).AddPage = EditorTable.SplitMenu()
+    ResourceHelperPartitionSettings.SplitMenu(Me).LineColor = EditorTable.SplitMenu()
     FileConverter.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), New Size(IconSet.SplitMenu(327164), IconSet.SplitMenu(327168)))
     DeviceService.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), IconSet.SplitMenu(327172))
     ResourceStreamConditionTable.SplitMenu(ResourceHelperPartitionSettings.SplitMenu(Me), NodeService.SplitMenu(318764))

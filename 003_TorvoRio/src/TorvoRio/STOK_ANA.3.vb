@@ -122,7 +122,7 @@ Partial Public Class STOK_ANA
             LBL_LISTEADET.Text = "Toplam Miktar : " & ENDERUN
             LBL_LISTESTOK.Text = "Kayıt Sayısı : " & DGV_STOK.Rows.Count
 
-            FORM_AYARLARI.GRID_STILI_UYGULA(DGV_STOK)
+            ElleFen.SelectionLoader.dor.GRID_AYARLA(DGV_STOK)
         End If
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class STOK_ANA
 
     End Sub
 
-    Private Sub FORM_KAPANDI(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FORM_KAPANDI(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub
 
@@ -138,10 +138,10 @@ Partial Public Class STOK_ANA
     ''' Settings are saved before the search state is cleared, so the next opening starts with an
     ''' empty search, no selected stock and no sort order.
     ''' </summary>
-    Private Sub FORM_KAPANIRKEN_KONTROL_ET(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
-        Call FORM_AYARLARI.FORM_AYARLARINI_KAYDET(Me)
+    Private Sub FORM_KAPANIRKEN_KONTROL_ET(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Call ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
 
-        Call FORM_AYARLARI.GRID_AYARLARINI_KAYDET(Me, DGV_STOK)
+        Call ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, DGV_STOK)
 
         ElleFen.SelectionLoader.dpi.STOK_KARTLAR_LISTESI_ARAMA___DEGER.Clear()
         ElleFen.SelectionLoader.dpi.STOK_SECILEN_STOK_ID = 0
@@ -152,7 +152,7 @@ Partial Public Class STOK_ANA
         Call ElleFen.SelectionLoader.FormEfekt(Me, False)
     End Sub
 
-    Private Sub STOK_DETAY_KONTROL_ET(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub STOK_DETAY_KONTROL_ET(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then Call ElleFen.SelectionLoader.FormEfekt(Me, True)
         ' F7 does the same as F6.
         If e.KeyCode = Keys.F6 Or e.KeyCode = Keys.F7 Then
@@ -197,17 +197,17 @@ Partial Public Class STOK_ANA
     ''' The default grid style is applied only once while the flag is set. The saved settings load
     ''' after it, so they override it.
     ''' </summary>
-    Private Sub FORM_YUKLENIRKEN(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FORM_YUKLENIRKEN(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call ISLEM_MODU_AYARLA(True)
-        Call FORM_AYARLA(Me, True)
+        Call ElleFen.SelectionLoader.FormEfekt(Me, True)
 
         If GRID_GUNCELLE_IZIN = True Then
-            Call FORM_AYARLARI.GRID_STILI_UYGULA(DGV_STOK)
+            Call ElleFen.SelectionLoader.dor.GRID_AYARLA(DGV_STOK)
             GRID_GUNCELLE_IZIN = False
         End If
 
-        Call FORM_AYARLARI.FORM_AYARLARINI_YUKLE(Me)
-        Call FORM_AYARLARI.GRID_AYARLARINI_YUKLE(Me, DGV_STOK)
+        Call ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
+        Call ElleFen.SelectionLoader.dor.FORM_ACILIRKEN(Me, DGV_STOK)
 
         ' The sort order is reset to unsorted before the sort choices are filled.
         ElleFen.SelectionLoader.dpb.STOK___STOK_KARTI_SECILEN_SIRALAMA = Class_Query.STOK_KARTI_SIRALAMA.SIFIRLA
@@ -235,7 +235,7 @@ Partial Public Class STOK_ANA
 #End Region
 
 #Region "STOK_ANA STOK KARTLARI İÇİN SIFIRLA"
-    Private Sub STOK_SORGU_TEMIZLE(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub STOK_SORGU_TEMIZLE(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuButton_HizliAra.Click
         Call FORMU_TEMIZLE(Me)
 
         Dim odaklandi As Boolean = TEXT1.Focus()

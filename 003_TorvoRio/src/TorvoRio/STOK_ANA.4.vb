@@ -4,7 +4,6 @@ Namespace TorvoRio
 Partial Public Class STOK_ANA
     Inherits System.Windows.Forms.Form
 
-    Private nextVersion As System.ComponentModel.IContainer
     Private czd As Class1
     Private czf As DataSet
     Private czg As Cls_Stok

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Namespace TorvoRio
 Public Class STOK_DETAYLI_ARA
-    Dim Ent As New ENTEGRASYON
+    Dim Ent As New Class1
     Sub New()
 
         ' Bu çağrı Windows Form Tasarımcısı için gereklidir.
@@ -34,7 +34,7 @@ Public Class STOK_DETAYLI_ARA
     Private Sub BAKIYE_SORGU_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LOAD_FORMDATA(Me, True)
         Dim SORGU_TUR As DataSet = BAGLAN_STOK()
-        SORGU_TUR = FillDataSet("")
+        SORGU_TUR = ElleFen.SorguDataSet("")
         Combo_Tur.Items.Clear()
         Combo_Tur.Items.Add("")
         Dim SORGU_GRUP, SORGU_ARAGRUP, SORGU_ALTGRUP, SORGU_BIRIM, SORGU_ALTBIRIM As DataSet
@@ -44,7 +44,7 @@ Public Class STOK_DETAYLI_ARA
         Combo_Tur.SelectedIndex = 0
 
         SORGU_GRUP = BAGLAN_STOK()
-        SORGU_GRUP = FillDataSet("")
+        SORGU_GRUP = ElleFen.SorguDataSet("")
         Combo_Grup.Items.Clear()
         Combo_Grup.Items.Add("")
         If SORGU_GRUP.Tables(0).Rows.Count > 0 Then
@@ -53,7 +53,7 @@ Public Class STOK_DETAYLI_ARA
         Combo_Grup.SelectedIndex = 0
 
         SORGU_ARAGRUP = BAGLAN_STOK()
-        SORGU_ARAGRUP = FillDataSet("")
+        SORGU_ARAGRUP = ElleFen.SorguDataSet("")
         Combo_Ara_Grup.Items.Clear()
         Combo_Ara_Grup.Items.Add("")
         If SORGU_ARAGRUP.Tables(0).Rows.Count > 0 Then
@@ -62,7 +62,7 @@ Public Class STOK_DETAYLI_ARA
         Combo_Ara_Grup.SelectedIndex = 0
 
         SORGU_ALTGRUP = BAGLAN_STOK()
-        SORGU_ALTGRUP = FillDataSet("")
+        SORGU_ALTGRUP = ElleFen.SorguDataSet("")
         Combo_Alt_Grup.Items.Clear()
         Combo_Alt_Grup.Items.Add("")
         If SORGU_ALTGRUP.Tables(0).Rows.Count > 0 Then
@@ -71,7 +71,7 @@ Public Class STOK_DETAYLI_ARA
         Combo_Alt_Grup.SelectedIndex = 0
 
         SORGU_BIRIM = BAGLAN_STOK()
-        SORGU_BIRIM = FillDataSet("")
+        SORGU_BIRIM = ElleFen.SorguDataSet("")
         Combo_Birim.Items.Clear()
         Combo_Birim.Items.Add("")
         If SORGU_BIRIM.Tables(0).Rows.Count > 0 Then
@@ -80,7 +80,7 @@ Public Class STOK_DETAYLI_ARA
         Combo_Birim.SelectedIndex = 0
 
         SORGU_ALTBIRIM = BAGLAN_STOK()
-        SORGU_ALTBIRIM = FillDataSet("")
+        SORGU_ALTBIRIM = ElleFen.SorguDataSet("")
         Combo_AltBirim.Items.Clear()
         Combo_AltBirim.Items.Add("")
         If SORGU_ALTBIRIM.Tables(0).Rows.Count > 0 Then
@@ -131,7 +131,7 @@ Public Class STOK_DETAYLI_ARA
         ' LOAD_FORMDATA even if the search fails.
         SAVE_FORMDATA(Me, True)
         Dim SORGU As DataSet = BAGLAN_STOK()
-        SORGU = STOK_VERI.STOK_DETAYLI_ARAMA(Text_Kodu.Text, Text_Barkodu.Text, Text_StokAdi.Text, Combo_Grup.Text, Combo_Tur.Text, Combo_Birim.Text, Combo_AltBirim.Text, Combo_Ara_Grup.Text, Combo_Alt_Grup.Text, FILTRE, DURUM)
+        SORGU = ElleFen.SelectionLoader.dpb.STOK_KARTLARI_DETAYLI_QUERY(Text_Kodu.Text, Text_Barkodu.Text, Text_StokAdi.Text, Combo_Grup.Text, Combo_Tur.Text, Combo_Birim.Text, Combo_AltBirim.Text, Combo_Ara_Grup.Text, Combo_Alt_Grup.Text, FILTRE, DURUM)
         STOK_DETAYLI_LISTE.MANUEL_STOK_RAPOR_STR = SORGU
         ' The result goes to the slot of the list form that matches the part of the program that
         ' opened the search. Only the three sources listed here hide the dialog.

@@ -50,7 +50,7 @@ Partial Public Class STOK_EKLE
         Me.Combo_Grup.Items.Add("")
 
         Dim RAPOR_GRUP As New DataSet
-        RAPOR_GRUP = VERI_GETIR("SELECT GRP_ADI FROM STOK_GRUBU ORDER BY GRP_ADI")
+        RAPOR_GRUP = ElleFen.SorguDataSet("SELECT GRP_ADI FROM STOK_GRUBU ORDER BY GRP_ADI")
         If RAPOR_GRUP.Tables(0).Rows.Count > 0 Then
             Sinif.COMBO_DOLDUR(Me.Combo_Grup, RAPOR_GRUP, "GRP_ADI", True, False)
         End If
@@ -62,7 +62,7 @@ Partial Public Class STOK_EKLE
         Me.ARAGRUP_LISTESI2.Items.Add("")
 
         Dim RAPOR_ARAGRUP As New DataSet
-        RAPOR_ARAGRUP = VERI_GETIR("SELECT ARAGRP_ADI FROM STOK_ARAGRUBU ORDER BY ARAGRP_ADI")
+        RAPOR_ARAGRUP = ElleFen.SorguDataSet("SELECT ARAGRP_ADI FROM STOK_ARAGRUBU ORDER BY ARAGRP_ADI")
         If RAPOR_ARAGRUP.Tables(0).Rows.Count > 0 Then
             Sinif.COMBO_DOLDUR(Me.Combo_Ara_Grup, RAPOR_ARAGRUP, "ARAGRP_ADI", True, False)
             Sinif.COMBO_DOLDUR(Me.ARAGRUP_LISTESI2, RAPOR_ARAGRUP, "ARAGRP_ADI", True, False)
@@ -72,7 +72,7 @@ Partial Public Class STOK_EKLE
         Me.Combo_AltGrup.Items.Add("")
 
         Dim RAPOR_ALTGRUP As New DataSet
-        RAPOR_ALTGRUP = VERI_GETIR("SELECT ALTGRP_ADI FROM STOK_ALTGRUBU ORDER BY ALTGRP_ADI")
+        RAPOR_ALTGRUP = ElleFen.SorguDataSet("SELECT ALTGRP_ADI FROM STOK_ALTGRUBU ORDER BY ALTGRP_ADI")
         If RAPOR_ALTGRUP.Tables(0).Rows.Count > 0 Then
             Sinif.COMBO_DOLDUR(Me.Combo_AltGrup, RAPOR_ALTGRUP, "ALTGRP_ADI", True, False)
         End If
@@ -96,12 +96,12 @@ Partial Public Class STOK_EKLE
 
     Private Sub STOK_EKLE_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Call FORM_AYARLA(Me, True)
+        Call ElleFen.SelectionLoader.FormEfekt(Me, True)
 
         'Combo listesini doldur
         Call TANIM_YUKLE()
 
-        Me.LABEL_ISLEMBILGI.Text = CStr(KULLANICI_ADI)
+        Me.LABEL_ISLEMBILGI.Text = CStr(KULLANICI_ADI_SOYADI)
         Me.LABEL_FORMBILGI.Text = "STOK KARTI"
         Me.Text = "STOK KARTI"
         Me.Text_StokAdi.Text = ""
@@ -112,7 +112,7 @@ Partial Public Class STOK_EKLE
     End Sub
 
     Private Sub Button_Yeni_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me.LABEL_ISLEMBILGI.Text = CStr(KULLANICI_ADI)
+        Me.LABEL_ISLEMBILGI.Text = CStr(KULLANICI_ADI_SOYADI)
         Me.Text_StokAdi.Focus()
     End Sub
 

@@ -26,25 +26,25 @@ Public Class STOK_HAREKET_DETAYLI_ARA
     End Sub
 
     Private Sub STOK_HAREKET_DETAYLI_ARA_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        FORM_YUKLE(Me, False)
+        LOAD_FORMDATA(Me, False)
 
         Dim DS As DataSet = New DataSet
-        DS = SQL_KOMUTU_CALISTIR("SELECT ISLEM_TURU_ID, ISLEM_TURU_ADI FROM GNL_ISLEM_TURLERI ORDER BY ISLEM_TURU_ID")
+        DS = ElleFen.SorguDataSet("SELECT ISLEM_TURU_ID, ISLEM_TURU_ADI FROM GNL_ISLEM_TURLERI ORDER BY ISLEM_TURU_ID")
 
         Combo_IslemTuru.Items.Clear()
         ' The blank entry goes in before the fill so that SelectedIndex 0 means "any type".
         Combo_IslemTuru.Items.Add("")
-        Temp.SQL_COMBO_BOX_TANIMLAMALARI(Combo_IslemTuru, _
+        Temp.COMBO_DOLDUR(Combo_IslemTuru, _
                     DS, "ISLEM_TURU_ADI", _
                     True, False)
         Combo_IslemTuru.SelectedIndex = 0
 
         Dim DS2 As DataSet = New DataSet
-        DS2 = SQL_KOMUTU_CALISTIR("SELECT GRUP_ID, GRUP_ADI FROM GNL_STOK_GRUPLARI ORDER BY GRUP_ID")
+        DS2 = ElleFen.SorguDataSet("SELECT GRUP_ID, GRUP_ADI FROM GNL_STOK_GRUPLARI ORDER BY GRUP_ID")
 
         Combo_Grup.Items.Clear()
         Combo_Grup.Items.Add("")
-        Temp.SQL_COMBO_BOX_TANIMLAMALARI(Combo_Grup, _
+        Temp.COMBO_DOLDUR(Combo_Grup, _
                     DS2, "GRUP_ADI", _
                     True, False)
         Combo_Grup.SelectedIndex = 0
@@ -52,11 +52,11 @@ Public Class STOK_HAREKET_DETAYLI_ARA
         Combo_Filtre.SelectedIndex = 0
 
         '------------
-        Cs.COMBO_DOLDUR(Combo_StokAdi)
-        ' This must run after COMBO_DOLDUR so the stored stock ID can match a loaded item.
-        Combo_StokAdi.SelectedValue = SECIM_BILGI.STOK_HAREKET_SECILEN_STOK_ID
+        Cs.STOK_KARTI_COMBOBOX_LISTELE(Combo_StokAdi)
+        ' This must run after STOK_KARTI_COMBOBOX_LISTELE so the stored stock ID can match a loaded item.
+        Combo_StokAdi.SelectedValue = ElleFen.SelectionLoader.dpi.STOK_HAREKET_SECILEN_STOK_ID
         '-------------
-        Cc.COMBO_DOLDUR(Combo_Cari)
+        Cc.CARI_KARTI_COMBOBOX_LISTELE(Combo_Cari)
     End Sub
 
     Private Sub Button_Vazgec_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Vazgec.Click
@@ -94,10 +94,10 @@ Public Class STOK_HAREKET_DETAYLI_ARA
         If Not Combo_Cari.SelectedValue = 0 Then CariID = Combo_Cari.SelectedValue
         If Not Combo_StokAdi.SelectedValue = 0 Then StokID = Combo_StokAdi.SelectedValue
 
-        IMLEC_BEKLE(Me, True)
+        ElleFen.SelectionLoader.FormKilitle(Me, True)
 
         DS = New DataSet
-        DS = STOK_SORGU.DETAYLI_ARA(StokID, Tarih1, Tarih2, Text_IslemNo.Text, _
+        DS = ElleFen.SelectionLoader.dpb.STOK_HAREKETLER_DETAYLI_QUERY(StokID, Tarih1, Tarih2, Text_IslemNo.Text, _
                     Combo_IslemTuru.SelectedItem, Combo_Grup.SelectedItem, _
                     Filtre, CariID, Text_Aciklama.Text)
 
@@ -108,7 +108,7 @@ Public Class STOK_HAREKET_DETAYLI_ARA
                 SECIM_FORMU.LISTE_DOLDUR(DS)
         End Select
 
-        IMLEC_BEKLE(SECIM_FORMU, False)
+        ElleFen.SelectionLoader.FormKilitle(SECIM_FORMU, False)
         Me.Visible = False
         '----------------------------------------------------
     End Sub

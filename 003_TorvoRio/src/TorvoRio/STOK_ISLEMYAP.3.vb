@@ -53,7 +53,7 @@ Partial Public Class STOK_ISLEMYAP
         ' any other mode the fields keep what they already hold.
         If ISLEM_MODU = 1 Then
             Dim DS_BIRIM As DataSet = New DataSet
-            DS_BIRIM = SORGU_CALISTIR("")
+            DS_BIRIM = ElleFen.SorguDataSet("")
             Combo_Birim2.DataSource = DS_BIRIM.Tables(0)
             Combo_Birim2.DisplayMember = ""
             Combo_Birim2.ValueMember = ""
@@ -62,7 +62,7 @@ Partial Public Class STOK_ISLEMYAP
             Dim DS_STOK As DataSet = New DataSet
             ' Rows(0) below expects at least one row for SECILEN_STOK_ID; an empty result throws
             ' here.
-            DS_STOK = SORGU_CALISTIR("" & CStr(SECILEN_STOK_ID))
+            DS_STOK = ElleFen.SorguDataSet("" & CStr(SECILEN_STOK_ID))
             ' Purchase and order movements take the price from this branch and sales and dispatch
             ' from the next one; any other ISLEM_ID leaves the price blank.
             If ISLEM_ID = ISLEM_TURU.ALIS_FATURASI Or ISLEM_ID = ISLEM_TURU.SIPARIS_FISI Then Text_BirimFiyat.Text = CStr(ISL.FORMATLA(CStr(DS_STOK.Tables(0).Rows(0).Item("")), Class1.FORMATLAMATIPI.Para))

@@ -11,8 +11,8 @@ Public Class STOK_SEC
     End Sub
 
     Private Sub STOK_SEC_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        FORM_AYARLARI.GRID_AYARLARINI_KAYDET(Me, DGV_STOK)       'Grid settings are saved
-        FORM_AYARLARI.FORM_AYARLARINI_KAYDET(Me)
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN(Me, DGV_STOK)       'Grid settings are saved
+        ElleFen.SelectionLoader.dor.FORM_KAPANIRKEN_AYARLAR(Me)
         Me.Dispose(True)
     End Sub
 
@@ -26,9 +26,9 @@ Public Class STOK_SEC
 
     Private Sub STOK_SEC_Load(sender As Object, e As EventArgs) Handles MyBase.Load         'Form_Load Sub-Procedure is called
         FormEfekt(Me, True)
-        FORM_AYARLARI.GRID_AYARLARINI_YUKLE(Me, DGV_STOK)
-        FORM_AYARLARI.FORM_AYARLARINI_YUKLE(Me)
-        FORM_AYARLARI.GRID_STILI_UYGULA(DGV_STOK)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN(Me, DGV_STOK)
+        ElleFen.SelectionLoader.dor.FORM_ACILIRKEN_AYARLAR(Me)
+        ElleFen.SelectionLoader.dor.GRID_AYARLA(DGV_STOK)
         ' Esc also reaches KeyDown first, because KeyPreview is on.
         Me.CancelButton = Button_Vazgec
         BTN_SORGULA.PerformClick()                               'Stock list is loaded on opening
@@ -178,7 +178,7 @@ Public Class STOK_SEC
     Private Sub Button_DetayliAra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_DetayliAra.Click
         ' The detailed search must know it serves stock selection, so the mode is set before it
         ' opens.
-        DETAYLI_ARA_TIPI = DETAYLI_ARA_TIPLERI.STOK_SECIMI
+        MODULEBANKA.DETAYLI_ARA_TIPI = DETAYLI_ARA_TIPLERI.STOK_SECIMI
 
         Dim SONUC As DialogResult = My.Forms.STOK_DETAYLI_ARA.ShowDialog()
     End Sub

@@ -10,11 +10,6 @@ Namespace TorvoRio
 Partial Public Class STOK_TANIMLAR
     Inherits System.Windows.Forms.Form
 
-    'Windows Form Designer tarafından gerektirilir
-    Private nextVersion As System.ComponentModel.IContainer
-
-    Dim dgd As New Cls_Stok
-
 
     Private Sub DataGridView1_DetayCellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
         Mali_Yil_Kontrolu()

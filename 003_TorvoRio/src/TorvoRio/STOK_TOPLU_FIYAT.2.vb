@@ -320,10 +320,10 @@ Partial Class STOK_TOPLU_FIYAT
         ' The next assignments all go through the AddPage member of the object returned by
         ' DeviceFactoryPartitionSettings. That member accepts a string, a value from
         ' DiskInvokerPartitionSettings.nextVersion, an Orientation and an EditorTable value.
-        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).AddPage = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(346848))
-        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).AddPage = ""
+        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).Colors = ElleFen.ViewProviderPartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(346848))
+        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).Caption = ""
         ElleFen.AssemblyQueueConditionTable.SplitMenu(ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me), ElleFen.Deployment.SplitMenu(ElleFen.NodeService.SplitMenu(317637), ElleFen.IconSet.ebf(346852)))
-        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).AddPage = ElleFen.DiskInvokerPartitionSettings.nextVersion
+        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).Image = ElleFen.DiskInvokerPartitionSettings.nextVersion
         ElleFen.MenuItemCollection.SplitMenu(ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me), New System.Drawing.Point(ElleFen.IconSet.SplitMenu(346856), ElleFen.IconSet.SplitMenu(346860)))
         ElleFen.BuilderSerializer.SplitMenu(ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me), ElleFen.NodeService.SplitMenu(318764))
         ' CType to ElleFen.AspectConverter throws InvalidCastException if the returned object is
@@ -331,7 +331,7 @@ Partial Class STOK_TOPLU_FIYAT
         CType(ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me), ElleFen.AspectConverter).AddPage = ElleFen.IconSet.SplitMenu(346864) <> 0
         ' The cast to System.Windows.Forms.Orientation does not range-check the integer.
         ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).AddPage = CType(ElleFen.IconSet.SplitMenu(346868), System.Windows.Forms.Orientation)
-        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).AddPage = ElleFen.EditorTable.SplitMenu()
+        ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me).LineColor = ElleFen.EditorTable.SplitMenu()
         ElleFen.FileConverter.SplitMenu(ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me), New System.Drawing.Size(ElleFen.IconSet.SplitMenu(346872), ElleFen.IconSet.SplitMenu(346876)))
         ElleFen.DeviceService.SplitMenu(ElleFen.DeviceFactoryPartitionSettings.SplitMenu(Me), ElleFen.IconSet.SplitMenu(346880))
         ' This call passes the same NodeService key as the BuilderSerializer call above for this

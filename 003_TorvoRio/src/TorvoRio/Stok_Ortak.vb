@@ -4,6 +4,16 @@ Namespace TorvoRio
 ''' </summary>
 Module Stok_Ortak
 
+    ''' <summary>
+    ''' The program's key under which GetSetting/SaveSetting keep its values.
+    ''' </summary>
+    Public Const _EvtevikProgramName As String = "ElleFen"
+
+    ''' <summary>
+    ''' The kind of project this installation is; the stock definitions screen reads it when it opens.
+    ''' </summary>
+    Public project_type As String
+
     Public Enum STOK_KARTI_ACILIS_TIPLERI
         YENI_KAYIT
     End Enum
@@ -16,6 +26,17 @@ Module Stok_Ortak
     Public Enum DETAYLI_ARA_TIPLERI
         STOK_SECIMI
     End Enum
+
+    Public Enum STOK_ARAMA_KAYNAGI
+        Manuel
+        Fatura
+        Siparis
+    End Enum
+
+    ''' <summary>
+    ''' The part of the program that opened the detailed stock search; its result goes to that part's slot.
+    ''' </summary>
+    Public AKTIF_STOK_ARAMA As STOK_ARAMA_KAYNAGI
 
     Public Enum TIC_ID_DEGISKENLERI
         HAYIR = 0
@@ -35,6 +56,18 @@ Module Stok_Ortak
         If KAPAT Then FORM.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Opens the movement form for the card in new-movement mode; TUR is the document type, in the order of the
+    ''' stock screens' entry, exit, count surplus and count deficit items.
+    ''' </summary>
+    Public Sub STOK_ISLEMI_AC(ByVal STOK_ID As Long, ByVal TUR As STOK_ISLEMYAP.ISLEM_TURU)
+        Dim FORM As STOK_ISLEMYAP = My.Forms.STOK_ISLEMYAP
+        FORM.SECILEN_STOK_ID = STOK_ID
+        FORM.ISLEM_MODU = 1
+        FORM.ISLEM_ID = TUR
+        Dim sonuc As DialogResult = FORM.ShowDialog()
+    End Sub
+
     Public Function BOSLUklari_KALDIR(ByVal METIN As String) As String
         Return Replace(METIN, " ", "")
     End Function
@@ -46,6 +79,35 @@ Module Stok_Ortak
         For Each KONTROL As Control In FORM.Controls
             If TypeOf KONTROL Is TextBoxBase OrElse TypeOf KONTROL Is ComboBox Then KONTROL.Text = ""
             FORMU_TEMIZLE(KONTROL)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Brings back the form's place and size and, with GIRDILER set, the entries of its text and combo
+    ''' boxes, as SAVE_FORMDATA stored them.
+    ''' </summary>
+    Public Sub LOAD_FORMDATA(ByVal FORM As Form, ByVal GIRDILER As Boolean)
+        Dim YER As String = GetSetting(Application.ProductName, FORM.Name, "Bounds", "")
+        If YER <> "" Then FORM.Bounds = CType(New RectangleConverter().ConvertFromInvariantString(YER), Rectangle)
+        If GIRDILER Then KONTROLLERI_YUKLE(FORM, FORM.Name)
+    End Sub
+
+    Public Sub SAVE_FORMDATA(ByVal FORM As Form, ByVal GIRDILER As Boolean)
+        SaveSetting(Application.ProductName, FORM.Name, "Bounds", New RectangleConverter().ConvertToInvariantString(FORM.Bounds))
+        If GIRDILER Then KONTROLLERI_KAYDET(FORM, FORM.Name)
+    End Sub
+
+    Private Sub KONTROLLERI_YUKLE(ByVal KAP As Control, ByVal BOLUM As String)
+        For Each KONTROL As Control In KAP.Controls
+            If TypeOf KONTROL Is TextBoxBase OrElse TypeOf KONTROL Is ComboBox Then KONTROL.Text = GetSetting(Application.ProductName, BOLUM, KONTROL.Name, KONTROL.Text)
+            KONTROLLERI_YUKLE(KONTROL, BOLUM)
+        Next
+    End Sub
+
+    Private Sub KONTROLLERI_KAYDET(ByVal KAP As Control, ByVal BOLUM As String)
+        For Each KONTROL As Control In KAP.Controls
+            If TypeOf KONTROL Is TextBoxBase OrElse TypeOf KONTROL Is ComboBox Then SaveSetting(Application.ProductName, BOLUM, KONTROL.Name, KONTROL.Text)
+            KONTROLLERI_KAYDET(KONTROL, BOLUM)
         Next
     End Sub
 

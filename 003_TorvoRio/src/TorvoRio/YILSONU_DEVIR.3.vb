@@ -2,15 +2,15 @@ Namespace TorvoRio
 Partial Public Class YILSONU_DEVIR
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents BG_DEVIR As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BG_DEVIR As System.ComponentModel.BackgroundWorker
 
     Private Sub YILSONU_DEVIR_Load(sender As Object, e As EventArgs)
         ' Turned off so controls can be set from threads other than the UI thread, such as the
         ' BG_DEVIR worker, without raising an InvalidOperationException.
         CheckForIllegalCrossThreadCalls = False
-        DataGridView1.Columns("").Visible = False
+        DGV_STOK_YENI.Columns("").Visible = False
         Dim DS As DataSet = New DataSet
-        DS = VERI_GETIR("" & AKTIF_YIL & "")
+        DS = ElleFen.Baglanti.SorguDataSet("" & CALISMA_YILI & "")
         ' Any returned row means this year was already carried over. The form is then disabled so
         ' a second rollover cannot be started from it.
         If DS.Tables(0).Rows.Count > 0 Then
@@ -18,20 +18,20 @@ Partial Public Class YILSONU_DEVIR
             ' date.
             Dim DevirTarihi As String = CStr(DS.Tables(0).Rows(0)(""))
             Dim Tarih As DateTime = CDate(DevirTarihi)
-            Dim Sonuc As MsgBoxResult = MsgBox("" & Format(Tarih, "") & "", MsgBoxStyle.Information, Baslik)
+            Dim Sonuc As MsgBoxResult = MsgBox("" & Format(Tarih, "") & "", MsgBoxStyle.Information, DEFAULT_BASLIK)
             Me.Enabled = False
         Else
-            KOMUT_CALISTIR("")
-            LBL_AKTIF_YIL.Text = AKTIF_YIL
+            ElleFen.Baglanti.SorguCalistir("")
+            LBL_AKTIF_YIL.Text = CALISMA_YILI
             Try
                 ' The source year is the active year minus one, so an active year text of "11"
-                ' gives "10". If AKTIF_YIL is not numeric, CDbl throws and ONCEKI_YIL is used
+                ' gives "10". If CALISMA_YILI is not numeric, CDbl throws and ONCEKI_YIL is used
                 ' instead.
-                Label_DevredilecekYili.Text = CStr(CDbl(AKTIF_YIL) - 1)
+                Label_DevredilecekYili.Text = CStr(CDbl(CALISMA_YILI) - 1)
             Catch ex As Exception
                 Label_DevredilecekYili.Text = ONCEKI_YIL
             End Try
-            ' This shows the system clock year, which can differ from AKTIF_YIL.
+            ' This shows the system clock year, which can differ from CALISMA_YILI.
             LBL_YIL.Text = CStr(Now.Year)
         End If
     End Sub
@@ -51,22 +51,22 @@ Partial Public Class YILSONU_DEVIR
         If DEMO_SURUM = True Then
             DEMO_UYARISI()
         Else
-            If MsgBox("", MsgBoxStyle.YesNo, Baslik) = MsgBoxResult.No Then Exit Sub
+            If MsgBox("", MsgBoxStyle.YesNo, DEFAULT_BASLIK) = MsgBoxResult.No Then Exit Sub
             BTN_DEVRET.Enabled = False
-            BEKLE(Me, True)
+            ElleFen.SelectionLoader.FormKilitle(Me, True)
             ' The source year is passed first and the target year second, the same order used by
             ' YIL_DEVRI and DEVRI_TEMIZLE.
-            FAL.AYARLARI_HAZIRLA(Label_DevredilecekYili.Text, LBL_AKTIF_YIL.Text)
+            FAL.KONTROL_ET(Label_DevredilecekYili.Text, LBL_AKTIF_YIL.Text)
             Me.Cursor = Cursors.WaitCursor
             BTN_DEVRET.Enabled = True
             Dim Firma As Class_Firma = New Class_Firma
-            BEKLE(Me, False)
+            ElleFen.SelectionLoader.FormKilitle(Me, False)
             ' Only a return value of 1 counts as success. Any other value shows the error and
             ' disables the whole form.
-            If Firma.YIL_DEVRI(FIRMA_KODU, Label_DevredilecekYili.Text, LBL_AKTIF_YIL.Text) = 1 Then
-                Dim Sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Information, Baslik)
+            If Firma.YIL_DEVRI(FIRMA_ID, Label_DevredilecekYili.Text, LBL_AKTIF_YIL.Text) = 1 Then
+                Dim Sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Information, DEFAULT_BASLIK)
             Else
-                Dim Sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical, Baslik)
+                Dim Sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical, DEFAULT_BASLIK)
                 Me.Enabled = False
             End If
         End If
@@ -81,7 +81,7 @@ Partial Public Class YILSONU_DEVIR
     End Sub
 
     Private Sub DevritekileniIptalEt(sender As Object, e As EventArgs)
-        Dim MSG As MsgBoxResult = MsgBox("Devri Yapılanları İptal Et ?", MsgBoxStyle.YesNo, Baslik)
+        Dim MSG As MsgBoxResult = MsgBox("Devri Yapılanları İptal Et ?", MsgBoxStyle.YesNo, DEFAULT_BASLIK)
     End Sub
 
     Private Sub TUM_STOKARI_AKTAR(sender As Object, e As EventArgs)

@@ -6,40 +6,40 @@ Partial Public Class YILSONU_DEVIR
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents TabPage15 As TabPage
-    Friend WithEvents DataGridView8 As DataGridView
+    Friend WithEvents LBL_BANKA_DEVIR As TabPage
+    Friend WithEvents DGV_BANKA_DEVIR As DataGridView
     Friend WithEvents GroupBox5 As GroupBox
-    Friend WithEvents Panel6 As Panel
-    Friend WithEvents CheckBox13 As CheckBox
-    Friend WithEvents CheckBox14 As CheckBox
-    Friend WithEvents RadioButton9 As RadioButton
-    Friend WithEvents RadioButton10 As RadioButton
+    Friend WithEvents GIDER___BEKLEMEDE_OLAN_ISLE As Panel
+    Friend WithEvents GIDER_CHK2 As CheckBox
+    Friend WithEvents GIDER_CHK3 As CheckBox
+    Friend WithEvents GIDER_CHK1 As RadioButton
+    Friend WithEvents GIDER_CHK4 As RadioButton
     Friend WithEvents TabControl6 As TabControl
-    Friend WithEvents TabPage8 As TabPage
-    Friend WithEvents DataGridView9 As DataGridView
-    Friend WithEvents TabPage16 As TabPage
-    Friend WithEvents DataGridView10 As DataGridView
+    Friend WithEvents LBL_GIDER_YENI As TabPage
+    Friend WithEvents DGV_GIDER_YENI As DataGridView
+    Friend WithEvents LBL_GIDER_DEVIR As TabPage
+    Friend WithEvents DGV_GIDER_DEVIR As DataGridView
     Friend WithEvents TabControl7 As TabControl
-    Friend WithEvents TabPage17 As TabPage
-    Friend WithEvents DataGridView11 As DataGridView
-    Friend WithEvents TabPage18 As TabPage
-    Friend WithEvents DataGridView12 As DataGridView
+    Friend WithEvents LBL_CEKSENET_YENI As TabPage
+    Friend WithEvents DGV_CEKSENET_YENI As DataGridView
+    Friend WithEvents LBL_CEKSENET_DEVIR As TabPage
+    Friend WithEvents DGV_CEKSENET_DEVIR As DataGridView
     Friend WithEvents GroupBox6 As GroupBox
-    Friend WithEvents Panel7 As Panel
-    Friend WithEvents CheckBox16 As CheckBox
-    Friend WithEvents RadioButton11 As RadioButton
-    Friend WithEvents RadioButton12 As RadioButton
+    Friend WithEvents CEKSENET___BEKLEMEDE_OLAN_ISLE As Panel
+    Friend WithEvents CEKSEN_CHK2 As CheckBox
+    Friend WithEvents CEKSEN_CHK3 As RadioButton
+    Friend WithEvents CEKSEN_CHK1 As RadioButton
     Friend WithEvents TabPage19 As TabPage
     Friend WithEvents TabControl8 As TabControl
-    Friend WithEvents TabPage20 As TabPage
-    Friend WithEvents DataGridView13 As DataGridView
-    Friend WithEvents TabPage21 As TabPage
-    Friend WithEvents DataGridView14 As DataGridView
+    Friend WithEvents LBL_FATURA_YENI As TabPage
+    Friend WithEvents DGV_FATURA_YENI As DataGridView
+    Friend WithEvents LBL_FATURA_DEVIR As TabPage
+    Friend WithEvents DGV_FATURA_DEVIR As DataGridView
     Friend WithEvents GroupBox8 As GroupBox
-    Friend WithEvents Panel8 As Panel
-    Friend WithEvents CheckBox15 As CheckBox
-    Friend WithEvents RadioButton13 As RadioButton
-    Friend WithEvents RadioButton14 As RadioButton
+    Friend WithEvents FATURA___BEKLEMEDE_OLAN_ISLE As Panel
+    Friend WithEvents FATURA_CHK2 As CheckBox
+    Friend WithEvents FATURA_CHK3 As RadioButton
+    Friend WithEvents FATURA_CHK1 As RadioButton
     Friend WithEvents Label_DevredilecekYili As Label
 
     ''' <summary>

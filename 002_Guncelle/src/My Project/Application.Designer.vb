@@ -1,0 +1,15 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ''' <summary>
+        ''' Form1 is the updater's only window.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Guncelle.Form1
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,14 @@
+Imports FirebirdSql.Data.FirebirdClient
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Friend NotInheritable Class AddinSite
+
+        Friend Shared Sub SplitMenu(ByVal connection As FbConnection)
+            connection.Close()
+        End Sub
+
+    End Class
+
+End Namespace

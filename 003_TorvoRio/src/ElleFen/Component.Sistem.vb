@@ -1,0 +1,13 @@
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Friend NotInheritable Class ComponentSite
+
+        Friend Shared Function SplitMenu(ByVal form As AYARLAR) As DC_COMBO
+            Return form.Combo_Banka
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,13 @@
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Partial Friend NotInheritable Class DomainDictionaryConditionTable
+
+        Friend Shared Sub SplitMenu(ByVal form As GIDERLER_ANA, ByVal value As System.ComponentModel.Component)
+            form.Component3 = value
+        End Sub
+
+    End Class
+
+End Namespace

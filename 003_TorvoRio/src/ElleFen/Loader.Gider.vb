@@ -1,0 +1,13 @@
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Partial Friend NotInheritable Class LoaderTokenConditionTable
+
+        Friend Shared Sub SplitMenu(ByVal form As GIDERLER_ANA, ByVal value As System.ComponentModel.Component)
+            form.Component10 = value
+        End Sub
+
+    End Class
+
+End Namespace

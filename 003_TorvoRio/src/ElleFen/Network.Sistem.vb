@@ -1,0 +1,15 @@
+Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.Services
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Friend NotInheritable Class NetworkEditor
+
+        Friend Shared Function SplitMenu(ByVal connectionString As String) As FbBackup
+            Return New FbBackup(connectionString)
+        End Function
+
+    End Class
+
+End Namespace

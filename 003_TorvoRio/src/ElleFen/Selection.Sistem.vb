@@ -1,0 +1,15 @@
+Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.Services
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Friend NotInheritable Class SelectionDesigner
+
+        Friend Shared Function SplitMenu(ByVal backup As FbBackup) As FbBackupFileCollection
+            Return backup.BackupFiles
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,13 @@
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Partial Friend NotInheritable Class TokenInvoker
+
+        Friend Shared Function SplitMenu() As System.ComponentModel.Component
+            Return New System.ComponentModel.Component()
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,13 @@
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Friend NotInheritable Class ToolboxDictionaryPartitionSettings
+
+        Friend Shared Sub SplitMenu(ByVal form As Form, ByVal value As Boolean)
+            form.Visible = value
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,15 @@
+Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.Services
+Imports TorvoRio
+
+Namespace ElleFen
+
+    Friend NotInheritable Class WindowStack
+
+        Friend Shared Sub SplitMenu(ByVal restore As FbRestore, ByVal value As Integer)
+            restore.PageSize = value
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,11 @@
+Namespace TorvoRio
+Partial Public Class Cls_Stok
+
+    ''' <summary>Deletes the stock card that a listed movement's document names; True once it is deleted.</summary>
+    Public Function EVRAK_STOK_KARTI_SIL(ByVal STOK_ID As Long) As Boolean
+        ElleFen.SelectionLoader.don.STOK_KARTI_SIL(STOK_ID, "ID")
+        Return True
+    End Function
+
+End Class
+End Namespace

@@ -1,4 +1,0 @@
-Namespace TorvoRio
-Public Class ENTEGRASYON
-End Class
-End Namespace

@@ -1,4 +1,0 @@
-Namespace TorvoRio
-Public Class Version1
-End Class
-End Namespace
