@@ -4,6 +4,10 @@ Namespace ElleFen
 ''' ResolveMenu and AddPage are its two extents, and SplitMenu is the hook a subclass overrides.
 ''' </summary>
 Friend MustInherit Class AspectConverter : Inherits Control
+    Protected Sub New()
+        ' The designers give the separators a transparent background.
+        SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+    End Sub
     Public Property ResolveMenu() As Integer
         Get
             Return Width

@@ -255,7 +255,7 @@ DialogEditorConditionTable.SplitMenu(Me),
         ' setter sequence, from TreeNodeSettings through ResolveMenu.
         TreeNodeSettingsConditionTable.SplitMenu(ActivatorCollectionConditionTable.SplitMenu(Me), DatabaseQueue.SplitMenu)
         ActivatorCollectionConditionTable.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(130820))
-        ActivatorCollectionConditionTable.SplitMenu(Me).AddPage = "ScriptQueue"
+        ActivatorCollectionConditionTable.SplitMenu(Me).Caption = "ScriptQueue"
         ConnectionToken.SplitMenu(
 ActivatorCollectionConditionTable.SplitMenu(Me),
             CType(IconSet.SplitMenu(130824), DockStyle))
@@ -323,7 +323,7 @@ DockingPaneStackConditionTable.SplitMenu(Me),
         FunctionManager.SplitMenu(DockingPaneStackConditionTable.SplitMenu(Me), (IconSet.SplitMenu(130928) <> 0))
         TreeNodeSettingsConditionTable.SplitMenu(OutlineLoaderConditionTable.SplitMenu(Me), DatabaseQueue.SplitMenu)
         OutlineLoaderConditionTable.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(130932))
-        OutlineLoaderConditionTable.SplitMenu(Me).AddPage = "ScriptQueue"
+        OutlineLoaderConditionTable.SplitMenu(Me).Caption = "ScriptQueue"
         ConnectionToken.SplitMenu(OutlineLoaderConditionTable.SplitMenu(Me), CType(IconSet.SplitMenu(130936), DockStyle))
         AssemblyQueueConditionTable.SplitMenu(
 OutlineLoaderConditionTable.SplitMenu(Me),
@@ -413,7 +413,7 @@ StreamSerializerConditionTable.SplitMenu(Me),
         FunctionManager.SplitMenu(StreamSerializerConditionTable.SplitMenu(Me), (IconSet.SplitMenu(131096) <> 0))
         TreeNodeSettingsConditionTable.SplitMenu(GroupLayoutConditionTable.SplitMenu(Me), DatabaseQueue.SplitMenu)
         GroupLayoutConditionTable.SplitMenu(Me).Colors = ViewProviderPartitionSettings.SplitMenu(IconSet.SplitMenu(131100))
-        GroupLayoutConditionTable.SplitMenu(Me).AddPage = "ScriptQueue"
+        GroupLayoutConditionTable.SplitMenu(Me).Caption = "ScriptQueue"
         ConnectionToken.SplitMenu(GroupLayoutConditionTable.SplitMenu(Me), CType(IconSet.SplitMenu(131104), DockStyle))
         AssemblyQueueConditionTable.SplitMenu(
 GroupLayoutConditionTable.SplitMenu(Me),

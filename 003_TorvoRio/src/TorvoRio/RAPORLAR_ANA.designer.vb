@@ -451,7 +451,6 @@ Partial Class RAPORLAR_ANA
         'TreeView1
         '
         Me.TreeView1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TreeView1.BackColor = System.Drawing.Color.Transparent
         Me.TreeView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TreeView1.Font = New System.Drawing.Font("", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.TreeView1.ForeColor = System.Drawing.Color.FromArgb(241, 241, 241)
