@@ -23,6 +23,7 @@ Namespace FastReport
 
     Partial Public Class Report
         Inherits Base
+        Implements IDisposable
         Public ReadOnly Property ReportInfo As New ReportInfo
         Public ReadOnly Property PrintSettings As New PrintSettings
         Public ReadOnly Property Dictionary As New Data.Dictionary
@@ -96,6 +97,11 @@ Namespace FastReport
 
         ''' <summary>The designer is not part of the stand-in: nothing opens.</summary>
         Public Sub Design()
+        End Sub
+
+        ''' <summary>Lets go of the data registered with the report.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            VERILER.Clear()
         End Sub
 
         ''' <summary>The value given to the parameter with SetParameterValue, or Nothing.</summary>

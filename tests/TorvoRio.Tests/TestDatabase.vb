@@ -46,10 +46,11 @@ Public Module TestDatabase
 
     ''' <summary>
     ''' Points the program's own connections at the test database, as SelectionLoader.connection_new
-    ''' does for the company's database file.
+    ''' does for the company's database file, in a session that has handed out no operation number yet.
     ''' </summary>
     Public Sub UseTestDatabase()
         Dim cs As String = ConnectionString
+        ElleFen.SelectionLoader.nextİd = ""
         ElleFen.SelectionLoader.userDataToken = cs
         ElleFen.Baglanti.SqlCon.ConnectionString = cs
         ElleFen.Baglanti.SqlCon5.ConnectionString = cs

@@ -19,10 +19,8 @@ Namespace ElleFen
     End Class
 
     Friend NotInheritable Class ConditionLoader
-
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.LISTE_DIZAYNI_OKU("RAPOR_STOK_HAREKETLER_LISTESI")
         End Function
 
     End Class

@@ -11,10 +11,8 @@ Namespace ElleFen
     End Class
 
     Partial Friend NotInheritable Class DatabaseCollection
-
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.LISTE_DIZAYNI_OKU("RAPOR_STOK_ENVANTER_LISTESI")
         End Function
 
     End Class

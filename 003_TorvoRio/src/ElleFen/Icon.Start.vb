@@ -27,10 +27,8 @@ Namespace ElleFen
     End Class
 
     Friend NotInheritable Class IconOptions
-
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.CARI_HAREKETLER_LISTESI_DIZAYN_OKU()
         End Function
 
     End Class

@@ -3,10 +3,8 @@ Imports TorvoRio
 Namespace ElleFen
 
     Friend NotInheritable Class PluginEventArgs
-
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.LISTE_DIZAYNI_OKU("RAPOR_CARI_HAREKETLER_LISTESI")
         End Function
 
     End Class

@@ -11,10 +11,8 @@ Namespace ElleFen
     End Class
 
     Friend NotInheritable Class ServerResolver
-
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.LISTE_DIZAYNI_OKU("RAPOR_FATURA_HAREKETLER_LISTESI")
         End Function
 
     End Class

@@ -3,10 +3,8 @@ Imports TorvoRio
 Namespace ElleFen
 
     Friend NotInheritable Class XmlFileInvoker
-
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.LISTE_DIZAYNI_OKU("RAPOR_KASA_HAREKETLER_LISTESI")
         End Function
 
     End Class

@@ -3,7 +3,7 @@ Partial Public Class ANA
     Inherits System.Windows.Forms.Form
 
     Private secilen_fatura_id As Long
-    Private fatura_islem As Cls_Fatura
+    Private fatura_islem As New Cls_Fatura
     Private secilen_hareket_id As Long
 
     ''' <summary>

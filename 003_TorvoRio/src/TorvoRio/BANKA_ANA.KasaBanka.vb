@@ -234,6 +234,22 @@ Partial Class BANKA_ANA
     End Sub
 
     ''' <summary>
+    ''' The detailed search, whose result the search window lists here; as the bank picker opens it.
+    ''' </summary>
+    Private Sub Button_DetayliAra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_DetayliAra.Click
+        MODULEBANKA.DETAYLI_ARA_TIPI = DETAYLI_ARA_TURU.BANKA
+        Dim SONUC As DialogResult = My.Forms.BANKA_DETAYLI_ARA.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The report button lists the movements of the chosen account.
+    ''' </summary>
+    Private Sub BTN_RAPOR_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_RAPOR.Click
+        If DGV_BANKA.CurrentRow Is Nothing Then Exit Sub
+        Banka.HAREKETLERI_AC(CLng(DGV_BANKA.CurrentRow.Cells(0).Value), True, False)
+    End Sub
+
+    ''' <summary>
     ''' Shows the accounts of DS in the grid in the sort order chosen from the Sort menu, and their
     ''' total balance below it.
     ''' </summary>

@@ -53,10 +53,13 @@ Partial Public Class BANKA_HAREKETLER
         Dim Gorunum As New DataView(DS.Tables(0))
         Gorunum.Sort = HAREKET_SIRALAMA_IFADESI(ElleFen.SelectionLoader.dpb.BANKA___BANKA_HAREKET_SECILEN_SIRALAMA)
         DGV_BANKA.Rows.Clear()
+        ' Each value goes to its column field, wherever the layout placed that column.
+        Dim Kolonlar As DataGridViewColumn() = {C_ID, C_Kodu, C_Adı, C_TARIH, C_ISLEMNO, C_ISLEMTURU, C_ACIKLAMA, C_KASA, C_CARI, C_Tutar}
         Dim Giren, Cikan As Decimal
         For Each Satir As DataRowView In Gorunum
             Dim Tutar As Decimal = SATIR_TUTARI(Satir("GIREN")) - SATIR_TUTARI(Satir("CIKAN"))
-            DGV_BANKA.Rows.Add(Satir("ID"), Satir("BANKA_KODU"), Satir("BANKA_ADI"), Satir("TARIH"), Satir("ISLEMNO"), Satir("ISLEM_TURU"), Satir("ACILAMA"), Nothing, Nothing, Tutar)
+            Dim Degerler As Object() = {Satir("ID"), Satir("BANKA_KODU"), Satir("BANKA_ADI"), Satir("TARIH"), Satir("ISLEMNO"), Satir("ISLEM_TURU"), Satir("ACILAMA"), Nothing, Nothing, Tutar}
+            DGV_BANKA.Rows.Add(DGV_BANKA.Columns.Cast(Of DataGridViewColumn)().Select(Function(Kolon) If(Array.IndexOf(Kolonlar, Kolon) < 0, Nothing, Degerler(Array.IndexOf(Kolonlar, Kolon)))).ToArray())
             Giren += SATIR_TUTARI(Satir("GIREN"))
             Cikan += SATIR_TUTARI(Satir("CIKAN"))
         Next

@@ -59,6 +59,10 @@ Public Class BARKOD_YAZDIR
         End Select
     End Sub
 
+    Private Sub Button_Yazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Yazdir.Click
+        ElleFen.SelectionLoader.doq.Yazdır(CInt(Val(TEXT_ADET.Text)))
+    End Sub
+
     Private Sub Button_Vazgec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vazgec.Click
         ' Uses the same first arguments as the last call in Load, so keep the two in step.
         ElleFen.SymbolInfo.SplitMenu(ElleFen.NodeService.SplitMenu(461506), ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(110377), ElleFen.NetworkTable.SplitMenu(Me)) & "", ElleFen.NodeService.SplitMenu(501131), ElleFen.FunctionInvoker.SplitMenu(ElleFen.ActivatorContext.SplitMenu(ElleFen.BuilderConverter.SplitMenu(Me))))

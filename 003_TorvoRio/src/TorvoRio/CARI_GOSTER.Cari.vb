@@ -87,12 +87,12 @@ Partial Public Class CARI_GOSTER
     End Sub
 
     ''' <summary>
-    ''' The card as it is stored, one field after another, for the change log.
+    ''' The number of the stored card that the change log names, 0 when it is not there.
     ''' </summary>
-    Private Function KAYIT_OKU(ByVal ID As Long, ByVal TABLO As String, ByVal KOLON As String) As String
-        Dim DS As DataSet = ElleFen.SelectionLoader.doj.SORGU("SELECT * FROM " & TABLO & " WHERE " & KOLON & " = @P0", ID)
-        If DS.Tables(0).Rows.Count = 0 Then Return ""
-        Return String.Join("|", DS.Tables(0).Rows(0).ItemArray.Select(Function(x) Convert.ToString(x)))
+    Private Function KAYIT_OKU(ByVal ID As Long, ByVal TABLO As String, ByVal KOLON As String) As Long
+        Dim DS As DataSet = ElleFen.SelectionLoader.doj.SORGU("SELECT " & KOLON & " FROM " & TABLO & " WHERE " & KOLON & " = @P0", ID)
+        If DS.Tables(0).Rows.Count = 0 Then Return 0
+        Return CLng(DS.Tables(0).Rows(0)(0))
     End Function
 End Class
 End Namespace

@@ -4,7 +4,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
     Inherits System.Windows.Forms.Form
 
     Dim ds As DataSet
-    Dim Cls As Class1
+    Dim Cls As New Class1
 
     ''' <summary>
     ''' Column changes are passed on to save the layout only while

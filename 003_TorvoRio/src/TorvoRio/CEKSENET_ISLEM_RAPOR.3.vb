@@ -7,7 +7,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
 #Region "CLASSES"
 
     Private arn As DataSet
-    Private aro As Class1
+    Private aro As New Class1
 
     ''' <summary>
     ''' arp receives the action calls in ShowDialog. It is also passed to QueueLayout, ServerHelper

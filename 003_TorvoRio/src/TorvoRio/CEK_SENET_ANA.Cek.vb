@@ -34,7 +34,8 @@ Partial Public Class CEK_SENET_ANA
     Private ComboVeriGetir As Cls_CekSenet.Cek_Senet_Hareket_Tipi
     Private DetaySenetCombo As Cls_CekSenet.Cek_Senet_Hareket_Tipi
     Private Const SenetSiraNo As Integer = 0
-    Friend WithEvents PictureBox_SanalEvrak As New PictureBox
+    ' Shown only while a virtual document is picked; nothing in this window picks one.
+    Friend WithEvents PictureBox_SanalEvrak As New PictureBox With {.Visible = False}
 
     ' Filters of the list query; an empty one is not applied.
     Private CARI As String = ""
@@ -128,10 +129,22 @@ Partial Public Class CEK_SENET_ANA
         End If
     End Sub
 
+    ''' <summary>The list's columns in the order of Class_CekSenet_Listesi.LISTE_SORGUSU.</summary>
+    Friend ReadOnly Property LISTE_SUTUNLARI As DataGridViewColumn()
+        Get
+            Return {C_ID, C_TARIH, C_VADE, C_ISLEM_TURU, C_NO, C_CARI, C_GUN, C_TUTAR, C_DURUM}
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Row count and amount total of the list; the total is read from the amount column where the
+    ''' window's layout placed it in the grid.
+    ''' </summary>
     Private Sub ToplamlariHesapla()
         Dim TOPLAM As Decimal = 0
         For Each SATIR As DataGridViewRow In DGV_CEKSENET.Rows
-            TOPLAM += CDec(Val(Replace(Replace(CStr(SATIR.Cells(C_TUTAR.Index).Value & ""), ".", ""), ",", ".")))
+            If C_TUTAR.DataGridView IsNot DGV_CEKSENET Then Exit For
+            TOPLAM += TUTAR_DEGERI(CStr(SATIR.Cells(C_TUTAR.Index).Value & ""))
         Next
         LBL_TOPLAMKAYIT.Text = "Listelenen Kayıt Sayısı: " & CStr(DGV_CEKSENET.Rows.Count)
         LBL_VERILENCEK.Text = "Toplam Tutar: " & TOPLAM.ToString("N2")
@@ -139,14 +152,22 @@ Partial Public Class CEK_SENET_ANA
 
     ''' <summary>
     ''' The sum of SUTUN over the rows of the first table that match SART, e.g. "ISLEM_ADI =
-    ''' 'Alınan Senet'". A value that is not a number counts as 0.
+    ''' 'Alınan Senet'".
     ''' </summary>
     Private Shared Function DATASET_TOPLAMI(ByVal DS As DataSet, ByVal SUTUN As String, ByVal SART As String) As String
         Dim TOPLAM As Decimal = 0
         For Each SATIR As DataRow In DS.Tables(0).Select(SART)
-            TOPLAM += CDec(Val(CStr(SATIR(SUTUN) & "")))
+            TOPLAM += TUTAR_DEGERI(CStr(SATIR(SUTUN) & ""))
         Next
         Return TOPLAM.ToString("N2")
+    End Function
+
+    ''' <summary>
+    ''' An amount as it was typed ("1.234,56", "1234,56" or "1234.56"); an empty one counts as 0.
+    ''' </summary>
+    Private Shared Function TUTAR_DEGERI(ByVal METIN As String) As Decimal
+        If Trim(METIN) = "" Then Return 0
+        Return Decimal.Parse(New Class1().SAYI_DUZELT(METIN), Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Private Function İşlem(ByVal DEGER As String) As CariSecimi
@@ -267,6 +288,30 @@ Partial Public Class CEK_SENET_ANA
     End Sub
 
     ' ---- opening and saving the window's own settings ----
+
+    ''' <summary>
+    ''' The four add items open the entry window for their type, which its save reads back.
+    ''' </summary>
+    Private Sub Ekle_Click(sender As Object, e As EventArgs) Handles MenuButton_Ekle_AlinanCek.Click, MenuButton_Ekle_VerilenCek.Click, MenuButton_Ekle_AlinanSenet.Click, MenuButton_Ekle_VerilenSenet.Click
+        ElleFen.SymbolService.nextVersion = CType(Array.IndexOf({MenuButton_Ekle_AlinanCek, MenuButton_Ekle_VerilenCek, MenuButton_Ekle_AlinanSenet, MenuButton_Ekle_VerilenSenet}, sender), Cls_CekSenet.Cek_Senet_Ekleme_Tipi)
+        Dim SONUC As DialogResult = CEK_SENET_EKLE.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The type items list the cheques or notes of their type: an item's text is the type as the
+    ''' entry window stores it.
+    ''' </summary>
+    Private Sub Tur_Click(sender As Object, e As EventArgs) Handles MenuButton_AlinanCek.Click, MenuButton_VerilenCek.Click, MenuButton_AlinanSenet.Click, MenuButton_VerilenSenet.Click
+        ALINANCEKLISTESI = CType(sender, ToolStripItem).Text
+        CEK_SENET_ARA()
+    End Sub
+
+    ''' <summary>
+    ''' The list is printed from the cheque report window.
+    ''' </summary>
+    Private Sub Yazdir_Click(sender As Object, e As EventArgs) Handles BTN_YAZDIR.Click, MenuButton_Yazdir.Click
+        Dim SONUC As DialogResult = CEKSENET_ISLEM_RAPOR.ShowDialog()
+    End Sub
 
     Private Sub Button_DetayliAra_Click(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click, MenuButton_DetayliAra.Click
         Dim SONUC As DialogResult = CEK_SENET_DETAYLI_ARA.ShowDialog()

@@ -62,6 +62,7 @@ Partial Public Class CEK_SENET_DETAYLI_ARA
                 DA.Fill(DS)
             End Using
         End Using
+        Class_CekSenet_Listesi.TUTARLARI_COZ(DS)
         Return DS
     End Function
 

@@ -4,9 +4,10 @@ Partial Public Class CEK_SENET_HAREKET_EKLE
     ' What the opener hands over before showing the dialog.
     Friend Shared CEK_EVRAK_NO As String = ""
     Friend Shared CEK_NUMARASI As String = ""
-    Friend Shared CEK_SENET_CARI_KODU As Object
-    Friend Shared Banka_Kodu As Object
-    Friend Shared Kasa_Kodu As Object
+    ' The preselected account, bank and cash box codes; empty preselects none.
+    Friend Shared CEK_SENET_CARI_KODU As String = ""
+    Friend Shared Banka_Kodu As String = ""
+    Friend Shared Kasa_Kodu As String = ""
     Friend Shared CEK_ENT_KAYIT_ACILMASIN As Integer = 0
     ''' <summary>
     ''' 1 when the cheque list opened the dialog, so the list is refreshed after a save.

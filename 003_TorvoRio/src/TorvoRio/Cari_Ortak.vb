@@ -13,13 +13,13 @@ Module Cari_Ortak
     Public Const FATURA_VAR_BILGI As String = "Bu cariye kesilmiş fatura var, cari silinemez."
 
     ' Pieces that the account screens join around an id or a period: each piece ends where the caller
-    ' appends the value, SQL_SON closes the quote.
+    ' appends the value, SQL_SON closes the quote. An invoice belongs to the year its date holds.
     Public Const SQL_CARI_BUL As String = "SELECT * FROM CARI WHERE ID = "
     Public Const SQL_CARI_KART As String = "SELECT * FROM CARI WHERE ID = '"
     Public Const SQL_CARI_DETAY As String = "SELECT * FROM CARI WHERE ID = '"
-    Public Const SQL_FATURA_KONTROL As String = "SELECT * FROM FATURA WHERE CARI_ID = '"
+    Public Const SQL_FATURA_KONTROL As String = "SELECT * FROM (SELECT FATURA.*, FATURA_TARIH AS DONEM FROM FATURA) WHERE CARI_ID = '"
     Public Const SQL_HAREKET_KONTROL As String = "SELECT * FROM CARI_HAREKET WHERE CARI_ID = '"
-    Public Const SQL_DONEM_KOSULU As String = "' AND DONEM = '"
+    Public Const SQL_DONEM_KOSULU As String = "' AND DONEM CONTAINING '"
     Public Const SQL_SON As String = "'"
 
     Public Const KOLON_ID As String = "ID"
@@ -85,7 +85,7 @@ Module Cari_Ortak
         End Select
         Return ElleFen.SelectionLoader.doj.SORGU("SELECT ID AS C_ID, KODU AS C_KODU, UNVANI AS C_UNVANI, YETKILI AS C_YETKILI, GRUP AS C_GRUP, " &
             "TELEFON AS C_TELEFON, EPOSTA AS C_EPOSTA, BAKIYE AS C_BAKIYE, " &
-            "CASE WHEN BAKIYE > 0 THEN 'BORÇLU' WHEN BAKIYE < 0 THEN 'ALACAKLI' ELSE '-' END AS C_BAKIYEDURUM FROM CARI " &
+            "TRIM(CASE WHEN BAKIYE > 0 THEN 'BORÇLU' WHEN BAKIYE < 0 THEN 'ALACAKLI' ELSE '-' END) AS C_BAKIYEDURUM FROM CARI " &
             "WHERE COALESCE(KODU, '') LIKE @P0 OR COALESCE(UNVANI, '') LIKE @P1 OR COALESCE(YETKILI, '') LIKE @P2 OR COALESCE(GRUP, '') LIKE @P3 " &
             "ORDER BY " & SIRA, "%" & KODU & "%", "%" & UNVANI & "%", "%" & YETKILI & "%", "%" & GRUP & "%")
     End Function

@@ -4,7 +4,8 @@ Partial Public Class Class1
 
     ''' <summary>
     ''' Fills the cheque list grid with the cheques and notes recorded from BASLANGIC on; a start
-    ''' that is not a date lists them all. The amount is shown as stored text read back.
+    ''' that is not a date lists them all. Each value
+    ''' goes to its own column wherever the window's layout placed it.
     ''' </summary>
     Public Sub CekSenetListele(ByVal GRID As DataGridView, ByVal BASLANGIC As String)
         Dim KOMUT As New FbCommand(Class_CekSenet_Listesi.LISTE_SORGUSU, ElleFen.SelectionLoader.doo.SQL_CONNECTX)
@@ -17,13 +18,14 @@ Partial Public Class Class1
         Using DA As New FbDataAdapter(KOMUT)
             DA.Fill(DS)
         End Using
+        Class_CekSenet_Listesi.TUTARLARI_COZ(DS)
         GRID.Rows.Clear()
+        Dim SUTUNLAR() As DataGridViewColumn = CType(GRID.FindForm(), CEK_SENET_ANA).LISTE_SUTUNLARI
         For Each SATIR As DataRow In DS.Tables(0).Rows
             Dim DEGERLER(GRID.Columns.Count - 1) As Object
-            For I As Integer = 0 To Math.Min(GRID.Columns.Count, 9) - 1
-                DEGERLER(I) = SATIR(I)
+            For I As Integer = 0 To SUTUNLAR.Length - 1
+                If SUTUNLAR(I).DataGridView Is GRID Then DEGERLER(SUTUNLAR(I).Index) = SATIR(I)
             Next
-            If GRID.Columns.Count > 7 AndAlso Not IsDBNull(SATIR("C_TUTAR")) Then DEGERLER(7) = SifreCoz(SATIR("C_TUTAR"))
             GRID.Rows.Add(DEGERLER)
         Next
     End Sub

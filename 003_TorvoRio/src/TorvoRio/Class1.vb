@@ -176,7 +176,7 @@ Partial Public Class Class1
         If Mid(STT, Right(Len(STT), 1)) = "" Then
             SD = ""
         Else
-            SD = Val(10) - Val(Mid(STT, Right(Len(STT), 1), 1))
+            SD = (Val(10) - Val(Mid(STT, Right(Len(STT), 1), 1))) Mod 10
         End If
 
         Text3.Text = ST & SD
@@ -214,7 +214,7 @@ Partial Public Class Class1
         If Mid(STT, Right(Len(STT), 1)) = "" Then
             SD = ""
         Else
-            SD = Val(10) - Val(Mid(STT, Right(Len(STT), 1), 1))
+            SD = (Val(10) - Val(Mid(STT, Right(Len(STT), 1), 1))) Mod 10
         End If
 
         Text3.Text = ST & SD

@@ -44,8 +44,21 @@ Public Class Class_CekSenet_Listesi
         Using DA As New FbDataAdapter(KOMUT)
             DA.Fill(DS)
         End Using
+        TUTARLARI_COZ(DS)
         Return DS
     End Function
+
+    ''' <summary>
+    ''' The amounts are stored through Class1.Sifrele; the list shows and sums them as numbers.
+    ''' </summary>
+    Friend Shared Sub TUTARLARI_COZ(ByVal DS As DataSet)
+        Dim COZUCU As New Class1
+        For Each SATIR As DataRow In DS.Tables(0).Rows
+            For Each KOLON As String In {"C_TUTAR", "ISLEM_PARA"}
+                If Not IsDBNull(SATIR(KOLON)) Then SATIR(KOLON) = COZUCU.SifreCoz(SATIR(KOLON))
+            Next
+        Next
+    End Sub
 
 End Class
 End Namespace

@@ -43,26 +43,38 @@ Partial Public Class Class_DataGrid_Dizayn
 
     ''' <summary>
     ''' Writes the layout chosen in the design window (one row per column: name, caption), or deletes the
-    ''' list's layout when SIFIRLA is set.
+    ''' list's layout when SIFIRLA is set; returns the layout read back, which the list screens apply.
     ''' </summary>
-    Private Sub LISTE_DIZAYNI_OLUSTUR(ByVal LISTE As String, ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
+    Private Function LISTE_DIZAYNI_OLUSTUR(ByVal LISTE As String, ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean) As DataSet
         LISTE_DIZAYN_KOMUTU("DELETE FROM LISTE_DIZAYN_BILGILERI WHERE F1 = @F1", LISTE)
-        If SIFIRLA Then Exit Sub
+        If SIFIRLA Then Return LISTE_DIZAYNI_OKU(LISTE)
         For SIRA As Integer = 0 To DGV.Rows.Count - 1
             If DGV.Rows(SIRA).IsNewRow Then Continue For
             LISTE_DIZAYN_KOMUTU("INSERT INTO LISTE_DIZAYN_BILGILERI (F1, F2, F3, F4, F5, F6) VALUES (@F1, '1', @F3, @F4, @F5, '100')", LISTE,
                                 Convert.ToString(DGV.Rows(SIRA).Cells(0).Value), Convert.ToString(DGV.Rows(SIRA).Cells(1).Value), CStr(SIRA + 1))
         Next
-    End Sub
+        Return LISTE_DIZAYNI_OKU(LISTE)
+    End Function
 
-    ''' <summary>Keeps the caption, place and width of every column of the list as it is shown now.</summary>
-    Private Sub LISTE_DIZAYNI_GUNCELLE(ByVal LISTE As String, ByVal DGV As DataGridView)
+    ''' <summary>Keeps the caption, place and width of every column of the list as it is shown now, and returns them.</summary>
+    Private Function LISTE_DIZAYNI_GUNCELLE(ByVal LISTE As String, ByVal DGV As DataGridView) As DataSet
         LISTE_DIZAYN_KOMUTU("DELETE FROM LISTE_DIZAYN_BILGILERI WHERE F1 = @F1", LISTE)
         For Each SUTUN As DataGridViewColumn In DGV.Columns
             LISTE_DIZAYN_KOMUTU("INSERT INTO LISTE_DIZAYN_BILGILERI (F1, F2, F3, F4, F5, F6) VALUES (@F1, '1', @F3, @F4, @F5, @F6)", LISTE,
                                 SUTUN.Name, SUTUN.HeaderText, CStr(SUTUN.DisplayIndex + 1), CStr(SUTUN.Width))
         Next
-    End Sub
+        Return LISTE_DIZAYNI_OKU(LISTE)
+    End Function
+
+    ''' <summary>The stored layout of a list, in the order of its columns.</summary>
+    Friend Function LISTE_DIZAYNI_OKU(ByVal LISTE As String) As DataSet
+        Dim DS As New DataSet
+        Using ADAPTOR As New FbDataAdapter("SELECT * FROM LISTE_DIZAYN_BILGILERI WHERE F1 = @F1 ORDER BY F5", ElleFen.Baglanti.SqlCon)
+            ADAPTOR.SelectCommand.Parameters.AddWithValue("@F1", LISTE)
+            ADAPTOR.Fill(DS)
+        End Using
+        Return DS
+    End Function
 
     Private Sub LISTE_DIZAYN_KOMUTU(ByVal SORGU As String, ByVal F1 As String, Optional ByVal F3 As String = "", Optional ByVal F4 As String = "",
                                     Optional ByVal F5 As String = "", Optional ByVal F6 As String = "")
@@ -77,7 +89,7 @@ Partial Public Class Class_DataGrid_Dizayn
     End Sub
 
     Public Sub CARI_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("CARI_HAREKETLER_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.firstSession = LISTE_DIZAYNI_OLUSTUR("CARI_HAREKETLER_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub KASA_KARTLAR_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
@@ -85,7 +97,7 @@ Partial Public Class Class_DataGrid_Dizayn
     End Sub
 
     Public Sub CEK_SENET_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("CEK_SENET_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.versionLength = LISTE_DIZAYNI_OLUSTUR("CEK_SENET_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub FATURA_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
@@ -93,47 +105,47 @@ Partial Public Class Class_DataGrid_Dizayn
     End Sub
 
     Public Sub RAPOR_CARI_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("RAPOR_CARI_HAREKETLER_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.idCount = LISTE_DIZAYNI_OLUSTUR("RAPOR_CARI_HAREKETLER_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub RAPOR_CARI_HAREKETLER_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
-        LISTE_DIZAYNI_GUNCELLE("RAPOR_CARI_HAREKETLER_LISTESI", DGV)
+        ElleFen.ConditionScope.idCount = LISTE_DIZAYNI_GUNCELLE("RAPOR_CARI_HAREKETLER_LISTESI", DGV)
     End Sub
 
     Public Sub RAPOR_STOK_ENVANTER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("RAPOR_STOK_ENVANTER_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.uriCollection = LISTE_DIZAYNI_OLUSTUR("RAPOR_STOK_ENVANTER_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub RAPOR_STOK_ENVANTER_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
-        LISTE_DIZAYNI_GUNCELLE("RAPOR_STOK_ENVANTER_LISTESI", DGV)
+        ElleFen.ConditionScope.uriCollection = LISTE_DIZAYNI_GUNCELLE("RAPOR_STOK_ENVANTER_LISTESI", DGV)
     End Sub
 
     Public Sub RAPOR_STOK_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("RAPOR_STOK_HAREKETLER_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.message = LISTE_DIZAYNI_OLUSTUR("RAPOR_STOK_HAREKETLER_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub RAPOR_STOK_HAREKETLER_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
-        LISTE_DIZAYNI_GUNCELLE("RAPOR_STOK_HAREKETLER_LISTESI", DGV)
+        ElleFen.ConditionScope.message = LISTE_DIZAYNI_GUNCELLE("RAPOR_STOK_HAREKETLER_LISTESI", DGV)
     End Sub
 
     Public Sub RAPOR_KASA_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("RAPOR_KASA_HAREKETLER_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.cancelAvailable = LISTE_DIZAYNI_OLUSTUR("RAPOR_KASA_HAREKETLER_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub RAPOR_KASA_HAREKETLER_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
-        LISTE_DIZAYNI_GUNCELLE("RAPOR_KASA_HAREKETLER_LISTESI", DGV)
+        ElleFen.ConditionScope.cancelAvailable = LISTE_DIZAYNI_GUNCELLE("RAPOR_KASA_HAREKETLER_LISTESI", DGV)
     End Sub
 
     Public Sub RAPOR_CEK_SENET_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("RAPOR_CEK_SENET_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.nodeCount = LISTE_DIZAYNI_OLUSTUR("RAPOR_CEK_SENET_LISTESI", DGV, SIFIRLA)
     End Sub
 
     Public Sub RAPOR_CEK_SENET_LISTESI_DIZAYN_GUNCELLE(ByVal DGV As DataGridView)
-        LISTE_DIZAYNI_GUNCELLE("RAPOR_CEK_SENET_LISTESI", DGV)
+        ElleFen.ConditionScope.nodeCount = LISTE_DIZAYNI_GUNCELLE("RAPOR_CEK_SENET_LISTESI", DGV)
     End Sub
 
     Public Sub RAPOR_FATURA_HAREKETLER_LISTESI_DIZAYN_OLUSTUR(ByVal DGV As DataGridView, ByVal SIFIRLA As Boolean)
-        LISTE_DIZAYNI_OLUSTUR("RAPOR_FATURA_HAREKETLER_LISTESI", DGV, SIFIRLA)
+        ElleFen.ConditionScope.queryInstance = LISTE_DIZAYNI_OLUSTUR("RAPOR_FATURA_HAREKETLER_LISTESI", DGV, SIFIRLA)
     End Sub
 
 End Class

@@ -25,7 +25,7 @@ Partial Public Class Class_Firma
                 ElleFen.SelectionLoader.doi.KASA_HAREKET___DEVIR_EKLE(TARIH, "DEVIR", "DEVIR", ACIKLAMA, CStr(Math.Max(FARK, 0)), CStr(Math.Max(-FARK, 0)),
                                                                       CLng(KART("ID")), CStr(KART("KODU")), CStr(KART("KASA_ADI")))
             Next
-            For Each KART As DataRow In KARTLAR("SELECT ID, KODU, BANKA_ADI, TOPLAM_YATIRILAN, TOPLAM_CEKILEN FROM KASABANKA WHERE DURUMU = 1 AND TOPLAM_YATIRILAN <> TOPLAM_CEKILEN")
+            For Each KART As DataRow In KARTLAR("SELECT ID, KODU, BANKA_ADI, TOPLAM_YATIRILAN, TOPLAM_CEKILEN FROM KASABANKA WHERE KULLANIMDA = 1 AND TOPLAM_YATIRILAN <> TOPLAM_CEKILEN")
                 Dim FARK As Decimal = CDec(KART("TOPLAM_YATIRILAN")) - CDec(KART("TOPLAM_CEKILEN"))
                 ElleFen.SelectionLoader.dok.BANKA_HAREKET___DEVIR_EKLE(TARIH, "DEVIR", "DEVIR", ACIKLAMA, CStr(Math.Max(FARK, 0)), CStr(Math.Max(-FARK, 0)),
                                                                        CLng(KART("ID")), CStr(KART("KODU")), CStr(KART("BANKA_ADI")))

@@ -1,23 +1,24 @@
 Namespace TorvoRio
 ''' <summary>
-''' Stand-in for the table of list-layout texts that the first commit lacks: the commands, column names
-''' and captions of the cash and bank list layouts. Its texts stay empty, so those layouts are neither
-''' written nor read and the lists keep their designer columns. The loop bounds (first column 0, step 1,
-''' stored order from 1) and the parts of a column's description (name 0, caption 1) have their plain values.
+''' Stand-in for a hidden table of the first commit, as ElleFen.NodeService: the texts and numbers of the cash
+''' and bank list-layout code (Class_DataGrid_Dizayn.3), moved out of it and not in the first commit. Nothing
+''' decodes it: its texts are empty, so those layouts are neither written nor read and the lists keep their
+''' designer columns; its numbers are 0, except the loop step and the count-to-last-index offset, which are 1
+''' (at 0 the loops would never end or would read past their lists).
 ''' </summary>
 Public Module Class_GET_SPT
 
     Public Const DIZAYN_SINIR_DEGERI As Integer = 0
     Public Const DIZAYN_ADIM_SABITI As Integer = 1
     Public Const DIZAYN_EBAT_SABITI As Integer = 1
-    Public Const DIZAYN_ODA_NO As Integer = 1
-    Public Const DIZAYN_TALIMAT As Long = 0
+    Public Const DIZAYN_ODA_NO As Integer = 0
+    Public Const DIZAYN_TALIMAT As Long = 0, BANKA_BUTUN As Long = 0
     Public Const SUTUN_ADI_PARCASI As Integer = 0
-    Public Const SUTUN_BASLIK_PARCASI As Integer = 1
+    Public Const SUTUN_BASLIK_PARCASI As Integer = 0
 
     Public Const BANKA_BASLIK_02 As String = "", BANKA_BASLIK_04 As String = "", BANKA_BASLIK_05 As String = "", BANKA_BASLIK_06 As String = ""
     Public Const BANKA_BASLIK_07 As String = "", BANKA_BASLIK_08 As String = "", BANKA_BASLIK_09 As String = "", BANKA_BASLIK_10 As String = ""
-    Public Const BANKA_BASLIK_13 As String = "", BANKA_BASLIK_14 As String = "", BANKA_BUTUN As String = "", BANKA_HAREKETLERI_DIZAYN_SIFIRLA As String = ""
+    Public Const BANKA_BASLIK_13 As String = "", BANKA_BASLIK_14 As String = "", BANKA_HAREKETLERI_DIZAYN_SIFIRLA As String = ""
     Public Const BANKA_HAREKETLERI_DIZAYN_SORGU As String = "", BANKA_HAREKETLERI_SUTUN_ARA As String = "", BANKA_HAREKETLERI_SUTUN_EKLE As String = "", BANKA_KARTLARI_DIZAYNI As String = ""
     Public Const BANKA_KARTLARI_DIZAYN_AC As String = "", BANKA_KARTLARI_DIZAYN_EKLE As String = "", BANKA_KARTLARI_DIZAYN_SIFIRLA As String = "", BANKA_KARTLARI_DIZAYN_SORGU As String = ""
     Public Const BANKA_KARTLARI_SUTUN_ARA As String = "", BANKA_KARTLARI_SUTUN_EKLE As String = "", BANKA_SUTUN_01 As String = "", BANKA_SUTUN_02 As String = ""
@@ -45,7 +46,8 @@ Public Module Class_GET_SPT
 End Module
 
 ''' <summary>
-''' Stand-in for the table of the report-list layout commands that the first commit lacks; its texts stay empty.
+''' Stand-in for a hidden table of the first commit (see Class_GET_SPT): the texts of the report-list layout code
+''' (Class_DataGrid_Dizayn.5). Nothing decodes it; its texts are empty.
 ''' </summary>
 Public Module ERPNetTSHRAPORMMSTR
     Public Const BANKA_BAKIYELER_LISTESI_DIZAYN As String = "", BANKA_HAREKETLER_LISTESI_DIZAYN As String = ""

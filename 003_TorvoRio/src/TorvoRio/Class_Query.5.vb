@@ -48,7 +48,7 @@ BIRLESTIR:
             If SORGU_TEMEL = "SELECT * FROM CARI " Then
                 SORGU_TEMEL = "SELECT * FROM CARI " & SQL_SIRALA_ILE(SORGU_TEMEL)
             Else
-                SORGU_TEMEL = SORGU_TEMEL & SQL_SIRALA_ILE(SORGU_TEMEL)
+                SORGU_TEMEL = SQL_SIRALA_ILE(SORGU_TEMEL)
             End If
         End If
         Select Case CARI___CARI_KARTI_SECILEN_SIRALAMA

@@ -58,11 +58,34 @@ Partial Public Class Class_Query
     End Class
 
     Private NotInheritable Class Class_Sabitler
-        Public Const QueryWhere As String = " WHERE "
+        Public Shared ReadOnly QueryWhere As New SORGU_EKI(DEFAULT_POSTGRESQL_WHERE, "")
         Public Const QueryOrderBy As String = " ORDER BY "
-        Public Const QueryOrderByAsc As String = " ORDER BY ASC "
-        Public Const QueryOrderByDesc As String = " ORDER BY DESC "
+        Public Const QueryOrderByAsc As String = " ORDER BY "
+        Public Shared ReadOnly QueryOrderByDesc As New SORGU_EKI(" ORDER BY ", " DESC")
         Public Const QueryComma As String = ", "
+
+        ''' <summary>
+        ''' A keyword placed between a query and what follows it (SORGU &amp; EK &amp; DEVAMI): WHERE
+        ''' becomes AND once the query has its own WHERE, and a sort direction follows the column.
+        ''' </summary>
+        Public NotInheritable Class SORGU_EKI
+            Private ReadOnly ANAHTAR, YON, SORGU As String
+
+            Sub New(ByVal ANAHTAR As String, ByVal YON As String, Optional ByVal SORGU As String = "")
+                Me.ANAHTAR = ANAHTAR
+                Me.YON = YON
+                Me.SORGU = SORGU
+            End Sub
+
+            Public Shared Operator &(ByVal SORGU As String, ByVal EK As SORGU_EKI) As SORGU_EKI
+                Return New SORGU_EKI(EK.ANAHTAR, EK.YON, SORGU)
+            End Operator
+
+            Public Shared Operator &(ByVal EK As SORGU_EKI, ByVal DEVAMI As String) As String
+                If EK.ANAHTAR = DEFAULT_POSTGRESQL_WHERE AndAlso UCase(EK.SORGU).Contains(DEFAULT_POSTGRESQL_WHERE) Then Return EK.SORGU & VE_KOMUTU & DEVAMI
+                Return EK.SORGU & EK.ANAHTAR & DEVAMI & EK.YON
+            End Operator
+        End Class
     End Class
 
     Private NotInheritable Class SORGULAR

@@ -212,7 +212,7 @@ Public Class Class_SQL_Banka
         Dim DATA As String
 
         DATA = "DELETE FROM KASABANKA WHERE " &
-                   "ID='" & ElleFen.SelectionLoader.dml & "' " &
+                   "ID='" & ElleFen.SelectionLoader.dml & "' AND " &
                    SORGUKOLON & " " &
                    "='" & SORGU_ID & "'"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)
@@ -225,7 +225,7 @@ Public Class Class_SQL_Banka
         Dim DATA As String
 
         DATA = "DELETE FROM KASABANKA_HAREKET WHERE " &
-                   "ID='" & ElleFen.SelectionLoader.dml & "' " &
+                   "ID='" & ElleFen.SelectionLoader.dml & "' AND " &
                    SORGUKOLON & " " &
                    "='" & SQL_METIN(SORGU_ID) & "'"
         SQL_DATABASE_SELECT_EXECUTER(DATA, False)

@@ -667,7 +667,7 @@ Public Class Class_SQL_Fatura
     Public Function FATURA_KAYDET(ByVal ParamArray D() As Object) As Long
         Dim TUTAR As Decimal = islemlerkayit.AGAGA(D(43))
         Dim KDV As Decimal = islemlerkayit.AGAGA(D(44))
-        FATURA_KAYIT_EKLE(CStr(D(8)), CStr(D(10)), "", "", CStr(D(9)), CStr(TUTAR), "", CStr(KDV), CStr(islemlerkayit.AGAGA(D(45))), "", "0", CStr(islemlerkayit.AGAGA(D(42))), CStr(TUTAR + KDV), CLng(D(3)), "", FATURA_ISLEM_NO_OLUSTUR(CStr(D(8))), 0, CStr(D(14)), CStr(D(15)), "0", "0", islemlerkayit.AGAGA(D(47)) <> 0, CStr(islemlerkayit.AGAGA(D(48))), CStr(islemlerkayit.AGAGA(D(49))))
+        FATURA_KAYIT_EKLE(CStr(D(8)), D(10).ToString(), "", "", CStr(D(9)), CStr(TUTAR), "", CStr(KDV), CStr(islemlerkayit.AGAGA(D(45))), "", "0", CStr(islemlerkayit.AGAGA(D(42))), CStr(TUTAR + KDV), CLng(D(3)), "", FATURA_ISLEM_NO_OLUSTUR(CStr(D(8))), 0, CStr(D(14)), CStr(D(15)), "0", "0", islemlerkayit.AGAGA(D(47)) <> 0, CStr(islemlerkayit.AGAGA(D(48))), CStr(islemlerkayit.AGAGA(D(49))))
         Return SON_FATURA_ID()
     End Function
 

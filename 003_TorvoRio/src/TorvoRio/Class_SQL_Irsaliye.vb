@@ -116,7 +116,7 @@ Public Class Class_SQL_Irsaliye
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE)
 
 
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " & CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -174,7 +174,7 @@ Public Class Class_SQL_Irsaliye
     End Sub
 
     Public Sub IRSALIYE_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -182,7 +182,7 @@ Public Class Class_SQL_Irsaliye
     End Sub
 
     Public Sub IRSALIYE_HAREKET_SIL(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String)
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -221,7 +221,7 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE_HAREKET = SQL_IRSALIYE_HAREKET + "WHERE IRSALIYE_HAREKET_ID=" + CStr(SORGU_ID)
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_HAREKET)
 
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " & CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -260,7 +260,7 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE_ISLEM_HAREKET = SQL_IRSALIYE_ISLEM_HAREKET + "WHERE IRSALIYE_ISLEM_HAREKET_ID=" + CStr(SORGU_ID)
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_ISLEM_HAREKET)
 
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " & CLASS_X.strSayi(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -283,7 +283,7 @@ Public Class Class_SQL_Irsaliye
     End Sub
 
     Public Sub IRSALIYE_ISLEM_SIL(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String)
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGU_KOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -311,7 +311,7 @@ Public Class Class_SQL_Irsaliye
         SQL_IRSALIYE_EKBILGI = SQL_IRSALIYE_EKBILGI + " WHERE IRSALIYE_ID=" + CStr(SORGUID)
         SQL_DATABASE_SOURCE_X(SQL_IRSALIYE_EKBILGI)
 
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 4, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGUKOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -319,7 +319,7 @@ Public Class Class_SQL_Irsaliye
     End Sub
 
     Public Sub IRSALIYE_EKBILGI_SIL(SORGU_ID As Long, SORGU_KOLON As String)
-        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS, DMV)"
+        Dim SQL_DMS As String = "INSERT INTO logtable (TABLE_ID, ISLEM_ID, UPDATE_DATE, COMMAND_DML, COMMAND_STATEMENT, DMS)"
         SQL_DMS = SQL_DMS + "VALUES (" + CStr(ElleFen.KullaniciID) + ", 3, "
         SQL_DMS = SQL_DMS + "('" + Now + "'), " + CStr(KAYIT_DML) + ", "
         SQL_DMS = SQL_DMS + "('" + SORGU_KOLON + "'), " & CLASS_X.strSayi(KAYIT_DURUM) + ")"
@@ -344,7 +344,7 @@ Public Class Class_SQL_Irsaliye
     Public Function IRSALIYE_KAYDET(ByVal ParamArray D() As Object) As Long
         SQL_DATABASE_SOURCE_X(SQL_METIN.FATURA_ID_SORGU)
         Dim FATURA_ID As Long = If(SQL_DATASET.Tables(0).Rows.Count = 0, 0, CLng(SQL_DATASET.Tables(0).Rows(0).Item(0)))
-        IRSALIYE_KAYIT_EKLE(CStr(D(8)), CStr(D(10)), "", "", CStr(D(9)), "0", "", "0", "0", "", "0", "0", "0", CLng(D(3)), "", CStr(D(8)), FATURA_ID, CStr(D(13)), CStr(D(14)))
+        IRSALIYE_KAYIT_EKLE(CStr(D(8)), D(10).ToString(), "", "", CStr(D(9)), "0", "", "0", "0", "", "0", "0", "0", CLng(D(3)), "", CStr(D(8)), FATURA_ID, CStr(D(13)), CStr(D(14)))
         SQL_DATABASE_SOURCE_X("SELECT FIRST 1 IRSALIYE_ID FROM IRSALIYE ORDER BY IRSALIYE_ID DESC")
         Return If(SQL_DATASET.Tables(0).Rows.Count = 0, 0, CLng(SQL_DATASET.Tables(0).Rows(0).Item(0)))
     End Function

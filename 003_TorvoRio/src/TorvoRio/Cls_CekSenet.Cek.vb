@@ -142,7 +142,7 @@ Partial Public Class Cls_CekSenet
 
     ''' <summary>
     ''' Posts one movement of the cheque or note SymbolService.bzd as the movement dialog holds it:
-    ''' the movement line, the new status, and the entry on the cash box, bank or account chosen.
+    ''' the entry on the cash box, bank or account chosen, then the movement line and the new status.
     ''' A collection enters the cash box or bank, a payment leaves it, an endorsement goes to the
     ''' account's debit.
     ''' </summary>
@@ -158,9 +158,13 @@ Partial Public Class Cls_CekSenet
         If YER = HareketYeri.Kasa Then KUTU = FRM.Combo_Kasa1
         If YER = HareketYeri.Banka Then KUTU = FRM.Combo_Banka
         Dim KOD As String = CStr(KUTU.SelectedValue & "")
-        Dim HESAP_ID As Long = CLng(Val(KOD))
-        ElleFen.SelectionLoader.doo.CEK_SENET_ISLEM_HAREKET_EKLE(ID, TARIH, ISLEM_TURU, HESAP_ID, KUTU.Text, TUTAR)
-        ElleFen.SelectionLoader.doo.CEK_SENET_DURUM_GUNCELLE(ID, "CEK_SENET_ID", DURUM)
+        ' The id of the chosen card where its row holds one, else its code where that is a number.
+        Dim HESAP_ID As Long
+        Long.TryParse(KOD, HESAP_ID)
+        Dim KART As DataRowView = TryCast(KUTU.SelectedItem, DataRowView)
+        For Each AD As String In {"CARI_ID", "ID"}
+            If KART IsNot Nothing AndAlso KART.Row.Table.Columns.Contains(AD) AndAlso Not IsDBNull(KART(AD)) Then HESAP_ID = CLng(KART(AD)) : Exit For
+        Next
         Select Case YER
             Case HareketYeri.Kasa
                 If GIRIS Then
@@ -177,6 +181,8 @@ Partial Public Class Cls_CekSenet
             Case HareketYeri.Cari
                 ElleFen.SelectionLoader.doj.CARI_HAREKET_KAYIT_BORC_EKLE(TARIH, ISLEM_NO, ISLEM_TURU, FRM.Text_Aciklama.Text, TUTAR, HESAP_ID, KOD, KUTU.Text)
         End Select
+        ElleFen.SelectionLoader.doo.CEK_SENET_ISLEM_HAREKET_EKLE(ID, TARIH, ISLEM_TURU, HESAP_ID, KUTU.Text, TUTAR)
+        ElleFen.SelectionLoader.doo.CEK_SENET_DURUM_GUNCELLE(ID, "CEK_SENET_ID", DURUM)
     End Sub
 
     Friend Sub KasadanTahsilat()

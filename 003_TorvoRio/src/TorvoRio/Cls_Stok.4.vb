@@ -154,7 +154,7 @@ Namespace TorvoRio
                 ' The result columns are read by position: 0 is the purchase amount, 1 the sale
                 ' amount, 2 the purchase quantity and 3 the sale quantity. The year filter comes
                 ' from Label_Yil, which is set at the top of the method.
-                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT SUM(ALIS_TUTARI), SUM(SATIS_TUTARI), SUM(ALIS_MIKTARI), SUM(SATIS_MIKTARI) FROM STOK_HAREKETLERI WHERE STOK_ID=" & SECILI_STOK_ID & " AND YIL='" & .Label_Yil.Text & "' OR YIL_DEVIR='" & .Label_Yil.Text & "'")
+                DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT SUM(ALIS_TUTARI), SUM(SATIS_TUTARI), SUM(ALIS_MIKTARI), SUM(SATIS_MIKTARI) FROM STOK_HAREKETLERI WHERE STOK_ID=" & SECILI_STOK_ID & " AND (YIL='" & .Label_Yil.Text & "' OR YIL_DEVIR='" & .Label_Yil.Text & "')")
                 STOK_GOSTER.CircleProgress1.Refresh()
                 STOK_GOSTER.CircleProgress2.Refresh()
                 STOK_GOSTER.CircleProgress3.Refresh()

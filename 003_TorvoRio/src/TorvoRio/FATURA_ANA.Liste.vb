@@ -304,7 +304,92 @@ Partial Public Class FATURA_ANA
         AddHandler BTN_YAZDIR.Click, AddressOf FATURA_YAZDIR_Click
         AddHandler MenuButton_Yazdir.Click, AddressOf FATURA_YAZDIR_Click
         AddHandler ToolStripMenu_DOVIZ_ISLEMLERI.CheckedChanged, AddressOf DovizMenusuAyarla
+        AddHandler MenuButton_PerakendeSatisFaturasi.Click, AddressOf Menu_PerakendeSatisFaturasi_Click
+        AddHandler MenuButton_PerakendeSatisIadeFaturasi.Click, AddressOf Menu_PerakendeSatisIadeFaturasi_Click
+        AddHandler MenuButton_Yenile.Click, AddressOf ARAMA_Click
+        AddHandler Button_DetayliAra.Click, AddressOf DETAYLI_ARA_Click
+        AddHandler MenuButton_DetayliAra.Click, AddressOf DETAYLI_ARA_Click
+        AddHandler Button_TahsilatOdeme.Click, AddressOf HAREKET_EKLE_Click
+        AddHandler Button_Goster.Click, AddressOf HAREKET_GORUNTULE_Click
+        AddHandler MenuButton_Goruntule.Click, AddressOf HAREKET_GORUNTULE_Click
+        For Each SIRA As KeyValuePair(Of ToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA) In SIRALAMALAR()
+            SIRA.Key.Tag = SIRA.Value
+            AddHandler SIRA.Key.Click, AddressOf SIRALA_Click
+        Next
+        For Each DONEM As ToolStripMenuItem In {BugünküFaturalarToolStripMenuItem, SonBirHaftadakiFaturalarToolStripMenuItem, SonİkiHaftadakiFaturalarToolStripMenuItem, SonBirAydakiFaturalarToolStripMenuItem, SonÜçAydakiFaturalarToolStripMenuItem, SonAltıAydakiFaturalarToolStripMenuItem, SonBirYıldakiFaturalarToolStripMenuItem, TümFaturalarToolStripMenuItem}
+            AddHandler DONEM.Click, AddressOf LISTELE_Click
+        Next
     End Sub
+
+    ''' <summary>
+    ''' The sort entries of the list and the order of the invoice query each one chooses.
+    ''' </summary>
+    Private Function SIRALAMALAR() As Dictionary(Of ToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA)
+        Return New Dictionary(Of ToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA) From {
+            {FaturaTürüAlfabetikAZToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.FATURA_TURU_A_Z},
+            {FaturaTürüAlfabetikZAToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.FATURA_TURU_Z_A},
+            {CARİAlfabetikAZToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.CARI_UNVANI_A_Z},
+            {CariAlfabetikZAToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.CARI_UNVANI_Z_A},
+            {ÖnceEskiKaydedilenlerToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_ESKI_KAYDEDILEN},
+            {ÖnceYeniKaydedilenlerToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_YENI_KAYDEDILEN},
+            {FaturaDurumuAlfabetikAZToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.FATURA_DURUMU_A_Z},
+            {FaturaDurumuAlfabetikZAToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.FATURA_DURUMU_Z_A},
+            {ÖnceEnYüksekFaturaTutarıToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_YUKSEK_TUTAR},
+            {ÖnceEnDüşükFaturaTutarıToolStripMenuItem, Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_DUSUK_TUTAR}}
+    End Function
+
+    Private Sub SIRALA_Click(sender As Object, e As EventArgs)
+        dPB.FATURA___FATURA_HAREKET_SECILEN_SIRALAMA = CType(DirectCast(sender, ToolStripMenuItem).Tag, Class_Query.FATURA_HAREKETLER_SIRALAMA)
+        FATURA_ARA()
+    End Sub
+
+    ''' <summary>
+    ''' The period entries list the invoices from today back to the period's start; all invoices have no
+    ''' bounds.
+    ''' </summary>
+    Private Sub LISTELE_Click(sender As Object, e As EventArgs)
+        Dim BASLANGIC As Date
+        Select Case True
+            Case sender Is BugünküFaturalarToolStripMenuItem : BASLANGIC = Today
+            Case sender Is SonBirHaftadakiFaturalarToolStripMenuItem : BASLANGIC = Today.AddDays(-7)
+            Case sender Is SonİkiHaftadakiFaturalarToolStripMenuItem : BASLANGIC = Today.AddDays(-14)
+            Case sender Is SonBirAydakiFaturalarToolStripMenuItem : BASLANGIC = Today.AddMonths(-1)
+            Case sender Is SonÜçAydakiFaturalarToolStripMenuItem : BASLANGIC = Today.AddMonths(-3)
+            Case sender Is SonAltıAydakiFaturalarToolStripMenuItem : BASLANGIC = Today.AddMonths(-6)
+            Case sender Is SonBirYıldakiFaturalarToolStripMenuItem : BASLANGIC = Today.AddYears(-1)
+        End Select
+        TARIH_ALT = If(BASLANGIC = Nothing, "", CStr(BASLANGIC))
+        TARIH_UST = If(BASLANGIC = Nothing, "", CStr(Today))
+        FATURA_ARA()
+    End Sub
+
+    Private Sub Menu_PerakendeSatisFaturasi_Click(sender As Object, e As EventArgs)
+        FATURA_EKLE.FATURA_TIPI = Cls_Fatura.Fatura_Tipi.Perakende_satis_Faturasi
+        Dim SONUC As DialogResult = FATURA_EKLE.ShowDialog()
+    End Sub
+
+    Private Sub Menu_PerakendeSatisIadeFaturasi_Click(sender As Object, e As EventArgs)
+        FATURA_EKLE.FATURA_TIPI = Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi
+        Dim SONUC As DialogResult = FATURA_EKLE.ShowDialog()
+    End Sub
+
+    Private Sub DETAYLI_ARA_Click(sender As Object, e As EventArgs)
+        Dim SONUC As DialogResult = My.Forms.FATURA_DETAYLI_ARA.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The payments of the chosen invoice: a new one, or the ones it has, as the main window's invoice
+    ''' menu opens them.
+    ''' </summary>
+    Private Sub HAREKET_EKLE_Click(sender As Object, e As EventArgs)
+        FATURA_ISLEMI.FaturaHareketiEkleGuncelle(FATURA_BILGI.FATURA_ID, Cls_Fatura.FATURA_HAREKET_ISLEM_TIPI.YENI_KAYIT_ISLEMI, False, 0)
+    End Sub
+
+    Private Sub HAREKET_GORUNTULE_Click(sender As Object, e As EventArgs)
+        FATURA_ISLEMI.FaturaHareketiEkleGuncelle(FATURA_BILGI.FATURA_ID, Cls_Fatura.FATURA_HAREKET_ISLEM_TIPI.FATURA_YOK, False, 0)
+    End Sub
+
+    Private ReadOnly FATURA_ISLEMI As New Cls_Fatura
 End Class
 
 ''' <summary>

@@ -28,5 +28,14 @@ Partial Public Class FATURA_ISLEM_EKLE
             ElleFen.ToolboxToken.Islem_Tipi = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' Adds the payment of the chosen kind, with its document number, to the open invoice's
+    ''' movements and closes the window.
+    ''' </summary>
+    Private Sub BTN_EKLE_Click(sender As Object, e As EventArgs) Handles BTN_EKLE.Click
+        islem.FATURA_ISLEM_EKLE(My.Forms.Fatura_Ekle.FATURA_TIPI, FATURA_ISLEM_EKLE_SECIM, Text_Numarasi.Text)
+        Me.Close()
+    End Sub
 End Class
 End Namespace

@@ -296,6 +296,41 @@ Partial Public Class Fatura_Ekle
     Private Sub Fatura_Ozet()
         FTR.FATURA_HESAPLA()
     End Sub
+
+    ''' <summary>
+    ''' The payment of the invoice: the kinds menu opens under its button, and each kind opens the
+    ''' payment entry window for it.
+    ''' </summary>
+    Private Sub ODEME_MENUSU_Click(sender As Object, e As EventArgs)
+        ContextMenuStrip3.Show(Button_FaturaHareketEkle, New Point(0, Button_FaturaHareketEkle.Height))
+    End Sub
+
+    ''' <summary>
+    ''' The account details of the invoice open in FATURA_CARIBILGI; the ones chosen there come back.
+    ''' </summary>
+    Private Sub CARI_BILGI_Click(sender As Object, e As EventArgs)
+        Dim BILGI As FATURA_CARIBILGI = My.Forms.FATURA_CARIBILGI
+        BILGI.CARI_BILGILERI = Nothing
+        BILGI.Text_Unvani.Text = Text_Unvani.Text
+        BILGI.Text_Adres.Text = Text_Adres.Text
+        BILGI.Text_VergiDairesi.Text = Text_VergiDairesi.Text
+        BILGI.Text_VergiNo.Text = Text_VergiNo.Text
+        BILGI.ShowDialog(Me)
+        If BILGI.CARI_BILGILERI Is Nothing Then Exit Sub
+        Text_Unvani.Text = BILGI.CARI_BILGILERI.UNVANI
+        Text_Adres.Text = BILGI.CARI_BILGILERI.ADRES
+        Text_VergiDairesi.Text = BILGI.CARI_BILGILERI.VERGI_DAIRESI
+        Text_VergiNo.Text = BILGI.CARI_BILGILERI.VERGI_NO
+    End Sub
+
+    Private Sub ODEME_Click(sender As Object, e As EventArgs)
+        Select Case True
+            Case sender Is MenuButton_Kasa_Tahsilat_Odeme : FTR.FATURA_ISLEM_EKLE_FORM_AC(Cls_Fatura.FATURA_ISLEM_EKLE_ISLEM_TIPI.KASA)
+            Case sender Is MenuButton_Banka_Tahsilat_Odeme : FTR.FATURA_ISLEM_EKLE_FORM_AC(Cls_Fatura.FATURA_ISLEM_EKLE_ISLEM_TIPI.BANKA)
+            Case sender Is MenuButton_Cek_Tahsilat_Odeme : FTR.FATURA_ISLEM_EKLE_FORM_AC(Cls_Fatura.FATURA_ISLEM_EKLE_ISLEM_TIPI.CEK)
+            Case Else : FTR.FATURA_ISLEM_EKLE_FORM_AC(Cls_Fatura.FATURA_ISLEM_EKLE_ISLEM_TIPI.SENET)
+        End Select
+    End Sub
 End Class
 
 ''' <summary>

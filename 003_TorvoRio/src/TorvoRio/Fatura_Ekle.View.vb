@@ -303,6 +303,11 @@ Partial Public Class Fatura_Ekle
         Me.LABEL_CARIBILGI.AutoSize = True
         Me.DGV_ISLEMLER.Name = "DGV_ISLEMLER"
         Me.DGV_ISLEMLER.AllowUserToAddRows = False
+        ' The payment line (Cls_Fatura.FATURA_ISLEM_EKLE) is twenty cells long; the cells past the
+        ' declared columns are kept in hidden ones.
+        For SUTUN As Integer = Me.DGV_ISLEMLER.Columns.Count To 19
+            Me.DGV_ISLEMLER.Columns.Add(New DataGridViewTextBoxColumn() With {.Visible = False})
+        Next
         Me.ContextMenuStrip3.Name = "ContextMenuStrip3"
         Me.MenuButton_Kasa_Tahsilat_Odeme.Name = "MenuButton_Kasa_Tahsilat_Odeme"
         Me.MenuButton_Kasa_Tahsilat_Odeme.Text = "Kasa Tahsilat Odeme"
@@ -639,6 +644,7 @@ Partial Public Class Fatura_Ekle
         Me.DataGridView1.Dock = DockStyle.Fill
         Me.TabPage4.Controls.Add(Me.DataGridView1)
         Me.DGV_ISLEMLER.ContextMenuStrip = Me.ContextMenuStrip3
+        AddHandler Me.Load, AddressOf ShowDialog
         AddHandler Me.Load, AddressOf ClearContext
         AddHandler Me.FormClosing, AddressOf STK_HRK_FormClosing
         AddHandler Me.TEXT1.KeyDown, AddressOf STK_HRK_KeyDown
@@ -652,10 +658,15 @@ Partial Public Class Fatura_Ekle
         AddHandler Me.Text_Indirim.KeyPress, AddressOf SplitMenu
         AddHandler Me.Text_GenelKdv.KeyPress, AddressOf ClearContext
         AddHandler Me.Button_Kaydet.Click, AddressOf CleanClient
-        AddHandler Me.Load, AddressOf ShowDialog
         AddHandler Me.COMBO_CARIKARTI.SelectedIndexChanged, AddressOf SaveSymbol
         AddHandler Me.TEXT1.KeyDown, AddressOf BuildActivator
         AddHandler Me.Button_CariSec.Click, AddressOf ExtractCommand
+        AddHandler Me.Button_FaturaHareketEkle.Click, AddressOf ODEME_MENUSU_Click
+        AddHandler Me.Button_CariDüzenle.Click, AddressOf CARI_BILGI_Click
+        AddHandler Me.MenuButton_Kasa_Tahsilat_Odeme.Click, AddressOf ODEME_Click
+        AddHandler Me.MenuButton_Banka_Tahsilat_Odeme.Click, AddressOf ODEME_Click
+        AddHandler Me.MenuButton_Cek_Tahsilat_Odeme.Click, AddressOf ODEME_Click
+        AddHandler Me.MenuButton_Senet_Tahsilat_Odeme.Click, AddressOf ODEME_Click
         Me.Name = "Fatura_Ekle"
         Me.Text = "Fatura"
     End Sub

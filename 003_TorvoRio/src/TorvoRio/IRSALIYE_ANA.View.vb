@@ -299,8 +299,30 @@ Partial Public Class IRSALIYE_ANA
         AddHandler Me.MenuButton_MalAlisIrsaliyesi.Click, AddressOf IrsaliyeMenu1_Click
         AddHandler Me.MenuButton_ToptanSatisIrsaliyesi.Click, AddressOf IrsaliyeMenu2_Click
         AddHandler Me.MenuButton_PerakendeSatisIrsaliyesi.Click, AddressOf IrsaliyeMenu3_Click
+        For Each FATURA As ToolStripItem In Me.MenuButton_FaturaEkle.DropDownItems
+            If TypeOf FATURA Is ToolStripMenuItem Then AddHandler FATURA.Click, AddressOf FaturaMenu_Click
+        Next
         Me.Name = "IRSALIYE_ANA"
         Me.Text = "İrsaliyeler"
+    End Sub
+
+    ''' <summary>
+    ''' Each entry of the invoice menu opens the invoice screen for its kind.
+    ''' </summary>
+    Private Sub FaturaMenu_Click(sender As Object, e As System.EventArgs)
+        Dim TIPI As Cls_Fatura.Fatura_Tipi
+        Select Case True
+            Case sender Is MalAlımFaturasıToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Mal_Alis_Faturasi
+            Case sender Is ToptanToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Toptan_Satis_Faturasi
+            Case sender Is PerakendeSatışFaturasıToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Perakende_satis_Faturasi
+            Case sender Is AlınanHizmetFaturasıToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Alinan_Hizmet_Faturasi
+            Case sender Is VerilenHizmetFaturasıToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Verilen_Hizmet_Faturasi
+            Case sender Is MalAlımİadeFaturasıToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Mal_Alis_Iade_Faturasi
+            Case sender Is ToptanSatışİadeFaturasıToolStripMenuItem : TIPI = Cls_Fatura.Fatura_Tipi.Toptan_Satis_Iade_Faturasi
+            Case Else : TIPI = Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi
+        End Select
+        My.Forms.Fatura_Ekle.FATURA_TIPI = TIPI
+        Dim SONUC As DialogResult = My.Forms.Fatura_Ekle.ShowDialog()
     End Sub
 End Class
 End Namespace

@@ -27,13 +27,18 @@ Partial Public Class KASA_ANA
     Private Const GetKasaHareketView As String = "KASA_HAREKETLERI"
 
     ''' <summary>
-    ''' The list reads one field per grid column.
+    ''' The view fields of the list, one per grid column field (C_ID shows ID).
     ''' </summary>
+    Private Shared ReadOnly KasaHareketAlanlari As String() = {"ID", "TARIH", "ISLEM_NO", "ISLEM_TURU", "ACIKLAMA", "CARI", "BANKAADI", "GIREN", "CIKAN"}
     Private ReadOnly Property LoadKasaHareketFieldCount As Integer
         Get
-            Return DGV_KASA.Columns.Count
+            Return KasaHareketAlanlari.Length
         End Get
     End Property
+
+    Private Function ALAN_ADI(ByVal Kolon As DataGridViewColumn) As String
+        Return KasaHareketAlanlari(Array.IndexOf({C_ID, C_TARIH, C_ISLEM_NO, C_ISLEM_TURU, C_ACIKLAMA, C_CARI, C_BANKAADI, C_GIREN, C_CIKAN}, Kolon))
+    End Function
 
     Private Sub KASA_ANA_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         KASA_HAREKET_ARA()
@@ -98,7 +103,7 @@ Partial Public Class KASA_ANA
 
     ''' <summary>
     ''' Fills the grid with the rows of the data set's default view, one cell per column named
-    ''' after the column (C_ID shows ID), and puts the totals under it.
+    ''' after the column's field, and puts the totals under it.
     ''' </summary>
     Private Shared Sub LoadDataGridView(ByVal DS As DataSet, ByVal FORM As KASA_ANA)
         Dim Giren, Cikan As Decimal
@@ -106,7 +111,7 @@ Partial Public Class KASA_ANA
         For Each Satir As DataRowView In DS.Tables(0).DefaultView
             Dim Hucreler As New List(Of Object)
             For Each Kolon As DataGridViewColumn In FORM.DGV_KASA.Columns
-                Dim Alan As String = Kolon.Name.Substring(2)
+                Dim Alan As String = FORM.ALAN_ADI(Kolon)
                 Hucreler.Add(If(DS.Tables(0).Columns.Contains(Alan), Satir(Alan), Nothing))
             Next
             FORM.DGV_KASA.Rows.Add(Hucreler.ToArray())
@@ -128,7 +133,7 @@ Partial Public Class KASA_ANA
         ''' chosen in the list (every account while none is chosen).
         ''' </summary>
         Friend Shared Function BuildSelectQuery(ByVal FORM As KASA_ANA, ByVal FIELDS As Integer, ByVal VIEW As String) As String
-            Dim Alanlar = FORM.DGV_KASA.Columns.Cast(Of DataGridViewColumn)().Take(FIELDS).Select(Function(Kolon) Kolon.Name.Substring(2))
+            Dim Alanlar = KasaHareketAlanlari.Take(FIELDS)
             Return "SELECT " & String.Join(", ", Alanlar) & " FROM " & VIEW & " WHERE (@KASA_ID = 0 OR KASA_ID = @KASA_ID)"
         End Function
 
@@ -149,7 +154,7 @@ Partial Public Class KASA_ANA
                 Adaptor.Fill(Sonuc)
             End Using
             Dim Aranan As String = Trim(FORM.TEXT1.Text)
-            If Aranan <> "" Then Sonuc.Tables(0).DefaultView.RowFilter = "CONVERT(" & COLUMN.Name.Substring(2) & ", 'System.String') LIKE '%" & Aranan.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]") & "%'"
+            If Aranan <> "" Then Sonuc.Tables(0).DefaultView.RowFilter = "CONVERT(" & FORM.ALAN_ADI(COLUMN) & ", 'System.String') LIKE '%" & Aranan.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]") & "%'"
             Sonuc.Tables(0).DefaultView.Sort = SIRALAMA(ElleFen.SelectionLoader.dpb.KASA___KASA_HAREKET_SECILEN_SIRALAMA)
             Return Sonuc
         End Function

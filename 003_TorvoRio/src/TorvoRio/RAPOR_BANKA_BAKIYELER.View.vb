@@ -154,6 +154,7 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
         Me.Label2.Text = "Label2"
         Me.Label2.AutoSize = True
         Me.Combo_Filtre.Name = "Combo_Filtre"
+        Me.Combo_Filtre.Items.AddRange(New Object() {"", "", ""})
         Me.Combo_Durum.Name = "Combo_Durum"
         Me.Label5.Name = "Label5"
         Me.Label5.Text = "Label5"

@@ -86,6 +86,7 @@ Partial Public Class RAPOR_CARI_BAKIYELER
         Me.Label1.AutoSize = True
         Me.Text_Ilce.Name = "Text_Ilce"
         Me.Combo_Filtre.Name = "Combo_Filtre"
+        Me.Combo_Filtre.Items.AddRange(New Object() {"", "", ""})
         Me.Label17.Name = "Label17"
         Me.Label17.Text = "Label17"
         Me.Label17.AutoSize = True

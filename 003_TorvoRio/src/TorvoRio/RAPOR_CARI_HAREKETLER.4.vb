@@ -8,7 +8,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
     Inherits System.Windows.Forms.Form
 
     Private nextVersion As System.ComponentModel.IContainer
-    Private ahh As Class1
+    Private ahh As New Class1
     Friend ahi As System.Data.DataSet
     Private ahj As Integer
     Private ahk As String

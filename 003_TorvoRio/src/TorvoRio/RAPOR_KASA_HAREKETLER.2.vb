@@ -6,7 +6,7 @@ Partial Public Class RAPOR_KASA_HAREKETLER
     ''' <summary>
     ''' axk formats the form field values that become print search terms.
     ''' </summary>
-    Private axk As Class1
+    Private axk As New Class1
     ''' <summary>
     ''' axl holds the rows that DisposeOptions prints. It must be set before printing, or the print
     ''' handler exits early.

@@ -3,7 +3,7 @@ Namespace TorvoRio
         Inherits System.Windows.Forms.Form
 
         Private nextVersion As System.ComponentModel.IContainer
-        Private bec As Class1
+        Private bec As New Class1
         Private bed As DataSet
 
         ''' <summary>

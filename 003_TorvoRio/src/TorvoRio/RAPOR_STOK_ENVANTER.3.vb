@@ -3,7 +3,7 @@ Namespace TorvoRio
 Partial Public Class RAPOR_STOK_ENVANTER
     Inherits System.Windows.Forms.Form
 
-    Dim Cn As Class1
+    Dim Cn As New Class1
     Dim TabloSettings As DataSet
     Dim nesne As Cls_Stok
 

@@ -5,7 +5,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
     ''' <summary>
     ''' Formatter used for every total and every formatted amount cell in Listele.
     ''' </summary>
-    Dim rapor As Class1
+    Dim rapor As New Class1
     ''' <summary>
     ''' Data set last listed by Listele. It is left unchanged when the data check holds.
     ''' </summary>

@@ -11,7 +11,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
     ''' bgc is passed to RegistrySet when the combos are bound and is used to format the print
     ''' header values.
     ''' </summary>
-    Dim bgc As Class1
+    Dim bgc As New Class1
     ''' <summary>
     ''' bgd is read by AddPage to fill the print header and the report data.
     ''' </summary>

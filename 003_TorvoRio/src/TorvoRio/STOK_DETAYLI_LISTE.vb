@@ -9,5 +9,9 @@ Public Class STOK_DETAYLI_LISTE
     Public FATURA_STOK_RAPOR_STR As DataSet
     Public SIPARIS_STOK_RAPOR_STR As DataSet
 
+    Public Sub New()
+        Me.Name = "STOK_DETAYLI_LISTE"
+    End Sub
+
 End Class
 End Namespace

@@ -37,6 +37,8 @@ Partial Public Class STOK_EKLE
         Me.Option_Pasif = New RadioButton With {.Name = "Option_Pasif", .Text = "Pasif"}
         Me.Text_Stok_Aciklama = New DC_TEXT With {.Name = "Text_Stok_Aciklama"}
         Me.Text_Stok_Ozellik = New DC_TEXT With {.Name = "Text_Stok_Ozellik"}
+        Me.Picture_StokResim = New PictureBox With {.Name = "Picture_StokResim", .Height = 90, .SizeMode = PictureBoxSizeMode.Zoom}
+        Me.OpenFileDialog1 = New OpenFileDialog With {.Filter = "Resim|*.jpg;*.jpeg;*.png;*.bmp;*.gif"}
         Me.LABEL_FORMBILGI = New Label With {.Name = "LABEL_FORMBILGI", .Dock = DockStyle.Top}
         Me.LABEL_ISLEMBILGI = New Label With {.Name = "LABEL_ISLEMBILGI", .Dock = DockStyle.Top}
         Me.ButtonBarkodUret = New Button With {.Name = "ButtonBarkodUret", .Text = "BarkodUret"}
@@ -44,9 +46,9 @@ Partial Public Class STOK_EKLE
         Me.Button_Sil = New Button With {.Name = "Button_Sil", .Text = "Sil"}
         Me.Button_Kaydet = New Button With {.Name = "Button_Kaydet", .Text = "Kaydet"}
         Me.Button_Vazgec = New Button With {.Name = "Button_Vazgec", .Text = "Vazgec"}
-        Me.ToolStripMenuItem1 = New ToolStripMenuItem("ToolStripMenuItem1")
-        Me.ToolStripMenuItem2 = New ToolStripMenuItem("ToolStripMenuItem2")
-        Me.ToolStripMenuItem3 = New ToolStripMenuItem("ToolStripMenuItem3")
+        Me.ToolStripMenuItem1 = New ToolStripMenuItem("EAN-8")
+        Me.ToolStripMenuItem2 = New ToolStripMenuItem("EAN-13")
+        Me.ToolStripMenuItem3 = New ToolStripMenuItem("Terazi")
         Me.ContextMenuStrip2 = New ContextMenuStrip(Me.components)
         Me.ContextMenuStrip2.Items.AddRange(New ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3})
         Me.TabControl1 = New TabControl With {.Name = "TabControl1", .Dock = DockStyle.Fill}
@@ -58,7 +60,7 @@ Partial Public Class STOK_EKLE
                                                     ARAGRUP_LISTESI2, Combo_AltGrup, Combo_Birim, Combo_AltBirim, Text_BirimCarpan,
                                                     Text_Miktar, Text_KritikMiktar, Text_Uretici, Combo_Garanti, Text_Kdv, Combo_AlisKdv,
                                                     Combo_SatisKdv, Text_AlisFiyati, Text_AlisFiyati2, Text_SatisFiyati, Text_SatisFiyati2,
-                                                    Option_Aktif, Option_Pasif, Text_Stok_Aciklama, Text_Stok_Ozellik}
+                                                    Option_Aktif, Option_Pasif, Text_Stok_Aciklama, Text_Stok_Ozellik, Picture_StokResim}
             alanlar.Controls.Add(New Label With {.Text = alan.Name.Substring(alan.Name.IndexOf("_"c) + 1), .AutoSize = True})
             alan.Width = 250
             alanlar.Controls.Add(alan)
@@ -94,9 +96,28 @@ Partial Public Class STOK_EKLE
                             SAYI(Text_AlisFiyati.Text), SAYI(Text_AlisFiyati2.Text), "0", "0", "0",
                             SAYI(Text_SatisFiyati.Text), SAYI(Text_SatisFiyati2.Text), "0", "0", "0",
                             Option_Aktif.Checked, "", Combo_Ara_Grup.Text)
-        SQL.STOK_KARTI_EK_BILGI_EKLE(SQL.STOK_ID_SON_KAYIT_AL, Text_Stok_Aciklama.Text, Text_Stok_Ozellik.Text, "")
+        Dim STOK_ID As Long = SQL.STOK_ID_SON_KAYIT_AL
+        Dim RESIM As String = If(Picture_StokResim.Image Is Nothing, "", Bilgi.STOK_RESIM_EKBILGI_OLUSTUR(STOK_ID, Text_StokAdi.Text, Picture_StokResim.Image))
+        SQL.STOK_KARTI_EK_BILGI_EKLE(STOK_ID, Text_Stok_Aciklama.Text, Text_Stok_Ozellik.Text, RESIM)
 
         If TEMIZLE Then FORMU_TEMIZLE(FORM)
+    End Sub
+
+    Private Sub Button_Kaydet_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Kaydet.Click
+        Call KAYIT_YAP(Me, Me.TabPage1, True, False, False, False)
+    End Sub
+
+    Private Sub Button_ResimSec_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_ResimSec.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then Picture_StokResim.Image = Bilgi.STOK_RESIM_AC(OpenFileDialog1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' The barcode menu, as on the card view: EAN-8 and EAN-13 with the prefixes of the settings, and the scale barcode.
+    ''' </summary>
+    Private Sub BARKOD_URET(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click, ToolStripMenuItem2.Click, ToolStripMenuItem3.Click
+        If sender Is ToolStripMenuItem1 Then FR_Nesne.EAN8_URET(Text_Barkodu, ElleFen.SelectionLoader.dog.STOK_EAN8_ILK3_HANE)
+        If sender Is ToolStripMenuItem2 Then FR_Nesne.EAN13_URET(Text_Barkodu, ElleFen.SelectionLoader.dog.STOK_EAN13_ILK3_HANE, ElleFen.SelectionLoader.dog.STOK_EAN13_FIRMA_KODU)
+        If sender Is ToolStripMenuItem3 Then FR_Nesne.EAN13_TERAZI_URET(Text_Barkodu)
     End Sub
 
     Private Shared Function SAYI(ByVal METIN As String) As String

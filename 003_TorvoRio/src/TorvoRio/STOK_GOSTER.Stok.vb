@@ -147,6 +147,7 @@ Partial Public Class STOK_GOSTER
                                                     Label_Istk_EnSonSatisFiyat, Label_Istk_EnSonSatisTarih, Label_Istk_EnYuksekSatisFiyat, Label_Istk_EnYuksekSatisTarih,
                                                     Label_Istk_EnDusukSatisFiyat, Label_Istk_EnDusukSatisTarih, Label_Istk_OrtalamaSatisFiyat, Label_Istk_ToplamSatisSayisi}
             istatistik.Controls.Add(New Label With {.Text = alan.Name.Substring(alan.Name.IndexOf("_"c) + 1), .AutoSize = True})
+            If alan.Name.StartsWith("Label_Fiyatlar_") Then alan.Text = "0"
             istatistik.Controls.Add(alan)
         Next
         Me.TabControl1 = New TabControl With {.Name = "TabControl1", .Dock = DockStyle.Fill}

@@ -1,0 +1,143 @@
+Imports System.Windows.Forms
+Imports TorvoRio
+
+''' <summary>
+''' Invoices and delivery notes: each job through the classes its window calls, on the test database.
+''' </summary>
+Public Class FaturaTests
+
+    Public Sub New()
+        UseTestDatabase()
+    End Sub
+
+    Private Shared Function Benzersiz(ByVal ONEK As String) As String
+        Return ONEK & Guid.NewGuid().ToString("N").Substring(0, 10).ToUpperInvariant()
+    End Function
+
+    ''' <summary>An invoice header as Class_SQL_Fatura writes it; gives its id.</summary>
+    Private Shared Function FaturaEkle(ByVal NO As String, ByVal DURUM As String, ByVal ACIKLAMA As String, ByVal TARIH As String, ByVal TOPLAM As String) As Long
+        ElleFen.SelectionLoader.dol.FATURA_KAYIT_EKLE(NO, "Mal_Alis_Faturasi", DURUM, ACIKLAMA, TARIH, TOPLAM, "", "0", "0", "", "0", TOPLAM, TOPLAM, 0, "ACME", NO & "-1")
+        Return CLng(Query("SELECT FATURA_ID FROM FATURA WHERE FATURA_NO = @p0", NO).Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub FaturaListesi_DonemDurumVeSiralama()
+        Dim ETIKET As String = Benzersiz("L")
+        FaturaEkle(Benzersiz("A"), "ACIK", ETIKET, "10.01.2025 09:00:00", "50")
+        FaturaEkle(Benzersiz("B"), "ACIK", ETIKET, "20.01.2025 09:00:00", "300")
+        FaturaEkle(Benzersiz("C"), "KAPALI", ETIKET, "21.01.2025 09:00:00", "200")
+        FaturaEkle(Benzersiz("D"), "ACIK", ETIKET, "05.02.2025 09:00:00", "900")
+        Dim SORGU As Class_Query = ElleFen.SelectionLoader.dpb
+        SORGU.FATURA___FATURA_HAREKET_SECILEN_SIRALAMA = Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_YUKSEK_TUTAR
+        Dim ACIKLAR As DataTable = SORGU.FATURA_LISTESI_DETAYLI_QUERY("01.01.2025", "31.01.2025", "", "", "ACIK", "", "", ETIKET).Tables(0)
+        Assert.Equal({300D, 50D}, ACIKLAR.Rows.Cast(Of DataRow).Select(Function(R) CDec(R("GENEL_TOPLAM"))).ToArray())
+        SORGU.FATURA___FATURA_HAREKET_SECILEN_SIRALAMA = Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_ESKI_KAYDEDILEN
+        Dim HEPSI As DataTable = SORGU.FATURA_LISTESI_DETAYLI_QUERY("", "", "", "", "", "", "", ETIKET).Tables(0)
+        Assert.Equal({50D, 300D, 200D, 900D}, HEPSI.Rows.Cast(Of DataRow).Select(Function(R) CDec(R("GENEL_TOPLAM"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub YeniFatura_BaslikSatirIrsaliyeVeSiradakiNumara()
+        Dim KOD As String = Benzersiz("S")
+        Query("INSERT INTO TIGER3STOK (KODU, ADI) VALUES (@p0, 'Vida')", KOD)
+        Dim STOK_ID As Long = CLng(Query("SELECT ID FROM TIGER3STOK WHERE KODU = @p0", KOD).Rows(0)(0))
+        Dim EKRAN As Fatura_Ekle = Global.My.MyProject.Forms.Fatura_Ekle
+        EKRAN.DGV_FATURA.Rows.Clear()
+        EKRAN.DGV_FATURA.Rows.Add(2)
+        EKRAN.DGV_FATURA.Rows(0).Cells("C_KODU").Value = KOD
+        EKRAN.DGV_FATURA.Rows(0).Cells("C_MIKTAR").Value = 3
+        EKRAN.DGV_FATURA.Rows(0).Cells("C_SIRA").Value = 1
+        EKRAN.DGV_FATURA.Rows(0).Cells("C_BIRIM").Value = ""
+        EKRAN.Label_AraTutar.Text = "100"
+        EKRAN.Label_KdvTutari.Text = "18"
+        Dim FATURA As New Cls_Fatura
+        FATURA.FATURA_KAYDET(Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi)
+        Dim ILK As DataRow = Query("SELECT FIRST 1 * FROM FATURA ORDER BY FATURA_ID DESC").Rows(0)
+        FATURA.FATURA_KAYDET(Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi)
+        Dim IKINCI As DataRow = Query("SELECT FIRST 1 * FROM FATURA ORDER BY FATURA_ID DESC").Rows(0)
+
+        Assert.Equal("Perakende_Satis_Iade_Faturasi", ILK("FATURA_TURU"))
+        Assert.Equal(118D, CDec(ILK("GENEL_TOPLAM_TUTAR")))
+        Assert.Equal(CLng(ILK("FATURA_NO")) + 1, CLng(IKINCI("FATURA_NO")))
+        Dim SATIR As DataRow = Query("SELECT * FROM FATURA_HAREKET WHERE FATURA_ID = @p0", ILK("FATURA_ID")).Rows(0)
+        Assert.Equal(STOK_ID, CLng(SATIR("STOK_ID")))
+        Assert.Equal(3D, CDec(SATIR("MIKTAR")))
+        Assert.Equal(1, Query("SELECT COUNT(*) FROM IRSALIYE WHERE FATURA_ID = @p0", ILK("FATURA_ID")).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub FaturaDurumu_OdemelerToplamaUlasincaKapanir()
+        Dim ID As Long = FaturaEkle(Benzersiz("O"), "", "", "10.01.2025 09:00:00", "100")
+        Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
+        Dim DURUM As Func(Of String) = Function() CStr(Query("SELECT FATURA_DURUMU FROM FATURA WHERE FATURA_ID = @p0", ID).Rows(0)(0))
+        SQL.FATURA_ISLEM_HAREKET_EKLE(ID, "O-1", "10.01.2025 10:00:00", "KASA", 1, "Kasa", "40", True, True, "")
+        SQL.FATURA_DURUM_GUNCELLE(ID)
+        Assert.Equal("ACIK", DURUM())
+        SQL.FATURA_ISLEM_HAREKET_EKLE(ID, "O-1", "11.01.2025 10:00:00", "BANKA", 1, "Banka", "60", True, True, "")
+        SQL.FATURA_DURUM_GUNCELLE(ID)
+        Assert.Equal("KAPALI", DURUM())
+    End Sub
+
+    <Fact>
+    Public Sub FaturaHareketleri_FaturaBilgisiyleAcilir()
+        Dim NO As String = Benzersiz("G")
+        Dim ID As Long = FaturaEkle(NO, "ACIK", "", "10.01.2025 09:00:00", "250")
+        Dim PENCERE As FATURA_HAREKET = Global.My.MyProject.Forms.FATURA_HAREKET
+        ' The window's load stops at a query of the hidden table; the program reports it and goes on.
+        Dim HATA As Threading.ThreadExceptionEventHandler = Sub(o, a) Return
+        AddHandler Application.ThreadException, HATA
+        Try
+            DialogsShown(Sub() Call New Cls_Fatura().FATURA_HAREKET_GORUNTULE(ID, Cls_Fatura.FATURA_HAREKET_ISLEM_TIPI.FATURA_HAREKET_DETAY, 0))
+        Finally
+            RemoveHandler Application.ThreadException, HATA
+        End Try
+        Assert.Equal(NO, PENCERE.txtFATURA_KODU.Text)
+        Assert.Equal("ACME", PENCERE.txtCARI_ADI.Text)
+        Assert.Equal(NO & "_HAREKET", PENCERE.lblTABLO_ADI.Text)
+        Assert.True(PENCERE.GUNCELLE_MODU)
+        Assert.Equal(ID, FATURA_GENEL.SECILI_FATURA_ID)
+    End Sub
+
+    <Fact>
+    Public Sub FaturaIptalVeSilme()
+        Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
+        Dim IPTAL As Long = FaturaEkle(Benzersiz("I"), "ACIK", "", "10.01.2025 09:00:00", "10")
+        Dim SIL As Long = FaturaEkle(Benzersiz("K"), "ACIK", "", "10.01.2025 09:00:00", "10")
+        SQL.FATURA___IPTAL_ET(IPTAL, "FATURA_ID")
+        SQL.FATURA_SIL(SIL, "FATURA_ID")
+        Assert.Equal(0, CInt(Query("SELECT KAYIT_AKTIF FROM FATURA WHERE FATURA_ID = @p0", IPTAL).Rows(0)(0)))
+        Assert.Equal(0, Query("SELECT FATURA_ID FROM FATURA WHERE FATURA_ID = @p0", SIL).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FaturaOdemeSatiri_TuruFaturaVeOdemeSekliyleBelirlenir()
+        Dim EKRAN As Fatura_Ekle = Global.My.MyProject.Forms.Fatura_Ekle
+        EKRAN.DGV_ISLEMLER.Rows.Clear()
+        Dim FATURA As New Cls_Fatura
+        FATURA.FATURA_ISLEM_EKLE(Cls_Fatura.Fatura_Tipi.Mal_Alis_Faturasi, Cls_Fatura.FATURA_ISLEM_EKLE_ISLEM_TIPI.KASA, "KS-12")
+        FATURA.FATURA_ISLEM_EKLE(Cls_Fatura.Fatura_Tipi.Toptan_Satis_Faturasi, Cls_Fatura.FATURA_ISLEM_EKLE_ISLEM_TIPI.SENET, "SN-7")
+        Dim KASA As DataGridViewRow = EKRAN.DGV_ISLEMLER.Rows(0)
+        Dim SENET As DataGridViewRow = EKRAN.DGV_ISLEMLER.Rows(1)
+        Assert.Equal({"1", "Kasa ( Fat. Ödeme )", "18", CStr(Cls_Fatura.Fatura_Hareket_Tipi.Kasa_Mal_Alis_Faturasi_Odeme)}, {CStr(KASA.Cells(0).Value), CStr(KASA.Cells(4).Value), CStr(KASA.Cells(11).Value), CStr(KASA.Cells(13).Value)})
+        Assert.Equal({"2", "Senet ( Senet Fatura Ödeme )", "5", CStr(Cls_Fatura.Fatura_Hareket_Tipi.Senet_Toptan_Satis_Faturasi_Tahsilat)}, {CStr(SENET.Cells(0).Value), CStr(SENET.Cells(4).Value), CStr(SENET.Cells(11).Value), CStr(SENET.Cells(13).Value)})
+        Assert.Equal({"SN-", "7"}, {CStr(SENET.Cells(10).Value), CStr(SENET.Cells(9).Value)})
+    End Sub
+
+    <Fact>
+    Public Sub Irsaliye_KaydedilirFaturalanirVeIptalEdilir()
+        Dim NO As String = Benzersiz("R")
+        Dim SQL As Class_SQL_Irsaliye = ElleFen.SelectionLoader.dom
+        SQL.IRSALIYE_KAYIT_EKLE(NO, "Mal_Alis_Irsaliyesi", "", "", "10.01.2025", "100", "", "18", "0", "", "0", "118", "118", 0, "ACME", NO & "-1")
+        Dim ID As Long = CLng(Query("SELECT IRSALIYE_ID FROM IRSALIYE WHERE DOCUMENT_NO = @p0", NO).Rows(0)(0))
+        SQL.IRSALIYE_HAREKET_KAYIT_EKLE(ID, NO, "10.01.2025", 7, "K7", "", "Vida", "3", "AD", "10", "10", "30", "", 18, "5,4", "", "0", "0", "35,4")
+        SQL.IRSALIYE_FATURA_BILGI_GUNCELLE(ID, 42, "F42", "11.01.2025")
+        SQL.IRSALIYE_IPTALET(ID, "IRSALIYE_ID")
+        SQL.IRSALIYE_SIL(ID, "IRSALIYE_ID")
+        Dim IRS As DataRow = Query("SELECT * FROM IRSALIYE WHERE IRSALIYE_ID = @p0", ID).Rows(0)
+        Assert.Equal(42, CInt(IRS("FATURA_ID")))
+        Assert.Equal("F42", IRS("FATURA_NO"))
+        Assert.Equal(-1, CInt(IRS("DMS")))
+        Assert.Equal(35.4D, CDec(Query("SELECT STOK_TOPLAM_TUTAR FROM IRSALIYE_HAREKET WHERE IRSALIYE_ID = @p0", ID).Rows(0)(0)))
+    End Sub
+
+End Class

@@ -1,0 +1,107 @@
+Imports System.Linq
+Imports System.Windows.Forms
+
+''' <summary>
+''' Expenses: the movement list with its period and sort, the detailed search's amount range, the
+''' definitions that the expense window saves, the payment window's amount check, and the deletion
+''' of a payment from the list.
+''' </summary>
+Public Class GiderTests
+
+    ''' <summary>A payment on the given day (yyyy-MM-dd), as GIDER_HAREKET lists it. Gives its ID.</summary>
+    Private Shared Function Payment(ByVal day As String, ByVal name As String, ByVal amount As Decimal) As Integer
+        Return CInt(TestDatabase.Query("INSERT INTO GIDERODEMELER (TARIH, ISLEMNO, TUTAR, ACIKLAMA, GIDER_ADI, KAYIT_TARIHI) VALUES (@p0, @p1, @p2, @p1, @p1, @p0) RETURNING ID", day, name, amount).Rows(0)(0))
+    End Function
+
+    Private Shared Function Names(ByVal result As DataSet, ByVal column As String) As String()
+        Return result.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(column))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub TheListShowsThePeriodsPaymentsInTheChosenOrder()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = "L" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Payment("1991-03-05", key & "a", 10D)
+        Payment("1991-03-20", key & "b", 30D)
+        Payment("1991-04-02", key & "c", 20D)
+        Dim query As TorvoRio.Class_Query = ElleFen.SelectionLoader.dpb
+
+        query.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = TorvoRio.Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_YUKSEK_TUTAR
+        Assert.Equal({key & "b", key & "a"}, Names(query.GIDER_HAREKETLER_LISTESI_QUERY("1991-03-01", "1991-03-31", "", "", key, "", ""), "GIDER_ADI"))
+        query.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = TorvoRio.Class_Query.GIDER_HAREKETLER_SIRALAMA.ALFABETIK_A_Z
+        Assert.Equal({key & "a", key & "b", key & "c"}, Names(query.GIDER_HAREKETLER_LISTESI_QUERY("1991-03-01", "1991-04-30", "", "", key, "", ""), "GIDER_ADI"))
+    End Sub
+
+    <Fact>
+    Public Sub TheDetailedSearchKeepsToTheAmountRange()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Payment("1992-05-05", key & "a", 5D)
+        Payment("1992-05-06", key & "b", 50D)
+        Payment("1992-05-07", key & "c", 500D)
+        Dim query As TorvoRio.Class_Query = ElleFen.SelectionLoader.dpb
+        query.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = TorvoRio.Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_DUSUK_TUTAR
+
+        Assert.Equal({key & "b"}, Names(query.GIDER_HAREKETLER_DETAYLI_QUERY("", "", "", key, "", "", "", "10", "100"), "GIDER_ADI"))
+        Assert.Equal({key & "a", key & "b"}, Names(query.GIDER_HAREKETLER_DETAYLI_QUERY("", "", "", key, "", "", "", "0", "100"), "GIDER_ADI"))
+    End Sub
+
+    <Fact>
+    Public Sub TheExpenseWindowAddsADefinitionAndAnEditKeepsWhatIsLeftEmpty()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Using window As New TorvoRio.GIDER_GOSTER
+            window.Text_Kodu.Text = key
+            window.Text_GiderAdi.Text = "Kira"
+            window.Text_Tutar.Text = "1250,75"
+            Handle(window, "Button_Kaydet_Click")
+        End Using
+        Dim saved As DataTable = TestDatabase.Query("SELECT ID, GIDER_ADI, GIDER_TUTAR FROM GIDERLISTESI WHERE GIDER_KODU = @p0", key)
+        Assert.Equal("Kira", saved.Rows(0)("GIDER_ADI"))
+        Assert.Equal(1250.75D, saved.Rows(0)("GIDER_TUTAR"))
+
+        ElleFen.PartitionType.nextVersion = CLng(saved.Rows(0)("ID"))
+        Using window As New TorvoRio.GIDER_GOSTER
+            window.wl = key
+            window.Text_Tutar.Text = "900"
+            Handle(window, "Button_Kaydet_Click")
+        End Using
+        ElleFen.PartitionType.nextVersion = 0
+        saved = TestDatabase.Query("SELECT GIDER_KODU, GIDER_ADI, GIDER_TUTAR FROM GIDERLISTESI WHERE ID = @p0", saved.Rows(0)("ID"))
+        Assert.Equal({key, "Kira"}, {saved.Rows(0)("GIDER_KODU"), saved.Rows(0)("GIDER_ADI")})
+        Assert.Equal(900D, saved.Rows(0)("GIDER_TUTAR"))
+    End Sub
+
+    <Fact>
+    Public Sub APaymentOfANegativeAmountIsRefused()
+        Using window As New TorvoRio.GIDERLER_HAREKET_EKLE
+            window.Text_Tutar.Text = "-5"
+            Assert.Equal(1, DialogsShown(Sub() Handle(window, "Button_Kaydet_Click"), window))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A payment that the list shows from the archive is deleted only when it was cancelled.
+    ''' </summary>
+    <Fact>
+    Public Sub OnlyACancelledArchivedPaymentIsDeleted()
+        TestDatabase.UseTestDatabase()
+        Dim cancelled As Integer = Payment("1993-01-01", "iptal", 1D)
+        Dim kept As Integer = Payment("1993-01-02", "aktif", 1D)
+        TestDatabase.Query("INSERT INTO GIDER_HAREKETLERI_ARSIV (ID, DURUM) VALUES (@p0, 'IPTAL')", cancelled)
+        TestDatabase.Query("INSERT INTO GIDER_HAREKETLERI_ARSIV (ID, DURUM) VALUES (@p0, 'AKTIF')", kept)
+        ElleFen.SelectionLoader.dof.GIDERLER_SILME = True
+        Using list As New TorvoRio.GIDERLER_ANA
+            DialogsShown(Sub() list.Show(), list)
+            For Each id As Integer In {cancelled, kept}
+                list.DGV_GIDER.Rows.Clear()
+                list.DGV_GIDER.Rows.Add(CObj(id))
+                list.DGV_GIDER.CurrentCell = list.DGV_GIDER.Rows(0).Cells(0)
+                DialogsShown(Sub() Handle(list, "GIDER_HAREKET_SIL_Click"), list)
+            Next
+        End Using
+        Assert.Equal(0, TestDatabase.Query("SELECT ID FROM GIDERODEMELER WHERE ID = @p0", cancelled).Rows.Count)
+        Assert.Equal(1, TestDatabase.Query("SELECT ID FROM GIDERODEMELER WHERE ID = @p0", kept).Rows.Count)
+    End Sub
+
+End Class
