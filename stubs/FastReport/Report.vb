@@ -5,23 +5,23 @@
 Namespace FastReport
 
     ''' <summary>An object of a report page, named as in the .frx file.</summary>
-    Partial Public Class Base
+    Public Class Base
         Public Property Name As String = ""
         ''' <summary>The report that holds this object (a report is its own report).</summary>
         Public Property Report As Report
     End Class
 
-    Partial Public Class ReportInfo
+    Public Class ReportInfo
         Public Property Version As String = ""
     End Class
 
-    Partial Public Class PrintSettings
+    Public Class PrintSettings
         Public Property Copies As Integer = 1
         Public Property Printer As String = ""
         Public Property ShowDialog As Boolean = True
     End Class
 
-    Partial Public Class Report
+    Public Class Report
         Inherits Base
         Implements IDisposable
         Public ReadOnly Property ReportInfo As New ReportInfo
@@ -33,6 +33,7 @@ Namespace FastReport
         Public ReadOnly Property Parameters As New List(Of Data.Parameter)
         Private ReadOnly NESNELER As New List(Of Base)
         Private ReadOnly VERILER As New Dictionary(Of String, System.Data.DataTable)(StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly PARAMETRELER As New Dictionary(Of String, Object)
 
         Public Sub New()
             Report = Me
@@ -95,6 +96,10 @@ Namespace FastReport
         Public Sub ShowPrepared()
         End Sub
 
+        ''' <summary>Nothing is rendered, so nothing is sent to a printer.</summary>
+        Public Sub Print()
+        End Sub
+
         ''' <summary>The designer is not part of the stand-in: nothing opens.</summary>
         Public Sub Design()
         End Sub
@@ -102,6 +107,11 @@ Namespace FastReport
         ''' <summary>Lets go of the data registered with the report.</summary>
         Public Sub Dispose() Implements IDisposable.Dispose
             VERILER.Clear()
+        End Sub
+
+        ''' <summary>Keeps the value of the parameter by name.</summary>
+        Public Sub SetParameterValue(ByVal complexName As String, ByVal value As Object)
+            PARAMETRELER(complexName) = value
         End Sub
 
         ''' <summary>The value given to the parameter with SetParameterValue, or Nothing.</summary>
@@ -112,25 +122,25 @@ Namespace FastReport
         End Function
     End Class
 
-    Partial Public Class TextObject
+    Public Class TextObject
         Inherits Base
         Public Property Text As String = ""
     End Class
 
-    Partial Public Class BandBase
+    Public Class BandBase
         Inherits Base
         Public Property Visible As Boolean = True
     End Class
 
-    Partial Public Class DataBand
+    Public Class DataBand
         Inherits BandBase
     End Class
 
-    Partial Public Class DataHeaderBand
+    Public Class DataHeaderBand
         Inherits BandBase
     End Class
 
-    Partial Public Class DataFooterBand
+    Public Class DataFooterBand
         Inherits BandBase
     End Class
 
@@ -138,26 +148,26 @@ End Namespace
 
 Namespace FastReport.Data
 
-    Partial Public Class TableDataSource
+    Public Class TableDataSource
         Inherits FastReport.Base
     End Class
 
-    Partial Public Class DataConnectionBase
+    Public Class DataConnectionBase
         Inherits FastReport.Base
         Public Property ConnectionString As String = ""
     End Class
 
-    Partial Public Class ConnectionCollection
+    Public Class ConnectionCollection
         Inherits List(Of DataConnectionBase)
     End Class
 
     ''' <summary>A parameter declared in a report file.</summary>
-    Partial Public Class Parameter
+    Public Class Parameter
         Public Property Name As String = ""
     End Class
 
     ''' <summary>The data dictionary of a report: the connections read from its file.</summary>
-    Partial Public Class Dictionary
+    Public Class Dictionary
         Public ReadOnly Property Connections As New ConnectionCollection
     End Class
 
@@ -167,7 +177,6 @@ Namespace FastReport
 
     <Flags>
     Public Enum PreviewButtons
-        None = 0
         Print = 1
         Open = 2
         Save = 4
@@ -179,24 +188,36 @@ Namespace FastReport
         Edit = 256
         Watermark = 512
         Navigator = 1024
-        Close = 2048
-        All = 4095
     End Enum
 
 End Namespace
 
 Namespace FastReport.Preview
 
-    ''' <summary>The preview window's control: it shows nothing, as nothing is rendered.</summary>
-    Partial Public Class PreviewControl
+    ''' <summary>The preview window's control: it shows nothing, as nothing is rendered. It keeps the settings
+    ''' that the designers give it.</summary>
+    Public Class PreviewControl
         Inherits System.Windows.Forms.UserControl
+        Public Property AutoMargin As Boolean
+        Public Property Buttons As FastReport.PreviewButtons
+        Public Property PageOffset As System.Drawing.Point
+        Public Property StatusbarVisible As Boolean = True
+        Public Property UIStyle As FastReport.Utils.UIStyle
     End Class
+
+End Namespace
+
+Namespace FastReport.Utils
+
+    Public Enum UIStyle
+        VisualStudio2005
+    End Enum
 
 End Namespace
 
 Namespace FastReport.Barcode
 
-    Partial Public Class BarcodeObject
+    Public Class BarcodeObject
         Inherits FastReport.Base
     End Class
 

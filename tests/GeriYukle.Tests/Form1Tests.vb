@@ -1,7 +1,6 @@
 Imports System.ComponentModel
 Imports System.IO
 Imports System.IO.Compression
-Imports System.Linq
 Imports System.Reflection
 Imports System.Windows.Forms
 
@@ -9,30 +8,6 @@ Imports System.Windows.Forms
 ''' The jobs of Form1, run through the handlers that its controls are joined to.
 ''' </summary>
 Public Class Form1Tests
-
-    Private Shared Sub Click(ByVal form As GeriYukle.Form1, ByVal handler As String)
-        form.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, New Object() {form, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>
-    ''' Runs the action and closes each window that opens over the form meanwhile; gives their count.
-    ''' </summary>
-    Private Shared Function DialogsShown(ByVal form As Form, ByVal action As Action) As Integer
-        Dim shown As New List(Of Form)
-        Using timer As New Timer With {.Interval = 200}
-            AddHandler timer.Tick, Sub()
-                                       For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                           If open IsNot form AndAlso Not shown.Contains(open) Then
-                                               shown.Add(open)
-                                               open.Close()
-                                           End If
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        Return shown.Count
-    End Function
 
     ''' <summary>
     ''' Makes a small gzip file and hands it to the form as the open dialog's choice.
@@ -48,7 +23,7 @@ Public Class Form1Tests
     End Function
 
     Private Shared Function ChooseFolder(ByVal form As GeriYukle.Form1) As Integer
-        Return DialogsShown(form, Sub() Click(form, "Button2_Click"))
+        Return DialogsShown(Sub() Handle(form, "Button2_Click"))
     End Function
 
     <Fact>
@@ -82,7 +57,7 @@ Public Class Form1Tests
                     Assert.Equal("", form.Text1.Text)
                     Assert.Equal("", form.Label2.Text)
                     If fileAgain Then ChooseBackupFile(form) Else ChooseFolder(form)
-                    Assert.Equal(0, DialogsShown(form, Sub() Click(form, "Button_Yukle_Click")))
+                    Assert.Equal(0, DialogsShown(Sub() Handle(form, "Button_Yukle_Click")))
                 End Using
             Next
         Next
@@ -97,7 +72,7 @@ Public Class Form1Tests
         Using form As New GeriYukle.Form1()
             ChooseBackupFile(form)
             ChooseFolder(form)
-            Assert.Equal(2, DialogsShown(form, Sub() Click(form, "Button_Yukle_Click")))
+            Assert.Equal(2, DialogsShown(Sub() Handle(form, "Button_Yukle_Click")))
         End Using
     End Sub
 

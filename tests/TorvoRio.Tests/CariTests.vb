@@ -11,10 +11,6 @@ Imports TorvoRio
 ''' </summary>
 Public Class CariTests
 
-    Private Shared Function NewKey(ByVal prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
-    End Function
-
     ''' <summary>A card as the program stores one (for the company's empty YEARLY_IDENTITY). Gives its ID.</summary>
     Private Shared Function Card(ByVal code As String, ByVal title As String, ByVal group As String, ByVal balance As Decimal, Optional ByVal city As String = "") As Integer
         Return CInt(TestDatabase.Query("INSERT INTO CARI (KODU, UNVANI, GRUP, IL, BORC, ALACAK, BAKIYE, DURUMU, YEARLY_IDENTITY) " &
@@ -55,7 +51,7 @@ Public Class CariTests
         query.CARI___CARI_KARTI_SECILEN_SIRALAMA = Class_Query.CARI_KARTI_SIRALAMA.UNVANI_ALFABETIK_Z_A
 
         Dim byTitle As DataSet = query.CARI_KARTLAR_LISTESI_DETAYLI_QUERY("", key, "", "", "", "", "", "")
-        Assert.Equal({key & " Beta", key & " Alfa"}, byTitle.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("UNVANI"))).ToArray())
+        Assert.Equal({key & " Beta", key & " Alfa"}, ColumnValues(byTitle, "UNVANI"))
         Dim byCity As DataSet = query.CARI_KARTLAR_LISTESI_DETAYLI_QUERY("", key, "", "", "ANK", "", "", "")
         Using picker As New CARI_SEC
             picker.CARI_SEC_LISTESI_YUKLE(byCity)
@@ -164,7 +160,7 @@ Public Class CariTests
         Dim query As Class_Query = ElleFen.SelectionLoader.dpb
         query.CARI___CARI_HAREKET_SECILEN_SIRALAMA = Class_Query.CARI_HAREKETLER_SIRALAMA.EN_YENI_KAYDEDILEN
         Dim list As DataSet = query.CARI_HAREKETLER_LISTESI_QUERY(id, "1993.03.01", "1993.03.31", "", "", "")
-        Assert.Equal({key & "c", key & "b"}, list.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ACIKLAMA"))).ToArray())
+        Assert.Equal({key & "c", key & "b"}, ColumnValues(list, "ACIKLAMA"))
     End Sub
 
 End Class

@@ -9,10 +9,6 @@ Imports TorvoRio
 ''' </summary>
 Public Class CekTests
 
-    Private Shared Function NewKey(ByVal prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
-    End Function
-
     ''' <summary>A cheque or note recorded as the entry window's save records one. Gives its ID.</summary>
     Private Shared Function Cheque(ByVal kind As String, ByVal account As String, ByVal state As String, ByVal amount As String, ByVal day As Date, ByVal due As Date) As Long
         Dim sql As Class_SQL_CekSenet = ElleFen.SelectionLoader.doo
@@ -56,7 +52,7 @@ Public Class CekTests
         Assert.Equal(CInt(old), CInt(list.CEK_SENET_ARAGRID("", "", "", "", account, "<", CStr(Today.AddDays(-30)), False, Today).Tables(0).Rows(0)("C_ID")))
         Assert.Equal(2, list.CEK_SENET_ARAGRID("", "", "", "", account, "", "", True, Today.AddDays(30)).Tables(0).Rows.Count)
         ' The detailed search bounds the record date by whole days, the last one included.
-        Dim cardId As Integer = New Random().Next(1000000, Integer.MaxValue)
+        Dim cardId As Integer = NewId()
         TestDatabase.Query("UPDATE CEK_SENET SET CARI_ID = @p0 WHERE CARI_UNVANI = @p1", cardId, account)
         Dim found As DataTable = CEK_SENET_DETAYLI_ARA.FN_SENET_CEK_SORGULARI(TestDatabase.ConnectionString, Format(Today.AddDays(-1), "yyyy-MM-dd 00:00:00"), Format(Today, "yyyy-MM-dd 23:59:59"), Nothing, Nothing, Nothing, Nothing, CStr(cardId), Nothing).Tables(0)
         Assert.Equal(2, found.Rows.Count)
@@ -84,7 +80,7 @@ Public Class CekTests
         ElleFen.SymbolService.bzb = kind
         ElleFen.SymbolService.bzd = id
         ' The operation number that the operation log hands out before a posting.
-        ElleFen.SelectionLoader.nextİd = CStr(New Random().Next(1000000, Integer.MaxValue))
+        ElleFen.SelectionLoader.nextİd = CStr(NewId())
         Dim window As CEK_SENET_HAREKET_EKLE = Global.My.MyProject.Forms.CEK_SENET_HAREKET_EKLE
         window.Show()
         For Each box As ComboBox In {window.Combo_Kasa1, window.Combo_Banka, window.Combo_Cari}
@@ -102,7 +98,7 @@ Public Class CekTests
     Public Sub AChequeIsCollectedIntoACashBox()
         TestDatabase.UseTestDatabase()
         Dim code As String = NewKey("K")
-        TestDatabase.Query("INSERT INTO KASA (KASA_KOD, KASA_ADI, ID, KODU) VALUES (@p0, @p0, @p1, @p0)", code, New Random().Next(1000000, Integer.MaxValue))
+        TestDatabase.Query("INSERT INTO KASA (KASA_KOD, KASA_ADI, ID, KODU) VALUES (@p0, @p0, @p1, @p0)", code, NewId())
         Dim id As Long = Cheque("Alınan Çek", "Acme", "PORTFÖYDE", "1.500,00", Today, Today.AddDays(30))
         Post(id, Cls_CekSenet.Cek_Senet_Hareket_Tipi.Cek_Kasadan_Tahsilat, code)
         Assert.Equal(1500D, CDec(TestDatabase.Query("SELECT GIREN FROM KASA_HAREKET WHERE KASA_KODU = @p0", code).Rows(0)(0)))

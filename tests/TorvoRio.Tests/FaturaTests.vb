@@ -10,10 +10,6 @@ Public Class FaturaTests
         UseTestDatabase()
     End Sub
 
-    Private Shared Function Benzersiz(ByVal ONEK As String) As String
-        Return ONEK & Guid.NewGuid().ToString("N").Substring(0, 10).ToUpperInvariant()
-    End Function
-
     ''' <summary>An invoice header as Class_SQL_Fatura writes it; gives its id.</summary>
     Private Shared Function FaturaEkle(ByVal NO As String, ByVal DURUM As String, ByVal ACIKLAMA As String, ByVal TARIH As String, ByVal TOPLAM As String) As Long
         ElleFen.SelectionLoader.dol.FATURA_KAYIT_EKLE(NO, "Mal_Alis_Faturasi", DURUM, ACIKLAMA, TARIH, TOPLAM, "", "0", "0", "", "0", TOPLAM, TOPLAM, 0, "ACME", NO & "-1")
@@ -22,11 +18,11 @@ Public Class FaturaTests
 
     <Fact>
     Public Sub FaturaListesi_DonemDurumVeSiralama()
-        Dim ETIKET As String = Benzersiz("L")
-        FaturaEkle(Benzersiz("A"), "ACIK", ETIKET, "10.01.2025 09:00:00", "50")
-        FaturaEkle(Benzersiz("B"), "ACIK", ETIKET, "20.01.2025 09:00:00", "300")
-        FaturaEkle(Benzersiz("C"), "KAPALI", ETIKET, "21.01.2025 09:00:00", "200")
-        FaturaEkle(Benzersiz("D"), "ACIK", ETIKET, "05.02.2025 09:00:00", "900")
+        Dim ETIKET As String = NewKey("L")
+        FaturaEkle(NewKey("A"), "ACIK", ETIKET, "10.01.2025 09:00:00", "50")
+        FaturaEkle(NewKey("B"), "ACIK", ETIKET, "20.01.2025 09:00:00", "300")
+        FaturaEkle(NewKey("C"), "KAPALI", ETIKET, "21.01.2025 09:00:00", "200")
+        FaturaEkle(NewKey("D"), "ACIK", ETIKET, "05.02.2025 09:00:00", "900")
         Dim SORGU As Class_Query = ElleFen.SelectionLoader.dpb
         SORGU.FATURA___FATURA_HAREKET_SECILEN_SIRALAMA = Class_Query.FATURA_HAREKETLER_SIRALAMA.EN_YUKSEK_TUTAR
         Dim ACIKLAR As DataTable = SORGU.FATURA_LISTESI_DETAYLI_QUERY("01.01.2025", "31.01.2025", "", "", "ACIK", "", "", ETIKET).Tables(0)
@@ -38,7 +34,7 @@ Public Class FaturaTests
 
     <Fact>
     Public Sub YeniFatura_BaslikSatirIrsaliyeVeSiradakiNumara()
-        Dim KOD As String = Benzersiz("S")
+        Dim KOD As String = NewKey("S")
         Query("INSERT INTO TIGER3STOK (KODU, ADI) VALUES (@p0, 'Vida')", KOD)
         Dim STOK_ID As Long = CLng(Query("SELECT ID FROM TIGER3STOK WHERE KODU = @p0", KOD).Rows(0)(0))
         Dim EKRAN As Fatura_Ekle = Global.My.MyProject.Forms.Fatura_Ekle
@@ -67,7 +63,7 @@ Public Class FaturaTests
 
     <Fact>
     Public Sub FaturaDurumu_OdemelerToplamaUlasincaKapanir()
-        Dim ID As Long = FaturaEkle(Benzersiz("O"), "", "", "10.01.2025 09:00:00", "100")
+        Dim ID As Long = FaturaEkle(NewKey("O"), "", "", "10.01.2025 09:00:00", "100")
         Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
         Dim DURUM As Func(Of String) = Function() CStr(Query("SELECT FATURA_DURUMU FROM FATURA WHERE FATURA_ID = @p0", ID).Rows(0)(0))
         SQL.FATURA_ISLEM_HAREKET_EKLE(ID, "O-1", "10.01.2025 10:00:00", "KASA", 1, "Kasa", "40", True, True, "")
@@ -80,7 +76,7 @@ Public Class FaturaTests
 
     <Fact>
     Public Sub FaturaHareketleri_FaturaBilgisiyleAcilir()
-        Dim NO As String = Benzersiz("G")
+        Dim NO As String = NewKey("G")
         Dim ID As Long = FaturaEkle(NO, "ACIK", "", "10.01.2025 09:00:00", "250")
         Dim PENCERE As FATURA_HAREKET = Global.My.MyProject.Forms.FATURA_HAREKET
         ' The window's load stops at a query of the hidden table; the program reports it and goes on.
@@ -101,8 +97,8 @@ Public Class FaturaTests
     <Fact>
     Public Sub FaturaIptalVeSilme()
         Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
-        Dim IPTAL As Long = FaturaEkle(Benzersiz("I"), "ACIK", "", "10.01.2025 09:00:00", "10")
-        Dim SIL As Long = FaturaEkle(Benzersiz("K"), "ACIK", "", "10.01.2025 09:00:00", "10")
+        Dim IPTAL As Long = FaturaEkle(NewKey("I"), "ACIK", "", "10.01.2025 09:00:00", "10")
+        Dim SIL As Long = FaturaEkle(NewKey("K"), "ACIK", "", "10.01.2025 09:00:00", "10")
         SQL.FATURA___IPTAL_ET(IPTAL, "FATURA_ID")
         SQL.FATURA_SIL(SIL, "FATURA_ID")
         Assert.Equal(0, CInt(Query("SELECT KAYIT_AKTIF FROM FATURA WHERE FATURA_ID = @p0", IPTAL).Rows(0)(0)))
@@ -125,7 +121,7 @@ Public Class FaturaTests
 
     <Fact>
     Public Sub Irsaliye_KaydedilirFaturalanirVeIptalEdilir()
-        Dim NO As String = Benzersiz("R")
+        Dim NO As String = NewKey("R")
         Dim SQL As Class_SQL_Irsaliye = ElleFen.SelectionLoader.dom
         SQL.IRSALIYE_KAYIT_EKLE(NO, "Mal_Alis_Irsaliyesi", "", "", "10.01.2025", "100", "", "18", "0", "", "0", "118", "118", 0, "ACME", NO & "-1")
         Dim ID As Long = CLng(Query("SELECT IRSALIYE_ID FROM IRSALIYE WHERE DOCUMENT_NO = @p0", NO).Rows(0)(0))

@@ -1,6 +1,3 @@
-Imports System.Linq
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Expenses: the movement list with its period and sort, the detailed search's amount range, the
 ''' definitions that the expense window saves, the payment window's amount check, and the deletion
@@ -13,43 +10,39 @@ Public Class GiderTests
         Return CInt(TestDatabase.Query("INSERT INTO GIDERODEMELER (TARIH, ISLEMNO, TUTAR, ACIKLAMA, GIDER_ADI, KAYIT_TARIHI) VALUES (@p0, @p1, @p2, @p1, @p1, @p0) RETURNING ID", day, name, amount).Rows(0)(0))
     End Function
 
-    Private Shared Function Names(ByVal result As DataSet, ByVal column As String) As String()
-        Return result.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(column))).ToArray()
-    End Function
-
     <Fact>
     Public Sub TheListShowsThePeriodsPaymentsInTheChosenOrder()
         TestDatabase.UseTestDatabase()
-        Dim key As String = "L" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim key As String = NewKey("L")
         Payment("1991-03-05", key & "a", 10D)
         Payment("1991-03-20", key & "b", 30D)
         Payment("1991-04-02", key & "c", 20D)
         Dim query As TorvoRio.Class_Query = ElleFen.SelectionLoader.dpb
 
         query.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = TorvoRio.Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_YUKSEK_TUTAR
-        Assert.Equal({key & "b", key & "a"}, Names(query.GIDER_HAREKETLER_LISTESI_QUERY("1991-03-01", "1991-03-31", "", "", key, "", ""), "GIDER_ADI"))
+        Assert.Equal({key & "b", key & "a"}, ColumnValues(query.GIDER_HAREKETLER_LISTESI_QUERY("1991-03-01", "1991-03-31", "", "", key, "", ""), "GIDER_ADI"))
         query.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = TorvoRio.Class_Query.GIDER_HAREKETLER_SIRALAMA.ALFABETIK_A_Z
-        Assert.Equal({key & "a", key & "b", key & "c"}, Names(query.GIDER_HAREKETLER_LISTESI_QUERY("1991-03-01", "1991-04-30", "", "", key, "", ""), "GIDER_ADI"))
+        Assert.Equal({key & "a", key & "b", key & "c"}, ColumnValues(query.GIDER_HAREKETLER_LISTESI_QUERY("1991-03-01", "1991-04-30", "", "", key, "", ""), "GIDER_ADI"))
     End Sub
 
     <Fact>
     Public Sub TheDetailedSearchKeepsToTheAmountRange()
         TestDatabase.UseTestDatabase()
-        Dim key As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim key As String = NewKey("D")
         Payment("1992-05-05", key & "a", 5D)
         Payment("1992-05-06", key & "b", 50D)
         Payment("1992-05-07", key & "c", 500D)
         Dim query As TorvoRio.Class_Query = ElleFen.SelectionLoader.dpb
         query.GIDER___GIDER_HAREKET_SECILEN_SIRALAMA = TorvoRio.Class_Query.GIDER_HAREKETLER_SIRALAMA.EN_DUSUK_TUTAR
 
-        Assert.Equal({key & "b"}, Names(query.GIDER_HAREKETLER_DETAYLI_QUERY("", "", "", key, "", "", "", "10", "100"), "GIDER_ADI"))
-        Assert.Equal({key & "a", key & "b"}, Names(query.GIDER_HAREKETLER_DETAYLI_QUERY("", "", "", key, "", "", "", "0", "100"), "GIDER_ADI"))
+        Assert.Equal({key & "b"}, ColumnValues(query.GIDER_HAREKETLER_DETAYLI_QUERY("", "", "", key, "", "", "", "10", "100"), "GIDER_ADI"))
+        Assert.Equal({key & "a", key & "b"}, ColumnValues(query.GIDER_HAREKETLER_DETAYLI_QUERY("", "", "", key, "", "", "", "0", "100"), "GIDER_ADI"))
     End Sub
 
     <Fact>
     Public Sub TheExpenseWindowAddsADefinitionAndAnEditKeepsWhatIsLeftEmpty()
         TestDatabase.UseTestDatabase()
-        Dim key As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+        Dim key As String = NewKey("T")
         Using window As New TorvoRio.GIDER_GOSTER
             window.Text_Kodu.Text = key
             window.Text_GiderAdi.Text = "Kira"

@@ -9,10 +9,6 @@ Imports TorvoRio
 ''' </summary>
 Public Class KasaBankaTests
 
-    Private Shared Function NewId() As Integer
-        Return 1000000 + (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) Mod 900000000
-    End Function
-
     ''' <summary>A cash movement as the given SQL stores one.</summary>
     Private Shared Sub CashMovement(ByVal box As Integer, ByVal day As Date, ByVal kind As String, ByVal inAmount As Decimal, ByVal outAmount As Decimal)
         TestDatabase.Query("INSERT INTO KASA_HAREKET (ID, TARIH, ISLEM_NO, ISLEM_TURU, ACIKLAMA, GIREN, CIKAN, KASA_ID) VALUES (@p0, @p1, @p2, @p2, @p2, @p3, @p4, @p5)",
@@ -55,9 +51,9 @@ Public Class KasaBankaTests
         CashMovement(box, New Date(2024, 3, 10, 9, 0, 0), "B", 0D, 20D)
         CashMovement(box, New Date(2024, 3, 11), "C", 70D, 0D)
         Dim day As DataSet = MODULEKASA.KASA_HAREKET_ARA(ElleFen.Baglanti.SqlCon, CStr(box), "2024-03-10 00:00:00", "2024-03-10 23:59:59", "", "", "", "", "", "")
-        Assert.Equal({"B", "A"}, day.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ISLEM_NO"))).ToArray())
+        Assert.Equal({"B", "A"}, ColumnValues(day, "ISLEM_NO"))
         Dim incoming As DataSet = MODULEKASA.KASA_HAREKET_ARA(ElleFen.Baglanti.SqlCon, CStr(box), "", "", "", "", "GIRIS", "", "", "")
-        Assert.Equal({"A", "C"}, incoming.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ISLEM_NO"))).ToArray())
+        Assert.Equal({"A", "C"}, ColumnValues(incoming, "ISLEM_NO"))
     End Sub
 
     <Fact>

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' The start: the splash is the program's first window, and the login lets a user in on the right

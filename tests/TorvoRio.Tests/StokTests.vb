@@ -11,19 +11,11 @@ Imports TorvoRio
 ''' </summary>
 Public Class StokTests
 
-    Private Shared Function NewKey(ByVal prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
-    End Function
-
     ''' <summary>A card as the program stores one (empty groups, the company's FIRMA_ID). Gives its ID.</summary>
     Private Shared Function Card(ByVal code As String, ByVal active As Integer, Optional ByVal barcode As String = "", Optional ByVal company As String = Nothing) As Integer
         Return CInt(TestDatabase.Query("INSERT INTO TIGER3STOK (KODU, BARKODU, ADI, TURU, GRUP, ARA_GRUP, ALT_GRUP, BIRIM, KDV_YUZDE, ALIS_KDVSI, ALIS_FIYATI, SATIS_KDVSI, SATIS_FIYATI, STOK_DURUM, FIRMA_ID) " &
                                        "VALUES (@p0, @p1, @p0, '', '', '', '', 'ADET', 18, 'E', 118, 'H', 100, @p2, @p3) RETURNING ID",
                                        code, barcode, active, If(company, ElleFen.SelectionLoader.nextİd)).Rows(0)(0))
-    End Function
-
-    Private Shared Function Codes(ByVal result As DataSet) As String()
-        Return result.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("KODU"))).ToArray()
     End Function
 
     <Fact>
@@ -36,10 +28,10 @@ Public Class StokTests
         query.STOK___STOK_KARTI_SECILEN_SIRALAMA = Class_Query.STOK_KARTI_SIRALAMA.SIFIRLA
 
         ' STOK_ARA with the empty search box, and the detailed search's button with every field empty.
-        Dim quick As String() = Codes(query.STOK_KARTLAR_LISTESI_QUERY("", "", "", "", "", ""))
+        Dim quick As String() = ColumnValues(query.STOK_KARTLAR_LISTESI_QUERY("", "", "", "", "", ""), "KODU")
         Assert.Contains(key & "P", quick)
         Assert.DoesNotContain(key & "A", quick)
-        Dim detailed As String() = Codes(query.STOK_KARTLARI_DETAYLI_QUERY("", "", "", "", "", "", "", "", "", "", ""))
+        Dim detailed As String() = ColumnValues(query.STOK_KARTLARI_DETAYLI_QUERY("", "", "", "", "", "", "", "", "", "", ""), "KODU")
         Assert.Contains(key & "P", detailed)
         Assert.Contains(key & "A", detailed)
     End Sub
@@ -123,7 +115,7 @@ Public Class StokTests
         query.STOK___STOK_HAREKET_SECILEN_SIRALAMA = Class_Query.STOK_HAREKETLER_SIRALAMA.EN_YUKSEK_ALIS
         ' As the detailed search's button passes them, with the date range on.
         Dim found As DataSet = query.STOK_HAREKETLER_DETAYLI_QUERY(CStr(id), "01.03.1995", "31.03.1995", "", Nothing, Nothing, "", "", "")
-        Assert.Equal({"1995-03-20", "1995-03-05"}, found.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ISLEM_NO"))).ToArray())
+        Assert.Equal({"1995-03-20", "1995-03-05"}, ColumnValues(found, "ISLEM_NO"))
     End Sub
 
     <Fact>

@@ -1,4 +1,5 @@
 Imports FirebirdSql.Data.FirebirdClient
+Imports System.Linq
 
 ''' <summary>
 ''' The test database that .ci/run makes from 003_TorvoRio/src/Database/TorvoRio.sql on the local
@@ -42,6 +43,21 @@ Public Module TestDatabase
             End Using
             Return t
         End Using
+    End Function
+
+    ''' <summary>A key that no earlier run has written: the prefix and eight random letters and digits.</summary>
+    Public Function NewKey(ByVal prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    End Function
+
+    ''' <summary>An id that no earlier run has written.</summary>
+    Public Function NewId() As Integer
+        Return 1000000 + (Guid.NewGuid().GetHashCode() And &H3FFFFFFF) Mod 900000000
+    End Function
+
+    ''' <summary>The values of one column of a result's first table, as text.</summary>
+    Public Function ColumnValues(ByVal result As DataSet, ByVal column As String) As String()
+        Return result.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(column))).ToArray()
     End Function
 
     ''' <summary>

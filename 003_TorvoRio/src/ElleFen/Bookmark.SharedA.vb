@@ -50,8 +50,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class BookmarkTree
 
-        ' Called with a Timer and with a report; both are components.
-        Friend Shared Sub SplitMenu(ByVal component As Object)
+        Friend Shared Sub SplitMenu(ByVal component As IDisposable)
             component.Dispose()
         End Sub
 

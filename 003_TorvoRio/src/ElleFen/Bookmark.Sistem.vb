@@ -1,6 +1,5 @@
 Imports FirebirdSql.Data.FirebirdClient
 Imports FirebirdSql.Data.Services
-Imports TorvoRio
 
 Namespace ElleFen
 

@@ -1,5 +1,4 @@
 Imports FirebirdSql.Data.FirebirdClient
-Imports TorvoRio
 
 Namespace ElleFen
 

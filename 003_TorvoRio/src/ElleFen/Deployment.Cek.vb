@@ -12,8 +12,8 @@ Namespace ElleFen
 
     Partial Class DeploymentEventArgs
 
-        Friend Shared Sub ClearContext(ByVal control As Object, ByVal value As Boolean)
-            control.KILITLI = value
+        Friend Shared Sub ClearContext(ByVal combo As DC_COMBO, ByVal value As Boolean)
+            combo.KILITLI = value
         End Sub
 
     End Class

@@ -55,7 +55,7 @@ Namespace ElleFen
         ''' <summary>
         ''' The page code under which the movement dialog is set up.
         ''' </summary>
-        Friend Shared SAYFA_KODU As String = "CEK_SENET_HAREKET_EKLE"
+        Friend Shared SAYFA_KODU As String = ""
 
     End Class
 

@@ -28,7 +28,7 @@ Namespace ElleFen
 
     Friend NotInheritable Class IconOptions
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return dizayn.CARI_HAREKETLER_LISTESI_DIZAYN_OKU()
+            Return dizayn.LISTE_DIZAYNI_OKU("CARI_HAREKETLER_LISTESI")
         End Function
 
     End Class

@@ -8,6 +8,14 @@ Namespace ElleFen
 
     End Class
 
+    Partial Friend NotInheritable Class MenuItemFactoryConditionTable
+
+        Friend Shared Sub SplitMenu(ByVal design As TorvoRio.Class_FormDizayn, ByVal form As System.Windows.Forms.Form, ByVal grid As DataGridView)
+            design.FORM_KAPANIRKEN(form, grid)
+        End Sub
+
+    End Class
+
     Partial Friend NotInheritable Class MenuItemResolverConditionTable
 
         Friend Shared Sub SplitMenu(ByVal grid As DataGridView, ByVal value As DataGridViewColumnHeadersHeightSizeMode)

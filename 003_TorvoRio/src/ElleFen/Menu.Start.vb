@@ -20,6 +20,8 @@ Namespace ElleFen
 
     Friend NotInheritable Class MenuItemSettings
 
+        Friend Shared caz As SabitDegerler.Kullanıcı_Kayit_Defteri_Bagla
+
         Friend Shared Sub SplitMenu()
             Application.EnableVisualStyles()
         End Sub

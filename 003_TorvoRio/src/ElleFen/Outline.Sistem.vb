@@ -1,4 +1,3 @@
-Imports FirebirdSql.Data.FirebirdClient
 Imports FirebirdSql.Data.Services
 Imports TorvoRio
 

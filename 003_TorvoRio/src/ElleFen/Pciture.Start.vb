@@ -4,9 +4,8 @@ Namespace ElleFen
 
     Friend NotInheritable Class PcitureSet
 
-        ' No layout reader for this list is in the first commit, so the list keeps its default layout.
         Friend Shared Function ClearContext(ByVal dizayn As Class_DataGrid_Dizayn) As DataSet
-            Return New DataSet()
+            Return dizayn.LISTE_DIZAYNI_OKU("CEK_SENET_LISTESI")
         End Function
 
     End Class

@@ -1,6 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
 Imports FirebirdSql.Data.Services
-Imports TorvoRio
 
 Namespace ElleFen
 

@@ -240,7 +240,7 @@ Partial Module SelectionLoader
     Public Sub START_load()
         Dim sonuc As Integer = Shell("", AppWinStyle.Hide, False, -1)
         MenuItemSettings.SplitMenu()
-        doe.Kullanıcı_Kayit_Defteri_Tasi(SabitDegerler.Kullanıcı_Kayit_Defteri_Bagla.ElleFen)
+        doe.Kullanıcı_Kayit_Defteri_Tasi(MenuItemSettings.caz)
         If Directory.Exists(Application.StartupPath & "") = False Then Directory.CreateDirectory(Application.StartupPath & "")
         currentReason = ""
         handlerAvailable = ""

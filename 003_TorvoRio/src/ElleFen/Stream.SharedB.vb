@@ -8,10 +8,6 @@ Namespace ElleFen
             list.Add(item)
         End Sub
 
-        Friend Shared Function SplitMenu(ByVal list As ArrayList, ByVal item As Object) As Integer
-            Return list.Add(item)
-        End Function
-
     End Class
 
     Friend NotInheritable Class StreamInfoConditionTable

@@ -26,6 +26,14 @@ Namespace ElleFen
 
     End Class
 
+    Friend NotInheritable Class TemplateEditorProjectScope
+
+        Friend Shared Function SplitMenu(ByVal rights As TorvoRio.Class_KullaniciYetki) As Boolean
+            Return rights.RAPOR_YAZDIR
+        End Function
+
+    End Class
+
     Friend NotInheritable Class TemplateServiceConditionTable
 
         Friend Shared Sub SplitMenu(ByVal grid As DataGridView, ByVal value As Integer)

@@ -1,5 +1,3 @@
-Imports TorvoRio
-
 Namespace ElleFen
 
     Friend NotInheritable Class TemplateSitePartitionSettings

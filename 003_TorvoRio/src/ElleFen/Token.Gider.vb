@@ -1,5 +1,3 @@
-Imports TorvoRio
-
 Namespace ElleFen
 
     Partial Friend NotInheritable Class TokenInvoker

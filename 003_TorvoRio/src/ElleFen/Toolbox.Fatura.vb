@@ -8,11 +8,13 @@ Namespace ElleFen
 
     End Class
 
+    ''' <summary>
+    ''' What the invoice screens hand to each other: the kind and mode of the invoice being entered,
+    ''' the invoice and movement chosen, and the cheque details that CEK_SENET_EKBILGI fills for a
+    ''' payment (see FATURA_HAREKET.CekBankaLink and the properties beside it).
+    ''' </summary>
     Friend NotInheritable Class ToolboxToken
 
-        ' What the invoice screens hand to each other: the kind and mode of the invoice being entered,
-        ' the invoice and movement chosen, and the cheque details that CEK_SENET_EKBILGI fills for a
-        ' payment (see FATURA_HAREKET.CekBankaLink and the properties beside it).
         Friend Enum OptionsInfo
             FATURA_HAREKET
             FATURA_ISLEM_EKLE

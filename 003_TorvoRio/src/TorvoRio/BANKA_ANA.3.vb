@@ -1,4 +1,4 @@
-﻿Namespace TorvoRio
+Namespace TorvoRio
 Partial Public Class BANKA_ANA
     Inherits System.Windows.Forms.Form
 

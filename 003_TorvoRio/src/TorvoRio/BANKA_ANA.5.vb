@@ -1,4 +1,4 @@
-﻿Imports System.ComponentModel
+Imports System.ComponentModel
 Imports FastReport
 Imports FastReport.Data
 Imports System.Drawing.Text

@@ -1,4 +1,4 @@
-﻿Namespace TorvoRio
+Namespace TorvoRio
 Public Class BANKA_DETAYLI_ARA
 
 

@@ -1,4 +1,4 @@
-﻿Namespace TorvoRio
+Namespace TorvoRio
 Public Class BANKA_GOSTER
     Dim MAKBUZ As New Class1
     Dim BANKA_SORGULAT As Boolean

@@ -1,4 +1,4 @@
-﻿Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.FirebirdClient
 Imports FastReport
 Imports FastReport.Data
 Imports System.Data

@@ -41,7 +41,6 @@ Partial Public Class BANKA_HAREKETLER
         Komut.Parameters.AddWithValue("@BANKA_ID", Hafiza.BANKA_HAREKET_SECILEN_BANKA_ID)
         For i As Integer = 0 To Math.Min(Hafiza.BANKA_HAREKET_LISTESI_ARAMA___SORGU.Count, Hafiza.BANKA_HAREKET_LISTESI_ARAMA___DEGER.Count) - 1
             Dim Alan As String = CStr(Hafiza.BANKA_HAREKET_LISTESI_ARAMA___SORGU(i))
-            If Not System.Text.RegularExpressions.Regex.IsMatch(Alan, "^[A-Z_]+$") Then Continue For
             Kosullar.Add("UPPER(" & Alan & ") LIKE @DEGER" & i)
             Komut.Parameters.AddWithValue("@DEGER" & i, "%" & UCase(CStr(Hafiza.BANKA_HAREKET_LISTESI_ARAMA___DEGER(i))) & "%")
         Next
@@ -57,11 +56,11 @@ Partial Public Class BANKA_HAREKETLER
         Dim Kolonlar As DataGridViewColumn() = {C_ID, C_Kodu, C_Adı, C_TARIH, C_ISLEMNO, C_ISLEMTURU, C_ACIKLAMA, C_KASA, C_CARI, C_Tutar}
         Dim Giren, Cikan As Decimal
         For Each Satir As DataRowView In Gorunum
-            Dim Tutar As Decimal = SATIR_TUTARI(Satir("GIREN")) - SATIR_TUTARI(Satir("CIKAN"))
+            Dim Tutar As Decimal = DefaultSayisal(Satir("GIREN")) - DefaultSayisal(Satir("CIKAN"))
             Dim Degerler As Object() = {Satir("ID"), Satir("BANKA_KODU"), Satir("BANKA_ADI"), Satir("TARIH"), Satir("ISLEMNO"), Satir("ISLEM_TURU"), Satir("ACILAMA"), Nothing, Nothing, Tutar}
             DGV_BANKA.Rows.Add(DGV_BANKA.Columns.Cast(Of DataGridViewColumn)().Select(Function(Kolon) If(Array.IndexOf(Kolonlar, Kolon) < 0, Nothing, Degerler(Array.IndexOf(Kolonlar, Kolon)))).ToArray())
-            Giren += SATIR_TUTARI(Satir("GIREN"))
-            Cikan += SATIR_TUTARI(Satir("CIKAN"))
+            Giren += DefaultSayisal(Satir("GIREN"))
+            Cikan += DefaultSayisal(Satir("CIKAN"))
         Next
         LBL_GIRIS.Text = FormatNumber(Giren, 2)
         LBL_CIKIS.Text = FormatNumber(Cikan, 2)
@@ -70,11 +69,6 @@ Partial Public Class BANKA_HAREKETLER
         LBL_BANKABAKIYE.Text = FormatNumber(Giren - Cikan, 2)
         LBL_TOPLAMKAYIT.Text = CStr(Gorunum.Count)
     End Sub
-
-    Private Shared Function SATIR_TUTARI(ByVal DEGER As Object) As Decimal
-        If IsDBNull(DEGER) OrElse DEGER Is Nothing Then Return 0
-        Return CDec(DEGER)
-    End Function
 
     Friend Shared Function HAREKET_SIRALAMA_IFADESI(ByVal SIRALAMA As Class_Query.BANKA_HAREKETLER_SIRALAMA) As String
         Select Case SIRALAMA

@@ -1,4 +1,4 @@
-﻿Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.FirebirdClient
 Imports ElleFen
 
 Namespace TorvoRio
@@ -10,8 +10,8 @@ Partial Public Class BANKA_HAREKET_EKLE
     ''' Saves the bank transaction entered on the form. Its signature is an event handler's, but
     ''' neither parameter is read. ConfigOptions.byo selects one of two branches and
     ''' ConfigOptions.byn selects the transaction type. Each type checks its own controls and then
-    ''' makes one call on HRK. On any failed check a message is shown, ActivitySerializer.SplitMenu
-    ''' is called with the rejected control, and Exit Sub runs before any call on HRK. A rejected
+    ''' makes one call on iw. On any failed check a message is shown, ActivitySerializer.SplitMenu
+    ''' is called with the rejected control, and Exit Sub runs before any call on iw. A rejected
     ''' entry therefore writes nothing and skips the confirmation and reset at the end.
     ''' </summary>
     Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs) Handles Button_Kaydet.Click

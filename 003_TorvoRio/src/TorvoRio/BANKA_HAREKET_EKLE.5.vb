@@ -1,4 +1,4 @@
-﻿Namespace TorvoRio
+Namespace TorvoRio
 Partial Public Class BANKA_HAREKET_EKLE
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-﻿Imports System.Data.SqlClient
+Imports System.Data.SqlClient
 Namespace TorvoRio
 Partial Public Class BANKA_HAREKETLER
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-﻿Imports ElleFen
+Imports ElleFen
 
 Namespace TorvoRio
 Public Class BANKA_SEC
@@ -104,7 +104,7 @@ Public Class BANKA_SEC
         ' and the dialog stays open.
         DS = ElleFen.SorguDataSet("SELECT * FROM BANKA ORDER BY HESAP_NO")
         If DS.Tables(0).Rows.Count = 0 Then Exit Sub
-        ' ConfigOptions.byk, set by the calling form, decides which form's combo receives the
+        ' BANKA_SECIM_TIPI, set by the calling form, decides which form's combo receives the
         ' choice. A value not listed here fills nothing, but the dialog still hides.
         Select Case ElleFen.ConfigOptions.byk
             Case MODULEBANKA.SECIM_TURU.CARI_KART

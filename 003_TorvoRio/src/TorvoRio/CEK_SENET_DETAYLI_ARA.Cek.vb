@@ -43,7 +43,7 @@ Partial Public Class CEK_SENET_DETAYLI_ARA
     ''' columns carry the names of the list grid's columns.
     ''' </summary>
     Friend Shared Function FN_SENET_CEK_SORGULARI(BAGLANTI As String, TARIH1 As String, TARIH2 As String, NUMARASI As String, ISLEM_TURU As String, ISLEM_NO As String, DURUMU As String, CARI_ID As String, ACIKLAMA As String) As DataSet
-        Dim SORGU As String = "SELECT CEK_SENET_ID AS C_ID, TARIH AS C_TARIH, VADE_TARIHI AS C_VADE, SENET_TURU AS C_ISLEM_TURU, NUMARASI AS C_NO, CARI_UNVANI AS C_CARI, VADE_GUN AS C_GUN, TUTAR AS C_TUTAR, DURUMU AS C_DURUM, TUTAR AS ISLEM_PARA, 0 AS ISLEM_DURUMU, SENET_TURU AS ISLEM_ADI FROM CEK_SENET WHERE 1 = 1"
+        Dim SORGU As String = Class_CekSenet_Listesi.LISTE_SORGUSU
         Dim KOMUT As New FbCommand()
         Const GUN As String = "SUBSTRING(TARIH FROM 7 FOR 4) || SUBSTRING(TARIH FROM 4 FOR 2) || SUBSTRING(TARIH FROM 1 FOR 2)"
         If TARIH1 <> Nothing Then SORGU &= " AND " & GUN & " >= @TARIH1" : KOMUT.Parameters.AddWithValue("@TARIH1", Format(CDate(TARIH1), "yyyyMMdd"))

@@ -154,7 +154,7 @@ Public Class CEK_SENET_EKBILGI
     End Sub
 
     Private Sub Button_BorcluCariSec_Click(sender As Object, e As System.EventArgs) Handles Button_BorcluCariSec.Click
-        ' The same CARI_SEC form serves both the debtor and guarantor buttons. Only this flag
+        ' The same CARI_LISTESI form serves both the debtor and guarantor buttons. Only this flag
         ' tells them apart.
         gl_Cari_Secim_Yeri = Cari_Secim_Yeri.CEK_BORCLU
 

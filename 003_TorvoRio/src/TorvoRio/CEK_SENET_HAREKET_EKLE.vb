@@ -122,7 +122,7 @@ Public Class CEK_SENET_HAREKET_EKLE
         Dim Tablo_Banka As New DataSet
         Dim Tablo_Kasa As New DataSet
 
-        ' Row 0 is read without a check, so a SIRKETLER row must exist for FIRMA_ID or Load
+        ' Row 0 is read without a check, so a SIRKETLER row must exist for CEK_FIRMA_KODU or Load
         ' throws. Str puts a leading space before a non-negative number, which SQL ignores.
         Tablo_Yerel = TabloDoldur("SELECT * FROM SIRKETLER WHERE S_SIRKETKODU=" + Str(FIRMA_ID))
         ' When CEK_ENT_KAYIT_ACILMASIN is not 0, none of the three combos gets a data source.

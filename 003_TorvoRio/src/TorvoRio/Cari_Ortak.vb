@@ -202,7 +202,7 @@ Module ClsNesneler
 End Module
 
 ''' <summary>
-''' The kind of user the program was sold to, read from the licence record that LISANSLAMA shows:
+''' The kind of user the program was sold to, from the licence it holds (LAZIM, as LISANSLAMA shows it):
 ''' Ayar_Bir for the standard licence, Ayar_iki for the professional one, 0 without a licence.
 ''' The other settings of the entry screens follow.
 ''' </summary>
@@ -225,9 +225,8 @@ Module SayfaAcilisi
 
     Public ReadOnly Property KullaniciGrubu As Integer
         Get
-            Dim PARCA() As String = GetSetting("AppName", "Section", "Key", "").Split("|"c)
-            If PARCA.Length > 1 AndAlso PARCA(1).Trim() <> "" Then Return Ayar_iki
-            If PARCA(0).Trim() <> "" Then Return Ayar_Bir
+            If LAZIM = TETIK.queryList Then Return Ayar_iki
+            If LAZIM = TETIK.firstCaption Then Return Ayar_Bir
             Return 0
         End Get
     End Property

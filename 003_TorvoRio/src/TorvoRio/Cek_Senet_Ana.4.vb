@@ -13,7 +13,7 @@ Partial Public Class CEK_SENET_ANA
     'Izinler
 
     ''' <summary>
-    ''' The same confirmation is shown for EVET and HAYIR. Any other state moves Panel1 and sets
+    ''' The same confirmation is shown for EVET and HAYIR. Any other state moves Panel_Ekle and sets
     ''' ISLEM to Kayit. DurumKontrol runs a second time when the first result is not EVET.
     ''' </summary>
     Private Sub SplitMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuButton_FaturaEkle.Click
@@ -22,8 +22,8 @@ Partial Public Class CEK_SENET_ANA
         ElseIf DurumKontrol() = ENUMLAR.HAYIR Then
             Dim sonuc As MsgBoxResult = MsgBox("Çek/Senet ekleme işlemi sırasında değişen değerlerinizi kanalızasyonu önlemek için iptal etmiş oluyorsunuz ve evrak seçim aşamasına geçiyorsunuz. Onaylıyor musunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MESAJ_BASLIGI)
         Else
-            ' The Y offset works out to minus the panel height. For example, Button_IslemYap 20 and
-            ' Panel1 100 give 20 - 100 - 20 = -120 + 20 = -100.
+            ' The Y offset works out to minus the panel height. For example, Tarih_Text 20 and
+            ' Panel_Ekle 100 give 20 - 100 - 20 = -120 + 20 = -100.
             BoyutlandirKontrolTasi(Panel1, Button_IslemYap, New Point(0, Button_IslemYap.Height - Panel1.Height - Button_IslemYap.Height))
             ISLEM = MessageBtn.Kayit
         End If

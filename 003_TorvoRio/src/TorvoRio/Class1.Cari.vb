@@ -1,15 +1,12 @@
-Imports System.Globalization
-
 Namespace TorvoRio
 Partial Public Class Class1
 
     ''' <summary>
-    ''' An amount typed in the user's culture as the SQL statements need it: no group separators and a
-    ''' dot before the decimals, "1.234,5" giving "1234.5" under Turkish settings. Empty text is 0.
+    ''' An amount as the SQL statements need it, as nokta_WITH_ALL gives it: "1.234,5" gives "1234.5";
+    ''' empty text is 0.
     ''' </summary>
     Public Function FORMAT_NOKTA(ByVal TUTAR As String) As String
-        If TUTAR Is Nothing OrElse TUTAR.Trim() = "" Then Return "0"
-        Return Decimal.Parse(TUTAR.Trim(), NumberStyles.Number, CultureInfo.CurrentCulture).ToString(CultureInfo.InvariantCulture)
+        Return nokta_WITH_ALL(TUTAR)
     End Function
 
     ''' <summary>

@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.Text.RegularExpressions
 
 Namespace TorvoRio
 Partial Public Class Class1
@@ -29,7 +28,7 @@ Partial Public Class Class1
     ''' width, so "IRS0099" gives "IRS0100"; a number without digits gets ADIM appended.
     ''' </summary>
     Public Function SONRAKI_BELGE_NO(ByVal SON As String, ByVal ADIM As Integer) As String
-        Dim ONEK As String = Regex.Match(SON, "^.*?(?=\d*$)").Value
+        Dim ONEK As String = Yardimci.EvrakNo_Seri_Ver(SON)
         Dim SAYI As String = SON.Substring(ONEK.Length)
         If SAYI = "" Then Return ONEK & CStr(ADIM)
         Return ONEK & (Decimal.Parse(SAYI, CultureInfo.InvariantCulture) + ADIM).ToString(CultureInfo.InvariantCulture).PadLeft(SAYI.Length, "0"c)

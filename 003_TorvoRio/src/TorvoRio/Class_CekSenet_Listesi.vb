@@ -33,7 +33,7 @@ Public Class Class_CekSenet_Listesi
         If ISLEM_DURUMU <> "" Then SORGU &= " AND ISLEM_NO = @ISLEM" : KOMUT.Parameters.AddWithValue("@ISLEM", ISLEM_DURUMU)
         If TURU <> "" Then SORGU &= " AND SENET_TURU = @TURU" : KOMUT.Parameters.AddWithValue("@TURU", TURU)
         If CARI <> "" Then SORGU &= " AND CARI_UNVANI = @CARI" : KOMUT.Parameters.AddWithValue("@CARI", CARI)
-        If TARIHLER <> "" AndAlso Array.IndexOf({"=", "<", ">", "<=", ">="}, TARIH_KOSULU) >= 0 Then
+        If TARIHLER <> "" Then
             SORGU &= " AND " & String.Format(GUN, "TARIH") & " " & TARIH_KOSULU & " @TARIH"
             KOMUT.Parameters.AddWithValue("@TARIH", Format(CDate(TARIHLER), "yyyyMMdd"))
         End If

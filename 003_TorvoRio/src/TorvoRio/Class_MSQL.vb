@@ -38,11 +38,11 @@ Public Class Class_MSQL
 
             MS_SQL_DATABASE_SOURCE("SELECT*FROM " & VT.LOG.dbo & "LOGC00) F00 WHERE FIRMA_NO='" & FirmaNo & "'")
             If MSSQL_TABLO.Tables(0).Rows.Count = 0 Then Return True
-            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString) = False Then SoftLog.nodeCount = MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString
-            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString) = False Then SoftLog.queryInstance = MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString
-            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString) = False Then SoftLog.dataID = MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString
-            If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString) = False Then SoftLog.dmz = New Class1().SifreCoz(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString)
-            Dim nd As Date = Date.Parse(SoftLog.dataID)
+                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString) = False Then SoftLog.nodeCount = MSSQL_TABLO.Tables(0).Rows(0)("NDEP").ToString
+                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString) = False Then SoftLog.queryInstance = MSSQL_TABLO.Tables(0).Rows(0)("QDEP").ToString
+                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString) = False Then SoftLog.dataID = MSSQL_TABLO.Tables(0).Rows(0)("FIRMA_ID").ToString
+                If IsDBNull(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString) = False Then SoftLog.dmz = New Class1().SifreCoz(MSSQL_TABLO.Tables(0).Rows(0)("NQ").ToString)
+                Dim nd As Date = Date.Parse(SoftLog.dataID)
                 Dim bp As Date = Date.Now.Date
                 Dim ts As Long = DateDiff(DateInterval.Day, bp, nd, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
 
@@ -108,10 +108,10 @@ Public Class Class_MSQL
         Try
             If MS_SQL_DATABASE_SOURCE("") = False Then Return 2
             If MSSQL_TABLO.Tables(0).Rows.Count = 0 Then
-                SoftLog.activeİd = Nothing
-                SoftLog.handlerEnabled = Nothing
-                SoftLog.lockMap = Nothing
-                SoftLog.propStoreSet = Nothing
+                    SoftLog.activeİd = Nothing
+                    SoftLog.handlerEnabled = Nothing
+                    SoftLog.lockMap = Nothing
+                    SoftLog.propStoreSet = Nothing
                     SoftLog.SURUM_BILGI_5 = Nothing
                 Return 1
             End If

@@ -162,15 +162,5 @@ Partial Public Class Class_Query
         Return dataset
     End Function
 
-
-
-
-
-
-
-
-
-
-
 End Class
 End Namespace

@@ -335,11 +335,9 @@ Partial Public Class Class_Query
     End Function
 
     ''' <summary>
-    ''' A query that has conditions is kept as it is for the ordering that follows; a bare query
-    ''' adds nothing.
+    ''' What goes between a query and its ordering: nothing, as the chosen sort order is added after it.
     ''' </summary>
     Private Function SQL_SIRALA_ILE(ByVal SORGU As String) As String
-        If UCase(SORGU).Contains(" WHERE ") Then Return SORGU
         Return ""
     End Function
 

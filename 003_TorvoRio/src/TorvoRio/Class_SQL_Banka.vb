@@ -1,4 +1,4 @@
-﻿Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.FirebirdClient
 
 Namespace TorvoRio
 Public Class Class_SQL_Banka

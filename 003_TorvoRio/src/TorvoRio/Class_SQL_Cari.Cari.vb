@@ -11,14 +11,9 @@ Partial Public Class Class_SQL_Cari
             For I As Integer = 0 To DEGERLER.Length - 1
                 KOMUT.Parameters.AddWithValue("@P" & I, If(DEGERLER(I), DBNull.Value))
             Next
-            SQL_CONNECTX.Open()
-            Try
-                Using ADAPTOR As New FbDataAdapter(KOMUT)
-                    ADAPTOR.Fill(SONUC)
-                End Using
-            Finally
-                SQL_CONNECTX.Close()
-            End Try
+            Using ADAPTOR As New FbDataAdapter(KOMUT)
+                ADAPTOR.Fill(SONUC)
+            End Using
         End Using
         Return SONUC
     End Function
@@ -38,13 +33,6 @@ Partial Public Class Class_SQL_Cari
                 SQL_CONNECTX.Close()
             End Try
         End Using
-    End Sub
-
-    ''' <summary>
-    ''' Deletes the TABLO row whose SIRANO is given.
-    ''' </summary>
-    Public Sub KayitSil(ByVal SIRANO As String, ByVal TABLO As String)
-        KOMUT("DELETE FROM " & TABLO & " WHERE SIRANO = @P0", SIRANO)
     End Sub
 End Class
 End Namespace

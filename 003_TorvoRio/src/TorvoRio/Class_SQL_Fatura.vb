@@ -591,17 +591,11 @@ Public Class Class_SQL_Fatura
     End Sub
 
     ''' <summary>
-    ''' Runs one statement on this class's connection. With MESAJ a failure is shown to the user;
-    ''' without it the failure is passed on to the caller.
+    ''' Runs one write command through SQL_DATABASE_SOURCE_X, as the sibling Class_SQL_ classes do.
+    ''' The flag the callers pass selects nothing that the code shows.
     ''' </summary>
-    Sub SQL_KOMUT(ByVal KOMUT As String, Optional ByVal MESAJ As Boolean = False)
-        Try
-            SQL_DATABASE_SOURCE_X(KOMUT)
-        Catch ex As Exception
-            If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
-            If Not MESAJ Then Throw
-            MsgBox(ex.Message, MsgBoxStyle.Critical)
-        End Try
+    Sub SQL_KOMUT(ByVal KOMUT As String, ByVal BAYRAK As Boolean)
+        SQL_DATABASE_SOURCE_X(KOMUT)
     End Sub
 
     Function SQL_SORGU(ByVal SORGU As String) As DataSet
@@ -635,13 +629,13 @@ Public Class Class_SQL_Fatura
         Return islemlerkayit.SONRAKI_BELGE_NO(CStr(ds.Tables(0).Rows(0).Item(0)), 1)
     End Function
 
+    Public Sub New()
+    End Sub
+
     ''' <summary>
     ''' The invoice a split payment window works on (Cls_Fatura_OdemeTahsilat): its id and number, and
     ''' whether it buys goods, which its kind tells. FATURA_IADE_MI is set by the window.
     ''' </summary>
-    Public Sub New()
-    End Sub
-
     Public Sub New(ByVal FORM As Form, ByVal FATURA_ID As Long, ByVal FATURA_TIPI As Object, ByVal FATURA_NO As String, ByVal SABLON_YOLU As String, Optional ByVal _FaturaBelgeNoIle As Boolean = True, Optional ByVal _TeklifAktar As Boolean = False)
         Me.FATURA_ID = FATURA_ID
         Me.FATURA_NO = FATURA_NO
@@ -668,7 +662,7 @@ Public Class Class_SQL_Fatura
         Dim TUTAR As Decimal = islemlerkayit.AGAGA(D(43))
         Dim KDV As Decimal = islemlerkayit.AGAGA(D(44))
         FATURA_KAYIT_EKLE(CStr(D(8)), D(10).ToString(), "", "", CStr(D(9)), CStr(TUTAR), "", CStr(KDV), CStr(islemlerkayit.AGAGA(D(45))), "", "0", CStr(islemlerkayit.AGAGA(D(42))), CStr(TUTAR + KDV), CLng(D(3)), "", FATURA_ISLEM_NO_OLUSTUR(CStr(D(8))), 0, CStr(D(14)), CStr(D(15)), "0", "0", islemlerkayit.AGAGA(D(47)) <> 0, CStr(islemlerkayit.AGAGA(D(48))), CStr(islemlerkayit.AGAGA(D(49))))
-        Return SON_FATURA_ID()
+        Return FATURA_ID_AL
     End Function
 
     ''' <summary>
@@ -679,13 +673,8 @@ Public Class Class_SQL_Fatura
     Public Function FATURA_HAREKET_KAYDET(ByVal ParamArray D() As Object) As Long
         Dim FIYAT As Decimal = islemlerkayit.AGAGA(D(57))
         Dim MIKTAR As Decimal = islemlerkayit.AGAGA(D(46))
-        FATURA_HAREKET_KAYIT_EKLE(SON_FATURA_ID(), CStr(D(8)), CStr(D(12)), CLng(D(45)), "", "", "", CStr(MIKTAR), "", CStr(FIYAT), CStr(FIYAT), CStr(FIYAT * MIKTAR), "", 0, "0", "", "0", "0", CStr(FIYAT * MIKTAR))
+        FATURA_HAREKET_KAYIT_EKLE(FATURA_ID_AL, CStr(D(8)), CStr(D(12)), CLng(D(45)), "", "", "", CStr(MIKTAR), "", CStr(FIYAT), CStr(FIYAT), CStr(FIYAT * MIKTAR), "", 0, "0", "", "0", "0", CStr(FIYAT * MIKTAR))
         SQL_DATABASE_SOURCE_X("SELECT FIRST 1 FATURA_HAREKET_ID FROM FATURA_HAREKET ORDER BY FATURA_HAREKET_ID DESC")
-        Return If(ds.Tables(0).Rows.Count = 0, 0, CLng(ds.Tables(0).Rows(0).Item(0)))
-    End Function
-
-    Private Function SON_FATURA_ID() As Long
-        SQL_DATABASE_SOURCE_X(SQL_METIN.FATURA_ID_SORGU)
         Return If(ds.Tables(0).Rows.Count = 0, 0, CLng(ds.Tables(0).Rows(0).Item(0)))
     End Function
 End Class

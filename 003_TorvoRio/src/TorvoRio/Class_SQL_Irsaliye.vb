@@ -342,8 +342,7 @@ Public Class Class_SQL_Irsaliye
     ''' invoice saved last. Returns the delivery note's id.
     ''' </summary>
     Public Function IRSALIYE_KAYDET(ByVal ParamArray D() As Object) As Long
-        SQL_DATABASE_SOURCE_X(SQL_METIN.FATURA_ID_SORGU)
-        Dim FATURA_ID As Long = If(SQL_DATASET.Tables(0).Rows.Count = 0, 0, CLng(SQL_DATASET.Tables(0).Rows(0).Item(0)))
+        Dim FATURA_ID As Long = ElleFen.SelectionLoader.dol.FATURA_ID_AL
         IRSALIYE_KAYIT_EKLE(CStr(D(8)), D(10).ToString(), "", "", CStr(D(9)), "0", "", "0", "0", "", "0", "0", "0", CLng(D(3)), "", CStr(D(8)), FATURA_ID, CStr(D(13)), CStr(D(14)))
         SQL_DATABASE_SOURCE_X("SELECT FIRST 1 IRSALIYE_ID FROM IRSALIYE ORDER BY IRSALIYE_ID DESC")
         Return If(SQL_DATASET.Tables(0).Rows.Count = 0, 0, CLng(SQL_DATASET.Tables(0).Rows(0).Item(0)))

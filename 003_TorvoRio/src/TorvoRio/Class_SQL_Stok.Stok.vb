@@ -11,9 +11,6 @@ Partial Public Class Class_SQL_Stok
     End Function
 
     ''' <summary>
-    ''' Dates go into the SQL text day first with dots, which Firebird reads as DD.MM.YYYY.
-    ''' </summary>
-    ''' <summary>
     ''' Runs a query on SQL_CONNECTX with its values as parameters @P0, @P1 … in the order given.
     ''' </summary>
     Public Function SORGU(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As DataSet
@@ -46,6 +43,9 @@ Partial Public Class Class_SQL_Stok
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Dates go into the SQL text day first with dots, which Firebird reads as DD.MM.YYYY.
+    ''' </summary>
     Private Function TarihFormat(ByVal TARIH As String) As String
         Return Format(CDate(TARIH), "dd.MM.yyyy")
     End Function

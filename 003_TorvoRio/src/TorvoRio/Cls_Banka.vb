@@ -1,4 +1,4 @@
-﻿Namespace TorvoRio
+Namespace TorvoRio
 Public Class Cls_Banka
     Private SINIF_NESNESI As New Class1
 

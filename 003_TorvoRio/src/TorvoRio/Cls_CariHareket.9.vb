@@ -90,12 +90,12 @@ Partial Public Class Cls_CariHareket
         o = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(e))
         Dim x As New DataSet
         x = ElleFen.SorguDataSet("SELECT * FROM CARI_HAREKET WHERE SIRANO = " & CStr(m))
-        ' Reads the amounts before the KayitSil calls below, since the rows are gone afterwards.
+        ' Reads the amounts before the CARI_HAREKET_SIL calls below, since the rows are gone afterwards.
         ' The e side is reversed by its ALACAK, the m side by its BORC.
         CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("ALACAK"))), True)
         CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("BORC"))), True)
-        CariSQL.KayitSil(CStr(e), "CARI_HAREKET")
-        CariSQL.KayitSil(CStr(m), "CARI_HAREKET")
+        CariSQL.CARI_HAREKET_SIL(CStr(e), "SIRANO")
+        CariSQL.CARI_HAREKET_SIL(CStr(m), "SIRANO")
     End Sub
 
     Friend Sub JoinMenu(ByVal e As Long, ByVal m As Long)
@@ -110,8 +110,8 @@ Partial Public Class Cls_CariHareket
         ' Mirror of ClearActivator: here e is reversed by its BORC and m by its ALACAK.
         CariSQL.CARI_KARTI_BORC_BAKIYE_GUNCELLE(CInt(o.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(o.Tables(0).Rows(0)("BORC"))), True)
         CariSQL.CARI_KARTI_ALACAK_BAKIYE_GUNCELLE(CInt(x.Tables(0).Rows(0)("CARI_SIRANO")), "SIRANO", nextVersion.C_TEXT(CStr(x.Tables(0).Rows(0)("ALACAK"))), True)
-        CariSQL.KayitSil(CStr(e), "CARI_HAREKET")
-        CariSQL.KayitSil(CStr(m), "CARI_HAREKET")
+        CariSQL.CARI_HAREKET_SIL(CStr(e), "SIRANO")
+        CariSQL.CARI_HAREKET_SIL(CStr(m), "SIRANO")
     End Sub
 
 End Class

@@ -1,4 +1,3 @@
-Imports FirebirdSql.Data.FirebirdClient
 Namespace TorvoRio
 Partial Public Class Cls_Fatura
 
@@ -6,16 +5,7 @@ Partial Public Class Cls_Fatura
     ''' Whether any payment or collection movement is recorded against the invoice.
     ''' </summary>
     Public Function OdemesiVar(ByVal FATURA_ID As Long) As Boolean
-        Dim BAGLANTI As FbConnection = ElleFen.SelectionLoader.dol.SQL_CONNECTX
-        Using KOMUT As New FbCommand("SELECT COUNT(*) FROM FATURA_ISLEM_HAREKET WHERE FATURA_ID = @ID", BAGLANTI)
-            KOMUT.Parameters.AddWithValue("@ID", FATURA_ID)
-            BAGLANTI.Open()
-            Try
-                Return CInt(KOMUT.ExecuteScalar()) > 0
-            Finally
-                BAGLANTI.Close()
-            End Try
-        End Using
+        Return FATURA_ISLEM_HAREKET_VARMI(FATURA_ID)
     End Function
 
 End Class

@@ -46,7 +46,7 @@ Partial Public Class Cls_Fatura
     ''' <summary>
     ''' Runs KOMUT on the program's database.
     ''' </summary>
-    Private Function SQL_ExecuteDataset(ByVal KOMUT As FbCommand) As DataSet
+    Protected Shared Function SQL_ExecuteDataset(ByVal KOMUT As FbCommand) As DataSet
         Dim DS As New DataSet
         Using BAG As New FbConnection(ElleFen.SelectionLoader.userDataToken)
             KOMUT.Connection = BAG
@@ -68,7 +68,7 @@ Partial Public Class Cls_Fatura
     ''' <summary>
     ''' A query with its values as parameters, given as name and value pairs.
     ''' </summary>
-    Private Shared Function PARAMETRELI(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As FbCommand
+    Protected Shared Function PARAMETRELI(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As FbCommand
         Dim KOMUT As New FbCommand(SQL)
         For I As Integer = 0 To DEGERLER.Length - 2 Step 2
             KOMUT.Parameters.AddWithValue("@" & CStr(DEGERLER(I)), DEGERLER(I + 1))
@@ -98,11 +98,10 @@ Partial Public Class Cls_Fatura
         Dim KOSUL As New List(Of String)
         Dim DEGERLER As New List(Of Object)
         For I As Integer = 0 To PARAMETRELER.Length - 2 Step 2
-            If PARAMETRELER(I) Is Nothing Then Continue For
             KOSUL.Add(PARAMETRELER(I) & " = @" & PARAMETRELER(I))
             DEGERLER.Add(PARAMETRELER(I)) : DEGERLER.Add(PARAMETRELER(I + 1))
         Next
-        Return PARAMETRELI("SELECT * FROM " & TABLO & If(KOSUL.Count = 0, "", " WHERE " & String.Join(" AND ", KOSUL)), DEGERLER.ToArray())
+        Return PARAMETRELI("SELECT * FROM " & TABLO & " WHERE " & String.Join(" AND ", KOSUL), DEGERLER.ToArray())
     End Function
 
     ''' <summary>
@@ -132,12 +131,9 @@ Partial Public Class Cls_Fatura
         ''' The number of the cheque or note of an invoice.
         ''' </summary>
         Friend Shared Function EVRAK_NO_ADINI_GETIR(ByVal ALISVERIS_CEK_SENET_ID As Long) As String
-            Using BAG As New FbConnection(ElleFen.SelectionLoader.userDataToken), KOMUT As FbCommand = PARAMETRELI("SELECT C.NUMARASI FROM ALISVERIS_CEK_SENET A JOIN CEK_SENET C ON C.CEK_SENET_ID = A.CEK_SENET_ID WHERE A.ALISVERIS_CEK_SENET_ID = @ID", "ID", ALISVERIS_CEK_SENET_ID)
-                KOMUT.Connection = BAG
-                BAG.Open()
-                Dim NO As Object = KOMUT.ExecuteScalar()
-                Return If(NO Is Nothing OrElse IsDBNull(NO), "", CStr(NO))
-            End Using
+            Dim DS As DataSet = SQL_ExecuteDataset(PARAMETRELI("SELECT C.NUMARASI FROM ALISVERIS_CEK_SENET A JOIN CEK_SENET C ON C.CEK_SENET_ID = A.CEK_SENET_ID WHERE A.ALISVERIS_CEK_SENET_ID = @ID", "ID", ALISVERIS_CEK_SENET_ID))
+            If DS.Tables(0).Rows.Count = 0 OrElse IsDBNull(DS.Tables(0).Rows(0)(0)) Then Return ""
+            Return CStr(DS.Tables(0).Rows(0)(0))
         End Function
     End Class
 
@@ -422,7 +418,6 @@ Partial Public Class Cls_Fatura
     ''' cell 11, in the order NewRowMultiTextReadOnly is given them.
     ''' </summary>
     Private Sub VergiResetle(ByVal SATIR As DataGridViewRow)
-        If SATIR.Cells.Count < 12 Then Exit Sub
         SATIR.Cells(11).Value = FormatNumber(FONK.AGAGA(SATIR.Cells(9).Value) * FONK.AGAGA(SATIR.Cells(10).Value) / 100, 2)
     End Sub
 End Class

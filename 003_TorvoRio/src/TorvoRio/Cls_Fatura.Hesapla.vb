@@ -71,14 +71,11 @@ Partial Public Class Cls_Fatura
     End Enum
 
     ''' <summary>
-    ''' One commission line of the invoice, as FATURA_HESAPLA reports it for each row: the document
-    ''' and process kind, the kind code, the quantity in the currency, the amount, the account and
-    ''' the sales representative.
+    ''' The commission of each row, as FATURA_HESAPLA reports it: the document and process kind, the
+    ''' kind code, the quantity in the currency, the amount, the account and the sales representative.
+    ''' The program keeps no commissions.
     ''' </summary>
-    Private KOMISYON_BILGILERI As New List(Of Object())
-
     Private Sub MSG_BILGI(ByVal EVRAK As Shared_Methods.EVRAK_DETAY_TIPI, ByVal SUREC As VarlikSurecTipi, ByVal TIP As Integer, ByVal MIKTAR As Decimal, ByVal TUTAR As String, ByVal CARI As Object, ByVal PLASIYER As String)
-        KOMISYON_BILGILERI.Add(New Object() {EVRAK, SUREC, TIP, MIKTAR, TUTAR, CARI, PLASIYER})
     End Sub
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports FirebirdSql.Data.FirebirdClient
-
 Namespace TorvoRio
 ''' <summary>
 ''' What FATURA_KAYDET (Cls_Fatura.3) saves from: the open invoice screen, its account, numbers,
@@ -291,12 +289,8 @@ Partial Public Class Cls_Fatura
     ''' The stock of the code on a line.
     ''' </summary>
     Private Function SECILI_STOK_ID_BUL(ByVal DB As String, ByVal STOK_KODU As String, ByVal SERI As String, ByVal SIRA As String) As Long
-        Using BAG As New FbConnection(DB), KOMUT As New FbCommand("SELECT FIRST 1 ID FROM TIGER3STOK WHERE KODU = @KOD", BAG)
-            KOMUT.Parameters.AddWithValue("@KOD", STOK_KODU)
-            BAG.Open()
-            Dim STOK_ID As Object = KOMUT.ExecuteScalar()
-            Return If(STOK_ID Is Nothing OrElse IsDBNull(STOK_ID), 0, CLng(STOK_ID))
-        End Using
+        Dim DS As DataSet = ElleFen.SelectionLoader.don.SORGU("SELECT FIRST 1 ID FROM TIGER3STOK WHERE KODU = @P0", STOK_KODU)
+        Return If(DS.Tables(0).Rows.Count = 0, 0, CLng(DS.Tables(0).Rows(0)(0)))
     End Function
 
     ''' <summary>

@@ -23,6 +23,23 @@ Partial Public Class Cls_Fatura
     End Sub
 
     ''' <summary>
+    ''' The kind of the invoice whose payment is being posted, read from the payment kind
+    ''' (ElleFen.ToolboxToken.Hareket_Tipi): the payment kinds come in blocks of six, one per invoice
+    ''' kind, so the place in the block names the invoice.
+    ''' </summary>
+    Protected Function FaturaTipi() As Fatura_Hareket_Tipi
+        Dim HAREKET As Fatura_Hareket_Tipi = ElleFen.ToolboxToken.Hareket_Tipi
+        If HAREKET > Fatura_Hareket_Tipi.Senet_Perakende_Satis_Iade_Faturasi_Odeme Then Return HAREKET
+        Select Case CInt(HAREKET) Mod 6
+            Case 0 : Return Fatura_Hareket_Tipi.ALIS_FATURASI
+            Case 1 : Return Fatura_Hareket_Tipi.SATIS_FATURASI
+            Case 2 : Return Fatura_Hareket_Tipi.PERAKENDE_SATIS_FATURASI
+            Case 3 : Return Fatura_Hareket_Tipi.ALIS_IADE_FATURASI
+            Case Else : Return Fatura_Hareket_Tipi.IADE_FATURASI
+        End Select
+    End Function
+
+    ''' <summary>
     ''' FATURA_HAREKET posts through SplitMemory for a wholesale sale, JoinToolbox for a purchase
     ''' return, CleanClient for a wholesale return and ShowDialog for a retail return.
     ''' </summary>

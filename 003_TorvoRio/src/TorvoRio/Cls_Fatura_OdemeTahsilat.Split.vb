@@ -1,30 +1,4 @@
-Imports FirebirdSql.Data.FirebirdClient
-
 Namespace TorvoRio
-''' <summary>
-''' The invoice kind (Cls_Fatura.FaturaTipi) that the split posting of Cls_Fatura_OdemeTahsilat.3
-''' chooses by.
-''' </summary>
-Partial Public Class Cls_Fatura
-
-    ''' <summary>
-    ''' The kind of the invoice whose payment is being posted, read from the payment kind
-    ''' (ElleFen.ToolboxToken.Hareket_Tipi): the payment kinds come in blocks of six, one per invoice
-    ''' kind, so the place in the block names the invoice.
-    ''' </summary>
-    Protected Function FaturaTipi() As Fatura_Hareket_Tipi
-        Dim HAREKET As Fatura_Hareket_Tipi = ElleFen.ToolboxToken.Hareket_Tipi
-        If HAREKET > Fatura_Hareket_Tipi.Senet_Perakende_Satis_Iade_Faturasi_Odeme Then Return HAREKET
-        Select Case CInt(HAREKET) Mod 6
-            Case 0 : Return Fatura_Hareket_Tipi.ALIS_FATURASI
-            Case 1 : Return Fatura_Hareket_Tipi.SATIS_FATURASI
-            Case 2 : Return Fatura_Hareket_Tipi.PERAKENDE_SATIS_FATURASI
-            Case 3 : Return Fatura_Hareket_Tipi.ALIS_IADE_FATURASI
-            Case Else : Return Fatura_Hareket_Tipi.IADE_FATURASI
-        End Select
-    End Function
-End Class
-
 ''' <summary>
 ''' The split lines of an invoice's payment and what the split posting of Cls_Fatura_OdemeTahsilat.3
 ''' reads: the lines by kind of account, the kind of the operation, the branch and the dates.
@@ -76,14 +50,7 @@ Partial Public Class Cls_Fatura_OdemeTahsilat
     ''' BORC, BANKA, CARI) and direction.
     ''' </summary>
     Private Function BOLUNMUS_SATIRLAR(ByVal TURU As String, ByVal YON As OZEL_KOD.ISLEM_TIPI, ByVal FATURA_ID As Long) As DataSet
-        Dim DS As New DataSet
-        Using BAG As New FbConnection(ElleFen.SelectionLoader.userDataToken), KOMUT As New FbCommand("SELECT * FROM PERIFERIK_KASA WHERE AKTIF = 1 AND FATURA_ID = @FATURA_ID AND ODEME_TURU = @TURU AND YON = @YON", BAG), OKU As New FbDataAdapter(KOMUT)
-            KOMUT.Parameters.AddWithValue("@FATURA_ID", FATURA_ID)
-            KOMUT.Parameters.AddWithValue("@TURU", TURU)
-            KOMUT.Parameters.AddWithValue("@YON", YON.ToString())
-            OKU.Fill(DS)
-        End Using
-        Return DS
+        Return SQL_ExecuteDataset(PARAMETRELI("SELECT * FROM PERIFERIK_KASA WHERE AKTIF = 1 AND FATURA_ID = @FATURA_ID AND ODEME_TURU = @TURU AND YON = @YON", "FATURA_ID", FATURA_ID, "TURU", TURU, "YON", YON.ToString()))
     End Function
 
     Private Function OdemeTahsilatHesabi(ByVal YON As OZEL_KOD.ISLEM_TIPI) As DataSet
@@ -133,13 +100,7 @@ Partial Public Class Cls_Fatura_OdemeTahsilat
         Friend Const FATURA_ID As String = "FATURA_ID"
 
         Friend Shared Function PERIFERIK_KASA_Select_where(ByVal KOSUL As CMDWhere, ByVal DEGER As Object, ByVal KOLON As String, ByVal KOLON_DEGERI As Object) As DataSet
-            Dim DS As New DataSet
-            Using BAG As New FbConnection(ElleFen.SelectionLoader.userDataToken), KOMUT As New FbCommand("SELECT * FROM PERIFERIK_KASA WHERE " & KOSUL.ToString().ToUpperInvariant() & " = @DEGER AND " & KOLON & " = @KOLON_DEGERI", BAG), OKU As New FbDataAdapter(KOMUT)
-                KOMUT.Parameters.AddWithValue("@DEGER", DEGER)
-                KOMUT.Parameters.AddWithValue("@KOLON_DEGERI", KOLON_DEGERI)
-                OKU.Fill(DS)
-            End Using
-            Return DS
+            Return SQL_ExecuteDataset(PARAMETRELI("SELECT * FROM PERIFERIK_KASA WHERE " & KOSUL.ToString().ToUpperInvariant() & " = @DEGER AND " & KOLON & " = @KOLON_DEGERI", "DEGER", DEGER, "KOLON_DEGERI", KOLON_DEGERI))
         End Function
     End Class
 End Class

@@ -33,10 +33,10 @@ Partial Public Class Cls_KasaHareket
         Dim dsHesap As DataSet = SymbolScope.SplitMenu()
         dsHesap = BuilderSettings.SplitMenu(PageInvoker.SplitMenu(NodeService.SplitMenu(205805), DeviceResolver.SplitMenu(m)))
 
-        ' frm is the same window that the
+        ' frm comes from the same ComponentDictionary.SplitMenu.SplitMenu expression that the
         ' lists above were filled through.
         Dim frm As KASA_HAREKET_EKLE = My.Forms.KASA_HAREKET_EKLE
-        ' DT_TARIH and PageDictionary take dsDevir values through the same ServerInfo
+        ' ElleFen.Form and PageDictionary take dsDevir values through the same ServerInfo
         ' conversion and the same NodeService name. They differ only in the IconSet arguments.
         DialogEditor.SplitMenu(frm.DT_TARIH, ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88192))), IconSet.SplitMenu(88196)), NodeService.SplitMenu(85993))))
         DialogEditor.SplitMenu(PageDictionary.SplitMenu(frm), ServerInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsDevir), IconSet.SplitMenu(88200))), IconSet.SplitMenu(88204)), NodeService.SplitMenu(85993))))

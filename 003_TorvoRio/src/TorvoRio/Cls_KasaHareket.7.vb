@@ -22,7 +22,7 @@ Partial Public Class Cls_KasaHareket
         Else
             ElleFen.ActivityDesigner.SplitMenu(ElleFen.ComponentLoader.SplitMenu(splitMenu), ElleFen.IconSet.SplitMenu(88856) <> 0)
         End If
-        ' ilk_Kodu and ilk_KasaAdi are read with the same column keys as the two controls filled above.
+        ' aov and aow are read with the same column keys as the two controls filled above.
         splitMenu.ilk_Kodu = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88860))), ElleFen.IconSet.SplitMenu(88864)), ElleFen.NodeService.SplitMenu(52214)))
         splitMenu.ilk_KasaAdi = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(count), ElleFen.IconSet.SplitMenu(88868))), ElleFen.IconSet.SplitMenu(88872)), ElleFen.NodeService.SplitMenu(52233)))
         ' These go to shared state on ToolboxProvider rather than to the form, so they stay set

@@ -2,11 +2,6 @@ Namespace TorvoRio
 Partial Public Class Cls_Stok
 
     ''' <summary>
-    ''' The stock card list that a lookup fills in place of this empty one.
-    ''' </summary>
-    Private FR As New Class1
-
-    ''' <summary>
     ''' The card that STOK_KART_BILGILERI_GOSTER shows last; its statistics are read for it.
     ''' </summary>
     Private SECILI_STOK_ID As Long

@@ -6,7 +6,7 @@ Imports ElleFen.TicariLibrary
 
 Namespace TorvoRio
 Partial Public Class Cls_Stok
-    Dim nextVersion As New Class1
+    Dim FR As New Class1
     ''' KALDIRILDI
     Public RESIM_KALDIRILDI As Boolean = ElleFen.SelectionLoader.dog.RESIM_KALDIRILDI
     Dim cp As Bitmap

@@ -3,6 +3,7 @@ Partial Public Class FATURA_HAREKET
     Inherits System.Windows.Forms.Form
 
     Dim BS As New Class1
+    Dim Fatura_OdemeTahsilat As Cls_Fatura_OdemeTahsilat
 
     ''' <summary>
     ''' While this is True, SplitMenu returns at once. SplitMenu assigns it at the end of its own

@@ -48,7 +48,7 @@ Partial Public Class FATURA_HAREKET
 
     Sub New()
         ' Field initializers run before this line, so every field above already holds its starting
-        ' value when SplitMenu is called.
+        ' value when InitializeComponent is called.
         InitializeComponent()
     End Sub
  

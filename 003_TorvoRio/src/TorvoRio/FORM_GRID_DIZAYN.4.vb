@@ -27,7 +27,7 @@ Partial Class FORM_GRID_DIZAYN
                     ' argument. Any nonzero value gives True and only zero gives False.
                     ElleFen.BitmapConverterToolboxLayout.SplitMenu(ElleFen.SelectionLoader.doz, ElleFen.ContextQueueToolboxLayout.SplitMenu(Me), ElleFen.IconSet.SplitMenu(256320) <> 0)
                     ' The flag is written on the shared object
-                    ' ComponentDictionary.SplitMenu.SplitMenu. The next two calls in this branch
+                    ' My.Forms.STOK_ANA. The next two calls in this branch
                     ' receive values derived from that object, so they see the value set here.
                     My.Forms.STOK_ANA.GRID_GUNCELLE_IZIN = ElleFen.IconSet.SplitMenu(256324) <> 0
                     ' The second argument is a member of ConditionScope itself, while the Case

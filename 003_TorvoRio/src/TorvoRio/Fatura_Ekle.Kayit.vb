@@ -225,9 +225,7 @@ Partial Public Class Fatura_Ekle
     ''' The id of the invoice saved last.
     ''' </summary>
     Private Function Fatura_Id_Getir(ByVal BAGLANTI As Object) As Long
-        Dim DS As DataSet = ElleFen.SorguDataSet(SQL_METIN.FATURA_ID_SORGU)
-        If DS Is Nothing OrElse DS.Tables(0).Rows.Count = 0 Then Return 0
-        Return CLng(DS.Tables(0).Rows(0)(0))
+        Return ElleFen.SelectionLoader.dol.FATURA_ID_AL
     End Function
 
     ''' <summary>
@@ -266,8 +264,7 @@ Partial Public Class Fatura_Ekle
     ''' The next invoice number of the kind: its series and the number after the last one.
     ''' </summary>
     Private Function EvraknoStringBul(ByVal TIPI As EvrakTipi) As String
-        Dim KIND As Cls_Fatura.Fatura_Tipi = CType(TIPI, Cls_Fatura.Fatura_Tipi)
-        Return Class1.FATURA_SERI_OKU(KIND) & Class1.FATURA_SIRA_OKU(KIND)
+        Return Numaralar.SONRAKI(CType(TIPI, Cls_Fatura.Fatura_Tipi))
     End Function
 
     Private Sub Hata_Olustu(ByVal HATA As Exception)
@@ -398,7 +395,7 @@ End Class
 ''' other kinds take it out, one unit at the line's amount.
 ''' </summary>
 Friend Class FATURA_STOK_HAREKETI
-    Private ReadOnly STOK As New Class_SQL_Stok
+    Private ReadOnly STOK As Class_SQL_Stok = ElleFen.SelectionLoader.don
 
     Friend Sub Hareket_Ekle(ByVal TIPI As Cls_Fatura.Fatura_Hareket_Tipi, ByVal FATURA_ID As Long, ByVal STOK_ID As Integer, ByVal STOK_KODU As String, ByVal STOK_ADI As String, ByVal BIRIM As String, ByVal TUTAR As String)
         Dim TARIH As String = Now.ToShortDateString()

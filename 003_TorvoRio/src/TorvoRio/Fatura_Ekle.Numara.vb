@@ -31,7 +31,7 @@ Partial Public Class Fatura_Ekle
             Return SONRAKI(Cls_Fatura.Fatura_Tipi.Toptan_Satis_Iade_Faturasi)
         End Function
 
-        Private Shared Function SONRAKI(ByVal TIPI As Cls_Fatura.Fatura_Tipi) As String
+        Friend Shared Function SONRAKI(ByVal TIPI As Cls_Fatura.Fatura_Tipi) As String
             Return Class1.FATURA_SERI_OKU(TIPI) & Class1.FATURA_SIRA_OKU(TIPI)
         End Function
     End Class
@@ -127,14 +127,10 @@ Partial Public Class Fatura_Ekle
     End Function
 
     Private Function STOK_BUL(ByVal ALAN As String) As Boolean
-        Using BAG As New FirebirdSql.Data.FirebirdClient.FbConnection(ElleFen.SelectionLoader.userDataToken), KOMUT As New FirebirdSql.Data.FirebirdClient.FbCommand("SELECT FIRST 1 ID FROM TIGER3STOK WHERE " & ALAN & " = @ARANAN", BAG)
-            KOMUT.Parameters.AddWithValue("@ARANAN", TEXT1.Text)
-            BAG.Open()
-            Dim STOK_ID As Object = KOMUT.ExecuteScalar()
-            If STOK_ID Is Nothing OrElse IsDBNull(STOK_ID) Then Return False
-            STOK_KARTINI_EKLE(CLng(STOK_ID))
-            Return True
-        End Using
+        Dim DS As DataSet = ElleFen.SelectionLoader.don.SORGU("SELECT FIRST 1 ID FROM TIGER3STOK WHERE " & ALAN & " = @P0", TEXT1.Text)
+        If DS.Tables(0).Rows.Count = 0 Then Return False
+        STOK_KARTINI_EKLE(CLng(DS.Tables(0).Rows(0)(0)))
+        Return True
     End Function
 
     ''' <summary>

@@ -80,8 +80,8 @@ Partial Public Class GIDERLER_ANA
             ' These totals replace the zeros set above.
             If SORGU_LISTESI.Tables(0).Rows.Count > 0 Then
                 Dim TOPLAMLAR As New DataSet
-                LBL_GIDER_TUTARI.Text = "" & FORMATSINIFI.FORMATLA(SUTUNTOPLA(SORGU_LISTESI, "", ""), Class1.FORMATLAMATIPI.PARA)
-                LBL_HAREKET_TUTARI.Text = "" & FORMATSINIFI.FORMATLA(SUTUNTOPLA(SORGU_LISTESI, "", ""), Class1.FORMATLAMATIPI.PARA)
+                LBL_GIDER_TUTARI.Text = "" & FORMATSINIFI.FORMATLA(KOLON_TOPLAMI(SORGU_LISTESI, "", ""), Class1.FORMATLAMATIPI.PARA)
+                LBL_HAREKET_TUTARI.Text = "" & FORMATSINIFI.FORMATLA(KOLON_TOPLAMI(SORGU_LISTESI, "", ""), Class1.FORMATLAMATIPI.PARA)
                 LBL_HAREKETSAYISI.Text = "" & SORGU_LISTESI.Tables(0).Rows.Count
             End If
             DGV_GIDER.Refresh()

@@ -35,15 +35,6 @@ Partial Public Class GIDERLER_ANA
     End Function
 
     ''' <summary>
-    ''' The sum of column KOLON over the rows of the first table that FILTRE selects.
-    ''' </summary>
-    Private Function SUTUNTOPLA(ByVal DS As DataSet, ByVal KOLON As String, ByVal FILTRE As String) As Decimal
-        Dim TOPLAM As Object = DS.Tables(0).Compute("SUM(" & KOLON & ")", FILTRE)
-        If IsDBNull(TOPLAM) Then Return 0
-        Return CDec(TOPLAM)
-    End Function
-
-    ''' <summary>
     ''' Opens the list-design screen on this list, then refreshes the list through YENILE.
     ''' </summary>
     Private Sub GRID_AYARLARI_AC(ByVal FORM As GIDERLER_ANA, ByVal YENILE As ToolStripItem)

@@ -98,7 +98,7 @@ Partial Class GIDER_DETAYLI_ARA
         Me.Combo_OdemeAraligi.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
         Me.Combo_OdemeAraligi.FormattingEnabled = True
         Me.Combo_OdemeAraligi.Items.AddRange(New Object() {"", "", "", "", ""})
-        Me.Combo_OdemeAraligi.KeyEnterTab = True
+        Me.Combo_OdemeAraligi.KeyEnter = True
         Me.Combo_OdemeAraligi.KeyEnterTab = True
         Me.Combo_OdemeAraligi.Location = New System.Drawing.Point(130, 115)
         Me.Combo_OdemeAraligi.Name = "Combo_OdemeAraligi"
@@ -146,7 +146,7 @@ Partial Class GIDER_DETAYLI_ARA
         Me.Combo_OtomatikOdeme.ForeColor = System.Drawing.Color.FromArgb(30, 30, 30)
         Me.Combo_OtomatikOdeme.FormattingEnabled = True
         Me.Combo_OtomatikOdeme.Items.AddRange(New Object() {"", "", ""})
-        Me.Combo_OtomatikOdeme.KeyEnterTab = True
+        Me.Combo_OtomatikOdeme.KeyEnter = True
         Me.Combo_OtomatikOdeme.KeyEnterTab = True
         Me.Combo_OtomatikOdeme.Location = New System.Drawing.Point(130, 145)
         Me.Combo_OtomatikOdeme.Name = "Combo_OtomatikOdeme"

@@ -1,4 +1,4 @@
-﻿Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.FirebirdClient
 Namespace TorvoRio
 Public Class KASAKARTI_SEC
     Dim Islem As New Class1
@@ -98,7 +98,7 @@ Public Class KASAKARTI_SEC
             dsT = ElleFen.Baglanti.SorguDataSet("SELECT * FROM KASA_TANIMLARI")
             If ds.Tables(0).Rows.Count() = 0 Then Exit Sub
 
-            ' ToolboxProvider.cav decides which box on the cash-transaction screen receives the chosen
+            ' KASA_SECIM decides which box on the cash-transaction screen receives the chosen
             ' register.
             Select Case ElleFen.ToolboxProvider.cav
                 Case MODULEKASA.KASA_SECIM_TURU.VIRMAN

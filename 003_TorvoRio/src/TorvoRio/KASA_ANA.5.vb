@@ -187,6 +187,7 @@ Partial Public Class KASA_ANA
     ''' are reloaded, so neither reload uses the earlier search.
     ''' </summary>
     Private Sub RebuildMethod(ByVal e As System.Object, ByVal m As System.EventArgs) Handles MenuButton_Yenile.Click
+
         ' This call is made again with the same arguments at 144, so it brackets the reload.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.QueueEventArgsConditionTable.SplitMenu(Me), ElleFen.ProjectTypePartitionSettings.nextVersion)
         ' The search query and the search value are passed to ProcessFactory one at a time, before
@@ -282,6 +283,7 @@ Partial Public Class KASA_ANA
     ''' Column event handler. It does nothing unless KASA_ANA_GUNCELLE_IZIN is True.
     ''' </summary>
     Private Sub SplitMenu(ByVal e As System.Object, ByVal m As System.Windows.Forms.DataGridViewColumnEventArgs) Handles DGV_KASA.ColumnWidthChanged
+
         ' A Boolean field starts as False. So this handler has no effect until some code sets the
         ' public flag.
         If KASA_ANA_GUNCELLE_IZIN = True Then

@@ -1,4 +1,4 @@
-﻿Imports ElleFen
+Imports ElleFen
 
 Namespace TorvoRio
 Partial Public Class KASA_HAREKET_EKLE
@@ -10,7 +10,7 @@ Partial Public Class KASA_HAREKET_EKLE
         ' A type with no Case here keeps the designer layout.
         Select Case ToolboxProvider.cas
             ' The general income and expense cases change no numbered caption other than the
-            ' title, so Label1 keeps its designer text.
+            ' title, so BirinciEtiket keeps its designer text.
             Case Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gelir
                 EditorSet.SplitMenu(Me, New Size(IconSet.SplitMenu(184788), IconSet.SplitMenu(184792)))
                 FileConverter.SplitMenu(Panel1, New Size(IconSet.SplitMenu(184796), IconSet.SplitMenu(184800)))
@@ -37,13 +37,13 @@ Partial Public Class KASA_HAREKET_EKLE
                 MenuItemConverter.SplitMenu(Combo_Kasa2, IconSet.SplitMenu(184884) <> 0)
                 MenuItemConverter.SplitMenu(Label2, IconSet.SplitMenu(184888) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Cari, IconSet.SplitMenu(184892) <> 0)
-                ' Label11 is shown or hidden only for the two customer cases. Other types
+                ' UcuncuEtiket is shown or hidden only for the two customer cases. Other types
                 ' leave it as the designer set it.
                 MenuItemConverter.SplitMenu(Label11, IconSet.SplitMenu(184896) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Banka, IconSet.SplitMenu(184900) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Kasa1, IconSet.SplitMenu(184904) <> 0)
                 MenuItemConverter.SplitMenu(Label1, IconSet.SplitMenu(184908) <> 0)
-                ' Both customer cases use the same caption for Label1. Only the title
+                ' Both customer cases use the same caption for BirinciEtiket. Only the title
                 ' differs.
                 PartitionScope.SplitMenu(Label1, NodeService.SplitMenu(328651))
                 PartitionScope.SplitMenu(LABEL_FORMBILGI, NodeService.SplitMenu(376527))
@@ -65,12 +65,12 @@ Partial Public Class KASA_HAREKET_EKLE
                 MenuItemConverter.SplitMenu(Combo_Kasa2, IconSet.SplitMenu(184972) <> 0)
                 MenuItemConverter.SplitMenu(Label2, IconSet.SplitMenu(184976) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Banka, IconSet.SplitMenu(184980) <> 0)
-                ' Label4 is set only in the two bank cases.
+                ' DorduncuEtiket is set only in the two bank cases.
                 MenuItemConverter.SplitMenu(Label4, IconSet.SplitMenu(184984) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Cari, IconSet.SplitMenu(184988) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Kasa1, IconSet.SplitMenu(184992) <> 0)
                 MenuItemConverter.SplitMenu(Label1, IconSet.SplitMenu(184996) <> 0)
-                ' Both bank cases share the Label1 caption. Only the title differs.
+                ' Both bank cases share the BirinciEtiket caption. Only the title differs.
                 PartitionScope.SplitMenu(Label1, NodeService.SplitMenu(223424))
                 PartitionScope.SplitMenu(LABEL_FORMBILGI, NodeService.SplitMenu(376611))
             Case Cls_KasaHareket.Kasa_Hareket_Tipi.Bankaya_Yatirilan
@@ -91,13 +91,13 @@ Partial Public Class KASA_HAREKET_EKLE
                 MenuItemConverter.SplitMenu(Combo_Kasa2, IconSet.SplitMenu(185060) <> 0)
                 MenuItemConverter.SplitMenu(Label2, IconSet.SplitMenu(185064) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Kasa1, IconSet.SplitMenu(185068) <> 0)
-                ' Label6 is set only in the two transfer cases.
+                ' BesinciEtiket is set only in the two transfer cases.
                 MenuItemConverter.SplitMenu(Label6, IconSet.SplitMenu(185072) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Cari, IconSet.SplitMenu(185076) <> 0)
                 MenuItemConverter.SplitMenu(Combo_Banka, IconSet.SplitMenu(185080) <> 0)
                 MenuItemConverter.SplitMenu(Label1, IconSet.SplitMenu(185084) <> 0)
-                ' The transfer-in and transfer-out cases swap the captions of Label1 and
-                ' Label7, so the same two boxes mean source and target in opposite order.
+                ' The transfer-in and transfer-out cases swap the captions of BirinciEtiket and
+                ' AltinciEtiket, so the same two boxes mean source and target in opposite order.
                 ' Changing one case means changing the other to match.
                 PartitionScope.SplitMenu(Label1, NodeService.SplitMenu(376711))
                 PartitionScope.SplitMenu(Label7, NodeService.SplitMenu(376732))
@@ -138,7 +138,7 @@ Partial Public Class KASA_HAREKET_EKLE
             ' forces a selection.
             If ToolboxProvider.cau > IconSet.SplitMenu(185152) Then PluginDictionary.SplitMenu(Combo_Banka, ToolboxProvider.cau)
             Dim ds3 As DataSet = SymbolScope.SplitMenu()
-            ' The query text is the constant followed by ToolboxProvider.queryList as text, so this list
+            ' The query text is the constant followed by Genel.SeciliID as text, so this list
             ' changes with the current selection. If the join returns Nothing, an empty string is
             ' passed instead.
             ds3 = BuilderSettings.SplitMenu(If(PageInvoker.SplitMenu(NodeService.SplitMenu(376753), ToolboxProvider.queryList), ""))
@@ -153,7 +153,7 @@ Partial Public Class KASA_HAREKET_EKLE
             ConnectionSet.SplitMenu(Combo_Kasa2, DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds3), IconSet.SplitMenu(185160)))
             DomainSettings.SplitMenu(Combo_Kasa2, NodeService.SplitMenu(52233))
             PackageStack.SplitMenu(Combo_Kasa2, NodeService.SplitMenu(26465))
-            ' The fourth box preselects the same ToolboxProvider.queryList that filtered the third box's
+            ' The fourth box preselects the same Genel.SeciliID that filtered the third box's
             ' query, so both boxes point at one record when a selection exists.
             If ToolboxProvider.queryList > IconSet.SplitMenu(185164) Then PluginDictionary.SplitMenu(Combo_Kasa2, ToolboxProvider.queryList)
         End If

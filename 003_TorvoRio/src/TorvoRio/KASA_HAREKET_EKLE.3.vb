@@ -1,4 +1,4 @@
-﻿Imports TorvoRio.GenelIslemler
+Imports TorvoRio.GenelIslemler
 Imports TorvoRio.FaturaIslemleri
 Imports ElleFen.MySetProp
 Imports ElleFen.MySetFunc
@@ -237,7 +237,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                     Case Cls_KasaHareket.Kasa_Hareket_Tipi.Kasa_Virman_Giris
 
                         ' Cash transfers in and out also need the other cash account chosen in
-                        ' Combo_Kasa2.
+                        ' cmbVirmanKasa.
                         If cmbBelge.Text = "" Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Belge seçilmelidir !.", MsgBoxStyle.Exclamation, "DİKKAT")
@@ -724,7 +724,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
         ' KasaHarGetir runs after every completed save or update, before the form is reset or
         ' closed.
         Class_KayitGoster.KasaHarGetir()
-        ' When Check_Temizle is checked, the form stays open and is cleared for another entry.
+        ' When chkYeniKayit is checked, the form stays open and is cleared for another entry.
         ' Otherwise it closes.
         If Check_Temizle.Checked Then
             DT_TARIH.Value = Now.Date

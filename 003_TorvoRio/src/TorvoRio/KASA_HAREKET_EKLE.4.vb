@@ -1,4 +1,4 @@
-﻿Imports FirebirdSql.Data.FirebirdClient
+Imports FirebirdSql.Data.FirebirdClient
 
 Imports System.ComponentModel
 Imports System.Data.SqlClient
@@ -44,7 +44,7 @@ Partial Public Class KASA_HAREKET_EKLE
 
     Private Sub DisposeOptions(ByVal e As Object, ByVal m As EventArgs) Handles Button_KasaSec2.Click
         ' Same prompt and flow as the previous handler; only the values assigned to aoj and
-        ' ToolboxProvider.cav differ.
+        ' OncekiKaynakKasa differ.
         If ControlsSystemImages("Kaba kasa işlemi için kaynak kasalar yetkiniz çerçevesinde geçerli olacaktır.", vbInformation) = True Then
             aoj = IconSet.SplitMenu(186216)
             ToolboxProvider.cav = IconSet.SplitMenu(186220)

@@ -1,4 +1,4 @@
-﻿Imports ElleFen
+Imports ElleFen
 
 Namespace TorvoRio
 ''' <summary>

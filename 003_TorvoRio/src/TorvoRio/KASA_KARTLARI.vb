@@ -1,4 +1,4 @@
-﻿Namespace TorvoRio
+Namespace TorvoRio
 Partial Public Class KASA_KARTLARI
 
     Public Sub New()

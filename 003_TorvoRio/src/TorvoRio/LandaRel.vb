@@ -39,8 +39,7 @@ Public Module Ayar_Oku_Yaz
     End Function
 
 End Module
-End Namespace
-Namespace TorvoRio
+
 ''' <summary>The data layer's current select command, which the print class keeps when it is made.</summary>
 Public Module Class_Veri_Katmani
     Public Select_Command As String = ""

@@ -15,7 +15,7 @@ Partial Public Class RAPOR_BANKA_HAREKETLER
     End Property
 End Class
 
-''' <summary>The totals of the balance lists: the sum of a column over the rows that the filter selects, "0" when no row has a value.</summary>
+''' <summary>The totals of the balance and expense lists: the sum of a column over the rows that the filter selects, "0" when no row has a value.</summary>
 Public Module RAPOR_TOPLAMLARI
     Public Function KOLON_TOPLAMI(ByVal DS As DataSet, ByVal KOLON As String, ByVal FILTRE As String) As String
         Dim TOPLAM As Object = DS.Tables(0).Compute("SUM(" & KOLON & ")", FILTRE)
@@ -24,11 +24,10 @@ Public Module RAPOR_TOPLAMLARI
     End Function
 End Module
 
-''' <summary>Plain-letter forms of the Turkish letters, as stored settings keep them.</summary>
+''' <summary>The Turkish-letter conversion of stored settings: Class1's own.</summary>
 Public Module MyNewFunctions
     Public Function ConvertLetter(ByVal METIN As String) As String
-        Dim TURKCE As String = "çğıöşüÇĞİÖŞÜ", DUZ As String = "cgiosuCGIOSU"
-        Return New String(METIN.Select(Function(H) If(TURKCE.IndexOf(H) >= 0, DUZ(TURKCE.IndexOf(H)), H)).ToArray())
+        Return New Class1().TURKCE_KARAKTER_CEVIR(METIN)
     End Function
 End Module
 

@@ -1,5 +1,3 @@
-Imports FirebirdSql.Data.FirebirdClient
-
 Namespace TorvoRio
 Partial Public Class STOK_TOPLU_FIYAT
 
@@ -20,22 +18,12 @@ Partial Public Class STOK_TOPLU_FIYAT
         Dim DEGER As Decimal = CDec(Val(CLS.SAYI_DUZELT(TEXT_TUTAR.Text)))
         Dim ALAN As String = If(FIYAT = TIC_ID_DEGISKENLERI.ALIS, "ALIS_FIYATI", "SATIS_FIYATI")
         Dim SQL As String = "UPDATE TIGER3STOK SET " & ALAN & " = " &
-                            If(OPT_YUZDE.Checked, ALAN & " * (100 + @DEGER) / 100", ALAN & " + @DEGER") & " WHERE ID = @ID"
-        Dim BAGLANTI As FbConnection = ElleFen.SelectionLoader.don.SQL_CONNECTX
-        BAGLANTI.Open()
-        Try
-            ProgressBar1.Maximum = DGV_STOK.Rows.Count
-            For Each SATIR As DataGridViewRow In DGV_STOK.Rows
-                Using KOMUT As New FbCommand(SQL, BAGLANTI)
-                    KOMUT.Parameters.AddWithValue("@DEGER", DEGER)
-                    KOMUT.Parameters.AddWithValue("@ID", CLng(SATIR.Cells(0).Value))
-                    KOMUT.ExecuteNonQuery()
-                End Using
-                ProgressBar1.Value = SATIR.Index + 1
-            Next
-        Finally
-            BAGLANTI.Close()
-        End Try
+                            If(OPT_YUZDE.Checked, ALAN & " * (100 + @P0) / 100", ALAN & " + @P0") & " WHERE ID = @P1"
+        ProgressBar1.Maximum = DGV_STOK.Rows.Count
+        For Each SATIR As DataGridViewRow In DGV_STOK.Rows
+            ElleFen.SelectionLoader.don.KOMUT(SQL, DEGER, CLng(SATIR.Cells(0).Value))
+            ProgressBar1.Value = SATIR.Index + 1
+        Next
         BTN_SORGULA.PerformClick()
     End Sub
 

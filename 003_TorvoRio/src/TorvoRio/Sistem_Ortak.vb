@@ -165,5 +165,12 @@ Public NotInheritable Class Yardimci
     Public Shared Function DosyaBoyutu(ByVal DOSYA As String) As String
         Return (New IO.FileInfo(DOSYA).Length / 1024).ToString("0.00", Globalization.CultureInfo.InvariantCulture) & " kb"
     End Function
+
+    ''' <summary>
+    ''' The series of a document number, the letters before its final digits: "CK0012" gives "CK".
+    ''' </summary>
+    Public Shared Function EvrakNo_Seri_Ver(ByVal EVRAK As String) As String
+        Return Text.RegularExpressions.Regex.Match(EVRAK, "^.*?(?=\d*$)").Value
+    End Function
 End Class
 End Namespace

@@ -83,17 +83,16 @@ Module Stok_Ortak
     End Sub
 
     ''' <summary>
-    ''' Brings back the form's place and size and, with GIRDILER set, the entries of its text and combo
-    ''' boxes, as SAVE_FORMDATA stored them.
+    ''' Brings back the form's place and size, kept with the other windows' layouts, and, with GIRDILER
+    ''' set, the entries of its text and combo boxes, as SAVE_FORMDATA stored them.
     ''' </summary>
     Public Sub LOAD_FORMDATA(ByVal FORM As Form, ByVal GIRDILER As Boolean)
-        Dim YER As String = GetSetting(Application.ProductName, FORM.Name, "Bounds", "")
-        If YER <> "" Then FORM.Bounds = CType(New RectangleConverter().ConvertFromInvariantString(YER), Rectangle)
+        FORM_AYAR_YUKLE(AYAR_DOSYASI, FORM)
         If GIRDILER Then KONTROLLERI_YUKLE(FORM, FORM.Name)
     End Sub
 
     Public Sub SAVE_FORMDATA(ByVal FORM As Form, ByVal GIRDILER As Boolean)
-        SaveSetting(Application.ProductName, FORM.Name, "Bounds", New RectangleConverter().ConvertToInvariantString(FORM.Bounds))
+        FORM_AYAR_KAYDET(AYAR_DOSYASI, FORM)
         If GIRDILER Then KONTROLLERI_KAYDET(FORM, FORM.Name)
     End Sub
 
