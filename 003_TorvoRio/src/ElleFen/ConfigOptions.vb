@@ -11,10 +11,10 @@ Module ConfigOptions
     Public firstCaption As Long = IconSet.SplitMenu(273688)
     Public nextVersion As TextFileInvoker
     Public SeciliAddinQueue As AddinQueue
-    Public byk As ProcessQueue
-    Public byn As TorvoRio.Cls_BankaHareket.Banka_Hareket_Tipi
-    Public byo As NodeDesigner
-    Public byq As TreeNodeContext
+    Public SeciliProcessQueue As ProcessQueue
+    Public SeciliBankaHareketTipi As TorvoRio.Cls_BankaHareket.Banka_Hareket_Tipi
+    Public SeciliNodeDesigner As NodeDesigner
+    Public SeciliTreeNodeContext As TreeNodeContext
     ''' <summary>
     ''' The second of the three numbers that KULLANICI_ADMIN.txt holds.
     ''' </summary>
@@ -57,7 +57,7 @@ Module ConfigOptions
     End Enum
 
     ''' <summary>
-    ''' Numbering starts at 1, so an unset byo holds 0, which names no member.
+    ''' Numbering starts at 1, so an unset SeciliNodeDesigner holds 0, which names no member.
     ''' </summary>
     Public Enum NodeDesigner
         nextVersion = 1

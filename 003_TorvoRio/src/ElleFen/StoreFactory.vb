@@ -1,17 +1,17 @@
 Namespace ElleFen
 Module StoreFactory
     Public nextVersion As Byte = IconSet.SplitMenu(273692)
-    Public byr As TorvoRio.Cls_CariHareket.Cari_Hareket_Tipi
+    Public SeciliCariHareketTipi As TorvoRio.Cls_CariHareket.Cari_Hareket_Tipi
     Public BaslangicDegeri As Long = IconSet.SplitMenu(273696)
     Public firstCaption As Long = IconSet.SplitMenu(273700)
     Public queryList As Long = IconSet.SplitMenu(273704)
     Public messageID As Long
     Public bys As Long
-    Public byt As DockingPaneSettings
+    Public SeciliDockingPaneSettings As DockingPaneSettings
     Public SeciliPaneEventArgs As PaneEventArgs
-    Public byv As ConditionDesigner
-    Public byw As ResourceConverter
-    Public byx As PathStack
+    Public SeciliConditionDesigner As ConditionDesigner
+    Public SeciliResourceConverter As ResourceConverter
+    Public SeciliPathStack As PathStack
     ''' <summary>
     ''' For an enum, Nothing converts to 0, so this starts as MenuQueue.nextVersion.
     ''' </summary>
@@ -27,7 +27,7 @@ Module StoreFactory
     End Enum
 
     ''' <summary>
-    ''' Starts at 1, so an unset byt holds 0, which names no member. Values
+    ''' Starts at 1, so an unset SeciliDockingPaneSettings holds 0, which names no member. Values
     ''' follow member order, e.g. message is 18 and propStoreSet 27, so inserting a member shifts
     ''' every later value.
     ''' </summary>

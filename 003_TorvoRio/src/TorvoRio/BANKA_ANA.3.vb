@@ -132,7 +132,7 @@ Partial Public Class BANKA_ANA
             MsgBox("", MsgBoxStyle.Information, "")
         Else
             ElleFen.ConfigOptions.bym = CStr(ds.Tables(0).Rows(0).Item(""))
-            ElleFen.ConfigOptions.byn = Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
             My.Forms.BANKA_HAREKET_EKLE.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
             Dim dr As DialogResult = My.Forms.BANKA_HAREKET_EKLE.ShowDialog()
         End If
@@ -146,7 +146,7 @@ Partial Public Class BANKA_ANA
             MsgBox("", MsgBoxStyle.Information, "")
         Else
             ElleFen.ConfigOptions.bym = CStr(ds.Tables(0).Rows(0).Item(""))
-            ElleFen.ConfigOptions.byn = Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
             My.Forms.BANKA_HAREKET_EKLE.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
             Dim dr As DialogResult = My.Forms.BANKA_HAREKET_EKLE.ShowDialog()
         End If
@@ -160,7 +160,7 @@ Partial Public Class BANKA_ANA
             MsgBox("", MsgBoxStyle.Information, "")
         Else
             ElleFen.ConfigOptions.bym = CStr(ds.Tables(0).Rows(0).Item(""))
-            ElleFen.ConfigOptions.byn = Cls_BankaHareket.Banka_Hareket_Tipi.Bankaya_Yatirilan
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = Cls_BankaHareket.Banka_Hareket_Tipi.Bankaya_Yatirilan
             My.Forms.BANKA_HAREKET_EKLE.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
             Dim dr As DialogResult = My.Forms.BANKA_HAREKET_EKLE.ShowDialog()
         End If
@@ -174,7 +174,7 @@ Partial Public Class BANKA_ANA
             MsgBox("", MsgBoxStyle.Information, "")
         Else
             ElleFen.ConfigOptions.bym = CStr(ds.Tables(0).Rows(0).Item(""))
-            ElleFen.ConfigOptions.byn = Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
             My.Forms.BANKA_HAREKET_EKLE.LABEL_FORMBILGI.Text = ElleFen.SelectionLoader.IslemAdiGetir(Class_KayitGoster.ISLEM_BILGI_ID.BANKA___Banka_Karti_Ekle)
             Dim dr As DialogResult = My.Forms.BANKA_HAREKET_EKLE.ShowDialog()
         End If

@@ -33,7 +33,7 @@ Partial Public Class BANKA_ANA
                 ' bym and byn are assigned before the calls on 24 and 25, so anything those calls
                 ' read from ConfigOptions already holds the values for this click.
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283520))), ElleFen.IconSet.SplitMenu(283524)), ElleFen.NodeService.SplitMenu(4257)))
-                ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283528)
+                ElleFen.ConfigOptions.SeciliBankaHareketTipi = ElleFen.IconSet.SplitMenu(283528)
                 ' This runs before the dialog on 25 and takes the same
                 ' ComponentDictionary.SplitMenu.SplitMenu object that is then passed to
                 ' ActivityTable.SplitMenu.
@@ -58,7 +58,7 @@ Partial Public Class BANKA_ANA
                 Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(467323), ElleFen.IconSet.SplitMenu(283564), ElleFen.NodeService.SplitMenu(239105))
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283568))), ElleFen.IconSet.SplitMenu(283572)), ElleFen.NodeService.SplitMenu(4257)))
-                ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283576)
+                ElleFen.ConfigOptions.SeciliBankaHareketTipi = ElleFen.IconSet.SplitMenu(283576)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283580)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If
@@ -78,7 +78,7 @@ Partial Public Class BANKA_ANA
                 Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(467323), ElleFen.IconSet.SplitMenu(283612), ElleFen.NodeService.SplitMenu(239105))
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283616))), ElleFen.IconSet.SplitMenu(283620)), ElleFen.NodeService.SplitMenu(4257)))
-                ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283624)
+                ElleFen.ConfigOptions.SeciliBankaHareketTipi = ElleFen.IconSet.SplitMenu(283624)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283628)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If
@@ -97,7 +97,7 @@ Partial Public Class BANKA_ANA
                 Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(467323), ElleFen.IconSet.SplitMenu(283660), ElleFen.NodeService.SplitMenu(239105))
             Else
                 ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsT), ElleFen.IconSet.SplitMenu(283664))), ElleFen.IconSet.SplitMenu(283668)), ElleFen.NodeService.SplitMenu(4257)))
-                ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(283672)
+                ElleFen.ConfigOptions.SeciliBankaHareketTipi = ElleFen.IconSet.SplitMenu(283672)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(ElleFen.IconSet.SplitMenu(283676)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
             End If

@@ -48,10 +48,10 @@ Partial Public Class BANKA_HAREKETLER
             ElleFen.ActionResolverConditionTable.SplitMenu(ElleFen.DeviceInfoConditionTable.SplitMenu(Me), ElleFen.ConditionHelperConditionTable.SplitMenu(Me), New Point(ElleFen.SolutionSerializer.SplitMenu(ElleFen.ConditionHelperConditionTable.SplitMenu(Me)) - ElleFen.IconSet.SplitMenu(109248), ElleFen.DriveHelper.SplitMenu(ElleFen.ConditionHelperConditionTable.SplitMenu(Me)) - ElleFen.DriveHelper.SplitMenu(ElleFen.DeviceInfoConditionTable.SplitMenu(Me)) - ElleFen.DriveHelper.SplitMenu(ElleFen.ConditionHelperConditionTable.SplitMenu(Me))))
             ' byq and byo are set only after the control has been moved, and only when the check
             ' above fails.
-            ElleFen.ConfigOptions.byq = CType(ElleFen.IconSet.SplitMenu(109252), ElleFen.ConfigOptions.TreeNodeContext)
+            ElleFen.ConfigOptions.SeciliTreeNodeContext = CType(ElleFen.IconSet.SplitMenu(109252), ElleFen.ConfigOptions.TreeNodeContext)
             ' CByte throws OverflowException unless the value is a whole number from 0 to 255
             ' after rounding, so this constant must stay in that range.
-            ElleFen.ConfigOptions.byo = CByte(ElleFen.IconSet.SplitMenu(109256))
+            ElleFen.ConfigOptions.SeciliNodeDesigner = CByte(ElleFen.IconSet.SplitMenu(109256))
         End If
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class BANKA_HAREKETLER
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109276))), ElleFen.IconSet.SplitMenu(109280)), ElleFen.NodeService.SplitMenu(4257)))
             ' CType to an enum does not check that the value is a defined member, so a constant
             ' outside Banka_Hareket_Tipi is stored as it is.
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109284), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109284), Cls_BankaHareket.Banka_Hareket_Tipi)
             ' The record identifier is set before the dialog opens, just like bym and byn.
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109288), Class_KayitGoster.ISLEM_BILGI_ID)))
             ' ActivityTable.SplitMenu runs last and the handler waits on it, so every value set
@@ -92,7 +92,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109304), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109308))), ElleFen.IconSet.SplitMenu(109312)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109316), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109316), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109320), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
@@ -105,7 +105,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109336), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109340))), ElleFen.IconSet.SplitMenu(109344)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109348), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109348), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109352), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
@@ -120,7 +120,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109368), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109372))), ElleFen.IconSet.SplitMenu(109376)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109380), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109380), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109384), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
@@ -133,7 +133,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109400), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109404))), ElleFen.IconSet.SplitMenu(109408)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109412), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109412), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109416), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
@@ -146,7 +146,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109432), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109436))), ElleFen.IconSet.SplitMenu(109440)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109444), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109444), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109448), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
@@ -159,7 +159,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109464), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109468))), ElleFen.IconSet.SplitMenu(109472)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109476), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109476), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109480), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If
@@ -172,7 +172,7 @@ Partial Public Class BANKA_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(109496), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.ConfigOptions.bym = ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dr), ElleFen.IconSet.SplitMenu(109500))), ElleFen.IconSet.SplitMenu(109504)), ElleFen.NodeService.SplitMenu(4257)))
-            ElleFen.ConfigOptions.byn = CType(ElleFen.IconSet.SplitMenu(109508), Cls_BankaHareket.Banka_Hareket_Tipi)
+            ElleFen.ConfigOptions.SeciliBankaHareketTipi = CType(ElleFen.IconSet.SplitMenu(109508), Cls_BankaHareket.Banka_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.MenuItemManager.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(109512), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim r As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         End If

@@ -5,7 +5,7 @@ Partial Public Class BANKA_HAREKET_EKLE
 #Region "Control Methods"
 
     ''' <summary>
-    ''' Lays the window out for the movement kind held in ConfigOptions.byn. Then, only when byo
+    ''' Lays the window out for the movement kind held in ConfigOptions.SeciliBankaHareketTipi. Then, only when byo
     ''' matches one looked-up value, it fills four lists from stored data. Every size and on/off
     ''' flag here is read from IconSet.SplitMenu by key, so the stored values decide the layout.
     ''' </summary>
@@ -15,7 +15,7 @@ Partial Public Class BANKA_HAREKET_EKLE
         Global.ElleFen.SelectionLoader.FormEfekt(Me, Global.ElleFen.IconSet.SplitMenu(113648) <> 0)
         ' A byn value that matches none of the eight cases skips all sizing and flags. Only the
         ' flag set above and the list loading below still apply.
-        Select Case Global.ElleFen.ConfigOptions.byn
+        Select Case Global.ElleFen.ConfigOptions.SeciliBankaHareketTipi
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Genel_Gelir
                 ' The first Size goes to the form itself and the second to the control returned by
                 ' PluginScopeConditionTable. Each case has its own pair of widths and heights.
@@ -32,8 +32,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 ' Both checks call the same target with the same key but compare byo with two
                 ' different looked-up values, so either value triggers the call. If both lookups
                 ' return the same number, the call runs twice.
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113692) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323220))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113696) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323220))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113692) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323220))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113696) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323220))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Genel_Gider
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113700), Global.ElleFen.IconSet.SplitMenu(113704)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113708), Global.ElleFen.IconSet.SplitMenu(113712)))
@@ -45,8 +45,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.ClientAttribute.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113728) <> 0)
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.DomainSet.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113732) <> 0)
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113736) <> 0)
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113740) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323373))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113744) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323373))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113740) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323373))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113744) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323373))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Bankaya_Yatirilan
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113748), Global.ElleFen.IconSet.SplitMenu(113752)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113756), Global.ElleFen.IconSet.SplitMenu(113760)))
@@ -63,8 +63,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 ' Deposit and withdrawal share key 223300 for this call, and incoming and outgoing
                 ' transfers share 328651. The two general cases make no such call.
                 Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(223300))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113792) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323514))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113796) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323514))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113792) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323514))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113796) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323514))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Bankadan_Cekilen
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113800), Global.ElleFen.IconSet.SplitMenu(113804)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113808), Global.ElleFen.IconSet.SplitMenu(113812)))
@@ -76,8 +76,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.GroupSite.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113836) <> 0)
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113840) <> 0)
                 Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(223300))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113844) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323640))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113848) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323640))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113844) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323640))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113848) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323640))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Gelen_Havale
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113852), Global.ElleFen.IconSet.SplitMenu(113856)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113860), Global.ElleFen.IconSet.SplitMenu(113864)))
@@ -90,8 +90,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.GroupSite.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113888) <> 0)
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113892) <> 0)
                 Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(328651))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113896) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323797))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113900) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323797))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113896) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323797))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113900) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323797))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Gonderilen_Havale
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113904), Global.ElleFen.IconSet.SplitMenu(113908)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113912), Global.ElleFen.IconSet.SplitMenu(113916)))
@@ -103,8 +103,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.GroupSite.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113940) <> 0)
                 Global.ElleFen.MenuItemConverter.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.IconSet.SplitMenu(113944) <> 0)
                 Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.DomainConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(328651))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113948) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323915))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(113952) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323915))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113948) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323915))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(113952) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(323915))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Banka_Virman_Giris
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113956), Global.ElleFen.IconSet.SplitMenu(113960)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(113964), Global.ElleFen.IconSet.SplitMenu(113968)))
@@ -121,8 +121,8 @@ Partial Public Class BANKA_HAREKET_EKLE
                 ' 331632 here. Banka_virman_Cikis gives them the same two keys swapped, so a
                 ' change to one transfer case needs the matching change in the other.
                 Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.WindowScopeConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(331632))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(114000) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324066))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(114004) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324066))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(114000) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324066))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(114004) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324066))
             Case Cls_BankaHareket.Banka_Hareket_Tipi.Banka_virman_Cikis
                 Global.ElleFen.NodeTokenConditionTable.SplitMenu(Me, New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(114008), Global.ElleFen.IconSet.SplitMenu(114012)))
                 Global.ElleFen.FileConverter.SplitMenu(Global.ElleFen.PluginScopeConditionTable.SplitMenu(Me), New System.Drawing.Size(Global.ElleFen.IconSet.SplitMenu(114016), Global.ElleFen.IconSet.SplitMenu(114020)))
@@ -137,12 +137,12 @@ Partial Public Class BANKA_HAREKET_EKLE
                 ' Mirror of Banka_Virman_Giris: the two keys are swapped between these two
                 ' controls. Keep both cases in step.
                 Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.WindowScopeConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(331609))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(114052) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324152))
-                If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(114056) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324152))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(114052) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324152))
+                If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(114056) Then Global.ElleFen.PartitionScope.SplitMenu(Global.ElleFen.BookmarkManagerConditionTable.SplitMenu(Me), Global.ElleFen.NodeService.SplitMenu(324152))
         End Select
         ' Only this one byo value loads the lists. In every other mode the lists stay as the
         ' layout above left them.
-        If Global.ElleFen.ConfigOptions.byo = Global.ElleFen.IconSet.SplitMenu(114060) Then
+        If Global.ElleFen.ConfigOptions.SeciliNodeDesigner = Global.ElleFen.IconSet.SplitMenu(114060) Then
             ' Each list follows the same four steps. It fetches a DataSet by key, hands the
             ' control a value read from that DataSet, then passes two more keys to DomainSettings
             ' and PackageStack.

@@ -8,8 +8,8 @@ Partial Public Class BANKA_HAREKET_EKLE
 
     ''' <summary>
     ''' Saves the bank transaction entered on the form. Its signature is an event handler's, but
-    ''' neither parameter is read. ConfigOptions.byo selects one of two branches and
-    ''' ConfigOptions.byn selects the transaction type. Each type checks its own controls and then
+    ''' neither parameter is read. ConfigOptions.SeciliNodeDesigner selects one of two branches and
+    ''' ConfigOptions.SeciliBankaHareketTipi selects the transaction type. Each type checks its own controls and then
     ''' makes one call on iw. On any failed check a message is shown, ActivitySerializer.SplitMenu
     ''' is called with the rejected control, and Exit Sub runs before any call on iw. A rejected
     ''' entry therefore writes nothing and skips the confirmation and reset at the end.
@@ -21,10 +21,10 @@ Partial Public Class BANKA_HAREKET_EKLE
 
             ' In this branch the iw methods take no arguments. The ElseIf branch passes values
             ' read through SelectionLoader.dou and SelectionLoader.keywordsHandle.
-            If ConfigOptions.byo = IconSet.SplitMenu(114096) Then
-                ' There is no Case Else. A ConfigOptions.byn value matching none of the listed
+            If ConfigOptions.SeciliNodeDesigner = IconSet.SplitMenu(114096) Then
+                ' There is no Case Else. A ConfigOptions.SeciliBankaHareketTipi value matching none of the listed
                 ' types runs no check and no iw call.
-                Select Case ConfigOptions.byn
+                Select Case ConfigOptions.SeciliBankaHareketTipi
 
                     ' Genel_Gelir and Genel_Gider check three controls: the one from MethodList,
                     ' the one from ContextInvoker and the one from MenuItemManager. The other
@@ -250,11 +250,11 @@ Partial Public Class BANKA_HAREKET_EKLE
                         End If
                         HRK.DisposeOptions()
                 End Select
-            ElseIf ConfigOptions.byo = IconSet.SplitMenu(114476) Then
+            ElseIf ConfigOptions.SeciliNodeDesigner = IconSet.SplitMenu(114476) Then
                 ' The checks in this branch mirror the first branch except in two places. The
                 ' MenuItemManager check is conditional, and one more check runs before the iw
                 ' call.
-                Select Case ConfigOptions.byn
+                Select Case ConfigOptions.SeciliBankaHareketTipi
                     Case Cls_BankaHareket.Banka_Hareket_Tipi.Genel_Gelir
 
                         If DomainStack.SplitMenu(ClientLayout.SplitMenu(MethodList.SplitMenu(Me)), Nothing, IconSet.SplitMenu(114480) <> 0) = IconSet.SplitMenu(114484) Then
@@ -532,9 +532,9 @@ Partial Public Class BANKA_HAREKET_EKLE
             Exit Sub
         End Try
         ' This runs only once the Try has finished without an exception. It passes iw and the
-        ' transaction type ConfigOptions.byn on together.
+        ' transaction type ConfigOptions.SeciliBankaHareketTipi on together.
         If PcitureContext.SplitMenu(MenuOptionsConditionTable.SplitMenu(Me)) Then
-            OutlineInfoConditionTable.SplitMenu(HRK, IconSet.SplitMenu(115128), ConfigOptions.byn)
+            OutlineInfoConditionTable.SplitMenu(HRK, IconSet.SplitMenu(115128), ConfigOptions.SeciliBankaHareketTipi)
         End If
         ' Shown for both branches and every type once the Try has finished.
         Dim Mesaj As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(220476), IconSet.SplitMenu(115132), FormCollectionPartitionSettings.nextVersion)
@@ -573,13 +573,13 @@ Partial Public Class BANKA_HAREKET_EKLE
             FormResolverConditionTable.SplitMenu(Me, IconSet.SplitMenu(115144) <> 0)
 
 
-            ' This If and the next are independent, not ElseIf. Each compares ConfigOptions.byq
+            ' This If and the next are independent, not ElseIf. Each compares ConfigOptions.SeciliTreeNodeContext
             ' with its own value and makes its own AssemblySettings.SplitMenu call.
-            If ConfigOptions.byq = IconSet.SplitMenu(115148) Then
+            If ConfigOptions.SeciliTreeNodeContext = IconSet.SplitMenu(115148) Then
                 AssemblySettings.SplitMenu(BitmapResolverConditionTable.SplitMenu(My.Forms.BANKA_ANA))
             End If
 
-            If ConfigOptions.byq = IconSet.SplitMenu(115152) Then
+            If ConfigOptions.SeciliTreeNodeContext = IconSet.SplitMenu(115152) Then
                 AssemblySettings.SplitMenu(ViewManagerConditionTable.SplitMenu(My.Forms.BANKA_HAREKETLER))
             End If
 

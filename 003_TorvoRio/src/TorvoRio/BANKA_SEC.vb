@@ -106,7 +106,7 @@ Public Class BANKA_SEC
         If DS.Tables(0).Rows.Count = 0 Then Exit Sub
         ' BANKA_SECIM_TIPI, set by the calling form, decides which form's combo receives the
         ' choice. A value not listed here fills nothing, but the dialog still hides.
-        Select Case ElleFen.ConfigOptions.byk
+        Select Case ElleFen.ConfigOptions.SeciliProcessQueue
             Case MODULEBANKA.SECIM_TURU.CARI_KART
                 CARI_HAREKET_EKLE.Combo_Banka.DataSource = DS.Tables(0)
                 CARI_HAREKET_EKLE.Combo_Banka.Text = CStr(DGV_BANKA.CurrentRow.Cells(1).Value)

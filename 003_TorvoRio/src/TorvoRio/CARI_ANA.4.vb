@@ -38,7 +38,7 @@ Partial Public Class CARI_ANA
                 ' CType from a number to Cls_CariHareket.Cari_Hareket_Tipi does not check the
                 ' value against the enum's members. A number with no matching member is stored
                 ' unchanged in byr rather than raising an error.
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288688), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(288688), Cls_CariHareket.Cari_Hareket_Tipi)
                 ' The cast to Class_KayitGoster.ISLEM_BILGI_ID, like the one for byr, passes any
                 ' number through unchecked.
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288692), Class_KayitGoster.ISLEM_BILGI_ID)))
@@ -63,7 +63,7 @@ Partial Public Class CARI_ANA
             Else
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288728))), ElleFen.IconSet.SplitMenu(288732)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288736))), ElleFen.IconSet.SplitMenu(288740)), ElleFen.NodeService.SplitMenu(8725)))
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288744), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(288744), Cls_CariHareket.Cari_Hareket_Tipi)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288748), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
             End If
@@ -84,7 +84,7 @@ Partial Public Class CARI_ANA
             Else
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288784))), ElleFen.IconSet.SplitMenu(288788)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288792))), ElleFen.IconSet.SplitMenu(288796)), ElleFen.NodeService.SplitMenu(8725)))
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288800), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(288800), Cls_CariHareket.Cari_Hareket_Tipi)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288804), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
             End If
@@ -105,7 +105,7 @@ Partial Public Class CARI_ANA
             Else
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288840))), ElleFen.IconSet.SplitMenu(288844)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288848))), ElleFen.IconSet.SplitMenu(288852)), ElleFen.NodeService.SplitMenu(8725)))
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288856), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(288856), Cls_CariHareket.Cari_Hareket_Tipi)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288860), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
             End If
@@ -126,7 +126,7 @@ Partial Public Class CARI_ANA
             Else
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288896))), ElleFen.IconSet.SplitMenu(288900)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288904))), ElleFen.IconSet.SplitMenu(288908)), ElleFen.NodeService.SplitMenu(8725)))
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288912), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(288912), Cls_CariHareket.Cari_Hareket_Tipi)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288916), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
             End If
@@ -147,7 +147,7 @@ Partial Public Class CARI_ANA
             Else
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288952))), ElleFen.IconSet.SplitMenu(288956)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(288960))), ElleFen.IconSet.SplitMenu(288964)), ElleFen.NodeService.SplitMenu(8725)))
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(288968), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(288968), Cls_CariHareket.Cari_Hareket_Tipi)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(288972), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
             End If
@@ -168,7 +168,7 @@ Partial Public Class CARI_ANA
             Else
                 ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(289008))), ElleFen.IconSet.SplitMenu(289012)), ElleFen.NodeService.SplitMenu(8725)))
                 ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(289016))), ElleFen.IconSet.SplitMenu(289020)), ElleFen.NodeService.SplitMenu(8725)))
-                ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(289024), Cls_CariHareket.Cari_Hareket_Tipi)
+                ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(289024), Cls_CariHareket.Cari_Hareket_Tipi)
                 ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(289028), Class_KayitGoster.ISLEM_BILGI_ID)))
                 Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
             End If
@@ -186,7 +186,7 @@ Partial Public Class CARI_ANA
         ' Only the kind is set here; no check or account lookup runs first, so the shared account
         ' fields keep whatever an earlier command stored. The cast to ConditionDesigner does not
         ' check the number against the enum's members.
-        ElleFen.StoreFactory.byv = CType(ElleFen.IconSet.SplitMenu(289032), ElleFen.StoreFactory.ConditionDesigner)
+        ElleFen.StoreFactory.SeciliConditionDesigner = CType(ElleFen.IconSet.SplitMenu(289032), ElleFen.StoreFactory.ConditionDesigner)
         Dim dr As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_DETAYLI_ARA)
     End Sub
 

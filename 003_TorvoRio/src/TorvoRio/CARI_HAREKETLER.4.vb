@@ -142,7 +142,7 @@ Partial Public Class CARI_HAREKETLER
             ' The point is computed from the current positions and sizes of both controls at click
             ' time, so it follows the present layout.
             ActionResolverConditionTable.SplitMenu(DockingPaneContextConditionTable.SplitMenu(Me), MemoryLayoutConditionTable.SplitMenu(Me), New Point(SolutionSerializer.SplitMenu(MemoryLayoutConditionTable.SplitMenu(Me)) - IconSet.SplitMenu(121276), DriveHelper.SplitMenu(MemoryLayoutConditionTable.SplitMenu(Me)) - DriveHelper.SplitMenu(DockingPaneContextConditionTable.SplitMenu(Me)) - DriveHelper.SplitMenu(MemoryLayoutConditionTable.SplitMenu(Me))))
-            StoreFactory.byw = CType(IconSet.SplitMenu(121280), StoreFactory.ResourceConverter)
+            StoreFactory.SeciliResourceConverter = CType(IconSet.SplitMenu(121280), StoreFactory.ResourceConverter)
             StoreFactory.nextVersion = CByte(IconSet.SplitMenu(121284))
         End If
     End Sub
@@ -250,7 +250,7 @@ Partial Public Class CARI_HAREKETLER
         ' The StoreFactory fields must be set before the dialog is shown, because the dialog is
         ' opened after them and nothing is passed to it directly.
         StoreFactory.bys = NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(121376))), IconSet.SplitMenu(121380)), NodeService.SplitMenu(8725)))
-        StoreFactory.byr = CType(IconSet.SplitMenu(121384), Cls_CariHareket.Cari_Hareket_Tipi)
+        StoreFactory.SeciliCariHareketTipi = CType(IconSet.SplitMenu(121384), Cls_CariHareket.Cari_Hareket_Tipi)
         TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121388), Class_KayitGoster.ISLEM_BILGI_ID)))
         Dim result As DialogResult = ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
     End Sub
@@ -267,7 +267,7 @@ Partial Public Class CARI_HAREKETLER
             Exit Sub
         End If
         StoreFactory.bys = NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(121408))), IconSet.SplitMenu(121412)), NodeService.SplitMenu(8725)))
-        StoreFactory.byr = CType(IconSet.SplitMenu(121416), Cls_CariHareket.Cari_Hareket_Tipi)
+        StoreFactory.SeciliCariHareketTipi = CType(IconSet.SplitMenu(121416), Cls_CariHareket.Cari_Hareket_Tipi)
         TreeNodeDesigner.SplitMenu(AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), SelectionLoader.IslemAdiGetir(CType(IconSet.SplitMenu(121420), Class_KayitGoster.ISLEM_BILGI_ID)))
         Dim result As DialogResult = ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
     End Sub

@@ -19,7 +19,7 @@ Partial Public Class CARI_HAREKETLER
             ' These shared values are assigned before the dialog below is opened. They are not
             ' passed to it as arguments, so keep the assignments ahead of that call.
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121440))), ElleFen.IconSet.SplitMenu(121444)), ElleFen.NodeService.SplitMenu(8725)))
-            ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121448), Cls_CariHareket.Cari_Hareket_Tipi)
+            ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(121448), Cls_CariHareket.Cari_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121452), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
@@ -35,7 +35,7 @@ Partial Public Class CARI_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(121468), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121472))), ElleFen.IconSet.SplitMenu(121476)), ElleFen.NodeService.SplitMenu(8725)))
-            ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121480), Cls_CariHareket.Cari_Hareket_Tipi)
+            ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(121480), Cls_CariHareket.Cari_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121484), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
@@ -51,7 +51,7 @@ Partial Public Class CARI_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(121500), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121504))), ElleFen.IconSet.SplitMenu(121508)), ElleFen.NodeService.SplitMenu(8725)))
-            ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121512), Cls_CariHareket.Cari_Hareket_Tipi)
+            ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(121512), Cls_CariHareket.Cari_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121516), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
@@ -67,7 +67,7 @@ Partial Public Class CARI_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(121532), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121536))), ElleFen.IconSet.SplitMenu(121540)), ElleFen.NodeService.SplitMenu(8725)))
-            ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121544), Cls_CariHareket.Cari_Hareket_Tipi)
+            ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(121544), Cls_CariHareket.Cari_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121548), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
@@ -83,7 +83,7 @@ Partial Public Class CARI_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(121564), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121568))), ElleFen.IconSet.SplitMenu(121572)), ElleFen.NodeService.SplitMenu(8725)))
-            ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121576), Cls_CariHareket.Cari_Hareket_Tipi)
+            ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(121576), Cls_CariHareket.Cari_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121580), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
@@ -99,7 +99,7 @@ Partial Public Class CARI_HAREKETLER
             Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325220), CType(ElleFen.IconSet.SplitMenu(121596), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
         Else
             ElleFen.StoreFactory.bys = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121600))), ElleFen.IconSet.SplitMenu(121604)), ElleFen.NodeService.SplitMenu(8725)))
-            ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(121608), Cls_CariHareket.Cari_Hareket_Tipi)
+            ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(121608), Cls_CariHareket.Cari_Hareket_Tipi)
             ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.AddinStream.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE), ElleFen.SelectionLoader.IslemAdiGetir(CType(ElleFen.IconSet.SplitMenu(121612), Class_KayitGoster.ISLEM_BILGI_ID)))
             Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_EKLE)
         End If
@@ -209,7 +209,7 @@ Partial Public Class CARI_HAREKETLER
                     Else
                         ' byw is set to its constant before the action is called, on both
                         ' branches.
-                        ElleFen.StoreFactory.byw = CType(ElleFen.IconSet.SplitMenu(121780), ElleFen.StoreFactory.ResourceConverter)
+                        ElleFen.StoreFactory.SeciliResourceConverter = CType(ElleFen.IconSet.SplitMenu(121780), ElleFen.StoreFactory.ResourceConverter)
                         ElleFen.XmlFileConverterConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121784))), ElleFen.IconSet.SplitMenu(121788)), ElleFen.NodeService.SplitMenu(61021))), CType(ElleFen.IconSet.SplitMenu(121792), Class_KayitGoster.MUDAHALE_TIPI), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121796))), ElleFen.IconSet.SplitMenu(121800)), ElleFen.NodeService.SplitMenu(57727))))
                     End If
                 Else
@@ -217,7 +217,7 @@ Partial Public Class CARI_HAREKETLER
                     If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121808)))) = ElleFen.IconSet.SplitMenu(121812) Then
                         Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(325668), CType(ElleFen.IconSet.SplitMenu(121816), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                     Else
-                        ElleFen.StoreFactory.byw = CType(ElleFen.IconSet.SplitMenu(121820), ElleFen.StoreFactory.ResourceConverter)
+                        ElleFen.StoreFactory.SeciliResourceConverter = CType(ElleFen.IconSet.SplitMenu(121820), ElleFen.StoreFactory.ResourceConverter)
                         ElleFen.XmlFileConverterConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, "", CType(ElleFen.IconSet.SplitMenu(121824), Class_KayitGoster.MUDAHALE_TIPI), ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(tablo), ElleFen.IconSet.SplitMenu(121828))), ElleFen.IconSet.SplitMenu(121832)), ElleFen.NodeService.SplitMenu(57727))))
                     End If
                 End If
@@ -237,7 +237,7 @@ Partial Public Class CARI_HAREKETLER
     ''' byx is assigned before the dialog opens, so it must stay ahead of that call.
     ''' </summary>
     Private Sub IncreaseEmulator(e As Object, m As EventArgs)
-        ElleFen.StoreFactory.byx = CType(ElleFen.IconSet.SplitMenu(121836), ElleFen.StoreFactory.PathStack)
+        ElleFen.StoreFactory.SeciliPathStack = CType(ElleFen.IconSet.SplitMenu(121836), ElleFen.StoreFactory.PathStack)
         Dim dialogSonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(Global.My.Forms.CARI_HAREKET_DETAYLI_ARA)
     End Sub
 

@@ -56,7 +56,7 @@ Public Class CARI_HAREKET_DETAYLI_ARA
                  Combo_CariGrup.Text, Filtre_, Kasa_, Banka_, Text_Aciklama.Text)
         ' Results are handed over and the dialog closed only when myAramaTuru is 0. Otherwise the
         ' dialog stays open.
-        If ElleFen.StoreFactory.byx = 0 Then
+        If ElleFen.StoreFactory.SeciliPathStack = 0 Then
             CARI_FRM.SplitMenu(Sonuc_)
             AT_FRMCONTROL_KAPAT(False)
         End If

@@ -8,13 +8,13 @@ Partial Public Class CARI_HAREKET_EKLE
 
     ''' <summary>
     ''' This has an event-handler signature, and neither argument is read. It selects the
-    ''' saved-settings group by the current movement type in ElleFen.StoreFactory.byr and passes each
+    ''' saved-settings group by the current movement type in ElleFen.StoreFactory.SeciliCariHareketTipi and passes each
     ''' position or option to its control through KopmaMenusu. A movement type not listed gets
     ''' nothing from the saved settings; it gets only the database values below, and only when SQL
     ''' Server is in use.
     ''' </summary>
     Private Sub SplitMenu(ByVal e As Object, ByVal m As System.EventArgs)
-        Select Case ElleFen.StoreFactory.byr
+        Select Case ElleFen.StoreFactory.SeciliCariHareketTipi
             Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle
                 ' Every case begins with the form's own X/Y position. The cash, bank and virman
                 ' cases also set the Stok_Kart_X/_Y pair on StandardizeCalculationsToolStripButton

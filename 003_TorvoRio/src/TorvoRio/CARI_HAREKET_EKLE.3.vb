@@ -26,7 +26,7 @@ Partial Public Class CARI_HAREKET_EKLE
             ' prompts, and passes the result of OTOMATIK_MUSTERI_ISLEMI to the save.
             If SayfaAcilisi.KullaniciGrubu = SayfaAcilisi.Ayar_Bir Then
 
-                Select Case ElleFen.StoreFactory.byr
+                Select Case ElleFen.StoreFactory.SeciliCariHareketTipi
 
                     Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle ' CARI BORÇLANDIRMA
 
@@ -167,7 +167,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
             ElseIf SayfaAcilisi.KullaniciGrubu = SayfaAcilisi.Ayar_iki Then
 
-                Select Case ElleFen.StoreFactory.byr
+                Select Case ElleFen.StoreFactory.SeciliCariHareketTipi
 
                     Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle ' CARI BORÇLANDIRMA
 
@@ -365,7 +365,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
         ' KodVer runs only when Ayar_On equals Ayar_Bir, and only after the print.
         If Ayar_On = Ayar_Bir Then
-            KodVer(Ayar_Altı, ElleFen.StoreFactory.byr)
+            KodVer(Ayar_Altı, ElleFen.StoreFactory.SeciliCariHareketTipi)
         End If
 
         MsgBox(UYARIMESAJ(148), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, UYARI)
@@ -376,7 +376,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
             ' After the save and the success message, each type runs its own follow-up routine.
             ' Group Ayar_iki uses the OTOMATIK_ routines below instead.
-            Select Case ElleFen.StoreFactory.byr
+            Select Case ElleFen.StoreFactory.SeciliCariHareketTipi
 
                 Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle
                     BORC_EKLE()
@@ -401,7 +401,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
             ' The case values are distinct, so their order here does not matter. Each transfer
             ' type must stay paired with its own routine.
-            Select Case ElleFen.StoreFactory.byr
+            Select Case ElleFen.StoreFactory.SeciliCariHareketTipi
 
                 Case Cls_CariHareket.Cari_Hareket_Tipi.Borc_Ekle
                     OTOMATIK_BORC_EKLE()

@@ -94,7 +94,7 @@ Partial Public Class CARI_HAREKET_EKLE
     ''' The receipt of the movement being edited, when printing is ticked.
     ''' </summary>
     Private Sub YAZDIR()
-        If CheckBox_Yazdir.Checked Then ClsHareket.MAKBUZ_YAZDIR(ElleFen.StoreFactory.firstCaption, ElleFen.StoreFactory.byr)
+        If CheckBox_Yazdir.Checked Then ClsHareket.MAKBUZ_YAZDIR(ElleFen.StoreFactory.firstCaption, ElleFen.StoreFactory.SeciliCariHareketTipi)
     End Sub
 
     ''' <summary>
@@ -216,7 +216,7 @@ Partial Public Class CARI_HAREKET_EKLE
     ''' Logs the save under the entry type's operation code (CARI___Borc_Ekle and the seven after it).
     ''' </summary>
     Private Sub ISLEM_LOGU_EKLE(ByVal MESAJ As String, ByVal GORUNUM As ElleFen.SelectionLoader.ViewSerializer, ByVal BASLIK As String)
-        ElleFen.SelectionLoader.IslemKaydet(MESAJ & " " & BASLIK, KULLANICI_ADI_SOYADI, CType(Class_KayitGoster.ISLEM_BILGI_ID.CARI___Borc_Ekle + ElleFen.StoreFactory.byr, Class_KayitGoster.ISLEM_BILGI_ID), GORUNUM, ElleFen.StoreFactory.firstCaption)
+        ElleFen.SelectionLoader.IslemKaydet(MESAJ & " " & BASLIK, KULLANICI_ADI_SOYADI, CType(Class_KayitGoster.ISLEM_BILGI_ID.CARI___Borc_Ekle + ElleFen.StoreFactory.SeciliCariHareketTipi, Class_KayitGoster.ISLEM_BILGI_ID), GORUNUM, ElleFen.StoreFactory.firstCaption)
     End Sub
 
     Private Sub PARAKASA_HAREKET(ByVal ISLEM As Cls_PersonelIslemleri.PerKasaIslem)

@@ -71,7 +71,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
     ''' </summary>
     Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs)
 
-        ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(193928)
+        ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(193928)
         Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
 
     End Sub
@@ -84,7 +84,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
     Private Sub AddPage(ByVal e As Object, ByVal m As System.EventArgs)
 
 
-        ElleFen.ConfigOptions.byk = ElleFen.IconSet.SplitMenu(193936)
+        ElleFen.ConfigOptions.SeciliProcessQueue = ElleFen.IconSet.SplitMenu(193936)
         Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
 
     End Sub

@@ -46,7 +46,7 @@ Partial Public Class CEK_SENET_ANA
         dsFatura = ElleFen.SorguDataSet("SELECT * FROM SENET_ODEMELERI WHERE SATIRID = '" & SqlMetni(dsBelge.Tables(0).Rows(0).Item("SATIRID")) & "'")
         If dsFatura.Tables(0).Rows.Count > 0 Then
             ' Only the first payment row is checked.
-            If FaturaData.OdemesiVar(CLng(dsFatura.Tables(0).Rows(0).Item("FATURAID"))) Then
+            If FaturaData.FATURA_ISLEM_HAREKET_VARMI(CLng(dsFatura.Tables(0).Rows(0).Item("FATURAID"))) Then
                 If MsgBox(Mesajlar(27), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MESAJ_BASLIGI) = MsgBoxResult.No Then Exit Sub
             End If
         Else

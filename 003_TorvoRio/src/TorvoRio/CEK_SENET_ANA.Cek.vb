@@ -50,13 +50,6 @@ Partial Public Class CEK_SENET_ANA
     Private ReadOnly C_C_LISTELE As New Class_CekSenet_Listesi
 
     ''' <summary>
-    ''' Reads the permission flag from the hidden number table; any number other than 0 grants it.
-    ''' </summary>
-    Private Shared Function IzinVarmi(ByVal KOD As Integer) As Boolean
-        Return CBool(ElleFen.IconSet.SplitMenu(KOD))
-    End Function
-
-    ''' <summary>
     ''' The licence of the company and year as the login found it. Without the vendor's answer it
     ''' stays refused.
     ''' </summary>

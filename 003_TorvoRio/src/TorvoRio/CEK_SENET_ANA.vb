@@ -12,7 +12,7 @@ Partial Public Class CEK_SENET_ANA
     ''' <summary>
     ''' Evaluated once per form instance, before InitializeComponent runs.
     ''' </summary>
-    Public CEK_SENET_GUNCELLE_IZIN As Boolean = IzinVarmi(302556)
+    Public CEK_SENET_GUNCELLE_IZIN As Boolean = YetkiVarmi(302556)
 
     Public Sub New()
         InitializeComponent()

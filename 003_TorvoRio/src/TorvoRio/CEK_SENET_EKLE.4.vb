@@ -30,32 +30,32 @@ Partial Public Class CEK_SENET_EKLE
         ' in place when the list opens.
         Select Case ElleFen.SymbolService.nextVersion
             Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Alinan_Cek, Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Verilen_Cek
-                ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(176636)
+                ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(176636)
             Case Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Alinan_Senet, Cls_CekSenet.Cek_Senet_Ekleme_Tipi.Verilen_Senet
-                ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(176640)
+                ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(176640)
         End Select
         ' The list is opened only after byt is assigned, so the value chosen above is in place
         ' when it shows.
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 
     Private Sub ShowSecondList(sender As Object, e As EventArgs) Handles Button_BorcluCariSec.Click
         ' byt is assigned before the list call, so this value replaces whatever an earlier list
         ' left.
-        ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(176644)
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(176644)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 
     Private Sub ShowThirdList(sender As Object, e As EventArgs) Handles Button_KefilCariSec.Click
-        ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(176648)
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(176648)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 
     Private Sub ShowFourthList(sender As Object, e As EventArgs) Handles Button_BankaSec.Click
-        ' This sets ConfigOptions.byk rather than StoreFactory.byt, so byt keeps whatever value
+        ' This sets ConfigOptions.SeciliProcessQueue rather than StoreFactory.SeciliDockingPaneSettings, so byt keeps whatever value
         ' the last list handler left in it.
-        ElleFen.ConfigOptions.byk = ElleFen.IconSet.SplitMenu(176652)
-        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        ElleFen.ConfigOptions.SeciliProcessQueue = ElleFen.IconSet.SplitMenu(176652)
+        Dim result As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
     End Sub
 
     Private Sub Recalculate(sender As Object, e As EventArgs) Handles BTN_IADE.Click

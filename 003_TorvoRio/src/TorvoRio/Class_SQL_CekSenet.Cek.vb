@@ -74,19 +74,10 @@ Partial Public Class Class_SQL_CekSenet
     End Sub
 
     ''' <summary>
-    ''' The rows a query gives, its values bound in order as @P0, @P1, ...
+    ''' The rows a query gives on SQL_CONNECTX, its values bound in order as @P0, @P1 ….
     ''' </summary>
-    Function SORGU(SQL As String, ParamArray DEGERLER() As Object) As DataSet
-        Dim SONUC As New DataSet
-        Using KOMUT As New FbCommand(SQL, SQL_CONNECTX)
-            For I As Integer = 0 To DEGERLER.Length - 1
-                KOMUT.Parameters.AddWithValue("@P" & I, DEGERLER(I))
-            Next
-            Using ADAPTOR As New FbDataAdapter(KOMUT)
-                ADAPTOR.Fill(SONUC)
-            End Using
-        End Using
-        Return SONUC
+    Function SORGU(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As DataSet
+        Return PARAMETRELI_SORGU(SQL_CONNECTX, SQL, DEGERLER)
     End Function
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports FirebirdSql.Data.FirebirdClient
-
 Namespace TorvoRio
 Partial Public Class Class_SQL_Giderler
     ''' <summary>
@@ -11,20 +9,10 @@ Partial Public Class Class_SQL_Giderler
     End Sub
 
     ''' <summary>
-    ''' Runs one write command whose values are given as the parameters @P0, @P1, ... in order.
+    ''' Runs one write command on SQL_CONNECTX, its values bound in order as @P0, @P1 ….
     ''' </summary>
     Public Sub KOMUT(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object)
-        Using KMT As New FbCommand(SQL, SQL_CONNECTX)
-            For SIRA As Integer = 0 To DEGERLER.Length - 1
-                KMT.Parameters.AddWithValue("@P" & SIRA, DEGERLER(SIRA))
-            Next
-            If SQL_CONNECTX.State <> ConnectionState.Open Then SQL_CONNECTX.Open()
-            Try
-                KMT.ExecuteNonQuery()
-            Finally
-                SQL_CONNECTX.Close()
-            End Try
-        End Using
+        PARAMETRELI_KOMUT(SQL_CONNECTX, SQL, DEGERLER)
     End Sub
 End Class
 End Namespace

@@ -1,5 +1,3 @@
-Imports FirebirdSql.Data.FirebirdClient
-
 Namespace TorvoRio
 Partial Public Class Class_SQL_Stok
 
@@ -11,36 +9,17 @@ Partial Public Class Class_SQL_Stok
     End Function
 
     ''' <summary>
-    ''' Runs a query on SQL_CONNECTX with its values as parameters @P0, @P1 … in the order given.
+    ''' The rows a query gives on SQL_CONNECTX, its values bound in order as @P0, @P1 ….
     ''' </summary>
     Public Function SORGU(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As DataSet
-        Dim SONUC As New DataSet
-        Using KOMUT As New FbCommand(SQL, SQL_CONNECTX)
-            For I As Integer = 0 To DEGERLER.Length - 1
-                KOMUT.Parameters.AddWithValue("@P" & I, If(DEGERLER(I), DBNull.Value))
-            Next
-            Using ADAPTOR As New FbDataAdapter(KOMUT)
-                ADAPTOR.Fill(SONUC)
-            End Using
-        End Using
-        Return SONUC
+        Return PARAMETRELI_SORGU(SQL_CONNECTX, SQL, DEGERLER)
     End Function
 
     ''' <summary>
-    ''' Runs one write command on SQL_CONNECTX with its values as parameters @P0, @P1 ….
+    ''' Runs one write command on SQL_CONNECTX, its values bound in order as @P0, @P1 ….
     ''' </summary>
     Public Sub KOMUT(ByVal SQL As String, ByVal ParamArray DEGERLER() As Object)
-        Using KMT As New FbCommand(SQL, SQL_CONNECTX)
-            For I As Integer = 0 To DEGERLER.Length - 1
-                KMT.Parameters.AddWithValue("@P" & I, If(DEGERLER(I), DBNull.Value))
-            Next
-            SQL_CONNECTX.Open()
-            Try
-                KMT.ExecuteNonQuery()
-            Finally
-                SQL_CONNECTX.Close()
-            End Try
-        End Using
+        PARAMETRELI_KOMUT(SQL_CONNECTX, SQL, DEGERLER)
     End Sub
 
     ''' <summary>

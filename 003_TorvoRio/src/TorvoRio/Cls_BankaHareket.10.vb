@@ -3,7 +3,7 @@ Imports ElleFen
 Namespace TorvoRio
 Partial Public Class Cls_BankaHareket
     ''' <summary>
-    ''' Prints one bank-movement receipt. Which record is read depends on ConfigOptions.byo, and
+    ''' Prints one bank-movement receipt. Which record is read depends on ConfigOptions.SeciliNodeDesigner, and
     ''' which fields are sent depends on BankaHareketTip. The receipt printer, copy count and print
     ''' preference come from SelectionLoader.dog.
     ''' </summary>
@@ -15,10 +15,10 @@ Partial Public Class Cls_BankaHareket
         Dim Dt_Select As DataSet = New DataSet
         ' With byo = 2, BANKA_HAREKET_ID is ignored. The id comes from the first DataSet loaded
         ' here, so the caller's id matters only when byo = 1.
-        If ConfigOptions.byo = 2 Then
+        If ConfigOptions.SeciliNodeDesigner = 2 Then
             Dt_Select = BuilderSettings.SplitMenu(NodeService.SplitMenu(206304))
             ENT_ID = NetworkQueue.SplitMenu(ClientScope.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(Dt_Select), IconSet.SplitMenu(65596))), IconSet.SplitMenu(65600)), IconSet.SplitMenu(65604)))
-        ElseIf ConfigOptions.byo = 1 Then
+        ElseIf ConfigOptions.SeciliNodeDesigner = 1 Then
             ' Only this path prints the exact movement the caller asked for.
             ENT_ID = BANKA_HAREKET_ID
         End If

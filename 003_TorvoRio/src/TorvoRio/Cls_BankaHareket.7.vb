@@ -22,7 +22,7 @@ Partial Public Class Cls_BankaHareket
 
         ' Shared setting, written before any list or form work. RemoveXmlFile writes the same
         ' field with another value, so whichever method ran last decides what it holds.
-        ElleFen.ConfigOptions.byo = ElleFen.IconSet.SplitMenu(64840)
+        ElleFen.ConfigOptions.SeciliNodeDesigner = ElleFen.IconSet.SplitMenu(64840)
 
         Dim firstData As DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(205258))
@@ -73,7 +73,7 @@ Partial Public Class Cls_BankaHareket
         ' before it is written.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ContextInvoker.SplitMenu(hareketForm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(thirdData), ElleFen.IconSet.SplitMenu(64916))), ElleFen.IconSet.SplitMenu(64920)), ElleFen.NodeService.SplitMenu(61508))), ElleFen.IconSet.SplitMenu(64924))))
 
-        ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(64928)
+        ElleFen.ConfigOptions.SeciliBankaHareketTipi = ElleFen.IconSet.SplitMenu(64928)
         ' Set after all field writes and before the dialog opens.
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.MenuItemManager.SplitMenu(hareketForm))
 
@@ -174,7 +174,7 @@ Partial Public Class Cls_BankaHareket
 
         ' Shared setting, written with a different value than in AttachSolution. The last method
         ' run decides what it holds.
-        ElleFen.ConfigOptions.byo = ElleFen.IconSet.SplitMenu(65076)
+        ElleFen.ConfigOptions.SeciliNodeDesigner = ElleFen.IconSet.SplitMenu(65076)
 
         Dim firstData As DataSet = ElleFen.SymbolScope.SplitMenu()
         firstData = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(205258))
@@ -216,7 +216,7 @@ Partial Public Class Cls_BankaHareket
         ' but with different index arguments.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.ContextInvoker.SplitMenu(hareketForm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(thirdData), ElleFen.IconSet.SplitMenu(65152))), ElleFen.IconSet.SplitMenu(65156)), ElleFen.NodeService.SplitMenu(89165))), ElleFen.IconSet.SplitMenu(65160))))
 
-        ElleFen.ConfigOptions.byn = ElleFen.IconSet.SplitMenu(65164)
+        ElleFen.ConfigOptions.SeciliBankaHareketTipi = ElleFen.IconSet.SplitMenu(65164)
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.MenuItemManager.SplitMenu(hareketForm))
 
         ' Returns a DialogResult, so every value the form should show has to be written above this

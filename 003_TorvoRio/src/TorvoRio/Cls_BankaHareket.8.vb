@@ -8,7 +8,7 @@ Partial Public Class Cls_BankaHareket
     ''' passed through DeviceResolver, and each one is looked up separately.
     ''' </summary>
     Friend Sub OpenToolbar(ByVal ALACAK As Long, ByVal BORC As Long)
-        ConfigOptions.byo = IconSet.SplitMenu(65168)
+        ConfigOptions.SeciliNodeDesigner = IconSet.SplitMenu(65168)
         Dim dsAlacakListe As DataSet = SymbolScope.SplitMenu()
         dsAlacakListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
         ' The list is bound to MethodList, and then two more settings go to that same control. The
@@ -48,7 +48,7 @@ Partial Public Class Cls_BankaHareket
         TreeNodeDesigner.SplitMenu(ContextInvoker.SplitMenu(frm), Selection.SplitMenu(DirectoryStack.SplitMenu(nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65244))), IconSet.SplitMenu(65248)), NodeService.SplitMenu(61508))), IconSet.SplitMenu(65252))))
         ' byn is assigned only after every field is preset and just before the dialog runs. byo
         ' was set at the start, before any list was loaded.
-        ConfigOptions.byn = IconSet.SplitMenu(65256)
+        ConfigOptions.SeciliBankaHareketTipi = IconSet.SplitMenu(65256)
         ' Taken after MenuItemManager is preset and before the dialog runs. Moving it below the
         ' dialog would change which moment it reflects.
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(MenuItemManager.SplitMenu(frm))
@@ -83,7 +83,7 @@ Partial Public Class Cls_BankaHareket
     ''' account rows come from one query, so ALACAK and BORC are read the same way.
     ''' </summary>
     Friend Sub OpenStream(ByVal ALACAK As Long, ByVal BORC As Long)
-        ConfigOptions.byo = IconSet.SplitMenu(65308)
+        ConfigOptions.SeciliNodeDesigner = IconSet.SplitMenu(65308)
         Dim dsListe As DataSet = SymbolScope.SplitMenu()
         dsListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
         ConnectionSet.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65312)))
@@ -114,7 +114,7 @@ Partial Public Class Cls_BankaHareket
         ' The field read for ContextInvoker here differs from the one OpenToolbar and
         ' DisableCommand use.
         TreeNodeDesigner.SplitMenu(ContextInvoker.SplitMenu(frm), Selection.SplitMenu(DirectoryStack.SplitMenu(nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65384))), IconSet.SplitMenu(65388)), NodeService.SplitMenu(89165))), IconSet.SplitMenu(65392))))
-        ConfigOptions.byn = IconSet.SplitMenu(65396)
+        ConfigOptions.SeciliBankaHareketTipi = IconSet.SplitMenu(65396)
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(MenuItemManager.SplitMenu(frm))
         Dim sonuc As DialogResult = ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         frm = FormFactoryPartitionSettings.nextVersion
@@ -124,7 +124,7 @@ Partial Public Class Cls_BankaHareket
     ''' OpenToolbar.
     ''' </summary>
     Friend Sub DisableCommand(ByVal ALACAK As Long, ByVal BORC As Long)
-        ConfigOptions.byo = IconSet.SplitMenu(65400)
+        ConfigOptions.SeciliNodeDesigner = IconSet.SplitMenu(65400)
         Dim dsListe As DataSet = SymbolScope.SplitMenu()
         dsListe = BuilderSettings.SplitMenu(NodeService.SplitMenu(205258))
         ConnectionSet.SplitMenu(MethodList.SplitMenu(My.Forms.BANKA_HAREKET_EKLE), DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsListe), IconSet.SplitMenu(65404)))
@@ -154,7 +154,7 @@ Partial Public Class Cls_BankaHareket
         ' This is the same field read OpenToolbar uses for ContextInvoker, and it also passes
         ' through nextVersion.
         TreeNodeDesigner.SplitMenu(ContextInvoker.SplitMenu(frm), Selection.SplitMenu(DirectoryStack.SplitMenu(nextVersion, Selection.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(dsAlacak), IconSet.SplitMenu(65476))), IconSet.SplitMenu(65480)), NodeService.SplitMenu(61508))), IconSet.SplitMenu(65484))))
-        ConfigOptions.byn = IconSet.SplitMenu(65488)
+        ConfigOptions.SeciliBankaHareketTipi = IconSet.SplitMenu(65488)
         SelectionLoader.firstPropStore = AssemblyInfo.SplitMenu(MenuItemManager.SplitMenu(frm))
         Dim sonuc As DialogResult = ActivityTable.SplitMenu(My.Forms.BANKA_HAREKET_EKLE)
         frm = FormFactoryPartitionSettings.nextVersion

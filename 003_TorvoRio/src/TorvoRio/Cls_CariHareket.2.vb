@@ -14,7 +14,7 @@ Partial Public Class Cls_CariHareket
     Friend Sub ResolveMenu()
         ' SatisHareket is taken once; every later lookup in this method reads from this same
         ' instance.
-        Dim SatisHareket As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim SatisHareket As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         Dim griduye As String = ElleFen.NodeService.SplitMenu(203212)
         ' durum uses the same key in all three methods. Only griduye and the three IconSet values
         ' change from one transaction kind to the next.
@@ -76,7 +76,7 @@ Partial Public Class Cls_CariHareket
     ''' second from OptionsHelper data.
     ''' </summary>
     Friend Sub SplitMemory()
-        Dim SatisHareket As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim SatisHareket As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         Dim griduye As String = ElleFen.NodeService.SplitMenu(208570)
         Dim durum As String = ElleFen.NodeService.SplitMenu(208281)
         Dim width As Integer = ElleFen.IconSet.SplitMenu(66444)
@@ -118,7 +118,7 @@ Partial Public Class Cls_CariHareket
     ''' TemplateCollection, and both selectors use the caption key 60204.
     ''' </summary>
     Friend Sub AddPage()
-        Dim SatisHareket As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim SatisHareket As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         Dim griduye As String = ElleFen.NodeService.SplitMenu(203165)
         Dim durum As String = ElleFen.NodeService.SplitMenu(208281)
         Dim width As Integer = ElleFen.IconSet.SplitMenu(66308)

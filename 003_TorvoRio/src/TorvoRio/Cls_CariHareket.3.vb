@@ -11,7 +11,7 @@ Partial Public Class Cls_CariHareket
     Friend Sub DisposeOptions()
         ' Every method here works on the one form instance returned by ComponentDictionary, so all
         ' reads and writes in a call come from the same form.
-        Dim viewObserver As CARI_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim viewObserver As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' Here a value from IconSet fills the slot where the methods that take an id pass
         ' SelectionLoader.dpd.
         SelectionLoader.IslemKaydet(NodeService.SplitMenu(208679), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66512), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66516), SelectionLoader.ViewSerializer), IconSet.SplitMenu(66520), FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
@@ -36,7 +36,7 @@ Partial Public Class Cls_CariHareket
     End Sub
 
     Friend Sub SplitMenu(UserID As Long)
-        Dim viewObserver As CARI_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim viewObserver As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' SelectionLoader.dpd must be set before the next line, because that call passes it on.
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(UserID, NodeService.SplitMenu(62254), NodeService.SplitMenu(165602))
         SelectionLoader.IslemKaydet(NodeService.SplitMenu(208734), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66580), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66584), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))
@@ -64,7 +64,7 @@ Partial Public Class Cls_CariHareket
     ''' it reads are different. A change to the shared queries has to be made in both methods.
     ''' </summary>
     Friend Sub ClearContext(UserID As Long)
-        Dim viewObserver As CARI_HAREKET_EKLE = ComponentDictionary.SplitMenu.SplitMenu
+        Dim viewObserver As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' As in SplitMenu(UserID), dpd has to be assigned before the call that passes it.
         SelectionLoader.dpd = SelectionLoader.SonNumaraGetir(UserID, NodeService.SplitMenu(62254), NodeService.SplitMenu(165602))
         SelectionLoader.IslemKaydet(NodeService.SplitMenu(208913), NodeService.SplitMenu(208281), CType(IconSet.SplitMenu(66644), Class_KayitGoster.ISLEM_BILGI_ID), CType(IconSet.SplitMenu(66648), SelectionLoader.ViewSerializer), SelectionLoader.dpd, FunctionInvoker.SplitMenu(OptionsLoader.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))), FunctionInvoker.SplitMenu(TextFileTable.SplitMenu(PageStack.SplitMenu(SelectionSerializer.SplitMenu(viewObserver)))))

@@ -178,7 +178,7 @@ Partial Public Class Cls_CariHareket
         ' SelectedValue is set after Text, so when the ID matches a row it decides the selection.
         frm.Combo_Cari1.SelectedValue = CInt(DrHareketTable.Tables(IsletmeBilgi(126)).Rows(IsletmeBilgi(127)).Item(StringID("<Kayıt No>")))
         frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(DrHareketTable.Tables(IsletmeBilgi(128)).Rows(IsletmeBilgi(129)).Item(StringID("<Tutar>"))), CType(IsletmeBilgi(130), Class1.FORMATLAMATIPI)))
-        ElleFen.StoreFactory.byr = CType(IsletmeBilgi(131), Cari_Hareket_Tipi)
+        ElleFen.StoreFactory.SeciliCariHareketTipi = CType(IsletmeBilgi(131), Cari_Hareket_Tipi)
         ' Holds the document number as loaded, before the user can change it in the dialog.
         ElleFen.SelectionLoader.firstPropStore = frm.Text_EvrakNo.Text
         Dim Sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()

@@ -21,12 +21,12 @@ Partial Public Class Cls_CariHareket
         ElleFen.StoreFactory.nextVersion = CByte(ElleFen.IconSet.SplitMenu(67528))
         Dim dsListe As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsListe = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209439))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe), ElleFen.IconSet.SplitMenu(67532)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8743))
-        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8725))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe), ElleFen.IconSet.SplitMenu(67532)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8743))
+        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8725))
         Dim dsHareket As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsHareket = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(hareketId)))
-        Dim frm As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' Set before any field is filled. StoreFactory is shared, so this id replaces whatever id
         ' was stored before.
         ElleFen.StoreFactory.firstCaption = hareketId
@@ -39,9 +39,9 @@ Partial Public Class Cls_CariHareket
         ' This field goes through DirectoryStack with the shared nextVersion and a FORMATLAMATIPI
         ' taken from a setting, so its text is formatted according to that setting.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.BitmapLoader.SplitMenu(frm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsHareket), ElleFen.IconSet.SplitMenu(67584))), ElleFen.IconSet.SplitMenu(67588)), ElleFen.NodeService.SplitMenu(84227))), CType(ElleFen.IconSet.SplitMenu(67592), Class1.FORMATLAMATIPI))))
-        ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(67596), Cls_CariHareket.Cari_Hareket_Tipi)
+        ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(67596), Cls_CariHareket.Cari_Hareket_Tipi)
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.AddinStream.SplitMenu(frm))
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
         frm = ElleFen.OutlineSettingsPartitionSettings.nextVersion
     End Sub
 
@@ -62,21 +62,21 @@ Partial Public Class Cls_CariHareket
         ElleFen.StoreFactory.nextVersion = CByte(ElleFen.IconSet.SplitMenu(67628))
         Dim dsListe As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsListe = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209439))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe), ElleFen.IconSet.SplitMenu(67632)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8743))
-        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8725))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe), ElleFen.IconSet.SplitMenu(67632)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8743))
+        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8725))
         Dim dsListe2 As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsListe2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209756))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe2), ElleFen.IconSet.SplitMenu(67636)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(52233))
-        ElleFen.PackageStack.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(26465))
-        ElleFen.ClientEventArgs.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe2), ElleFen.IconSet.SplitMenu(67636)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(52233))
+        ElleFen.PackageStack.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(26465))
+        ElleFen.ClientEventArgs.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim dsAltHareket As DataSet = ElleFen.SymbolScope.SplitMenu()
         ' The sub-movement has its own query and is keyed by altHareketId.
         dsAltHareket = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209894), ElleFen.DeviceResolver.SplitMenu(altHareketId)))
         Dim dsHareket As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsHareket = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(hareketId)))
-        Dim frm As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' Only the main movement's id is stored here; altHareketId is not kept in StoreFactory.
         ElleFen.StoreFactory.firstCaption = hareketId
         ElleFen.DialogEditor.SplitMenu(ElleFen.DeploymentInvoker.SplitMenu(frm), ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsHareket), ElleFen.IconSet.SplitMenu(67640))), ElleFen.IconSet.SplitMenu(67644)), ElleFen.NodeService.SplitMenu(84057))))
@@ -88,9 +88,9 @@ Partial Public Class Cls_CariHareket
         ElleFen.ClientEventArgs.SplitMenu(ElleFen.Stub.SplitMenu(frm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsAltHareket), ElleFen.IconSet.SplitMenu(67672))), ElleFen.IconSet.SplitMenu(67676)), ElleFen.NodeService.SplitMenu(84368))))
         ElleFen.PluginDictionary.SplitMenu(ElleFen.Stub.SplitMenu(frm), ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsAltHareket), ElleFen.IconSet.SplitMenu(67680))), ElleFen.IconSet.SplitMenu(67684)), ElleFen.NodeService.SplitMenu(61190))))
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.BitmapLoader.SplitMenu(frm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsHareket), ElleFen.IconSet.SplitMenu(67688))), ElleFen.IconSet.SplitMenu(67692)), ElleFen.NodeService.SplitMenu(84227))), CType(ElleFen.IconSet.SplitMenu(67696), Class1.FORMATLAMATIPI))))
-        ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(67700), Cls_CariHareket.Cari_Hareket_Tipi)
+        ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(67700), Cls_CariHareket.Cari_Hareket_Tipi)
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.AddinStream.SplitMenu(frm))
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
         frm = ElleFen.OutlineSettingsPartitionSettings.nextVersion
     End Sub
 
@@ -98,20 +98,20 @@ Partial Public Class Cls_CariHareket
         ElleFen.StoreFactory.nextVersion = CByte(ElleFen.IconSet.SplitMenu(67704))
         Dim dsListe As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsListe = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209439))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe), ElleFen.IconSet.SplitMenu(67708)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8743))
-        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8725))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe), ElleFen.IconSet.SplitMenu(67708)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8743))
+        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8725))
         Dim dsListe2 As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsListe2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209756))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe2), ElleFen.IconSet.SplitMenu(67712)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(52233))
-        ElleFen.PackageStack.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(26465))
-        ElleFen.ClientEventArgs.SplitMenu(ElleFen.Stub.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsListe2), ElleFen.IconSet.SplitMenu(67712)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(52233))
+        ElleFen.PackageStack.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(26465))
+        ElleFen.ClientEventArgs.SplitMenu(ElleFen.Stub.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim dsAltHareket As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsAltHareket = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209894), ElleFen.DeviceResolver.SplitMenu(altHareketId)))
         Dim dsHareket As DataSet = ElleFen.SymbolScope.SplitMenu()
         dsHareket = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(hareketId)))
-        Dim frm As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim frm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ElleFen.StoreFactory.firstCaption = hareketId
         ElleFen.DialogEditor.SplitMenu(ElleFen.DeploymentInvoker.SplitMenu(frm), ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsHareket), ElleFen.IconSet.SplitMenu(67716))), ElleFen.IconSet.SplitMenu(67720)), ElleFen.NodeService.SplitMenu(84057))))
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.GroupDesigner.SplitMenu(frm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsHareket), ElleFen.IconSet.SplitMenu(67724))), ElleFen.IconSet.SplitMenu(67728)), ElleFen.NodeService.SplitMenu(84184))))
@@ -120,9 +120,9 @@ Partial Public Class Cls_CariHareket
         ElleFen.ClientEventArgs.SplitMenu(ElleFen.Stub.SplitMenu(frm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsAltHareket), ElleFen.IconSet.SplitMenu(67748))), ElleFen.IconSet.SplitMenu(67752)), ElleFen.NodeService.SplitMenu(84368))))
         ElleFen.PluginDictionary.SplitMenu(ElleFen.Stub.SplitMenu(frm), ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsAltHareket), ElleFen.IconSet.SplitMenu(67756))), ElleFen.IconSet.SplitMenu(67760)), ElleFen.NodeService.SplitMenu(61190))))
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.BitmapLoader.SplitMenu(frm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsHareket), ElleFen.IconSet.SplitMenu(67764))), ElleFen.IconSet.SplitMenu(67768)), ElleFen.NodeService.SplitMenu(62207))), CType(ElleFen.IconSet.SplitMenu(67772), Class1.FORMATLAMATIPI))))
-        ElleFen.StoreFactory.byr = CType(ElleFen.IconSet.SplitMenu(67776), Cls_CariHareket.Cari_Hareket_Tipi)
+        ElleFen.StoreFactory.SeciliCariHareketTipi = CType(ElleFen.IconSet.SplitMenu(67776), Cls_CariHareket.Cari_Hareket_Tipi)
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.AddinStream.SplitMenu(frm))
-        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim sonuc As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
         frm = ElleFen.OutlineSettingsPartitionSettings.nextVersion
     End Sub
 

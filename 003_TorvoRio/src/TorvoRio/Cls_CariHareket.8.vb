@@ -40,25 +40,25 @@ Partial Public Class Cls_CariHareket
         listData1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209439))
         ' The StubConverter control's list is bound from listData1 before any value from
         ' recordData is written to it further down.
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData1), ElleFen.IconSet.SplitMenu(67880)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8743))
-        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8725))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData1), ElleFen.IconSet.SplitMenu(67880)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8743))
+        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8725))
         Dim listData2 As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         listData2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(210077))
         ' The ConfigResolver control is bound from listData2 here and then set three times below.
         ' It gets ProjectTypePartitionSettings.nextVersion first, then a value from detailData,
         ' then another value from detailData through PluginDictionary.
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData2), ElleFen.IconSet.SplitMenu(67884)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4328))
-        ElleFen.PackageStack.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4257))
-        ElleFen.ClientEventArgs.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData2), ElleFen.IconSet.SplitMenu(67884)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4328))
+        ElleFen.PackageStack.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4257))
+        ElleFen.ClientEventArgs.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim recordData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         recordData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(firstId)))
         Dim detailData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         ' detailData is keyed by secondId and uses a different query than recordData. Only the
         ' ConfigResolver control reads from it.
         detailData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(205400), ElleFen.DeviceResolver.SplitMenu(secondId)))
-        Dim entryForm As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim entryForm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ' firstId is stored in StoreFactory.firstCaption before the screen opens, alongside the
         ' fields read from recordData.
         ElleFen.StoreFactory.firstCaption = firstId
@@ -74,13 +74,13 @@ Partial Public Class Cls_CariHareket
         ' The value from recordData passes through DirectoryStack with the class field nextVersion
         ' before it reaches the control.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.BitmapLoader.SplitMenu(entryForm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(recordData), ElleFen.IconSet.SplitMenu(67936))), ElleFen.IconSet.SplitMenu(67940)), ElleFen.NodeService.SplitMenu(84227))), ElleFen.IconSet.SplitMenu(67944))))
-        ElleFen.StoreFactory.byr = ElleFen.IconSet.SplitMenu(67948)
+        ElleFen.StoreFactory.SeciliCariHareketTipi = ElleFen.IconSet.SplitMenu(67948)
         ' This reads back from the same control that was filled from recordData a few lines up. It
         ' has to stay after that fill, or it picks up the control's earlier state.
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.AddinStream.SplitMenu(entryForm))
-        ' StoreFactory.firstCaption, StoreFactory.byr and SelectionLoader.firstPropStore are all
+        ' StoreFactory.firstCaption, StoreFactory.SeciliCariHareketTipi and SelectionLoader.firstPropStore are all
         ' assigned before this call, which shows the screen and returns a DialogResult.
-        Dim dialogResultValue As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dialogResultValue As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
         entryForm = ElleFen.OutlineSettingsPartitionSettings.nextVersion
     End Sub
 
@@ -93,20 +93,20 @@ Partial Public Class Cls_CariHareket
         ElleFen.StoreFactory.nextVersion = ElleFen.IconSet.SplitMenu(67952)
         Dim listData1 As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         listData1 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(209439))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData1), ElleFen.IconSet.SplitMenu(67956)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8743))
-        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(8725))
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData1), ElleFen.IconSet.SplitMenu(67956)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8743))
+        ElleFen.PackageStack.SplitMenu(ElleFen.StubConverter.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(8725))
         Dim listData2 As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         listData2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(210077))
-        ElleFen.ConnectionSet.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData2), ElleFen.IconSet.SplitMenu(67960)))
-        ElleFen.DomainSettings.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4328))
-        ElleFen.PackageStack.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.NodeService.SplitMenu(4257))
-        ElleFen.ClientEventArgs.SplitMenu(ElleFen.ConfigResolver.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu), ElleFen.ProjectTypePartitionSettings.nextVersion)
+        ElleFen.ConnectionSet.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(listData2), ElleFen.IconSet.SplitMenu(67960)))
+        ElleFen.DomainSettings.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4328))
+        ElleFen.PackageStack.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.NodeService.SplitMenu(4257))
+        ElleFen.ClientEventArgs.SplitMenu(ElleFen.ConfigResolver.SplitMenu(My.Forms.CARI_HAREKET_EKLE), ElleFen.ProjectTypePartitionSettings.nextVersion)
         Dim recordData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         recordData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(209583), ElleFen.DeviceResolver.SplitMenu(firstId)))
         Dim detailData As System.Data.DataSet = ElleFen.SymbolScope.SplitMenu()
         detailData = ElleFen.BuilderSettings.SplitMenu(ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(205400), ElleFen.DeviceResolver.SplitMenu(secondId)))
-        Dim entryForm As CARI_HAREKET_EKLE = ElleFen.ComponentDictionary.SplitMenu.SplitMenu
+        Dim entryForm As CARI_HAREKET_EKLE = My.Forms.CARI_HAREKET_EKLE
         ElleFen.StoreFactory.firstCaption = firstId
         ElleFen.DialogEditor.SplitMenu(ElleFen.DeploymentInvoker.SplitMenu(entryForm), ElleFen.ServerInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(recordData), ElleFen.IconSet.SplitMenu(67964))), ElleFen.IconSet.SplitMenu(67968)), ElleFen.NodeService.SplitMenu(84057))))
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.GroupDesigner.SplitMenu(entryForm), ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(recordData), ElleFen.IconSet.SplitMenu(67972))), ElleFen.IconSet.SplitMenu(67976)), ElleFen.NodeService.SplitMenu(84184))))
@@ -117,9 +117,9 @@ Partial Public Class Cls_CariHareket
         ' The recordData key here differs from the matching line in CloneView; the rest of the
         ' line is the same.
         ElleFen.TreeNodeDesigner.SplitMenu(ElleFen.BitmapLoader.SplitMenu(entryForm), ElleFen.Selection.SplitMenu(ElleFen.DirectoryStack.SplitMenu(nextVersion, ElleFen.Selection.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(recordData), ElleFen.IconSet.SplitMenu(68012))), ElleFen.IconSet.SplitMenu(68016)), ElleFen.NodeService.SplitMenu(62207))), ElleFen.IconSet.SplitMenu(68020))))
-        ElleFen.StoreFactory.byr = ElleFen.IconSet.SplitMenu(68024)
+        ElleFen.StoreFactory.SeciliCariHareketTipi = ElleFen.IconSet.SplitMenu(68024)
         ElleFen.SelectionLoader.firstPropStore = ElleFen.AssemblyInfo.SplitMenu(ElleFen.AddinStream.SplitMenu(entryForm))
-        Dim dialogResultValue As DialogResult = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        Dim dialogResultValue As DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_HAREKET_EKLE)
         entryForm = ElleFen.OutlineSettingsPartitionSettings.nextVersion
     End Sub
 

@@ -38,7 +38,7 @@ Partial Public Class Cls_CariHareket
         frm.Combo_Cari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
         ' The outgoing side carries the amount in ALACAK.
         frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("ALACAK")), Class1.FORMATLAMATIPI.PARA))
-        ElleFen.StoreFactory.byr = Cls_CariHareket.Cari_Hareket_Tipi.Giden_Havale
+        ElleFen.StoreFactory.SeciliCariHareketTipi = Cls_CariHareket.Cari_Hareket_Tipi.Giden_Havale
         ElleFen.SelectionLoader.firstPropStore = frm.Text_Aciklama.Text
         ' Blocks until the form closes.
         Dim sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
@@ -75,7 +75,7 @@ Partial Public Class Cls_CariHareket
         frm.Combo_Cari1.Text = CStr(y.Tables(0).Rows(0)("CARI_ADI"))
         frm.Combo_Cari1.SelectedValue = CInt(y.Tables(0).Rows(0)("CARI_SIRANO"))
         frm.Text_Tutar.Text = CStr(nextVersion.Formatla(CStr(x.Tables(0).Rows(0)("BORC")), Class1.FORMATLAMATIPI.PARA))
-        ElleFen.StoreFactory.byr = Cls_CariHareket.Cari_Hareket_Tipi.Gelen_Havale
+        ElleFen.StoreFactory.SeciliCariHareketTipi = Cls_CariHareket.Cari_Hareket_Tipi.Gelen_Havale
         ElleFen.SelectionLoader.firstPropStore = frm.Text_Aciklama.Text
         Dim sonuc As DialogResult = My.Forms.CARI_HAREKET_EKLE.ShowDialog()
         frm = Nothing

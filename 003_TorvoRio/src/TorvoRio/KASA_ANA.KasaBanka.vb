@@ -275,7 +275,7 @@ Partial Public Class KASA_ANA
     Private NotInheritable Class ExceptionTable
 
         Friend Shared Sub ExceptionLogging(ByVal HATA As Exception)
-            Trace.WriteLine(HATA.ToString())
+            Hata_Kontrol(HATA)
         End Sub
 
     End Class

@@ -53,7 +53,7 @@ Partial Public Class KASA_HAREKET_EKLE
     End Sub
 
     Private Sub JoinToolbox(ByVal e As Object, ByVal m As EventArgs) Handles Button_BankaSec.Click
-        ConfigOptions.byk = IconSet.SplitMenu(186224)
+        ConfigOptions.SeciliProcessQueue = IconSet.SplitMenu(186224)
         Dim SecimPenceresi = ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
     End Sub
 

@@ -86,7 +86,7 @@ Public Module MODULEBANKA
 
     ''' <summary>
     ''' The windows that a chosen bank account is handed to, in the order of the selection codes
-    ''' the opening windows store in ConfigOptions.byk.
+    ''' the opening windows store in ConfigOptions.SeciliProcessQueue.
     ''' </summary>
     Public Enum SECIM_TURU
         CARI_KART

@@ -118,12 +118,12 @@ Partial Public Class RAPOR_CARI_HAREKETLER
     ''' dialog opens. The value is therefore already set while the dialog is showing.
     ''' </summary>
     Private Sub ClearContext(ByVal e As Object, ByVal m As System.EventArgs)
-        ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(166976)
+        ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(166976)
         Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 
     Private Sub BuildActivator(ByVal e As Object, ByVal m As System.EventArgs)
-        ElleFen.ConfigOptions.byk = ElleFen.IconSet.SplitMenu(166980)
+        ElleFen.ConfigOptions.SeciliProcessQueue = ElleFen.IconSet.SplitMenu(166980)
         Dim RepResult As System.Windows.Forms.DialogResult = ElleFen.ActivityTable.SplitMenu(My.Forms.BANKA_SEC)
     End Sub
 

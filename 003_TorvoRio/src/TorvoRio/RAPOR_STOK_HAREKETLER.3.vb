@@ -152,7 +152,7 @@ Partial Public Class RAPOR_STOK_HAREKETLER
     Private Sub DisableSolution(e As Object, m As EventArgs)
         ' As in BuildActivator, the shared field is assigned first and the dialog is shown after
         ' it.
-        StoreFactory.byt = CType(IconSet.SplitMenu(233208), StoreFactory.DockingPaneSettings)
+        StoreFactory.SeciliDockingPaneSettings = CType(IconSet.SplitMenu(233208), StoreFactory.DockingPaneSettings)
         Dim set0 As DialogResult = ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 #End Region

@@ -78,9 +78,9 @@ Partial Public Class STOK_ISLEMYAP
     Private Sub DisposeOptions(ByVal e As Object, ByVal m As System.EventArgs) Handles Button_CariSec.Click
         ' Set before the dialog is shown, so the value is already in place whatever the user
         ' answers.
-        ElleFen.StoreFactory.byt = ElleFen.IconSet.SplitMenu(247280)
+        ElleFen.StoreFactory.SeciliDockingPaneSettings = ElleFen.IconSet.SplitMenu(247280)
         Dim DOC As System.Windows.Forms.DialogResult
-        DOC = ElleFen.ActivityTable.SplitMenu(ElleFen.ComponentDictionary.SplitMenu.SplitMenu)
+        DOC = ElleFen.ActivityTable.SplitMenu(My.Forms.CARI_SEC)
     End Sub
 End Class
 End Namespace

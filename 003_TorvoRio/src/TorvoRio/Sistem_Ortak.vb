@@ -112,6 +112,40 @@ Module Sistem_Ortak
         End Try
     End Function
 
+    ''' <summary>
+    ''' The rows a query gives on BAGLANTI, its values bound in order as @P0, @P1 …; Nothing goes as NULL.
+    ''' </summary>
+    Public Function PARAMETRELI_SORGU(ByVal BAGLANTI As FirebirdSql.Data.FirebirdClient.FbConnection, ByVal SQL As String, ByVal ParamArray DEGERLER() As Object) As DataSet
+        Dim SONUC As New DataSet
+        Using KOMUT As FirebirdSql.Data.FirebirdClient.FbCommand = PARAMETRELER(BAGLANTI, SQL, DEGERLER),
+              ADAPTOR As New FirebirdSql.Data.FirebirdClient.FbDataAdapter(KOMUT)
+            ADAPTOR.Fill(SONUC)
+        End Using
+        Return SONUC
+    End Function
+
+    ''' <summary>
+    ''' Runs one write command on BAGLANTI, its values bound in order as @P0, @P1 …; Nothing goes as NULL.
+    ''' </summary>
+    Public Sub PARAMETRELI_KOMUT(ByVal BAGLANTI As FirebirdSql.Data.FirebirdClient.FbConnection, ByVal SQL As String, ByVal ParamArray DEGERLER() As Object)
+        Using KOMUT As FirebirdSql.Data.FirebirdClient.FbCommand = PARAMETRELER(BAGLANTI, SQL, DEGERLER)
+            If BAGLANTI.State <> ConnectionState.Open Then BAGLANTI.Open()
+            Try
+                KOMUT.ExecuteNonQuery()
+            Finally
+                BAGLANTI.Close()
+            End Try
+        End Using
+    End Sub
+
+    Private Function PARAMETRELER(ByVal BAGLANTI As FirebirdSql.Data.FirebirdClient.FbConnection, ByVal SQL As String, ByVal DEGERLER() As Object) As FirebirdSql.Data.FirebirdClient.FbCommand
+        Dim KOMUT As New FirebirdSql.Data.FirebirdClient.FbCommand(SQL, BAGLANTI)
+        For I As Integer = 0 To DEGERLER.Length - 1
+            KOMUT.Parameters.AddWithValue("@P" & I, If(DEGERLER(I), DBNull.Value))
+        Next
+        Return KOMUT
+    End Function
+
 End Module
 
 ''' <summary>
