@@ -97,6 +97,12 @@ Public Class SistemTests
                              Application.DoEvents()
                          Loop
                      End Sub)
+        ' The failed backup ends the program (Application.Exit) from its worker; the quits that it posts
+        ' are taken here, not by the next test's dialog.
+        Dim bis As Date = Now.AddSeconds(1)
+        Do Until Now > bis
+            Application.DoEvents()
+        Loop
         Assert.True(IO.Directory.Exists(klasor))
         Assert.Equal(klasor, ElleFen.SelectionLoader.cancelCache)
         IO.Directory.Delete(klasor)
