@@ -26,22 +26,25 @@ Module Baglanti
     Public MasterDst As New DataSet
 
     ''' <summary>
-    ''' Results land in MasterDst, which is replaced on each call. There is no Try, so a failure
-    ''' propagates and can leave MasterCon open.
+    ''' Results land in MasterDst, which is replaced on each call. A failure propagates after
+    ''' MasterCon is closed.
     ''' </summary>
     Public Sub MasterSorgu(ByRef sorgu As String)
         If MasterCon.State = ConnectionState.Open Then MasterCon.Close()
         MasterCon.Open()
-        MasterCmd = New FbCommand(sorgu, MasterCon)
-        MasterDst = New DataSet
-        MasterAdp = New FbDataAdapter(MasterCmd)
-        MasterAdp.Fill(MasterDst)
-        MasterCon.Close()
+        Try
+            MasterCmd = New FbCommand(sorgu, MasterCon)
+            MasterDst = New DataSet
+            MasterAdp = New FbDataAdapter(MasterCmd)
+            MasterAdp.Fill(MasterDst)
+        Finally
+            MasterCon.Close()
+        End Try
     End Sub
 
     ''' <summary>
     ''' Any result set is discarded. A command exception is caught and not rethrown, and SqlCon
-    ''' stays open until the next call closes it.
+    ''' is closed on every path.
     ''' </summary>
     Friend Sub SorguCalistir(ByVal sorgu As String, Optional ByVal MsgAc As Boolean = False)
         If SqlCon.State <> ConnectionState.Closed Then SqlCon.Close()
@@ -54,6 +57,8 @@ Module Baglanti
             SqlCon.Close()
         Catch ex As Exception
             Dim msg As Exception = ex
+        Finally
+            SqlCon.Close()
         End Try
     End Sub
 
@@ -73,6 +78,8 @@ Module Baglanti
         Catch ex As Exception
             Dim msg As Exception = ex
             Return Nothing
+        Finally
+            SqlCon.Close()
         End Try
     End Function
 
