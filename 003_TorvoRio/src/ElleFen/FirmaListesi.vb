@@ -19,7 +19,7 @@ Module FirmaListesi
     End Sub
 
     Public Sub VarsayilanFirmaOlustur()
-        If FirmList.Items.Count = 0 Then FirmList.Items.Clear()
+        If FirmList.Items.Count <> 0 Then FirmList.Items.Clear()
         With FirmList
             .Items.Add("0")
             .Items.Add("0")
