@@ -33,8 +33,8 @@ Module KodUretici
                 cift = (cift = False)
             Next
             ' Example, Tip 8 with "12": 2*16 + 1*2 = 34, check 10-4 = 6, result "000000000126". A
-            ' sum ending in 0 gives check "10", and the length test below then returns "".
-            toplam = 10 - (toplam Mod 10)
+            ' sum ending in 0 gives check 0.
+            toplam = (10 - (toplam Mod 10)) Mod 10
         End If
         FWD = Convert.ToString(toplam)
 
