@@ -35,6 +35,9 @@ Module MailServisi
         Catch ex As Exception
             Dim hata As Exception = ex
             sonuc = False
+        Finally
+            SmtpMail.Dispose()
+            Mail.Dispose()
         End Try
         Return sonuc
     End Function
