@@ -314,11 +314,14 @@ Partial Module SelectionLoader
                 akis.Close()
             End If
             yanit = DirectCast(istek.GetResponse(), HttpWebResponse)
-            If yanit.StatusCode = HttpStatusCode.OK Then
-                Dim okuyucu As New StreamReader(yanit.GetResponseStream())
-                cevap = okuyucu.ReadToEnd()
-            End If
-            yanit.Close()
+            Using yanit
+                If yanit.StatusCode = HttpStatusCode.OK Then
+                    Using okuyucu As New StreamReader(yanit.GetResponseStream())
+                        cevap = okuyucu.ReadToEnd()
+                    End Using
+                End If
+                yanit.Close()
+            End Using
         Catch ex As Exception
             cevap = "" & ex.Message
         End Try
@@ -328,7 +331,7 @@ Partial Module SelectionLoader
     Public Function KayitVarMi(ByVal tablo As String, ByVal deger As String, ByVal alan As String) As Boolean
         Dim ds As New DataSet
         Try
-            ds = BuilderSettings.SplitMenu("" & tablo & "" & alan & "" & deger & "")
+            ds = BuilderSettings.SplitMenu("" & tablo & "" & alan & "" & Replace(deger, "'", "''") & "")
             If IsDBNull(ds.Tables(0).Rows(0).Item("")) Then
                 Return False
             End If
@@ -344,7 +347,7 @@ Partial Module SelectionLoader
         ds = BuilderSettings.SplitMenu(sorgu)
         If ds.Tables(0).Rows.Count = 0 Then
             Return 0
-        ElseIf IsDBNull(CStr(ds.Tables(0).Rows(0).Item(0))) Then
+        ElseIf IsDBNull(ds.Tables(0).Rows(0).Item(0)) Then
             Return 0
         Else
             filterHandle = CStr(ds.Tables(0).Rows(0).Item(0))
@@ -389,7 +392,7 @@ Partial Module SelectionLoader
         End If
         ds = New DataSet
         If filterHandle <> Nothing Then BuilderSettings.SplitMenu("" & filterHandle & "", True)
-        BuilderSettings.SplitMenu("" & islem & "" & aciklama & "" & CStr(Now.Date) & "" & Now.ToLongTimeString & "" & kullanici & "" & dms & "" & CStr(CInt(islem_tipi)) & "" & baslangic & "" & bitis & "" & CStr(CInt(gorunum)) & "" & nextİd & "", True)
+        BuilderSettings.SplitMenu("" & islem & "" & Replace(aciklama, "'", "''") & "" & CStr(Now.Date) & "" & Now.ToLongTimeString & "" & Replace(kullanici, "'", "''") & "" & dms & "" & CStr(CInt(islem_tipi)) & "" & baslangic & "" & bitis & "" & CStr(CInt(gorunum)) & "" & nextİd & "", True)
         ds = New DataSet
         ds = BuilderSettings.SplitMenu("")
         dml = CStr(ds.Tables(0).Rows(0).Item(""))
