@@ -249,7 +249,7 @@ Partial Public Class ANA
         ElseIf ElleFen.DriveHelper.SplitMenu(ElleFen.ReferenceSerializer.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(355376) Then
             If ElleFen.DriveHelper.SplitMenu(ElleFen.StreamSerializer.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(355380) Then
                 ElleFen.ProcessTree.SplitMenu(ElleFen.StreamSerializer.SplitMenu(Me), ElleFen.IconSet.SplitMenu(355384))
-                ElleFen.DeploymentConverter.SplitMenu(ElleFen.ComponentSet.SplitMenu(Me), ElleFen.IconHelper.SplitMenu())
+                ElleFen.DeploymentConverter.SplitMenu(ElleFen.PaneInfo.SplitMenu(Me), ElleFen.IconHelper.SplitMenu())
             End If
             If ElleFen.DriveHelper.SplitMenu(ElleFen.OutlineFactory.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(355388) Then
                 ElleFen.ProcessTree.SplitMenu(ElleFen.OutlineFactory.SplitMenu(Me), ElleFen.IconSet.SplitMenu(355392))
@@ -261,7 +261,7 @@ Partial Public Class ANA
             End If
             ' This item is switched only after the three checks above, whichever of them matched.
             ElleFen.ProcessTree.SplitMenu(ElleFen.ReferenceSerializer.SplitMenu(Me), ElleFen.IconSet.SplitMenu(355404))
-            ElleFen.DeploymentConverter.SplitMenu(ElleFen.TreeNodeQueue.SplitMenu(Me), ElleFen.PackageSetPartitionSettings.SplitMenu())
+            ElleFen.DeploymentConverter.SplitMenu(ElleFen.ComponentSet.SplitMenu(Me), ElleFen.PackageSetPartitionSettings.SplitMenu())
         Else
             Exit Sub
         End If
@@ -279,7 +279,7 @@ Partial Public Class ANA
         ElseIf ElleFen.DriveHelper.SplitMenu(ElleFen.GroupLayout.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(355416) Then
             If ElleFen.DriveHelper.SplitMenu(ElleFen.StreamSerializer.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(355420) Then
                 ElleFen.ProcessTree.SplitMenu(ElleFen.StreamSerializer.SplitMenu(Me), ElleFen.IconSet.SplitMenu(355424))
-                ElleFen.DeploymentConverter.SplitMenu(ElleFen.ComponentSet.SplitMenu(Me), ElleFen.IconHelper.SplitMenu())
+                ElleFen.DeploymentConverter.SplitMenu(ElleFen.PaneInfo.SplitMenu(Me), ElleFen.IconHelper.SplitMenu())
             End If
             If ElleFen.DriveHelper.SplitMenu(ElleFen.OutlineFactory.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(355428) Then
                 ElleFen.ProcessTree.SplitMenu(ElleFen.OutlineFactory.SplitMenu(Me), ElleFen.IconSet.SplitMenu(355432))
