@@ -100,8 +100,8 @@ Partial Public Class ANA
 
             End If
         Else
-            ' When this check fails, nothing in this method assigns bzb. It keeps the value it
-            ' held before, and the two comparisons further down act on that older value.
+            ' When this check fails, the method exits without assigning bzb, so the two
+            ' comparisons further down never act on a value held from before.
             If ElleFen.DomainStack.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(td), ElleFen.IconSet.SplitMenu(356356))), ElleFen.IconSet.SplitMenu(356360)), ElleFen.NodeService.SplitMenu(223240))), ElleFen.NodeService.SplitMenu(68824), CBool(ElleFen.IconSet.SplitMenu(356364))) = ElleFen.IconSet.SplitMenu(356368) Then
                 If ElleFen.DomainStack.SplitMenu(ElleFen.ResourceResolver.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(td), ElleFen.IconSet.SplitMenu(356372))), ElleFen.IconSet.SplitMenu(356376)), ElleFen.NodeService.SplitMenu(90739))), ElleFen.NodeService.SplitMenu(60250), CBool(ElleFen.IconSet.SplitMenu(356380))) = ElleFen.IconSet.SplitMenu(356384) Then
                     ElleFen.SymbolService.bzb = ElleFen.IconSet.SplitMenu(356388)
@@ -115,6 +115,8 @@ Partial Public Class ANA
 
                 End If
 
+            Else
+                Exit Sub
             End If
         End If
 
