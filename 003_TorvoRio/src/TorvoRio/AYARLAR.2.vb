@@ -115,6 +115,7 @@ Partial Public Class AYARLAR
 
     Private Sub JoinToolbox(ByVal e As Object, ByVal m As System.EventArgs)
         Dim secenek As DialogResult = ElleFen.TextFileInfoPartitionSettings.SplitMenu(ElleFen.ActionDictionaryPartitionSettings.SplitMenu(Me))
+        If secenek <> DialogResult.OK Then Exit Sub
         ElleFen.PartitionScope.SplitMenu(ElleFen.XmlFileSet.SplitMenu(Me), ElleFen.PartitionTreePartitionSettings.SplitMenu(ElleFen.ActionDictionaryPartitionSettings.SplitMenu(Me)))
     End Sub
 
