@@ -103,7 +103,7 @@ Partial Class BANKA_DETAYLI_ARA
         Me.Text_Kodu.Font = New System.Drawing.Font("Calibri", 12.0!)
         Me.Text_Kodu.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Text_Kodu.KeyEnter = True
-        Me.Text_Kodu.Location = New System.Drawing.Point(138, 113)
+        Me.Text_Kodu.Location = New System.Drawing.Point(138, 34)
         Me.Text_Kodu.Name = "Text_Kodu"
         Me.Text_Kodu.Size = New System.Drawing.Size(279, 31)
         Me.Text_Kodu.TabIndex = 13
@@ -165,7 +165,7 @@ Partial Class BANKA_DETAYLI_ARA
         Me.Combo_Filtre.Items.AddRange(New Object() {"", "BAŞLAYAN", "İÇEREN", "BİTEN"})
         Me.Combo_Filtre.KeyEnter = True
         Me.Combo_Filtre.Kilitli = False
-        Me.Combo_Filtre.Location = New System.Drawing.Point(138, 34)
+        Me.Combo_Filtre.Location = New System.Drawing.Point(567, 152)
         Me.Combo_Filtre.Name = "Combo_Filtre"
         Me.Combo_Filtre.Size = New System.Drawing.Size(279, 29)
         Me.Combo_Filtre.TabIndex = 10
@@ -230,7 +230,7 @@ Partial Class BANKA_DETAYLI_ARA
         '
         Me.Label5.Font = New System.Drawing.Font("Calibri", 11.0!)
         Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label5.Location = New System.Drawing.Point(480, 39)
+        Me.Label5.Location = New System.Drawing.Point(480, 157)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(84, 21)
         Me.Label5.TabIndex = 233
