@@ -285,6 +285,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         ' not called.
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114524))), IconSet.SplitMenu(114528)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114532), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' The Genel types pass a single value, read exactly as in the check
                             ' above.
@@ -314,6 +315,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         ' argument below.
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114588))), IconSet.SplitMenu(114592)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114596), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             HRK.ClearContext(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114600))), IconSet.SplitMenu(114604)), NodeService.SplitMenu(61559))))
                         End If
@@ -345,6 +347,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         ' second argument is not tested here.
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114664))), IconSet.SplitMenu(114668)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114672), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' The second argument goes through the same chain but ends in
                             ' NodeService.SplitMenu(61268) instead of 61559.
@@ -376,6 +379,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         End If
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114748))), IconSet.SplitMenu(114752)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114756), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' The argument pair is built the same way as for Bankaya_Yatirilan:
                             ' 61559 for the first value and 61268 for the second.
@@ -409,6 +413,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         ' NodeService.SplitMenu(61559).
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114832))), IconSet.SplitMenu(114836)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114840), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' For the havale types the second argument ends in
                             ' NodeService.SplitMenu(62254).
@@ -440,6 +445,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         End If
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114916))), IconSet.SplitMenu(114920)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(114924), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' Same argument pair as Gelen_Havale: 61559 and 62254.
                             HRK.ExtractCommand(NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114928))), IconSet.SplitMenu(114932)), NodeService.SplitMenu(61559))), NetworkQueue.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(114936))), IconSet.SplitMenu(114940)), NodeService.SplitMenu(62254))))
@@ -477,6 +483,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         End If
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115008))), IconSet.SplitMenu(115012)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(115016), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' Both arguments end in NodeService.SplitMenu(61559). They differ only
                             ' in the IconSet.SplitMenu values passed to DirectoryContext and
@@ -516,6 +523,7 @@ Partial Public Class BANKA_HAREKET_EKLE
                         ' Same pre-call test as the other types in this branch.
                         If NodeProvider.SplitMenu(NodeInfo.SplitMenu(PcitureQueue.SplitMenu(PartitionInvoker.SplitMenu(FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(WindowFactoryConditionTable.SplitMenu(SelectionLoader.dou, SelectionLoader.keywordsHandle)), IconSet.SplitMenu(115100))), IconSet.SplitMenu(115104)), NodeService.SplitMenu(61559)))) Then
                             Dim rst As MsgBoxResult = PartitionTable.SplitMenu(NodeService.SplitMenu(332599), IconSet.SplitMenu(115108), FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' Built like the Banka_Virman_Giris pair, with both values ending in
                             ' 61559.
