@@ -14,6 +14,7 @@ Partial Public Class BANKA_HAREKETLER
             .ShowInTaskbar = False
             }
         Dim Sonuc = Banka_Hareket_Sec.ShowDialog
+        Banka_Hareket_Sec.Dispose()
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewColumnEventArgs)
@@ -28,6 +29,7 @@ Partial Public Class BANKA_HAREKETLER
                 .Height = 570
                 }
             Dim Sonuc = Panel4_BANKA_HAREKETLER_detay.ShowDialog
+            Panel4_BANKA_HAREKETLER_detay.Dispose()
         End If
     End Sub
 
