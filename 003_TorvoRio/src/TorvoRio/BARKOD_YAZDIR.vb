@@ -32,6 +32,7 @@ Public Class BARKOD_YAZDIR
             Next
             ElleFen.Line.SplitMenu(ElleFen.BuilderConverter.SplitMenu(Me), ElleFen.PcitureScope.SplitMenu(ElleFen.ToolboxOptions.SplitMenu(ElleFen.NodeService.SplitMenu(461506), ElleFen.PageInvoker.SplitMenu(ElleFen.NodeService.SplitMenu(110377), ElleFen.NetworkTable.SplitMenu(Me)) & "", ElleFen.NodeService.SplitMenu(501131), ElleFen.DialogSetProjectScope.SplitMenu(ElleFen.ActivatorContext.SplitMenu(ElleFen.BuilderConverter.SplitMenu(Me)) = 0))))
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
