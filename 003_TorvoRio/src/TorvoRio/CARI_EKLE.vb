@@ -232,12 +232,12 @@ Public Class CARI_EKLE
             If Option_Aktif.Checked Then Durum = True
             If Option_Pasif.Checked Then Durum = False
 
-            ' A blank percentage here means it was rejected on Leave. Both bonus fields fall back
-            ' to "0" because CInt below throws on an empty string. This runs after the barcode
-            ' duplicate check, so that "0" is not checked.
+            ' A blank percentage here means it was rejected on Leave. The percentage falls back
+            ' to "0" because CInt below throws on an empty string, and an empty barcode also falls
+            ' back to "0". This runs after the barcode duplicate check, so that "0" is not checked.
             If Text_Bonus_Yuzdesi.Text = "" Then
 
-                Text_Bonus_Barkodu.Text = "0"
+                If Text_Bonus_Barkodu.Text = "" Then Text_Bonus_Barkodu.Text = "0"
                 Text_Bonus_Yuzdesi.Text = "0"
 
             End If
@@ -248,6 +248,7 @@ Public Class CARI_EKLE
 
             Catch ex As Exception
 
+                MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
                 Exit Sub
 
             End Try
