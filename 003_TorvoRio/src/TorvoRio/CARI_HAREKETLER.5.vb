@@ -121,7 +121,7 @@ Partial Public Class CARI_HAREKETLER
                 Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(338203), CType(ElleFen.IconSet.SplitMenu(121636), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
             Else
                 ' There is no Finally block. A Return inside the Try leaves the method directly,
-                ' and an exception is caught and dropped without a message.
+                ' and an exception is caught and its message is shown to the user.
                 Try
                     Dim tablo As DataSet = ElleFen.SymbolScope.SplitMenu()
                     ' This branches on a value taken from the selected row. The two branches build
@@ -157,6 +157,7 @@ Partial Public Class CARI_HAREKETLER
                         ClearContext()
                     End If
                 Catch hata As Exception
+                    MsgBox(hata.Message, MsgBoxStyle.Critical)
                 End Try
                 ' This runs when the Try block completes or throws. It is skipped when one of the
                 ' Return statements inside the block leaves the method.
