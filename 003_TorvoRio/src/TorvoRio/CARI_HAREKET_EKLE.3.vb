@@ -18,8 +18,8 @@ Partial Public Class CARI_HAREKET_EKLE
     ''' </summary>
     Private Sub Ekle(sender As Object, e As EventArgs)
 
-        ' Any exception raised by a check or a save is swallowed in the Catch, which leaves the
-        ' sub silently, so nothing after End Try runs: no print, no success message, no log.
+        ' Any exception raised by a check or a save is shown in the Catch, which then leaves the
+        ' sub, so nothing after End Try runs: no print, no success message, no log.
         Try
 
             ' Group Ayar_Bir gets only the account checks. Group Ayar_iki adds the stock and need
@@ -356,6 +356,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, UYARI)
             ' Leaving here is what keeps a failed save from being printed, announced or logged.
             Exit Sub
         End Try
@@ -430,6 +431,7 @@ Partial Public Class CARI_HAREKET_EKLE
 
         ' Repeat mode keeps the form open for the next entry instead of closing it.
         If IslemTekrari = EvetHayir_Evet Then
+            If PersonelTakibi = EvetHayir_Evet Then PARAKASA_HAREKET(Cls_PersonelIslemleri.PerKasaIslem.Kayit_Ekleme)
             MsgBoxTimer(UYARIMESAJ(318), Mesaj_500Px, 2)
             Temizle()
             ' The handler is called directly with this event's sender and e, so fields tied to the
@@ -437,12 +439,12 @@ Partial Public Class CARI_HAREKET_EKLE
             CariAdi_SelectedValueChanged(sender, e)
             Combo_Cari1.Select()
             ' The log is written here as well, because the Exit Sub below skips the later log
-            ' call. PARAKASA_HAREKET is never reached on this path.
+            ' call. PARAKASA_HAREKET is called above, before Temizle, for the same reason.
             If LOG_TUTUYORUM = EvetHayir_Evet Then ISLEM_LOGU_EKLE(UYARIMESAJ(31), li_02, FrmAlt(0).Text) ' YAPILAN İŞLEM LOGA KAYDEDİLİYOR.
             Exit Sub
         End If
 
-        ' Personnel cash tracking is recorded only when the form is about to close.
+        ' Personnel cash tracking is recorded here when the form is about to close.
         If PersonelTakibi = EvetHayir_Evet Then PARAKASA_HAREKET(Cls_PersonelIslemleri.PerKasaIslem.Kayit_Ekleme)
 
 
