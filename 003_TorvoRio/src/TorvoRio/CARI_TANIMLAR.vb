@@ -92,6 +92,7 @@ Public Class CARI_TANIMLAR
                     DATARE("INSERT INTO C_GRUP (GRUP) VALUES ('" & Text_Grup.Text.Replace("'", "''") & "')", True)
                 Catch ex As Exception
                     ' A failed insert returns without reloading the list.
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, MSG_BASLIK)
                     Exit Sub
                 End Try
                 LISTELE()
@@ -106,7 +107,7 @@ Public Class CARI_TANIMLAR
             Dim tablo As New DataSet
             ' Only the delete column acts; clicks on the name column or row header (index -1) do
             ' nothing.
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 tablo = DATARE("SELECT * FROM C_GRUP WHERE GRUP = '" & Convert.ToString(DGV_GRUP.CurrentRow.Cells(0).Value).Replace("'", "''") & "'")
                 ' The group is looked up again so the prompt only appears if it still exists in
                 ' the table.
