@@ -356,6 +356,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
         ' Only a row count above the constant leads to the GroupTree check. On either path the
         ' method ends when the user's answer matches the constant.
         If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(rlTahsil), ElleFen.IconSet.SplitMenu(194224)))) > ElleFen.IconSet.SplitMenu(194228) Then
+            rlTahsilat = ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(rlTahsil), ElleFen.IconSet.SplitMenu(194232))), ElleFen.IconSet.SplitMenu(194236)), ElleFen.NodeService.SplitMenu(46091)))
             If ElleFen.GroupTree.SplitMenu(fhh, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(rlTahsil), ElleFen.IconSet.SplitMenu(194232))), ElleFen.IconSet.SplitMenu(194236)), ElleFen.NodeService.SplitMenu(46091)))) Then
                 If ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134312), ElleFen.IconSet.SplitMenu(194240), ElleFen.FormCollectionPartitionSettings.nextVersion) = ElleFen.IconSet.SplitMenu(194244) Then Exit Sub
             End If
@@ -364,7 +365,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
         End If
 
 
-        ' Any exception in this block ends the method without a message and skips the
+        ' Any exception in this block shows its message, ends the method and skips the
         ' AssemblySettings call after it. The success message and SelectionLoader.ResolveMenu run
         ' only when the chosen arp method returns normally.
         Try
@@ -392,6 +393,7 @@ Partial Public Class CEKSENET_ISLEM_RAPOR
             Dim sonuc2 = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134569), ElleFen.IconSet.SplitMenu(194284), ElleFen.FormCollectionPartitionSettings.nextVersion)
             ElleFen.SelectionLoader.TahsilatMod()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 
