@@ -88,8 +88,8 @@ Partial Public Class CEK_SENET_EKLE
             ElseIf ElleFen.SymbolService.SourceType = ElleFen.IconSet.SplitMenu(176128) Then
                 Dim DS_MAL_EDIT As DataSet = ElleFen.SymbolScope.SplitMenu()
                 ' The array must have room for every index written below. Otherwise the exception
-                ' is caught at the end of the Try and the handler returns silently, with no save
-                ' and no message.
+                ' is caught at the end of the Try and the handler returns after showing the error,
+                ' with no save.
                 Dim myArray As String() = ElleFen.ActivatorServicePartitionSettings.SplitMenu(ElleFen.IconSet.SplitMenu(176132))
                 myArray(ElleFen.IconSet.SplitMenu(176136)) = ElleFen.NodeService.SplitMenu(372403)
                 myArray(ElleFen.IconSet.SplitMenu(176140)) = ElleFen.DeviceResolver.SplitMenu(ElleFen.SymbolService.SourceId)
@@ -146,6 +146,7 @@ Partial Public Class CEK_SENET_EKLE
                         ' a message is shown and this type's save call is skipped.
                         If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176232))), ElleFen.IconSet.SplitMenu(176236)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176240), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             ' stok_adi is computed once from alb and the reloaded value. The same
                             ' number is then passed to both the existence check and the save call,
@@ -190,6 +191,7 @@ Partial Public Class CEK_SENET_EKLE
                         End If
                         If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176336))), ElleFen.IconSet.SplitMenu(176340)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176344), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176348))), ElleFen.IconSet.SplitMenu(176352)), ElleFen.NodeService.SplitMenu(134190))))
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176356)
@@ -222,6 +224,7 @@ Partial Public Class CEK_SENET_EKLE
 
                         If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176440))), ElleFen.IconSet.SplitMenu(176444)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176448), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176452))), ElleFen.IconSet.SplitMenu(176456)), ElleFen.NodeService.SplitMenu(134190))))
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176460)
@@ -253,6 +256,7 @@ Partial Public Class CEK_SENET_EKLE
                         End If
                         If ElleFen.NodeProvider.SplitMenu(ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176544))), ElleFen.IconSet.SplitMenu(176548)), ElleFen.NodeService.SplitMenu(134190)))) Then
                             Dim stok_adi As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(332599), CType(ElleFen.IconSet.SplitMenu(176552), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
+                            Exit Sub
                         Else
                             Dim stok_adi As Long = ElleFen.QueueLayout.SplitMenu(CekSenetFonksiyonlari, ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ElleFen.WindowFactoryConditionTable.SplitMenu(ElleFen.SelectionLoader.dou, ElleFen.SelectionLoader.categoryCache)), ElleFen.IconSet.SplitMenu(176556))), ElleFen.IconSet.SplitMenu(176560)), ElleFen.NodeService.SplitMenu(134190))))
                             Dim FIRMA_ADI As Long = ElleFen.IconSet.SplitMenu(176564)
@@ -270,9 +274,10 @@ Partial Public Class CEK_SENET_EKLE
             End If
 
         Catch ex As Exception
-            ' Any exception raised inside the Try ends the handler here with no message. An index
-            ' outside myArray's bounds is one such exception. The completion message and the form
-            ' reset below then never run.
+            ' Any exception raised inside the Try ends the handler here after its message is shown.
+            ' An index outside myArray's bounds is one such exception. The completion message and
+            ' the form reset below then never run.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
         ' This point is reached only when the Try block finished without throwing and without
