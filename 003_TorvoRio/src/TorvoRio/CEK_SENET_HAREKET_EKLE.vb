@@ -253,8 +253,9 @@ Public Class CEK_SENET_HAREKET_EKLE
             End Select
 
         Catch ex As Exception
-            ' Any failure in posting leaves silently. The form stays open, and the success
+            ' Any failure in posting shows its message and leaves. The form stays open, and the success
             ' message, the account update and the list refresh are all skipped.
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "UYARI")
             Exit Sub
         End Try
 
