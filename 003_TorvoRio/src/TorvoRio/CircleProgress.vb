@@ -6,11 +6,11 @@ Public Class CircleProgress
     Dim _deger As Integer
     Public Property VALUE As Integer
         Get
-            Me.Refresh()
             Return _deger
         End Get
         Set(value As Integer)
             _deger = value
+            Me.Refresh()
         End Set
     End Property
     Private Sub DrawProgress(GProgress As Graphics, ADraw As Rectangle, PBar As Single)
