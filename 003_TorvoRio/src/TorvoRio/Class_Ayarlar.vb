@@ -154,14 +154,11 @@ Public Class Class_Ayarlar
         FIS_KOPYASAYISI = dr_Next("FIS_KOPYASAYISI")
 
         If IsDBNull(dr_Next("GIDERLER_OTOMATIK_ODEME_YAP")) = False Then GIDERLER_OTOMATIK_ODEME_YAP = dr_Next("GIDERLER_OTOMATIK_ODEME_YAP")
-        GIDERLER_OTOMATIK_ODEME_YAP = CBool(dr_Next("GIDERLER_OTOMATIK_ODEME_YAP"))
         ' A stored 0 becomes KASA and 1 becomes BANKA. Any other integer is accepted as it is,
         ' since an enum does not check its range.
         If IsDBNull(dr_Next("GIDERLER_ODEMESI_OLAN_GIDERLER")) = False Then GIDERLER_ODEMESI_OLAN_GIDERLER = dr_Next("GIDERLER_ODEMESI_OLAN_GIDERLER")
         If IsDBNull(dr_Next("GIDERLER_ODEME_KASA_ID")) = False Then GIDERLER_ODEME_KASA_ID = dr_Next("GIDERLER_ODEME_KASA_ID")
-        GIDERLER_ODEME_KASA_ID = dr_Next("GIDERLER_ODEME_KASA_ID")
         If IsDBNull(dr_Next("GIDERLER_ODEME_BANKA_ID")) = False Then GIDERLER_ODEME_BANKA_ID = dr_Next("GIDERLER_ODEME_BANKA_ID")
-        GIDERLER_ODEME_BANKA_ID = dr_Next("GIDERLER_ODEME_BANKA_ID")
 
         dr_Next = Nothing
         ' In Visual Basic an empty string equals Nothing. An empty or null path therefore leaves
@@ -434,8 +431,8 @@ k1:
             frm_Ayarlar.RadioButton_Giderler_OtomatikOdemeYap.Checked = False
         End If
         ' The enum value doubles as the combo box index: KASA is 0 and BANKA is 1. A value of 0
-        ' never sets the index, so the combo box keeps its current selection in that case.
-        If GIDERLER_ODEMESI_OLAN_GIDERLER > 0 Then
+        ' is set as index 0 as well, so the combo box always shows the stored choice.
+        If GIDERLER_ODEMESI_OLAN_GIDERLER >= 0 Then
             frm_Ayarlar.Combo_Giderler_OtomatikOdemesiOlanGiderler.SelectedIndex = GIDERLER_ODEMESI_OLAN_GIDERLER
         End If
         ' A stored 0 is shown as 1. The field itself is also set to 1, so the next save writes 1.
