@@ -167,6 +167,7 @@ Partial Public Class Class_Devir
         '---------------------------------------------------------------------------------------------------
 
         IlerlemeInstance.Show_Class(PROGRESS_WINDOW_CONFIG.DEVIR_ISLEMI_STOK_HAREKETLERI, TOTAL_INSERTED, TranslationEN, False)
+        Try
 
 
         If gelenYil.Length > 0 Then
@@ -255,6 +256,7 @@ Partial Public Class Class_Devir
 
                     '------------------------------------------------------------------------------------------------
 
+                    DT7.Tables.Clear()
                     DT7.Tables.Add(New DataTable())
 
 
@@ -545,9 +547,10 @@ Partial Public Class Class_Devir
                                                    Class_Yil_Sonu_Devir.CARI_BORC_OLD_KODU, Class_Yil_Sonu_Devir.KASA_OLD_KODU, Class_Yil_Sonu_Devir.BANKA_OLD_KODU)
 
 
-        ' Reached only when nothing above throws; there is no Try block, so an exception skips
-        ' this call.
+        ' Runs in Finally, so the progress window also closes when a step above throws.
+        Finally
         IlerlemeInstance.Close_Class()
+        End Try
 
 
     End Sub
