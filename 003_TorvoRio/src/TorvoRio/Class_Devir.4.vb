@@ -74,9 +74,9 @@ Namespace TorvoRio
 
             Dim SORGU_8 As New DataSet
 
-            ' Cleared only at the end of the method, so if any step below throws, this flag stays
-            ' True.
+            ' Cleared at the end of the method, also when any step below throws.
             DEVIR_ISLEMI_YAPILIYOR = True
+            Try
 
             Dim ISLEM_ACIKLAMA As String = ""
             Dim ISLEM_DETAY As String = ""
@@ -149,7 +149,9 @@ Namespace TorvoRio
             ' Only clears this local reference; the form is neither closed nor disposed.
             X_YILSONU_DEVIR = Nothing
 
-            DEVIR_ISLEMI_YAPILIYOR = False
+            Finally
+                DEVIR_ISLEMI_YAPILIYOR = False
+            End Try
 
         End Sub
 
