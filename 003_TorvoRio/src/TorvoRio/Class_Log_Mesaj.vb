@@ -214,7 +214,7 @@ Public Class Class_Mesaj
 
                 KKTC = OKUNMAYAN_MESAJLAR_ID.IndexOf(ID)
             End With
-            If MESAJ_OKUNMUS = True Then
+            If MESAJ_OKUNMUS = False Then
                 MESAJ_OKUNDU(MESAJ_ID, True)
             End If
         Catch ex As Exception
