@@ -23,6 +23,7 @@ Public Class Class_MSQL
             MSSQL_CONNECT.Close()
             Return True
         Catch ex As Exception
+            MSSQL_CONNECT.Close()
             Return False
         End Try
     End Function
@@ -133,6 +134,7 @@ Public Class Class_MSQL
             If Not MS_SQL_DATABASE_SOURCE("" & F_NO & "'") Then Return VT_KONTROL.BAGLANTI_HATASI
             If MSSQL_TABLO.Tables(0).Rows.Count = 1 Then Return VT_KONTROL.AYNI_KAYIT_VAR_HATA
             If MSSQL_TABLO.Tables(0).Rows.Count > 1 Then Return VT_KONTROL.BAGLANTI_HATASI
+            Return VT_KONTROL.KAYIT_YOK_SORUNSUZ
         Catch ex As Exception
             Return VT_KONTROL.BAGLANTI_HATASI
         End Try
@@ -155,7 +157,7 @@ Public Class Class_MSQL
     End Function
 
     Function DS_FIRMA_SORGUSU(FIRMA_NO As String) As DataSet
-        If SoftLog.ProgramVer = True Then DS_FIRMA_SORGUSU = Nothing
+        If SoftLog.ProgramVer = True Then Return Nothing
         Try
             If MS_SQL_DATABASE_SOURCE("" & FIRMA_NO & "") = False Then Return Nothing
             Return MSSQL_TABLO
