@@ -49,9 +49,9 @@ Partial Public Class Class_Query
 
         If strOrderBy <> Nothing Then
             If strWhere = Nothing Then
-                strWhere = strWhere & Class_Sabitler.QueryOrderBy & strOrderBy
+                strWhere = strOrderBy
             Else
-                strWhere = strWhere & Class_Sabitler.QueryComma & strOrderBy
+                strWhere = strWhere & " AND " & strOrderBy
             End If
         End If
 
@@ -135,17 +135,17 @@ Partial Public Class Class_Query
 
         If strWhere2 <> Nothing Then
             If strWhere = Nothing Then
-                strWhere = strWhere & Class_Sabitler.QueryOrderBy & strWhere2
+                strWhere = strWhere2
             Else
-                strWhere = strWhere & Class_Sabitler.QueryComma & strWhere2
+                strWhere = strWhere & " AND " & strWhere2
             End If
         End If
 
         If strWhere3 <> Nothing Then
             If strWhere = Nothing Then
-                strWhere = strWhere & Class_Sabitler.QueryOrderBy & strWhere3
+                strWhere = strWhere3
             Else
-                strWhere = strWhere & Class_Sabitler.QueryComma & strWhere3
+                strWhere = strWhere & " AND " & strWhere3
             End If
         End If
 
