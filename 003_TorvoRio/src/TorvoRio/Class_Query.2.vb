@@ -54,7 +54,7 @@ Partial Public Class Class_Query
                 WHERE_STOK = WHERE_STOK & " WHERE SH.STOK_ID = '" & STOK_ID & "'"
             End If
         End If
-        If ILK_TARIH <> Nothing And SON_TARIH <> Nothing Then
+        If ILK_TARIH <> "' " & Nothing & "'" And SON_TARIH <> "' " & Nothing & "'" Then
             If WHERE_STOK.Length > 0 Then
                 WHERE_STOK = WHERE_STOK & " AND SH.ISLEM_TARIHI BETWEEN " & ILK_TARIH & " AND " & SON_TARIH
             Else
@@ -151,16 +151,16 @@ Partial Public Class Class_Query
                 QUERY_SELECT = QUERY_SELECT & " SH.START_DATE DESC"
 
             Case STOK_HAREKETLER_SIRALAMA.ACIKLAMA_ALFABETIK_A_Z
-                QUERY_SELECT = QUERY_SELECT & " SH.ACIKLAMA ASC COLLATE tr_TR "
+                QUERY_SELECT = QUERY_SELECT & " SH.ACIKLAMA COLLATE tr_TR ASC "
 
             Case STOK_HAREKETLER_SIRALAMA.ACIKLAMA_ALFABETIK_Z_A
-                QUERY_SELECT = QUERY_SELECT & " SH.ACIKLAMA DESC COLLATE tr_TR "
+                QUERY_SELECT = QUERY_SELECT & " SH.ACIKLAMA COLLATE tr_TR DESC "
 
             Case STOK_HAREKETLER_SIRALAMA.ISLEMTURU_ALFABETIK_A_Z
-                QUERY_SELECT = QUERY_SELECT & " SH.ISLEM_TURU ASC COLLATE tr_TR "
+                QUERY_SELECT = QUERY_SELECT & " SH.ISLEM_TURU COLLATE tr_TR ASC "
 
             Case STOK_HAREKETLER_SIRALAMA.ISLEMTURU_ALFABETIK_Z_A
-                QUERY_SELECT = QUERY_SELECT & " SH.ISLEM_TURU DESC COLLATE tr_TR "
+                QUERY_SELECT = QUERY_SELECT & " SH.ISLEM_TURU COLLATE tr_TR DESC "
 
         End Select
 
@@ -330,7 +330,7 @@ Partial Public Class Class_Query
 
 
         If WHERE_STOK = Nothing Then
-            QUERY_SELECT = QUERY_SELECT & " ORDER BY GRUP.TANIMI ASC COLLATE tr_TR "
+            QUERY_SELECT = QUERY_SELECT & " ORDER BY GRUP.TANIMI COLLATE tr_TR ASC "
         Else
             QUERY_SELECT = QUERY_SELECT & " ORDER BY SK.START_DATE DESC"
         End If
