@@ -25,9 +25,9 @@ Partial Public Class Class_Query
         End If
         If Len(KASA_ID) <> NULL_DEGER Then
             If Len(TarihFiltre) > NULL_DEGER Then
-                TarihFiltre = AND_KOMUTU(TarihFiltre, String.Concat("KAYIT_TARIHI", ESITTIR_KOMUTU, CStr(KASA_ID)))
+                TarihFiltre = AND_KOMUTU(TarihFiltre, String.Concat("KASA_ID", ESITTIR_KOMUTU, CStr(KASA_ID)))
             Else
-                TarihFiltre = WHERE_KOMUTU(TarihFiltre, "KAYIT_TARIHI", ESITTIR_KOMUTU, CStr(KASA_ID))
+                TarihFiltre = WHERE_KOMUTU(TarihFiltre, "KASA_ID", ESITTIR_KOMUTU, CStr(KASA_ID))
             End If
         End If
 
@@ -104,7 +104,7 @@ Partial Public Class Class_Query
 
         If Len(BANKA_ID) <> NULL_DEGER Then
             If Len(KasaCariIDFiltre) > NULL_DEGER Then
-                KasaCariIDFiltre = AND_KOMUTU(KasaCariIDFiltre, ESITTIR_KOMUTU, BANKA_ID)
+                KasaCariIDFiltre = AND_KOMUTU(KasaCariIDFiltre, String.Concat("BANKA_ID", ESITTIR_KOMUTU, BANKA_ID))
             Else
                 KasaCariIDFiltre = WHERE_KOMUTU(KasaCariIDFiltre, "BANKA_ID", ESITTIR_KOMUTU, BANKA_ID)
             End If
@@ -316,7 +316,7 @@ Partial Public Class Class_Query
             Case KASA_HAREKETLER_SIRALAMA.EN_YENI_KAYDEDILEN
                 SorguTxt = SorguTxt + "ORDER BY KAYIT_TARIHI DESC"
             Case KASA_HAREKETLER_SIRALAMA.EN_YUKSEK_CIKAN
-                SorguTxt = SorguTxt + "ORDER BY COALESCE (dbo.APP_UNICODE(TUTAR),0) ASC"
+                SorguTxt = SorguTxt + "ORDER BY COALESCE (dbo.APP_UNICODE(TUTAR),0) DESC"
             Case KASA_HAREKETLER_SIRALAMA.EN_YUKSEK_GIREN
                 SorguTxt = SorguTxt + "ORDER BY COALESCE (dbo.APP_UNICODE(TUTAR),0) DESC"
             Case KASA_HAREKETLER_SIRALAMA.ISLEMTURU_ALFABETIK_A_Z
@@ -345,9 +345,9 @@ Partial Public Class Class_Query
 
         If Len(KASA_ID) > NULL_DEGER Then
             If Len(TarihFiltre) > NULL_DEGER Then
-                TarihFiltre = AND_KOMUTU(TarihFiltre, String.Concat("KAYIT_TARIHI", ESITTIR_KOMUTU, CStr(KASA_ID)))
+                TarihFiltre = AND_KOMUTU(TarihFiltre, String.Concat("KASA_ID", ESITTIR_KOMUTU, CStr(KASA_ID)))
             Else
-                TarihFiltre = WHERE_KOMUTU(TarihFiltre, "KAYIT_TARIHI", ESITTIR_KOMUTU, CStr(KASA_ID))
+                TarihFiltre = WHERE_KOMUTU(TarihFiltre, "KASA_ID", ESITTIR_KOMUTU, CStr(KASA_ID))
             End If
         End If
         If Len(FILTRE) <> NULL_DEGER Then
@@ -388,7 +388,7 @@ Partial Public Class Class_Query
 
         If Len(BANKA_ID) <> NULL_DEGER Then
             If Len(KasaCariIDFiltre) > NULL_DEGER Then
-                KasaCariIDFiltre = AND_KOMUTU(KasaCariIDFiltre, ESITTIR_KOMUTU, BANKA_ID)
+                KasaCariIDFiltre = AND_KOMUTU(KasaCariIDFiltre, String.Concat("BANKA_ID", ESITTIR_KOMUTU, BANKA_ID))
             Else
                 KasaCariIDFiltre = WHERE_KOMUTU(KasaCariIDFiltre, "BANKA_ID", ESITTIR_KOMUTU, BANKA_ID)
             End If
@@ -449,10 +449,10 @@ Partial Public Class Class_Query
         End If
 
 
+        If Len(TarihFiltre) > NULL_DEGER Then
+            KasaHareketSorgu = AND_KOMUTU(KasaHareketSorgu, DEGER_BOSLUK, AcKapa(TarihFiltre))
+        End If
         If Len(KasaIDFiltre) > NULL_DEGER Then
-            If Len(TarihFiltre) > NULL_DEGER Then
-                KasaHareketSorgu = AND_KOMUTU(KasaHareketSorgu, DEGER_BOSLUK, AcKapa(TarihFiltre))
-            End If
 
 
             If Len(KasaHareketSorgu) = NULL_DEGER Then
