@@ -24,13 +24,13 @@ Partial Public Class Class_Query
 
         Select Case CEKSENET___CEK_HAREKET_SECILEN_SIRALAMA
             Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_YUKSEK_TUTAR
-                VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY CEK_SENET_ID DESC "
-            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_DUSUK_TUTAR
-                VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY CEK_SENET_ID "
-            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_ESKI_KAYDEDILEN
                 VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY TUTAR DESC "
-            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_YENI_KAYDEDILEN
+            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_DUSUK_TUTAR
                 VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY TUTAR "
+            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_ESKI_KAYDEDILEN
+                VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY CEK_SENET_ID "
+            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_YENI_KAYDEDILEN
+                VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY CEK_SENET_ID DESC "
             Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_CEKLER
                 VERI_SORGU_BIRLESTIR = VERI_SORGU_BIRLESTIR + " ORDER BY VADE_TARIHI DESC "
             Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_SENETLER
@@ -46,7 +46,7 @@ Partial Public Class Class_Query
     Public Function CEK_SENET_LISTESI_DETAYLI_QUERY(ByVal ILK_TARIH As String, ByVal SON_TARIH As String, ByVal NUMARASI As String, ByVal TURU As String, ByVal EVRAK_NO As String, ByVal DURUMU As String, ByVal CARI_ID As String, ByVal ACIKLAMA As String) As DataSet
         Dim DS As New DataSet
 
-        Dim sorgu0 As String = "SELECT *, XDURUMU as DURUMUX FROM CEK_SENET ORDER BY CEK_SENET_ID DESC "
+        Dim sorgu0 As String = "SELECT *, XDURUMU as DURUMUX FROM CEK_SENET "
         Dim sorgu1 As String = ""
         Dim sorgu2 As String = ""
         Dim sorgu3 As String = ""
@@ -132,13 +132,13 @@ Partial Public Class Class_Query
 
         Select Case CEKSENET___CEK_HAREKET_SECILEN_SIRALAMA
             Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_YUKSEK_TUTAR
-                sorgu1 = sorgu1 + " ORDER BY CEK_SENET_ID DESC "
-            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_DUSUK_TUTAR
-                sorgu1 = sorgu1 + " ORDER BY CEK_SENET_ID "
-            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_ESKI_KAYDEDILEN
                 sorgu1 = sorgu1 + " ORDER BY TUTAR DESC "
-            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_YENI_KAYDEDILEN
+            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_DUSUK_TUTAR
                 sorgu1 = sorgu1 + " ORDER BY TUTAR "
+            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_ESKI_KAYDEDILEN
+                sorgu1 = sorgu1 + " ORDER BY CEK_SENET_ID "
+            Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_YENI_KAYDEDILEN
+                sorgu1 = sorgu1 + " ORDER BY CEK_SENET_ID DESC "
             Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_CEKLER
                 sorgu1 = sorgu1 + " ORDER BY VADE_TARIHI DESC "
             Case CEK_SENET_HAREKETLER_SIRALAMA.ONCE_SENETLER
@@ -244,9 +244,16 @@ Partial Public Class Class_Query
             End If
         End If
 
-        sorgu1 = sorgu0 + " WHERE " + sorgu1
+        ' TARIH is stored as dd.MM.yyyy text, so its day is compared as yyyy-MM-dd.
+        Dim GUN As String = "SUBSTRING(TARIH FROM 7 FOR 4) || '-' || SUBSTRING(TARIH FROM 4 FOR 2) || '-' || SUBSTRING(TARIH FROM 1 FOR 2)"
+        If sorgu1.Length < 2 Then
+            sorgu1 = GUN + " BETWEEN '" + ILK_TARIH + "' AND '" + SON_TARIH + "'"
+        Else
+            sorgu1 = sorgu1 + " AND ( " + GUN + " BETWEEN '" + ILK_TARIH + "' AND '" + SON_TARIH + "' ) "
+        End If
+
         If sorgu1.Length > 1 Then
-            sorgu1 = Pencere_Tablo_Olustur_Tax(sorgu1)
+            sorgu1 = Pencere_Tablo_Olustur_Tax(sorgu0 + " WHERE " + sorgu1)
         Else
             sorgu1 = PanelTumunuSec()
         End If
