@@ -1,6 +1,11 @@
 Namespace TorvoRio
 Partial Public Class Class_Query
 
+    Private Shared Function BANKA_SQL_METIN(ByVal Deger As String) As String
+        If Deger Is Nothing Then Return Deger
+        Return Deger.Replace("'", "''")
+    End Function
+
 
 #Region "BANKA KARTLARI QUERY"
 
@@ -11,9 +16,9 @@ Partial Public Class Class_Query
         Dim q_Firma_Data As String = ""
         StrSQL = StrSQL & ""
 
-        StrSQL = StrSQL & "" & BANKA_KODU & ""
-        StrSQL = StrSQL & "" & BANKA_ADI & ""
-        StrSQL = StrSQL & "" & HESAP_ADI & ""
+        StrSQL = StrSQL & "" & BANKA_SQL_METIN(BANKA_KODU) & ""
+        StrSQL = StrSQL & "" & BANKA_SQL_METIN(BANKA_ADI) & ""
+        StrSQL = StrSQL & "" & BANKA_SQL_METIN(HESAP_ADI) & ""
 
         StrSQL = StrSQL & ""
         StrSQL = StrSQL & ""
@@ -67,12 +72,12 @@ Partial Public Class Class_Query
 
         q_Firma_Data = q_Firma_Data & ""
 
-        q_Firma_Data = q_Firma_Data & "" & BANKA_KODU & ""
-        q_Firma_Data = q_Firma_Data & "" & BANKA_ADI & ""
-        q_Firma_Data = q_Firma_Data & "" & HESAP_TURU & ""
-        q_Firma_Data = q_Firma_Data & "" & HESAP_ADI & ""
-        q_Firma_Data = q_Firma_Data & "" & HESAP_NO & ""
-        q_Firma_Data = q_Firma_Data & "" & IBAN & ""
+        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_KODU) & ""
+        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_ADI) & ""
+        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(HESAP_TURU) & ""
+        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(HESAP_ADI) & ""
+        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(HESAP_NO) & ""
+        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(IBAN) & ""
 
 
         q_Firma_Data = q_Firma_Data & ""
@@ -80,20 +85,20 @@ Partial Public Class Class_Query
         If FILTRE <> "" Then
             If q_Filtre <> "" Then
 
-                q_Filtre = q_Filtre & "" & FILTRE & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(FILTRE) & ""
             Else
 
-                q_Filtre = q_Filtre & "" & FILTRE & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(FILTRE) & ""
             End If
         End If
 
         If DURUMU <> "" Then
             If q_Filtre <> "" Then
 
-                q_Filtre = q_Filtre & "" & DURUMU & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(DURUMU) & ""
             Else
 
-                q_Filtre = q_Filtre & "" & DURUMU & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(DURUMU) & ""
             End If
         End If
 
@@ -168,12 +173,12 @@ Partial Public Class Class_Query
         Dim SATIR As String = StrSQL
         Dim Sorgu As String = ""
 
-        SATIR = SATIR & "" & BANKA_ID & "" & ILK_TARIH & "" & SON_TARIH & ""
+        SATIR = SATIR & "" & BANKA_ID & "" & BANKA_SQL_METIN(ILK_TARIH) & "" & BANKA_SQL_METIN(SON_TARIH) & ""
 
         Sorgu = Sorgu & ""
-        Sorgu = Sorgu & "" & BANKA_HAREKET_ISLEM_NO & ""
-        Sorgu = Sorgu & "" & ISLEM_TURU & ""
-        Sorgu = Sorgu & "" & ACIKLAMA & ""
+        Sorgu = Sorgu & "" & BANKA_SQL_METIN(BANKA_HAREKET_ISLEM_NO) & ""
+        Sorgu = Sorgu & "" & BANKA_SQL_METIN(ISLEM_TURU) & ""
+        Sorgu = Sorgu & "" & BANKA_SQL_METIN(ACIKLAMA) & ""
         Sorgu = Sorgu & ""
         Sorgu = Sorgu & ""
 
@@ -249,37 +254,37 @@ Partial Public Class Class_Query
         If BANKA_ID <> "" Then
             If q_Firma_Data <> "" Then
 
-                q_Firma_Data = q_Firma_Data & "" & BANKA_ID
+                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_ID)
             Else
 
-                q_Firma_Data = q_Firma_Data & "" & BANKA_ID
+                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_ID)
             End If
         End If
 
 
         If ILK_TARIH <> "" And SON_TARIH <> "" Then
             If q_Firma_Data <> "" Then
-                q_Firma_Data = q_Firma_Data & "" & ILK_TARIH & "" & SON_TARIH & ""
+                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(ILK_TARIH) & "" & BANKA_SQL_METIN(SON_TARIH) & ""
 
             Else
-                q_Firma_Data = q_Firma_Data & "" & ILK_TARIH & "" & SON_TARIH & ""
+                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(ILK_TARIH) & "" & BANKA_SQL_METIN(SON_TARIH) & ""
             End If
         End If
 
 
         If BANKA_HAREKET_ISLEM_NO <> "" Then
             If q_Filtre <> "" Then
-                q_Filtre = q_Filtre & "" & BANKA_HAREKET_ISLEM_NO & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(BANKA_HAREKET_ISLEM_NO) & ""
             Else
-                q_Filtre = q_Filtre & "" & BANKA_HAREKET_ISLEM_NO & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(BANKA_HAREKET_ISLEM_NO) & ""
             End If
         End If
 
         If ISLEM_TURU <> "" Then
             If q_Filtre <> "" Then
-                q_Filtre = q_Filtre & "" & ISLEM_TURU & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(ISLEM_TURU) & ""
             Else
-                q_Filtre = q_Filtre & "" & ISLEM_TURU & ""
+                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(ISLEM_TURU) & ""
             End If
         End If
 
@@ -306,26 +311,26 @@ Partial Public Class Class_Query
         If KASA_ID <> "" Then
             If SATIR <> "" Then
 
-                SATIR = SATIR & "" & KASA_ID
+                SATIR = SATIR & "" & BANKA_SQL_METIN(KASA_ID)
 
             Else
-                SATIR = SATIR & "" & KASA_ID
+                SATIR = SATIR & "" & BANKA_SQL_METIN(KASA_ID)
             End If
         End If
 
         If CARI_ID <> "" Then
             If SATIR <> "" Then
-                SATIR = SATIR & "" & CARI_ID
+                SATIR = SATIR & "" & BANKA_SQL_METIN(CARI_ID)
             Else
-                SATIR = SATIR & "" & CARI_ID
+                SATIR = SATIR & "" & BANKA_SQL_METIN(CARI_ID)
             End If
         End If
 
         If ACIKLAMA <> "" Then
             If SATIR <> "" Then
-                SATIR = SATIR & "" & ACIKLAMA & ""
+                SATIR = SATIR & "" & BANKA_SQL_METIN(ACIKLAMA) & ""
             Else
-                SATIR = SATIR & "" & ACIKLAMA & ""
+                SATIR = SATIR & "" & BANKA_SQL_METIN(ACIKLAMA) & ""
             End If
         End If
 
