@@ -257,21 +257,21 @@ and DURUMU = 0
         SQL_QUERY_ALT = SQL_QUERY_ALT & ""
         Select Case STOK___STOK_KARTI_SECILEN_SIRALAMA
             Case STOK_KARTI_SIRALAMA.ALFABETIK_A_Z
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.NAME ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ADI ASC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.ALFABETIK_Z_A
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.NAME DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ADI DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_AZ_SATANLAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.TOTAL_START_SELL_AMOUNT ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by CIKAN ASC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_COK_SATANLAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.TOTAL_START_SELL_AMOUNT DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by CIKAN DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_DUSUK_MIKTAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.AMOUNT ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STOK_ADEDI ASC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_YUKSEK_MIKTAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.AMOUNT DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STOK_ADEDI DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_YENI_KAYDEDILEN
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.STK_CARD_ID DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ID DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_ESKI_KAYDEDILEN
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.STK_CARD_ID ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ID ASC" & vbNewLine
         End Select
         DS1 = ClassSqlOperations.ReturnSQLDataTable(SQL_QUERY_ALT)
         Return DS1
@@ -396,21 +396,21 @@ WHERE
 
         Select Case STOK___STOK_KARTI_SECILEN_SIRALAMA
             Case STOK_KARTI_SIRALAMA.ALFABETIK_A_Z
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.NAME ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ADI ASC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.ALFABETIK_Z_A
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.NAME DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ADI DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_AZ_SATANLAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.TOTAL_START_SELL_AMOUNT ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by CIKAN ASC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_COK_SATANLAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.TOTAL_START_SELL_AMOUNT DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by CIKAN DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_DUSUK_MIKTAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.AMOUNT ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STOK_ADEDI ASC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_YUKSEK_MIKTAR
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.AMOUNT DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STOK_ADEDI DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_YENI_KAYDEDILEN
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.STK_CARD_ID DESC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ID DESC" & vbNewLine
             Case STOK_KARTI_SIRALAMA.EN_ESKI_KAYDEDILEN
-                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by STKCARD_STK_DETAIL.STK_CARD_ID ASC" & vbNewLine
+                SQL_QUERY_ALT = SQL_QUERY_ALT & " order by ID ASC" & vbNewLine
         End Select
         DS1 = ClassSqlOperations.ReturnSQLDataTable(SQL_QUERY_ALT)
         Return DS1
@@ -452,7 +452,7 @@ WHERE
 "
         SQL_QUERY_ALT_BUYUK = SQL_QUERY_ALT_KUCUK
         SQL_QUERY_ALT = ""
-        SQL_QUERY_ALT_BUYUK = SQL_QUERY_ALT_BUYUK & "EXECUTE PROCEDURE CURRENTSTOCKAMOUNT('" & STOK_ID & "', " & ILK_TARIH & "," & SON_TARIH & ")"
+        SQL_QUERY_ALT_BUYUK = "SELECT" & vbNewLine & "*" & vbNewLine & "FROM CURRENTSTOCKAMOUNT('" & STOK_ID & "', " & ILK_TARIH & "," & SON_TARIH & ")" & vbNewLine & "WHERE" & vbNewLine
         'klasik sorgu burasi baslangic ----------------------------------------
         SQL_QUERY_ALT = SQL_QUERY_ALT & ""
         SQL_QUERY_ALT = SQL_QUERY_ALT & "" & STOK_HAREKET_ISLEM_NO & ""
