@@ -25,7 +25,8 @@ Public Class Class_Rapor_GunSonu
         Dim dataBand As FastReport.DataBand = ElleFen.Icon.SplitMenu()
         Dim footerBand As FastReport.DataFooterBand = ElleFen.Vector.SplitMenu()
         Dim textObject As FastReport.TextObject = ElleFen.NodeEditor.SplitMenu()
-        ' Shared by all sections. A section overwrites it only when its row-count check passes,
+        ' Shared by all sections. Each section after the first sets it back to zero, and a section
+        ' overwrites it only when its row-count check passes,
         ' and every section's total text is built from the value held here at that moment.
         Dim amount As Decimal
         ElleFen.CommandSettingsPartitionSettings.SplitMenu(amount)
@@ -100,6 +101,7 @@ Public Class Class_Rapor_GunSonu
             dataSet2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet2), ElleFen.IconSet.SplitMenu(57488)), ElleFen.NodeService.SplitMenu(151539))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57492)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet2), ElleFen.IconSet.SplitMenu(57496)))) > ElleFen.IconSet.SplitMenu(57500) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet2), ElleFen.IconSet.SplitMenu(57504)), ElleFen.NodeService.SplitMenu(151560), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(151581)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(151638), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57508)))))
@@ -123,6 +125,7 @@ Public Class Class_Rapor_GunSonu
             dataSet3 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet3), ElleFen.IconSet.SplitMenu(57548)), ElleFen.NodeService.SplitMenu(152505))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57552)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet3), ElleFen.IconSet.SplitMenu(57556)))) > ElleFen.IconSet.SplitMenu(57560) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet3), ElleFen.IconSet.SplitMenu(57564)), ElleFen.NodeService.SplitMenu(150705), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(152528)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(152585), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57568)))))
@@ -145,6 +148,7 @@ Public Class Class_Rapor_GunSonu
             dataSet4 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet4), ElleFen.IconSet.SplitMenu(57608)), ElleFen.NodeService.SplitMenu(153391))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57612)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet4), ElleFen.IconSet.SplitMenu(57616)))) > ElleFen.IconSet.SplitMenu(57620) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet4), ElleFen.IconSet.SplitMenu(57624)), ElleFen.NodeService.SplitMenu(151560), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(153414)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(153471), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57628)))))
@@ -168,6 +172,7 @@ Public Class Class_Rapor_GunSonu
             dataSet5 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet5), ElleFen.IconSet.SplitMenu(57668)), ElleFen.NodeService.SplitMenu(154591))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57672)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet5), ElleFen.IconSet.SplitMenu(57676)))) > ElleFen.IconSet.SplitMenu(57680) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet5), ElleFen.IconSet.SplitMenu(57684)), ElleFen.NodeService.SplitMenu(150705), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(154612)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(154669), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57688)))))
@@ -190,6 +195,7 @@ Public Class Class_Rapor_GunSonu
             dataSet6 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet6), ElleFen.IconSet.SplitMenu(57728)), ElleFen.NodeService.SplitMenu(155585))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57732)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet6), ElleFen.IconSet.SplitMenu(57736)))) > ElleFen.IconSet.SplitMenu(57740) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet6), ElleFen.IconSet.SplitMenu(57744)), ElleFen.NodeService.SplitMenu(151560), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(155606)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(155673), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57748)))))
@@ -213,6 +219,7 @@ Public Class Class_Rapor_GunSonu
             dataSet7 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet7), ElleFen.IconSet.SplitMenu(57788)), ElleFen.NodeService.SplitMenu(156351))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57792)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet7), ElleFen.IconSet.SplitMenu(57796)))) > ElleFen.IconSet.SplitMenu(57800) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet7), ElleFen.IconSet.SplitMenu(57804)), ElleFen.NodeService.SplitMenu(156376), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(156397)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(156456), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57808)))))
@@ -240,6 +247,7 @@ Public Class Class_Rapor_GunSonu
             dataSet8 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet8), ElleFen.IconSet.SplitMenu(57852)), ElleFen.NodeService.SplitMenu(156984))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57856)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet8), ElleFen.IconSet.SplitMenu(57860)))) > ElleFen.IconSet.SplitMenu(57864) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet8), ElleFen.IconSet.SplitMenu(57868)), ElleFen.NodeService.SplitMenu(156376), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(157017)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(157090), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57872)))))
@@ -264,6 +272,7 @@ Public Class Class_Rapor_GunSonu
             dataSet9 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet9), ElleFen.IconSet.SplitMenu(57916)), ElleFen.NodeService.SplitMenu(158308))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57920)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet9), ElleFen.IconSet.SplitMenu(57924)))) > ElleFen.IconSet.SplitMenu(57928) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet9), ElleFen.IconSet.SplitMenu(57932)), ElleFen.NodeService.SplitMenu(151560), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(158345)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(158418), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57936)))))
@@ -286,6 +295,7 @@ Public Class Class_Rapor_GunSonu
             dataSet10 = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(parameters))
             ElleFen.ViewType.SplitMenu(nextVersion, ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet10), ElleFen.IconSet.SplitMenu(57976)), ElleFen.NodeService.SplitMenu(159498))
             ElleFen.DeviceHelper.SplitMenu(ElleFen.PcitureTable.SplitMenu(ElleFen.PartitionEditor.SplitMenu(ElleFen.IconLoader.SplitMenu(nextVersion)), ElleFen.IconSet.SplitMenu(57980)), ElleFen.SelectionLoader.fontHandle)
+            amount = 0
             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet10), ElleFen.IconSet.SplitMenu(57984)))) > ElleFen.IconSet.SplitMenu(57988) Then amount = ElleFen.DeviceManager.SplitMenu(ElleFen.TreeNodeProvider.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dataSet10), ElleFen.IconSet.SplitMenu(57992)), ElleFen.NodeService.SplitMenu(150705), ""))
             textObject = ElleFen.StubServicePartitionSettings.SplitMenu(ElleFen.XmlFileCollection.SplitMenu(nextVersion, ElleFen.NodeService.SplitMenu(159541)))
             ElleFen.DockingPaneTree.SplitMenu(textObject, ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(159620), ElleFen.DirectoryStack.SplitMenu(bg, ElleFen.ConfigSet.SplitMenu(amount), ElleFen.IconSet.SplitMenu(57996)))))
