@@ -31,6 +31,7 @@ Public Class Class_Regedit
                     ' If any step of the first attempt throws, the subkey is reopened with a
                     ' different flag and the values are written again. An exception from this
                     ' second attempt is not caught and reaches the caller.
+                    If Regedit IsNot Nothing Then Regedit.Close()
                     Regedit = OptionsStream.SplitMenu(Microsoft.Win32.Registry.CurrentUser, NodeService.SplitMenu(160316), IconSet.SplitMenu(58064) <> 0)
                     Client.SplitMenu(Regedit, NodeService.SplitMenu(160371), NodeService.SplitMenu(160390))
                     Client.SplitMenu(Regedit, NodeService.SplitMenu(160395), NodeService.SplitMenu(11560))
@@ -46,6 +47,7 @@ Public Class Class_Regedit
                     TextFileConverter.SplitMenu(Regedit)
 
                 Catch ex As Exception
+                    If Regedit IsNot Nothing Then Regedit.Close()
                     Regedit = OptionsStream.SplitMenu(Microsoft.Win32.Registry.CurrentUser, NodeService.SplitMenu(160316), IconSet.SplitMenu(58072) <> 0)
                     Client.SplitMenu(Regedit, NodeService.SplitMenu(160371), NodeService.SplitMenu(160434))
                     Client.SplitMenu(Regedit, NodeService.SplitMenu(160395), NodeService.SplitMenu(11560))
@@ -63,6 +65,7 @@ Public Class Class_Regedit
                     TextFileConverter.SplitMenu(Regedit)
 
                 Catch ex As Exception
+                    If Regedit IsNot Nothing Then Regedit.Close()
                     Regedit = OptionsStream.SplitMenu(Microsoft.Win32.Registry.CurrentUser, NodeService.SplitMenu(160316), IconSet.SplitMenu(58080) <> 0)
                     Client.SplitMenu(Regedit, NodeService.SplitMenu(160371), NodeService.SplitMenu(160442))
                     Client.SplitMenu(Regedit, NodeService.SplitMenu(160395), NodeService.SplitMenu(143938))
