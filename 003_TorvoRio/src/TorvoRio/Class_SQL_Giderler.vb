@@ -15,16 +15,21 @@ Partial Public Class Class_SQL_Giderler
 
         If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
         SQL_CONNECTX.Open()
+        Try
 
-        SQL_COMMANDX = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            SQL_COMMANDX = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
 
-        SQL_DATASETX = New DataSet
+            SQL_DATASETX = New DataSet
 
-        SQL_ADAPTERX = New FbDataAdapter(SQL_COMMANDX)
+            SQL_ADAPTERX = New FbDataAdapter(SQL_COMMANDX)
 
-        Dim SATIR_SAYISI As Integer = SQL_ADAPTERX.Fill(SQL_DATASETX)
+            Dim SATIR_SAYISI As Integer = SQL_ADAPTERX.Fill(SQL_DATASETX)
 
-        SQL_CONNECTX.Close()
+        Finally
+            SQL_CONNECTX.Close()
+            If SQL_ADAPTERX IsNot Nothing Then SQL_ADAPTERX.Dispose()
+            If SQL_COMMANDX IsNot Nothing Then SQL_COMMANDX.Dispose()
+        End Try
 
     End Sub
 
@@ -47,7 +52,7 @@ Partial Public Class Class_SQL_Giderler
     Public ReadOnly Property GIDER_KODU_URET() As String
 
         Get
-            SQL_DATABASE_SOURCE_X("SELECT GIDER_ID FROM GIDERLISTESI")
+            SQL_DATABASE_SOURCE_X("SELECT GIDER_ID FROM GIDERLISTESI order by GIDER_ID desc")
 
             If SQL_DATASETX.Tables(0).Rows.Count = 0 Then
                 Return FONKSIYON.SISTEMATIK_URET(1)
@@ -150,7 +155,7 @@ Partial Public Class Class_SQL_Giderler
 
     Sub GIDER_HAREKET_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEMTURU As String, ByVal TUTAR As String, ByVal ACIKLAMA As String, ByVal GIDER_ID As Integer, ByVal GIDER_KODU As String, ByVal GIDER_ADI As String)
 
-        Dim cust_data As String = "INSERT INTO GIDERODEMELER (TARIH,ISLEMNO,ISLEMTURU,TUTAR,ACIKLAMA,GIDER_ID,GIDER_KODU,GIDER_ADI,GIDER_ID_ODEME,GIDER_ODEME_ID_ODEME,GIDER_ODEME_ID,GIDER_ODEME_SIRA_ID,GIDER_ODEME_KODU) VALUES ('" & SQL_METIN(TARIH) & "','" & SQL_METIN(ISLEMNO) & "','" & SQL_METIN(ISLEMTURU) & "','" & SQL_METIN(TUTAR) & "','" & SQL_METIN(ACIKLAMA) & "','" & CInt(GIDER_ID) & "','" & SQL_METIN(GIDER_KODU) & "','" & SQL_METIN(GIDER_ADI) & "','" & SelectionLoader.dms & "','" & SelectionLoader.dml & "','" & SelectionLoader.idCount & "','" & CInt(SelectionLoader.dob) & "','" & SelectionLoader.nextİd & "')"
+        Dim cust_data As String = "INSERT INTO GIDERODEMELER (TARIH,ISLEMNO,ISLEMTURU,TUTAR,ACIKLAMA,GIDER_ID,GIDER_KODU,GIDER_ADI,GIDER_ID_ODEME,GIDER_ODEME_ID_ODEME,GIDER_ODEME_ID,GIDER_ODEME_SIRA_ID,GIDER_ODEME_KODU) VALUES ('" & SQL_METIN(TARIH) & "','" & SQL_METIN(ISLEMNO) & "','" & SQL_METIN(ISLEMTURU) & "','" & SQL_METIN(FONKSIYON.SAYI_DUZELT(TUTAR)) & "','" & SQL_METIN(ACIKLAMA) & "','" & CInt(GIDER_ID) & "','" & SQL_METIN(GIDER_KODU) & "','" & SQL_METIN(GIDER_ADI) & "','" & SelectionLoader.dms & "','" & SelectionLoader.dml & "','" & SelectionLoader.idCount & "','" & CInt(SelectionLoader.dob) & "','" & SelectionLoader.nextİd & "')"
         SQL_KOMUT_CALISTIR(cust_data, False)
 
     End Sub
