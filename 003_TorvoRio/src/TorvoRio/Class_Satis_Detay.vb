@@ -168,6 +168,7 @@ Public Class Class_Satis_Detay
                 End With
             End If
         Catch ex As Exception
+            MsgBox("Satış Bilgileri Yüklenirken Bir hata oluştu" & vbCrLf & ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
         End Try
     End Sub
 End Class
