@@ -105,9 +105,10 @@ Public Class Class_Terazi
                 DirectoryManager.SplitMenu(Tarazi, IconSet.SplitMenu(58192), Isim)
                 DriveSettings.SplitMenu(SBTarazi, NodeService.SplitMenu(160791), PageInvoker.SplitMenu(IsimSol, FormLoader.SplitMenu(IsimUzunluk - CommandSite.SplitMenu(MenuStack.SplitMenu(NodeContext.SplitMenu(Selection.SplitMenu(IsimSonuc), IconSet.SplitMenu(58196)))))))
 
-                ' The pad here comes from the length of the unformatted value, so number
-                ' formatting that adds digits or separators makes this field longer.
-                DriveSettings.SplitMenu(SBTarazi, NodeService.SplitMenu(160791), PageInvoker.SplitMenu(DirectoryResolver.SplitMenu(NodeInfo.SplitMenu(ClientScope.SplitMenu(Tarazi, IconSet.SplitMenu(58200))), IconSet.SplitMenu(58204), CType(IconSet.SplitMenu(58208), TriState), CType(IconSet.SplitMenu(58212), TriState), CType(IconSet.SplitMenu(58216), TriState)), FormLoader.SplitMenu(IconSet.SplitMenu(58220) - CommandSite.SplitMenu(ResourceResolver.SplitMenu(ClientScope.SplitMenu(Tarazi, IconSet.SplitMenu(58224)))))))
+                ' The pad here comes from the length of the formatted value, so number
+                ' formatting that adds digits or separators keeps this field at its width.
+                Dim FiyatMetni As String = DirectoryResolver.SplitMenu(NodeInfo.SplitMenu(ClientScope.SplitMenu(Tarazi, IconSet.SplitMenu(58200))), IconSet.SplitMenu(58204), CType(IconSet.SplitMenu(58208), TriState), CType(IconSet.SplitMenu(58212), TriState), CType(IconSet.SplitMenu(58216), TriState))
+                DriveSettings.SplitMenu(SBTarazi, NodeService.SplitMenu(160791), PageInvoker.SplitMenu(FiyatMetni, FormLoader.SplitMenu(IconSet.SplitMenu(58220) - CommandSite.SplitMenu(FiyatMetni))))
 
                 IconType.SplitMenu(DosyaTarazi, SBTarazi)
                 ' A fresh builder per row keeps one record's fields out of the next.
