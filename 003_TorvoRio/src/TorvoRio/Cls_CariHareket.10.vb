@@ -16,11 +16,11 @@ Partial Public Class Cls_CariHareket
     ''' </summary>
     Public Sub MAKBUZ_YAZDIR(ByVal CARIHAREKET_ID As Int64, ByVal CariHareketTip As Cari_Hareket_Tipi)
 
-        ' Every query below filters on MAKBUZ_ID, not on the CARIHAREKET_ID argument. MAKBUZ_ID
-        ' keeps this start value unless the setting read below is non-zero and the registry value
-        ' matches one of the two branches. With that setting at zero, the argument has no effect
-        ' on what is printed.
-        Dim MAKBUZ_ID As Int64 = Program.g_Const._Tretmez_Int64
+        ' Every query below filters on MAKBUZ_ID, which starts as the CARIHAREKET_ID argument.
+        ' MAKBUZ_ID keeps this start value unless the setting read below is non-zero and the
+        ' registry value matches one of the two branches. With that setting at zero, the argument
+        ' is what is printed.
+        Dim MAKBUZ_ID As Int64 = CARIHAREKET_ID
         Dim ds As New DataSet
 
         ' The setting under key "5000069" turns on the choice of movement id. The format row is
@@ -270,10 +270,11 @@ Partial Public Class Cls_CariHareket
                                                                       & " WHERE BORCDEKLE_ID = (SELECT BORCDEKLE_URUNLER.BORCDEKLE_ID FROM BORCDEKLE_URUNLER " _
                                                                                               & " WHERE BORCDEKLE_URUNLER.BORCDEKLE_CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
 
-                sql_cumle_bankadan_gonderilen_havale._FragmentQuery(SQL_Execute_DataSet("", "SELECT * FROM SIRKET_ODEME_BANKALARI, CARI_HAREKETLERI " _
-                                                                              & " WHERE CARI_ODEME_PLANI.CARIODEMEPLANI_ID =" _
-                                                                                  & "(Select CARI_HAREKETLERI.CARIHAREKET_KAYNAKID " _
-                                                                                 & "From CARI_HAREKETLERI where CARI_HAREKETLERI.CARIHAREKET_ID = " & MAKBUZ_ID))
+                sql_cumle_bankadan_gonderilen_havale._FragmentQuery(SQL_Execute_DataSet("", "SELECT * FROM SIRKET_ODEME_BANKALARI WHERE SIRKET_ODEME_BANKALARI_ID IN " _
+                                                                              & "(SELECT distinct BASV.BANKA_ID FROM BankaSubeVade BASV " _
+                                                                             & " INNER JOIN BORCDEKLE BD  ON BASV.SubeVade_Id = BD.BORCDEKLE_SUBEVADE_ID" _
+                                                                             & " INNER JOIN BORCDEKLE_URUNLER BU  ON BD.BORCDEKLE_ID = BU.BORCDEKLE_ID " _
+                                                                                   & " WHERE BU.BORCDEKLE_CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
 
                 Dim FORMUL_SONUC As New List(Of String)
                 FORMUL_SONUC._FragmentQuery(SQL_Execute_DataSet("", "SELECT FORMAT(SUM(HAREKET_TUTARI),2) AS SONUC FROM CARI_HAREKETLERI WHERE " _
