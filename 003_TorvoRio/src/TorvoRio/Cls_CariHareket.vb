@@ -18,7 +18,7 @@ Partial Public Class Cls_CariHareket
         With CARI_HAREKET_EKLE
             ' Single quotes in IslemFiltre are doubled so the text cannot end the SQL string
             ' literal early.
-            m_Version1.DosyaDuzenle_Insert(SQL_Cari.TabloAdi, "INSERT INTO " & SQL_Cari.TabloAdi & " VALUES ('" & Replace(IslemFiltre, "'", "''") & "','" & temelSQL.TabloYapisi(SQL_Cari.HAL_CARI_ID).ColumnName & "')", IIf(.Contents.Checked = True, True, False), Dil.Cari.StrId)
+            m_Version1.DosyaDuzenle_Insert(SQL_Cari.TabloAdi, "INSERT INTO " & SQL_Cari.TabloAdi & " VALUES ('" & Replace(IslemFiltre, "'", "''") & "','" & Gen_IDNO & "')", IIf(.Contents.Checked = True, True, False), Dil.Cari.StrId)
         End With
     End Sub
     Friend Sub HareketGeriAl()
