@@ -71,7 +71,7 @@ Partial Public Class Cls_CekSenet
         SymbolService.bzd = CekSenetID
         Dim ds As DataSet = SymbolScope.SplitMenu()
         ds = BuilderSettings.SplitMenu(StubList.SplitMenu(NodeService.SplitMenu(220204), DeviceResolver.SplitMenu(CekSenetID), NodeService.SplitMenu(220386)))
-        ' Any exception ends the method here and does not reach the caller. Steps that ran before
+        ' Any exception ends the method here after its message is shown. Steps that ran before
         ' the failure are not undone by this method.
         Try
             With FileStream.SplitMenu(DirectoryContext.SplitMenu(OptionsManager.SplitMenu(ds), IconSet.SplitMenu(71712)))
@@ -148,6 +148,7 @@ Partial Public Class Cls_CekSenet
                 End Select
             End With
         Catch ex As Exception
+            PartitionTable.SplitMenu(ex.Message, MsgBoxStyle.Critical, FormCollectionPartitionSettings.nextVersion)
         End Try
 
     End Sub
