@@ -24,10 +24,10 @@ Partial Public Class Cls_CekSenet
         Dim Dt_Tutarlar As New DataSet
         Dt_Tutarlar = Select_Islemleri(" SELECT COUNT(*) AS TOPLAM_KAYIT FROM CEK_SENET_HAREKETLERI WHERE CARI_CEK_SENET_ID = " & CEK_SENET_ID &
             " GROUP BY CARI_CEK_SENET_ID")
-        If Dt_Tutarlar.Tables(SIFIR).Rows.Count > BIR Then
-            Return HATALI
-        Else
+        If Dt_Tutarlar.Tables(SIFIR).Rows.Count > SIFIR Then
             Return DOGRU
+        Else
+            Return HATALI
         End If
     End Function
 
