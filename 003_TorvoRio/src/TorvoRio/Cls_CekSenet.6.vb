@@ -89,7 +89,7 @@ Partial Public Class Cls_CekSenet
         End If
         Dim DT_FIS As DataSet = ST_FIS_GENEL(, FisID,, FISTUR_SAHsisCekSenetFisi, , Class_CekSenet_Listesi.nextVersion)
         Dim DT_FIS1 As DataSet = ST_FIS_GENEL(, DT_FIS.Tables(0).Rows(0).Item("SIRANO"),, FISTUR_Kasa_CekFisi, , Kasalar.nextVersion)
-        Dim ESKI_ODEME_TIP_ID1 As Integer = ST_CEKSENET_BUL(KasaFisID, "CEKSENETTURU")
+        Dim ESKI_ODEME_TIP_ID1 As Integer = ST_CEKSENET_BUL(DT_FIS1.Tables(0).Rows(0).Item("CEKSENETID"), "CEKSENETTURU")
         Dim ESKI_ODEME_TIP_ID2 As Integer
         If ESKI_ODEME_TIP_ID1 = 0 And CekSenetBelgeTur = 1 Then ESKI_ODEME_TIP_ID2 = ODEYONT_CEK_ALINANCEK
         If ESKI_ODEME_TIP_ID1 = 0 And CekSenetBelgeTur = 6 Then ESKI_ODEME_TIP_ID2 = ODEYONT_CEK_ALINANSENET
