@@ -304,18 +304,17 @@ Partial Public Class Cls_Fatura
 
         If KDVDURUM = KDVDURUMU.KDV_Haric Then
             ' For example, 3 × 12.50 = 37.50.
-            _TOPLAM = CSng(MIKTAR) * CSng(FIYAT)
+            _TOPLAM = MIKTAR * FIYAT
 
             ' Formatting and parsing both use the current culture, so the round trip keeps the two
             ' decimals.
             _RETURN_TOPLAM = CDec(_TOPLAM.ToString("0.00"))
         ElseIf KDVDURUM = KDVDURUMU.KDV_Dahil Then
-            _TOPLAM = CSng(MIKTAR) * CSng(FIYAT)
+            _TOPLAM = MIKTAR * FIYAT
             ' KDVORAN / 100 uses VB's "/" operator, which gives a Double, so a rate of 18 becomes
             ' 0.18 and not 0. For example, a gross 118 at 18% gives 118 / 1.18 = 100.00. A rate of
-            ' -100 makes the divisor zero, and the conversion of the result back into Decimal
-            ' throws.
-            _TOPLAM = CSng(_TOPLAM) / CSng(1 + KDVORAN / 100)
+            ' -100 makes the divisor zero, and the division throws.
+            _TOPLAM = _TOPLAM / CDec(1 + KDVORAN / 100)
 
             _RETURN_TOPLAM = CDec(_TOPLAM.ToString("0.00"))
         End If
@@ -340,13 +339,13 @@ Partial Public Class Cls_Fatura
 
         If ISKONTODURUM = ISKONTODURUMU.Tutar Then
             ' For example, 50 - 7.50 = 42.50.
-            _TOPLAM = CSng(FIYAT) - CSng(ISKONTOTUTAR)
+            _TOPLAM = FIYAT - ISKONTOTUTAR
 
             _RETURN_TOPLAM = CDec(_TOPLAM.ToString("0.00"))
         ElseIf ISKONTODURUM = ISKONTODURUMU.Yuzde Then
             ' Here ISKONTOTUTAR is a percentage. The share is worked out in Decimal before the
             ' subtraction. For example, 50 - 50 / 100 × 10 = 45.00.
-            _TOPLAM = CSng(FIYAT) - CSng(FIYAT / 100 * ISKONTOTUTAR)
+            _TOPLAM = FIYAT - FIYAT / 100 * ISKONTOTUTAR
 
             _RETURN_TOPLAM = CDec(_TOPLAM.ToString("0.00"))
         End If
