@@ -37,8 +37,8 @@ Partial Public Class Cls_Fatura
 
         ElseIf KDVDURUM = KDVDURUMU.KDVDAHI Then
 
-            Kdv_OranTutar_ = ISKONTOSONRASITUTAR - (ISKONTOSONRASITUTAR / (100 + (KDVORAN / 100)))
-            Kdv_OranTutar_ = CDbl(ISKONTOSONRASITUTAR / 100 * (KDVORAN))
+            Kdv_OranTutar_ = ISKONTOSONRASITUTAR - (ISKONTOSONRASITUTAR / (1 + (KDVORAN / 100)))
+            Kdv_OranTutar_ = Math.Round(Kdv_OranTutar_, 2)
 
             FATURA_KDVTUTAR_BUL = YUVARLA(Kdv_OranTutar_, 2)
 
@@ -152,6 +152,8 @@ Partial Public Class Cls_Fatura
 
 
         Next
+
+        Return True
 
     End Function
 
