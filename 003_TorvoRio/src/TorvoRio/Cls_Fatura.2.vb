@@ -94,12 +94,13 @@ Partial Public Class Cls_Fatura
 
 
                 KDV_MATRAH = (FONK.CIFT_TIRNAK(ROW.Cells(TOPLAM_TUTAR.Name).Value, 0) / ((100 + KDV_ORANI) / 100))
+                If RG_Fatura_Bilgiler.SECILI_FATURA_TIPI <> Class1.FORMATLAMATIPI.Perakende Then KDV_MATRAH = TOPLAM_KDV_HARIC_ISKONTOSUZ_DEGER
                 KDV_TOPLAMI = KDV_TOPLAMI + KDV_TUTARI
 
                 ROW.Cells(KDV_MATRAH_.Name).Value = FormatNumber(FONK.AGAGA(KDV_MATRAH), RG_Genel.ISKONTOLU_FIYAT_G_FORMAT)
 
-                ROW.Cells(TOPLAM_KDV_HARIC_ISKONTOSUZ_TUTAR_.Name).Value = FormatNumber(FONK.AGAGA(TOPLAM_KDV_HARIC_ISKONTOSUZ_DEGER), RG_Genel.ISKONTOSUZ_FIYAT_G_FORMAT)
-                ROW.Cells(TOPLAM_KDV_DAHIL_ISKONTOSUZ_TUTAR_.Name).Value = FormatNumber(FONK.AGAGA(TOPLAM_KDV_HARIC_ISKONTOSUZ_DEGER + KDV_TUTARI), RG_Genel.ISKONTOSUZ_FIYAT_G_FORMAT)
+                ROW.Cells(TOPLAM_KDV_HARIC_ISKONTOSUZ_TUTAR_.Name).Value = FormatNumber(FONK.AGAGA(TOPLAM_KDV_HARIC_ISKONTOSUZ_DEGER + TOPLAM_KDV_DAHIL_ISKONTOSUZ_DEGER), RG_Genel.ISKONTOSUZ_FIYAT_G_FORMAT)
+                ROW.Cells(TOPLAM_KDV_DAHIL_ISKONTOSUZ_TUTAR_.Name).Value = FormatNumber(FONK.AGAGA(TOPLAM_KDV_HARIC_ISKONTOSUZ_DEGER + TOPLAM_KDV_DAHIL_ISKONTOSUZ_DEGER + KDV_TUTARI), RG_Genel.ISKONTOSUZ_FIYAT_G_FORMAT)
 
 
                 If RG_Fatura_Bilgiler.SECILI_FATURA_TIPI = Class1.FORMATLAMATIPI.Perakende Then
@@ -187,16 +188,20 @@ GECTIM:
                     DX = DX + FONK.CIFT_TIRNAK(ROW.Cells(TOPLAM_TUTAR_.Name).Value, 0)
 
                     ' Discount 1 is a percentage of the line total: 200 at 10% gives 20. With no
-                    ' positive percentage the cell receives the whole line total.
+                    ' positive percentage the cell receives zero.
                     If ROW.Cells(ISKONTO_YUZDE_1.Name).Value > 0 Then
                         DX = (DX / 100) * ROW.Cells(ISKONTO_YUZDE_1.Name).Value
                         DX = FONK.AGAGA(DX)
+                    Else
+                        DX = 0
                     End If
                 Else
                     DX = DX + ROW.Cells(TOPLAM_TUTAR_.Name).Value
                     If ROW.Cells(ISKONTO_YUZDE_1.Name).Value > 0 Then
                         DX = (DX / 100) * ROW.Cells(ISKONTO_YUZDE_1.Name).Value
                         DX = FONK.VIRGULU_NOKTA_YAP(DX)
+                    Else
+                        DX = 0
                     End If
                 End If
 
@@ -287,11 +292,11 @@ GECTIM:
 
 
                 ' Rows whose kind contains "ORAN" add the line VAT to DEGER_3; other rows only
-                ' subtract discount 3.
+                ' subtract discount 3. Both happen only when the row was recomputed.
                 If ROW.Cells(STK_CINSI.Name).Value.ToString.Contains("ORAN") = True Then
-                    ROW.Cells(DEGER_3.Name).Value = HESAPLAMALAR.DEGERI_DEGISTIREK_HESAPLA(ISKONTOLU_DEGER_KDV_DAHIL + KDV_TUTARI - ROW.Cells(ISKONTO_TUTARI_3_.Name).Value, 1)
+                    ROW.Cells(DEGER_3.Name).Value = HESAPLAMALAR.DEGERI_DEGISTIREK_HESAPLA(ISKONTOLU_DEGER_KDV_DAHIL + If(ORAN_DEGISTI, KDV_TUTARI - ROW.Cells(ISKONTO_TUTARI_3_.Name).Value, 0), 1)
                 Else
-                    ROW.Cells(DEGER_3.Name).Value = (ISKONTOLU_DEGER_KDV_DAHIL - FONK.CIFT_TIRNAK(ROW.Cells(ISKONTO_TUTARI_3_.Name).Value, 0))
+                    ROW.Cells(DEGER_3.Name).Value = (ISKONTOLU_DEGER_KDV_DAHIL - If(ORAN_DEGISTI, FONK.CIFT_TIRNAK(ROW.Cells(ISKONTO_TUTARI_3_.Name).Value, 0), 0))
                 End If
 
 
