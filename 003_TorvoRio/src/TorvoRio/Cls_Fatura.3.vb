@@ -146,17 +146,17 @@ Partial Public Class Cls_Fatura
         Dim IRSALIYE_ID_ As Int64 = dom.IRSALIYE_KAYDET(Class1.DB_ARA_TABLO, 0, CARI_SERI, Cari_ID, CARI_ESKI_HESAP_TURU_ID, Class1.KUR_VAR_MI, IRSALIYE_SERI, IRSALIYE_SIRA, IRSALIYE_NO, Date_Fatura_Tarihi.Value, TIPI, FATURA_SERI, FATURA_SIRA, FATURA_NO, Date_Fatura_Tarihi.Value, "", Class1.PB_Cinsi, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.MALIYET_PB_KUR, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.OZEL_PB_KUR, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.RASYONEL_PB_KUR, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.MALIYET_USD_KUR, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.OZEL_USD_KUR, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.RASYONEL_USD_KUR, Class1.PB_Cinsi, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.MALIYET_PB_KUR_2, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.OZEL_PB_KUR_2, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.RASYONEL_PB_KUR_2, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.MALIYET_USD_KUR_2, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.OZEL_USD_KUR_2, CLS_FIS_NO.FATURA_TARIHINDEKI_TKUR.RASYONEL_USD_KUR_2, DB_ARA_TABLO, 2, 2, 1, Class1.ProjeId, True, DC_Kasa.EditValue, vbNullString, vbNullString, Class1.Kullanici_ID, vbNullString, False, True, False)
 
         Dim hedef As DataGridView = Description_.Fatura_Hareketleri
-        ' Rows.Count - 1 is the index of the last grid row, and the loops below stop one before
+        ' Rows.Count - 1 is the index of the last grid row, and the line loop below stops one before
         ' it, so that row is never saved. With AllowUserToAddRows it is the empty new-row
         ' placeholder. For example, 4 rows give SON_SATIR = 3, and rows 0 to 2 are saved. An empty
         ' grid, or one holding only that row, saves no lines.
         Dim SON_SATIR As Integer = hedef.Rows.Count - 1
 
-        For A As Integer = 0 To SON_SATIR - 1
+        If SON_SATIR > 0 Then
             BORCLU_KAYDET(Class1.KUR_VAR_MI, Cari_ID, CLS_FIS_NO.FATURA_ALIS, Date_Fatura_Tarihi.Value, HESAP_PLANI_BUL("320"), FATURA_SERI, FATURA_SIRA, FATURA_NO, USD_ALIS_TUTAR, TL_ALIS_TUTAR, 0, vbNullString, vbNullString, 0, vbNullString, cls_Pb_kur.MevcutPBId, TUR_ALICI, 0, Class1.DB_ARA_TABLO, 2, 2, 0, Class1.ProjeId, False, False, False, False, True, SUBE_ID, 0, Class1.DepoId)
             ALACAKLI_KAYDET(Class1.KUR_VAR_MI, Cari_ID, CLS_FIS_NO.FATURA_SATIS, Date_Fatura_Tarihi.Value, HESAP_PLANI_BUL("120"), FATURA_SERI, FATURA_SIRA, FATURA_NO, USD_ALIS_TUTAR, TL_ALIS_TUTAR, 0, vbNullString, vbNullString, 0, vbNullString, cls_Pb_kur.MevcutPBId, TUR_ALICI, 0, Class1.DB_ARA_TABLO, 2, 2, 0, Class1.ProjeId, False, False, False, False, True, SUBE_ID, 0, Class1.DepoId)
 
-        Next
+        End If
 
         Dim HAREKET_ID As Int64
         For S As Integer = 0 To SON_SATIR - 1
