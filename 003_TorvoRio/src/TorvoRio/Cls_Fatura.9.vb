@@ -48,7 +48,7 @@ Partial Public Class Cls_Fatura
             Case FATURA_TURLERI.SATIS_FATURA : Aktif_Fatura_Tipi = Cls_Fatura.Fatura_Tipi.Satis_Fatura
             Case FATURA_TURLERI.ALIS_IADE_FATURA : Aktif_Fatura_Tipi = Cls_Fatura.Fatura_Tipi.Alis_Iade_Fatura
             Case FATURA_TURLERI.SATIS_IADE_FATURA : Aktif_Fatura_Tipi = Cls_Fatura.Fatura_Tipi.Satis_Iade_Fatura
-            Case Else : MsgBox(MetinKontrol("HATA OLUŞTU... Lütfen Yazılımcı Firma ile Görüşünüz..."), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, ProgramAdi) : Exit Sub
+            Case Else : MsgBox(MetinKontrol("HATA OLUŞTU... Lütfen Yazılımcı Firma ile Görüşünüz..."), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, ProgramAdi) : Fatura_Detay = False : Exit Sub
         End Select
         ' Set before the fields are written, so the form can tell loaded values from user edits.
         form_acildi = True
