@@ -77,7 +77,7 @@ Partial Public Class Cls_Fatura_OdemeTahsilat
                 frmKasaBankaGunlukIslemGirisi.ctrlKasaBankaGunlukIslem.FaturayiDuzenle(_Fatura, REFERANS_ENUM.SATIS_FATURASI, _FATID)
             ' These types follow the sales path in full, with the SPLIT_SATIS form mode and the
             ' SATIS_FATURASI reference.
-            Case Fatura_Hareket_Tipi.PERAKENDE_SATIS_FATURASI, Fatura_Hareket_Tipi.ALINAN_PROFORMA_FATURA, Fatura_Hareket_Tipi.VERILEN_PROFORMA_FATURA
+            Case Fatura_Hareket_Tipi.PERAKENDE_SATIS_FATURASI, Fatura_Hareket_Tipi.VERILEN_PROFORMA_FATURA
                 '*******PEŞİN SATIŞ FATURASI İADE İŞLEMİ*******
                 '**KASA TAHSILAT**
 
@@ -178,7 +178,7 @@ Partial Public Class Cls_Fatura_OdemeTahsilat
                 ' True.
                 _Fatura.FATURA_IADE_MI = False
                 frmKasaBankaGunlukIslemGirisi.ctrlKasaBankaGunlukIslem.FaturayiDuzenle(_Fatura, REFERANS_ENUM.ALIS_FATURASI, _FATID)
-            Case Fatura_Hareket_Tipi.ALINAN_SIPARIS_FORMU, Fatura_Hareket_Tipi.SATINALMA_SIPARIS_FORMU, Fatura_Hareket_Tipi.VERILEN_PROFORMA_FATURA
+            Case Fatura_Hareket_Tipi.ALINAN_SIPARIS_FORMU, Fatura_Hareket_Tipi.SATINALMA_SIPARIS_FORMU, Fatura_Hareket_Tipi.ALINAN_PROFORMA_FATURA
                 '*********PEŞİN ALIŞ FATURASI İADE İŞLEMİ********
 
                 frmKasaBankaGunlukIslemGirisi.ShowForm(Class_KayitGoster.ISLEM_BILGI_ID.SPLIT_ALIS_CHEKAPPNEW, _FATID, , _DtPeriferikKasa, , , nextVersion)
