@@ -68,6 +68,7 @@ Partial Public Class Cls_Stok
 
                 If FaturaHareketId <> 0 Or FaturaHareketId <> Nothing Then
                     Dim SubeToplamDs As DataSet = cls.FATURA_HAREKET_SUBE_TOPLAM_SELECT(FaturaHareketId, Nothing, Nothing, FirmaNo)
+                    FaturaKayitSayisi = cls.FATURA_GIRIS().Tables(0).Select("FATURA_HAREKET_ID=" & FaturaHareketId).Length
                     SubeMiktar = SubeToplamDs.Tables(0).Rows(0).Item("FATURA_HAREKET_SUBE_ALIS_MIKTAR")
                     SubeBakiye = SubeToplamDs.Tables(0).Rows(0).Item("FATURA_HAREKET_SUBE_ALIS_MIKTAR")
                 End If
@@ -189,6 +190,7 @@ Partial Public Class Cls_Stok
                 ' movements. SubeBakiye otherwise stays 0.
                 If FaturaHareketId <> 0 Or FaturaHareketId <> Nothing Then
                     Dim SubeToplamDs As DataSet = cls.FATURA_HAREKET_SUBE_TOPLAM_SELECT(FaturaHareketId, Nothing, Nothing, FirmaNo)
+                    FaturaKayitSayisi = cls.FATURA_CIKIS().Tables(0).Select("FATURA_HAREKET_ID=" & FaturaHareketId).Length
                     SubeMiktar = SubeToplamDs.Tables(0).Rows(0).Item("FATURA_HAREKET_SUBE_ALIS_MIKTAR")
                     SubeBakiye = SubeToplamDs.Tables(0).Rows(0).Item("FATURA_HAREKET_SUBE_ALIS_MIKTAR")
                 End If
