@@ -9,7 +9,7 @@ Partial Public Class Cls_Stok
 
     Public Function STOK_RESIM_AC(ByVal DOSYA As String) As Image
 
-        Dim fs As FileStream = New FileStream(DOSYA, FileMode.Open, FileAccess.Read)
+        Using fs As FileStream = New FileStream(DOSYA, FileMode.Open, FileAccess.Read)
 
         Dim KAYNAK_RESIM As Image = Image.FromStream(fs)
         ' Copying into a new Bitmap frees the image from the stream, which GDI+ otherwise needs
@@ -25,12 +25,15 @@ Partial Public Class Cls_Stok
         If dosyaboyutu > 200.0 Then
             ' Whatever the user answers, the picture is dropped and Nothing is returned.
             Dim DEGER As MsgBoxResult = MsgBox(msj_resim_buyuk_boyutlu, MsgBoxStyle.ApplicationModal + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Information, Uyari)
+            RESIM.Dispose()
             RESIM = Nothing
         End If
 
         fs.Close()
 
         Return RESIM
+
+        End Using
 
     End Function
 
