@@ -20,11 +20,13 @@ Public Class FRX_DOSYA_KONTROL
                 End If
             End If
         Loop Until line Is Nothing
+        dosyalar.Close()
 
         For c As Integer = 0 To lines.Count - 1
             Dim sliots() As String = lines(c).Split(CType("!", Char))
             If sliots.Length = 2 Then
                 Dim indirildi As Boolean = FTP_Dosya_Indir(ftpAyar, Rapor_Klasoru() & "TEMP\" & sliots(0) & ".FRX", "REPORT/" & sliots(0) & ".FRX")
+                If Not indirildi Then Continue For
                 If IO.File.Exists(Rapor_Klasoru() & sliots(0) & ".FRX") Then
                     bykRpr.Load(Rapor_Klasoru() & sliots(0) & ".FRX")
                     TB_BYKRPR.Load(Rapor_Klasoru() & "TEMP\" & sliots(0) & ".FRX")
