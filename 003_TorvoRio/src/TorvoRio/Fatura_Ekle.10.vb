@@ -136,7 +136,7 @@ Partial Public Class Fatura_Ekle
                                         TicariFonksiyonlar(CInt(TOPTAN_SATIS_G_F.Tag),
                                         ds.Tables(0).Rows(0)("TAMUNVAN") & "-" & Cari_Acklm.Text,
                                         ProformaTarihFarklimiNormaLmi(Tarih1.Text, Tarih2.Text, Tarih3.Text),
-                                        AraToplam.Text, Tarih3.Text & "/" & vbNewLine & Today.ToShortTimeString &
+                                        AraToplam.Text, Tarih3.Text & "/" & vbNewLine & Now.ToShortTimeString &
                                         "/" & vbNewLine & TextBox1.Text, OptionsUser.Tables(0).Rows(0)(TicariFonksiyonlar(CInt(PERAKENDE_S_L.Tag), SirketAdi, CInt(KASA_DEVIR_ALIS_F.Tag))),
                                         TicariFonksiyonlar(CInt(ALINAN_SIPARIS_F.Tag), 0,
                                         TicariFonksiyonlar(CInt(ALISF35.Tag),
