@@ -63,11 +63,11 @@ Partial Public Class Fatura_Ekle
                 ctj = "MUSTERI"
                 ctk = EvraknoStringBul(EvrakTipi.Toptan_Satis_Faturasi)
             Case Cls_Fatura.Fatura_Tipi.Alinan_Hizmet_Faturasi
-                ctj = "MUSTERI"
-                ctk = EvraknoStringBul(EvrakTipi.Toptan_Satis_Faturasi)
-            Case Cls_Fatura.Fatura_Tipi.Verilen_Hizmet_Faturasi
                 ctj = "TEDARIKCI"
                 ctk = EvraknoStringBul(EvrakTipi.Mal_Alis_Faturasi)
+            Case Cls_Fatura.Fatura_Tipi.Verilen_Hizmet_Faturasi
+                ctj = "MUSTERI"
+                ctk = EvraknoStringBul(EvrakTipi.Toptan_Satis_Faturasi)
             Case Cls_Fatura.Fatura_Tipi.Mal_Alis_Iade_Faturasi
                 ctj = "TEDARIKCI"
                 ctk = EvraknoStringBul(EvrakTipi.Mal_Alis_Faturasi)
