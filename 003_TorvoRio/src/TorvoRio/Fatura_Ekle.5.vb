@@ -64,7 +64,9 @@ Namespace TorvoRio
                 End If
                 ' The combo cell's value is picked from the list built just above, so both
                 ' conditional additions must run before this line.
-                ElleFen.CommandList.SplitMenu(HUCRE_LISTE, ElleFen.NodeInfo.SplitMenu(ElleFen.OptionsListPartitionSettings.SplitMenu(ElleFen.LineFactory.SplitMenu(HUCRE_LISTE), ElleFen.IconSet.SplitMenu(312872))))
+                If HUCRE_LISTE.Items.Count > 0 Then
+                    ElleFen.CommandList.SplitMenu(HUCRE_LISTE, ElleFen.NodeInfo.SplitMenu(ElleFen.OptionsListPartitionSettings.SplitMenu(ElleFen.LineFactory.SplitMenu(HUCRE_LISTE), ElleFen.IconSet.SplitMenu(312872))))
+                End If
                 ElleFen.CommandList.SplitMenu(HUCRE7, ElleFen.NodeService.SplitMenu(8740))
                 ElleFen.CommandList.SplitMenu(HUCRE10, ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(SATIR, ElleFen.NodeService.SplitMenu(75710))))
                 ' The column that supplies the base price is chosen at run time by ctj, not fixed
