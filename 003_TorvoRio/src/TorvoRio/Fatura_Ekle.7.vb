@@ -120,9 +120,8 @@ Namespace TorvoRio
                 ' This call takes a value derived from the control set in the chosen case, so it
                 ' has to follow the Select Case.
                 ElleFen.NodeResolver.SplitMenu(Me, ElleFen.OptionsTable.SplitMenu(ElleFen.ActivatorSerializer.SplitMenu(Me)))
-                ' The same load and fill is repeated unconditionally at 112 to 120. The
-                ' ClientManager control therefore ends up with the values from that second pass in
-                ' every mode.
+                ' The same load and fill is repeated at 112 to 120 only in the other mode, so the
+                ' selection made below stays in place in this one.
                 dsEAlan = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(341745))
                 drItm = ElleFen.ContextSet.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsEAlan), ElleFen.IconSet.SplitMenu(313988)))
                 ElleFen.EmulatorProvider.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsEAlan), ElleFen.IconSet.SplitMenu(313992))), drItm, ElleFen.IconSet.SplitMenu(313996))
@@ -151,7 +150,7 @@ Namespace TorvoRio
                 ElleFen.ClientEventArgs.SplitMenu(ElleFen.PluginToken.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ComponentHelper.SplitMenu(ElleFen.TextFileService.SplitMenu(ElleFen.PluginToken.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(314036))))
                 ElleFen.ClientEventArgs.SplitMenu(ElleFen.PartitionFactory.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ComponentHelper.SplitMenu(ElleFen.TextFileService.SplitMenu(ElleFen.PartitionFactory.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(314040))))
                 ElleFen.ClientEventArgs.SplitMenu(ElleFen.MethodType.SplitMenu(Me), ElleFen.Selection.SplitMenu(ElleFen.ComponentHelper.SplitMenu(ElleFen.TextFileService.SplitMenu(ElleFen.MethodType.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(314044))))
-            End If
+            Else
 
             dsEAlan = ElleFen.BuilderSettings.SplitMenu(ElleFen.NodeService.SplitMenu(341745))
             ' ClientManager is first given FormCollectionPartitionSettings.nextVersion and then
@@ -165,9 +164,10 @@ Namespace TorvoRio
             ElleFen.ConnectionSet.SplitMenu(ElleFen.ClientManager.SplitMenu(Me), ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(dsEAlan), ElleFen.IconSet.SplitMenu(314076)))
             ElleFen.DomainSettings.SplitMenu(ElleFen.ClientManager.SplitMenu(Me), ElleFen.NodeService.SplitMenu(8743))
             ElleFen.PackageStack.SplitMenu(ElleFen.ClientManager.SplitMenu(Me), ElleFen.NodeService.SplitMenu(8725))
-            ' This mirrors 100 but runs in every mode, after the control was filled at 118. Moving
+            ' This mirrors 100 for the other mode, after the control was filled at 118. Moving
             ' it above 118 would act on the earlier contents.
             ElleFen.Line.SplitMenu(ElleFen.ClientManager.SplitMenu(Me), ElleFen.IconSet.SplitMenu(314080))
+            End If
 
             If If(ElleFen.ToolboxToken.Duzenleme, 1, 0) = ElleFen.IconSet.SplitMenu(314084) Then
                 ' The value from the grid is kept only in this local. Only BOS_SATIR_EKLE carries
