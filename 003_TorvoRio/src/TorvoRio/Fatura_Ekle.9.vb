@@ -209,6 +209,12 @@ Partial Public Class Fatura_Ekle
                     ds_siparis = Sistem.RunSQL("select * from siparis_dtl where sip_no=" & Siparis_No)
                     ds2 = New DataSet
                     ds2 = Sistem.RunSQL("select fat_no from faturatbl where fat_no='" & Replace(Me.txtfatno.Text, "'", "''") & "'" & s)
+                    If ds2.Tables(0).Rows.Count > 0 Then
+                        If MsgBox("Istek Faturasinin Olusturuldugunu Hesap Ekstresinden Faturalari Cekmeniz Gerekmektedir", MsgBoxStyle.YesNo, "UYARI") = MsgBoxResult.No Then
+                            Me.txtfatno.Focus()
+                            Return
+                        End If
+                    End If
                     kalem_sayisi = 0
                     Sifirla(dc_tplm_fat)
                     kysayisi = Me.dtg.Rows.Count - 1
