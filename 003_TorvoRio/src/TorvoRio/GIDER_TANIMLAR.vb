@@ -187,6 +187,8 @@ Public Class GIDER_TANIMLAR
                 Dim result As MsgBoxResult = MsgBox(ElleFen.NodeService.SplitMenu(134569), CType(ElleFen.IconSet.SplitMenu(148432), MsgBoxStyle))
                 ANA_EKRAN_YENILE()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                GIDER_TANIMLAR_ARA()
                 Exit Sub
             End Try
         End If
