@@ -22,9 +22,6 @@ Public Class KASAKARTI_SEC
     ''' </summary>
     Sub KASAKARTI_SEC_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
-            Button_Sec.PerformClick()
-        End If
-        If e.KeyCode = Keys.S Then
             Me.Dispose(True)
         End If
         If e.KeyCode = Keys.Alt Or e.Alt And e.KeyCode = Keys.S Then
