@@ -19,8 +19,8 @@ Partial Public Class KASA_ANA
             If If(ElleFen.ContextStreamConditionTable.SplitMenu(ElleFen.SelectionLoader.dof), 1, 0) = ElleFen.IconSet.SplitMenu(152148) Then
                 Dim cevap As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(360669), ElleFen.IconSet.SplitMenu(152152), ElleFen.FormCollectionPartitionSettings.nextVersion)
             Else
-                ' Any exception raised in either branch is caught by this Try, and the handler
-                ' returns without further steps.
+                ' Any exception raised in either branch is caught by this Try, which shows the
+                ' error message and refreshes the form.
                 Try
                     Dim kasaVeri As DataSet = ElleFen.SymbolScope.SplitMenu()
                     ' The branch is chosen by SelectionLoader.ecd on a value read from the grid
@@ -96,6 +96,8 @@ Partial Public Class KASA_ANA
                         ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
                     End If
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    ElleFen.OutlineResolverConditionTable.SplitMenu(Me)
                 End Try
             End If
         End If
