@@ -64,7 +64,9 @@ Public Class RAPORLAR_ANA
             .Buton_Aktif(ANA, ANA.Btn_Yenile)
         End With
         ' Closes every form hosted in Panel_Mdi together with this screen.
-        For Each frm As Form In Panel_Mdi.Controls
+        Dim hosted(Panel_Mdi.Controls.Count - 1) As Control
+        Panel_Mdi.Controls.CopyTo(hosted, 0)
+        For Each frm As Form In hosted
             frm.Close()
         Next
         Me.Visible = False
