@@ -78,8 +78,8 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
                 End If
                 ' This is the last confirmation, and nothing is changed unless the answer matches.
                 If CInt(ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(364042), CType(ElleFen.IconSet.SplitMenu(156048), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)) = ElleFen.IconSet.SplitMenu(156052) Then
-                    ' An exception from any step stops the remaining steps with no message, and
-                    ' steps that already ran are not undone here.
+                    ' An exception from any step stops the remaining steps and its message is shown,
+                    ' and steps that already ran are not undone here.
                     Try
                         ' This assigns the shared ElleFen.SelectionLoader.dpd, and the call
                         ' below reads it, so this line has to stay first.
@@ -100,6 +100,7 @@ Partial Public Class RAPOR_BANKA_BAKIYELER
                         ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(134569), CType(ElleFen.IconSet.SplitMenu(156092), MsgBoxStyle), ElleFen.FormCollectionPartitionSettings.nextVersion)
                         ElleFen.SelectionLoader.TahsilatMod()
                     Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Critical)
                     End Try
                 End If
             End If
