@@ -117,6 +117,7 @@ Partial Public Class RAPOR_CARI_BAKIYELER
                     ' in the Try completed without an exception.
                     ElleFen.SelectionLoader.TahsilatMod()
                 Catch yeserror As Exception
+                    MsgBox(yeserror.Message, MsgBoxStyle.Critical)
                 End Try
             End If
         End If
