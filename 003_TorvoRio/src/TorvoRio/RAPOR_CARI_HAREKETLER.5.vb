@@ -195,6 +195,7 @@ Partial Public Class RAPOR_CARI_HAREKETLER
                     ElleFen.AssemblySettings.SplitMenu(ElleFen.ResourceCollectionConditionTable.SplitMenu(Me))
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
     End Sub
