@@ -257,6 +257,7 @@ Partial Public Class RAPOR_KASA_HAREKETLER
                 ElleFen.AssemblySettings.SplitMenu(ElleFen.ControlStreamProjectScope.SplitMenu(Me))
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
