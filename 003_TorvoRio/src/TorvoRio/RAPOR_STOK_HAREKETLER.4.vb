@@ -80,7 +80,7 @@ Namespace TorvoRio
                     Dim sonuc As MsgBoxResult = MsgBox("", MsgBoxStyle.Exclamation, MESAJ_BASLIGI)
                 Else
                     Dim ds As New DataSet
-                    ' An exception here ends the edit silently, with no list refresh.
+                    ' An exception here ends the edit with a message, with no list refresh.
                     Try
                         ' Both branches reload the movement and stop with a message when the query
                         ' returns no rows.
@@ -111,6 +111,7 @@ Namespace TorvoRio
                             Button_Ara.PerformClick()
                         End If
                     Catch ex As Exception
+                        Dim hata As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
                     End Try
                 End If
             End If
