@@ -176,6 +176,7 @@ Partial Public Class STOK_ANA
                 SecilenTab = PARAKENDE_STOK_DURUM_TV
 
                 NT = Class1.CreateNewNode(My.Resources.page_copy, "0262 - Peraknede Stok Durumu",, Class1.FORMATLAMATIPI.GRAFIK, "STOK", SecilenTab, True)
+                BA.TreeView1.Nodes.Add(NT)
 
                 e.image = My.Resources.delete
             Else
@@ -195,6 +196,7 @@ Partial Public Class STOK_ANA
                 SecilenTab = TOPTAN_STOKLAR_TV
 
                 NT = Class1.CreateNewNode(My.Resources.page_copy, "0261 - Parakende Stok Durumları",, Class1.FORMATLAMATIPI.GRAFIK, "STOK", SecilenTab, True)
+                BA.TreeView1.Nodes.Add(NT)
 
                 e.image = My.Resources.delete
             Else
