@@ -103,6 +103,8 @@ Public Class STOK_DETAYLI_ARA
                 Me.Visible = False
             Case STOK_ARAMA_KAYNAGI.Fatura
                 Me.Visible = False
+            Case STOK_ARAMA_KAYNAGI.Siparis
+                Me.Visible = False
         End Select
 
     End Sub
@@ -132,7 +134,7 @@ Public Class STOK_DETAYLI_ARA
         SAVE_FORMDATA(Me, True)
         Dim SORGU As DataSet = BAGLAN_STOK()
         SORGU = ElleFen.SelectionLoader.dpb.STOK_KARTLARI_DETAYLI_QUERY(Text_Kodu.Text, Text_Barkodu.Text, Text_StokAdi.Text, Combo_Grup.Text, Combo_Tur.Text, Combo_Birim.Text, Combo_AltBirim.Text, Combo_Ara_Grup.Text, Combo_Alt_Grup.Text, FILTRE, DURUM)
-        STOK_DETAYLI_LISTE.MANUEL_STOK_RAPOR_STR = SORGU
+        If AKTIF_STOK_ARAMA = STOK_ARAMA_KAYNAGI.Manuel Then STOK_DETAYLI_LISTE.MANUEL_STOK_RAPOR_STR = SORGU
         ' The result goes to the slot of the list form that matches the part of the program that
         ' opened the search. Only the three sources listed here hide the dialog.
         Select Case AKTIF_STOK_ARAMA
