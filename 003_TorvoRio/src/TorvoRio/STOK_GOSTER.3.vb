@@ -62,7 +62,7 @@ Partial Public Class STOK_GOSTER
                             ds = ElleFen.SymbolScope.SplitMenu()
                             ' The query text is built from the PathOptions box's current text, so
                             ' it checks the value as typed, not the stored one.
-                            ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(512953), ElleFen.AssemblyInfo.SplitMenu(ElleFen.PathOptions.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(2067)))
+                            ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(512953), ElleFen.AssemblyInfo.SplitMenu(ElleFen.PathOptions.SplitMenu(Me)).Replace("'", "''"), ElleFen.NodeService.SplitMenu(2067)))
                             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(342456)))) <> ElleFen.IconSet.SplitMenu(342460) Then
                                 Dim Uyari As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(513078), CType(ElleFen.IconSet.SplitMenu(342464), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
                                 Dim Malzeme_Fisi As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.PathOptions.SplitMenu(Me))
@@ -74,7 +74,7 @@ Partial Public Class STOK_GOSTER
                         End If
                         If GrupBirimlerThread_Cari_Carpan_Ekle = True Then
                             ds = ElleFen.SymbolScope.SplitMenu()
-                            ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(513135), ElleFen.AssemblyInfo.SplitMenu(ElleFen.TreeNodeSite.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(2067)))
+                            ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(513135), ElleFen.AssemblyInfo.SplitMenu(ElleFen.TreeNodeSite.SplitMenu(Me)).Replace("'", "''"), ElleFen.NodeService.SplitMenu(2067)))
                             If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(342468)))) <> ElleFen.IconSet.SplitMenu(342472) Then
                                 Dim Uyari As MsgBoxResult = ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(507591), CType(ElleFen.IconSet.SplitMenu(342476), MsgBoxStyle), ElleFen.NodeService.SplitMenu(239105))
                                 Dim Malzeme_Fisi As Boolean = ElleFen.ActivitySerializer.SplitMenu(ElleFen.TreeNodeSite.SplitMenu(Me))
@@ -200,6 +200,12 @@ Partial Public Class STOK_GOSTER
                 ds = ElleFen.SymbolScope.SplitMenu()
                 ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(225336), ElleFen.DeviceResolver.SplitMenu(ElleFen.StubFactory.nextVersion), ElleFen.NodeService.SplitMenu(2067)))
                 Adet = ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(342640))))
+                If Adet = ElleFen.IconSet.SplitMenu(342644) Then
+                    Dim Onceki_Kod As Long = ElleFen.StubFactory.nextVersion
+                    ElleFen.PcitureFactory.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA), ElleFen.IconSet.SplitMenu(342624), ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) + ElleFen.IconSet.SplitMenu(342628)), ElleFen.IconSet.SplitMenu(342632) <> 0)
+                    ElleFen.StubFactory.nextVersion = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA)), ElleFen.IconSet.SplitMenu(342636))))
+                    If ElleFen.StubFactory.nextVersion = Onceki_Kod Then Exit Do
+                End If
             Loop Until Adet <> ElleFen.IconSet.SplitMenu(342644)
             ' This reloads SinifStok from the new key, so the card shows the record that was moved
             ' to.
@@ -222,6 +228,12 @@ Partial Public Class STOK_GOSTER
                 ds = ElleFen.SymbolScope.SplitMenu()
                 ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(308042), ElleFen.DeviceResolver.SplitMenu(ElleFen.StubFactory.nextVersion), ElleFen.NodeService.SplitMenu(2067)))
                 Adet = ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(342676))))
+                If Adet = ElleFen.IconSet.SplitMenu(342680) Then
+                    Dim Onceki_Kod As Long = ElleFen.StubFactory.nextVersion
+                    ElleFen.PcitureFactory.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA), ElleFen.IconSet.SplitMenu(342660), ElleFen.DialogTableConditionTable.SplitMenu(ElleFen.BookmarkEventArgsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA))) - ElleFen.IconSet.SplitMenu(342664)), ElleFen.IconSet.SplitMenu(342668) <> 0)
+                    ElleFen.StubFactory.nextVersion = ElleFen.NetworkQueue.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.NetworkTypeToolboxLayout.SplitMenu(My.Forms.STOK_ANA)), ElleFen.IconSet.SplitMenu(342672))))
+                    If ElleFen.StubFactory.nextVersion = Onceki_Kod Then Exit Do
+                End If
             Loop Until Adet <> ElleFen.IconSet.SplitMenu(342680)
             ElleFen.PackageContext.SplitMenu(SinifStok, ElleFen.StubFactory.nextVersion, ElleFen.IconSet.SplitMenu(342684) <> 0, ElleFen.IconSet.SplitMenu(342688) <> 0)
         End If
