@@ -142,7 +142,7 @@ Public Class STOK_SEC
                     My.Forms.SIPARISLER.CB_STOK_KODU.DataSource = STOK_ARA_DS.Tables(0)
                     My.Forms.SIPARISLER.CB_STOK_KODU.Text = CStr(DGV_STOK.CurrentRow.Cells(1).Value)
                 Case STOK_SECIM_TIPLERI.SIPARIS_STOK_ADI
-                    My.Forms.SIPARISLER.CB_STOK_KODU.DataSource = STOK_ARA_DS.Tables(0)
+                    My.Forms.SIPARISLER.CB_STOK_ADI.DataSource = STOK_ARA_DS.Tables(0)
                     My.Forms.SIPARISLER.CB_STOK_ADI.Text = CStr(DGV_STOK.CurrentRow.Cells(2).Value)
             End Select
 
