@@ -10,7 +10,7 @@ Public Class Separator
     Dim _color2 As Color = Color.White
     Dim _orientation As enmOrientation = enmOrientation.Horizontal
 
-    <DefaultValue(GetType(Color), "Anka")>
+    <DefaultValue(GetType(Color), "128, 128, 255")>
     Public Property Color1() As Drawing.Color
         Get
             Return _color1
@@ -76,18 +76,20 @@ Public Class Separator
     Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
         ' BackColor is painted first, then the lines are drawn over it.
         MyBase.OnPaintBackground(e)
+        Using pen1 As New Pen(Color1), pen2 As New Pen(Color2)
         If Me.Orientation = enmOrientation.Horizontal Then
             '--- Arkaplan rengini çiz (Color1)
-            e.Graphics.DrawLine(New Pen(Color1), 0, 0, Me.Width, 0)
+            e.Graphics.DrawLine(pen1, 0, 0, Me.Width, 0)
 
             '--- Kirişe paralel renkleri doldur (Color2)
-            e.Graphics.DrawLine(New Pen(Color2), 0, 1, Me.Width, 1)
+            e.Graphics.DrawLine(pen2, 0, 1, Me.Width, 1)
         Else
             '--- Arkaplan rengini çiz (Color1)
-            e.Graphics.DrawLine(New Pen(Color1), 0, 0, 0, Me.Height)
+            e.Graphics.DrawLine(pen1, 0, 0, 0, Me.Height)
             '--- Kirişe paralel renkleri doldur (Color2)
-            e.Graphics.DrawLine(New Pen(Color2), 1, 0, 1, Me.Height)
+            e.Graphics.DrawLine(pen2, 1, 0, 1, Me.Height)
         End If
+        End Using
     End Sub
 
 End Class
