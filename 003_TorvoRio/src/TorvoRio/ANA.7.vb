@@ -185,7 +185,7 @@ Partial Public Class ANA
             End If
             If ElleFen.DriveHelper.SplitMenu(ElleFen.StreamSerializer.SplitMenu(Me)) = ElleFen.IconSet.SplitMenu(356524) Then
                 ElleFen.ProcessTree.SplitMenu(ElleFen.StreamSerializer.SplitMenu(Me), ElleFen.IconSet.SplitMenu(356528))
-                ElleFen.DeploymentConverter.SplitMenu(ElleFen.ConditionEditor.SplitMenu(Me), ElleFen.IconHelper.SplitMenu())
+                ElleFen.DeploymentConverter.SplitMenu(ElleFen.PaneInfo.SplitMenu(Me), ElleFen.IconHelper.SplitMenu())
             End If
             ' This runs on every pass through this branch, after the three optional updates above.
             ElleFen.ProcessTree.SplitMenu(ElleFen.PaneStream.SplitMenu(Me), ElleFen.IconSet.SplitMenu(356532))
