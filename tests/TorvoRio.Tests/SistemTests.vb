@@ -130,6 +130,24 @@ Public Class SistemTests
     End Sub
 
     <Fact>
+    Public Sub AReportMissingOnTheServerIsSkippedAndTheNextOneIsStillDownloaded()
+        Dim sunucu As String = IO.Path.Combine(IO.Path.GetTempPath(), "frx" & Now.Ticks)
+        Dim ad As String = "T" & Now.Ticks
+        IO.Directory.CreateDirectory(IO.Path.Combine(sunucu, "REPORT"))
+        IO.File.WriteAllText(IO.Path.Combine(sunucu, "REPORT", "FRX_LISTESI.TXT"), ad & "X!1" & vbLf & ad & "!1" & vbLf)
+        IO.File.WriteAllText(IO.Path.Combine(sunucu, "REPORT", ad & ".FRX"), "<Report ReportInfo.Version=""1""/>")
+        Dim yerel As String = TorvoRio.Rapor_Klasoru()
+        ElleFen.SelectionLoader.dnv.SUNUCU = New Uri(sunucu).AbsoluteUri
+        Call New TorvoRio.FRX_DOSYA_KONTROL().FRX_DOSYA_INDIR()
+        Assert.False(IO.File.Exists(yerel & ad & "X.FRX"))
+        Assert.True(IO.File.Exists(yerel & ad & ".FRX"))
+        For Each dosya As String In IO.Directory.GetFiles(yerel, ad & "*", IO.SearchOption.AllDirectories)
+            IO.File.Delete(dosya)
+        Next
+        IO.Directory.Delete(sunucu, True)
+    End Sub
+
+    <Fact>
     Public Sub WithoutALicenceTheTrialCheckStopsUseAndTheLicenceWindowAsksForOne()
         TestDatabase.UseTestDatabase()
         TestDatabase.Query("DELETE FROM DOGRULAMA")

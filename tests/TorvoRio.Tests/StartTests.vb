@@ -14,6 +14,21 @@ Public Class StartTests
         Assert.IsType(Of TorvoRio.BASLA)(appType.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app, Nothing))
     End Sub
 
+    ''' <summary>
+    ''' The login reads the company numbers from KULLANICI_ADMIN.txt; a missing file is made again with
+    ''' three zeros, whatever an earlier read left behind.
+    ''' </summary>
+    <Fact>
+    Public Sub AMissingCompanyFileIsMadeAgainWithThreeZeros()
+        Dim dosya As String = System.Windows.Forms.Application.StartupPath & "\KULLANICI_ADMIN.txt"
+        ElleFen.OturumBilgileri.FirmaID = 5
+        ElleFen.FirmaListesi.FirmaKaydet()
+        IO.File.Delete(dosya)
+        TorvoRio.GET_CONFIG_VARIABLES()
+        Assert.Equal(0L, ElleFen.OturumBilgileri.FirmaID)
+        Assert.Equal({"0", "0", "0"}, IO.File.ReadAllLines(dosya))
+    End Sub
+
     Private Shared Function LoginForm(ByVal user As String) As TorvoRio.GIRIS
         TestDatabase.UseTestDatabase()
         TestDatabase.Query("DELETE FROM KULLANICILAR")
