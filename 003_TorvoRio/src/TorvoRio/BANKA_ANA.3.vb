@@ -72,6 +72,7 @@ Partial Public Class BANKA_ANA
                     MsgBox("", MsgBoxStyle.Information, PROGRAM_ADI)
                     ListeleriYenile()
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, PROGRAM_ADI)
                 End Try
             End If
         End If
