@@ -108,6 +108,25 @@ Public Class KasaBankaTests
     End Sub
 
     <Fact>
+    Public Sub EscapeLeavesTheCashBoxPickerWithoutChoosing()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = NewId()
+        TestDatabase.Query("INSERT INTO KASA (ID, KODU, KASA_ADI, GIREN, CIKAN) VALUES (@p0, @p1, @p1, 0, 0)", id, "E" & id)
+        Using picker As New KASAKARTI_SEC
+            picker.Show()
+            picker.DGV_KASA.CurrentCell = picker.DGV_KASA.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(0).Value) = id).Cells(1)
+            ElleFen.ToolboxProvider.cav = MODULEKASA.KASA_SECIM_TURU.VIRMAN
+            Global.My.MyProject.Forms.KASA_HAREKET_EKLE.aoj = 1
+            ' A plain S keeps the window open.
+            picker.KASAKARTI_SEC_KeyDown(picker, New KeyEventArgs(Keys.S))
+            Assert.False(picker.IsDisposed)
+            picker.KASAKARTI_SEC_KeyDown(picker, New KeyEventArgs(Keys.Escape))
+            Assert.True(picker.IsDisposed)
+        End Using
+        Assert.NotEqual(id, CInt(Global.My.MyProject.Forms.KASA_HAREKET_EKLE.Combo_Kasa1.SelectedValue))
+    End Sub
+
+    <Fact>
     Public Sub TheMoneyCountMultipliesEachDenomination()
         Using window As New PARA_SAYMA
             window.MIKTAR_005.Text = "3"
