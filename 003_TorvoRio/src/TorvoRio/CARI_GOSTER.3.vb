@@ -164,10 +164,11 @@ Partial Public Class CARI_GOSTER
                 ElleFen.SelectionLoader.IslemKaydet("Cari kaydı güncellendi", "Cari", Class_KayitGoster.ISLEM_BILGI_ID.CARI_GUNCELLE, ISLEM_TURU.GUNCELLEME, ESKI_KAYIT, Nothing, KULLANICI_ADI_SOYADI)
                 If Option_Aktif.Checked Then pasif = True
                 If Option_Pasif.Checked Then pasif = False
-                If Text_Bonus_Yuzdesi.Text = "" Then Text_Bonus_Barkodu.Text = "0"
+                If Text_Bonus_Yuzdesi.Text = "" And Text_Bonus_Barkodu.Text = "" Then Text_Bonus_Barkodu.Text = "0"
                 CARI_ISLEM.CARI_GUNCELLE(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, "Cari", Text_Kodu.Text, Text_Unvani.Text, Text_Yetkili.Text, Combo_Grup.SelectedValue, Text_Telefon.Text, Text_Faks.Text, Text_Eposta.Text, Text_Adres.Text, Text_Il.Text, Text_Ilce.Text, Text_VergiNo.Text, Text_VergiDairesi.Text, "", pasif, Text_Bonus_Barkodu.Text, Text_Bonus_Yuzdesi.Text)
                 My.Forms.CARI_ANA.BTN_SORGULA.PerformClick()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, PROGRAM_ADI)
                 Exit Sub
 
             End Try
