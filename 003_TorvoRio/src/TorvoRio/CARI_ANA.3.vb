@@ -89,6 +89,7 @@ Partial Public Class CARI_ANA
                         YENIMSG = MsgBox(TEBRIKLER, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, MESAJ_BASLIGI)
                         CARI_LISTESI_YENILE()
                     Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
                     End Try
                 End If
             End If
