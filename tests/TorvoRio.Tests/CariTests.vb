@@ -126,6 +126,21 @@ Public Class CariTests
     End Sub
 
     <Fact>
+    Public Sub TheGroupWindowDeletesNoGroupOnAHeaderClickAndReportsAGroupItCannotSave()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = NewKey("GH")
+        TestDatabase.Query("INSERT INTO C_GRUP (GRUP) VALUES (@p0)", key)
+        Using window As New CARI_TANIMLAR
+            window.Show()
+            Dim headerClick As New DataGridViewCellEventArgs(1, -1)
+            Assert.Equal(0, DialogsShown(Sub() window.GetType().GetMethod("DGV_GRUP_CellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(window, {window.DGV_GRUP, headerClick}), window))
+            window.Text_Grup.Text = key & New String("X"c, 100)
+            Assert.Equal(1, DialogsShown(Sub() Handle(window, "Button_Kaydet_Click"), window))
+        End Using
+        Assert.Equal(1, TestDatabase.Query("SELECT COUNT(*) FROM C_GRUP WHERE GRUP = @p0", key).Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub ADebitOrCreditTypedInTheUsersFormatIsPostedAndItsReversalUndoesIt()
         TestDatabase.UseTestDatabase()
         Dim id As Integer = Card(NewKey("B"), "Bakiye", "", 0D)
