@@ -73,6 +73,7 @@ Partial Public Class CEK_SENET_ANA
             MsgBox(Mesajlar(25), MsgBoxStyle.Information, MESAJ_BASLIGI)
             AnaFormuYenile()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
             Exit Sub
         End Try
         Me.BTN_SORGULA.PerformClick()
