@@ -71,6 +71,28 @@ Public Class CekTests
         Assert.Equal(1, TestDatabase.Query("SELECT * FROM CEK_SENET_ISLEM_HAREKET WHERE CEK_SENET_ID = @p0", id).Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub TheOperationReportKeepsToItsDatesWithOrWithoutOtherFilters()
+        TestDatabase.UseTestDatabase()
+        Dim state As String = NewKey("R")
+        Dim inside As Long = Cheque("Alınan Çek", "Acme", state, "10", New Date(1994, 3, 5, 10, 0, 0), New Date(1994, 4, 5))
+        Cheque("Alınan Çek", "Acme", state, "20", New Date(1994, 5, 5, 10, 0, 0), New Date(1994, 6, 5))
+        Dim query As Class_Query = ElleFen.SelectionLoader.dpb
+        Dim first As String = "01.03.1994 00:00:00", last As String = "31.03.1994 00:00:00"
+        Assert.Equal({inside.ToString()}, ColumnValues(query.RAPOR_CEK_SENET_ISLEM_LISTESI_QUERY(first, last, "", "", state, "", "", "", "", ""), "CEK_SENET_ID"))
+        Assert.Contains(inside.ToString(), ColumnValues(query.RAPOR_CEK_SENET_ISLEM_LISTESI_QUERY(first, last, "", "", "", "", "", "", "", ""), "CEK_SENET_ID"))
+    End Sub
+
+    <Fact>
+    Public Sub OnlyAChequeWithMovementsCountsAsMoved()
+        TestDatabase.UseTestDatabase()
+        Dim moved As Integer = NewId(), fresh As Integer = NewId()
+        TestDatabase.Query("INSERT INTO CEK_SENET_HAREKETLERI (CARI_CEK_SENET_ID) VALUES (@p0)", moved)
+        Dim cheques As New Cls_CekSenet
+        Assert.True(cheques.CEK_SENET_ISLEM_HAREKET_VARMI(moved))
+        Assert.False(cheques.CEK_SENET_ISLEM_HAREKET_VARMI(fresh))
+    End Sub
+
     ''' <summary>
     ''' Saves movement KIND of cheque ID in the movement window, the cash box, bank or account with
     ''' code CODE chosen; the company's own account is the one the window offers for endorsing.

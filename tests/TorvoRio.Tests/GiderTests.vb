@@ -73,6 +73,14 @@ Public Class GiderTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub APaymentWithADecimalCommaIsStoredAtItsAmount()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = NewKey("P")
+        ElleFen.SelectionLoader.dop.GIDER_HAREKET_EKLE("1995-02-03", key, "Ödeme", "1.250,75", key, 0, key, key)
+        Assert.Equal(1250.75D, TestDatabase.Query("SELECT TUTAR FROM GIDERODEMELER WHERE ISLEMNO = @p0", key).Rows(0)(0))
+    End Sub
+
     ''' <summary>
     ''' A payment that the list shows from the archive is deleted only when it was cancelled.
     ''' </summary>

@@ -67,6 +67,21 @@ Public Class RaporTests
     End Sub
 
     <Fact>
+    Public Sub TheEndOfDaySearchOpensWithTheSectionsChosenLastTime()
+        Dim chosen As Boolean
+        Using search As New RAPOR_GUNSONU_ARA
+            search.Show()
+            chosen = Not search.CheckBox_KasaToplamlari.Checked
+            search.CheckBox_KasaToplamlari.Checked = chosen
+            search.Close()
+        End Using
+        Using search As New RAPOR_GUNSONU_ARA
+            search.Show()
+            Assert.Equal(chosen, search.CheckBox_KasaToplamlari.Checked)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ABalanceTotalAddsOnlyTheRowsItsFilterTakesAndIsZeroWithoutThem()
         Dim balances As New DataSet
         balances.Tables.Add().Columns.Add("C_BAKIYE", GetType(Decimal))
