@@ -51,7 +51,9 @@ Partial Public Class Fatura_Ekle
                 Dim IDX_2 As Integer = ElleFen.MenuItemContext.SplitMenu(ElleFen.LineFactory.SplitMenu(BIRIM_HUCRESI), ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(TmpRow, ElleFen.NodeService.SplitMenu(75557))))
             End If
 
-            ElleFen.CommandList.SplitMenu(BIRIM_HUCRESI, ElleFen.NodeInfo.SplitMenu(ElleFen.OptionsListPartitionSettings.SplitMenu(ElleFen.LineFactory.SplitMenu(BIRIM_HUCRESI), ElleFen.IconSet.SplitMenu(313312))))
+            If BIRIM_HUCRESI.Items.Count > 0 Then
+                ElleFen.CommandList.SplitMenu(BIRIM_HUCRESI, ElleFen.NodeInfo.SplitMenu(ElleFen.OptionsListPartitionSettings.SplitMenu(ElleFen.LineFactory.SplitMenu(BIRIM_HUCRESI), ElleFen.IconSet.SplitMenu(313312))))
+            End If
             ElleFen.CommandList.SplitMenu(HUCRE_7, ElleFen.NodeService.SplitMenu(8740))
             ElleFen.CommandList.SplitMenu(HUCRE_10, ElleFen.NodeInfo.SplitMenu(ElleFen.PcitureQueue.SplitMenu(TmpRow, ElleFen.NodeService.SplitMenu(75710))))
             ElleFen.CommandList.SplitMenu(HUCRE_6, ElleFen.MenuType.SplitMenu(ElleFen.PcitureQueue.SplitMenu(TmpRow, ctj)))
