@@ -62,6 +62,24 @@ Public Class FaturaTests
     End Sub
 
     <Fact>
+    Public Sub IkiSatirliFatura_CariyeBirKezIslenir()
+        Dim EKRAN As Fatura_Ekle = Global.My.MyProject.Forms.Fatura_Ekle
+        EKRAN.DGV_FATURA.Rows.Clear()
+        EKRAN.DGV_FATURA.Rows.Add(3)
+        For Each SATIR As DataGridViewRow In {EKRAN.DGV_FATURA.Rows(0), EKRAN.DGV_FATURA.Rows(1)}
+            SATIR.Cells("C_KODU").Value = NewKey("S")
+            SATIR.Cells("C_MIKTAR").Value = 1
+            SATIR.Cells("C_SIRA").Value = 1
+            SATIR.Cells("C_BIRIM").Value = ""
+        Next
+        EKRAN.Label_GenelToplamTutar.Text = "118"
+        Call New Cls_Fatura().FATURA_KAYDET(Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi)
+        Dim NO As Object = Query("SELECT FIRST 1 FATURA_NO FROM FATURA ORDER BY FATURA_ID DESC").Rows(0)(0)
+        Dim CARI As DataRow = Query("SELECT SUM(BORC_TUTAR), SUM(ALACAK_TUTAR) FROM CARI_HAREKET WHERE ISLEMNO = @p0 AND ISLEM_TURU = 'FATURA'", NO).Rows(0)
+        Assert.Equal({118D, 118D}, {CDec(CARI(0)), CDec(CARI(1))})
+    End Sub
+
+    <Fact>
     Public Sub FaturaDurumu_OdemelerToplamaUlasincaKapanir()
         Dim ID As Long = FaturaEkle(NewKey("O"), "", "", "10.01.2025 09:00:00", "100")
         Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
