@@ -34,6 +34,13 @@ Public Class StokTests
         Dim detailed As String() = ColumnValues(query.STOK_KARTLARI_DETAYLI_QUERY("", "", "", "", "", "", "", "", "", "", ""), "KODU")
         Assert.Contains(key & "P", detailed)
         Assert.Contains(key & "A", detailed)
+
+        ' A sort item of STOK_ANA's menu orders the list by the card's own columns.
+        Card(key & "Q", 0)
+        query.STOK___STOK_KARTI_SECILEN_SIRALAMA = Class_Query.STOK_KARTI_SIRALAMA.ALFABETIK_Z_A
+        Dim sorted As String() = ColumnValues(query.STOK_KARTLAR_LISTESI_QUERY("", "", "", "", "", ""), "KODU")
+        Assert.True(Array.IndexOf(sorted, key & "Q") >= 0 AndAlso Array.IndexOf(sorted, key & "Q") < Array.IndexOf(sorted, key & "P"))
+        query.STOK___STOK_KARTI_SECILEN_SIRALAMA = Class_Query.STOK_KARTI_SIRALAMA.SIFIRLA
     End Sub
 
     <Fact>
@@ -116,6 +123,9 @@ Public Class StokTests
         ' As the detailed search's button passes them, with the date range on.
         Dim found As DataSet = query.STOK_HAREKETLER_DETAYLI_QUERY(CStr(id), "01.03.1995", "31.03.1995", "", Nothing, Nothing, "", "", "")
         Assert.Equal({"1995-03-20", "1995-03-05"}, ColumnValues(found, "ISLEM_NO"))
+        ' With the date range off both dates come empty, and every movement of the card is listed.
+        found = query.STOK_HAREKETLER_DETAYLI_QUERY(CStr(id), "", "", "", Nothing, Nothing, "", "", "")
+        Assert.Equal({"1995-03-20", "1995-04-02", "1995-03-05"}, ColumnValues(found, "ISLEM_NO"))
     End Sub
 
     <Fact>
