@@ -77,6 +77,7 @@ Partial Public Class CARI_GOSTER
             ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("Iscari_id", CStr(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID), "Iscari"))
 
             kayit_sayisi = ds.Tables(0).Rows.Count
+            If kayit_sayisi = 0 Then Exit Sub
         Loop Until kayit_sayisi > 0
 
         Call Cls_Cari.SERVIS_ARAMA(CLS_CARI, ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, False, False)
@@ -99,6 +100,7 @@ Partial Public Class CARI_GOSTER
             ds = str_mdlEllefen1.File_Access_Select_SQL(str_mdlEllefen1.SQL_CREATE_SELECT("Iscari_id", CStr(ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID), "Iscari"))
 
             kayit_sayisi = ds.Tables(0).Rows.Count
+            If kayit_sayisi = 0 Then Exit Sub
         Loop Until kayit_sayisi > 0
 
         Call Cls_Cari.SERVIS_ARAMA(CLS_CARI, ElleFen.SelectionLoader.dpi.CARI_SECILEN_CARI_ID, False, False)
