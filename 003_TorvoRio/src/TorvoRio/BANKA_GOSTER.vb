@@ -49,6 +49,7 @@ Public Class BANKA_GOSTER
             Do
                 ' Single quotes are doubled so the value stays inside a quoted SQL literal.
                 DS = ElleFen.SorguDataSet("" & Replace(SECILIKAYIT, "'", "''") & "")
+                If DS.Tables(0).Rows.Count = 0 Then Exit Sub
             Loop Until DS.Tables(0).Rows.Count <> 0
             ' CInt needs the first cell of the selected row to hold a number.
             T_Banka.BANKA_KART_BILGILERI_GOSTER(CInt(SECILIKAYIT), True, False)
@@ -64,6 +65,7 @@ Public Class BANKA_GOSTER
             Dim DS As New DataSet
             Do
                 DS = ElleFen.SorguDataSet("" & Replace(SECILIKAYIT, "'", "''") & "")
+                If DS.Tables(0).Rows.Count = 0 Then Exit Sub
             Loop Until DS.Tables(0).Rows.Count <> 0
             T_Banka.BANKA_KART_BILGILERI_GOSTER(CInt(SECILIKAYIT), True, False)
         End If
