@@ -11,13 +11,16 @@ Public Class Class_SQL_Banka
             SQL_CONNECTX.Close()
         End If
         SQL_CONNECTX.Open()
-        Firebird_ExecuteNonQueryX = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+        Try
+            Firebird_ExecuteNonQueryX = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
 
-        DS = New DataSet
-        SDA = New FirebirdSql.Data.FirebirdClient.FbDataAdapter(Firebird_ExecuteNonQueryX)
-        Dim QUREY As Integer = SDA.Fill(DS)
+            DS = New DataSet
+            SDA = New FirebirdSql.Data.FirebirdClient.FbDataAdapter(Firebird_ExecuteNonQueryX)
+            Dim QUREY As Integer = SDA.Fill(DS)
 
-        SQL_CONNECTX.Close()
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
     End Sub
     Public ReadOnly Property BANKA_ID_URET() As Long
         Get

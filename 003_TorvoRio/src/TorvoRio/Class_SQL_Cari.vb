@@ -13,11 +13,14 @@ Public Class Class_SQL_Cari
             SQL_CONNECTX.Close()
         End If
         SQL_CONNECTX.Open()
-        SQL_COMMAND = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
-        SQL_DATASET = New DataSet
-        SQL_DATAADAPTER = New FbDataAdapter(SQL_COMMAND)
-        Dim AdaptedStatement As Integer = SQL_DATAADAPTER.Fill(SQL_DATASET)
-        SQL_CONNECTX.Close()
+        Try
+            SQL_COMMAND = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            SQL_DATASET = New DataSet
+            SQL_DATAADAPTER = New FbDataAdapter(SQL_COMMAND)
+            Dim AdaptedStatement As Integer = SQL_DATAADAPTER.Fill(SQL_DATASET)
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
     End Sub
     Public ReadOnly Property CARI_ID_URET() As Long
         Get

@@ -10,11 +10,14 @@ Public Class Class_SQL_CekSenet
 
         If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
         SQL_CONNECTX.Open()
-        CMD = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
-        DS = New DataSet
-        DA = New FbDataAdapter(CMD)
-        DA.Fill(DS)
-        SQL_CONNECTX.Close()
+        Try
+            CMD = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            DS = New DataSet
+            DA = New FbDataAdapter(CMD)
+            DA.Fill(DS)
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
 
     End Sub
     Enum CEK_SENET_DURUMU

@@ -20,11 +20,14 @@ Public Class Class_SQL_Fatura
             SQL_CONNECTX.Close()
         End If
         SQL_CONNECTX.Open()
-        yeniksorgu = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
-        ds = New DataSet
-        da = New FbDataAdapter(yeniksorgu)
-        Dim solsorgu As Integer = da.Fill(ds)
-        SQL_CONNECTX.Close()
+        Try
+            yeniksorgu = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            ds = New DataSet
+            da = New FbDataAdapter(yeniksorgu)
+            Dim solsorgu As Integer = da.Fill(ds)
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
     End Sub
 
 

@@ -14,11 +14,14 @@ Public Class Class_SQL_Irsaliye
 
         If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
         SQL_CONNECTX.Open()
-        SQL_COMMANDX = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
-        SQL_DATASET = New DataSet
-        SQL_DATAADAPTER = New FbDataAdapter(SQL_COMMANDX)
-        Dim i As Integer = SQL_DATAADAPTER.Fill(SQL_DATASET)
-        SQL_CONNECTX.Close()
+        Try
+            SQL_COMMANDX = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            SQL_DATASET = New DataSet
+            SQL_DATAADAPTER = New FbDataAdapter(SQL_COMMANDX)
+            Dim i As Integer = SQL_DATAADAPTER.Fill(SQL_DATASET)
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
 
     End Sub
 

@@ -13,11 +13,14 @@ Public Class Class_SQL_Kasa
     Public Sub SQL_DATABASE_SOURCE_X(ByRef CMD_SOURCE As String)
         If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
         SQL_CONNECTX.Open()
-        CMD = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
-        DT = New DataSet
-        DA = New FbDataAdapter(CMD)
-        DA.Fill(DT)
-        SQL_CONNECTX.Close()
+        Try
+            CMD = New FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            DT = New DataSet
+            DA = New FbDataAdapter(CMD)
+            DA.Fill(DT)
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
     End Sub
 
     Private Shared Function SQL_METIN(ByVal DEGER As String) As String

@@ -13,11 +13,14 @@ Public Class Class_SQL_Stok
     Public Sub SQL_DATABASE_SOURCE_X(ByRef CMD_SOURCE As String)
         If SQL_CONNECTX.State = ConnectionState.Open Then SQL_CONNECTX.Close()
         SQL_CONNECTX.Open()
-        CMD_X = New FirebirdSql.Data.FirebirdClient.FbCommand(CMD_SOURCE, SQL_CONNECTX)
-        DS_X = New DataSet
-        DA_X = New FirebirdSql.Data.FirebirdClient.FbDataAdapter(CMD_X)
-        DA_X.Fill(DS_X)
-        SQL_CONNECTX.Close()
+        Try
+            CMD_X = New FirebirdSql.Data.FirebirdClient.FbCommand(CMD_SOURCE, SQL_CONNECTX)
+            DS_X = New DataSet
+            DA_X = New FirebirdSql.Data.FirebirdClient.FbDataAdapter(CMD_X)
+            DA_X.Fill(DS_X)
+        Finally
+            SQL_CONNECTX.Close()
+        End Try
     End Sub
 
     Public ReadOnly Property STOK_ID_URET() As Long
