@@ -202,6 +202,7 @@ Partial Public Class GIDERLER_ANA
                         MenuButton_Yenile.PerformClick()
                     End If
                 Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
                 End Try
             End If
         End If

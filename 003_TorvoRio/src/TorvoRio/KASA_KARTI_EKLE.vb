@@ -204,6 +204,7 @@ Public Class KASA_KARTI_EKLE
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, PROGRAM_ADI)
         End Try
     End Sub
 

@@ -29,6 +29,7 @@ Partial Public Class RAPOR_STOK_ENVANTER
             Dim sonuc As Boolean = Stok.EVRAK_STOK_KARTI_SIL(CLng(DGV_STOK.CurrentRow.Cells(4).Value))
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
         End Try
 
 
