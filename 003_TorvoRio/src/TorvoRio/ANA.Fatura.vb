@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' What the invoice payment posting (Cls_Fatura.7) shows on the main window: the operation in the
+''' What the invoice payment posting (Cls_Fatura.IslemKaydet) shows on the main window: the operation in the
 ''' invoice state panel, with the payment plan of the invoice.
 ''' </summary>
 Partial Public Class ANA

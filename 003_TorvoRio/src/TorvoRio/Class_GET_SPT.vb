@@ -1,7 +1,7 @@
 Namespace TorvoRio
 ''' <summary>
 ''' Stand-in for a hidden table of the first commit, as ElleFen.NodeService: the texts and numbers of the cash
-''' and bank list-layout code (Class_DataGrid_Dizayn.3), moved out of it and not in the first commit. Nothing
+''' and bank list-layout code (Class_DataGrid_Dizayn.Banka), moved out of it and not in the first commit. Nothing
 ''' decodes it: its texts are empty, so those layouts are neither written nor read and the lists keep their
 ''' designer columns; its numbers are 0, except the loop step and the count-to-last-index offset, which are 1
 ''' (at 0 the loops would never end or would read past their lists).
@@ -47,7 +47,7 @@ End Module
 
 ''' <summary>
 ''' Stand-in for a hidden table of the first commit (see Class_GET_SPT): the texts of the report-list layout code
-''' (Class_DataGrid_Dizayn.5). Nothing decodes it; its texts are empty.
+''' (Class_DataGrid_Dizayn.RaporBakiye). Nothing decodes it; its texts are empty.
 ''' </summary>
 Public Module ERPNetTSHRAPORMMSTR
     Public Const BANKA_BAKIYELER_LISTESI_DIZAYN As String = "", BANKA_HAREKETLER_LISTESI_DIZAYN As String = ""

@@ -2,7 +2,7 @@ Imports FirebirdSql.Data.FirebirdClient
 
 Namespace TorvoRio
 ''' <summary>
-''' What FATURA_GORUNTULE (Cls_Fatura.9) and the helpers of Cls_Fatura.11 work with: the queries they
+''' What FATURA_GORUNTULE (Cls_Fatura.FaturaGoruntule) and the helpers of Cls_Fatura.TutarBul work with: the queries they
 ''' run, the state of the open invoice, and the writing of a stored invoice into Fatura_Ekle.
 ''' </summary>
 Partial Public Class Cls_Fatura

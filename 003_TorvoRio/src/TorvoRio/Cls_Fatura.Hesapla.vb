@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' What FATURA_HESAPLA (Cls_Fatura.2) works with: the invoice screen Fatura_Ekle, the columns of its
+''' What FATURA_HESAPLA (Cls_Fatura.FaturaHesapla) works with: the invoice screen Fatura_Ekle, the columns of its
 ''' line grid by name, the number helpers and the state of the line menu.
 ''' </summary>
 Partial Public Class Cls_Fatura

@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' What FATURA_KAYDET (Cls_Fatura.3) saves from: the open invoice screen, its account, numbers,
+''' What FATURA_KAYDET (Cls_Fatura.FaturaKaydet) saves from: the open invoice screen, its account, numbers,
 ''' rates and totals, and the writers of the invoice, its delivery note, its lines and the account
 ''' postings.
 ''' </summary>

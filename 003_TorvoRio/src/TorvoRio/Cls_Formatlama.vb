@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' The number formatting that Cls_Fatura.10 names Cls_Formatlama is Class1's FORMATLA and its
+''' The number formatting that Cls_Fatura.HareketGoruntule names Cls_Formatlama is Class1's FORMATLA and its
 ''' FORMATLAMATIPI.
 ''' </summary>
 Public Class Cls_Formatlama

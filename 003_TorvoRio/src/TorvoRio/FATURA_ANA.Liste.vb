@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' The names under which FATURA_ANA.3 and FATURA_ANA.4 reach this window's controls, the helpers they
+''' The names under which FATURA_ANA.ListeYukle and FATURA_ANA.Menu reach this window's controls, the helpers they
 ''' call, and the joining of their handlers to the controls.
 ''' </summary>
 Partial Public Class FATURA_ANA
@@ -85,7 +85,7 @@ Partial Public Class FATURA_ANA
 
     ''' <summary>
     ''' The list's currency and the menus of movements and payment kinds, which the window keeps
-    ''' without showing them, and the lists, buttons and menus of FATURA_ANA.4 that it has no place
+    ''' without showing them, and the lists, buttons and menus of FATURA_ANA.Menu that it has no place
     ''' for.
     ''' </summary>
     Friend ToolStripMenu_DOVIZ_ISLEMLERI As New ToolStripMenuItem("TL")
@@ -280,7 +280,7 @@ Partial Public Class FATURA_ANA
     End Sub
 
     ''' <summary>
-    ''' The handlers of FATURA_ANA.3 and FATURA_ANA.4, joined to this window's controls once its view
+    ''' The handlers of FATURA_ANA.ListeYukle and FATURA_ANA.Menu, joined to this window's controls once its view
     ''' is built (Sub New).
     ''' </summary>
     Private Sub ELLERI_BAGLA()

@@ -1,7 +1,7 @@
 Namespace TorvoRio
 ''' <summary>
-''' The names under which the save (Fatura_Ekle.9), the number and account helpers (Fatura_Ekle.4,
-''' Fatura_Ekle.10), the invoice computation (Cls_Fatura.2) and the payment lines (CLS_Fatura.12)
+''' The names under which the save (Fatura_Ekle.Kaydet), the number and account helpers (Fatura_Ekle.TipBaglanti,
+''' Fatura_Ekle.BaslikArama), the invoice computation (Cls_Fatura.FaturaHesapla) and the payment lines (Cls_Fatura.OdemeSatiri)
 ''' reach this screen, and the helpers they call.
 ''' </summary>
 Partial Public Class Fatura_Ekle
@@ -250,7 +250,7 @@ Partial Public Class Fatura_Ekle
         If KAYDEDILDI Then FATURA_BILGI.FATURA_ID = Fatura_Id_Getir(Nothing)
     End Sub
 
-    ' Fatura_Ekle.4: the registered cash machines, the numbering of the lines and the next number.
+    ' Fatura_Ekle.TipBaglanti: the registered cash machines, the numbering of the lines and the next number.
     Private NotInheritable Class Sorgular
         Friend Const SerilenKasalar As String = "SELECT KASA_ADI AS MAKINA_ADI FROM KASA ORDER BY KASA_ADI"
     End Class

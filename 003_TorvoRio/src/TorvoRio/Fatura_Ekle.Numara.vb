@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' What the title, number, stock and account search and the print of Fatura_Ekle.10 work with.
+''' What the title, number, stock and account search and the print of Fatura_Ekle.BaslikArama work with.
 ''' </summary>
 Partial Public Class Fatura_Ekle
 

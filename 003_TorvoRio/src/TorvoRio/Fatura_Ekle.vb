@@ -70,7 +70,7 @@ Partial Public Class Fatura_Ekle
 
     ''' <summary>
     ''' CARI and ODEME_TAHSILAT stay Nothing until assigned, so members called on them before that
-    ''' throw NullReferenceException; FATURA is the invoice class the save (Fatura_Ekle.9) calls.
+    ''' throw NullReferenceException; FATURA is the invoice class the save (Fatura_Ekle.Kaydet) calls.
     ''' </summary>
     Private CARI As Class1
     Private FATURA As New Cls_Fatura

@@ -42,7 +42,7 @@ Module Oturum
     Public secili_cek_senet_hareket_id As Long
     Public cek_senet_islem_kaynagi As Integer
     ''' <summary>
-    ''' Whether the cheque/note movement window adds or updates; ANA.5 reads the member through the
+    ''' Whether the cheque/note movement window adds or updates; ANA.IslemPanelleri reads the member through the
     ''' variable itself (cek_senet_islem_turu.GUNCELLE).
     ''' </summary>
     Public cek_senet_islem_turu As CekSenetIslemTuru

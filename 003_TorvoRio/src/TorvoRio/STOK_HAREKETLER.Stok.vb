@@ -1,7 +1,7 @@
 Namespace TorvoRio
 Partial Public Class STOK_HAREKETLER
 
-    ' Controls that the second layout (SplitMenu in STOK_HAREKETLER.3.vb) builds.
+    ' Controls that the second layout (SplitMenu in STOK_HAREKETLER.DetayTasarim.vb) builds.
     Friend WithEvents LabelServis1, LabelServis, LabelOzel29, LabelKayitTarihi16, LabelServis30, LabelServis31, LabelServis32, LabelServis33 As vbs_Label
     Friend WithEvents FromToDate29, FromToDate30 As FromToDate
     Friend WithEvents CompStokAraToplam30 As CompStokAraToplam

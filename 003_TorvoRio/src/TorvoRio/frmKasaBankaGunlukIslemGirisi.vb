@@ -1,7 +1,7 @@
 Namespace TorvoRio
 ''' <summary>
 ''' The window of a split payment: the split lines of an invoice, shown in ctrlKasaBankaGunlukIslem,
-''' which posts them as the invoice's cash, bank and cheque movements (Cls_Fatura_OdemeTahsilat.3).
+''' which posts them as the invoice's cash, bank and cheque movements (Cls_Fatura_OdemeTahsilat.BolunmusKayit).
 ''' </summary>
 Public Class frmKasaBankaGunlukIslemGirisi
     Inherits System.Windows.Forms.Form

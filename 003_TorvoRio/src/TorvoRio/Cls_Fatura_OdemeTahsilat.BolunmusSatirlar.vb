@@ -1,6 +1,6 @@
 Namespace TorvoRio
 ''' <summary>
-''' The split lines of an invoice's payment and what the split posting of Cls_Fatura_OdemeTahsilat.3
+''' The split lines of an invoice's payment and what the split posting of Cls_Fatura_OdemeTahsilat.BolunmusKayit
 ''' reads: the lines by kind of account, the kind of the operation, the branch and the dates.
 ''' </summary>
 Partial Public Class Cls_Fatura_OdemeTahsilat
