@@ -2,7 +2,7 @@ Imports FirebirdSql.Data.FirebirdClient
 Imports System.Linq
 
 ''' <summary>
-''' The test database that .ci/run makes from 003_TorvoRio/src/Database/TorvoRio.sql on the local
+''' The test database that .ci/run makes from TorvoRio/src/Database/TorvoRio.sql on the local
 ''' Firebird server. TORVORIO_TEST_DB names its file (default /tmp/torvorio_test.fdb); the SYSDBA
 ''' password comes from ISC_PASSWORD or the server's own password file.
 ''' </summary>
