@@ -2,6 +2,15 @@ Imports TorvoRio
 
 Namespace ElleFen
 
+    Friend NotInheritable Class PaneTokenToolboxLayout
+
+        Friend Shared Function SplitMenu() As Integer
+            Return System.Runtime.InteropServices.Marshal.GetLastWin32Error()
+        End Function
+
+    End Class
+
+
     Friend NotInheritable Class PaneDesigner
 
         Friend Shared Function SplitMenu(ByVal cekSenet As Class_SQL_CekSenet) As Long

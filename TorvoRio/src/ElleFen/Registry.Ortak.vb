@@ -2,6 +2,15 @@ Imports TorvoRio
 
 Namespace ElleFen
 
+    Friend NotInheritable Class RegistryToken
+
+        Friend Shared Sub SplitMenu(ByVal lockObject As Object)
+            System.Threading.Monitor.Exit(lockObject)
+        End Sub
+
+    End Class
+
+
     Friend NotInheritable Class Registry
 
         Friend Shared Sub SplitMenu(ByVal banka As Class_SQL_Banka, ByVal id As Long, ByVal column As String, ByVal amount As String, ByVal add As Boolean)

@@ -2,6 +2,15 @@ Imports TorvoRio
 
 Namespace ElleFen
 
+    Partial Friend NotInheritable Class ProjectSerializerPartitionSettings
+
+        Friend Shared Function SplitMenu(ByVal capacity As Integer) As System.Text.StringBuilder
+            Return New System.Text.StringBuilder(capacity)
+        End Function
+
+    End Class
+
+
     Friend NotInheritable Class ProjectContextConditionTable
 
         Friend Shared Function SplitMenu(ByVal strip As ToolStrip) As ToolStripItemCollection

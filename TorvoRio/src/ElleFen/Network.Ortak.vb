@@ -1,5 +1,14 @@
 Namespace ElleFen
 
+    Friend NotInheritable Class NetworkSerializerToolboxLayout
+
+        Friend Shared Function SplitMenu() As List(Of ActionProvider.IconScope)
+            Return New List(Of ActionProvider.IconScope)()
+        End Function
+
+    End Class
+
+
     Friend NotInheritable Class NetworkEventArgs
 
         Friend Shared Sub SplitMenu(ByVal row As DataGridViewRow, ByVal value As DataGridViewTriState)

@@ -2,6 +2,15 @@ Imports TorvoRio
 
 Namespace ElleFen
 
+    Friend NotInheritable Class TemplateSerializerPartitionSettings
+
+        Friend Shared Function SplitMenu(ByVal value As Integer, ByVal other As Integer) As Integer
+            Return value.CompareTo(other)
+        End Function
+
+    End Class
+
+
     Friend NotInheritable Class TemplateAttribute
 
         Friend Shared Sub SplitMenu(ByVal kasa As Class_SQL_Kasa, ByVal tarih As String, ByVal islemNo As String, ByVal islemTuru As String, ByVal aciklama As String, ByVal cikan As String, ByVal kasaId As Long, ByVal kasaKodu As String, ByVal kasaAdi As String)

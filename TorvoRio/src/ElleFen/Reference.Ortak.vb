@@ -3,6 +3,15 @@ Imports TorvoRio
 
 Namespace ElleFen
 
+    Friend NotInheritable Class ReferenceTypePartitionSettings
+
+        Friend Shared Function SplitMenu(ByVal isDebuggerPresent As ActivityService.EmulatorOptions) As Integer
+            Return isDebuggerPresent.Invoke()
+        End Function
+
+    End Class
+
+
     Friend NotInheritable Class ReferenceHelper
 
         Friend Shared Function SplitMenu(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Object
