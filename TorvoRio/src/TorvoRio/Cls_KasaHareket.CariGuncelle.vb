@@ -33,7 +33,7 @@ Partial Public Class Cls_KasaHareket
         Dim _ds2 As DataSet = SymbolScope.SplitMenu
         ' _ds2 is keyed by a value read from dc through ActionContext, not by a method argument.
         ' It is loaded before the next write runs.
-        _ds2 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), CStr(MenuSite.SplitMenu(ActionContext.SplitMenu(dc))).Replace("'", "''")), NodeService.SplitMenu(2067))))
+        _ds2 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), MenuSite.SplitMenu(ActionContext.SplitMenu(dc)).Replace("'", "''")), NodeService.SplitMenu(2067))))
 
         DockingPaneList.SplitMenu(SelectionLoader.doi, NetworkQueue.SplitMenu(MenuSite.SplitMenu(ActionContext.SplitMenu(dc))), NodeService.SplitMenu(26465), RegistryQueue.SplitMenu(nextVersion, AssemblyInfo.SplitMenu(ActivatorList.SplitMenu(dc))), IconSet.SplitMenu(87092))
 
@@ -75,7 +75,7 @@ Partial Public Class Cls_KasaHareket
         Dim _ds3 As DataSet = SymbolScope.SplitMenu
         ' _ds3 is keyed by the ActionContext value of dc and feeds the final doi-side write. _ds4
         ' is keyed by the PackageList value of dc and feeds the final doj-side write.
-        _ds3 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), CStr(MenuSite.SplitMenu(ActionContext.SplitMenu(dc))).Replace("'", "''")), NodeService.SplitMenu(2067))))
+        _ds3 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(59482), MenuSite.SplitMenu(ActionContext.SplitMenu(dc)).Replace("'", "''")), NodeService.SplitMenu(2067))))
 
         MenuSettings.SplitMenu(SelectionLoader.doi, NetworkQueue.SplitMenu(MenuSite.SplitMenu(ActionContext.SplitMenu(dc))), NodeService.SplitMenu(26465), RegistryQueue.SplitMenu(nextVersion, AssemblyInfo.SplitMenu(ActivatorList.SplitMenu(dc))), IconSet.SplitMenu(87176))
 
@@ -123,7 +123,7 @@ Partial Public Class Cls_KasaHareket
         Dim _ds3 As DataSet = SymbolScope.SplitMenu
         ' Unlike the other two methods, this lookup uses a different first key, while the
         ' ActionContext value of dc is still the filter.
-        _ds3 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(204157), CStr(MenuSite.SplitMenu(ActionContext.SplitMenu(dc))).Replace("'", "''")), NodeService.SplitMenu(2067))))
+        _ds3 = BuilderSettings.SplitMenu(Selection.SplitMenu(LineManager.SplitMenu(LineManager.SplitMenu(NodeService.SplitMenu(204157), MenuSite.SplitMenu(ActionContext.SplitMenu(dc)).Replace("'", "''")), NodeService.SplitMenu(2067))))
 
         DockingPaneList.SplitMenu(SelectionLoader.doi, NetworkQueue.SplitMenu(MenuSite.SplitMenu(ActionContext.SplitMenu(dc))), NodeService.SplitMenu(26465), RegistryQueue.SplitMenu(nextVersion, AssemblyInfo.SplitMenu(ActivatorList.SplitMenu(dc))), IconSet.SplitMenu(87296))
 
