@@ -139,8 +139,7 @@ Partial Public Class Class1
 
     Public Shared Function FATURA_SIRA_OKU(ByVal TIPI As Cls_Fatura.Fatura_Tipi) As String
         Dim SON As String = SON_FATURA_NO(TIPI)
-        Dim ARAC As New Class1
-        Return ARAC.SONRAKI_BELGE_NO(SON, 1).Substring(Yardimci.EvrakNo_Seri_Ver(SON).Length)
+        Return New Class1().SONRAKI_BELGE_NO(SON, 1).Substring(Yardimci.EvrakNo_Seri_Ver(SON).Length)
     End Function
 
     Private Shared Function SON_FATURA_NO(ByVal TIPI As Cls_Fatura.Fatura_Tipi) As String

@@ -326,8 +326,7 @@ Partial Public Class Cls_Fatura
     ''' its line SIPARIS_ID as invoiced, and the saving of the invoice of kind TIPI from it.
     ''' </summary>
     Friend Function Siparis_Faturalandi(ByVal NO As Long) As Boolean
-        Dim DS As DataSet = SQL_ExecuteDataset(PARAMETRELI("SELECT COUNT(*) FROM SIPARIS_DTL WHERE SIP_NO = @NO AND FATURALANDI = 1", "NO", NO))
-        Return CInt(DS.Tables(0).Rows(0)(0)) > 0
+        Return CInt(SQL_ExecuteDataset(PARAMETRELI("SELECT COUNT(*) FROM SIPARIS_DTL WHERE SIP_NO = @NO AND FATURALANDI = 1", "NO", NO)).Tables(0).Rows(0)(0)) > 0
     End Function
 
     Friend Sub Siparis_Satir_Guncelle(ByVal NO As Long, ByVal SIPARIS_ID As Integer)

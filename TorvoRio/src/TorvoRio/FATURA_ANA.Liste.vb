@@ -220,8 +220,7 @@ Partial Public Class FATURA_ANA
     ''' Fills LISTE with the invoices of the list's period in the chosen order and titles it.
     ''' </summary>
     Private Sub Siparis_Listesi(ByVal ARAC As Class1, ByVal LISTE As DataGridView, ByVal BASLIK As String)
-        Dim DS As DataSet = dPB.FATURA_LISTESI_DETAYLI_QUERY(TARIH_ALT, TARIH_UST, "", "", "", "", "", "")
-        LISTE.DataSource = DS.Tables(0)
+        LISTE.DataSource = dPB.FATURA_LISTESI_DETAYLI_QUERY(TARIH_ALT, TARIH_UST, "", "", "", "", "", "").Tables(0)
         LISTE.Tag = BASLIK
     End Sub
 

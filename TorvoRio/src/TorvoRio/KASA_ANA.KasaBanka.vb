@@ -133,8 +133,7 @@ Partial Public Class KASA_ANA
         ''' chosen in the list (every account while none is chosen).
         ''' </summary>
         Friend Shared Function BuildSelectQuery(ByVal FORM As KASA_ANA, ByVal FIELDS As Integer, ByVal VIEW As String) As String
-            Dim Alanlar = KasaHareketAlanlari.Take(FIELDS)
-            Return "SELECT " & String.Join(", ", Alanlar) & " FROM " & VIEW & " WHERE (@KASA_ID = 0 OR KASA_ID = @KASA_ID)"
+            Return "SELECT " & String.Join(", ", KasaHareketAlanlari.Take(FIELDS)) & " FROM " & VIEW & " WHERE (@KASA_ID = 0 OR KASA_ID = @KASA_ID)"
         End Function
 
         ''' <summary>
