@@ -2,8 +2,8 @@ Namespace TorvoRio
 Partial Class CEK_SENET_IADE
 
     ''' <summary>
-    ''' The return dialog's view, which the first commit lacks, in its plainest working form: the
-    ''' declared controls stacked top to bottom, texts taken from their names.
+    ''' The return dialog's view in its plainest working form: the declared controls stacked top to
+    ''' bottom, texts taken from their names.
     ''' </summary>
     Private Sub InitializeComponent()
         components = New System.ComponentModel.Container()

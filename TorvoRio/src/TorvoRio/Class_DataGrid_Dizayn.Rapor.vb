@@ -37,7 +37,7 @@ Partial Public Class Class_DataGrid_Dizayn
         Return ElleFen.Baglanti.SorguDataSet("SELECT * FROM CARI_KARTLAR_LISTESI_DIZAYN")
     End Function
 
-    ' The lists whose layout the design window saves but whose own layout methods the first commit lacks
+    ' The lists whose layout the design window saves through the methods below
     ' keep it in LISTE_DIZAYN_BILGILERI, as the stock lists do: F1 the list, F3 the column, F4 its caption,
     ' F5 its place (from 1), F6 its width.
 

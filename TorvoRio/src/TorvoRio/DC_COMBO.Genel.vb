@@ -7,7 +7,7 @@ Partial Public Class DC_COMBO
     Public Property KeyUpperCase As Boolean
 
     ''' <summary>
-    ''' Marks a box whose value a record must have; set by the designers, read by nothing yet.
+    ''' Marks a box whose value a record must have; set by the designers, read by nothing.
     ''' </summary>
     Public Property KayitZorunlu As Boolean
 
