@@ -282,7 +282,7 @@ Partial Public Class FATURA_ANA
     ''' The handlers of FATURA_ANA.ListeYukle and FATURA_ANA.Menu, joined to this window's controls once its view
     ''' is built (Sub New).
     ''' </summary>
-    Private Sub ELLERI_BAGLA()
+    Private Sub OLAYLARI_BAGLA()
         AddHandler Me.Load, AddressOf FATURA_ANA_Load
         AddHandler Me.KeyDown, AddressOf FATURA_ANA_KeyDown
         AddHandler Me.FormClosing, AddressOf FATURA_ANA_FormClosing

@@ -15,7 +15,7 @@ Partial Public Class FATURA_ANA
         ' created. Any nonzero value grants update rights, and only zero denies them.
         FATURA_ANA_GUNCELLE_IZIN = ElleFen.IconSet.SplitMenu(306204) <> 0
         InitializeComponent()
-        ELLERI_BAGLA()
+        OLAYLARI_BAGLA()
     End Sub
 
     'Required by the Windows Form Designer
