@@ -17,7 +17,7 @@ Partial Public Class ANA
     End Sub
 
     Private Sub Button_Dogrula_Click(sender As Object, e As EventArgs) Handles Button_Dogrula.Click
-        Dim Sonuc As DialogResult = My.Forms.DOGRULA.ShowDialog(Me)
+        My.Forms.DOGRULA.ShowDialog(Me)
     End Sub
 
     ''' <summary>

@@ -230,7 +230,7 @@ Partial Class BANKA_ANA
     ''' </summary>
     Private Sub BTN_EKLE_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTN_EKLE.Click
         KART_ACILIS_TIPI = KART_ACILIS_TURU.YENI_KAYIT
-        Dim SONUC As DialogResult = BANKA_GOSTER.ShowDialog()
+        BANKA_GOSTER.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -238,7 +238,7 @@ Partial Class BANKA_ANA
     ''' </summary>
     Private Sub Button_DetayliAra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_DetayliAra.Click
         MODULEBANKA.DETAYLI_ARA_TIPI = DETAYLI_ARA_TURU.BANKA
-        Dim SONUC As DialogResult = My.Forms.BANKA_DETAYLI_ARA.ShowDialog()
+        My.Forms.BANKA_DETAYLI_ARA.ShowDialog()
     End Sub
 
     ''' <summary>

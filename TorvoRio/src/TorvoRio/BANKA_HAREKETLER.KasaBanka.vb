@@ -26,7 +26,7 @@ Partial Public Class BANKA_HAREKETLER
     ''' The detailed search prints the bank movements that match it.
     ''' </summary>
     Private Sub Button_DetayliAra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_DetayliAra.Click
-        Dim Sonuc As DialogResult = My.Forms.BANKA_HAREKET_DETAYLI_ARA.ShowDialog()
+        My.Forms.BANKA_HAREKET_DETAYLI_ARA.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -287,7 +287,7 @@ Partial Public Class CEK_SENET_ANA
     ''' </summary>
     Private Sub Ekle_Click(sender As Object, e As EventArgs) Handles MenuButton_Ekle_AlinanCek.Click, MenuButton_Ekle_VerilenCek.Click, MenuButton_Ekle_AlinanSenet.Click, MenuButton_Ekle_VerilenSenet.Click
         ElleFen.SymbolService.nextVersion = CType(Array.IndexOf({MenuButton_Ekle_AlinanCek, MenuButton_Ekle_VerilenCek, MenuButton_Ekle_AlinanSenet, MenuButton_Ekle_VerilenSenet}, sender), Cls_CekSenet.Cek_Senet_Ekleme_Tipi)
-        Dim SONUC As DialogResult = CEK_SENET_EKLE.ShowDialog()
+        CEK_SENET_EKLE.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -303,11 +303,11 @@ Partial Public Class CEK_SENET_ANA
     ''' The list is printed from the cheque report window.
     ''' </summary>
     Private Sub Yazdir_Click(sender As Object, e As EventArgs) Handles BTN_YAZDIR.Click, MenuButton_Yazdir.Click
-        Dim SONUC As DialogResult = CEKSENET_ISLEM_RAPOR.ShowDialog()
+        CEKSENET_ISLEM_RAPOR.ShowDialog()
     End Sub
 
     Private Sub Button_DetayliAra_Click(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click, MenuButton_DetayliAra.Click
-        Dim SONUC As DialogResult = CEK_SENET_DETAYLI_ARA.ShowDialog()
+        CEK_SENET_DETAYLI_ARA.ShowDialog()
     End Sub
 
 End Class

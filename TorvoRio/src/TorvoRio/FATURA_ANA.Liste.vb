@@ -364,16 +364,16 @@ Partial Public Class FATURA_ANA
 
     Private Sub Menu_PerakendeSatisFaturasi_Click(sender As Object, e As EventArgs)
         FATURA_EKLE.FATURA_TIPI = Cls_Fatura.Fatura_Tipi.Perakende_satis_Faturasi
-        Dim SONUC As DialogResult = FATURA_EKLE.ShowDialog()
+        FATURA_EKLE.ShowDialog()
     End Sub
 
     Private Sub Menu_PerakendeSatisIadeFaturasi_Click(sender As Object, e As EventArgs)
         FATURA_EKLE.FATURA_TIPI = Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi
-        Dim SONUC As DialogResult = FATURA_EKLE.ShowDialog()
+        FATURA_EKLE.ShowDialog()
     End Sub
 
     Private Sub DETAYLI_ARA_Click(sender As Object, e As EventArgs)
-        Dim SONUC As DialogResult = My.Forms.FATURA_DETAYLI_ARA.ShowDialog()
+        My.Forms.FATURA_DETAYLI_ARA.ShowDialog()
     End Sub
 
     ''' <summary>

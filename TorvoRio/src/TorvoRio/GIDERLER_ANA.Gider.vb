@@ -39,7 +39,7 @@ Partial Public Class GIDERLER_ANA
     ''' </summary>
     Private Sub GRID_AYARLARI_AC(ByVal FORM As GIDERLER_ANA, ByVal YENILE As ToolStripItem)
         ElleFen.ConditionScope.nextVersion = ElleFen.ConditionScope.DiskTable.windowList
-        Dim SONUC As DialogResult = My.Forms.FORM_GRID_DIZAYN.ShowDialog()
+        My.Forms.FORM_GRID_DIZAYN.ShowDialog()
         YENILE.PerformClick()
     End Sub
 
@@ -51,12 +51,12 @@ Partial Public Class GIDERLER_ANA
     End Sub
 
     Private Sub TANIMLAR_Click(sender As Object, e As EventArgs) Handles BTN_TANIMLAR.Click, MenuButton_Tanimlar.Click
-        Dim SONUC As DialogResult = My.Forms.GIDER_TANIMLAR.ShowDialog()
+        My.Forms.GIDER_TANIMLAR.ShowDialog()
     End Sub
 
     Private Sub DETAYLI_ARA_Click(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click, MenuButton_DetayliAra.Click
         My.Forms.GIDER_SEC.ARAMA_YERI = GIDER_SEC.ARAMA_YERLERI.GIDER_HAREKET_LISTESI
-        Dim SONUC As DialogResult = My.Forms.GIDER_HAREKET_DETAYLI_ARA.ShowDialog()
+        My.Forms.GIDER_HAREKET_DETAYLI_ARA.ShowDialog()
     End Sub
 
     ''' <summary>

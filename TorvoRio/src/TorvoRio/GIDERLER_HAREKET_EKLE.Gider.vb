@@ -22,7 +22,7 @@ Partial Class GIDERLER_HAREKET_EKLE
 
     Private Sub Button_GiderSec_Click(sender As Object, e As EventArgs) Handles Button_GiderSec.Click
         My.Forms.GIDER_SEC.SECIM_YERI = GIDER_SEC.SECIM_YERLERI.GIDERLER_HAREKET_EKLE
-        Dim SONUC As DialogResult = My.Forms.GIDER_SEC.ShowDialog()
+        My.Forms.GIDER_SEC.ShowDialog()
     End Sub
 
 End Class

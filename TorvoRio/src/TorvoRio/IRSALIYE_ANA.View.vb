@@ -322,7 +322,7 @@ Partial Public Class IRSALIYE_ANA
             Case Else : TIPI = Cls_Fatura.Fatura_Tipi.Perakende_Satis_Iade_Faturasi
         End Select
         My.Forms.Fatura_Ekle.FATURA_TIPI = TIPI
-        Dim SONUC As DialogResult = My.Forms.Fatura_Ekle.ShowDialog()
+        My.Forms.Fatura_Ekle.ShowDialog()
     End Sub
 End Class
 End Namespace

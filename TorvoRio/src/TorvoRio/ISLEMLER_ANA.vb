@@ -40,7 +40,7 @@ Public Class ISLEMLER_ANA
     Private Sub Button_DetayliAra_Click(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click
         _WHERE_ = String.Empty
         _TARIH_ = String.Empty
-        Dim Cevap As DialogResult = My.Forms.ISLEMLER_DETAYLI_ARA.ShowDialog(Me)
+        My.Forms.ISLEMLER_DETAYLI_ARA.ShowDialog(Me)
     End Sub
 
     Private Sub Button_Yenile_Click(sender As Object, e As EventArgs) Handles Button_Yenile.Click

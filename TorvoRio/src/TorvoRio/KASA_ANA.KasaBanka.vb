@@ -66,11 +66,11 @@ Partial Public Class KASA_ANA
                                              MenuButton_BankadanCekilen, MenuButton_BankayaYatirilan, MenuButton_VirmanGiris, MenuButton_VirmanCikis}
         ElleFen.ToolboxProvider.cas = CType(Array.IndexOf(Turler, sender), Cls_KasaHareket.Kasa_Hareket_Tipi)
         ElleFen.ToolboxProvider.nextVersion = 1
-        Dim Sonuc As DialogResult = My.Forms.KASA_HAREKET_EKLE.ShowDialog()
+        My.Forms.KASA_HAREKET_EKLE.ShowDialog()
     End Sub
 
     Private Sub Button_DetayliAra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_DetayliAra.Click
-        Dim Sonuc As DialogResult = My.Forms.KASA_HAREKET_DETAYLI_ARA.ShowDialog()
+        My.Forms.KASA_HAREKET_DETAYLI_ARA.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -136,7 +136,7 @@ Partial Public Class KASA_KARTLARI
                 Dim TURSILME As MsgBoxResult = MsgBox("Kayıt silindi.", MsgBoxStyle.Information)
                 My.Forms.ANA.ANA_FORM_LOAD()
             Catch ex As Exception
-                Dim TURHATA As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
     End Sub

@@ -111,7 +111,7 @@ Namespace TorvoRio
                             Button_Ara.PerformClick()
                         End If
                     Catch ex As Exception
-                        Dim hata As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
                     End Try
                 End If
             End If

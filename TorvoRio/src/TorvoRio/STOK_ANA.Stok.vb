@@ -30,7 +30,7 @@ Partial Public Class STOK_ANA
     ''' </summary>
     Private Sub DETAYLI_ARA(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click, MenuButton_DetayliAra.Click
         AKTIF_STOK_ARAMA = STOK_ARAMA_KAYNAGI.Manuel
-        Dim sonuc As DialogResult = My.Forms.STOK_DETAYLI_ARA.ShowDialog()
+        My.Forms.STOK_DETAYLI_ARA.ShowDialog()
         If My.Forms.STOK_DETAYLI_LISTE.MANUEL_STOK_RAPOR_STR IsNot Nothing Then STOK_SORGU_LISTESI_YUKLE(My.Forms.STOK_DETAYLI_LISTE.MANUEL_STOK_RAPOR_STR)
     End Sub
 
@@ -51,19 +51,19 @@ Partial Public Class STOK_ANA
     ''' </summary>
     Private Sub STOK_HAREKETLERI_AC(sender As Object, e As EventArgs) Handles BTN_RAPOR.Click, MenuButton_Rapor.Click
         ElleFen.SelectionLoader.dpi.STOK_HAREKET_SECILEN_STOK_ID = SECILI_STOK_KARTI()
-        Dim sonuc As DialogResult = My.Forms.STOK_HAREKETLER.ShowDialog()
+        My.Forms.STOK_HAREKETLER.ShowDialog()
     End Sub
 
     Private Sub BARKOD_YAZDIR_AC(sender As Object, e As EventArgs) Handles BTN_BARKOD.Click, MenuButton_BarkodYazdir.Click
-        Dim sonuc As DialogResult = My.Forms.BARKOD_YAZDIR.ShowDialog()
+        My.Forms.BARKOD_YAZDIR.ShowDialog()
     End Sub
 
     Private Sub STOK_TANIMLAR_AC(sender As Object, e As EventArgs) Handles MenuButton_Tanimlar.Click
-        Dim sonuc As DialogResult = My.Forms.STOK_TANIMLAR.ShowDialog()
+        My.Forms.STOK_TANIMLAR.ShowDialog()
     End Sub
 
     Private Sub STOK_TOPLU_FIYAT_AC(sender As Object, e As EventArgs) Handles MenuButton_TopluFiyatGuncelle.Click
-        Dim sonuc As DialogResult = My.Forms.STOK_TOPLU_FIYAT.ShowDialog()
+        My.Forms.STOK_TOPLU_FIYAT.ShowDialog()
         STOK_ARA()
     End Sub
 

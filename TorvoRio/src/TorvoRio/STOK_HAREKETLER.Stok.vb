@@ -105,7 +105,7 @@ Partial Public Class STOK_HAREKETLER
     End Sub
 
     Private Sub DETAYLI_ARA(sender As Object, e As EventArgs) Handles Button_DetayliAra.Click, MenuButton_DetayliAra.Click
-        Dim sonuc As DialogResult = My.Forms.STOK_HAREKET_DETAYLI_ARA.ShowDialog()
+        My.Forms.STOK_HAREKET_DETAYLI_ARA.ShowDialog()
     End Sub
 
     Private Sub ISLEM_MENUSU_AC(sender As Object, e As EventArgs) Handles BTN_EKLE.Click

@@ -65,7 +65,7 @@ Module Stok_Ortak
         FORM.SECILEN_STOK_ID = STOK_ID
         FORM.ISLEM_MODU = 1
         FORM.ISLEM_ID = TUR
-        Dim sonuc As DialogResult = FORM.ShowDialog()
+        FORM.ShowDialog()
     End Sub
 
     Public Function BOSLUklari_KALDIR(ByVal METIN As String) As String
