@@ -274,15 +274,15 @@ Public Module MODULEKASA
     ''' Gives the grid, or every grid on the form, the list look: whole-row selection, no row headers and no rows
     ''' added by the user.
     ''' </summary>
-    Public Sub FORM_TEMA_UYGULA(ByVal FRM As Control, ByVal UYGULA As Boolean)
+    Public Sub FORM_TEMA_UYGULA(ByVal KONTROL As Control, ByVal UYGULA As Boolean)
         If Not UYGULA Then Exit Sub
-        Dim DGV As DataGridView = TryCast(FRM, DataGridView)
+        Dim DGV As DataGridView = TryCast(KONTROL, DataGridView)
         If DGV IsNot Nothing Then
             DGV.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             DGV.RowHeadersVisible = False
             DGV.AllowUserToAddRows = False
         End If
-        For Each Nesne As Control In FRM.Controls
+        For Each Nesne As Control In KONTROL.Controls
             FORM_TEMA_UYGULA(Nesne, True)
         Next
     End Sub
