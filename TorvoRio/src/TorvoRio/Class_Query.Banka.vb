@@ -1,11 +1,6 @@
 Namespace TorvoRio
 Partial Public Class Class_Query
 
-    Private Shared Function BANKA_SQL_METIN(ByVal Deger As String) As String
-        If Deger Is Nothing Then Return Deger
-        Return Deger.Replace("'", "''")
-    End Function
-
 
 #Region "BANKA KARTLARI QUERY"
 
@@ -16,9 +11,9 @@ Partial Public Class Class_Query
         Dim q_Firma_Data As String = ""
         StrSQL = StrSQL & ""
 
-        StrSQL = StrSQL & "" & BANKA_SQL_METIN(BANKA_KODU) & ""
-        StrSQL = StrSQL & "" & BANKA_SQL_METIN(BANKA_ADI) & ""
-        StrSQL = StrSQL & "" & BANKA_SQL_METIN(HESAP_ADI) & ""
+        StrSQL = StrSQL & "" & SqlMetinDegeri(BANKA_KODU) & ""
+        StrSQL = StrSQL & "" & SqlMetinDegeri(BANKA_ADI) & ""
+        StrSQL = StrSQL & "" & SqlMetinDegeri(HESAP_ADI) & ""
 
         StrSQL = StrSQL & ""
         StrSQL = StrSQL & ""
@@ -72,12 +67,12 @@ Partial Public Class Class_Query
 
         q_Firma_Data = q_Firma_Data & ""
 
-        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_KODU) & ""
-        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_ADI) & ""
-        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(HESAP_TURU) & ""
-        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(HESAP_ADI) & ""
-        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(HESAP_NO) & ""
-        q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(IBAN) & ""
+        q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(BANKA_KODU) & ""
+        q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(BANKA_ADI) & ""
+        q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(HESAP_TURU) & ""
+        q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(HESAP_ADI) & ""
+        q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(HESAP_NO) & ""
+        q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(IBAN) & ""
 
 
         q_Firma_Data = q_Firma_Data & ""
@@ -85,20 +80,20 @@ Partial Public Class Class_Query
         If FILTRE <> "" Then
             If q_Filtre <> "" Then
 
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(FILTRE) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(FILTRE) & ""
             Else
 
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(FILTRE) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(FILTRE) & ""
             End If
         End If
 
         If DURUMU <> "" Then
             If q_Filtre <> "" Then
 
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(DURUMU) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(DURUMU) & ""
             Else
 
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(DURUMU) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(DURUMU) & ""
             End If
         End If
 
@@ -173,12 +168,12 @@ Partial Public Class Class_Query
         Dim SATIR As String = StrSQL
         Dim Sorgu As String = ""
 
-        SATIR = SATIR & "" & BANKA_ID & "" & BANKA_SQL_METIN(ILK_TARIH) & "" & BANKA_SQL_METIN(SON_TARIH) & ""
+        SATIR = SATIR & "" & BANKA_ID & "" & SqlMetinDegeri(ILK_TARIH) & "" & SqlMetinDegeri(SON_TARIH) & ""
 
         Sorgu = Sorgu & ""
-        Sorgu = Sorgu & "" & BANKA_SQL_METIN(BANKA_HAREKET_ISLEM_NO) & ""
-        Sorgu = Sorgu & "" & BANKA_SQL_METIN(ISLEM_TURU) & ""
-        Sorgu = Sorgu & "" & BANKA_SQL_METIN(ACIKLAMA) & ""
+        Sorgu = Sorgu & "" & SqlMetinDegeri(BANKA_HAREKET_ISLEM_NO) & ""
+        Sorgu = Sorgu & "" & SqlMetinDegeri(ISLEM_TURU) & ""
+        Sorgu = Sorgu & "" & SqlMetinDegeri(ACIKLAMA) & ""
         Sorgu = Sorgu & ""
         Sorgu = Sorgu & ""
 
@@ -254,37 +249,37 @@ Partial Public Class Class_Query
         If BANKA_ID <> "" Then
             If q_Firma_Data <> "" Then
 
-                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_ID)
+                q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(BANKA_ID)
             Else
 
-                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(BANKA_ID)
+                q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(BANKA_ID)
             End If
         End If
 
 
         If ILK_TARIH <> "" And SON_TARIH <> "" Then
             If q_Firma_Data <> "" Then
-                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(ILK_TARIH) & "" & BANKA_SQL_METIN(SON_TARIH) & ""
+                q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(ILK_TARIH) & "" & SqlMetinDegeri(SON_TARIH) & ""
 
             Else
-                q_Firma_Data = q_Firma_Data & "" & BANKA_SQL_METIN(ILK_TARIH) & "" & BANKA_SQL_METIN(SON_TARIH) & ""
+                q_Firma_Data = q_Firma_Data & "" & SqlMetinDegeri(ILK_TARIH) & "" & SqlMetinDegeri(SON_TARIH) & ""
             End If
         End If
 
 
         If BANKA_HAREKET_ISLEM_NO <> "" Then
             If q_Filtre <> "" Then
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(BANKA_HAREKET_ISLEM_NO) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(BANKA_HAREKET_ISLEM_NO) & ""
             Else
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(BANKA_HAREKET_ISLEM_NO) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(BANKA_HAREKET_ISLEM_NO) & ""
             End If
         End If
 
         If ISLEM_TURU <> "" Then
             If q_Filtre <> "" Then
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(ISLEM_TURU) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(ISLEM_TURU) & ""
             Else
-                q_Filtre = q_Filtre & "" & BANKA_SQL_METIN(ISLEM_TURU) & ""
+                q_Filtre = q_Filtre & "" & SqlMetinDegeri(ISLEM_TURU) & ""
             End If
         End If
 
@@ -311,26 +306,26 @@ Partial Public Class Class_Query
         If KASA_ID <> "" Then
             If SATIR <> "" Then
 
-                SATIR = SATIR & "" & BANKA_SQL_METIN(KASA_ID)
+                SATIR = SATIR & "" & SqlMetinDegeri(KASA_ID)
 
             Else
-                SATIR = SATIR & "" & BANKA_SQL_METIN(KASA_ID)
+                SATIR = SATIR & "" & SqlMetinDegeri(KASA_ID)
             End If
         End If
 
         If CARI_ID <> "" Then
             If SATIR <> "" Then
-                SATIR = SATIR & "" & BANKA_SQL_METIN(CARI_ID)
+                SATIR = SATIR & "" & SqlMetinDegeri(CARI_ID)
             Else
-                SATIR = SATIR & "" & BANKA_SQL_METIN(CARI_ID)
+                SATIR = SATIR & "" & SqlMetinDegeri(CARI_ID)
             End If
         End If
 
         If ACIKLAMA <> "" Then
             If SATIR <> "" Then
-                SATIR = SATIR & "" & BANKA_SQL_METIN(ACIKLAMA) & ""
+                SATIR = SATIR & "" & SqlMetinDegeri(ACIKLAMA) & ""
             Else
-                SATIR = SATIR & "" & BANKA_SQL_METIN(ACIKLAMA) & ""
+                SATIR = SATIR & "" & SqlMetinDegeri(ACIKLAMA) & ""
             End If
         End If
 
