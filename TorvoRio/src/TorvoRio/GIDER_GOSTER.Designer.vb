@@ -3,9 +3,9 @@ Partial Class GIDER_GOSTER
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The expense window's view in its plainest working form: the
-    ''' definition on the first page (the interval's day, month and time in one panel per interval),
-    ''' the payment figures on the second, texts taken from the controls' names.
+    ''' The expense window's view in its plainest working form: the definition on the first page
+    ''' (the interval's day, month and time in one panel per interval), the payment figures on the
+    ''' second, texts taken from the controls' names.
     ''' </summary>
     Private Sub InitializeComponent()
         components = New System.ComponentModel.Container()
