@@ -30,10 +30,10 @@ Partial Public Class STOK_TANIMLAR
                 Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
                 ' This first lookup only decides whether to go on. When its value matches the
                 ' tested constant, the handler stops with nothing changed.
-                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(515951), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346132))))), ElleFen.NodeService.SplitMenu(2067))))
+                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(515951), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346132))))), ElleFen.NodeService.SplitMenu(2067))))
                 If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(346136)))) = ElleFen.IconSet.SplitMenu(346140) Then Exit Sub
                 Dim ds2 As DataSet = ElleFen.SymbolScope.SplitMenu()
-                ds2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(312573), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346144))))), ElleFen.NodeService.SplitMenu(2067))))
+                ds2 = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(312573), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346144))))), ElleFen.NodeService.SplitMenu(2067))))
                 ' Past this threshold the handler only warns. The message box result is not read
                 ' and the handler always exits, so a definition in use is left untouched.
                 If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds2), ElleFen.IconSet.SplitMenu(346148)))) > ElleFen.IconSet.SplitMenu(346152) Then
@@ -46,7 +46,7 @@ Partial Public Class STOK_TANIMLAR
                 ' ds is reused, and the lookup result read above is replaced by the final query's
                 ' result.
                 ds = ElleFen.SymbolScope.SplitMenu()
-                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(516731), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346168))))), ElleFen.NodeService.SplitMenu(2067))))
+                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(516731), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.FormTable.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346168))))), ElleFen.NodeService.SplitMenu(2067))))
                 ' This is reached only when every check passed and the user confirmed.
                 ElleFen.ReferenceTreePartitionSettings.SplitMenu(dgd)
             End If
@@ -63,12 +63,12 @@ Partial Public Class STOK_TANIMLAR
             If ElleFen.ConnectionInfo.SplitMenu(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346176))), Nothing, ElleFen.IconSet.SplitMenu(346180) <> 0) Then Exit Sub
             If ElleFen.QueueResolverToolboxLayout.SplitMenu(e) = ElleFen.IconSet.SplitMenu(346184) Then
                 Dim ds As DataSet = ElleFen.SymbolScope.SplitMenu()
-                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(516260), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346188))))), ElleFen.NodeService.SplitMenu(2067))))
+                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(516260), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346188))))), ElleFen.NodeService.SplitMenu(2067))))
                 If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(ds), ElleFen.IconSet.SplitMenu(346192)))) = ElleFen.IconSet.SplitMenu(346196) Then Exit Sub
                 ' On decline the handler exits before the final query, so nothing is written.
                 If ElleFen.PartitionTable.SplitMenu(ElleFen.NodeService.SplitMenu(516822), ElleFen.IconSet.SplitMenu(346200), ElleFen.FormCollectionPartitionSettings.nextVersion) = ElleFen.IconSet.SplitMenu(346204) Then Exit Sub
                 ds = ElleFen.SymbolScope.SplitMenu()
-                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(516879), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346208))))), ElleFen.NodeService.SplitMenu(2067))))
+                ds = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(516879), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.SelectionSiteConditionTable.SplitMenu(ElleFen.TreeNodeOptionsConditionTable.SplitMenu(ElleFen.IconContext.SplitMenu(Me)), ElleFen.IconSet.SplitMenu(346208))))), ElleFen.NodeService.SplitMenu(2067))))
                 ElleFen.ReferenceTreePartitionSettings.SplitMenu(dgd)
             End If
         End If
@@ -95,7 +95,7 @@ Partial Public Class STOK_TANIMLAR
             Dim x As DataSet = ElleFen.SymbolScope.SplitMenu()
             ' The statement is built from the cell's new value and from dge, so dge must still
             ' hold the pre-edit value at this point.
-            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517027), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.WindowSet.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517092)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517027), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.WindowSet.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517092)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             ' This handler hands dgd to a different call than the removal handlers do.
             ElleFen.ImageTypePartitionSettings.SplitMenu(dgd)
         End If
@@ -143,7 +143,7 @@ Partial Public Class STOK_TANIMLAR
                 Exit Sub
             End If
             Dim x As DataSet = ElleFen.SymbolScope.SplitMenu()
-            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517182), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.AssemblyCollection.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517239)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517182), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.AssemblyCollection.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517239)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             ElleFen.ServerInfoPartitionSettings.SplitMenu(dgd)
         End If
     End Sub
@@ -171,9 +171,9 @@ Partial Public Class STOK_TANIMLAR
             ' Two statements run in turn with the same cell, the same second fragment and the same
             ' old value. Both finish before dgd is handed on.
             Dim x As DataSet = ElleFen.SymbolScope.SplitMenu()
-            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517327), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.ToolbarStack.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517388)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517327), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.ToolbarStack.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517388)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             x = ElleFen.SymbolScope.SplitMenu()
-            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517423), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.ToolbarStack.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517388)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517423), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.ToolbarStack.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517388)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             ElleFen.ReferenceTreePartitionSettings.SplitMenu(dgd)
         End If
     End Sub
@@ -207,9 +207,9 @@ Partial Public Class STOK_TANIMLAR
                 Exit Sub
             End If
             Dim x As DataSet = ElleFen.SymbolScope.SplitMenu()
-            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517555), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.FormTable.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517632)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517555), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.FormTable.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517632)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             Dim y As DataSet = ElleFen.SymbolScope.SplitMenu()
-            y = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517675), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.FormTable.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517632)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            y = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517675), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.FormTable.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517632)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             ElleFen.ReferenceTreePartitionSettings.SplitMenu(dgd)
         End If
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class STOK_TANIMLAR
             End If
             Dim x As DataSet = ElleFen.SymbolScope.SplitMenu()
             ' Only one statement runs here, then dgd is handed on.
-            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517752), EscapeText(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.IconContext.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517829)), EscapeText(dge)), ElleFen.NodeService.SplitMenu(2067))))
+            x = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(517752), SQL_METIN(ElleFen.DiskManager.SplitMenu(ElleFen.MemoryToken.SplitMenu(ElleFen.IconContext.SplitMenu(Me), dgg, dgf)))), ElleFen.NodeService.SplitMenu(517829)), SQL_METIN(dge)), ElleFen.NodeService.SplitMenu(2067))))
             ElleFen.ReferenceTreePartitionSettings.SplitMenu(dgd)
         End If
     End Sub
@@ -303,8 +303,8 @@ Partial Public Class STOK_TANIMLAR
         ElleFen.DeploymentHelper.SplitMenu(ElleFen.OptionsDesignerPartitionSettings.SplitMenu(Me), ElleFen.IconSet.SplitMenu(346292) <> 0)
     End Sub
 
-    Private Function EscapeText(ByVal value As Object) As String
-        Return Convert.ToString(value).Replace("'", "''")
+    Private Function SQL_METIN(ByVal DEGER As Object) As String
+        Return Convert.ToString(DEGER).Replace("'", "''")
     End Function
 
 End Class
