@@ -571,6 +571,13 @@ Partial Public Class Class1
         Return Decimal.Parse(METIN, CultureInfo.InvariantCulture).ToString(CultureInfo.InvariantCulture)
     End Function
 
+    ''' <summary>
+    ''' A text value as it stands between the quotes of an SQL literal: each quote is doubled.
+    ''' </summary>
+    Public Function SQL_METIN(ByVal METIN As String) As String
+        Return Replace(METIN, "'", "''")
+    End Function
+
     Public Function DATASET_DOLDUR(ByVal SORGU As String) As DataSet
         Return SorguDataSet(SORGU)
     End Function
