@@ -61,7 +61,7 @@ Namespace TorvoRio
             DS_SAYFA = ElleFen.SymbolScope.SplitMenu()
             ' DS_SAYFA is built from a value on the form rather than from any parameter. The
             ' PluginHelper and ConfigEventArgs calls both read it.
-            DS_SAYFA = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(213059), ElleFen.MenuSite.SplitMenu(ElleFen.ActionSet.SplitMenu(CekSenet))), ElleFen.NodeService.SplitMenu(2067))))
+            DS_SAYFA = ElleFen.BuilderSettings.SplitMenu(ElleFen.Selection.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.LineManager.SplitMenu(ElleFen.NodeService.SplitMenu(213059), ElleFen.MenuSite.SplitMenu(ElleFen.ActionSet.SplitMenu(CekSenet)).Replace("'", "''")), ElleFen.NodeService.SplitMenu(2067))))
 
             ElleFen.PluginHelper.SplitMenu(ElleFen.SelectionLoader.doj,
                 ElleFen.NetworkQueue.SplitMenu(ElleFen.PcitureQueue.SplitMenu(ElleFen.PartitionInvoker.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(DS_CARI), ElleFen.IconSet.SplitMenu(69496))), ElleFen.IconSet.SplitMenu(69500)), ElleFen.NodeService.SplitMenu(62254))),
