@@ -140,17 +140,17 @@ Partial Public Class Class_Query
 
         If CARI_GRUP <> Nothing Then
             If WHERE <> Nothing Then
-                WHERE = WHERE & NodeService.SplitMenu(282917) & CARI_GRUP & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(282917) & SqlMetinDegeri(CARI_GRUP) & NodeService.SplitMenu(2067)
             Else
-                WHERE = WHERE & NodeService.SplitMenu(282950) & CARI_GRUP & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(282950) & SqlMetinDegeri(CARI_GRUP) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If ISLEM_TURU <> Nothing Then
             If WHERE <> Nothing Then
-                WHERE = WHERE & NodeService.SplitMenu(282803) & ISLEM_TURU & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(282803) & SqlMetinDegeri(ISLEM_TURU) & NodeService.SplitMenu(2067)
             Else
-                WHERE = WHERE & NodeService.SplitMenu(282864) & ISLEM_TURU & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(282864) & SqlMetinDegeri(ISLEM_TURU) & NodeService.SplitMenu(2067)
             End If
         End If
 
@@ -188,17 +188,17 @@ Partial Public Class Class_Query
 
         If ACIKLAMA <> Nothing Then
             If QUERY_BANKA <> Nothing Then
-                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(285683) & ACIKLAMA & NodeService.SplitMenu(2067)
+                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(285683) & SqlMetinDegeri(ACIKLAMA) & NodeService.SplitMenu(2067)
             Else
-                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(285762) & ACIKLAMA & NodeService.SplitMenu(2067)
+                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(285762) & SqlMetinDegeri(ACIKLAMA) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If ISLEM_NO <> Nothing Then
             If QUERY_BANKA <> Nothing Then
-                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(282653) & ISLEM_NO & NodeService.SplitMenu(2067)
+                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(282653) & SqlMetinDegeri(ISLEM_NO) & NodeService.SplitMenu(2067)
             Else
-                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(282732) & ISLEM_NO & NodeService.SplitMenu(2067)
+                QUERY_BANKA = QUERY_BANKA & NodeService.SplitMenu(282732) & SqlMetinDegeri(ISLEM_NO) & NodeService.SplitMenu(2067)
             End If
         End If
 
