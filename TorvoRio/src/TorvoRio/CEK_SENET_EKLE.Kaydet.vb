@@ -33,7 +33,7 @@ Partial Public Class CEK_SENET_EKLE
                 Dim DS_MAL_EDIT As DataSet = ElleFen.SymbolScope.SplitMenu()
                 ' The lookup uses the value read from the GroupQueue control, so it reflects what
                 ' is on the form when the handler runs.
-                DS_MAL_EDIT = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(372235), ElleFen.AssemblyInfo.SplitMenu(ElleFen.GroupQueue.SplitMenu(Me)), ElleFen.NodeService.SplitMenu(2067)))
+                DS_MAL_EDIT = ElleFen.BuilderSettings.SplitMenu(ElleFen.StubList.SplitMenu(ElleFen.NodeService.SplitMenu(372235), ElleFen.AssemblyInfo.SplitMenu(ElleFen.GroupQueue.SplitMenu(Me)).Replace("'", "''"), ElleFen.NodeService.SplitMenu(2067)))
                 ' And does not short-circuit either, so both lookups always run. Both conditions
                 ' must hold for the entry to be refused.
                 If ElleFen.ClientType.SplitMenu(ElleFen.FileStream.SplitMenu(ElleFen.DirectoryContext.SplitMenu(ElleFen.OptionsManager.SplitMenu(DS_MAL_EDIT), ElleFen.IconSet.SplitMenu(176080)))) <> ElleFen.IconSet.SplitMenu(176084) And ElleFen.CommandSite.SplitMenu(ElleFen.NodeStack.SplitMenu(ElleFen.MenuStack.SplitMenu(ElleFen.AssemblyInfo.SplitMenu(ElleFen.GroupQueue.SplitMenu(Me))))) <> ElleFen.IconSet.SplitMenu(176088) Then
@@ -94,7 +94,7 @@ Partial Public Class CEK_SENET_EKLE
                 myArray(ElleFen.IconSet.SplitMenu(176136)) = ElleFen.NodeService.SplitMenu(372403)
                 myArray(ElleFen.IconSet.SplitMenu(176140)) = ElleFen.DeviceResolver.SplitMenu(ElleFen.SymbolService.SourceId)
                 myArray(ElleFen.IconSet.SplitMenu(176144)) = ElleFen.NodeService.SplitMenu(372530)
-                myArray(ElleFen.IconSet.SplitMenu(176148)) = ElleFen.AssemblyInfo.SplitMenu(ElleFen.GroupQueue.SplitMenu(Me))
+                myArray(ElleFen.IconSet.SplitMenu(176148)) = ElleFen.AssemblyInfo.SplitMenu(ElleFen.GroupQueue.SplitMenu(Me)).Replace("'", "''")
                 myArray(ElleFen.IconSet.SplitMenu(176152)) = ElleFen.NodeService.SplitMenu(2067)
                 DS_MAL_EDIT = ElleFen.BuilderSettings.SplitMenu(ElleFen.DatabaseList.SplitMenu(myArray))
                 ' The nested comparison below only runs when this result differs from the given
