@@ -15,49 +15,49 @@ Partial Public Class Class_Query
 
         If CARI_KODU <> Nothing Then
             If WHERE <> Nothing Then
-                WHERE = WHERE & NodeService.SplitMenu(283373) & CARI_KODU & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(283373) & SqlMetinDegeri(CARI_KODU) & NodeService.SplitMenu(2067)
             Else
-                WHERE = WHERE & NodeService.SplitMenu(283428) & CARI_KODU & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(283428) & SqlMetinDegeri(CARI_KODU) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If CARI_YETKILI <> Nothing Then
             If WHERE <> Nothing Then
-                WHERE = WHERE & NodeService.SplitMenu(283475) & CARI_YETKILI & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(283475) & SqlMetinDegeri(CARI_YETKILI) & NodeService.SplitMenu(2067)
             Else
-                WHERE = WHERE & NodeService.SplitMenu(283536) & CARI_YETKILI & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(283536) & SqlMetinDegeri(CARI_YETKILI) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If CARI_UNVANI <> Nothing Then
             If WHERE <> Nothing Then
-                WHERE = WHERE & NodeService.SplitMenu(283589) & CARI_UNVANI & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(283589) & SqlMetinDegeri(CARI_UNVANI) & NodeService.SplitMenu(2067)
             Else
-                WHERE = WHERE & NodeService.SplitMenu(283648) & CARI_UNVANI & NodeService.SplitMenu(2067)
+                WHERE = WHERE & NodeService.SplitMenu(283648) & SqlMetinDegeri(CARI_UNVANI) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If CARI_IL <> Nothing Then
             If QUERY_GRUPBY <> Nothing Then
-                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279385) & CARI_IL & NodeService.SplitMenu(2067)
+                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279385) & SqlMetinDegeri(CARI_IL) & NodeService.SplitMenu(2067)
             Else
-                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279436) & CARI_IL & NodeService.SplitMenu(2067)
+                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279436) & SqlMetinDegeri(CARI_IL) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If CARI_ILCE <> Nothing Then
             If QUERY_GRUPBY <> Nothing Then
-                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279479) & CARI_ILCE & NodeService.SplitMenu(2067)
+                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279479) & SqlMetinDegeri(CARI_ILCE) & NodeService.SplitMenu(2067)
             Else
-                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279534) & CARI_ILCE & NodeService.SplitMenu(2067)
+                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(279534) & SqlMetinDegeri(CARI_ILCE) & NodeService.SplitMenu(2067)
             End If
         End If
 
         If CARI_GRUP <> Nothing Then
             If QUERY_GRUPBY <> Nothing Then
-                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(282917) & CARI_GRUP & NodeService.SplitMenu(2067)
+                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(282917) & SqlMetinDegeri(CARI_GRUP) & NodeService.SplitMenu(2067)
             Else
-                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(282950) & CARI_GRUP & NodeService.SplitMenu(2067)
+                QUERY_GRUPBY = QUERY_GRUPBY & NodeService.SplitMenu(282950) & SqlMetinDegeri(CARI_GRUP) & NodeService.SplitMenu(2067)
             End If
         End If
 
