@@ -62,6 +62,16 @@ Public Class StokTests
     End Sub
 
     <Fact>
+    Public Sub AnEntryMovementKeepsItsDescription()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = NewKey("M")
+        Dim id As Integer = Card(key, 1)
+        ' As STOK_ISLEMYAP's save button passes a purchase with its description.
+        ElleFen.SelectionLoader.don.STOK_HAREKET_KAYIT_GIRIS_EKLE("05.03.1995", "1", "ALIS_FATURASI", "Ali'nin rafi", "2", "5", "0", "10", "0", "0", id, key, key, "")
+        Assert.Equal("Ali'nin rafi", CStr(TestDatabase.Query("SELECT ACIKLAMA FROM TIGER3STOKHAREKET WHERE STOK_ID = @p0", id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub TheBarcodeMenuMakesEan8AndEan13CodesWithAValidCheckDigit()
         Dim prefix As String = ElleFen.SelectionLoader.dog.STOK_EAN13_ILK3_HANE
         ElleFen.SelectionLoader.dog.STOK_EAN13_ILK3_HANE = "869"

@@ -54,11 +54,11 @@ Public Class Class_SQL_Stok
         bildir(0) = "INSERT INTO TIGER3STOKHAREKET(TARIH,ISLEMNO,ISLEM_TURU,ACIKLAMA,GIRENMIKTAR,CIKANMIKTAR,ALIS_FIYATI,ALIS_ISKONTO,TOPLAM_ALIS_TUTAR,ALIS_KDV,ALIS_KDV_TUTAR,SABIT,STOK_ID,STOK_KODU,STOK_ADI,STOK_GRUP,FIYAT_TIPI,IADE,DML,SAYAC,DO_B,KAYIT_TARIHI,FIRMA_ID)VALUES('"
         bildir(1) = TARIH
         bildir(2) = "','"
-        bildir(3) = ISLEMNO
+        bildir(3) = CLS.SQL_METIN(ISLEMNO)
         bildir(4) = "','"
         bildir(5) = ISLEM_TURU
         bildir(6) = "','"
-        bildir(7) = ACIKLAMA
+        bildir(7) = CLS.SQL_METIN(ACIKLAMA)
         bildir(8) = "','"
         bildir(9) = CLS.SAYI_DUZELT(GIRENMIKTAR)
         bildir(10) = "','"
@@ -78,11 +78,11 @@ Public Class Class_SQL_Stok
         bildir(24) = "','"
         bildir(25) = CStr(STOK_ID)
         bildir(26) = "','"
-        bildir(27) = STOK_KODU
+        bildir(27) = CLS.SQL_METIN(STOK_KODU)
         bildir(28) = "','"
-        bildir(29) = STOK_ADI
+        bildir(29) = CLS.SQL_METIN(STOK_ADI)
         bildir(30) = "','"
-        bildir(31) = STOK_GRUP
+        bildir(31) = CLS.SQL_METIN(STOK_GRUP)
         bildir(32) = "','"
         bildir(33) = CStr(FIYAT_TIPI)
         bildir(34) = "','"
@@ -107,11 +107,11 @@ Public Class Class_SQL_Stok
         bildir(0) = "INSERT INTO TIGER3STOKHAREKET(TARIH,ISLEMNO,ISLEM_TURU,ACIKLAMA,GIRENMIKTAR,ALIS_FIYATI,ALIS_ISKONTO,TOPLAM_ALIS_TUTAR,ALIS_KDV,ALIS_KDV_TUTAR,SABIT,STOK_ID,STOK_KODU,STOK_ADI,STOK_GRUP,FIYAT_TIPI,IADE,DML,SAYAC,DO_B,KAYIT_TARIHI,FIRMA_ID)VALUES('"
         bildir(1) = TARIH
         bildir(2) = "','"
-        bildir(3) = ISLEMNO
+        bildir(3) = CLS.SQL_METIN(ISLEMNO)
         bildir(4) = "','"
         bildir(5) = ISLEM_TURU
         bildir(6) = "','"
-        bildir(7) = ACIKLAMA
+        bildir(7) = CLS.SQL_METIN(ACIKLAMA)
         bildir(8) = "','"
         bildir(9) = CLS.SAYI_DUZELT(GIRENMIKTAR)
         bildir(10) = "','"
@@ -129,11 +129,11 @@ Public Class Class_SQL_Stok
         bildir(22) = "','"
         bildir(23) = CStr(STOK_ID)
         bildir(24) = "','"
-        bildir(25) = STOK_KODU
+        bildir(25) = CLS.SQL_METIN(STOK_KODU)
         bildir(26) = "','"
-        bildir(27) = STOK_ADI
+        bildir(27) = CLS.SQL_METIN(STOK_ADI)
         bildir(28) = "','"
-        bildir(29) = STOK_GRUP
+        bildir(29) = CLS.SQL_METIN(STOK_GRUP)
         bildir(30) = "','"
         bildir(31) = CStr(FIYAT_TIPI)
         bildir(32) = "','"
@@ -158,11 +158,11 @@ Public Class Class_SQL_Stok
         bildir(0) = "INSERT INTO TIGER3STOKHAREKET(TARIH,ISLEMNO,ISLEM_TURU,ACIKLAMA,CIKANMIKTAR,SATIS_FIYATI,SATIS_ISKONTO,TOPLAM_SATIS_TUTAR,SATIS_KDV,SATIS_KDV_TUTAR,SABIT,STOK_ID,STOK_KODU,STOK_ADI,STOK_GRUP,FIYAT_TIPI,IADE,DML,SAYAC,DO_B,KAYIT_TARIHI,FIRMA_ID)VALUES('"
         bildir(1) = TARIH
         bildir(2) = "','"
-        bildir(3) = ISLEMNO
+        bildir(3) = CLS.SQL_METIN(ISLEMNO)
         bildir(4) = "','"
         bildir(5) = ISLEM_TURU
         bildir(6) = "','"
-        bildir(7) = ACIKLAMA
+        bildir(7) = CLS.SQL_METIN(ACIKLAMA)
         bildir(8) = "','"
         bildir(9) = CLS.SAYI_DUZELT(CIKANMIKTAR)
         bildir(10) = "','"
@@ -180,11 +180,11 @@ Public Class Class_SQL_Stok
         bildir(22) = "','"
         bildir(23) = CStr(STOK_ID)
         bildir(24) = "','"
-        bildir(25) = STOK_KODU
+        bildir(25) = CLS.SQL_METIN(STOK_KODU)
         bildir(26) = "','"
-        bildir(27) = STOK_ADI
+        bildir(27) = CLS.SQL_METIN(STOK_ADI)
         bildir(28) = "','"
-        bildir(29) = STOK_GRUP
+        bildir(29) = CLS.SQL_METIN(STOK_GRUP)
         bildir(30) = "','"
         bildir(31) = CStr(FIYAT_TIPI)
         bildir(32) = "','"
@@ -449,9 +449,9 @@ Public Class Class_SQL_Stok
         Dim BILDIR As String
         BILDIR = "UPDATE TIGER3STOKHAREKET SET "
         If TARIH <> Nothing Then BILDIR = BILDIR & " TARIH = '" & TARIH & "',"
-        If ISLEMNO <> Nothing Then BILDIR = BILDIR & " ISLEMNO = '" & ISLEMNO & "',"
+        If ISLEMNO <> Nothing Then BILDIR = BILDIR & " ISLEMNO = '" & CLS.SQL_METIN(ISLEMNO) & "',"
         If ISLEM_TURU <> Nothing Then BILDIR = BILDIR & " ISLEM_TURU = '" & ISLEM_TURU & "',"
-        If ACIKLAMA <> Nothing Then BILDIR = BILDIR & " ACIKLAMA = '" & ACIKLAMA & "',"
+        If ACIKLAMA <> Nothing Then BILDIR = BILDIR & " ACIKLAMA = '" & CLS.SQL_METIN(ACIKLAMA) & "',"
         If GIRENMIKTAR <> Nothing Then BILDIR = BILDIR & " GIRENMIKTAR = '" & CLS.SAYI_DUZELT(GIRENMIKTAR) & "',"
         If ALIS_FIYATI <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI = '" & CLS.SAYI_DUZELT(ALIS_FIYATI) & "',"
         If ALIS_ISKONTO <> Nothing Then BILDIR = BILDIR & " ALIS_ISKONTO = '" & CLS.SAYI_DUZELT(ALIS_ISKONTO) & "',"
@@ -459,9 +459,9 @@ Public Class Class_SQL_Stok
         If ALIS_KDV <> Nothing Then BILDIR = BILDIR & " ALIS_KDV = '" & ALIS_KDV & "',"
         If ALIS_KDV_TUTAR <> Nothing Then BILDIR = BILDIR & " ALIS_KDV_TUTAR = '" & CLS.SAYI_DUZELT(ALIS_KDV_TUTAR) & "',"
         If STOK_ID <> 0 Then BILDIR = BILDIR & " STOK_ID = '" & STOK_ID & "',"
-        If STOK_KODU <> Nothing Then BILDIR = BILDIR & " STOK_KODU = '" & STOK_KODU & "',"
-        If STOK_ADI <> Nothing Then BILDIR = BILDIR & " STOK_ADI = '" & STOK_ADI & "',"
-        If STOK_GRUP <> Nothing Then BILDIR = BILDIR & " STOK_GRUP = '" & STOK_GRUP & "',"
+        If STOK_KODU <> Nothing Then BILDIR = BILDIR & " STOK_KODU = '" & CLS.SQL_METIN(STOK_KODU) & "',"
+        If STOK_ADI <> Nothing Then BILDIR = BILDIR & " STOK_ADI = '" & CLS.SQL_METIN(STOK_ADI) & "',"
+        If STOK_GRUP <> Nothing Then BILDIR = BILDIR & " STOK_GRUP = '" & CLS.SQL_METIN(STOK_GRUP) & "',"
         If FIYAT_TIPI <> 0 Then BILDIR = BILDIR & " FIYAT_TIPI = '" & FIYAT_TIPI & "',"
         BILDIR = BILDIR & " IADE = '" & Evet_Hayir(IADE) & "',"
         BILDIR = BILDIR & " DML = '" & dml & "',"
@@ -477,9 +477,9 @@ Public Class Class_SQL_Stok
         Dim BILDIR As String
         BILDIR = "UPDATE TIGER3STOKHAREKET SET "
         If TARIH <> Nothing Then BILDIR = BILDIR & " TARIH = '" & TARIH & "',"
-        If ISLEMNO <> Nothing Then BILDIR = BILDIR & " ISLEMNO = '" & ISLEMNO & "',"
+        If ISLEMNO <> Nothing Then BILDIR = BILDIR & " ISLEMNO = '" & CLS.SQL_METIN(ISLEMNO) & "',"
         If ISLEM_TURU <> Nothing Then BILDIR = BILDIR & " ISLEM_TURU = '" & ISLEM_TURU & "',"
-        If ACIKLAMA <> Nothing Then BILDIR = BILDIR & " ACIKLAMA = '" & ACIKLAMA & "',"
+        If ACIKLAMA <> Nothing Then BILDIR = BILDIR & " ACIKLAMA = '" & CLS.SQL_METIN(ACIKLAMA) & "',"
         If CIKANMIKTAR <> Nothing Then BILDIR = BILDIR & " CIKANMIKTAR = '" & CLS.SAYI_DUZELT(CIKANMIKTAR) & "',"
         If SATIS_FIYATI <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI = '" & CLS.SAYI_DUZELT(SATIS_FIYATI) & "',"
         If SATIS_ISKONTO <> Nothing Then BILDIR = BILDIR & " SATIS_ISKONTO = '" & CLS.SAYI_DUZELT(SATIS_ISKONTO) & "',"
@@ -487,9 +487,9 @@ Public Class Class_SQL_Stok
         If SATIS_KDV <> Nothing Then BILDIR = BILDIR & " SATIS_KDV = '" & SATIS_KDV & "',"
         If SATIS_KDV_TUTAR <> Nothing Then BILDIR = BILDIR & " SATIS_KDV_TUTAR = '" & CLS.SAYI_DUZELT(SATIS_KDV_TUTAR) & "',"
         If STOK_ID <> 0 Then BILDIR = BILDIR & " STOK_ID = '" & STOK_ID & "',"
-        If STOK_KODU <> Nothing Then BILDIR = BILDIR & " STOK_KODU = '" & STOK_KODU & "',"
-        If STOK_ADI <> Nothing Then BILDIR = BILDIR & " STOK_ADI = '" & STOK_ADI & "',"
-        If STOK_GRUP <> Nothing Then BILDIR = BILDIR & " STOK_GRUP = '" & STOK_GRUP & "',"
+        If STOK_KODU <> Nothing Then BILDIR = BILDIR & " STOK_KODU = '" & CLS.SQL_METIN(STOK_KODU) & "',"
+        If STOK_ADI <> Nothing Then BILDIR = BILDIR & " STOK_ADI = '" & CLS.SQL_METIN(STOK_ADI) & "',"
+        If STOK_GRUP <> Nothing Then BILDIR = BILDIR & " STOK_GRUP = '" & CLS.SQL_METIN(STOK_GRUP) & "',"
         If FIYAT_TIPI <> 0 Then BILDIR = BILDIR & " FIYAT_TIPI = '" & FIYAT_TIPI & "',"
         BILDIR = BILDIR & " IADE = '" & Evet_Hayir(IADE) & "',"
         BILDIR = BILDIR & " CIKIS_SABIT = '" & dms & "',"
