@@ -53,12 +53,12 @@ Public Class StokTests
             Assert.Equal(0, TestDatabase.Query("SELECT COUNT(*) FROM TIGER3STOK WHERE KODU = @p0", key).Rows(0)(0))
             window.Text_StokAdi.Text = "Vida"
             window.Text_SatisFiyati.Text = "12,5"
-            window.Text_Stok_Aciklama.Text = "M4"
+            window.Text_Stok_Aciklama.Text = "Ali'nin rafi"
             Handle(window, "Button_Kaydet_Click")
         End Using
         Dim saved As DataRow = TestDatabase.Query("SELECT S.ADI, S.SATIS_FIYATI, S.STOK_DURUM, E.STOK_KART_ACIKLAMA FROM TIGER3STOK S " &
                                                   "JOIN TIGER3STOKEKBILGI E ON E.STOK_KART_ID = S.ID WHERE S.KODU = @p0", key).Rows(0)
-        Assert.Equal({"Vida", "12.5", "1", "M4"}, {CStr(saved(0)), CDec(saved(1)).ToString(CultureInfo.InvariantCulture), CStr(saved(2)), CStr(saved(3))})
+        Assert.Equal({"Vida", "12.5", "1", "Ali'nin rafi"}, {CStr(saved(0)), CDec(saved(1)).ToString(CultureInfo.InvariantCulture), CStr(saved(2)), CStr(saved(3))})
     End Sub
 
     <Fact>

@@ -294,11 +294,11 @@ Public Class Class_SQL_Stok
         bildir(0) = "INSERT INTO TIGER3STOKEKBILGI(STOK_KART_ID,STOK_KART_ACIKLAMA,STOK_KART_OZELLIK,STOK_KART_RESIM,FIRMA_ID)VALUES("
         bildir(1) = CStr(STOK_KART_ID)
         bildir(2) = ",'"
-        bildir(3) = STOK_KART_ACIKLAMA
+        bildir(3) = CLS.SQL_METIN(STOK_KART_ACIKLAMA)
         bildir(4) = "','"
-        bildir(5) = STOK_KART_OZELLIK
+        bildir(5) = CLS.SQL_METIN(STOK_KART_OZELLIK)
         bildir(6) = "','"
-        bildir(7) = STOK_KART_RESIM
+        bildir(7) = CLS.SQL_METIN(STOK_KART_RESIM)
         bildir(8) = "','"
         bildir(9) = nextİd
         bildir(10) = "')"
@@ -311,11 +311,11 @@ Public Class Class_SQL_Stok
         'GÜNCELLEME İLE İLGİLİ ***
         Dim bildir(9) As String
         bildir(0) = "UPDATE TIGER3STOKEKBILGI SET STOK_KART_ACIKLAMA = '"
-        bildir(1) = STOK_KART_ACIKLAMA
+        bildir(1) = CLS.SQL_METIN(STOK_KART_ACIKLAMA)
         bildir(2) = "', STOK_KART_OZELLIK = '"
-        bildir(3) = STOK_KART_OZELLIK
+        bildir(3) = CLS.SQL_METIN(STOK_KART_OZELLIK)
         bildir(4) = "', STOK_KART_RESIM = '"
-        bildir(5) = STOK_KART_RESIM
+        bildir(5) = CLS.SQL_METIN(STOK_KART_RESIM)
         bildir(6) = "', FIRMA_ID = '"
         bildir(7) = nextİd
         bildir(8) = "' WHERE ID = "
@@ -325,21 +325,21 @@ Public Class Class_SQL_Stok
     Public Sub STOK_KARTI_EKLE(ByVal KODU As String, ByVal BARKODU As String, ByVal ADI As String, ByVal TURU As String, ByVal GRUP As String, ByVal ALT_GRUP As String, ByVal BIRIM As String, ByVal ALT_BIRIM As String, ByVal BIRIMCARPAN As String, ByVal MIKTAR As String, ByVal KRITIKMIKTAR As String, ByVal URETICI As String, ByVal GARANTI As String, ByVal GARANTI_SURESI As String, ByVal KDV_YUZDE As Integer, ByVal ALIS_KDVSI As String, ByVal SATIS_KDVSI As String, ByVal ALIS_FIYATI As String, ByVal ALIS_FIYATI_2 As String, ByVal ALIS_FIYATI_3 As String, ByVal ALIS_FIYATI_4 As String, ByVal ALIS_FIYATI_5 As String, ByVal SATIS_FIYATI As String, ByVal SATIS_FIYATI_2 As String, ByVal SATIS_FIYATI_3 As String, ByVal SATIS_FIYATI_4 As String, ByVal SATIS_FIYATI_5 As String, ByVal STOK_DURUM As Boolean, ByVal STOK_NOT As String, ByVal ARA_GRUP As String)
         Dim bildir(74) As String
         bildir(0) = "INSERT INTO TIGER3STOK(KODU,BARKODU,ADI,TURU,GRUP,ALT_GRUP,BIRIM,ALT_BIRIM,BIRIMCARPAN,MIKTAR,KRITIKMIKTAR,URETICI,GARANTI,GARANTI_SURESI,KDV_YUZDE,ALIS_KDVSI,SATIS_KDVSI,ALIS_FIYATI,ALIS_FIYATI_2,ALIS_FIYATI_3,ALIS_FIYATI_4,ALIS_FIYATI_5,SATIS_FIYATI,SATIS_FIYATI_2,SATIS_FIYATI_3,SATIS_FIYATI_4,SATIS_FIYATI_5,STOK_DURUM,STOK_NOT,SABIT,DML,KAYIT_TARIHI,SAYAC,DO_B,ARA_GRUP,FIRMA_ID)VALUES('"
-        bildir(1) = KODU
+        bildir(1) = CLS.SQL_METIN(KODU)
         bildir(2) = "','"
-        bildir(3) = BARKODU
+        bildir(3) = CLS.SQL_METIN(BARKODU)
         bildir(4) = "','"
         bildir(5) = Trim(ADI).Replace("'", "")
         bildir(6) = "','"
-        bildir(7) = TURU
+        bildir(7) = CLS.SQL_METIN(TURU)
         bildir(8) = "','"
-        bildir(9) = GRUP
+        bildir(9) = CLS.SQL_METIN(GRUP)
         bildir(10) = "','"
-        bildir(11) = ALT_GRUP
+        bildir(11) = CLS.SQL_METIN(ALT_GRUP)
         bildir(12) = "','"
-        bildir(13) = BIRIM
+        bildir(13) = CLS.SQL_METIN(BIRIM)
         bildir(14) = "','"
-        bildir(15) = ALT_BIRIM
+        bildir(15) = CLS.SQL_METIN(ALT_BIRIM)
         bildir(16) = "','"
         bildir(17) = CLS.SAYI_DUZELT(BIRIMCARPAN)
         bildir(18) = "','"
@@ -347,17 +347,17 @@ Public Class Class_SQL_Stok
         bildir(20) = "','"
         bildir(21) = CLS.SAYI_DUZELT(KRITIKMIKTAR)
         bildir(22) = "','"
-        bildir(23) = URETICI
+        bildir(23) = CLS.SQL_METIN(URETICI)
         bildir(24) = "','"
-        bildir(25) = GARANTI
+        bildir(25) = CLS.SQL_METIN(GARANTI)
         bildir(26) = "','"
-        bildir(27) = GARANTI_SURESI
+        bildir(27) = CLS.SQL_METIN(GARANTI_SURESI)
         bildir(28) = "','"
         bildir(29) = CStr(KDV_YUZDE)
         bildir(30) = "','"
-        bildir(31) = ALIS_KDVSI
+        bildir(31) = CLS.SQL_METIN(ALIS_KDVSI)
         bildir(32) = "','"
-        bildir(33) = SATIS_KDVSI
+        bildir(33) = CLS.SQL_METIN(SATIS_KDVSI)
         bildir(34) = "','"
         bildir(35) = CLS.SAYI_DUZELT(ALIS_FIYATI)
         bildir(36) = "','"
@@ -381,7 +381,7 @@ Public Class Class_SQL_Stok
         bildir(54) = "','"
         bildir(55) = CStr(Evet_Hayir(STOK_DURUM))
         bildir(56) = "','"
-        bildir(57) = STOK_NOT
+        bildir(57) = CLS.SQL_METIN(STOK_NOT)
         bildir(58) = "','"
         bildir(59) = dms
         bildir(60) = "','"
@@ -395,7 +395,7 @@ Public Class Class_SQL_Stok
         bildir(68) = "','"
         bildir(69) = CStr(Evet_Hayir(dob))
         bildir(70) = "','"
-        bildir(71) = ARA_GRUP
+        bildir(71) = CLS.SQL_METIN(ARA_GRUP)
         bildir(72) = "','"
         bildir(73) = nextİd
         bildir(74) = "')"
@@ -406,22 +406,22 @@ Public Class Class_SQL_Stok
         'GÜNCELLEME İLE İLGİLİ ***
         Dim BILDIR As String
         BILDIR = "UPDATE TIGER3STOK SET "
-        If KODU <> Nothing Then BILDIR = BILDIR & " KODU = '" & KODU & "',"
-        If BARKODU <> Nothing Then BILDIR = BILDIR & " BARKODU = '" & BARKODU & "',"
-        If ADI <> Nothing Then BILDIR = BILDIR & " ADI = '" & ADI & "',"
-        If TURU <> Nothing Then BILDIR = BILDIR & " TURU = '" & TURU & "',"
-        If GRUP <> Nothing Then BILDIR = BILDIR & " GRUP = '" & GRUP & "',"
-        If ALT_GRUP <> Nothing Then BILDIR = BILDIR & " ALT_GRUP = '" & ALT_GRUP & "',"
-        If BIRIM <> Nothing Then BILDIR = BILDIR & " BIRIM = '" & BIRIM & "',"
-        If ALT_BIRIM <> Nothing Then BILDIR = BILDIR & " ALT_BIRIM = '" & ALT_BIRIM & "',"
+        If KODU <> Nothing Then BILDIR = BILDIR & " KODU = '" & CLS.SQL_METIN(KODU) & "',"
+        If BARKODU <> Nothing Then BILDIR = BILDIR & " BARKODU = '" & CLS.SQL_METIN(BARKODU) & "',"
+        If ADI <> Nothing Then BILDIR = BILDIR & " ADI = '" & CLS.SQL_METIN(ADI) & "',"
+        If TURU <> Nothing Then BILDIR = BILDIR & " TURU = '" & CLS.SQL_METIN(TURU) & "',"
+        If GRUP <> Nothing Then BILDIR = BILDIR & " GRUP = '" & CLS.SQL_METIN(GRUP) & "',"
+        If ALT_GRUP <> Nothing Then BILDIR = BILDIR & " ALT_GRUP = '" & CLS.SQL_METIN(ALT_GRUP) & "',"
+        If BIRIM <> Nothing Then BILDIR = BILDIR & " BIRIM = '" & CLS.SQL_METIN(BIRIM) & "',"
+        If ALT_BIRIM <> Nothing Then BILDIR = BILDIR & " ALT_BIRIM = '" & CLS.SQL_METIN(ALT_BIRIM) & "',"
         If BIRIMCARPAN <> Nothing Then BILDIR = BILDIR & " BIRIMCARPAN = '" & CLS.SAYI_DUZELT(BIRIMCARPAN) & "',"
         If KRITIKMIKTAR <> Nothing Then BILDIR = BILDIR & " KRITIKMIKTAR = '" & CLS.SAYI_DUZELT(KRITIKMIKTAR) & "',"
-        If URETICI <> Nothing Then BILDIR = BILDIR & " URETICI = '" & URETICI & "',"
-        If GARANTI <> Nothing Then BILDIR = BILDIR & " GARANTI = '" & GARANTI & "',"
-        If GARANTI_SURESI <> Nothing Then BILDIR = BILDIR & " GARANTI_SURESI = '" & GARANTI_SURESI & "',"
+        If URETICI <> Nothing Then BILDIR = BILDIR & " URETICI = '" & CLS.SQL_METIN(URETICI) & "',"
+        If GARANTI <> Nothing Then BILDIR = BILDIR & " GARANTI = '" & CLS.SQL_METIN(GARANTI) & "',"
+        If GARANTI_SURESI <> Nothing Then BILDIR = BILDIR & " GARANTI_SURESI = '" & CLS.SQL_METIN(GARANTI_SURESI) & "',"
         BILDIR = BILDIR & " KDV_YUZDE = '" & KDV_YUZDE & "',"
-        If ALIS_KDVSI <> Nothing Then BILDIR = BILDIR & " ALIS_KDVSI = '" & ALIS_KDVSI & "',"
-        If SATIS_KDVSI <> Nothing Then BILDIR = BILDIR & " SATIS_KDVSI = '" & SATIS_KDVSI & "',"
+        If ALIS_KDVSI <> Nothing Then BILDIR = BILDIR & " ALIS_KDVSI = '" & CLS.SQL_METIN(ALIS_KDVSI) & "',"
+        If SATIS_KDVSI <> Nothing Then BILDIR = BILDIR & " SATIS_KDVSI = '" & CLS.SQL_METIN(SATIS_KDVSI) & "',"
         If ALIS_FIYATI <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI = '" & CLS.SAYI_DUZELT(ALIS_FIYATI) & "',"
         If ALIS_FIYATI_2 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_2 = '" & CLS.SAYI_DUZELT(ALIS_FIYATI_2) & "',"
         If ALIS_FIYATI_3 <> Nothing Then BILDIR = BILDIR & " ALIS_FIYATI_3 = '" & CLS.SAYI_DUZELT(ALIS_FIYATI_3) & "',"
@@ -433,8 +433,8 @@ Public Class Class_SQL_Stok
         If SATIS_FIYATI_4 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_4 = '" & CLS.SAYI_DUZELT(SATIS_FIYATI_4) & "',"
         If SATIS_FIYATI_5 <> Nothing Then BILDIR = BILDIR & " SATIS_FIYATI_5 = '" & CLS.SAYI_DUZELT(SATIS_FIYATI_5) & "',"
         BILDIR = BILDIR & " STOK_DURUM = '" & Evet_Hayir(STOK_DURUM) & "',"
-        If STOK_NOT <> Nothing Then BILDIR = BILDIR & " STOK_NOT = '" & STOK_NOT & "',"
-        If ARA_GRUP <> Nothing Then BILDIR = BILDIR & " ARA_GRUP = '" & ARA_GRUP & "',"
+        If STOK_NOT <> Nothing Then BILDIR = BILDIR & " STOK_NOT = '" & CLS.SQL_METIN(STOK_NOT) & "',"
+        If ARA_GRUP <> Nothing Then BILDIR = BILDIR & " ARA_GRUP = '" & CLS.SQL_METIN(ARA_GRUP) & "',"
         BILDIR = BILDIR & " DML = '" & dml & "',"
         BILDIR = BILDIR & " SAYAC = '" & idCount & "',"
         BILDIR = BILDIR & " DO_B = '0',"
