@@ -26,7 +26,7 @@ Public Class Class_SQL_Stok
     Public ReadOnly Property STOK_ID_URET() As Long
         Get
             SQL_DATABASE_SOURCE_X("SELECT MAX(ID) AS ID_URET FROM TIGER3STOK")
-            If DS_X.Tables(0).Rows.Count = 0 Then
+            If IsDBNull(DS_X.Tables(0).Rows(0).Item(0)) Then
                 Return 0
             Else
                 Return DS_X.Tables(0).Rows(0).Item(0) + 1
@@ -42,7 +42,7 @@ Public Class Class_SQL_Stok
     Public ReadOnly Property STOK_KODU_URET() As String
         Get
             SQL_DATABASE_SOURCE_X("SELECT MAX(ID) + 1 AS ID_URET FROM TIGER3STOK")
-            If DS_X.Tables(0).Rows.Count = 0 Then
+            If IsDBNull(DS_X.Tables(0).Rows(0).Item(0)) Then
                 Return CStr(CLS.SIRALI_KOD_NUMARA_URET(1, 6))
             Else
                 Return CStr(CLS.SIRALI_KOD_NUMARA_URET(CStr(DS_X.Tables(0).Rows(0).Item(0)), 6))
