@@ -75,6 +75,20 @@ Public Class CariTests
     End Sub
 
     <Fact>
+    Public Sub ACardAndItsMovementKeepQuotesInTheirColumns()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = NewKey("T")
+        Dim sql As Class_SQL_Cari = ElleFen.SelectionLoader.doj
+        sql.CARI_KARTI_EKLE(key, "O'Brien Ltd", "", "", "", "", "", "Ali'nin sokağı", "", "", "", "", "", True, "0", 5)
+        Dim id As Integer = CInt(TestDatabase.Query("SELECT ID FROM CARI WHERE KODU = @p0", key).Rows(0)(0))
+        sql.CARI_KARTI_GUNCELLE(id, KOLON_ID, key, "O'Brien Ltd", "", "", "", "", "", "Veli'nin sokağı", "", "", "", "", "Ayşe'ye sor", False, "0", "5")
+        sql.CARI_HAREKET_KAYIT_ALACAK_EKLE("2024-01-05 10:00:00", key, "TAHSILAT", "O'Brien'dan", "10", id, key, "O'Brien Ltd")
+        Dim row As DataRow = TestDatabase.Query("SELECT UNVANI, ADRES, NOT_, DURUMU, CARI_BONUS_YUZDESI FROM CARI WHERE ID = @p0", id).Rows(0)
+        Assert.Equal({"O'Brien Ltd", "Veli'nin sokağı", "Ayşe'ye sor", "0", "5"}, {CStr(row(0)), CStr(row(1)), CStr(row(2)), CStr(row(3)), CStr(row(4))})
+        Assert.Equal("O'Brien'dan", TestDatabase.Query("SELECT ACIKLAMA FROM CARI_HAREKET WHERE CARI_ID = @p0 AND CARI_UNVANI = @p1", id, "O'Brien Ltd").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub TheCardScreenShowsTheCardWithItsBalanceAndCollections()
         TestDatabase.UseTestDatabase()
         Dim key As String = NewKey("G")

@@ -45,14 +45,14 @@ Public Class Class_SQL_Cari
     Public Sub CARI_HAREKET___DEVIR_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEM_TURU As String, ByVal ACIKLAMA As String, ByVal ALACAK_TUTAR As String, ByVal BORC_TUTAR As String, ByVal CARI_ID As Long, ByVal CARI_KODU As String, ByVal CARI_UNVANI As String)
         SQL_KOMUT_CALISTIR("Insert Into CARI_HAREKET ( TARIH,ISLEMNO,ISLEM_TURU,ACIKLAMA,ALACAK_TUTAR,BORC_TUTAR,CARI_ID,CARI_KODU,CARI_UNVANI,DONEM,DONEMLISTESI,YEARLY_IDENTITYNO,DEVIR_DURUMU,YEARLY_IDENTITY,DUZENLENME_TARIHI )Values ('" +
             TARIH + "','" +
-            ISLEMNO + "','" +
+            FONK.SQL_METIN(ISLEMNO) + "','" +
             ISLEM_TURU + "','" +
-            ACIKLAMA + "','" +
+            FONK.SQL_METIN(ACIKLAMA) + "','" +
             FONK.FORMAT_NOKTA(ALACAK_TUTAR) + "','" +
             FONK.FORMAT_NOKTA(BORC_TUTAR) + "','" +
             CStr(CARI_ID) + "','" +
-            CARI_KODU + "','" +
-            CARI_UNVANI + "','" +
+            FONK.SQL_METIN(CARI_KODU) + "','" +
+            FONK.SQL_METIN(CARI_UNVANI) + "','" +
             DONEMSEL + "','" +
             DONEMLISTESI + "','" +
             IdCount + "','" +
@@ -64,13 +64,13 @@ Public Class Class_SQL_Cari
     Public Sub CARI_HAREKET_KAYIT_BORC_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEM_TURU As String, ByVal ACIKLAMA As String, ByVal BORC_TUTAR As String, ByVal CARI_ID As Long, ByVal CARI_KODU As String, ByVal CARI_UNVANI As String)
         SQL_KOMUT_CALISTIR("Insert Into CARI_HAREKET ( TARIH,ISLEMNO,ISLEM_TURU,ACIKLAMA,BORC_TUTAR,CARI_ID,CARI_KODU,CARI_UNVANI,DONEM,DONEMLISTESI,YEARLY_IDENTITYNO,DEVIR_DURUMU,YEARLY_IDENTITY,DUZENLENME_TARIHI )Values ('" +
             TARIH + "','" +
-            ISLEMNO + "','" +
+            FONK.SQL_METIN(ISLEMNO) + "','" +
             ISLEM_TURU + "','" +
-            ACIKLAMA + "','" +
+            FONK.SQL_METIN(ACIKLAMA) + "','" +
             FONK.FORMAT_NOKTA(BORC_TUTAR) + "','" +
             CStr(CARI_ID) + "','" +
-            CARI_KODU + "','" +
-            CARI_UNVANI + "','" +
+            FONK.SQL_METIN(CARI_KODU) + "','" +
+            FONK.SQL_METIN(CARI_UNVANI) + "','" +
             DONEMSEL + "','" +
             DONEMLISTESI + "','" +
             IdCount + "','" +
@@ -82,13 +82,13 @@ Public Class Class_SQL_Cari
     Public Sub CARI_HAREKET_KAYIT_ALACAK_EKLE(ByVal TARIH As String, ByVal ISLEMNO As String, ByVal ISLEM_TURU As String, ByVal ACIKLAMA As String, ByVal ALACAK_TUTAR As String, ByVal CARI_ID As Long, ByVal CARI_KODU As String, ByVal CARI_UNVANI As String)
         SQL_KOMUT_CALISTIR("Insert Into CARI_HAREKET ( TARIH,ISLEMNO,ISLEM_TURU,ACIKLAMA,ALACAK_TUTAR,CARI_ID,CARI_KODU,CARI_UNVANI,DONEM,DONEMLISTESI,YEARLY_IDENTITYNO,DEVIR_DURUMU,YEARLY_IDENTITY,DUZENLENME_TARIHI )Values ('" +
             TARIH + "','" +
-            ISLEMNO + "','" +
+            FONK.SQL_METIN(ISLEMNO) + "','" +
             ISLEM_TURU + "','" +
-            ACIKLAMA + "','" +
+            FONK.SQL_METIN(ACIKLAMA) + "','" +
             FONK.FORMAT_NOKTA(ALACAK_TUTAR) + "','" +
             CStr(CARI_ID) + "','" +
-            CARI_KODU + "','" +
-            CARI_UNVANI + "','" +
+            FONK.SQL_METIN(CARI_KODU) + "','" +
+            FONK.SQL_METIN(CARI_UNVANI) + "','" +
             DONEMSEL + "','" +
             DONEMLISTESI + "','" +
             IdCount + "','" +
@@ -135,22 +135,22 @@ Public Class Class_SQL_Cari
     End Sub
     Public Sub CARI_KARTI_EKLE(ByVal KODU As String, ByVal UNVANI As String, ByVal YETKILI As String, ByVal GRUP As String, ByVal TELEFON As String, ByVal FAKS As String, ByVal EPOSTA As String, ByVal ADRES As String, ByVal IL As String, ByVal ILCE As String, ByVal VERGI_NO As String, ByVal VERGI_DAIRESI As String, ByVal CARI_NOT As String, ByVal CARI_DURUMU As Boolean, ByVal CARI_BONUS_BARKODU As String, ByVal CARI_BONUS_YUZDESI As Integer)
         SQL_KOMUT_CALISTIR("Insert Into CARI ( KODU,UNVANI,YETKILI,GRUP,TELEFON,FAKS,EPOSTA,ADRES,IL,ILCE,VERGI_NO,VERGI_DAIRESI,DONEM,NOT_,DURUMU,CARI_BONUS_BARKODU,CARI_BONUS_YUZDESI,DONEMLISTESI,DUZENLENME_TARIHI,YEARLY_IDENTITYNO,YEARLY_IDENTITY )Values ('" +
-            KODU + "','" +
-            UNVANI + "','" +
-            YETKILI + "','" +
-            GRUP + "','" +
-            TELEFON + "','" +
-            FAKS + "','" +
-            EPOSTA + "','" +
-            ADRES + "','" +
-            IL + "','" +
-            ILCE + "','" +
-            VERGI_NO + "','" +
-            VERGI_DAIRESI + "','" +
+            FONK.SQL_METIN(KODU) + "','" +
+            FONK.SQL_METIN(UNVANI) + "','" +
+            FONK.SQL_METIN(YETKILI) + "','" +
+            FONK.SQL_METIN(GRUP) + "','" +
+            FONK.SQL_METIN(TELEFON) + "','" +
+            FONK.SQL_METIN(FAKS) + "','" +
+            FONK.SQL_METIN(EPOSTA) + "','" +
+            FONK.SQL_METIN(ADRES) + "','" +
+            FONK.SQL_METIN(IL) + "','" +
+            FONK.SQL_METIN(ILCE) + "','" +
+            FONK.SQL_METIN(VERGI_NO) + "','" +
+            FONK.SQL_METIN(VERGI_DAIRESI) + "','" +
             DONEMSEL + "','" +
-            CARI_NOT + "','" +
+            FONK.SQL_METIN(CARI_NOT) + "','" +
             CStr(Convert.ToInt32(CARI_DURUMU)) + "','" +
-            CARI_BONUS_BARKODU + "','" +
+            FONK.SQL_METIN(CARI_BONUS_BARKODU) + "','" +
             CStr(CARI_BONUS_YUZDESI) + "','" +
             DONEMLISTESI + "','" +
             FORMAT_NOKTA_2(Now.ToShortDateString) + " " +
@@ -160,22 +160,22 @@ Public Class Class_SQL_Cari
     End Sub
     Public Sub CARI_KARTI_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, ByVal KODU As String, ByVal UNVANI As String, ByVal YETKILI As String, ByVal GRUP As String, ByVal TELEFON As String, ByVal FAKS As String, ByVal EPOSTA As String, ByVal ADRES As String, ByVal IL As String, ByVal ILCE As String, ByVal VERGI_NO As String, ByVal VERGI_DAIRESI As String, ByVal CARI_NOT As String, ByVal CARI_DURUMU As Boolean, ByVal CARI_BONUS_BARKODU As String, ByVal CARI_BONUS_YUZDESI As String)
         Dim SQL_CMD_X As String = "Update CARI SET "
-        If KODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "KODU='" + KODU + "',"
-        If UNVANI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "UNVANI='" + UNVANI + "',"
-        If YETKILI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "YETKILI='" + YETKILI + "',"
-        If GRUP <> Nothing Then SQL_CMD_X = SQL_CMD_X + "GRUP='" + GRUP + "',"
-        If TELEFON <> Nothing Then SQL_CMD_X = SQL_CMD_X + "TELEFON='" + TELEFON + "',"
-        If FAKS <> Nothing Then SQL_CMD_X = SQL_CMD_X + "FAKS='" + FAKS + "',"
-        If EPOSTA <> Nothing Then SQL_CMD_X = SQL_CMD_X + "EPOSTA='" + EPOSTA + "',"
-        If ADRES <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ADRES='" + ADRES + "',"
-        If IL <> Nothing Then SQL_CMD_X = SQL_CMD_X + "IL='" + IL + "',"
-        If ILCE <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ILCE='" + ILCE + "',"
-        If VERGI_NO <> Nothing Then SQL_CMD_X = SQL_CMD_X + "VERGI_NO='" + VERGI_NO + "',"
-        If VERGI_DAIRESI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "VERGI_DAIRESI='" + VERGI_DAIRESI + "',"
-        If CARI_NOT <> Nothing Then SQL_CMD_X = SQL_CMD_X + "NOT_='" + CARI_NOT + "',"
+        If KODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "KODU='" + FONK.SQL_METIN(KODU) + "',"
+        If UNVANI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "UNVANI='" + FONK.SQL_METIN(UNVANI) + "',"
+        If YETKILI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "YETKILI='" + FONK.SQL_METIN(YETKILI) + "',"
+        If GRUP <> Nothing Then SQL_CMD_X = SQL_CMD_X + "GRUP='" + FONK.SQL_METIN(GRUP) + "',"
+        If TELEFON <> Nothing Then SQL_CMD_X = SQL_CMD_X + "TELEFON='" + FONK.SQL_METIN(TELEFON) + "',"
+        If FAKS <> Nothing Then SQL_CMD_X = SQL_CMD_X + "FAKS='" + FONK.SQL_METIN(FAKS) + "',"
+        If EPOSTA <> Nothing Then SQL_CMD_X = SQL_CMD_X + "EPOSTA='" + FONK.SQL_METIN(EPOSTA) + "',"
+        If ADRES <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ADRES='" + FONK.SQL_METIN(ADRES) + "',"
+        If IL <> Nothing Then SQL_CMD_X = SQL_CMD_X + "IL='" + FONK.SQL_METIN(IL) + "',"
+        If ILCE <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ILCE='" + FONK.SQL_METIN(ILCE) + "',"
+        If VERGI_NO <> Nothing Then SQL_CMD_X = SQL_CMD_X + "VERGI_NO='" + FONK.SQL_METIN(VERGI_NO) + "',"
+        If VERGI_DAIRESI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "VERGI_DAIRESI='" + FONK.SQL_METIN(VERGI_DAIRESI) + "',"
+        If CARI_NOT <> Nothing Then SQL_CMD_X = SQL_CMD_X + "NOT_='" + FONK.SQL_METIN(CARI_NOT) + "',"
         SQL_CMD_X = SQL_CMD_X + "DURUMU='" + CStr(Convert.ToInt32(CARI_DURUMU)) + "',"
-        If CARI_BONUS_BARKODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_BONUS_BARKODU='" + CARI_BONUS_BARKODU + "',"
-        If CARI_BONUS_YUZDESI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_BONUS_YUZDESI='" + CARI_BONUS_YUZDESI + "',"
+        If CARI_BONUS_BARKODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_BONUS_BARKODU='" + FONK.SQL_METIN(CARI_BONUS_BARKODU) + "',"
+        If CARI_BONUS_YUZDESI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_BONUS_YUZDESI='" + FONK.SQL_METIN(CARI_BONUS_YUZDESI) + "',"
         SQL_CMD_X = SQL_CMD_X + "DONEMLISTESI='" + DONEMLISTESI + "',"
         SQL_CMD_X = SQL_CMD_X + "YEARLY_IDENTITYNO='" + IdCount + "',"
         SQL_CMD_X = SQL_CMD_X + ""
@@ -188,13 +188,13 @@ Public Class Class_SQL_Cari
     Public Sub CARI_HAREKET_BORC_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, Optional TARIH As String = Nothing, Optional ISLEMNO As String = Nothing, Optional ISLEM_TURU As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional BORC_TUTAR As String = Nothing, Optional CARI_ID As Long = 0, Optional CARI_KODU As String = Nothing, Optional CARI_UNVANI As String = Nothing)
         Dim SQL_CMD_X As String = "Update CARI_HAREKET SET "
         If TARIH <> Nothing Then SQL_CMD_X = SQL_CMD_X + "Tarih='" + TARIH + "',"
-        If ISLEMNO <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ISLEMNO='" + ISLEMNO + "',"
+        If ISLEMNO <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ISLEMNO='" + FONK.SQL_METIN(ISLEMNO) + "',"
         If ISLEM_TURU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ISLEM_TURU='" + ISLEM_TURU + "',"
-        If ACIKLAMA <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ACIKLAMA='" + ACIKLAMA + "',"
+        If ACIKLAMA <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ACIKLAMA='" + FONK.SQL_METIN(ACIKLAMA) + "',"
         If BORC_TUTAR <> Nothing Then SQL_CMD_X = SQL_CMD_X + "BORC_TUTAR='" + FONK.FORMAT_NOKTA(BORC_TUTAR) + "',"
         If CARI_ID <> 0 Then SQL_CMD_X = SQL_CMD_X + "CARI_ID='" + CStr(CARI_ID) + "',"
-        If CARI_KODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_KODU='" + CARI_KODU + "',"
-        If CARI_UNVANI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_UNVANI='" + CARI_UNVANI + "',"
+        If CARI_KODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_KODU='" + FONK.SQL_METIN(CARI_KODU) + "',"
+        If CARI_UNVANI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_UNVANI='" + FONK.SQL_METIN(CARI_UNVANI) + "',"
         SQL_CMD_X = SQL_CMD_X + "DONEMLISTESI='" + DONEMLISTESI + "',"
         SQL_CMD_X = SQL_CMD_X + "YEARLY_IDENTITYNO='" + IdCount + "',"
         SQL_CMD_X = SQL_CMD_X + ""
@@ -207,13 +207,13 @@ Public Class Class_SQL_Cari
     Public Sub CARI_HAREKET_ALACAK_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, Optional TARIH As String = Nothing, Optional ISLEMNO As String = Nothing, Optional ISLEM_TURU As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional ALACAK_TUTAR As String = Nothing, Optional CARI_ID As Long = 0, Optional CARI_KODU As String = Nothing, Optional CARI_UNVANI As String = Nothing)
         Dim SQL_CMD_X As String = "Update CARI_HAREKET SET "
         If TARIH <> Nothing Then SQL_CMD_X = SQL_CMD_X + "Tarih='" + TARIH + "',"
-        If ISLEMNO <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ISLEMNO='" + ISLEMNO + "',"
+        If ISLEMNO <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ISLEMNO='" + FONK.SQL_METIN(ISLEMNO) + "',"
         If ISLEM_TURU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ISLEM_TURU='" + ISLEM_TURU + "',"
-        If ACIKLAMA <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ACIKLAMA='" + ACIKLAMA + "',"
+        If ACIKLAMA <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ACIKLAMA='" + FONK.SQL_METIN(ACIKLAMA) + "',"
         If ALACAK_TUTAR <> Nothing Then SQL_CMD_X = SQL_CMD_X + "ALACAK_TUTAR='" + FONK.FORMAT_NOKTA(ALACAK_TUTAR) + "',"
         If CARI_ID <> 0 Then SQL_CMD_X = SQL_CMD_X + "CARI_ID='" + CStr(CARI_ID) + "',"
-        If CARI_KODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_KODU='" + CARI_KODU + "',"
-        If CARI_UNVANI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_UNVANI='" + CARI_UNVANI + "',"
+        If CARI_KODU <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_KODU='" + FONK.SQL_METIN(CARI_KODU) + "',"
+        If CARI_UNVANI <> Nothing Then SQL_CMD_X = SQL_CMD_X + "CARI_UNVANI='" + FONK.SQL_METIN(CARI_UNVANI) + "',"
         SQL_CMD_X = SQL_CMD_X + "DONEMLISTESI='" + DONEMLISTESI + "',"
         SQL_CMD_X = SQL_CMD_X + "YEARLY_IDENTITYNO='" + IdCount + "',"
         SQL_CMD_X = SQL_CMD_X + ""
