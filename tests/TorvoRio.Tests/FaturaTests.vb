@@ -154,4 +154,20 @@ Public Class FaturaTests
         Assert.Equal(35.4D, CDec(Query("SELECT STOK_TOPLAM_TUTAR FROM IRSALIYE_HAREKET WHERE IRSALIYE_ID = @p0", ID).Rows(0)(0)))
     End Sub
 
+    <Fact>
+    Public Sub Irsaliye_TirnakliAciklamaUnvanVeStokAdiylaKaydedilirVeGuncellenir()
+        Dim NO As String = NewKey("RT")
+        Dim SQL As Class_SQL_Irsaliye = ElleFen.SelectionLoader.dom
+        SQL.IRSALIYE_KAYIT_EKLE(NO, "Mal_Alis_Irsaliyesi", "", "Ali'nin siparişi", "10.01.2025", "0", "", "0", "0", "", "0", "0", "0", 0, "O'Brien Ltd", NO & "-1")
+        Dim ID As Long = CLng(Query("SELECT IRSALIYE_ID FROM IRSALIYE WHERE DOCUMENT_NO = @p0", NO).Rows(0)(0))
+        SQL.IRSALIYE_HAREKET_KAYIT_EKLE(ID, NO, "10.01.2025", 7, "K'7", "", "12'lik vida", "3", "AD", "10", "10", "30", "", 18, "5,4", "", "0", "0", "35,4")
+        Dim SATIR As Long = CLng(Query("SELECT IRSALIYE_HAREKET_ID FROM IRSALIYE_HAREKET WHERE IRSALIYE_ID = @p0", ID).Rows(0)(0))
+        SQL.IRSALIYE_KAYIT_GUNCELLE(ID, "IRSALIYE_ID", ACIKLAMA:="Veli'nin siparişi", CARI_UNVAN:="O'Neil AŞ")
+        SQL.IRSALIYE_HAREKET_GUNCELLE(SATIR, "IRSALIYE_HAREKET_ID", STOK_ADI:="8'lik vida")
+        Dim IRS As DataRow = Query("SELECT ACIKLAMA, CARI_UNVAN FROM IRSALIYE WHERE IRSALIYE_ID = @p0", ID).Rows(0)
+        Assert.Equal({"Veli'nin siparişi", "O'Neil AŞ"}, {CStr(IRS(0)), CStr(IRS(1))})
+        Dim KALEM As DataRow = Query("SELECT STOK_KODU, STOK_ADI FROM IRSALIYE_HAREKET WHERE IRSALIYE_ID = @p0", ID).Rows(0)
+        Assert.Equal({"K'7", "8'lik vida"}, {CStr(KALEM(0)), CStr(KALEM(1))})
+    End Sub
+
 End Class
