@@ -134,7 +134,7 @@ Public Class Class_SQL_Cari
         SQL_KOMUT_CALISTIR("DELETE FROM CARI_HAREKET WHERE DONEMLISTESI LIKE '%" + DEVREDILECEK_YIL + "'", False)
     End Sub
     Public Sub CARI_KARTI_EKLE(ByVal KODU As String, ByVal UNVANI As String, ByVal YETKILI As String, ByVal GRUP As String, ByVal TELEFON As String, ByVal FAKS As String, ByVal EPOSTA As String, ByVal ADRES As String, ByVal IL As String, ByVal ILCE As String, ByVal VERGI_NO As String, ByVal VERGI_DAIRESI As String, ByVal CARI_NOT As String, ByVal CARI_DURUMU As Boolean, ByVal CARI_BONUS_BARKODU As String, ByVal CARI_BONUS_YUZDESI As Integer)
-        SQL_KOMUT_CALISTIR("Insert Into CARI ( KODU,UNVANI,YETKILI,GRUP,TELEFON,FAKS,EPOSTA,ADRES,IL,ILCE,VERGI_NO,VERGI_DAIRESI,DONEM,NOT_,DURUMU,CARI_BONUS_BARKODU,CARI_BONUS_YUZDESI,DONEMLISTESI,DUZENLENME_TARIHI,YEARLY_IDENTITYNO,YEARLY_IDENTITY )Values ('" +
+        SQL_KOMUT_CALISTIR("Insert Into CARI ( KODU,UNVANI,YETKILI,GRUP,TELEFON,FAKS,EPOSTA,ADRES,IL,ILCE,VERGI_NO,VERGI_DAIRESI,DONEM,NOT_,DURUMU,CARI_BONUS_BARKODU,CARI_BONUS_YUZDESI,DONEMLISTESI,DUZENLENME_TARIHI,YEARLY_IDENTITYNO,DEVIR_DURUMU,YEARLY_IDENTITY )Values ('" +
             FONK.SQL_METIN(KODU) + "','" +
             FONK.SQL_METIN(UNVANI) + "','" +
             FONK.SQL_METIN(YETKILI) + "','" +
@@ -156,6 +156,7 @@ Public Class Class_SQL_Cari
             FORMAT_NOKTA_2(Now.ToShortDateString) + " " +
             Now.ToLongTimeString + "','" +
             IdCount + "','" +
+            CStr(Convert.ToInt32(DEVIR_DURUMU)) + "','" +
             nextİd + "')", False)
     End Sub
     Public Sub CARI_KARTI_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGUKOLON As String, ByVal KODU As String, ByVal UNVANI As String, ByVal YETKILI As String, ByVal GRUP As String, ByVal TELEFON As String, ByVal FAKS As String, ByVal EPOSTA As String, ByVal ADRES As String, ByVal IL As String, ByVal ILCE As String, ByVal VERGI_NO As String, ByVal VERGI_DAIRESI As String, ByVal CARI_NOT As String, ByVal CARI_DURUMU As Boolean, ByVal CARI_BONUS_BARKODU As String, ByVal CARI_BONUS_YUZDESI As String)
