@@ -80,6 +80,17 @@ Public Class FaturaTests
     End Sub
 
     <Fact>
+    Public Sub TirnakliMetinler_YazildigiGibiKaydedilir()
+        Dim NO As String = NewKey("Q")
+        Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
+        SQL.FATURA_KAYIT_EKLE(NO, "Mal_Alis_Faturasi", "ACIK", "Ali'nin siparişi", "10.01.2025 09:00:00", "100", "", "0", "0", "", "0", "100", "100", 0, "O'Brien Ltd.", NO & "-1")
+        Dim FATURA As DataRow = Query("SELECT FATURA_ID, ACIKLAMA, CARI_UNVAN FROM FATURA WHERE FATURA_NO = @p0", NO).Rows(0)
+        SQL.FATURA_HAREKET_KAYIT_EKLE(CLng(FATURA("FATURA_ID")), NO, "10.01.2025", 7, "K7", "", "3'lü Vida", "3", "AD", "10", "10", "30", "", 18, "5,4", "", "0", "0", "35,4")
+        Assert.Equal({"Ali'nin siparişi", "O'Brien Ltd."}, {CStr(FATURA("ACIKLAMA")), CStr(FATURA("CARI_UNVAN"))})
+        Assert.Equal("3'lü Vida", Query("SELECT STOK_ADI FROM FATURA_HAREKET WHERE FATURA_ID = @p0", FATURA("FATURA_ID")).Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub FaturaDurumu_OdemelerToplamaUlasincaKapanir()
         Dim ID As Long = FaturaEkle(NewKey("O"), "", "", "10.01.2025 09:00:00", "100")
         Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol

@@ -52,10 +52,10 @@ Public Class Class_SQL_Fatura
             If sorgu_id = 1 Then
                 kontrol = New DataSet
                 kontrol = SQL_SORGU(SQL_METIN.ISLEM_NO_SORGU _
-                    & FATURA_NO & SQL_METIN.TIRNAK)
+                    & islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.TIRNAK)
             ElseIf sorgu_id > 1 Then
                 kontrol = New DataSet
-                kontrol = SQL_SORGU(SQL_METIN.ISLEM_NO_SORGU & FATURA_NO & SQL_METIN.ISLEM_NO_AYRAC & CStr(sorgu_id) & SQL_METIN.TIRNAK)
+                kontrol = SQL_SORGU(SQL_METIN.ISLEM_NO_SORGU & islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.ISLEM_NO_AYRAC & CStr(sorgu_id) & SQL_METIN.TIRNAK)
             End If
 
             If kontrol.Tables(0).Rows.Count > 0 Then
@@ -94,7 +94,7 @@ Public Class Class_SQL_Fatura
     Sub FATURA_KAYIT_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, Optional FATURA_NO As String = Nothing, Optional FATURA_TURU As String = Nothing, Optional FATURA_DURUMU As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional FATURA_TARIH As String = Nothing, Optional ARA_TUTAR As String = Nothing, Optional KDV_TIP As String = Nothing, Optional KDV_TUTAR As String = Nothing, Optional ISKONTO_TUTAR As String = Nothing, Optional INDIRIM_TURU As String = Nothing, Optional INDIRIM_TUTAR As String = Nothing, Optional TOPLAM_TUTAR As String = Nothing, Optional GENEL_TOPLAM_TUTAR As String = Nothing, Optional CARI_ID As Long = Nothing, Optional CARI_UNVAN As String = Nothing, Optional FATURA_ISLEM_NO As String = Nothing, Optional IRSALIYE_ID As Long = Nothing, Optional IRSALIYE_NO As String = Nothing, Optional IRSALIYE_TARIH As String = Nothing, Optional TEVKIFAT_PAY As String = Nothing, Optional TEVKIFAT_PAYDA As String = Nothing, Optional TEVKIFAT_VAR As Boolean = Nothing, Optional TEVKIFAT_TEVKIF_EDILEN As String = Nothing, Optional TEVKIFAT_TAHSIL_EDILEN As String = Nothing)
         Dim sorgu As String = SQL_METIN.FATURA_GUNCELLE
         If FATURA_NO <> Nothing Then
-            sorgu = sorgu & SQL_METIN.FATURA_NO_ALANI & FATURA_NO & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.FATURA_NO_ALANI & islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.DEGER_SONU
         End If
 
         If FATURA_TURU <> Nothing Then
@@ -106,7 +106,7 @@ Public Class Class_SQL_Fatura
         End If
 
         If ACIKLAMA <> Nothing Then
-            sorgu = sorgu & SQL_METIN.ACIKLAMA_ALANI & ACIKLAMA & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.ACIKLAMA_ALANI & islemlerkayit.SQL_METIN(ACIKLAMA) & SQL_METIN.DEGER_SONU
         End If
 
         If FATURA_TARIH <> Nothing Then
@@ -151,11 +151,11 @@ Public Class Class_SQL_Fatura
         End If
 
         If CARI_UNVAN <> Nothing Then
-            sorgu = sorgu & SQL_METIN.CARI_UNVAN_ALANI & CARI_UNVAN & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.CARI_UNVAN_ALANI & islemlerkayit.SQL_METIN(CARI_UNVAN) & SQL_METIN.DEGER_SONU
         End If
 
         If FATURA_ISLEM_NO <> Nothing Then
-            sorgu = sorgu & SQL_METIN.FATURA_ISLEM_NO_ALANI & FATURA_ISLEM_NO & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.FATURA_ISLEM_NO_ALANI & islemlerkayit.SQL_METIN(FATURA_ISLEM_NO) & SQL_METIN.DEGER_SONU
         End If
 
 
@@ -164,7 +164,7 @@ Public Class Class_SQL_Fatura
         End If
 
         If IRSALIYE_NO <> Nothing Then
-            sorgu = sorgu & SQL_METIN.IRSALIYE_NO_ALANI & IRSALIYE_NO & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.IRSALIYE_NO_ALANI & islemlerkayit.SQL_METIN(IRSALIYE_NO) & SQL_METIN.DEGER_SONU
         End If
 
         If IRSALIYE_TARIH <> Nothing Then
@@ -192,7 +192,7 @@ Public Class Class_SQL_Fatura
         End If
 
 
-        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & islemlerkayit.SQL_METIN(KULLANICI_ADI_SOYADI) & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIREN_BILGISAYAR_ALANI & BILGISAYAR_ADI & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIRME_ON
         sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
@@ -209,10 +209,10 @@ Public Class Class_SQL_Fatura
 
     Sub FATURA_KAYIT_EKLE(FATURA_NO As String, FATURA_TURU As String, FATURA_DURUMU As String, ACIKLAMA As String, FATURA_TARIH As String, ARA_TUTAR As String, KDV_TIP As String, KDV_TUTAR As String, ISKONTO_TUTAR As String, INDIRIM_TURU As String, INDIRIM_TUTAR As String, TOPLAM_TUTAR As String, GENEL_TOPLAM_TUTAR As String, CARI_ID As Long, CARI_UNVAN As String, FATURA_ISLEM_NO As String, Optional IRSALIYE_ID As Long = Nothing, Optional IRSALIYE_NO As String = Nothing, Optional IRSALIYE_TARIH As String = Nothing, Optional TEVKIFAT_PAY As String = Nothing, Optional TEVKIFAT_PAYDA As String = Nothing, Optional TEVKIFAT_VAR As Boolean = Nothing, Optional TEVKIFAT_TEVKIF_EDILEN As String = Nothing, Optional TEVKIFAT_TAHSIL_EDILEN As String = Nothing)
 
-        SQL_KOMUT(SQL_METIN.FATURA_EKLE & FATURA_NO & SQL_METIN.DEGER_AYRAC & _
+        SQL_KOMUT(SQL_METIN.FATURA_EKLE & islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.DEGER_AYRAC & _
             FATURA_TURU & SQL_METIN.DEGER_AYRAC & _
             FATURA_DURUMU & SQL_METIN.DEGER_AYRAC & _
-            ACIKLAMA & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(ACIKLAMA) & SQL_METIN.DEGER_AYRAC & _
             FATURA_TARIH & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(ARA_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             KDV_TIP & SQL_METIN.DEGER_AYRAC & _
@@ -223,13 +223,13 @@ Public Class Class_SQL_Fatura
             islemlerkayit.AracKutusuNoktalariHesaplayici(TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(GENEL_TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             CStr(CARI_ID) & SQL_METIN.DEGER_AYRAC & _
-            CARI_UNVAN & SQL_METIN.DEGER_AYRAC & _
-            FATURA_ISLEM_NO & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(CARI_UNVAN) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(FATURA_ISLEM_NO) & SQL_METIN.DEGER_AYRAC & _
             CStr(ElleFen.KullaniciID) & SQL_METIN.DEGER_AYRAC & _
             SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
-            KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(KULLANICI_ADI_SOYADI) & SQL_METIN.DEGER_AYRAC & _
             CStr(IRSALIYE_ID) & SQL_METIN.DEGER_AYRAC & _
-            IRSALIYE_NO & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(IRSALIYE_NO) & SQL_METIN.DEGER_AYRAC & _
             IRSALIYE_TARIH & SQL_METIN.DEGER_AYRAC & _
             BILGISAYAR_ADI & SQL_METIN.DEGER_AYRAC & _
             CStr(Convert.ToInt32(KAYIT_AKTIF)) & SQL_METIN.DEGER_AYRAC & _
@@ -249,11 +249,11 @@ Public Class Class_SQL_Fatura
         SQL_KOMUT(SQL_METIN.FATURA_EKBILGI_EKLE & CStr(FATURA_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
             VADE_TARIHI & SQL_METIN.DEGER_SONU & _
             CStr(CARI_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
-            CARI_UNVANI & SQL_METIN.DEGER_AYRAC & _
-            CARI_YETKILI & SQL_METIN.DEGER_AYRAC & _
-            CARI_ADRESI & SQL_METIN.DEGER_AYRAC & _
-            VERGI_DAIRESI & SQL_METIN.DEGER_AYRAC & _
-            VERGI_NO & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(CARI_UNVANI) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(CARI_YETKILI) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(CARI_ADRESI) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(VERGI_DAIRESI) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(VERGI_NO) & SQL_METIN.DEGER_AYRAC & _
             FIRMA_ID & SQL_METIN.DEGER_KAPANIS, True)
 
 
@@ -271,23 +271,23 @@ Public Class Class_SQL_Fatura
         End If
 
         If CARI_UNVANI <> Nothing Then
-            sorgu = sorgu & SQL_METIN.CARI_UNVANI_ALANI & CARI_UNVANI & SQL_METIN.TIRNAK
+            sorgu = sorgu & SQL_METIN.CARI_UNVANI_ALANI & islemlerkayit.SQL_METIN(CARI_UNVANI) & SQL_METIN.TIRNAK
         End If
 
         If CARI_YETKILI <> Nothing Then
-            sorgu = sorgu & SQL_METIN.CARI_YETKILI_ALANI & CARI_YETKILI & SQL_METIN.TIRNAK
+            sorgu = sorgu & SQL_METIN.CARI_YETKILI_ALANI & islemlerkayit.SQL_METIN(CARI_YETKILI) & SQL_METIN.TIRNAK
         End If
 
         If CARI_ADRESI <> Nothing Then
-            sorgu = sorgu & SQL_METIN.CARI_ADRESI_ALANI & CARI_ADRESI & SQL_METIN.TIRNAK
+            sorgu = sorgu & SQL_METIN.CARI_ADRESI_ALANI & islemlerkayit.SQL_METIN(CARI_ADRESI) & SQL_METIN.TIRNAK
         End If
 
         If VERGI_DAIRESI <> Nothing Then
-            sorgu = sorgu & SQL_METIN.VERGI_DAIRESI_ALANI & VERGI_DAIRESI & SQL_METIN.TIRNAK
+            sorgu = sorgu & SQL_METIN.VERGI_DAIRESI_ALANI & islemlerkayit.SQL_METIN(VERGI_DAIRESI) & SQL_METIN.TIRNAK
         End If
 
         If VERGI_NO <> Nothing Then
-            sorgu = sorgu & SQL_METIN.VERGI_NO_ALANI & VERGI_NO & SQL_METIN.TIRNAK
+            sorgu = sorgu & SQL_METIN.VERGI_NO_ALANI & islemlerkayit.SQL_METIN(VERGI_NO) & SQL_METIN.TIRNAK
         End If
 
         sorgu = sorgu & SQL_METIN.EKBILGI_FIRMA_ALANI & FIRMA_ID & SQL_METIN.TIRNAK
@@ -308,7 +308,7 @@ Public Class Class_SQL_Fatura
         End If
 
         If FATURA_ISLEM_NO <> Nothing Then
-            sorgu = sorgu & SQL_METIN.ISLEM_FATURA_ISLEM_NO_ALANI & FATURA_ISLEM_NO & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.ISLEM_FATURA_ISLEM_NO_ALANI & islemlerkayit.SQL_METIN(FATURA_ISLEM_NO) & SQL_METIN.DEGER_SONU
         End If
 
         If TARIH <> Nothing Then
@@ -324,7 +324,7 @@ Public Class Class_SQL_Fatura
         End If
 
         If ISLEM_HAREKET_ADI <> Nothing Then
-            sorgu = sorgu & SQL_METIN.ISLEM_HAREKET_ADI_ALANI & ISLEM_HAREKET_ADI & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.ISLEM_HAREKET_ADI_ALANI & islemlerkayit.SQL_METIN(ISLEM_HAREKET_ADI) & SQL_METIN.DEGER_SONU
         End If
 
         If ISLEM_TUTAR <> Nothing Then
@@ -357,16 +357,16 @@ Public Class Class_SQL_Fatura
             TARIH & SQL_METIN.DEGER_AYRAC & _
             ISLEM_TURU & SQL_METIN.DEGER_SONU & _
             CStr(ISLEM_HAREKET_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
-            ISLEM_HAREKET_ADI & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(ISLEM_HAREKET_ADI) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(ISLEM_TUTAR) & SQL_METIN.DEGER_SONU & _
             CStr(SON_ISLEM_ID) & SQL_METIN.SAYI_METIN_AYRAC & _
-            FATURA_ISLEM_NO & SQL_METIN.DEGER_SONU & _
+            islemlerkayit.SQL_METIN(FATURA_ISLEM_NO) & SQL_METIN.DEGER_SONU & _
             CStr(Convert.ToInt32(STOK_HAREKET_ISLE)) & SQL_METIN.SAYI_AYRAC & _
             CStr(Convert.ToInt32(CARI_HAREKET_ISLE)) & SQL_METIN.SAYI_METIN_AYRAC & _
             CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_AYRAC & _
             SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
             FIRMA_ID & SQL_METIN.DEGER_AYRAC & _
-            ACIKLAMA & SQL_METIN.DEGER_KAPANIS, True)
+            islemlerkayit.SQL_METIN(ACIKLAMA) & SQL_METIN.DEGER_KAPANIS, True)
 
     End Sub
 
@@ -379,14 +379,14 @@ Public Class Class_SQL_Fatura
     Sub FATURA_HAREKET_KAYIT_EKLE(FATURA_ID As Long, FATURA_NO As String, HAREKET_TARIH As String, STOK_ID As Long, STOK_KODU As String, STOK_BARKODU As String, STOK_ADI As String, MIKTAR As String, STOK_BIRIM As String, STOK_FIYAT As String, STOK_ISB_FIYAT As String, STOK_IS_TUTAR As String, STOK_KDV As String, STOK_KDV_YUZDESI As Integer, STOK_KDV_TUTAR As String, STOK_ISK_TURU As String, STOK_ISKONTO_YUZDE As String, STOK_ISKONTO_TUTAR As String, STOK_TOPLAM_TUTAR As String)
 
         SQL_KOMUT((SQL_METIN.FATURA_HAREKET_EKLE & CStr(FATURA_ID) & SQL_METIN.DEGER_AYRAC & _
-            FATURA_NO & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.DEGER_AYRAC & _
             HAREKET_TARIH & SQL_METIN.DEGER_AYRAC & _
             CStr(STOK_ID) & SQL_METIN.DEGER_AYRAC & _
-            STOK_KODU & SQL_METIN.DEGER_AYRAC & _
-            STOK_BARKODU & SQL_METIN.DEGER_AYRAC & _
-            STOK_ADI & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(STOK_KODU) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(STOK_BARKODU) & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(STOK_ADI) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(MIKTAR) & SQL_METIN.DEGER_AYRAC & _
-            STOK_BIRIM & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(STOK_BIRIM) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_FIYAT) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISB_FIYAT) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_IS_TUTAR) & SQL_METIN.DEGER_AYRAC & _
@@ -398,7 +398,7 @@ Public Class Class_SQL_Fatura
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_ISKONTO_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             islemlerkayit.AracKutusuNoktalariHesaplayici(STOK_TOPLAM_TUTAR) & SQL_METIN.DEGER_AYRAC & _
             SUBE_KODU & SQL_METIN.DEGER_AYRAC & _
-            KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_AYRAC & _
+            islemlerkayit.SQL_METIN(KULLANICI_ADI_SOYADI) & SQL_METIN.DEGER_AYRAC & _
             BILGISAYAR_ADI & SQL_METIN.DEGER_AYRAC & _
             CStr(Convert.ToInt32(KAYIT_AKTIF)) & SQL_METIN.DEGER_AYRAC & _
             FIRMA_ID & SQL_METIN.DEGER_KAPANIS, True)
@@ -433,7 +433,7 @@ Public Class Class_SQL_Fatura
         End If
 
         If FATURA_NO <> Nothing Then
-            sorgu = sorgu & SQL_METIN.HAREKET_FATURA_NO_ALANI & FATURA_NO & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.HAREKET_FATURA_NO_ALANI & islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.DEGER_SONU
         End If
 
         If HAREKET_TARIH <> Nothing Then
@@ -446,15 +446,15 @@ Public Class Class_SQL_Fatura
         End If
 
         If STOK_KODU <> Nothing Then
-            sorgu = sorgu & SQL_METIN.STOK_KODU_ALANI & STOK_KODU & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.STOK_KODU_ALANI & islemlerkayit.SQL_METIN(STOK_KODU) & SQL_METIN.DEGER_SONU
         End If
 
         If STOK_BARKODU <> Nothing Then
-            sorgu = sorgu & SQL_METIN.STOK_BARKODU_ALANI & STOK_BARKODU & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.STOK_BARKODU_ALANI & islemlerkayit.SQL_METIN(STOK_BARKODU) & SQL_METIN.DEGER_SONU
         End If
 
         If STOK_ADI <> Nothing Then
-            sorgu = sorgu & SQL_METIN.STOK_ADI_ALANI & STOK_ADI & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.STOK_ADI_ALANI & islemlerkayit.SQL_METIN(STOK_ADI) & SQL_METIN.DEGER_SONU
         End If
 
         If MIKTAR <> Nothing Then
@@ -462,7 +462,7 @@ Public Class Class_SQL_Fatura
         End If
 
         If STOK_BIRIM <> Nothing Then
-            sorgu = sorgu & SQL_METIN.STOK_BIRIM_ALANI & STOK_BIRIM & SQL_METIN.DEGER_SONU
+            sorgu = sorgu & SQL_METIN.STOK_BIRIM_ALANI & islemlerkayit.SQL_METIN(STOK_BIRIM) & SQL_METIN.DEGER_SONU
         End If
 
         If STOK_FIYAT <> Nothing Then
@@ -506,7 +506,7 @@ Public Class Class_SQL_Fatura
         End If
 
 
-        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & KULLANICI_ADI_SOYADI & SQL_METIN.DEGER_SONU
+        sorgu = sorgu & SQL_METIN.DEGISTIREN_ALANI & islemlerkayit.SQL_METIN(KULLANICI_ADI_SOYADI) & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIREN_BILGISAYAR_ALANI & BILGISAYAR_ADI & SQL_METIN.DEGER_SONU
         sorgu = sorgu & SQL_METIN.DEGISTIRME_ON
         sorgu = sorgu & SQL_METIN.DEGISTIRME_TARIHI_ALANI & CStr(Now.Date) & SQL_METIN.TARIH_SAAT_AYRAC & Now.ToLongTimeString & SQL_METIN.DEGER_SONU
@@ -586,7 +586,7 @@ Public Class Class_SQL_Fatura
     Sub FATURA_IRSALIYE_BILGI_GUNCELLE(FATURA_ID As Long, IRSALIYE_ID As Long, IRSALIYE_NO As String, IRSALIYE_TARIH As String)
 
         SQL_KOMUT(SQL_METIN.IRSALIYE_BILGI_GUNCELLE & CStr(IRSALIYE_ID) & _
-            SQL_METIN.IRSALIYE_NO_AYAR & IRSALIYE_NO & _
+            SQL_METIN.IRSALIYE_NO_AYAR & islemlerkayit.SQL_METIN(IRSALIYE_NO) & _
             SQL_METIN.IRSALIYE_TARIH_AYAR & IRSALIYE_TARIH & _
             SQL_METIN.IRSALIYE_FIRMA_KOSUL & FIRMA_ID & _
             SQL_METIN.FATURA_ID_KOSUL & CStr(FATURA_ID), True)
