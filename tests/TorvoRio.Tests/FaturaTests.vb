@@ -181,4 +181,19 @@ Public Class FaturaTests
         Assert.Equal({"K'7", "8'lik vida"}, {CStr(KALEM(0)), CStr(KALEM(1))})
     End Sub
 
+    <Fact>
+    Public Sub Irsaliye_TirnakliEkBilgiVeIslemAciklamasiylaKaydedilirVeGuncellenir()
+        Dim SQL As Class_SQL_Irsaliye = ElleFen.SelectionLoader.dom
+        Dim ID As Integer = NewId()
+        SQL.IRSALIYE_KAYIT_EKBILGI_EKLE(ID, "10.01.2025", 0, "O'Brien Ltd", "D'Souza", "Ata'nın Sk. 3", "Kadıköy", "1'23")
+        SQL.IRSALIYE_KAYIT_EKBILGI_GUNCELLE(ID, "IRSALIYE_ID", Nothing, 0, Nothing, "O'Neil", "Veli'nin Sk. 5", Nothing, Nothing)
+        Dim EK As DataRow = Query("SELECT CARI_UNVANI, CARI_YETKILI, CARI_ADRESI, VERGI_NO FROM IRSALIYE_EKBILGI WHERE IRSALIYE_ID = @p0", ID).Rows(0)
+        Assert.Equal({"O'Brien Ltd", "O'Neil", "Veli'nin Sk. 5", "1'23"}, {CStr(EK(0)), CStr(EK(1)), CStr(EK(2)), CStr(EK(3))})
+        SQL.IRSALIYE_ISLEM_HAREKET_EKLE(ID, "I1", "10.01.2025", "Nakit", 0, "Ali'nin kasası", "10", True, True, "Ali'ye ödeme")
+        Dim ISLEM As DataRow = Query("SELECT IRSALIYE_ISLEM_HAREKET_ID, ACIKLAMA FROM IRSALIYE_ISLEM_HAREKET WHERE IRSALIYE_ID = @p0", ID).Rows(0)
+        SQL.IRSALIYE_ISLEM_HAREKET_GUNCELLE(CLng(ISLEM(0)), "IRSALIYE_ISLEM_HAREKET_ID", 0, Nothing, Nothing, Nothing, 0, "Veli'nin kasası", Nothing, True, True)
+        Assert.Equal("Ali'ye ödeme", ISLEM(1))
+        Assert.Equal("Veli'nin kasası", Query("SELECT ISLEM_HAREKET_ADI FROM IRSALIYE_ISLEM_HAREKET WHERE IRSALIYE_ID = @p0", ID).Rows(0)(0))
+    End Sub
+
 End Class
