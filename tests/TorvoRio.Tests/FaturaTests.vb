@@ -80,6 +80,30 @@ Public Class FaturaTests
     End Sub
 
     <Fact>
+    Public Sub Fatura_SecilenCariyleKaydedilir()
+        Dim KOD As String = NewKey("C")
+        Dim CARI_ID As Integer
+        For Each UNVAN As String In {"Ilk", "Secilen"}
+            CARI_ID = CInt(Query("INSERT INTO CARI (KODU, UNVANI, VERGI_DAIRESI, ADRES, TELEFON) VALUES (@p0, @p1, '', '', '') RETURNING ID", KOD, UNVAN).Rows(0)(0))
+        Next
+        Dim EKRAN As Fatura_Ekle = Global.My.MyProject.Forms.Fatura_Ekle
+        EKRAN.COMBO_CARIKARTI.ValueMember = "ID"
+        EKRAN.COMBO_CARIKARTI.DataSource = Query("SELECT ID, KODU FROM CARI WHERE KODU = @p0 ORDER BY ID", KOD)
+        EKRAN.COMBO_CARIKARTI.SelectedValue = CARI_ID
+        EKRAN.DGV_FATURA.Rows.Clear()
+        EKRAN.DGV_FATURA.Rows.Add(2)
+        With EKRAN.DGV_FATURA.Rows(0)
+            .Cells("C_KODU").Value = NewKey("S") : .Cells("C_MIKTAR").Value = 1 : .Cells("C_SIRA").Value = 1 : .Cells("C_BIRIM").Value = ""
+        End With
+        EKRAN.Label_GenelToplamTutar.Text = "50"
+        Call New Cls_Fatura().FATURA_KAYDET(Cls_Fatura.Fatura_Tipi.Toptan_Satis_Faturasi)
+        Dim FATURA As DataRow = Query("SELECT FIRST 1 FATURA_ID, FATURA_NO, CARI_ID FROM FATURA ORDER BY FATURA_ID DESC").Rows(0)
+        Assert.Equal(CARI_ID, CInt(FATURA("CARI_ID")))
+        Assert.Equal(CARI_ID, CInt(Query("SELECT CARI_ID FROM IRSALIYE WHERE FATURA_ID = @p0", FATURA("FATURA_ID")).Rows(0)(0)))
+        Assert.Equal(2, CInt(Query("SELECT COUNT(*) FROM CARI_HAREKET WHERE ISLEMNO = @p0 AND CARI_ID = @p1", FATURA("FATURA_NO"), CARI_ID).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub TirnakliMetinler_YazildigiGibiKaydedilir()
         Dim NO As String = NewKey("Q")
         Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol

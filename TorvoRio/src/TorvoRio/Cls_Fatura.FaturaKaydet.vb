@@ -17,7 +17,7 @@ Partial Public Class Cls_Fatura
         Dim IRSALIYE_NO As String = Nothing
         Dim CARI_SERI As String = BOS_DEGER
         Dim CARI_ESKI_HESAP_TURU_ID As Integer
-        Dim Cari_ID As Int64
+        Dim Cari_ID As Int64 = Description_.sta
         Dim GON_UNVANI As String = BOS_DEGER
         Dim GON_ADRESI As String = BOS_DEGER
         Dim GON_SEHIR As String = BOS_DEGER
