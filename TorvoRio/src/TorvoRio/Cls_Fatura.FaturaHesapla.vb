@@ -40,8 +40,8 @@ Partial Public Class Cls_Fatura
                 If ROW.Cells(STK_KODU.Name).Value = "" Then GoTo GECTIM
 
 
-                ' These are reset per row and TOPLAM_NET_TUTAR is assigned, not added, so the
-                ' totals written at the end of this branch cover only this row.
+                ' These are reset for the row; the other lines are added to the invoice totals
+                ' after the loop.
                 TOPLAM_KDV_DAHIL_ISKONTOSUZ_DEGER = 0
                 TOPLAM_KDV_HARIC_ISKONTOSUZ_DEGER = 0
                 KDV_TOPLAMI = 0
@@ -145,6 +145,12 @@ Partial Public Class Cls_Fatura
 
 GECTIM:
                 ROW = RG_Fatura_Bilgiler.GRD_FATURA.Rows(SATIR)
+            Next
+            ' The invoice totals take every other line with a stock code as it stands.
+            For Each DIGER As DataGridViewRow In RG_Fatura_Bilgiler.GRD_FATURA.Rows
+                If DIGER.Index = ROW_INDEX OrElse DIGER.Cells(STK_KODU.Name).Value = "" Then Continue For
+                TOPLAM_NET_TUTAR += FONK.CIFT_TIRNAK(DIGER.Cells(MIKTAR.Name).Value, 0) * FONK.CIFT_TIRNAK(DIGER.Cells(NET_BIRIM_FIYAT.Name).Value, 0)
+                KDV_TOPLAMI += FONK.CIFT_TIRNAK(DIGER.Cells(KDV_TUTARI_.Name).Value, 0)
             Next
 
         Else
