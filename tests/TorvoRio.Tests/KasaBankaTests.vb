@@ -108,6 +108,35 @@ Public Class KasaBankaTests
     End Sub
 
     <Fact>
+    Public Sub ATransferToTheSameCashBoxIsRefused()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = NewId()
+        TestDatabase.Query("INSERT INTO KASA (ID, KODU, KASA_ADI, GIREN, CIKAN) VALUES (@p0, @p1, @p1, 0, 0)", id, CStr(id))
+        Dim entry As KASA_HAREKET_EKLE = Global.My.MyProject.Forms.KASA_HAREKET_EKLE
+        ' The user picks the box as the transfer's source, and the same box as its target.
+        ElleFen.ToolboxProvider.cav = MODULEKASA.KASA_SECIM_TURU.VIRMAN
+        Using picker As New KASAKARTI_SEC
+            picker.Show()
+            picker.DGV_KASA.CurrentCell = picker.DGV_KASA.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(0).Value) = id).Cells(1)
+            entry.aoj = 1
+            picker.Button_Sec.PerformClick()
+        End Using
+        entry.Combo_Kasa2.SelectedValue = id
+        entry.cmbBelge.Text = "VIRMAN"
+        entry.Text_EvrakNo.Text = "V" & id
+        Class_KayitGoster.SeciliBelgeNo = ""
+        ElleFen.ToolboxProvider.nextVersion = 1
+        ElleFen.ToolboxProvider.cas = Cls_KasaHareket.Kasa_Hareket_Tipi.Kasa_Virman_Giris
+        Try
+            Assert.Equal(1, DialogsShown(Sub() Handle(entry, "btnKaydet_Click"), entry))
+            ' The refusal leaves before the document is taken for saving.
+            Assert.Equal("", Class_KayitGoster.SeciliBelgeNo)
+        Finally
+            ElleFen.ToolboxProvider.nextVersion = 0
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub EscapeLeavesTheCashBoxPickerWithoutChoosing()
         TestDatabase.UseTestDatabase()
         Dim id As Integer = NewId()

@@ -259,7 +259,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 
                         End If
 
-                        If cmbBelge.SelectedValue = Combo_Kasa2.SelectedValue Then
+                        If Combo_Kasa1.SelectedValue = Combo_Kasa2.SelectedValue Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Virman yapılacak kasa ile aynı kasa seçilemez.", MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim odak As Boolean = Combo_Kasa2.Focus()
@@ -301,7 +301,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 
                         End If
 
-                        If cmbBelge.SelectedValue = Combo_Kasa2.SelectedValue Then
+                        If Combo_Kasa1.SelectedValue = Combo_Kasa2.SelectedValue Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Virman yapılacak kasa ile aynı kasa seçilemez.", MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim odak As Boolean = Combo_Kasa2.Focus()
