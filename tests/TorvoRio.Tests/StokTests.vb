@@ -62,6 +62,26 @@ Public Class StokTests
     End Sub
 
     <Fact>
+    Public Sub TheCardWindowClosedByItsCloseBoxOpensWithTheSameSubAndMiddleGroups()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = NewKey("Y")
+        TestDatabase.Query("INSERT INTO STOK_ALT_GRUPLARI (ALT_GRUP_ADI) VALUES (@p0)", key)
+        TestDatabase.Query("INSERT INTO STOK_ARA_GRUPLARI (ARA_GRUP_ADI) VALUES (@p0)", key)
+        ' The close box saves these two lists' choices; only the close button saves the group's.
+        If GetSetting("ElleFen", "AYARLAR_STOK_EKLE", "GRUP") <> "" Then DeleteSetting("ElleFen", "AYARLAR_STOK_EKLE", "GRUP")
+        Using window As New STOK_EKLE
+            window.Show()
+            window.Combo_AltGrup.SelectedIndex = window.Combo_AltGrup.FindStringExact(key)
+            window.Combo_Ara_Grup.SelectedIndex = window.Combo_Ara_Grup.FindStringExact(key)
+            window.Close()
+        End Using
+        Using window As New STOK_EKLE
+            window.Show()
+            Assert.Equal({key, key}, {window.Combo_AltGrup.Text, window.Combo_Ara_Grup.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnEntryMovementKeepsItsDescription()
         TestDatabase.UseTestDatabase()
         Dim key As String = NewKey("M")

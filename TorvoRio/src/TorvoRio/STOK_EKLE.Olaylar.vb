@@ -83,9 +83,9 @@ Partial Public Class STOK_EKLE
             ' table, the same index can select a different name. If any of the three fails,
             ' including an index past the end of its list, all three are reset to the blank first
             ' entry.
-            Me.Combo_AltGrup.SelectedIndex = CInt(GetSetting("ElleFen", "AYARLAR_" & Me.Name, "ALTGRUP", CStr(Me.Combo_AltGrup.SelectedIndex = 0)))
-            Me.Combo_Ara_Grup.SelectedIndex = CInt(GetSetting("ElleFen", "AYARLAR_" & Me.Name, "ARAGRUP", CStr(Me.Combo_Ara_Grup.SelectedIndex = 0)))
-            Me.Combo_Grup.SelectedIndex = CInt(GetSetting("ElleFen", "AYARLAR_" & Me.Name, "GRUP", CStr(Me.Combo_Grup.SelectedIndex = 0)))
+            Me.Combo_AltGrup.SelectedIndex = CInt(GetSetting("ElleFen", "AYARLAR_" & Me.Name, "ALTGRUP", CStr(0)))
+            Me.Combo_Ara_Grup.SelectedIndex = CInt(GetSetting("ElleFen", "AYARLAR_" & Me.Name, "ARAGRUP", CStr(0)))
+            Me.Combo_Grup.SelectedIndex = CInt(GetSetting("ElleFen", "AYARLAR_" & Me.Name, "GRUP", CStr(0)))
         Catch ex As Exception
             Me.Combo_AltGrup.SelectedIndex = 0
             Me.Combo_Ara_Grup.SelectedIndex = 0
