@@ -81,6 +81,16 @@ Public Class GiderTests
         Assert.Equal(1250.75D, TestDatabase.Query("SELECT TUTAR FROM GIDERODEMELER WHERE ISLEMNO = @p0", key).Rows(0)(0))
     End Sub
 
+    <Fact>
+    Public Sub AnAlertUpdateWithoutDayOrMonthKeepsTheStoredOnes()
+        TestDatabase.UseTestDatabase()
+        Dim expense As Integer = NewId()
+        TestDatabase.Query("INSERT INTO ODEME_UYARILAR (GIDER_ID, UYARI_AY, UYARI_GUN, UYARI_SAAT) VALUES (@p0, 3, 15, '08:00')", expense)
+        ElleFen.SelectionLoader.dop.GIDER_UYARI_GUNCELLE(expense, "GIDER_ID", "09:30")
+        Dim alert As DataRow = TestDatabase.Query("SELECT UYARI_AY, UYARI_GUN, UYARI_SAAT FROM ODEME_UYARILAR WHERE GIDER_ID = @p0", expense).Rows(0)
+        Assert.Equal({"3", "15", "09:30"}, {CStr(alert(0)), CStr(alert(1)), CStr(alert(2))})
+    End Sub
+
     ''' <summary>
     ''' A payment that the list shows from the archive is deleted only when it was cancelled.
     ''' </summary>

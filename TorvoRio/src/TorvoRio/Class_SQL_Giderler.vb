@@ -78,7 +78,7 @@ Partial Public Class Class_SQL_Giderler
 
     End Sub
 
-    Sub GIDER_UYARI_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String, ByVal UYARI_SAAT As String, Optional ByVal UYARI_GUN As Long = -1, Optional ByVal UYARI_AY As Long = -1)
+    Sub GIDER_UYARI_GUNCELLE(ByVal SORGU_ID As Long, ByVal SORGU_KOLON As String, ByVal UYARI_SAAT As String, Optional ByVal UYARI_GUN As Long = 0, Optional ByVal UYARI_AY As Long = 0)
 
         Dim carpi As String = "UPDATE ODEME_UYARILAR SET "
         If UYARI_SAAT <> "" Then carpi += "UYARI_SAAT='" & SQL_METIN(UYARI_SAAT) & "',"
