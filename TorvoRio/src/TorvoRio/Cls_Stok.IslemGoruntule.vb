@@ -63,13 +63,13 @@ DEVAM_GORUNTULE:
                 _Stf.MENU_AKTIF_SEKME_LISTE_POPUP(15.ToString, _Genel.STOK_BIRLESTIR_STOK_KART_SECv2(STOK_BIRLESIM_DS))
                 _Stf.MENU_AKTIF_SEKME_ADI(_Stf.SAHIS_SIRKET_DONEMSEL_STOK_FISLERI, _Genel.STOK_BIRLESTIR_STOK_KART_SECv2(FATURA_HAREKET_DS))
                 ' Invoice, then e-invoice, then delivery note is searched. The first source that
-                ' returns any table wins, even if that table has no rows.
+                ' returns a row wins.
                 CARI_HAREKET_DS = _Fatura.FATURALAR_SEC(CARI_HAREKET_ID)
-                If CARI_HAREKET_DS.Tables.Count = 0 Then
+                If CARI_HAREKET_DS.Tables.Count = 0 OrElse CARI_HAREKET_DS.Tables(0).Rows.Count = 0 Then
                     CARI_HAREKET_DS = _EFatura.FATURALAR_SEC(CARI_HAREKET_ID)
                 End If
 
-                If CARI_HAREKET_DS.Tables.Count = 0 Then
+                If CARI_HAREKET_DS.Tables.Count = 0 OrElse CARI_HAREKET_DS.Tables(0).Rows.Count = 0 Then
                     CARI_HAREKET_DS = _Irsaliye.IRSALIYE_SE(CARI_HAREKET_ID)
                 End If
                 _Stf.MENU_AKTIF_SEKME_POPUP_ADI(_Stf.AMBAR_SATIR_SEC, _Genel.STOK_BIRLESTIR_STOK_KART_SECv2(CARI_HAREKET_DS))
@@ -80,17 +80,17 @@ DEVAM_GORUNTULE:
                 ' 41 for goods out, 62 for count shortage and 63 for count surplus.
                 _Stf.STOK_TIPI = _Stf.MENU_SECILI_KAYIT_ID(40)
                 CARI_HAREKET_DS = _Fatura.FATURALAR_SEC(CARI_HAREKET_ID)
-                If CARI_HAREKET_DS.Tables.Count = 0 Then
+                If CARI_HAREKET_DS.Tables.Count = 0 OrElse CARI_HAREKET_DS.Tables(0).Rows.Count = 0 Then
                     CARI_HAREKET_DS = _EFatura.FATURALAR_SEC(CARI_HAREKET_ID)
                 End If
 
 
-                If CARI_HAREKET_DS.Tables.Count = 0 Then
+                If CARI_HAREKET_DS.Tables.Count = 0 OrElse CARI_HAREKET_DS.Tables(0).Rows.Count = 0 Then
                     CARI_HAREKET_DS = _Irsaliye.IRSALIYE_SE(CARI_HAREKET_ID)
                 End If
-                ' This needs at least one table with at least one row. If all three sources come
-                ' back empty, Tables(0) or Rows(0) raises an exception before the dialog opens.
-                _Stf.IRSALIYE_TIPI = CARI_HAREKET_DS.Tables(0).Rows(0).Item("IRSALIYETIPI").ToString
+                ' If all three sources come back empty, IRSALIYE_TIPI is left as it was, as the
+                ' count branches leave it.
+                If CARI_HAREKET_DS.Tables.Count > 0 AndAlso CARI_HAREKET_DS.Tables(0).Rows.Count > 0 Then _Stf.IRSALIYE_TIPI = CARI_HAREKET_DS.Tables(0).Rows(0).Item("IRSALIYETIPI").ToString
                 Dim Stform As DialogResult = ModMain.DialogGoster(_Stf)
             Case ISLEM_TIPI.STOK_HAREKETCIKIS
                 DEPO_DS = _Depo.DEPO_TEMSILCI_SEC(STOK_HAREKET_ID)
@@ -109,16 +109,15 @@ DEVAM_GORUNTULE:
                 _Stf.MENU_AKTIF_SEKME_ADI(_Stf.POPUP_FATURA_SATIR_SINIFLANDIR, _Genel.STOK_BIRLESTIR_STOK_KART_SECv2(CARI_HAREKET_DS))
                 _Stf.MENU_AKTIF_SEKME_ADI(_Stf.SAHIS_SIRKET_DONEMSEL_STOK_FISLERI, _Genel.STOK_BIRLESTIR_STOK_KART_SECv2(FATURA_HAREKET_DS))
                 CARI_HAREKET_DS = _Fatura.FATURALAR_SEC(CARI_HAREKET_ID)
-                If CARI_HAREKET_DS.Tables.Count = 0 Then
+                If CARI_HAREKET_DS.Tables.Count = 0 OrElse CARI_HAREKET_DS.Tables(0).Rows.Count = 0 Then
                     CARI_HAREKET_DS = _EFatura.FATURALAR_SEC(CARI_HAREKET_ID)
                 End If
 
-                If CARI_HAREKET_DS.Tables.Count = 0 Then
+                If CARI_HAREKET_DS.Tables.Count = 0 OrElse CARI_HAREKET_DS.Tables(0).Rows.Count = 0 Then
                     CARI_HAREKET_DS = _Irsaliye.IRSALIYE_SE(CARI_HAREKET_ID)
                 End If
-                ' For goods out, IRSALIYE_TIPI is set before the movement ID and STOK_TIPI. An
-                ' empty lookup therefore stops here with none of them assigned.
-                _Stf.IRSALIYE_TIPI = CARI_HAREKET_DS.Tables(0).Rows(0).Item("IRSALIYETIPI").ToString
+                ' For goods out, IRSALIYE_TIPI is set before the movement ID and STOK_TIPI.
+                If CARI_HAREKET_DS.Tables.Count > 0 AndAlso CARI_HAREKET_DS.Tables(0).Rows.Count > 0 Then _Stf.IRSALIYE_TIPI = CARI_HAREKET_DS.Tables(0).Rows(0).Item("IRSALIYETIPI").ToString
                 _Stf.SECILEN_STOK_HAREKET_ID = STOK_HAREKET_ID
                 _Stf.STOK_TIPI = _Stf.MENU_SECILI_KAYIT_ID(41)
                 Dim Stform As DialogResult = ModMain.DialogGoster(_Stf)
