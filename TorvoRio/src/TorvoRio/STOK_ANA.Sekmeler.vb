@@ -127,6 +127,7 @@ Partial Public Class STOK_ANA
 
         If TabControl1.SelectedTab.Name = "StokFiyatlari" Then
             If cbParekendeFiyatTipiEkle.CheckState = CheckState.Unchecked Then
+                SecilenTab = STOK_FIYATLARI
                 BA.TreeView1.Nodes.Add(Class1.CreateNewNode(My.Resources.page_copy, "0259 - Peraknede Fiyat Yönetimi",, Class1.FORMATLAMATIPI.UYGULAMA, "STOK", SecilenTab, True))
 
                 BA.TreeView1.Nodes.Add(Class1.CreateNewNode(My.Resources.page_copy, "0260 - Parakende Fiyat Listesi",, Class1.FORMATLAMATIPI.UYGULAMA, "STOK", SecilenTab, True))
