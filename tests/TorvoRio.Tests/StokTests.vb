@@ -69,6 +69,8 @@ Public Class StokTests
         ' As STOK_ISLEMYAP's save button passes a purchase with its description.
         ElleFen.SelectionLoader.don.STOK_HAREKET_KAYIT_GIRIS_EKLE("05.03.1995", "1", "ALIS_FATURASI", "Ali'nin rafi", "2", "5", "0", "10", "0", "0", id, key, key, "")
         Assert.Equal("Ali'nin rafi", CStr(TestDatabase.Query("SELECT ACIKLAMA FROM TIGER3STOKHAREKET WHERE STOK_ID = @p0", id).Rows(0)(0)))
+        ' A description longer than its column is refused, and the caller is told.
+        Assert.Throws(Of FirebirdSql.Data.FirebirdClient.FbException)(Sub() ElleFen.SelectionLoader.don.STOK_HAREKET_KAYIT_GIRIS_EKLE("05.03.1995", "2", "ALIS_FATURASI", New String("a"c, 501), "2", "5", "0", "10", "0", "0", id, key, key, ""))
     End Sub
 
     <Fact>

@@ -43,8 +43,8 @@ Module Baglanti
     End Sub
 
     ''' <summary>
-    ''' Any result set is discarded. A command exception is caught and not rethrown, and SqlCon
-    ''' is closed on every path.
+    ''' Any result set is discarded. A command exception is shown in a message when MsgAc is
+    ''' True and passed to the caller otherwise, and SqlCon is closed on every path.
     ''' </summary>
     Friend Sub SorguCalistir(ByVal sorgu As String, Optional ByVal MsgAc As Boolean = False)
         If SqlCon.State <> ConnectionState.Closed Then SqlCon.Close()
@@ -57,6 +57,7 @@ Module Baglanti
             SqlCon.Close()
         Catch ex As Exception
             Dim msg As Exception = ex
+            If MsgAc Then MsgBox(msg.Message, vbCritical, "UYARI") Else Throw
         Finally
             SqlCon.Close()
         End Try
