@@ -153,6 +153,18 @@ Public Class KasaBankaTests
     End Sub
 
     <Fact>
+    Public Sub TheBankCardShowsTheAccountWithItsBalance()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = BankAccount("BC" & NewId(), "ZETA", 500D, 120D)
+        TestDatabase.Query("UPDATE KASABANKA SET SUBE = 'Konak', OZELKOD = '', SUBE_ACILIS_TARIHI = '', ACIKLAMA = '', CARI_ID = 0 WHERE ID = @p0", id)
+        Call New Cls_Banka().BANKA_KART_BILGILERI_GOSTER(id, False, False)
+        Dim card As BANKA_GOSTER = Global.My.MyProject.Forms.BANKA_GOSTER
+        Assert.Equal({"ZETA", "Konak"}, {card.Text_BankaAdi.Text, card.Text_Sube.Text})
+        Assert.Equal({500, 120, 380}.Select(Function(v) FormatNumber(v, 2, TriState.True, TriState.False, TriState.True)).ToArray(),
+                     {card.Label_ToplamYatirilan.Text, card.Label_ToplamCekilen.Text, card.Label_KalanBakiye.Text})
+    End Sub
+
+    <Fact>
     Public Sub TheNextBankCodeFollowsTheHighestAccountId()
         TestDatabase.UseTestDatabase()
         Dim id As Integer = CInt(TestDatabase.Query("SELECT COALESCE(MAX(ID), 0) + 1000 FROM KASABANKA").Rows(0)(0))

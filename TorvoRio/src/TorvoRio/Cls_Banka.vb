@@ -38,12 +38,13 @@ Public Class Cls_Banka
                     .Option_Pasif.Checked = True
                 End If
 
-                ' Without exactly one balance row, the three boxes keep their earlier text, which
-                ' is still reformatted below.
-                If Ds_Banka.Tables(1).Rows.Count = 1 Then
-                    Dim Dr_Bakiye As DataRow = Ds_Banka.Tables(1).Rows(0)
-                    BANKA_GOSTER.Label_ToplamYatirilan.Text = CStr(Dr_Bakiye.Item("BORC"))
-                    BANKA_GOSTER.Label_ToplamCekilen.Text = CStr(Dr_Bakiye.Item("ALACAK"))
+                ' The query returns one table: the account's row carries its balance. Without
+                ' exactly one row, the three boxes keep their earlier text, which is still
+                ' reformatted below.
+                If Ds_Banka.Tables(0).Rows.Count = 1 Then
+                    Dim Dr_Bakiye As DataRow = Ds_Banka.Tables(0).Rows(0)
+                    BANKA_GOSTER.Label_ToplamYatirilan.Text = CStr(Dr_Bakiye.Item("TOPLAM_YATIRILAN"))
+                    BANKA_GOSTER.Label_ToplamCekilen.Text = CStr(Dr_Bakiye.Item("TOPLAM_CEKILEN"))
                     BANKA_GOSTER.Label_KalanBakiye.Text = CStr(Dr_Bakiye.Item("BAKIYE"))
                     Dr_Bakiye = Nothing
                 End If
