@@ -35,6 +35,9 @@ Public Class CekTests
             Assert.Equal(1, Listed(window.DGV_CEKSENET, state))
             window.TümHareketlerToolStripMenuItem.PerformClick()
             Assert.Equal(2, Listed(window.DGV_CEKSENET, state))
+            ' With no row listed, the copy menu's button does nothing.
+            window.DGV_CEKSENET.Rows.Clear()
+            Handle(window, "CloneView")
         End Using
     End Sub
 

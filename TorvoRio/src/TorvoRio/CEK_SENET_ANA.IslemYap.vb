@@ -88,6 +88,7 @@ Partial Public Class CEK_SENET_ANA
     End Function
 
     Private Sub CloneView(e As Object, m As EventArgs) Handles BTN_MENU.Click
+        If Me.DGV_CEKSENET.Rows.Count = 0 Then Exit Sub
         If Me.DGV_CEKSENET.CurrentRow.Index = -1 Then Exit Sub
         If KopyalamaYetkisi(LisansBilgisi) = False Then
             Dim cvb = MsgBox(Mesajlar(0), MsgBoxStyle.Question, MESAJ_BASLIGI)
