@@ -57,9 +57,9 @@ Namespace TorvoRio
                             .Rows(SIRA).Cells(I).Value = CLS1.FORMATLA(DEGER, Class1.FORMATLAMATIPI.PARA)
                             .Columns(I).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                         End If
-                        If DGV_BANKA.Columns(I).Name = "" Then
-                            ' The sign of the balance decides how the row is marked, so this cell
-                            ' must hold a number for CDbl to succeed.
+                        If DGV_BANKA.Columns(I).Name = "" AndAlso DEGER <> "" Then
+                            ' The sign of the balance decides how the row is marked; a null balance,
+                            ' left empty above, has no sign and marks nothing.
                             If Math.Sign(CDbl(DEGER)) = -1 Then
                                 .Rows(SIRA).Cells(I).Value = ""
                                 ' Rows(y) is the row just added, because the grid was cleared
