@@ -149,6 +149,11 @@ Public Class KasaBankaTests
             window.BANKA_ARA()
             Assert.Equal({key & "B", key & "A"}, window.DGV_BANKA.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
             Assert.Equal(FormatNumber(510, 2), window.LBL_TOPLAMBANKA.Text)
+            ' With no account found, the process button does nothing.
+            window.TEXT1.Text = NewKey("BN")
+            window.BANKA_ARA()
+            Assert.Equal(0, window.DGV_BANKA.Rows.Count)
+            Handle(window, "IslemMenusu_Click")
         End Using
     End Sub
 

@@ -103,6 +103,7 @@ Partial Public Class BANKA_ANA
         End If
     End Sub
     Private Sub IslemMenusu_Click(e As Object, m As System.EventArgs) Handles Button_IslemYap.Click
+        If DGV_BANKA.Rows.Count = 0 Then Exit Sub
         If DGV_BANKA.CurrentRow.Index = -1 Then Exit Sub
         If FormDurumu.KayitModu Then
             MsgBox("Kayıt Modunda Hesap Planı Kartı Açılamaz...", MsgBoxStyle.Information, PROGRAM_ADI)
