@@ -178,7 +178,24 @@ Public Class KasaBankaTests
             window.BANKA_ARA()
             Assert.Equal({key & "B", key & "A"}, window.DGV_BANKA.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
             Assert.Equal(FormatNumber(510, 2), window.LBL_TOPLAMBANKA.Text)
+            ' With no account found, the process button does nothing.
+            window.TEXT1.Text = NewKey("BN")
+            window.BANKA_ARA()
+            Assert.Equal(0, window.DGV_BANKA.Rows.Count)
+            Handle(window, "IslemMenusu_Click")
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheBankCardShowsTheAccountWithItsBalance()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = BankAccount("BC" & NewId(), "ZETA", 500D, 120D)
+        TestDatabase.Query("UPDATE KASABANKA SET SUBE = 'Konak', OZELKOD = '', SUBE_ACILIS_TARIHI = '', ACIKLAMA = '', CARI_ID = 0 WHERE ID = @p0", id)
+        Call New Cls_Banka().BANKA_KART_BILGILERI_GOSTER(id, False, False)
+        Dim card As BANKA_GOSTER = Global.My.MyProject.Forms.BANKA_GOSTER
+        Assert.Equal({"ZETA", "Konak"}, {card.Text_BankaAdi.Text, card.Text_Sube.Text})
+        Assert.Equal({500, 120, 380}.Select(Function(v) FormatNumber(v, 2, TriState.True, TriState.False, TriState.True)).ToArray(),
+                     {card.Label_ToplamYatirilan.Text, card.Label_ToplamCekilen.Text, card.Label_KalanBakiye.Text})
     End Sub
 
     <Fact>
