@@ -117,6 +117,18 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property KASA_HAREKETLERI_EN_YUKSEK_CIKAN() As String
+            Get
+                Return ResourceManager.GetString("KASA_HAREKETLERI_EN_YUKSEK_CIKAN", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property KASA_HAREKETLERI_EN_YUKSEK_GIREN() As String
+            Get
+                Return ResourceManager.GetString("KASA_HAREKETLERI_EN_YUKSEK_GIREN", resourceCulture)
+            End Get
+        End Property
+
         Friend ReadOnly Property KASA_HAREKETLERI_ISLEMTURU_ALFABETIK_A_Z() As String
             Get
                 Return ResourceManager.GetString("KASA_HAREKETLERI_ISLEMTURU_ALFABETIK_A_Z", resourceCulture)
