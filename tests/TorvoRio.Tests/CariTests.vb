@@ -7,7 +7,7 @@ Imports TorvoRio
 ''' <summary>
 ''' Accounts: the card list with its quick and detailed search and the picker it fills, the next card
 ''' code, the card screen, deleting a card, the account groups, the balance postings the movements
-''' rest on, and the movement list's period.
+''' rest on, the movement list's period and a transfer's receipt.
 ''' </summary>
 Public Class CariTests
 
@@ -190,6 +190,25 @@ Public Class CariTests
         query.CARI___CARI_HAREKET_SECILEN_SIRALAMA = Class_Query.CARI_HAREKETLER_SIRALAMA.EN_YENI_KAYDEDILEN
         Dim list As DataSet = query.CARI_HAREKETLER_LISTESI_QUERY(id, "1993.03.01", "1993.03.31", "", "", "")
         Assert.Equal({key & "c", key & "b"}, ColumnValues(list, "ACIKLAMA"))
+    End Sub
+
+    <Fact>
+    Public Sub ABankTransferReceiptIsPrintedOnTheDesignOfItsSide()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = Movement(Card(NewKey("M"), "Makbuz", "", 0D), "2001-01-01", "havale", 10D)
+        Dim klasor As String = IO.Path.Combine(Application.StartupPath, "Raporlar", "Makbuz")
+        IO.Directory.CreateDirectory(klasor)
+        Dim hareket As New Cls_CariHareket
+        Try
+            IO.File.WriteAllText(IO.Path.Combine(klasor, "ALACAK_EKLE.frx"), "<Report/>")
+            hareket.MAKBUZ_YAZDIR(id, Cls_CariHareket.Cari_Hareket_Tipi.Bankaya_Gelen_Havale)
+            IO.File.Move(IO.Path.Combine(klasor, "ALACAK_EKLE.frx"), IO.Path.Combine(klasor, "BORC_EKLE.frx"))
+            hareket.MAKBUZ_YAZDIR(id, Cls_CariHareket.Cari_Hareket_Tipi.Bankadan_Gonderilen_Havale)
+        Finally
+            For Each tasarim As String In IO.Directory.GetFiles(klasor, "*_EKLE.frx")
+                IO.File.Delete(tasarim)
+            Next
+        End Try
     End Sub
 
 End Class

@@ -249,7 +249,7 @@ Partial Public Class Cls_CariHareket
                                                                 & " AND CARIHAREKET_CARI_ID = (SELECT CARIHAREKET_CARI_ID FROM CARI_HAREKETLERI WHERE CARIHAREKET_ID = " & MAKBUZ_ID & ")"))
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
                                                     , sql_cumle_bankaya_gelen_havale, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_ALACAK_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.BORC_EKLE)
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.ALACAK_EKLE)
 
             Case Cari_Hareket_Tipi.Bankadan_Gonderilen_Havale
 
@@ -287,7 +287,7 @@ Partial Public Class Cls_CariHareket
 
                 SelectionLoader._RaporKodSelect(Nothing, vbNullString, SQL_Execute_DataSet("USP_GET_RECEIPT_FORMAT_PRINT1", "SELECT * FROM FORMATLAR_RECEIPT_FORMAT_PRINT1 WHERE PRINT_ID = " & _NormalDr("5000070")._ToInteger32) _
                                                     , sql_cumle_bankadan_gonderilen_havale, _Integer32Parse(SelectionLoader.MakbuzKod.CARI_BORC_VERIYORUM_FORMUL), FORMUL_SONUC, SelectionLoader.dog.MAKBUZ_YAZICI _
-                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.ALACAK_EKLE)
+                                                        , SelectionLoader.dog.MAKBUZ_KOPYASAYISI, vbNullString, vbNullString, vbNullString, SelectionLoader.dog.MAKBUZ_YAZDIRMA_TERCIH, _Integer32Parse(ModulTypesMakbuzKod.CARIHAREKET), SelectionLoader.MakbuzKodTip.BORC_EKLE)
 
         End Select
     End Sub
