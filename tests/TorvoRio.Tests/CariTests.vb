@@ -38,6 +38,12 @@ Public Class CariTests
             window.CARI_ARA()
             Dim found As String() = Column(window.DGV_CARI, "C_UNVANI").Zip(Column(window.DGV_CARI, "C_BAKIYEDURUM"), Function(t, d) t & "=" & d).ToArray()
             Assert.Equal({"Ahmet=BORÇLU", "Mehmet=-", key & " Ltd=ALACAKLI"}, found.OrderBy(Function(x) x).ToArray())
+            ' With no card found, the movements and process buttons do nothing.
+            window.TEXT1.Text = NewKey("QN")
+            window.CARI_ARA()
+            Assert.Equal(0, window.DGV_CARI.Rows.Count)
+            Handle(window, "CARI_KART_ARA")
+            Handle(window, "KAYDETILERI")
         End Using
     End Sub
 

@@ -106,6 +106,7 @@ Partial Public Class CARI_ANA
         End If
     End Sub
     Private Sub CARI_KART_ARA(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If DGV_CARI.Rows.Count = 0 Then Exit Sub
         ' An Index of −1 does nothing and shows no message, not even the permission warning.
         If DGV_CARI.CurrentRow.Index = -1 Then
         ElseIf ElleFen.SelectionLoader.dof.CARI_GORME = False Then
@@ -155,6 +156,7 @@ Partial Public Class CARI_ANA
         End If
     End Sub
     Private Sub KAYDETILERI(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If DGV_CARI.Rows.Count = 0 Then Exit Sub
         If DGV_CARI.CurrentRow.Index = -1 Then
         ElseIf ElleFen.SelectionLoader.dof.CARI_ISLEM = False Then
             Dim msgx As MsgBoxResult
