@@ -100,9 +100,9 @@ Public Class Class_SQL_CekSenet
 "@ISLEM_HAREKET_ID", "'" & ISLEM_HAREKET_ID & "'",
 "@ISLEM_HAREKET_ADI", "'" & ISLEM_HAREKET_ADI & "'",
 "@ISLEM_TUTAR", "'" & SIFRE.Sifrele(ISLEM_TUTAR) & "'",
-"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dml & "'",
-"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dms & "'",
-"@SUBE_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dms & "'",
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dml & "'",
+"@SUBE_ID", "'" & ElleFen.SelectionLoader.idCount & "'",
 "@DONEM_ID", "'" & ElleFen.OturumBilgileri.DonemID & "'",
 "@ETKINLIK_TARIHI", "'" & Format(BLK_TARIH, "dd.MM.yyyy") & "'",
 "@ETKINLIK_SAATI", "'" & Format(BLK_TARIH, "HH:mm:ss") & "'",
@@ -118,9 +118,9 @@ Public Class Class_SQL_CekSenet
 "@ISLEM_HAREKET_ID", "'" & ISLEM_HAREKET_ID & "'",
 "@ISLEM_HAREKET_ADI", "'" & ISLEM_HAREKET_ADI & "'",
 "@ISLEM_TUTAR", "'" & SIFRE.Sifrele(ISLEM_TUTAR) & "'",
-"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dml & "'",
-"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dms & "'",
-"@SUBE_ID", "'" & ElleFen.SelectionLoader.nextİd & "'",
+"@KULLANICI_ID", "'" & ElleFen.SelectionLoader.dms & "'",
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dml & "'",
+"@SUBE_ID", "'" & ElleFen.SelectionLoader.idCount & "'",
 "@DONEM_ID", "'" & ID & "'"}
         DATABASE_UPDATE(FIRMADEPO, SQLTABLE.CEK_SENET_ISLEM_HAREKET_STOK)
 
