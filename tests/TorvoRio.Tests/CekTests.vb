@@ -42,6 +42,23 @@ Public Class CekTests
     End Sub
 
     <Fact>
+    Public Sub AddingAnotherCancelsTheEntryOnYes()
+        TestDatabase.UseTestDatabase()
+        Using window As New CEK_SENET_ANA
+            window.Show()
+            DialogsShown(Sub() Handle(window, "AddPage"), window)
+            ' The question whether to cancel the open entry is answered yes.
+            Using timer As New Timer With {.Interval = 200}
+                AddHandler timer.Tick, Sub() Array.ForEach(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray(), Sub(f) f.DialogResult = DialogResult.Yes)
+                timer.Start()
+                window.MenuButton_FaturaEkle.PerformClick()
+            End Using
+            ' With no entry open, a further click asks nothing.
+            Assert.Equal(0, DialogsShown(Sub() window.MenuButton_FaturaEkle.PerformClick(), window))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheFiltersKeepTypeAccountDatesAndTheWholeLastDay()
         TestDatabase.UseTestDatabase()
         Dim account As String = NewKey("C")

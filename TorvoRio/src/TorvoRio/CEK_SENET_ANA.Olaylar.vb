@@ -13,14 +13,18 @@ Partial Public Class CEK_SENET_ANA
     'Izinler
 
     ''' <summary>
-    ''' The same confirmation is shown for EVET and HAYIR. Any other state moves Panel_Ekle and sets
-    ''' ISLEM to Kayit. DurumKontrol runs a second time when the first result is not EVET.
+    ''' The same confirmation is shown for EVET and HAYIR; yes cancels the open entry (ISLEM back to
+    ''' Kayit) and runs the click again, so it goes on as with no entry. Any other state moves
+    ''' Panel_Ekle and sets ISLEM to Kayit. DurumKontrol runs a second time when the first result is
+    ''' not EVET.
     ''' </summary>
     Private Sub SplitMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuButton_FaturaEkle.Click
         If DurumKontrol() = ENUMLAR.EVET Then
             Dim sonuc As MsgBoxResult = MsgBox("Çek/Senet ekleme işlemi sırasında değişen değerlerinizi kanalızasyonu önlemek için iptal etmiş oluyorsunuz ve evrak seçim aşamasına geçiyorsunuz. Onaylıyor musunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MESAJ_BASLIGI)
+            If sonuc = MsgBoxResult.Yes Then ISLEM = MessageBtn.Kayit : SplitMenu(sender, e)
         ElseIf DurumKontrol() = ENUMLAR.HAYIR Then
             Dim sonuc As MsgBoxResult = MsgBox("Çek/Senet ekleme işlemi sırasında değişen değerlerinizi kanalızasyonu önlemek için iptal etmiş oluyorsunuz ve evrak seçim aşamasına geçiyorsunuz. Onaylıyor musunuz?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, MESAJ_BASLIGI)
+            If sonuc = MsgBoxResult.Yes Then ISLEM = MessageBtn.Kayit : SplitMenu(sender, e)
         Else
             ' The Y offset works out to minus the panel height. For example, Tarih_Text 20 and
             ' Panel_Ekle 100 give 20 - 100 - 20 = -120 + 20 = -100.
