@@ -138,6 +138,9 @@ Public Class StokTests
             Assert.Equal({"18.00", "100.00", "18.00", "118.00"}, {screen.Label_Fiyatlar_AlisKdv1.Text, screen.Label_Fiyatlar_KdvsizAlis1.Text,
                                                                  screen.Label_Fiyatlar_SatisKdv1.Text, screen.Label_Fiyatlar_KdvliSatis1.Text})
             Assert.Equal({"50.00", "5.00"}, {screen.Label_DurumAlisTutari.Text, screen.lbl_AlisAdedi.Text})
+            ' A card with no movement this year: the sums come back null and show as zero.
+            Call New Cls_Stok().STOK_KART_BILGILERI_GOSTER(Card(key & "N", 1), False, False)
+            Assert.Equal({"0.00", "0.00"}, {screen.Label_DurumAlisTutari.Text, screen.lbl_AlisAdedi.Text})
         Finally
             Thread.CurrentThread.CurrentCulture = culture
         End Try

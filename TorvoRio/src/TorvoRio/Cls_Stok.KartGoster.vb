@@ -154,6 +154,7 @@ Namespace TorvoRio
                 ' The result columns are read by position: 0 is the purchase amount, 1 the sale
                 ' amount, 2 the purchase quantity and 3 the sale quantity. The year filter comes
                 ' from Label_Yil, which is set at the top of the method.
+                ' The sums always come as one row; a sum over no movement is null and reads as 0.
                 DT_ISTATISTIK = ElleFen.SorguDataSet("SELECT SUM(ALIS_TUTARI), SUM(SATIS_TUTARI), SUM(ALIS_MIKTARI), SUM(SATIS_MIKTARI) FROM STOK_HAREKETLERI WHERE STOK_ID=" & SECILI_STOK_ID & " AND (YIL='" & .Label_Yil.Text & "' OR YIL_DEVIR='" & .Label_Yil.Text & "')")
                 STOK_GOSTER.CircleProgress1.Refresh()
                 STOK_GOSTER.CircleProgress2.Refresh()
@@ -161,8 +162,8 @@ Namespace TorvoRio
                 STOK_GOSTER.CircleProgress4.Refresh()
                 If DT_ISTATISTIK.Tables(0).Rows.Count = 1 Then
                     With DT_ISTATISTIK.Tables(0).Rows(0)
-                        STOK_GOSTER.Label_DurumAlisTutari.Text = CStr(.Item(0))
-                        STOK_GOSTER.Label_DurumSatisTutari.Text = CStr(.Item(1))
+                        STOK_GOSTER.Label_DurumAlisTutari.Text = CStr(If(IsDBNull(.Item(0)), 0, .Item(0)))
+                        STOK_GOSTER.Label_DurumSatisTutari.Text = CStr(If(IsDBNull(.Item(1)), 0, .Item(1)))
                         ' This uses the same share rule as the quantity bar, applied to the summed
                         ' purchase and sale amounts.
                         If (Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0) = False And Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
@@ -174,8 +175,8 @@ Namespace TorvoRio
                         Else
                             STOK_GOSTER.CircleProgress2.Value = CInt(100 / (Val(STOK_GOSTER.Label_DurumAlisTutari.Text) + Val(STOK_GOSTER.Label_DurumSatisTutari.Text)) * Val(STOK_GOSTER.Label_DurumAlisTutari.Text))
                         End If
-                        STOK_GOSTER.lbl_AlisAdedi.Text = CStr(.Item(2))
-                        STOK_GOSTER.lbl_SatisAdedi.Text = CStr(.Item(3))
+                        STOK_GOSTER.lbl_AlisAdedi.Text = CStr(If(IsDBNull(.Item(2)), 0, .Item(2)))
+                        STOK_GOSTER.lbl_SatisAdedi.Text = CStr(If(IsDBNull(.Item(3)), 0, .Item(3)))
                         ' This uses the same share rule again, applied to the summed purchase and
                         ' sale quantities.
                         If (Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0) = False And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
