@@ -30,6 +30,7 @@ Partial Public Class RAPOR_STOK_ENVANTER
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
+            Exit Sub
         End Try
 
 
