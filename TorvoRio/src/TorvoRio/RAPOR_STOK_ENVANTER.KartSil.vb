@@ -27,6 +27,7 @@ Partial Public Class RAPOR_STOK_ENVANTER
         Try
 
             Dim sonuc As Boolean = Stok.EVRAK_STOK_KARTI_SIL(CLng(DGV_STOK.CurrentRow.Cells(4).Value))
+            If sonuc = False Then Exit Sub
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, MESAJ_BASLIGI)
