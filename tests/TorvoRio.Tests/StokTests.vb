@@ -172,6 +172,12 @@ Public Class StokTests
         ElleFen.SelectionLoader.don.STOK_KARTI_SIL(own, "ID")
         ElleFen.SelectionLoader.don.STOK_KARTI_SIL(foreign, "ID")
         Assert.Equal({key & "F"}, TestDatabase.Query("SELECT KODU FROM TIGER3STOK WHERE KODU STARTING WITH @p0", key).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+        ' The inventory report's delete asks once and, with the card still there, reports no deletion.
+        Using report As New RAPOR_STOK_ENVANTER
+            report.DGV_STOK.Rows.Add(Nothing, Nothing, Nothing, Nothing, foreign)
+            report.DGV_STOK.CurrentCell = report.DGV_STOK.Rows(0).Cells(4)
+            Assert.Equal(1, DialogsShown(Sub() Handle(report, "ToolStripMenuItem4_Click_1")))
+        End Using
     End Sub
 
     <Fact>
