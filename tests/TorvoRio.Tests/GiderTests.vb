@@ -1,3 +1,7 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Threading
+
 ''' <summary>
 ''' Expenses: the movement list with its period and sort, the detailed search's amount range, the
 ''' definitions that the expense window saves, the payment window's amount check, and the deletion
@@ -71,6 +75,35 @@ Public Class GiderTests
             window.Text_Tutar.Text = "-5"
             Assert.Equal(1, DialogsShown(Sub() Handle(window, "Button_Kaydet_Click"), window))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The payment window works out the due date from the expense's plan; the save then goes on to the
+    ''' operation log, which stops at its hidden query (README).
+    ''' </summary>
+    <Fact>
+    Public Sub APaymentsDueDateFollowsTheExpensesPlan()
+        TestDatabase.UseTestDatabase()
+        ElleFen.PartitionType.cap = 0
+        Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
+        Try
+            ' A plan on day 15 every two months, and one on the first of the month.
+            For Each c In {(15, New Date(2024, 5, 10)), (1, New Date(2024, 3, 1))}
+                Dim plan As Integer = NewId()
+                TestDatabase.Query("INSERT INTO ODEME_PLANI_TANIMLAMA (ID, ODEME_GUNU, ODEME_AY) VALUES (@p0, @p1, 2)", plan, c.Item1)
+                Using window As New TorvoRio.GIDERLER_HAREKET_EKLE
+                    DialogsShown(Sub() window.Show(), window)
+                    window.Combo_Gider.DataSource = TestDatabase.Query("SELECT ID FROM ODEME_PLANI_TANIMLAMA WHERE ID = @p0", plan)
+                    window.Combo_Gider.ValueMember = "ID"
+                    window.DT_TARIH.Value = New Date(2024, 3, 10)
+                    DialogsShown(Sub() Record.Exception(Sub() Handle(window, "Button_Kaydet_Click")), window)
+                    Assert.Equal(c.Item2, window.GetType().GetField("VADE_TARIHI", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
+                End Using
+            Next
+        Finally
+            Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>

@@ -45,8 +45,8 @@ Public Class GIDERLER_HAREKET_EKLE
                 Dim SqlDT As Data.DataSet
                 SqlDT = ElleFen.Baglanti.SorguDataSet("Select ODEME_GUNU,ODEME_AY from ODEME_PLANI_TANIMLAMA Where ID=" & Val(Combo_Gider.SelectedValue) & "")
                 If SqlDT.Tables(0).Rows(0).Item(0) = 1 Then
-                    If SonGun > SqlDT.Tables(0).Rows(0).Item(0) Then
-                        ODEME_GUNU = SonGun
+                    If SonGun.Day < SqlDT.Tables(0).Rows(0).Item(0) Then
+                        ODEME_GUNU = SonGun.Day
                     Else
                         ODEME_GUNU = SqlDT.Tables(0).Rows(0).Item(0)
                     End If
@@ -57,7 +57,7 @@ Public Class GIDERLER_HAREKET_EKLE
                     If FORMATLAMATIPI = 0 Then VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) & "/" & Year(DT_TARIH.Value) & "")
 
                 Else
-                    If SonGun > SqlDT.Tables(0).Rows(0).Item(0) Then
+                    If SonGun.Day < SqlDT.Tables(0).Rows(0).Item(0) Then
                         ODEME_GUNU = DT_TARIH.Value.Day
                     Else
                         ODEME_GUNU = SqlDT.Tables(0).Rows(0).Item(0)
