@@ -52,7 +52,7 @@ Public Class GIDERLER_HAREKET_EKLE
                     End If
                     ' The string is built day/month/year, so DateValue reads it correctly only
                     ' under a day-first date culture.
-                    VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) + 1 & "/" & Year(DT_TARIH.Value) & "")
+                    VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value.AddMonths(1)) & "/" & Year(DT_TARIH.Value.AddMonths(1)) & "")
 
                     If FORMATLAMATIPI = 0 Then VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) & "/" & Year(DT_TARIH.Value) & "")
 
