@@ -198,6 +198,28 @@ Public Class KasaBankaTests
                      {card.Label_ToplamYatirilan.Text, card.Label_ToplamCekilen.Text, card.Label_KalanBakiye.Text})
     End Sub
 
+    ''' <summary>
+    ''' The card's next and previous buttons step through the bank list, one account a press; each then
+    ''' stops at the card's hidden query (README).
+    ''' </summary>
+    <Fact>
+    Public Sub TheBankCardStepsThroughTheListOneAccountAPress()
+        TestDatabase.UseTestDatabase()
+        Dim key As String = "BS" & NewId()
+        Dim ids As Integer() = {BankAccount(key & "A", "A", 3D, 0D), BankAccount(key & "B", "B", 2D, 0D), BankAccount(key & "C", "C", 1D, 0D)}
+        ElleFen.SelectionLoader.dpb.BANKA___BANKA_KARTI_SECILEN_SIRALAMA = Class_Query.BANKA_KARTI_SIRALAMA.ONCE_YUKSEK_BAKIYE
+        Dim card As BANKA_GOSTER = Global.My.MyProject.Forms.BANKA_GOSTER
+        Using list As BANKA_ANA = Global.My.MyProject.Forms.BANKA_ANA
+            DialogsShown(Sub() list.Show(), list)
+            list.TEXT1.Text = key
+            list.BANKA_ARA()
+            For Each press In {("Button_Sonraki_Click", ids(1)), ("Button_Sonraki_Click", ids(2)), ("Button_Onceki_Click", ids(1)), ("Button_Onceki_Click", ids(0))}
+                Record.Exception(Sub() Handle(card, press.Item1))
+                Assert.Equal({CStr(press.Item2), CStr(press.Item2)}, {SECILIKAYIT, CStr(list.DGV_BANKA.CurrentRow.Cells(0).Value)})
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TheNextBankCodeFollowsTheHighestAccountId()
         TestDatabase.UseTestDatabase()

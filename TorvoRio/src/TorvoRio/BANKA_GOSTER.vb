@@ -43,8 +43,8 @@ Public Class BANKA_GOSTER
         ' Moves forward only when the current grid row is not the last one.
         If (BANKA_ANA.DGV_BANKA.CurrentRow.Index < BANKA_ANA.DGV_BANKA.Rows.Count - 1) = False Then
         Else
-            BANKA_ANA.DGV_BANKA.Item(0, BANKA_ANA.DGV_BANKA.CurrentRow.Index + 1).Selected = True
-            SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.SelectedCells(0).Value)
+            BANKA_ANA.DGV_BANKA.CurrentCell = BANKA_ANA.DGV_BANKA.Item(BANKA_ANA.DGV_BANKA.CurrentCell.ColumnIndex, BANKA_ANA.DGV_BANKA.CurrentRow.Index + 1)
+            SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.CurrentRow.Cells(0).Value)
             Dim DS As New DataSet
             Do
                 ' Single quotes are doubled so the value stays inside a quoted SQL literal.
@@ -60,8 +60,8 @@ Public Class BANKA_GOSTER
         ' Row 0 has no previous row, so nothing happens there.
         If BANKA_ANA.DGV_BANKA.CurrentRow.Index < 1 Then
         Else
-            BANKA_ANA.DGV_BANKA.Item(0, BANKA_ANA.DGV_BANKA.CurrentRow.Index - 1).Selected = True
-            SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.SelectedCells(0).Value)
+            BANKA_ANA.DGV_BANKA.CurrentCell = BANKA_ANA.DGV_BANKA.Item(BANKA_ANA.DGV_BANKA.CurrentCell.ColumnIndex, BANKA_ANA.DGV_BANKA.CurrentRow.Index - 1)
+            SECILIKAYIT = CStr(BANKA_ANA.DGV_BANKA.CurrentRow.Cells(0).Value)
             Dim DS As New DataSet
             Do
                 DS = ElleFen.SorguDataSet("" & Replace(SECILIKAYIT, "'", "''") & "")
