@@ -45,19 +45,19 @@ Public Class GIDERLER_HAREKET_EKLE
                 Dim SqlDT As Data.DataSet
                 SqlDT = ElleFen.Baglanti.SorguDataSet("Select ODEME_GUNU,ODEME_AY from ODEME_PLANI_TANIMLAMA Where ID=" & Val(Combo_Gider.SelectedValue) & "")
                 If SqlDT.Tables(0).Rows(0).Item(0) = 1 Then
-                    If SonGun > SqlDT.Tables(0).Rows(0).Item(0) Then
-                        ODEME_GUNU = SonGun
+                    If SonGun.Day < SqlDT.Tables(0).Rows(0).Item(0) Then
+                        ODEME_GUNU = SonGun.Day
                     Else
                         ODEME_GUNU = SqlDT.Tables(0).Rows(0).Item(0)
                     End If
                     ' The string is built day/month/year, so DateValue reads it correctly only
                     ' under a day-first date culture.
-                    VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) + 1 & "/" & Year(DT_TARIH.Value) & "")
+                    VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value.AddMonths(1)) & "/" & Year(DT_TARIH.Value.AddMonths(1)) & "")
 
                     If FORMATLAMATIPI = 0 Then VADE_TARIHI = DateValue(ODEME_GUNU & "/" & Month(DT_TARIH.Value) & "/" & Year(DT_TARIH.Value) & "")
 
                 Else
-                    If SonGun > SqlDT.Tables(0).Rows(0).Item(0) Then
+                    If SonGun.Day < SqlDT.Tables(0).Rows(0).Item(0) Then
                         ODEME_GUNU = DT_TARIH.Value.Day
                     Else
                         ODEME_GUNU = SqlDT.Tables(0).Rows(0).Item(0)
