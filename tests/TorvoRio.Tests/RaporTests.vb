@@ -93,4 +93,14 @@ Public Class RaporTests
         Assert.Equal("0", KOLON_TOPLAMI(balances, "C_BAKIYE", "C_BAKIYE > 1000"))
     End Sub
 
+    <Fact>
+    Public Sub TheInvoiceTileShowsWhatTheOpenSalesInvoicesAreOwed()
+        TestDatabase.UseTestDatabase()
+        TestDatabase.Query("INSERT INTO FATURA (FATURA_NO, FATURA_TURU, FATURA_DURUMU, GENEL_TOPLAM_TUTAR) VALUES (@p0, 'SATIS', 'ACIK', 150)", TestDatabase.NewKey("F"))
+        Dim owed As Object = TestDatabase.Query("SELECT SUM(GENEL_TOPLAM_TUTAR) FROM FATURA WHERE FATURA_TURU CONTAINING 'SATIS' AND FATURA_DURUMU <> 'KAPALI'").Rows(0)(0)
+        Call New Class_AnaMenuBilgi().FATURADURUMU_KONTROL_YUKLE()
+        Dim tile As DataGridView = Global.My.MyProject.Forms.ANA.DGV_FATURADURUM
+        Assert.Equal({"TOPLAM BORÇ:", FaturaBakiyesiFormatliStringd(owed, GENELPARABIRIMI, "", False, 2)}, {CStr(tile.Rows(0).Cells(0).Value), CStr(tile.Rows(0).Cells(1).Value)})
+    End Sub
+
 End Class

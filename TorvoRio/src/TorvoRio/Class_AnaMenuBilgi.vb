@@ -197,7 +197,7 @@ Public Class Class_AnaMenuBilgi
 
 
         For Each BASLIK As String In dizi : My.Forms.ANA.DGV_FATURADURUM.Columns.Add(BASLIK, BASLIK) : Next
-        For i As Integer = 0 To SAYI1 - 1
+        For i As Integer = 0 To SAYI1
             Dim ARRAYHESAPBAKIYESI(0 To SAYI1 + 6) As String
             ARRAYHESAPBAKIYESI(0) = "TOPLAM BORÇ:"
             ARRAYHESAPBAKIYESI(1) = FaturaBakiyesiFormatliStringd(dss.Tables(0)(i)("MUSTERI_BORC_BAKIYE"), GENELPARABIRIMI, "", False, 2)
