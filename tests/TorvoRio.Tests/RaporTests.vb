@@ -94,6 +94,15 @@ Public Class RaporTests
     End Sub
 
     <Fact>
+    Public Sub ABalanceTotalIsShownWithItsSignAndDecimals()
+        Dim balances As New DataSet
+        balances.Tables.Add().Columns.Add("C_BAKIYE", GetType(Decimal))
+        balances.Tables(0).Rows.Add(-200D)
+        balances.Tables(0).Rows.Add(50.5D)
+        Assert.Equal(-149.5D, CDec(New Class1().FORMATLA(KOLON_TOPLAMI(balances, "C_BAKIYE", ""), Class1.FORMATLAMATIPI.Para)))
+    End Sub
+
+    <Fact>
     Public Sub TheInvoiceTileShowsWhatTheOpenSalesInvoicesAreOwed()
         TestDatabase.UseTestDatabase()
         TestDatabase.Query("INSERT INTO FATURA (FATURA_NO, FATURA_TURU, FATURA_DURUMU, GENEL_TOPLAM_TUTAR) VALUES (@p0, 'SATIS', 'ACIK', 150)", TestDatabase.NewKey("F"))

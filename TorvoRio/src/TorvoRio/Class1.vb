@@ -420,9 +420,9 @@ Partial Public Class Class1
         STR = String.Empty
         Dim X As Integer
         For X = 1 To Len(DEGER)
-            ' Only digits, spaces and commas are kept, so "-1.234,5" becomes "1234,5" before
-            ' conversion.
-            If IsNumeric(Mid(DEGER, X, 1)) Or Mid(DEGER, X, 1) = " " Or Mid(DEGER, X, 1) = "," Then STR = STR & Mid(DEGER, X, 1)
+            ' Only digits, spaces, the minus sign and the culture's decimal separator are kept, so
+            ' in Turkish "-1.234,5" becomes "-1234,5" before conversion.
+            If IsNumeric(Mid(DEGER, X, 1)) Or Mid(DEGER, X, 1) = " " Or Mid(DEGER, X, 1) = "-" Or Mid(DEGER, X, 1) = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator Then STR = STR & Mid(DEGER, X, 1)
         Next
         DEGER = STR
         Dim TUT As Decimal
