@@ -76,4 +76,16 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheSeparatorLineShowsItsSecondColourBelowTheFirst()
+        Using form As New GeriYukle.Form1()
+            Dim line As GeriYukle.TorvoRio.Separator = form.Separator1
+            line.Width = 50
+            Using picture As New System.Drawing.Bitmap(line.Width, line.Height)
+                line.DrawToBitmap(picture, New System.Drawing.Rectangle(0, 0, line.Width, line.Height))
+                Assert.Equal(line.Color2.ToArgb(), picture.GetPixel(10, line.Height - 1).ToArgb())
+            End Using
+        End Using
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 
 Namespace TorvoRio
 ''' <summary>
-''' Thin line control: the cross-axis is held at 1 px by OnResize.
+''' Thin line control: the cross-axis is held at 2 px by OnResize, one for each colour.
 ''' </summary>
 <ComponentModel.Designer(GetType(SeparatorDesigner))>
 Public Class Separator
@@ -42,14 +42,14 @@ Public Class Separator
         Set(ByVal value As enmOrientation)
             ' The field is set first because the Width/Height assignments below fire OnResize,
             ' which reads Orientation. The old thickness becomes the new length, so a vertical
-            ' 1x50 becomes a horizontal 50x1.
+            ' 2x50 becomes a horizontal 50x2.
             _orientation = value
             If value = enmOrientation.Horizontal Then
                 Me.Width = Me.Height
-                Me.Height = 1
+                Me.Height = 2
             Else
                 Me.Height = Me.Width
-                Me.Width = 1
+                Me.Width = 2
             End If
         End Set
     End Property
@@ -59,17 +59,17 @@ Public Class Separator
         InitializeComponent()
 
         ' Matches the Horizontal default in _orientation.
-        Me.Height = 1
+        Me.Height = 2
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As EventArgs)
-        ' Any resize from the designer, docking or code snaps the thin axis back to 1. Setting the
+        ' Any resize from the designer, docking or code snaps the thin axis back to 2. Setting the
         ' same value again ends the re-entry.
         MyBase.OnResize(e)
         If Me.Orientation = enmOrientation.Horizontal Then
-            Me.Height = 1
+            Me.Height = 2
         Else
-            Me.Width = 1
+            Me.Width = 2
         End If
     End Sub
 
