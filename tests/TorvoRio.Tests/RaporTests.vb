@@ -99,7 +99,7 @@ Public Class RaporTests
         balances.Tables.Add().Columns.Add("C_BAKIYE", GetType(Decimal))
         balances.Tables(0).Rows.Add(-200D)
         balances.Tables(0).Rows.Add(50.5D)
-        Assert.Equal(-149.5D, CDec(New Class1().FORMATLA(KOLON_TOPLAMI(balances, "C_BAKIYE", ""), Class1.FORMATLAMATIPI.Para)))
+        Assert.Equal("-149,5", New Class1().FORMATLA(KOLON_TOPLAMI(balances, "C_BAKIYE", ""), Class1.FORMATLAMATIPI.NumericVirgulsuz))
     End Sub
 
     <Fact>
