@@ -209,8 +209,7 @@ Partial Public Class CARI_GOSTER
         Me.Button_Kaydet.Dock = DockStyle.Right
         Me.Button_Vazgec.Dock = DockStyle.Right
         Me.Separator2.Dock = DockStyle.Bottom
-        Me.Separator2.Height = 32
-        Me.Separator2.Controls.AddRange(New Control() {Me.Button_Kaydet, Me.Button_Vazgec})
+        Me.PANEL_TANIMLAR_BAR.Controls.AddRange(New Control() {Me.Button_Kaydet, Me.Button_Vazgec})
 
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Separator2)
