@@ -216,25 +216,26 @@ Namespace TorvoRio
                     ' the second replaces it with the VAT part, which is the gross price minus the
                     ' net. Example: price 118 and rate 18 give 118 / 1.18 = 100, so the VAT is 18
                     ' and the excluded price is 118 - 18 = 100. Later lines read the label text
-                    ' back with Val, so these steps must stay in this order.
+                    ' back with CDbl, in the culture that wrote it, so these steps must stay in this
+                    ' order.
                     .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.Label_Fiyatlar_AlisKdv1.Text))
+                    .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - CDbl(.Label_Fiyatlar_AlisKdv1.Text))
                     .Label_Fiyatlar_KdvliAlis1.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1"))
-                    .Label_Fiyatlar_KdvsizAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - Val(.Label_Fiyatlar_AlisKdv1.Text))
+                    .Label_Fiyatlar_KdvsizAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) - CDbl(.Label_Fiyatlar_AlisKdv1.Text))
                     .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.Label_Fiyatlar_AlisKdv2.Text))
+                    .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - CDbl(.Label_Fiyatlar_AlisKdv2.Text))
                     .Label_Fiyatlar_KdvliAlis2.Text = CStr(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2"))
-                    .Label_Fiyatlar_KdvsizAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - Val(.Label_Fiyatlar_AlisKdv2.Text))
+                    .Label_Fiyatlar_KdvsizAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) - CDbl(.Label_Fiyatlar_AlisKdv2.Text))
                 Else
                     If ALIS_KDV_DAHIL = "H" Then
                         ' Here the stored price is net. The VAT is price / 100 * rate, and the
                         ' included price is the net price plus that VAT. Example: 100 at 18 gives
                         ' a VAT of 18, an included price of 118 and an excluded price of 100.
                         .Label_Fiyatlar_AlisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .Label_Fiyatlar_KdvliAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) + Val(.Label_Fiyatlar_AlisKdv1.Text))
+                        .Label_Fiyatlar_KdvliAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")) + CDbl(.Label_Fiyatlar_AlisKdv1.Text))
                         .Label_Fiyatlar_KdvsizAlis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_1")))
                         .Label_Fiyatlar_AlisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .Label_Fiyatlar_KdvliAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) + Val(.Label_Fiyatlar_AlisKdv2.Text))
+                        .Label_Fiyatlar_KdvliAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")) + CDbl(.Label_Fiyatlar_AlisKdv2.Text))
                         .Label_Fiyatlar_KdvsizAlis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("ALIS_FIYATI_2")))
                     End If
                 End If
@@ -244,20 +245,20 @@ Namespace TorvoRio
                 Dim SATIS_KDV_DAHIL As Object = DT_STOK.Tables(0).Rows(0)("SATIS_KDV_DAHIL")
                 If SATIS_KDV_DAHIL = "E" Then
                     .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.Label_Fiyatlar_SatisKdv1.Text))
+                    .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - CDbl(.Label_Fiyatlar_SatisKdv1.Text))
                     .Label_Fiyatlar_KdvliSatis1.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1"))
-                    .Label_Fiyatlar_KdvsizSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - Val(.Label_Fiyatlar_SatisKdv1.Text))
+                    .Label_Fiyatlar_KdvsizSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) - CDbl(.Label_Fiyatlar_SatisKdv1.Text))
                     .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / CDbl(1 + DT_STOK.Tables(0).Rows(0)("KDV_ORANI") / 100))
-                    .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.Label_Fiyatlar_SatisKdv2.Text))
+                    .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - CDbl(.Label_Fiyatlar_SatisKdv2.Text))
                     .Label_Fiyatlar_KdvliSatis2.Text = CStr(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2"))
-                    .Label_Fiyatlar_KdvsizSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - Val(.Label_Fiyatlar_SatisKdv2.Text))
+                    .Label_Fiyatlar_KdvsizSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) - CDbl(.Label_Fiyatlar_SatisKdv2.Text))
                 Else
                     If SATIS_KDV_DAHIL = "H" Then
                         .Label_Fiyatlar_SatisKdv1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .Label_Fiyatlar_KdvliSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) + Val(.Label_Fiyatlar_SatisKdv1.Text))
+                        .Label_Fiyatlar_KdvliSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")) + CDbl(.Label_Fiyatlar_SatisKdv1.Text))
                         .Label_Fiyatlar_KdvsizSatis1.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_1")))
                         .Label_Fiyatlar_SatisKdv2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) / 100 * CDbl(DT_STOK.Tables(0).Rows(0)("KDV_ORANI")))
-                        .Label_Fiyatlar_KdvliSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) + Val(.Label_Fiyatlar_SatisKdv2.Text))
+                        .Label_Fiyatlar_KdvliSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")) + CDbl(.Label_Fiyatlar_SatisKdv2.Text))
                         .Label_Fiyatlar_KdvsizSatis2.Text = CStr(CDbl(DT_STOK.Tables(0).Rows(0)("SATIS_FIYATI_2")))
                     End If
                 End If
