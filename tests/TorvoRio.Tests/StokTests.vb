@@ -141,13 +141,17 @@ Public Class StokTests
             ' A card with no movement this year: the sums come back null and show as zero.
             Call New Cls_Stok().STOK_KART_BILGILERI_GOSTER(Card(key & "N", 1), False, False)
             Assert.Equal({"0.00", "0.00"}, {screen.Label_DurumAlisTutari.Text, screen.lbl_AlisAdedi.Text})
-            ' Where the decimal separator is a comma: purchase 100 with VAT included and sale 99 without.
+            ' Where the decimal separator is a comma: purchase 100 with VAT included and sale 99 without,
+            ' and half a unit in stock, bought this year for 0.5.
             Thread.CurrentThread.CurrentCulture = CultureInfo.GetCultureInfo("tr-TR")
             Dim comma As Integer = Card(key & "C", 1)
-            TestDatabase.Query("UPDATE TIGER3STOK SET ALIS_FIYATI = 100, SATIS_FIYATI = 99 WHERE ID = @p0", comma)
+            TestDatabase.Query("UPDATE TIGER3STOK SET ALIS_FIYATI = 100, SATIS_FIYATI = 99, GIREN = 0.5 WHERE ID = @p0", comma)
+            TestDatabase.Query("INSERT INTO TIGER3STOKHAREKET (TARIH, STOK_ID, GIRENMIKTAR, ALIS_FIYATI, TOPLAM_ALIS_TUTAR) VALUES (CURRENT_TIMESTAMP, @p0, 0.5, 1, 0.5)", comma)
             Call New Cls_Stok().STOK_KART_BILGILERI_GOSTER(comma, False, False)
             Assert.Equal({"15,25", "84,75", "17,82", "116,82"}, {screen.Label_Fiyatlar_AlisKdv1.Text, screen.Label_Fiyatlar_KdvsizAlis1.Text,
                                                                  screen.Label_Fiyatlar_SatisKdv1.Text, screen.Label_Fiyatlar_KdvliSatis1.Text})
+            ' Only entries: each share bar is full.
+            Assert.Equal({100, 100, 100}, {screen.CircleProgress1.Value, screen.CircleProgress2.Value, screen.CircleProgress3.Value})
         Finally
             Thread.CurrentThread.CurrentCulture = culture
         End Try

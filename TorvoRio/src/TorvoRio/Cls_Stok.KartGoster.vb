@@ -134,14 +134,14 @@ Namespace TorvoRio
                     With DT_STOK.Tables(0).Rows(0)
                         STOK_GOSTER.Label_DurumGirenAdet.Text = CStr(.Item("GIRIS_MIKTARI"))
                         STOK_GOSTER.Label_DurumCikanAdet.Text = CStr(.Item("CIKIS_MIKTARI"))
-                        If (Val(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0) = False And Val(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0 Then
+                        If (CDbl(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0) = False And CDbl(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0 Then
                             STOK_GOSTER.CircleProgress1.Value = 100
-                        ElseIf Val(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0 And (Val(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0) = False Then
+                        ElseIf CDbl(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0 And (CDbl(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0) = False Then
                             STOK_GOSTER.CircleProgress1.Value = 0
-                        ElseIf Val(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0 And Val(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0 Then
+                        ElseIf CDbl(STOK_GOSTER.Label_DurumGirenAdet.Text) = 0 And CDbl(STOK_GOSTER.Label_DurumCikanAdet.Text) = 0 Then
                             STOK_GOSTER.CircleProgress1.Value = 50
                         Else
-                            STOK_GOSTER.CircleProgress1.Value = CInt(100 / (Val(STOK_GOSTER.Label_DurumGirenAdet.Text) + Val(STOK_GOSTER.Label_DurumCikanAdet.Text)) * Val(STOK_GOSTER.Label_DurumGirenAdet.Text))
+                            STOK_GOSTER.CircleProgress1.Value = CInt(100 / (CDbl(STOK_GOSTER.Label_DurumGirenAdet.Text) + CDbl(STOK_GOSTER.Label_DurumCikanAdet.Text)) * CDbl(STOK_GOSTER.Label_DurumGirenAdet.Text))
                         End If
                     End With
                 Else
@@ -166,27 +166,27 @@ Namespace TorvoRio
                         STOK_GOSTER.Label_DurumSatisTutari.Text = CStr(If(IsDBNull(.Item(1)), 0, .Item(1)))
                         ' This uses the same share rule as the quantity bar, applied to the summed
                         ' purchase and sale amounts.
-                        If (Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0) = False And Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
+                        If (CDbl(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0) = False And CDbl(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
                             STOK_GOSTER.CircleProgress2.Value = 100
-                        ElseIf Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0 And (Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0) = False Then
+                        ElseIf CDbl(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0 And (CDbl(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0) = False Then
                             STOK_GOSTER.CircleProgress2.Value = 0
-                        ElseIf Val(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0 And Val(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
+                        ElseIf CDbl(STOK_GOSTER.Label_DurumAlisTutari.Text) = 0 And CDbl(STOK_GOSTER.Label_DurumSatisTutari.Text) = 0 Then
                             STOK_GOSTER.CircleProgress2.Value = 50
                         Else
-                            STOK_GOSTER.CircleProgress2.Value = CInt(100 / (Val(STOK_GOSTER.Label_DurumAlisTutari.Text) + Val(STOK_GOSTER.Label_DurumSatisTutari.Text)) * Val(STOK_GOSTER.Label_DurumAlisTutari.Text))
+                            STOK_GOSTER.CircleProgress2.Value = CInt(100 / (CDbl(STOK_GOSTER.Label_DurumAlisTutari.Text) + CDbl(STOK_GOSTER.Label_DurumSatisTutari.Text)) * CDbl(STOK_GOSTER.Label_DurumAlisTutari.Text))
                         End If
                         STOK_GOSTER.lbl_AlisAdedi.Text = CStr(If(IsDBNull(.Item(2)), 0, .Item(2)))
                         STOK_GOSTER.lbl_SatisAdedi.Text = CStr(If(IsDBNull(.Item(3)), 0, .Item(3)))
                         ' This uses the same share rule again, applied to the summed purchase and
                         ' sale quantities.
-                        If (Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0) = False And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
+                        If (CDbl(STOK_GOSTER.lbl_AlisAdedi.Text) = 0) = False And CDbl(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
                             STOK_GOSTER.CircleProgress3.Value = 100
-                        ElseIf Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And (Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0) = False Then
+                        ElseIf CDbl(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And (CDbl(STOK_GOSTER.lbl_SatisAdedi.Text) = 0) = False Then
                             STOK_GOSTER.CircleProgress3.Value = 0
-                        ElseIf Val(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And Val(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
+                        ElseIf CDbl(STOK_GOSTER.lbl_AlisAdedi.Text) = 0 And CDbl(STOK_GOSTER.lbl_SatisAdedi.Text) = 0 Then
                             STOK_GOSTER.CircleProgress3.Value = 50
                         Else
-                            STOK_GOSTER.CircleProgress3.Value = CInt(100 / (Val(STOK_GOSTER.lbl_AlisAdedi.Text) + Val(STOK_GOSTER.lbl_SatisAdedi.Text)) * Val(STOK_GOSTER.lbl_AlisAdedi.Text))
+                            STOK_GOSTER.CircleProgress3.Value = CInt(100 / (CDbl(STOK_GOSTER.lbl_AlisAdedi.Text) + CDbl(STOK_GOSTER.lbl_SatisAdedi.Text)) * CDbl(STOK_GOSTER.lbl_AlisAdedi.Text))
                         End If
                     End With
                 Else
