@@ -84,13 +84,16 @@ Public Class CekTests
         Dim sql As Class_SQL_CekSenet = ElleFen.SelectionLoader.doo
         ' The session's user, firm and branch.
         ElleFen.SelectionLoader.dms = "71" : ElleFen.SelectionLoader.dml = "72" : ElleFen.SelectionLoader.idCount = "73"
+        ' The operation number that the operation log hands out.
+        ElleFen.SelectionLoader.nextİd = "74"
         Dim id As Long = Cheque("Alınan Çek", "Acme", "PORTFÖYDE", "1.234,50", Today, Today.AddDays(60))
         sql.CEK_SENET_EKBILGI_EKLE(id, 0, 3, "Ziraat", "Konak", "123", "TR01", 7, "Borçlu AŞ", "Ali", "555", "İzmir", 8, "Kefil Ltd", "Veli", "556", "Ankara")
         sql.CEK_SENET_ISLEM_HAREKET_EKLE(id, Format(Now, "dd.MM.yyyy"), "Alınan Çek", 0, "Acme", "1.234,50")
         ElleFen.SelectionLoader.dms = Nothing : ElleFen.SelectionLoader.dml = "" : ElleFen.SelectionLoader.idCount = Nothing
         Assert.Equal({"Acme", "1.234,50", "60"}, {CStr(Row(id)("CARI_UNVANI")), New Class1().SifreCoz(Row(id)("TUTAR")), CStr(Row(id)("VADE_GUN"))})
         Dim extra As DataRow = TestDatabase.Query("SELECT * FROM CEK_SENET_EKBILGI WHERE CEK_SENET_ID = @p0", id).Rows(0)
-        Assert.Equal({"Ziraat", "Borçlu AŞ", "Kefil Ltd"}, {CStr(extra("BANKA_ADI")), CStr(extra("ASILBORCLU_UNVANI")), CStr(extra("KEFIL_UNVANI"))})
+        ' The extra info is kept under the session's firm, as the cheque is.
+        Assert.Equal({"Ziraat", "Borçlu AŞ", "Kefil Ltd", "72"}, {CStr(extra("BANKA_ADI")), CStr(extra("ASILBORCLU_UNVANI")), CStr(extra("KEFIL_UNVANI")), CStr(extra("FIRMA_ID") & "")})
         Dim moves As DataTable = TestDatabase.Query("SELECT * FROM CEK_SENET_ISLEM_HAREKET WHERE CEK_SENET_ID = @p0", id)
         Assert.Equal(1, moves.Rows.Count)
         ' The movement is kept under the same user, firm and branch as the cheque.

@@ -88,7 +88,7 @@ Public Class Class_SQL_CekSenet
 "@KEFIL_YETKILI", "'" & KEFIL_YETKILI & "'",
 "@KEFIL_TELEFON", "'" & KEFIL_TELEFON & "'",
 "@KEFIL_ADRES", "'" & KEFIL_ADRES & "'",
-"@FIRMA_ID", "'" & ElleFen.SelectionLoader.nextİd & "'"}
+"@FIRMA_ID", "'" & ElleFen.SelectionLoader.dml & "'"}
         DATABASE_INSERT(FIRMADEPO, SQLTABLE.CEK_SENET_EKBİLGİ)
 
 
