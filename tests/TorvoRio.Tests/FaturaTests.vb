@@ -128,6 +128,20 @@ Public Class FaturaTests
     End Sub
 
     <Fact>
+    Public Sub FaturaGuncelleme_YalnizVerilenAlanlariYazar()
+        Dim NO As String = NewKey("T")
+        Dim SQL As Class_SQL_Fatura = ElleFen.SelectionLoader.dol
+        SQL.FATURA_KAYIT_EKLE(NO, "Mal_Alis_Faturasi", "ACIK", "", "10.01.2025 09:00:00", "100", "", "0", "0", "", "0", "100", "100", 0, "ACME", NO & "-1", TEVKIFAT_VAR:=True)
+        Dim ID As Long = CLng(Query("SELECT FATURA_ID FROM FATURA WHERE FATURA_NO = @p0", NO).Rows(0)(0))
+        ' Only the status is changed; the withholding flag, not passed, keeps its value.
+        SQL.FATURA_KAYIT_GUNCELLE(ID, "FATURA_ID", FATURA_DURUMU:="KAPALI")
+        Dim FATURA As DataRow = Query("SELECT FATURA_DURUMU, TEVKIFAT_VAR FROM FATURA WHERE FATURA_ID = @p0", ID).Rows(0)
+        Assert.Equal({"KAPALI", "1"}, {CStr(FATURA("FATURA_DURUMU")), CStr(FATURA("TEVKIFAT_VAR"))})
+        SQL.FATURA_KAYIT_GUNCELLE(ID, "FATURA_ID", TEVKIFAT_VAR:=False)
+        Assert.Equal(0, CInt(Query("SELECT TEVKIFAT_VAR FROM FATURA WHERE FATURA_ID = @p0", ID).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub FaturaHareketleri_FaturaBilgisiyleAcilir()
         Dim NO As String = NewKey("G")
         Dim ID As Long = FaturaEkle(NO, "ACIK", "", "10.01.2025 09:00:00", "250")

@@ -91,7 +91,7 @@ Public Class Class_SQL_Fatura
     End Property
 
 
-    Sub FATURA_KAYIT_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, Optional FATURA_NO As String = Nothing, Optional FATURA_TURU As String = Nothing, Optional FATURA_DURUMU As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional FATURA_TARIH As String = Nothing, Optional ARA_TUTAR As String = Nothing, Optional KDV_TIP As String = Nothing, Optional KDV_TUTAR As String = Nothing, Optional ISKONTO_TUTAR As String = Nothing, Optional INDIRIM_TURU As String = Nothing, Optional INDIRIM_TUTAR As String = Nothing, Optional TOPLAM_TUTAR As String = Nothing, Optional GENEL_TOPLAM_TUTAR As String = Nothing, Optional CARI_ID As Long = Nothing, Optional CARI_UNVAN As String = Nothing, Optional FATURA_ISLEM_NO As String = Nothing, Optional IRSALIYE_ID As Long = Nothing, Optional IRSALIYE_NO As String = Nothing, Optional IRSALIYE_TARIH As String = Nothing, Optional TEVKIFAT_PAY As String = Nothing, Optional TEVKIFAT_PAYDA As String = Nothing, Optional TEVKIFAT_VAR As Boolean = Nothing, Optional TEVKIFAT_TEVKIF_EDILEN As String = Nothing, Optional TEVKIFAT_TAHSIL_EDILEN As String = Nothing)
+    Sub FATURA_KAYIT_GUNCELLE(SORGU_ID As Long, SORGUKOLON As String, Optional FATURA_NO As String = Nothing, Optional FATURA_TURU As String = Nothing, Optional FATURA_DURUMU As String = Nothing, Optional ACIKLAMA As String = Nothing, Optional FATURA_TARIH As String = Nothing, Optional ARA_TUTAR As String = Nothing, Optional KDV_TIP As String = Nothing, Optional KDV_TUTAR As String = Nothing, Optional ISKONTO_TUTAR As String = Nothing, Optional INDIRIM_TURU As String = Nothing, Optional INDIRIM_TUTAR As String = Nothing, Optional TOPLAM_TUTAR As String = Nothing, Optional GENEL_TOPLAM_TUTAR As String = Nothing, Optional CARI_ID As Long = Nothing, Optional CARI_UNVAN As String = Nothing, Optional FATURA_ISLEM_NO As String = Nothing, Optional IRSALIYE_ID As Long = Nothing, Optional IRSALIYE_NO As String = Nothing, Optional IRSALIYE_TARIH As String = Nothing, Optional TEVKIFAT_PAY As String = Nothing, Optional TEVKIFAT_PAYDA As String = Nothing, Optional TEVKIFAT_VAR As Boolean? = Nothing, Optional TEVKIFAT_TEVKIF_EDILEN As String = Nothing, Optional TEVKIFAT_TAHSIL_EDILEN As String = Nothing)
         Dim sorgu As String = SQL_METIN.FATURA_GUNCELLE
         If FATURA_NO <> Nothing Then
             sorgu = sorgu & SQL_METIN.FATURA_NO_ALANI & islemlerkayit.SQL_METIN(FATURA_NO) & SQL_METIN.DEGER_SONU
@@ -180,7 +180,9 @@ Public Class Class_SQL_Fatura
         End If
 
 
-        sorgu = sorgu & SQL_METIN.TEVKIFAT_VAR_ALANI & CStr(Convert.ToInt32(TEVKIFAT_VAR)) & SQL_METIN.DEGER_SONU
+        If TEVKIFAT_VAR.HasValue Then
+            sorgu = sorgu & SQL_METIN.TEVKIFAT_VAR_ALANI & CStr(Convert.ToInt32(TEVKIFAT_VAR.Value)) & SQL_METIN.DEGER_SONU
+        End If
 
 
         If TEVKIFAT_TEVKIF_EDILEN <> Nothing Then
