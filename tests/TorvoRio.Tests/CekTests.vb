@@ -174,8 +174,9 @@ Public Class CekTests
         TestDatabase.UseTestDatabase()
         Dim sql As Class_SQL_CekSenet = ElleFen.SelectionLoader.doo
         Dim id As Long = Cheque("Alınan Çek", "Acme", "PORTFÖYDE", "100", Now, Today.AddDays(10))
-        sql.CEK_SENET_GUNCELLE(id, "CEK_SENET_ID", NUMARASI:="Y-1", TUTAR:="300", CARI_UNVANI:="Beta")
-        Assert.Equal({"Y-1", "300", "Beta", "PORTFÖYDE"}, {CStr(Row(id)("NUMARASI")), New Class1().SifreCoz(Row(id)("TUTAR")), CStr(Row(id)("CARI_UNVANI")), CStr(Row(id)("DURUMU"))})
+        ' Typed texts are kept as typed, quotes included.
+        sql.CEK_SENET_GUNCELLE(id, "CEK_SENET_ID", NUMARASI:="Y-1", ACIKLAMA:="Ali'nin çeki", TUTAR:="300", CARI_UNVANI:="O'Brien")
+        Assert.Equal({"Y-1", "Ali'nin çeki", "300", "O'Brien", "PORTFÖYDE"}, {CStr(Row(id)("NUMARASI")), CStr(Row(id)("ACIKLAMA")), New Class1().SifreCoz(Row(id)("TUTAR")), CStr(Row(id)("CARI_UNVANI")), CStr(Row(id)("DURUMU"))})
         sql.CEK_SENET_SIL(id, "CEK_SENET_ID", True)
         Assert.Equal(0, TestDatabase.Query("SELECT * FROM CEK_SENET WHERE CEK_SENET_ID = @p0", id).Rows.Count)
     End Sub
