@@ -26,6 +26,24 @@ Public Class SistemTests
         Assert.Equal("/tmp/yedekler", ElleFen.SelectionLoader.cancelCache)
     End Sub
 
+    ''' <summary>
+    ''' The window's Load stops at a hidden query before it hands the program's settings to AYARLAR_GOSTER
+    ''' (AYARLAR.YukleKaydet.vb:46), so the test makes that call as Load does.
+    ''' </summary>
+    <Fact>
+    Public Sub TheSettingsWindowShowsTheStoredSettings()
+        TestDatabase.UseTestDatabase()
+        ElleFen.SelectionLoader.dog.AYARLAR_OKU()
+        TestDatabase.Query("UPDATE AYARLAR SET STOK_EAN8_ILK3_HANE = '869', WINDOWS_ILE_SATIS_BASLA = 'True', HARICI_OPSIYONEL_MESAJ_1 = 'Tesekkurler'")
+        ElleFen.SelectionLoader.dog.AYARLAR_OKU()
+        Dim pencere As TorvoRio.AYARLAR = Global.My.MyProject.Forms.AYARLAR
+        ElleFen.SelectionLoader.dog.AYARLAR_GOSTER()
+        Assert.Equal("869", pencere.StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text)
+        Assert.True(pencere.WindowsBaslangici.CheckBox2_satis_ekrani.Checked)
+        Assert.Equal("Tesekkurler", pencere.Harici.TextBox3.Text)
+        pencere.Dispose()
+    End Sub
+
     <Fact>
     Public Sub AUserIsSavedWithTheRightsTickedAndTheProgramReadsThem()
         TestDatabase.UseTestDatabase()

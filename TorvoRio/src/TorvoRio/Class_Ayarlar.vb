@@ -342,42 +342,42 @@ Public Class Class_Ayarlar
         sender_FaturaBasligi.TextBox15_fax.Text = frm_Ayarlar.FaturaBasligi.TextBox15_fax.Text
         sender_FaturaBasligi.TextBox16_gsm.Text = frm_Ayarlar.FaturaBasligi.TextBox16_gsm.Text
 
-        sender_Harici.TextBox1.Text = frm_Ayarlar.Harici.TextBox1.Text
-        sender_Harici.TextBox2.Text = frm_Ayarlar.Harici.TextBox2.Text
+        sender_Harici.TextBox1.Text = ds_Next.Tables(0).Rows(0)("Harici_Opsiyonel_Yazi_1")
+        sender_Harici.TextBox2.Text = ds_Next.Tables(0).Rows(0)("Harici_Opsiyonel_Yazi_2")
 
-        sender_Harici.TextBox3.Text = frm_Ayarlar.Harici.TextBox3.Text
-        sender_Harici.TextBox4.Text = frm_Ayarlar.Harici.TextBox4.Text
-        sender_Harici.TextBox5.Text = frm_Ayarlar.Harici.TextBox5.Text
-        sender_Harici.TextBox6.Text = frm_Ayarlar.Harici.TextBox6.Text
+        sender_Harici.TextBox3.Text = ds_Next.Tables(0).Rows(0)("Harici_Opsiyonel_Mesaj_1")
+        sender_Harici.TextBox4.Text = ds_Next.Tables(0).Rows(0)("Harici_Opsiyonel_Mesaj_2")
+        sender_Harici.TextBox5.Text = ds_Next.Tables(0).Rows(0)("Harici_Opsiyonel_Mesaj_3")
+        sender_Harici.TextBox6.Text = ds_Next.Tables(0).Rows(0)("Harici_Opsiyonel_Mesaj_4")
 
 
-        sender_WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked = frm_Ayarlar.WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked
-        sender_WindowsBaslangici.CheckBox2_satis_ekrani.Checked = frm_Ayarlar.WindowsBaslangici.CheckBox2_satis_ekrani.Checked
-        sender_StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text = frm_Ayarlar.StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text
-        sender_StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text = frm_Ayarlar.StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text
-        sender_StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked = frm_Ayarlar.StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked
-        sender_StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked = frm_Ayarlar.StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked
-        sender_StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text = frm_Ayarlar.StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text
-        sender_StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text = frm_Ayarlar.StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text
+        sender_WindowsBaslangici.CheckBox1_indikleri_butun_pencereleri_kapat.Checked = WINDOWS_ILE_BASLA
+        sender_WindowsBaslangici.CheckBox2_satis_ekrani.Checked = WINDOWS_ILE_SATIS_BASLA
+        sender_StokSeceneklerKodlar.TextBox1_EAN8_Client_Prefix.Text = STOK_EAN8_ILK3_HANE
+        sender_StokSeceneklerKodlar.TextBox2_EAN13_Client_Prefix.Text = STOK_EAN13_ILK3_HANE
+        sender_StokSeceneklerKodlar.CheckBox1_stoklari_renklendir.Checked = STOK_BITEN_STOKLARI_VURGULA
+        sender_StokSeceneklerKodlar.CheckBox2_eksi_stoklari_renklendir.Checked = STOK_EKSI_STOKLARI_VURGULA
+        sender_StokSeceneklerKodlar.ComboBox1_stokalisKDV.Text = STOK_VARSAYILAN_ALIS_KDVSI
+        sender_StokSeceneklerKodlar.ComboBox2_stok_satis_kdv.Text = STOK_VARSAYILAN_SATIS_KDVSI
         ' KDV_ORANLARI runs on ComboBox3 before its text is set, so the text is assigned after
         ' that call has acted on the combo box.
         sender_StokSeceneklerKodlar.KDV_ORANLARI(sender_StokSeceneklerKodlar.NumericUpDown1.Value, sender_StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi)
-        sender_StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text = frm_Ayarlar.StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text
+        sender_StokSeceneklerKodlar.ComboBox3_stok_kdv_yuzdesi.Text = STOK_VARSAYILAN_KDV_YUZDESI
         sender_VeritabaniYedekleme.ListView1.Items.Clear()
-        sender_VeritabaniYedekleme.CheckBox1_her_acilista.Checked = frm_Ayarlar.VeritabaniYedekleme.CheckBox1_her_acilista.Checked
-        sender_VeritabaniYedekleme.CheckBox2_her_kapanista.Checked = frm_Ayarlar.VeritabaniYedekleme.CheckBox2_her_kapanista.Checked
-        sender_VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked = frm_Ayarlar.VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked
+        sender_VeritabaniYedekleme.CheckBox1_her_acilista.Checked = HER_ACILISTA_YEDEKLE
+        sender_VeritabaniYedekleme.CheckBox2_her_kapanista.Checked = HER_KAPANISTA_YEDEKLE
+        sender_VeritabaniYedekleme.CheckBox3_zamanli_yedekleme.Checked = ZAMANLI_YEDEKLEME
 
         ' With no selection, the third item becomes the default. This requires the combo box to
         ' hold at least three items, or setting SelectedIndex throws.
         If sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem = Nothing Then
             sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedIndex = 2
         End If
-        sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem = sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem
+        sender_ParaForrmati.ComboBox1_ondalik_basamak_para.SelectedItem = ONDALIK_BASAMAK_PARA
         If sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem = Nothing Then
             sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedIndex = 2
         End If
-        sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem = sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem
+        sender_ParaForrmati.ComboBox2_ondalik_basamak_num.SelectedItem = ONDALIK_BASAMAK_NUM
 
         '---------yazicilar
         sender_Yazicilar.ComboBox1_faturalar_yazici.Text = frm_Ayarlar.Combo_Yazici_Faturalar.Text
