@@ -343,10 +343,10 @@ Partial Public Class Class_Devir
 
             DT1 = getDataSet(BUILDER.StubList("SELECT * FROM CARI_HAREKETLERI WHERE TARIH >= '01.01." & gelenCariYil & "' AND TARIH <= '31.12." & gelenCariYil & "' " & SERIENO_FILTRESI & " ", t))
 
-            ' This overwrites the "20"-prefixed year before the loop, so CARI_DEVIR and
-            ' GET_NEXT_CARIKODU receive the untrimmed value of nextVersion. The cash, bank,
-            ' cheque, POS and account sections do the same.
-            devredilecekYil = nextVersion
+            ' This sets the year again from this section's own untrimmed source before the loop, so
+            ' CARI_DEVIR and GET_NEXT_CARIKODU receive queryList. The cash, bank, cheque, POS and
+            ' account sections do the same with their own sources.
+            devredilecekYil = queryList
 
 
             For SAY = 0 To DT1.Tables(0).Rows.Count - 1
@@ -384,7 +384,7 @@ Partial Public Class Class_Devir
 
             DT2 = getDataSet(BUILDER.StubList("SELECT * FROM KASA_HAREKETLERI WHERE TARIH >= '01.01." & gelenKasaYil & "' AND TARIH <= '31.12." & gelenKasaYil & "' " & SERIENO_FILTRESI & " ", t))
 
-            devredilecekYil = nextVersion
+            devredilecekYil = rootCancel
 
             For SAY = 0 To DT2.Tables(0).Rows.Count - 1
 
@@ -416,7 +416,7 @@ Partial Public Class Class_Devir
 
             DT3 = getDataSet(BUILDER.StubList("SELECT * FROM BANKA_HAREKETLERI WHERE TARIH >= '01.01." & gelenBankaYil & "' AND TARIH <= '31.12." & gelenBankaYil & "' " & SERIENO_FILTRESI & " ", t))
 
-            devredilecekYil = nextVersion
+            devredilecekYil = firstSession
 
             For SAY = 0 To DT3.Tables(0).Rows.Count - 1
 
@@ -447,7 +447,7 @@ Partial Public Class Class_Devir
 
             DT4 = getDataSet(BUILDER.StubList("SELECT * FROM CEK_SENET_HAREKETLERI WHERE TARIH >= '01.01." & gelenCekSenetYil & "' AND TARIH <= '31.12." & gelenCekSenetYil & "' " & SERIENO_FILTRESI & " ", t))
 
-            devredilecekYil = nextVersion
+            devredilecekYil = dataEnabled
 
             For SAY = 0 To DT4.Tables(0).Rows.Count - 1
 
@@ -479,7 +479,7 @@ Partial Public Class Class_Devir
 
             DT5 = getDataSet(BUILDER.StubList("SELECT * FROM POS_HAREKETLERI WHERE TARIH >= '01.01." & gelenPosYil & "' AND TARIH <= '31.12." & gelenPosYil & "' " & SERIENO_FILTRESI & " ", t))
 
-            devredilecekYil = nextVersion
+            devredilecekYil = nextLine
 
             For SAY = 0 To DT5.Tables(0).Rows.Count - 1
 
@@ -512,7 +512,7 @@ Partial Public Class Class_Devir
 
             DT6 = getDataSet(BUILDER.StubList("SELECT * FROM CARI_HESAP_HAREKETLERI WHERE TARIH >= '01.01." & gelenCariHesapYil & "' AND TARIH <= '31.12." & gelenCariHesapYil & "' " & SERIENO_FILTRESI & " ", t))
 
-            devredilecekYil = nextVersion
+            devredilecekYil = keywordsDisposed
 
             For SAY = 0 To DT6.Tables(0).Rows.Count - 1
 
