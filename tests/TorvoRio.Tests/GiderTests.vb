@@ -88,17 +88,17 @@ Public Class GiderTests
         Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
         Try
-            ' A plan on day 15 every two months, and one on the first of the month, here in December.
-            For Each c In {(15, New Date(2024, 3, 10), New Date(2024, 5, 10)), (1, New Date(2024, 12, 10), New Date(2024, 12, 1))}
+            ' A plan on day 15 every two months, and a monthly one on the 20th, here in December.
+            For Each c In {(15, 2, New Date(2024, 3, 10), New Date(2024, 5, 10)), (20, 1, New Date(2024, 12, 10), New Date(2024, 12, 20))}
                 Dim plan As Integer = NewId()
-                TestDatabase.Query("INSERT INTO ODEME_PLANI_TANIMLAMA (ID, ODEME_GUNU, ODEME_AY) VALUES (@p0, @p1, 2)", plan, c.Item1)
+                TestDatabase.Query("INSERT INTO ODEME_PLANI_TANIMLAMA (ID, ODEME_GUNU, ODEME_AY) VALUES (@p0, @p1, @p2)", plan, c.Item1, c.Item2)
                 Using window As New TorvoRio.GIDERLER_HAREKET_EKLE
                     DialogsShown(Sub() window.Show(), window)
                     window.Combo_Gider.DataSource = TestDatabase.Query("SELECT ID FROM ODEME_PLANI_TANIMLAMA WHERE ID = @p0", plan)
                     window.Combo_Gider.ValueMember = "ID"
-                    window.DT_TARIH.Value = c.Item2
+                    window.DT_TARIH.Value = c.Item3
                     DialogsShown(Sub() Record.Exception(Sub() Handle(window, "Button_Kaydet_Click")), window)
-                    Assert.Equal(c.Item3, window.GetType().GetField("VADE_TARIHI", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
+                    Assert.Equal(c.Item4, window.GetType().GetField("VADE_TARIHI", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
                 End Using
             Next
         Finally

@@ -44,7 +44,7 @@ Public Class GIDERLER_HAREKET_EKLE
 
                 Dim SqlDT As Data.DataSet
                 SqlDT = ElleFen.Baglanti.SorguDataSet("Select ODEME_GUNU,ODEME_AY from ODEME_PLANI_TANIMLAMA Where ID=" & Val(Combo_Gider.SelectedValue) & "")
-                If SqlDT.Tables(0).Rows(0).Item(0) = 1 Then
+                If SqlDT.Tables(0).Rows(0).Item(1) = 1 Then
                     If SonGun.Day < SqlDT.Tables(0).Rows(0).Item(0) Then
                         ODEME_GUNU = SonGun.Day
                     Else
