@@ -79,7 +79,7 @@ Public Class GiderTests
 
     ''' <summary>
     ''' The payment window works out the due date from the expense's plan; the save then goes on to the
-    ''' operation log, which stops at its hidden query (README).
+    ''' operation log, which stops at its hidden query (README). An expense without a plan is told.
     ''' </summary>
     <Fact>
     Public Sub APaymentsDueDateFollowsTheExpensesPlan()
@@ -88,7 +88,8 @@ Public Class GiderTests
         Dim culture As CultureInfo = Thread.CurrentThread.CurrentCulture
         Thread.CurrentThread.CurrentCulture = New CultureInfo("tr-TR")
         Try
-            ' A plan on day 15 every two months, and a monthly one on the 20th, here in December.
+            ' A plan on day 15 every two months, and a monthly one on the 20th, here in December; then an
+            ' expense without a plan.
             For Each c In {(15, 2, New Date(2024, 3, 10), New Date(2024, 5, 10)), (20, 1, New Date(2024, 12, 10), New Date(2024, 12, 20))}
                 Dim plan As Integer = NewId()
                 TestDatabase.Query("INSERT INTO ODEME_PLANI_TANIMLAMA (ID, ODEME_GUNU, ODEME_AY) VALUES (@p0, @p1, @p2)", plan, c.Item1, c.Item2)
@@ -101,6 +102,11 @@ Public Class GiderTests
                     Assert.Equal(c.Item4, window.GetType().GetField("VADE_TARIHI", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
                 End Using
             Next
+            Using window As New TorvoRio.GIDERLER_HAREKET_EKLE
+                DialogsShown(Sub() window.Show(), window)
+                window.Combo_Gider.DataSource = New Integer() {NewId()}
+                Assert.Equal(1, DialogsShown(Sub() Handle(window, "Button_Kaydet_Click"), window))
+            End Using
         Finally
             Thread.CurrentThread.CurrentCulture = culture
         End Try

@@ -71,9 +71,10 @@ Public Class GIDERLER_HAREKET_EKLE
                 VADE_TARIHI = DT_TARIH.Value
             End If
 
-        Catch
-            ' Any failure here, such as no payment-plan row for the selected expense, ends the
-            ' save silently and leaves the form open.
+        Catch ex As Exception
+            ' Any failure here, such as no payment-plan row for the selected expense, is shown and
+            ' ends the save, leaving the form open.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, PROGRAM_ADI)
             Exit Sub
         End Try
 
