@@ -90,6 +90,20 @@ Public Class KasaBankaTests
     End Sub
 
     <Fact>
+    Public Sub ACarryOverDeleteTakesTheYearsCashCardsOfThisBusinessOnly()
+        TestDatabase.UseTestDatabase()
+        Dim own As Integer = NewId()
+        Dim other As Integer = NewId()
+        For Each card As Integer In {own, other}
+            TestDatabase.Query("INSERT INTO KASA (ID, KODU, KASA_ADI, YIL) VALUES (@p0, @p1, @p1, '1990')", card, "Y" & card)
+        Next
+        ElleFen.SelectionLoader.nextİd = CStr(own)
+        ElleFen.SelectionLoader.doi.KASA_KARTI_DEVIRDEN_SIL("1990")
+        ElleFen.SelectionLoader.nextİd = ""
+        Assert.Equal({CStr(other)}, TestDatabase.Query("SELECT ID FROM KASA WHERE ID IN (@p0, @p1)", own, other).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ChoosingACashBoxHandsItToTheEntryWindow()
         TestDatabase.UseTestDatabase()
         Dim id As Integer = NewId()

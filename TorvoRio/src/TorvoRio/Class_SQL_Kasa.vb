@@ -248,7 +248,7 @@ Public Class Class_SQL_Kasa
     End Sub
 
     Public Sub KASA_KARTI_DEVIRDEN_SIL(ByVal DEVREDILECEK_YIL As String)
-        SQL_KOMUT_CALISTIR("DELETE FROM KASA WHERE YIL = '" & SQL_METIN(DEVREDILECEK_YIL) & "'", True)
+        PARAMETRELI_KOMUT(SQL_CONNECTX, "DELETE FROM KASA WHERE ID = @P0 AND YIL = '" & SQL_METIN(DEVREDILECEK_YIL) & "'", SelectionLoader.nextİd)
 
     End Sub
 
