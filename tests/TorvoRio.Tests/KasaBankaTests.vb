@@ -150,6 +150,38 @@ Public Class KasaBankaTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' An edit that is refused for the invoice payment booked on the movement is told to the user once
+    ''' and not taken as saved: no update prompt, the changed number does not become the stored one,
+    ''' and the window is not cleared.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEditThatIsNotSavedIsNotTakenAsSaved()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = NewId()
+        TestDatabase.Query("INSERT INTO KASA_HAREKET (ID, ISLEM_NO, KASA_ID) VALUES (@p0, @p1, @p0)", id, "H" & id)
+        TestDatabase.Query("INSERT INTO FATURA_ISLEM_HAREKET (ISLEM_HAREKET_ID) VALUES (@p0)", id)
+        Dim entry As KASA_HAREKET_EKLE = Global.My.MyProject.Forms.KASA_HAREKET_EKLE
+        ElleFen.ToolboxProvider.nextVersion = 2
+        ElleFen.ToolboxProvider.cas = Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gelir
+        Try
+            For Each movement As Integer In {id}
+                entry.cmbBelge.Text = "GELIR"
+                entry.Combo_Kasa1.Text = CStr(id)
+                entry.Text_EvrakNo.Text = "N" & id
+                entry.CheckBox_Yazdir.Checked = False
+                entry.Check_Temizle.Checked = True
+                Class_KayitGoster.EskiBelgeNo = "H" & id
+                Class_KayitGoster.Sorgu = "SELECT ID AS KASA_HAREKET_ID FROM KASA_HAREKET WHERE ID = " & movement
+                Assert.Equal(1, DialogsShown(Sub() Handle(entry, "btnKaydet_Click"), entry))
+                Assert.Equal({"H" & id, CStr(id)}, {Class_KayitGoster.EskiBelgeNo, entry.Combo_Kasa1.Text})
+            Next
+        Finally
+            ElleFen.ToolboxProvider.nextVersion = 0
+            Class_KayitGoster.Sorgu = Nothing
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EscapeLeavesTheCashBoxPickerWithoutChoosing()
         TestDatabase.UseTestDatabase()

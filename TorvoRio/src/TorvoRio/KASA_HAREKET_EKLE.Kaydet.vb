@@ -365,7 +365,8 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                         End If
 
                         ' FaturaKaydiVarMi must find no invoice record for this movement ID before
-                        ' the Guncelle call runs. Each VeriSetiGetir call runs the query behind
+                        ' the Guncelle call runs; one that it finds refuses the edit, whatever the
+                        ' answer, and leaves. Each VeriSetiGetir call runs the query behind
                         ' Sorgu and Baglanti again. If the query returns no row, Rows(0) throws
                         ' and the Catch below leaves without saving, printing or resetting.
                         If FaturaKaydiVarMi(CDec(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID"))) Then
@@ -373,6 +374,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             ' CInt rounds to the nearest even integer and throws above
@@ -417,6 +419,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             KSHR.ClearContext(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
@@ -463,6 +466,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             ' Each argument runs the query again. The movement ID and CARI_ID
@@ -511,6 +515,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             KSHR.CleanClient(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")), CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("CARI_ID")))
@@ -556,6 +561,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             ' The movement ID and BANKA_ID come from two separate runs of the same
@@ -605,6 +611,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             KSHR.ExtractCommand(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
@@ -651,6 +658,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             KSHR.SaveSymbol(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
@@ -697,6 +705,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
                         " Önce buraya bağlı fatura kayıtları silinmelidir." & vbNewLine &
 "Devam etmek istiyormusunuz ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, TSDiler.gstrUyari)
+                            Exit Sub
 
                         Else
                             KSHR.AddToolbar(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")),
