@@ -151,9 +151,9 @@ Public Class KasaBankaTests
     End Sub
 
     ''' <summary>
-    ''' An edit that is refused for the invoice payment booked on the movement is told to the user once
-    ''' and not taken as saved: no update prompt, the changed number does not become the stored one,
-    ''' and the window is not cleared.
+    ''' An edit that is not saved, whether refused for the invoice payment booked on the movement or
+    ''' ended by a failure, is told to the user once and not taken as saved: no update prompt, the
+    ''' changed number does not become the stored one, and the window is not cleared.
     ''' </summary>
     <Fact>
     Public Sub AnEditThatIsNotSavedIsNotTakenAsSaved()
@@ -165,7 +165,8 @@ Public Class KasaBankaTests
         ElleFen.ToolboxProvider.nextVersion = 2
         ElleFen.ToolboxProvider.cas = Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gelir
         Try
-            For Each movement As Integer In {id}
+            ' The movement itself, then one that the lookup does not find.
+            For Each movement As Integer In {id, NewId()}
                 entry.cmbBelge.Text = "GELIR"
                 entry.Combo_Kasa1.Text = CStr(id)
                 entry.Text_EvrakNo.Text = "N" & id

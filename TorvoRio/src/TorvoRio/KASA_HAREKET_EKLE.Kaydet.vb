@@ -368,7 +368,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                         ' the Guncelle call runs; one that it finds refuses the edit, whatever the
                         ' answer, and leaves. Each VeriSetiGetir call runs the query behind
                         ' Sorgu and Baglanti again. If the query returns no row, Rows(0) throws
-                        ' and the Catch below leaves without saving, printing or resetting.
+                        ' and the Catch below shows it and leaves without saving, printing or resetting.
                         If FaturaKaydiVarMi(CDec(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID"))) Then
 
                             Dim cevap As MsgBoxResult = MsgBox("Bu Belgeye ait ilgili fatura kayıtları mevcut olduğundan değişiklik yapılamaz" & vbNewLine &
@@ -379,7 +379,7 @@ MsgBoxStyle.Exclamation, "DİKKAT")
                         Else
                             ' CInt rounds to the nearest even integer and throws above
                             ' 2,147,483,647. A decimal ID of 12.5 would become 12. An overflow
-                            ' would end in the silent Catch exit.
+                            ' would end in the Catch, which shows it.
                             KSHR.SplitMenu(CInt(VeriSetiGetir(Class_KayitGoster.Sorgu, Class_KayitGoster.Baglanti).Tables(0).Rows(0)("KASA_HAREKET_ID")))
                         End If
 
@@ -719,8 +719,9 @@ MsgBoxStyle.Exclamation, "DİKKAT")
 #End Region
 
         Catch ex As Exception
-            ' Any exception raised above ends here. The user sees no message, and the print,
+            ' Any exception raised above ends here. The user sees its message, and the print,
             ' prompt, refresh and reset steps after the Try are all skipped.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, TSDiler.gstrUyari)
             Exit Sub
         End Try
 
