@@ -90,6 +90,20 @@ Public Class KasaBankaTests
     End Sub
 
     <Fact>
+    Public Sub ACarryOverDeleteTakesTheYearsCashCardsOfThisBusinessOnly()
+        TestDatabase.UseTestDatabase()
+        Dim own As Integer = NewId()
+        Dim other As Integer = NewId()
+        For Each card As Integer In {own, other}
+            TestDatabase.Query("INSERT INTO KASA (ID, KODU, KASA_ADI, YIL) VALUES (@p0, @p1, @p1, '1990')", card, "Y" & card)
+        Next
+        ElleFen.SelectionLoader.nextİd = CStr(own)
+        ElleFen.SelectionLoader.doi.KASA_KARTI_DEVIRDEN_SIL("1990")
+        ElleFen.SelectionLoader.nextİd = ""
+        Assert.Equal({CStr(other)}, TestDatabase.Query("SELECT ID FROM KASA WHERE ID IN (@p0, @p1)", own, other).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ChoosingACashBoxHandsItToTheEntryWindow()
         TestDatabase.UseTestDatabase()
         Dim id As Integer = NewId()
@@ -133,6 +147,39 @@ Public Class KasaBankaTests
             Assert.Equal("", Class_KayitGoster.SeciliBelgeNo)
         Finally
             ElleFen.ToolboxProvider.nextVersion = 0
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' An edit that is not saved, whether refused for the invoice payment booked on the movement or
+    ''' ended by a failure, is told to the user once and not taken as saved: no update prompt, the
+    ''' changed number does not become the stored one, and the window is not cleared.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEditThatIsNotSavedIsNotTakenAsSaved()
+        TestDatabase.UseTestDatabase()
+        Dim id As Integer = NewId()
+        TestDatabase.Query("INSERT INTO KASA_HAREKET (ID, ISLEM_NO, KASA_ID) VALUES (@p0, @p1, @p0)", id, "H" & id)
+        TestDatabase.Query("INSERT INTO FATURA_ISLEM_HAREKET (ISLEM_HAREKET_ID) VALUES (@p0)", id)
+        Dim entry As KASA_HAREKET_EKLE = Global.My.MyProject.Forms.KASA_HAREKET_EKLE
+        ElleFen.ToolboxProvider.nextVersion = 2
+        ElleFen.ToolboxProvider.cas = Cls_KasaHareket.Kasa_Hareket_Tipi.Genel_Gelir
+        Try
+            ' The movement itself, then one that the lookup does not find.
+            For Each movement As Integer In {id, NewId()}
+                entry.cmbBelge.Text = "GELIR"
+                entry.Combo_Kasa1.Text = CStr(id)
+                entry.Text_EvrakNo.Text = "N" & id
+                entry.CheckBox_Yazdir.Checked = False
+                entry.Check_Temizle.Checked = True
+                Class_KayitGoster.EskiBelgeNo = "H" & id
+                Class_KayitGoster.Sorgu = "SELECT ID AS KASA_HAREKET_ID FROM KASA_HAREKET WHERE ID = " & movement
+                Assert.Equal(1, DialogsShown(Sub() Handle(entry, "btnKaydet_Click"), entry))
+                Assert.Equal({"H" & id, CStr(id)}, {Class_KayitGoster.EskiBelgeNo, entry.Combo_Kasa1.Text})
+            Next
+        Finally
+            ElleFen.ToolboxProvider.nextVersion = 0
+            Class_KayitGoster.Sorgu = Nothing
         End Try
     End Sub
 
